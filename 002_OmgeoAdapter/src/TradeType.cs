@@ -1,0 +1,15 @@
+using System.ComponentModel.DataAnnotations;
+
+namespace OmgeoAdapter
+{
+    /// <summary>
+    /// Descriptions hold the codes A and B, not the member names.
+    /// </summary>
+    public enum TradeType
+    {
+        [Display(Description = "A")]
+        Equity,
+        [Display(Description = "B")]
+        FixedIncome
+    }
+}

@@ -1,0 +1,16 @@
+Imports System.Data.SqlClient
+Imports System.ServiceModel
+Imports System.ServiceModel.Web
+Imports Newtonsoft.Json
+Namespace DordeLor
+Partial Public Interface IRiskkmanager
+
+    <OperationContract()>
+    Sub DeleteBondFo()
+    <OperationContract()>
+    Sub UploadBondFo(data As String, len As Integer)
+    <OperationContract()>
+    Sub UploadBondFoWrk(dst As dsProBndFo)
+
+End Interface
+End Namespace

@@ -1,0 +1,31 @@
+Imports Newtonsoft.Json
+Imports System.ServiceModel.Activation
+Imports DordeLor.dsProBndFoTableAdapters
+Namespace DordeLor
+Partial Public Class ServiceFendaren
+
+    Public Sub DeleteBondFo() Implements IRiskkmanager.DeleteBondFo
+
+        Using adp As New FoBndHoldingWrkTableAdapter
+            adp.DeleteBndFoWrk(USERID)
+        End Using
+
+    End Sub
+
+    Public Sub UploadBondFo(data As String, len As Integer) Implements IRiskkmanager.UploadBondFo
+
+        Using adp As New FoBndHoldingWrkTableAdapter
+            omgeoAdapter.UploadBndFO(adp, USERID, data, len)
+        End Using
+
+    End Sub
+
+    Public Sub UploadBondFoWrk(ds As dsProBndFo) Implements IRiskkmanager.UploadBondFoWrk
+        Using adp As New FoBndHoldingWrkTableAdapter
+            adp.Update(ds)
+        End Using
+
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,291 @@
+Option Strict Off
+Option Explicit On
+
+Namespace DordeLor.dsBelnoVelBoTableAdapters
+    
+    Partial Public Class BoDORDAVIOPositionTrnTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal qEventTrxID As String, ByVal qTrnCode As String, ByVal qProductType As String, ByVal Remarks As String, ByVal SettleID As String, ByVal SettleGroup As String, ByVal qVoucherID As String, ByVal MasterBuyID As String, ByVal qTranMethod As Short, ByVal qFundCode As String, ByVal qCDSAcc As String, ByVal TradeDate As Date, ByVal ValueDate As Date, ByVal PayDate As Date, ByVal MaturityDate As Date, ByVal AccDate As Date, ByVal RevDate As Date, ByVal qAssetAccType As String, ByVal qCPCode As String, ByVal TranPrice As Double, ByVal fTranRefPrice As Double, ByVal WSPrice As Double, ByVal WSYTM As Double, ByVal WSProfit As Decimal, ByVal WSSettledValue As Decimal, ByVal SettCurrency As String, ByVal qBankAccNo As String, ByVal PaymentEntity As String, ByVal qStockCode As String, ByVal ContractNote As String, ByVal ExchgRateSF As Double, ByVal TranYTM As Double, ByVal UnitFaceValue As Decimal, ByVal CummFV As Decimal, ByVal CostSC As Decimal, ByVal CostFC As Decimal, ByVal CummCost As Decimal, ByVal SCGrossProceed As Decimal, ByVal TranSCControl As Decimal, ByVal AccSCControl As String, ByVal SCNetProceed As Decimal, ByVal AccSCNetProceed As String, ByVal TranProceed As Decimal, ByVal AccProceed As String, ByVal TranBuyCapital As Decimal, ByVal AccCapital As String, ByVal TranIncome As Decimal, ByVal AccTI As String, ByVal TranGains As Decimal, ByVal AccGain As String, ByVal TranAmortAccre As Decimal, ByVal AccAmortAccre As String, ByVal TranPreAcq As Decimal, ByVal AccPreAcq As String, ByVal TranExpenses As Decimal, ByVal AccExpenses As String, ByVal TranFXGnL As Decimal, ByVal AccFXGnL As String, ByVal MarriedDeal As String, ByVal BrokerageFee As Decimal, ByVal ClearingFee As Decimal, ByVal StampDuty As Decimal, ByVal OtherFee As Decimal, ByVal VAT As Decimal, ByVal VATF As Decimal, ByVal SalesTax As Decimal, ByVal TransactionLevy As Decimal, ByVal GSTRevCharge As Decimal, ByVal CustodianFeeCC As Decimal, ByVal CustodianFeeFC As Decimal, ByVal CustodianCode As String, ByVal CustDebitGL As String, ByVal CustCreditGL As String, ByVal CustSettleID As String, ByVal CustCurrency As String, ByVal SettFlag As Short, ByVal ReversalFlag As Short, ByVal TrialBalanceRef As String, ByVal qMasterID As String, ByVal qEvtDeclareID As String, ByVal PurchaseDate As Date, ByVal CapProcDate As Date, ByVal ProcessDate As Date, ByVal CrossTrade As Short, ByVal ContraTrade As Short, ByVal LCD As Date, ByVal NCD As Date, ByVal ParcelID As String, ByVal CshRollOverFlag As Integer, ByVal ShortSellStatus As Integer, ByVal qInvType As String, ByVal BCC As String, ByVal DealerKeyInDate As Date, ByVal DealerKeyInBy As String, ByVal KeyInDate As Date, ByVal KeyInBy As String) As Integer
+            If (qEventTrxID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qEventTrxID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(qEventTrxID,String)
+            End If
+            If (qTrnCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qTrnCode")
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(qTrnCode,String)
+            End If
+            If (qProductType Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qProductType")
+            Else
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(qProductType,String)
+            End If
+            If (Remarks Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Remarks")
+            Else
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(Remarks,String)
+            End If
+            If (SettleID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("SettleID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(4).Value = CType(SettleID,String)
+            End If
+            If (SettleGroup Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("SettleGroup")
+            Else
+                Me.Adapter.InsertCommand.Parameters(5).Value = CType(SettleGroup,String)
+            End If
+            If (qVoucherID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qVoucherID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(6).Value = CType(qVoucherID,String)
+            End If
+            If (MasterBuyID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("MasterBuyID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(7).Value = CType(MasterBuyID,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(8).Value = CType(qTranMethod,Short)
+            If (qFundCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qFundCode")
+            Else
+                Me.Adapter.InsertCommand.Parameters(9).Value = CType(qFundCode,String)
+            End If
+            If (qCDSAcc Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qCDSAcc")
+            Else
+                Me.Adapter.InsertCommand.Parameters(10).Value = CType(qCDSAcc,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(11).Value = CType(TradeDate,Date)
+            Me.Adapter.InsertCommand.Parameters(12).Value = CType(ValueDate,Date)
+            Me.Adapter.InsertCommand.Parameters(13).Value = CType(PayDate,Date)
+            Me.Adapter.InsertCommand.Parameters(14).Value = CType(MaturityDate,Date)
+            Me.Adapter.InsertCommand.Parameters(15).Value = CType(AccDate,Date)
+            Me.Adapter.InsertCommand.Parameters(16).Value = CType(RevDate,Date)
+            If (qAssetAccType Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qAssetAccType")
+            Else
+                Me.Adapter.InsertCommand.Parameters(17).Value = CType(qAssetAccType,String)
+            End If
+            If (qCPCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qCPCode")
+            Else
+                Me.Adapter.InsertCommand.Parameters(18).Value = CType(qCPCode,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(19).Value = CType(TranPrice,Double)
+            Me.Adapter.InsertCommand.Parameters(20).Value = CType(fTranRefPrice,Double)
+            Me.Adapter.InsertCommand.Parameters(21).Value = CType(WSPrice,Double)
+            Me.Adapter.InsertCommand.Parameters(22).Value = CType(WSYTM,Double)
+            Me.Adapter.InsertCommand.Parameters(23).Value = CType(WSProfit,Decimal)
+            Me.Adapter.InsertCommand.Parameters(24).Value = CType(WSSettledValue,Decimal)
+            If (SettCurrency Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("SettCurrency")
+            Else
+                Me.Adapter.InsertCommand.Parameters(25).Value = CType(SettCurrency,String)
+            End If
+            If (qBankAccNo Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qBankAccNo")
+            Else
+                Me.Adapter.InsertCommand.Parameters(26).Value = CType(qBankAccNo,String)
+            End If
+            If (PaymentEntity Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("PaymentEntity")
+            Else
+                Me.Adapter.InsertCommand.Parameters(27).Value = CType(PaymentEntity,String)
+            End If
+            If (qStockCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qStockCode")
+            Else
+                Me.Adapter.InsertCommand.Parameters(28).Value = CType(qStockCode,String)
+            End If
+            If (ContractNote Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("ContractNote")
+            Else
+                Me.Adapter.InsertCommand.Parameters(29).Value = CType(ContractNote,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(30).Value = CType(ExchgRateSF,Double)
+            Me.Adapter.InsertCommand.Parameters(31).Value = CType(TranYTM,Double)
+            Me.Adapter.InsertCommand.Parameters(32).Value = CType(UnitFaceValue,Decimal)
+            Me.Adapter.InsertCommand.Parameters(33).Value = CType(CummFV,Decimal)
+            Me.Adapter.InsertCommand.Parameters(34).Value = CType(CostSC,Decimal)
+            Me.Adapter.InsertCommand.Parameters(35).Value = CType(CostFC,Decimal)
+            Me.Adapter.InsertCommand.Parameters(36).Value = CType(CummCost,Decimal)
+            Me.Adapter.InsertCommand.Parameters(37).Value = CType(SCGrossProceed,Decimal)
+            Me.Adapter.InsertCommand.Parameters(38).Value = CType(TranSCControl,Decimal)
+            If (AccSCControl Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccSCControl")
+            Else
+                Me.Adapter.InsertCommand.Parameters(39).Value = CType(AccSCControl,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(40).Value = CType(SCNetProceed,Decimal)
+            If (AccSCNetProceed Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccSCNetProceed")
+            Else
+                Me.Adapter.InsertCommand.Parameters(41).Value = CType(AccSCNetProceed,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(42).Value = CType(TranProceed,Decimal)
+            If (AccProceed Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccProceed")
+            Else
+                Me.Adapter.InsertCommand.Parameters(43).Value = CType(AccProceed,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(44).Value = CType(TranBuyCapital,Decimal)
+            If (AccCapital Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccCapital")
+            Else
+                Me.Adapter.InsertCommand.Parameters(45).Value = CType(AccCapital,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(46).Value = CType(TranIncome,Decimal)
+            If (AccTI Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccTI")
+            Else
+                Me.Adapter.InsertCommand.Parameters(47).Value = CType(AccTI,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(48).Value = CType(TranGains,Decimal)
+            If (AccGain Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccGain")
+            Else
+                Me.Adapter.InsertCommand.Parameters(49).Value = CType(AccGain,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(50).Value = CType(TranAmortAccre,Decimal)
+            If (AccAmortAccre Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccAmortAccre")
+            Else
+                Me.Adapter.InsertCommand.Parameters(51).Value = CType(AccAmortAccre,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(52).Value = CType(TranPreAcq,Decimal)
+            If (AccPreAcq Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccPreAcq")
+            Else
+                Me.Adapter.InsertCommand.Parameters(53).Value = CType(AccPreAcq,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(54).Value = CType(TranExpenses,Decimal)
+            If (AccExpenses Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccExpenses")
+            Else
+                Me.Adapter.InsertCommand.Parameters(55).Value = CType(AccExpenses,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(56).Value = CType(TranFXGnL,Decimal)
+            If (AccFXGnL Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("AccFXGnL")
+            Else
+                Me.Adapter.InsertCommand.Parameters(57).Value = CType(AccFXGnL,String)
+            End If
+            If (MarriedDeal Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("MarriedDeal")
+            Else
+                Me.Adapter.InsertCommand.Parameters(58).Value = CType(MarriedDeal,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(59).Value = CType(BrokerageFee,Decimal)
+            Me.Adapter.InsertCommand.Parameters(60).Value = CType(ClearingFee,Decimal)
+            Me.Adapter.InsertCommand.Parameters(61).Value = CType(StampDuty,Decimal)
+            Me.Adapter.InsertCommand.Parameters(62).Value = CType(OtherFee,Decimal)
+            Me.Adapter.InsertCommand.Parameters(63).Value = CType(VAT,Decimal)
+            Me.Adapter.InsertCommand.Parameters(64).Value = CType(VATF,Decimal)
+            Me.Adapter.InsertCommand.Parameters(65).Value = CType(SalesTax,Decimal)
+            Me.Adapter.InsertCommand.Parameters(66).Value = CType(TransactionLevy,Decimal)
+            Me.Adapter.InsertCommand.Parameters(67).Value = CType(GSTRevCharge,Decimal)
+            Me.Adapter.InsertCommand.Parameters(68).Value = CType(CustodianFeeCC,Decimal)
+            Me.Adapter.InsertCommand.Parameters(69).Value = CType(CustodianFeeFC,Decimal)
+            If (CustodianCode Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CustodianCode")
+            Else
+                Me.Adapter.InsertCommand.Parameters(70).Value = CType(CustodianCode,String)
+            End If
+            If (CustDebitGL Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CustDebitGL")
+            Else
+                Me.Adapter.InsertCommand.Parameters(71).Value = CType(CustDebitGL,String)
+            End If
+            If (CustCreditGL Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CustCreditGL")
+            Else
+                Me.Adapter.InsertCommand.Parameters(72).Value = CType(CustCreditGL,String)
+            End If
+            If (CustSettleID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CustSettleID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(73).Value = CType(CustSettleID,String)
+            End If
+            If (CustCurrency Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CustCurrency")
+            Else
+                Me.Adapter.InsertCommand.Parameters(74).Value = CType(CustCurrency,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(75).Value = CType(SettFlag,Short)
+            Me.Adapter.InsertCommand.Parameters(76).Value = CType(ReversalFlag,Short)
+            If (TrialBalanceRef Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("TrialBalanceRef")
+            Else
+                Me.Adapter.InsertCommand.Parameters(77).Value = CType(TrialBalanceRef,String)
+            End If
+            If (qMasterID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qMasterID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(78).Value = CType(qMasterID,String)
+            End If
+            If (qEvtDeclareID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qEvtDeclareID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(79).Value = CType(qEvtDeclareID,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(80).Value = CType(PurchaseDate,Date)
+            Me.Adapter.InsertCommand.Parameters(81).Value = CType(CapProcDate,Date)
+            Me.Adapter.InsertCommand.Parameters(82).Value = CType(ProcessDate,Date)
+            Me.Adapter.InsertCommand.Parameters(83).Value = CType(CrossTrade,Short)
+            Me.Adapter.InsertCommand.Parameters(84).Value = CType(ContraTrade,Short)
+            Me.Adapter.InsertCommand.Parameters(85).Value = CType(LCD,Date)
+            Me.Adapter.InsertCommand.Parameters(86).Value = CType(NCD,Date)
+            If (ParcelID Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("ParcelID")
+            Else
+                Me.Adapter.InsertCommand.Parameters(87).Value = CType(ParcelID,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(88).Value = CType(CshRollOverFlag,Integer)
+            Me.Adapter.InsertCommand.Parameters(89).Value = CType(ShortSellStatus,Integer)
+            If (qInvType Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("qInvType")
+            Else
+                Me.Adapter.InsertCommand.Parameters(90).Value = CType(qInvType,String)
+            End If
+            If (BCC Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("BCC")
+            Else
+                Me.Adapter.InsertCommand.Parameters(91).Value = CType(BCC,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(92).Value = CType(DealerKeyInDate,Date)
+            If (DealerKeyInBy Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("DealerKeyInBy")
+            Else
+                Me.Adapter.InsertCommand.Parameters(93).Value = CType(DealerKeyInBy,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(94).Value = CType(KeyInDate,Date)
+            If (KeyInBy Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("KeyInBy")
+            Else
+                Me.Adapter.InsertCommand.Parameters(95).Value = CType(KeyInBy,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,10 @@
+Option Strict Off
+Option Explicit On
+
+Namespace DordeLor.dsSDFAccountingTableAdapters
+    
+    Public Class BoAAAGLCodeSdfTableAdapter
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,4 @@
+Namespace RiskkSvc
+Partial Class DsProEqtFo
+End Class
+End Namespace

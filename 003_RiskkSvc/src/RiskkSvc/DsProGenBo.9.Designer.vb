@@ -1,0 +1,363 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RiskkSvc
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pBoDORDAVIOSettTranDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pBoDORDAVIOSettTranRow)
+        
+        Private columnqSettleID As Global.System.Data.DataColumn
+        
+        Private columnqSubSettleID As Global.System.Data.DataColumn
+        
+        Private columnSettleDate As Global.System.Data.DataColumn
+        
+        Private columnAccDate As Global.System.Data.DataColumn
+        
+        Private columnRevDate As Global.System.Data.DataColumn
+        
+        Private columnqEventTrxID As Global.System.Data.DataColumn
+        
+        Private columnRemarks As Global.System.Data.DataColumn
+        
+        Private columnqFundCode As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+        
+        Private columnqCPCode As Global.System.Data.DataColumn
+        
+        Private columnqPaymentModeID As Global.System.Data.DataColumn
+        
+        Private columnSettleBankAcc As Global.System.Data.DataColumn
+        
+        Private columnBankedAmt As Global.System.Data.DataColumn
+        
+        Private columnBankGL As Global.System.Data.DataColumn
+        
+        Private columnSettleAmt As Global.System.Data.DataColumn
+        
+        Private columnSettleGL As Global.System.Data.DataColumn
+        
+        Private columnFXGainsAmt As Global.System.Data.DataColumn
+        
+        Private columnFXGainsGL As Global.System.Data.DataColumn
+        
+        Private columnFCSettAmt As Global.System.Data.DataColumn
+        
+        Private columnFCSettGL As Global.System.Data.DataColumn
+        
+        Private columnFCSettCostAmt As Global.System.Data.DataColumn
+        
+        Private columnFCSettCostGL As Global.System.Data.DataColumn
+        
+        Private columnPaymentRef As Global.System.Data.DataColumn
+        
+        Private columnVoucherNo As Global.System.Data.DataColumn
+        
+        Private columnTrialBalanceRef As Global.System.Data.DataColumn
+        
+        Private columnReversalFlag As Global.System.Data.DataColumn
+        
+        Private columnRoundAdj As Global.System.Data.DataColumn
+        
+        Private columnKeyInDate As Global.System.Data.DataColumn
+        
+        Private columnKeyInBy As Global.System.Data.DataColumn
+        
+        Private columnqTrnCode As Global.System.Data.DataColumn
+        
+        Private columnqProductType As Global.System.Data.DataColumn
+        
+        Private columnSettleID As Global.System.Data.DataColumn
+        
+        Private columnSettleGroup As Global.System.Data.DataColumn
+        
+        Private columnqVoucherID As Global.System.Data.DataColumn
+        
+        Private columnMasterBuyID As Global.System.Data.DataColumn
+        
+        Private columnqTranMethod As Global.System.Data.DataColumn
+        
+        Private columnqCDSAcc As Global.System.Data.DataColumn
+        
+        Private columnTradeDate As Global.System.Data.DataColumn
+        
+        Private columnValueDate As Global.System.Data.DataColumn
+        
+        Private columnPayDate As Global.System.Data.DataColumn
+        
+        Private columnMaturityDate As Global.System.Data.DataColumn
+        
+        Private columnqAssetAccType As Global.System.Data.DataColumn
+        
+        Private columnTranPrice As Global.System.Data.DataColumn
+        
+        Private columnfTranRefPrice As Global.System.Data.DataColumn
+        
+        Private columnWSPrice As Global.System.Data.DataColumn
+        
+        Private columnWSYTM As Global.System.Data.DataColumn
+        
+        Private columnWSProfit As Global.System.Data.DataColumn
+        
+        Private columnWSSettledValue As Global.System.Data.DataColumn
+        
+        Private columnSettCurrency As Global.System.Data.DataColumn
+        
+        Private columnqBankAccNo As Global.System.Data.DataColumn
+        
+        Private columnPaymentEntity As Global.System.Data.DataColumn
+        
+        Private columnqStockCode As Global.System.Data.DataColumn
+        
+        Private columnContractNote As Global.System.Data.DataColumn
+        
+        Private columnExchgRateSF As Global.System.Data.DataColumn
+        
+        Private columnTranYTM As Global.System.Data.DataColumn
+        
+        Private columnUnitFaceValue As Global.System.Data.DataColumn
+        
+        Private columnCummFV As Global.System.Data.DataColumn
+        
+        Private columnCostSC As Global.System.Data.DataColumn
+        
+        Private columnCostFC As Global.System.Data.DataColumn
+        
+        Private columnCummCost As Global.System.Data.DataColumn
+        
+        Private columnSCGrossProceed As Global.System.Data.DataColumn
+        
+        Private columnTranSCControl As Global.System.Data.DataColumn
+        
+        Private columnAccSCControl As Global.System.Data.DataColumn
+        
+        Private columnSCNetProceed As Global.System.Data.DataColumn
+        
+        Private columnAccSCNetProceed As Global.System.Data.DataColumn
+        
+        Private columnTranProceed As Global.System.Data.DataColumn
+        
+        Private columnAccProceed As Global.System.Data.DataColumn
+        
+        Private columnTranBuyCapital As Global.System.Data.DataColumn
+        
+        Private columnAccCapital As Global.System.Data.DataColumn
+        
+        Private columnTranIncome As Global.System.Data.DataColumn
+        
+        Private columnAccTI As Global.System.Data.DataColumn
+        
+        Private columnTranGains As Global.System.Data.DataColumn
+        
+        Private columnAccGain As Global.System.Data.DataColumn
+        
+        Private columnTranAmortAccre As Global.System.Data.DataColumn
+        
+        Private columnAccAmortAccre As Global.System.Data.DataColumn
+        
+        Private columnTranPreAcq As Global.System.Data.DataColumn
+        
+        Private columnAccPreAcq As Global.System.Data.DataColumn
+        
+        Private columnTranExpenses As Global.System.Data.DataColumn
+        
+        Private columnAccExpenses As Global.System.Data.DataColumn
+        
+        Private columnTranFXGnL As Global.System.Data.DataColumn
+        
+        Private columnAccFXGnL As Global.System.Data.DataColumn
+        
+        Private columnMarriedDeal As Global.System.Data.DataColumn
+        
+        Private columnBrokerageFee As Global.System.Data.DataColumn
+        
+        Private columnClearingFee As Global.System.Data.DataColumn
+        
+        Private columnStampDuty As Global.System.Data.DataColumn
+        
+        Private columnOtherFee As Global.System.Data.DataColumn
+        
+        Private columnVAT As Global.System.Data.DataColumn
+        
+        Private columnGSTRevCharge As Global.System.Data.DataColumn
+        
+        Private columnCustodianFeeCC As Global.System.Data.DataColumn
+        
+        Private columnCustodianFeeFC As Global.System.Data.DataColumn
+        
+        Private columnCustodianCode As Global.System.Data.DataColumn
+        
+        Private columnCustDebitGL As Global.System.Data.DataColumn
+        
+        Private columnCustCreditGL As Global.System.Data.DataColumn
+        
+        Private columnCustSettleID As Global.System.Data.DataColumn
+        
+        Private columnCustCurrency As Global.System.Data.DataColumn
+        
+        Private columnSettFlag As Global.System.Data.DataColumn
+        
+        Private columnqMasterID As Global.System.Data.DataColumn
+        
+        Private columnqEvtDeclareID As Global.System.Data.DataColumn
+        
+        Private columnPurchaseDate As Global.System.Data.DataColumn
+        
+        Private columnCapProcDate As Global.System.Data.DataColumn
+        
+        Private columnProcessDate As Global.System.Data.DataColumn
+        
+        Private columnCrossTrade As Global.System.Data.DataColumn
+        
+        Private columnContraTrade As Global.System.Data.DataColumn
+        
+        Private columnLCD As Global.System.Data.DataColumn
+        
+        Private columnNCD As Global.System.Data.DataColumn
+        
+        Private columnParcelID As Global.System.Data.DataColumn
+        
+        Private columnCshRollOverFlag As Global.System.Data.DataColumn
+        
+        Private columnShortSellStatus As Global.System.Data.DataColumn
+        
+        Private columnDealerKeyInDate As Global.System.Data.DataColumn
+        
+        Private columnDealerKeyInBy As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As pBoDORDAVIOSettTranDataTable = CType(MyBase.Clone, pBoDORDAVIOSettTranDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New pBoDORDAVIOSettTranDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnqSettleID = MyBase.Columns("qSettleID")
+            Me.columnqSubSettleID = MyBase.Columns("qSubSettleID")
+            Me.columnSettleDate = MyBase.Columns("SettleDate")
+            Me.columnAccDate = MyBase.Columns("AccDate")
+            Me.columnRevDate = MyBase.Columns("RevDate")
+            Me.columnqEventTrxID = MyBase.Columns("qEventTrxID")
+            Me.columnRemarks = MyBase.Columns("Remarks")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+            Me.columnqCPCode = MyBase.Columns("qCPCode")
+            Me.columnqPaymentModeID = MyBase.Columns("qPaymentModeID")
+            Me.columnSettleBankAcc = MyBase.Columns("SettleBankAcc")
+            Me.columnBankedAmt = MyBase.Columns("BankedAmt")
+            Me.columnBankGL = MyBase.Columns("BankGL")
+            Me.columnSettleAmt = MyBase.Columns("SettleAmt")
+            Me.columnSettleGL = MyBase.Columns("SettleGL")
+            Me.columnFXGainsAmt = MyBase.Columns("FXGainsAmt")
+            Me.columnFXGainsGL = MyBase.Columns("FXGainsGL")
+            Me.columnFCSettAmt = MyBase.Columns("FCSettAmt")
+            Me.columnFCSettGL = MyBase.Columns("FCSettGL")
+            Me.columnFCSettCostAmt = MyBase.Columns("FCSettCostAmt")
+            Me.columnFCSettCostGL = MyBase.Columns("FCSettCostGL")
+            Me.columnPaymentRef = MyBase.Columns("PaymentRef")
+            Me.columnVoucherNo = MyBase.Columns("VoucherNo")
+            Me.columnTrialBalanceRef = MyBase.Columns("TrialBalanceRef")
+            Me.columnReversalFlag = MyBase.Columns("ReversalFlag")
+            Me.columnRoundAdj = MyBase.Columns("RoundAdj")
+            Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+            Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+            Me.columnqTrnCode = MyBase.Columns("qTrnCode")
+            Me.columnqProductType = MyBase.Columns("qProductType")
+            Me.columnSettleID = MyBase.Columns("SettleID")
+            Me.columnSettleGroup = MyBase.Columns("SettleGroup")
+            Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+            Me.columnMasterBuyID = MyBase.Columns("MasterBuyID")
+            Me.columnqTranMethod = MyBase.Columns("qTranMethod")
+            Me.columnqCDSAcc = MyBase.Columns("qCDSAcc")
+            Me.columnTradeDate = MyBase.Columns("TradeDate")
+            Me.columnValueDate = MyBase.Columns("ValueDate")
+            Me.columnPayDate = MyBase.Columns("PayDate")
+            Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+            Me.columnqAssetAccType = MyBase.Columns("qAssetAccType")
+            Me.columnTranPrice = MyBase.Columns("TranPrice")
+            Me.columnfTranRefPrice = MyBase.Columns("fTranRefPrice")
+            Me.columnWSPrice = MyBase.Columns("WSPrice")
+            Me.columnWSYTM = MyBase.Columns("WSYTM")
+            Me.columnWSProfit = MyBase.Columns("WSProfit")
+            Me.columnWSSettledValue = MyBase.Columns("WSSettledValue")
+            Me.columnSettCurrency = MyBase.Columns("SettCurrency")
+            Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+            Me.columnPaymentEntity = MyBase.Columns("PaymentEntity")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnContractNote = MyBase.Columns("ContractNote")
+            Me.columnExchgRateSF = MyBase.Columns("ExchgRateSF")
+            Me.columnTranYTM = MyBase.Columns("TranYTM")
+            Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+            Me.columnCummFV = MyBase.Columns("CummFV")
+            Me.columnCostSC = MyBase.Columns("CostSC")
+            Me.columnCostFC = MyBase.Columns("CostFC")
+            Me.columnCummCost = MyBase.Columns("CummCost")
+            Me.columnSCGrossProceed = MyBase.Columns("SCGrossProceed")
+            Me.columnTranSCControl = MyBase.Columns("TranSCControl")
+            Me.columnAccSCControl = MyBase.Columns("AccSCControl")
+            Me.columnSCNetProceed = MyBase.Columns("SCNetProceed")
+            Me.columnAccSCNetProceed = MyBase.Columns("AccSCNetProceed")
+            Me.columnTranProceed = MyBase.Columns("TranProceed")
+            Me.columnAccProceed = MyBase.Columns("AccProceed")
+            Me.columnTranBuyCapital = MyBase.Columns("TranBuyCapital")
+            Me.columnAccCapital = MyBase.Columns("AccCapital")
+            Me.columnTranIncome = MyBase.Columns("TranIncome")
+            Me.columnAccTI = MyBase.Columns("AccTI")
+            Me.columnTranGains = MyBase.Columns("TranGains")
+            Me.columnAccGain = MyBase.Columns("AccGain")
+            Me.columnTranAmortAccre = MyBase.Columns("TranAmortAccre")
+            Me.columnAccAmortAccre = MyBase.Columns("AccAmortAccre")
+            Me.columnTranPreAcq = MyBase.Columns("TranPreAcq")
+            Me.columnAccPreAcq = MyBase.Columns("AccPreAcq")
+            Me.columnTranExpenses = MyBase.Columns("TranExpenses")
+            Me.columnAccExpenses = MyBase.Columns("AccExpenses")
+            Me.columnTranFXGnL = MyBase.Columns("TranFXGnL")
+            Me.columnAccFXGnL = MyBase.Columns("AccFXGnL")
+            Me.columnMarriedDeal = MyBase.Columns("MarriedDeal")
+            Me.columnBrokerageFee = MyBase.Columns("BrokerageFee")
+            Me.columnClearingFee = MyBase.Columns("ClearingFee")
+            Me.columnStampDuty = MyBase.Columns("StampDuty")
+            Me.columnOtherFee = MyBase.Columns("OtherFee")
+            Me.columnVAT = MyBase.Columns("VAT")
+            Me.columnGSTRevCharge = MyBase.Columns("GSTRevCharge")
+            Me.columnCustodianFeeCC = MyBase.Columns("CustodianFeeCC")
+            Me.columnCustodianFeeFC = MyBase.Columns("CustodianFeeFC")
+            Me.columnCustodianCode = MyBase.Columns("CustodianCode")
+            Me.columnCustDebitGL = MyBase.Columns("CustDebitGL")
+            Me.columnCustCreditGL = MyBase.Columns("CustCreditGL")
+            Me.columnCustSettleID = MyBase.Columns("CustSettleID")
+            Me.columnCustCurrency = MyBase.Columns("CustCurrency")
+            Me.columnSettFlag = MyBase.Columns("SettFlag")
+            Me.columnqMasterID = MyBase.Columns("qMasterID")
+            Me.columnqEvtDeclareID = MyBase.Columns("qEvtDeclareID")
+            Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+            Me.columnCapProcDate = MyBase.Columns("CapProcDate")
+            Me.columnProcessDate = MyBase.Columns("ProcessDate")
+            Me.columnCrossTrade = MyBase.Columns("CrossTrade")
+            Me.columnContraTrade = MyBase.Columns("ContraTrade")
+            Me.columnLCD = MyBase.Columns("LCD")
+            Me.columnNCD = MyBase.Columns("NCD")
+            Me.columnParcelID = MyBase.Columns("ParcelID")
+            Me.columnCshRollOverFlag = MyBase.Columns("CshRollOverFlag")
+            Me.columnShortSellStatus = MyBase.Columns("ShortSellStatus")
+            Me.columnDealerKeyInDate = MyBase.Columns("DealerKeyInDate")
+            Me.columnDealerKeyInBy = MyBase.Columns("DealerKeyInBy")
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace
