@@ -12,6 +12,14 @@ namespace OmgeoAdapter
         [Display(Description = "Amended")]
         Amended,
         [Display(Description = "Cancel")]
-        Cancel
+        Cancel,
+        /// <summary>
+        /// Second names: BuildMessage tests New, the service uses the codes the message carries.
+        /// They follow the first names, which stay the names sent over the wire.
+        /// </summary>
+        New = NewMessage,
+        NEWM = NewMessage,
+        REPC = Amended,
+        CAND = Cancel
     }
 }

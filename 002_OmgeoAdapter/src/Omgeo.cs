@@ -224,7 +224,6 @@ namespace OmgeoAdapter
         public TradeType LotSize { get; set; }
 
         [RegularExpression(@"^[a-zA-Z][a-zA-Z0-9]*$", ErrorMessage = "Only Alphanumeric characters are accepted")]
-        [StringLength(4, ErrorMessage = "Too many characters")]
         [DataMember]
         public FunctionOfMessage FunctionOfMessage { get; set; }
 

@@ -10,6 +10,12 @@ namespace OmgeoAdapter
         [Display(Description = "A")]
         A,
         [Display(Description = "O")]
-        O
+        O,
+        /// <summary>
+        /// Second names: BuildMessage writes A for Allocation and O for anything else, so the
+        /// service's Physical is O.
+        /// </summary>
+        Allocation = A,
+        Physical = O
     }
 }

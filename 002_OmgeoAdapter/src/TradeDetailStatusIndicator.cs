@@ -14,6 +14,14 @@ namespace OmgeoAdapter
         [Display(Description = "D")]
         Disqualified,
         [Display(Description = "M")]
-        Matched
+        Matched,
+        /// <summary>
+        /// Second names the service uses; it writes them back as M, CANA, CAND and DISQ, the codes
+        /// the inbound parser reads into the first names.
+        /// </summary>
+        Match = Matched,
+        CancellationAgreed = CancelAgreed,
+        CancellationDisagreed = Canceled,
+        Unmatch = Disqualified
     }
 }

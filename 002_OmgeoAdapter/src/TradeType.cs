@@ -10,6 +10,10 @@ namespace OmgeoAdapter
         [Display(Description = "A")]
         Equity,
         [Display(Description = "B")]
-        FixedIncome
+        FixedIncome,
+        /// <summary>
+        /// Second name the service uses.
+        /// </summary>
+        FIXED_INCOME = FixedIncome
     }
 }

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Office.Interop
 
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class BndCalcValue
 
     Private clsMaster As New ClassMaster

@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class CapitalService
     Implements ICapitalService
 

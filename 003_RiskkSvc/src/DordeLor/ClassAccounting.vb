@@ -3,7 +3,7 @@ Imports System.ServiceModel
 Imports System.Transactions
 Imports System.Data.SqlClient
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Each lookup stores its results in instance fields, so an instance reflects only its most recent
 ''' lookup. The batch methods create their own instance.
@@ -629,7 +629,7 @@ Public Class ClassAccounting
         ' A journal ID is drawn only when the caller passes "". r_sJournalID is ByRef, so a caller
         ' that reuses its variable must clear it to get a separate journal.
         If r_sJournalID = "" Then
-            r_sJournalID = FendarenRunNo(sCompanyID, "JV")
+            r_sJournalID = RiskkRunNo(sCompanyID, "JV")
         End If
 
 
@@ -696,7 +696,7 @@ Public Class ClassAccounting
             Next
 
             Dim ds As dsSDFAccounting.pBoAAAGLChartSdfSelectRecCntBlockCntDataTable
-            Dim da As New DordeLor.dsSDFAccountingTableAdapters.pBoAAAGLChartSdfSelectRecCntBlockCntTableAdapter
+            Dim da As New Global.RiskkSvc.dsSDFAccountingTableAdapters.pBoAAAGLChartSdfSelectRecCntBlockCntTableAdapter
             da.Connection = GetConnection()
             ' These are the plain codes from v_alDebitGLCode and v_alCreditGLCode. They are
             ' checked even when override codes are what gets posted, and the override codes
@@ -743,7 +743,7 @@ Public Class ClassAccounting
                 drManJou = odtManJou.NewBoDORDAVIOManualJournalTrnRow()
 
                 ' Each line gets its own GLKey, while all lines share the journal ID.
-                drManJou.GLKey = FendarenRunNo(sCompanyID, "MAN")
+                drManJou.GLKey = RiskkRunNo(sCompanyID, "MAN")
                 drManJou.JournalID = r_sJournalID
 
                 drManJou.GLCode = sGLCode
@@ -790,7 +790,7 @@ Public Class ClassAccounting
                                                                        "Credit GLCode : " & sGLCode & vbCrLf &
                                                                        "Description   : " & CStr(v_alCRDescription(jj)))
                 drManJou = odtManJou.NewBoDORDAVIOManualJournalTrnRow()
-                drManJou.GLKey = FendarenRunNo(sCompanyID, "MAN")
+                drManJou.GLKey = RiskkRunNo(sCompanyID, "MAN")
                 drManJou.JournalID = r_sJournalID
                 drManJou.GLCode = sGLCode
 
@@ -876,7 +876,7 @@ Public Class ClassAccounting
             For ii As Integer = 0 To odtManJou.Rows.Count - 1
 
                 drManJou = dtManJou.NewBoDORDAVIOManualJournalTrnRow
-                drManJou.GLKey = FendarenRunNo(g_CompanyID, "MAN")
+                drManJou.GLKey = RiskkRunNo(g_CompanyID, "MAN")
                 drManJou.JournalID = odtManJou(ii).JournalID
                 drManJou.GLCode = odtManJou(ii).GLCode
 
@@ -960,7 +960,7 @@ Public Class ClassAccounting
             For ii As Integer = 0 To odtManJou.Rows.Count - 1
 
                 drManJou = dtManJou.NewBoDORDAVIOManualJournalTrnRow
-                drManJou.GLKey = FendarenRunNo(g_CompanyID, "MAN")
+                drManJou.GLKey = RiskkRunNo(g_CompanyID, "MAN")
                 drManJou.JournalID = odtManJou(ii).JournalID
                 drManJou.GLCode = odtManJou(ii).GLCode
 
@@ -1474,7 +1474,7 @@ Public Class ClassAccounting
 
         Dim bStatus As Boolean = False
         Dim dtSPFee As New dsSDFAccounting.spCreateFeeAccrualJournalDataTable
-        Dim odaAdpter As New DordeLor.dsSDFAccountingTableAdapters.spCreateFeeAccrualJournalTableAdapter
+        Dim odaAdpter As New Global.RiskkSvc.dsSDFAccountingTableAdapters.spCreateFeeAccrualJournalTableAdapter
         odaAdpter.Connection = GetConnection()
 
         ' Here "ALL" and "%%" both become "ALLFUNDS", not the "%%" pattern used elsewhere.
@@ -1968,7 +1968,7 @@ Public Class ClassAccounting
             ' after it commits, so a failed roll leaves the accruals in place.
             Using BigTransaction As New TransactionScope(TransactionScopeOption.Required, New TimeSpan(0, 10, 0))
 
-                Dim oAdp As New DordeLor.dsSDFAccountingTableAdapters.spCreateFeeAccrualJournalPMEOMTableAdapter
+                Dim oAdp As New Global.RiskkSvc.dsSDFAccountingTableAdapters.spCreateFeeAccrualJournalPMEOMTableAdapter
 
                 oAdp.Connection = GetConnection()
                 oAdp.CommandTimeout = 60 * 60
@@ -2016,7 +2016,7 @@ Public Class ClassAccounting
 
 
         Using BigTransaction As New TransactionScope(TransactionScopeOption.Required, New TimeSpan(0, 10, 0))
-            Dim oTAAcc As New DordeLor.dsSDFAccountingTableAdapters.BoDORDAVIOFeeAccrualEOMTmpPmtTableAdapter
+            Dim oTAAcc As New Global.RiskkSvc.dsSDFAccountingTableAdapters.BoDORDAVIOFeeAccrualEOMTmpPmtTableAdapter
             oTAAcc.Connection = GetConnection()
             ' The staging table is emptied and reloaded inside the scope, so the procedure reads
             ' exactly v_DT's rows. Update inserts only rows in Added state.

@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassAgency
 
     ''' <summary>
@@ -244,7 +244,7 @@ Public Class ClassAgency
                 dtRowAgyPmtTrn = dtAgyPmtTrn.New_AgentPaymentTrnRow
                 ' Each row draws two run numbers, PMT for the transaction ID and INV for the
                 ' voucher.
-                dtRowAgyPmtTrn.qTranID = FendarenUtility.FendarenRunNo(g_CompanyID, "PMT")
+                dtRowAgyPmtTrn.qTranID = FendarenUtility.RiskkRunNo(g_CompanyID, "PMT")
                 dtRowAgyPmtTrn.qProcessDate = FendarenUtility.GetBoBizDate(0, 0)
                 dtRowAgyPmtTrn.qAgentCode = v_DT(i).Item("qAgentCode")
                 dtRowAgyPmtTrn.CloseDate = v_dtCloseDate
@@ -259,7 +259,7 @@ Public Class ClassAgency
                 dtRowAgyPmtTrn.PaymentRef = v_DT(i).Item("PaymentRef")
                 dtRowAgyPmtTrn.ReversalFlag = 0
                 dtRowAgyPmtTrn.Currency = v_DT(i).Item("Currency")
-                dtRowAgyPmtTrn.VoucherNo = FendarenUtility.FendarenRunNo(g_CompanyID, "INV")
+                dtRowAgyPmtTrn.VoucherNo = FendarenUtility.RiskkRunNo(g_CompanyID, "INV")
                 dtRowAgyPmtTrn.qBankAccount = v_DT(i).Item("BankAccNo")
                 dtRowAgyPmtTrn.KeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
                 dtRowAgyPmtTrn.KeyInDate = FendarenUtility.G_dtSysNow
@@ -394,7 +394,7 @@ Public Class ClassAgency
                     If v_sDT(i).Item("Select") = True AndAlso v_sDT(i).Item("Status") = "W" Then
                         drowDORDAVIOPmt = dtDORDAVIOPmt.NewBoDORDAVIOPaymentSettlementTrnRow
                         ' Each uploaded row gets a fresh PAY run number as its payment ID.
-                        drowDORDAVIOPmt.qPaymentID = FendarenUtility.FendarenRunNo(g_CompanyID, "PAY")
+                        drowDORDAVIOPmt.qPaymentID = FendarenUtility.RiskkRunNo(g_CompanyID, "PAY")
                         drowDORDAVIOPmt.qBatchID = v_sqBatchID
                         drowDORDAVIOPmt.qTranID = v_sDT(i).Item("qTrnCode")
                         drowDORDAVIOPmt.ReferenceNo = v_sDT(i).Item("VoucherNo")

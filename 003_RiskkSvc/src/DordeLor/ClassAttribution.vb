@@ -1,17 +1,17 @@
-Imports DordeLor.DsProRskPa
-Imports DordeLor.dsProRskPaTableAdapters
-Imports DordeLor.dsProAdmTableAdapters
-Imports DordeLor.DsEnYward
+Imports RiskkSvc.DsProRskPa
+Imports RiskkSvc.dsProRskPaTableAdapters
+Imports RiskkSvc.dsProAdmTableAdapters
+Imports RiskkSvc.DsEnYward
 Imports ValmeLor.ClassCommonLib
-Imports DordeLor.dsSDFRateRefTableAdapters
-Imports DordeLor.DsProGenBoTableAdapters
-Imports DordeLor.dsSysEmailTableAdapters
+Imports RiskkSvc.dsSDFRateRefTableAdapters
+Imports RiskkSvc.DsProGenBoTableAdapters
+Imports RiskkSvc.dsSysEmailTableAdapters
 Imports System.Net.Mail
-Imports DordeLor.DsTempPosTableAdapters
-Imports DordeLor.DsProGenTableAdapters
+Imports RiskkSvc.DsTempPosTableAdapters
+Imports RiskkSvc.DsProGenTableAdapters
 Imports DevExpress.Spreadsheet
 Imports Renci.SshNet
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassAttribution
 
     ' 18 Jan 2022, Return Attribution: BTNV-67, 68 & 69

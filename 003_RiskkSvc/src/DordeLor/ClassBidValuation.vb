@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Friend Class ClassBidValuation
     Inherits ClassValuation
 

@@ -2,9 +2,9 @@ Option Explicit On
 Imports System.Configuration.ConfigurationSettings
 Imports System.Data.SqlClient
 Imports System
-Imports DordeLor.DsProGenBo
+Imports RiskkSvc.DsProGenBo
 Imports ValmeLor.ClassCommonLib
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassCapital
     Inherits ClassCapitalCalValue
 
@@ -183,9 +183,9 @@ Public Class ClassCapital
         ' its two legs.
         If v_bTrnIDAssign Then
             If v_sTrnCode = "CR" Or v_sTrnCode = "CI" Or v_sTrnCode = "CB" Or v_sTrnCode = "CD" Or v_sTrnCode = "CE" Then
-                r_DRTran.qEventTrxID = FendarenUtility.FendarenRunNo(g_CompanyID, "CSH") + "I"
+                r_DRTran.qEventTrxID = FendarenUtility.RiskkRunNo(g_CompanyID, "CSH") + "I"
             Else
-                r_DRTran.qEventTrxID = FendarenUtility.FendarenRunNo(g_CompanyID, "CSH") + "W"
+                r_DRTran.qEventTrxID = FendarenUtility.RiskkRunNo(g_CompanyID, "CSH") + "W"
             End If
 
         Else
@@ -611,7 +611,7 @@ Public Class ClassCapital
     ''' Update throws, the caller's table already shows them Done.
     ''' </summary>
     Sub CapitalInjectionToUOT(ByRef dtCapital As DataTable, ByRef doneNum As Integer)
-        Dim l_sBatchNum As String = FendarenRunNo(g_CompanyID, "SEC")
+        Dim l_sBatchNum As String = RiskkRunNo(g_CompanyID, "SEC")
         Dim l_tblTrxAdapter As New DsProGenFoTableAdapters.FoDORDAVIOTransactionTrnTableAdapter
         Dim l_dtbTrx As New DsProGenFo.FoDORDAVIOTransactionTrnDataTable
 
@@ -681,7 +681,7 @@ Public Class ClassCapital
                     If dtCapital(i).Item("Status") = "Pending" Then
 
                         Dim l_drwTmp As DsProCshFo.TmpCYDATRAWithdrawalProcessRow = l_dtbTmp.NewTmpCYDATRAWithdrawalProcessRow
-                        l_drwTmp.qTempTrnID = FendarenRunNo(g_CompanyID, "SEC")
+                        l_drwTmp.qTempTrnID = RiskkRunNo(g_CompanyID, "SEC")
                         l_drwTmp.qBatchID = "N/A"
                         l_drwTmp.NotificationDate = dtCapital(i).Item("NotificationDate")
                         l_drwTmp.ProcessDate = "1-1-3000"
@@ -831,7 +831,7 @@ Public Class ClassCapital
                 l_tblCshTrxAdapter.Connection = FendarenCommon.GetConnection
                 l_tblManJouTrnAdapter.Connection = FendarenCommon.GetConnection
                 Dim l_dtbManJouTrn As New DsProGenBo.BoDORDAVIOManualJournalTrnDataTable()
-                Dim l_sJournalID As String = FendarenRunNo(g_CompanyID, "JV")
+                Dim l_sJournalID As String = RiskkRunNo(g_CompanyID, "JV")
                 Dim l_dblIncomeTotal As Double = Nothing
                 Dim l_dtmToday As Date = FendarenUtility.GetBoBizDate(1, 0)
 
@@ -1003,7 +1003,7 @@ Public Class ClassCapital
         Try
             Dim l_aRow As DsProGenBo.BoDORDAVIOManualJournalTrnRow = dtMJ.NewBoDORDAVIOManualJournalTrnRow
             Dim l_clsAcct As New ClassAccounting
-            l_aRow.GLKey = FendarenRunNo(g_CompanyID, "MAN")
+            l_aRow.GLKey = RiskkRunNo(g_CompanyID, "MAN")
             l_aRow.JournalID = journalID
             l_aRow.GLCode = glCode
             l_aRow.qFundCode = qFundCode
@@ -1199,7 +1199,7 @@ Public Class ClassCapital
                                     If dtCapital(i).Item("Type") = "PARTIAL" Then
                                         Dim l_drwReserve As DsProCshBo.BoDORDAVIOCashReservationTrnRow = l_dtbCshTrx.NewBoDORDAVIOCashReservationTrnRow
 
-                                        l_drwReserve.qReserveID = FendarenUtility.FendarenRunNo(g_CompanyID, "RCH")
+                                        l_drwReserve.qReserveID = FendarenUtility.RiskkRunNo(g_CompanyID, "RCH")
                                         l_drwReserve.qFundCode = dtCapital(i).Item("qFundCode")
                                         l_drwReserve.qCurrencyCode = "USD"
                                         l_drwReserve.Remarks = "Withdrawal Process - Cash Reservation"

@@ -7,7 +7,7 @@ Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Data.OleDb
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassCash
     Inherits ClassCshCalValue
 
@@ -156,7 +156,7 @@ Partial Public Class ClassCash
 
                             ' The amount is written positive in two columns and negated in two
                             ' others. Key-in date and user fill both pairs of audit columns.
-                            v_taTran.Insert(FendarenUtility.FendarenRunNo(g_CompanyID, "CSH"), v_DT(intRow)("group"), v_DT(intRow)("stock"),
+                            v_taTran.Insert(FendarenUtility.RiskkRunNo(g_CompanyID, "CSH"), v_DT(intRow)("group"), v_DT(intRow)("stock"),
                                         v_Type, 1, v_DT(intRow)("fund"), CDbl(v_DT(intRow)("rate").ToString), CType(v_DT(intRow)("matureprinciple"), Decimal),
                                         CType(v_DT(intRow)("amount"), Decimal), CType(v_DT(intRow)("amount"), Decimal), v_DT(intRow)("currency"),
                                         CType(v_DT(intRow)("amount") * -1, Decimal), CType(v_DT(intRow)("amount") * -1, Decimal),
@@ -191,7 +191,7 @@ Partial Public Class ClassCash
         ' Any mode other than "SAVE" is handled as an edit of an existing reservation.
         If v_sUpdateMode = "SAVE" Then  'SAVE or UPDATE, need to be control by UI Screen
             'new
-            v_drowBl.qReserveID = FendarenUtility.FendarenRunNo(g_CompanyID, "RCH")
+            v_drowBl.qReserveID = FendarenUtility.RiskkRunNo(g_CompanyID, "RCH")
             v_drowBl.qFundCode = v_sFundCode
             v_drowBl.qCurrencyCode = v_sCurr
             v_drowBl.Remarks = v_sRemarks
@@ -240,7 +240,7 @@ Partial Public Class ClassCash
         ' whatever the row already held.
         For Each DRCashReserve In DTCashReserve.Rows
 
-            DRCashReserve.qReserveID = FendarenUtility.FendarenRunNo(g_CompanyID, "RCH")
+            DRCashReserve.qReserveID = FendarenUtility.RiskkRunNo(g_CompanyID, "RCH")
             DRCashReserve.KeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
             DRCashReserve.KeyInDate = FendarenUtility.G_dtSysNow()
 
@@ -294,7 +294,7 @@ Partial Public Class ClassCash
                         ' its negative on 500000. A new journal ID is drawn for each leg.
                         For x As Integer = 1 To 2
                             v_drowMJ = v_dtblMJ.NewBoDORDAVIOManualJournalTrnRow
-                            v_JournalID = FendarenUtility.FendarenRunNo(v_sCompanyID, "JV")
+                            v_JournalID = FendarenUtility.RiskkRunNo(v_sCompanyID, "JV")
 
                             If x = 1 Then
                                 v_AmountMJ = v_DT(intRow).BankCharges
@@ -306,7 +306,7 @@ Partial Public Class ClassCash
                             End If
 
                             With v_drowMJ
-                                .GLKey = FendarenUtility.FendarenRunNo(v_sCompanyID, "MAN")
+                                .GLKey = FendarenUtility.RiskkRunNo(v_sCompanyID, "MAN")
                                 .JournalID = v_JournalID
                                 ' For example, fund prefix "F01" in "USD" gives "0-F01-USD-710102"
                                 ' for the first leg.

@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassCash
     Inherits ClassCshCalValue
 
@@ -94,7 +94,7 @@ Partial Public Class ClassCash
         '-----------------------------------------------
         ' Assign Run-No
         '-----------------------------------------------
-        BoDORDAVIOPositionTrnDR.qEventTrxID = FendarenUtility.FendarenRunNo _
+        BoDORDAVIOPositionTrnDR.qEventTrxID = FendarenUtility.RiskkRunNo _
            (MdlGlobalVariable.g_CompanyID, "CSH")
         ' This run number becomes qMasterID on every history row below. SellBA later finds and
         ' deletes those rows by the same ID.
@@ -271,7 +271,7 @@ Partial Public Class ClassCash
             Dim DsProGenBoTrn_New As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
             CshTrn = New ClassCshTransaction
             Dim BoDORDAVIOPositionTrnDR As DsProGenBo.BoDORDAVIOPositionTrnRow = CshTrn.InitTranDR(DsProGenBoTrn_New)
-            BoDORDAVIOPositionTrnDR.qEventTrxID = FendarenUtility.FendarenRunNo _
+            BoDORDAVIOPositionTrnDR.qEventTrxID = FendarenUtility.RiskkRunNo _
            (MdlGlobalVariable.g_CompanyID, "CSH")
             Dim v_sEvTrxID As String = BoDORDAVIOPositionTrnDR.qEventTrxID
             ' The day-count basis is read per stock. A basis of zero makes the Double divisions

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.ServiceModel
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassCash : Inherits ClassCshCalValue
 #Region "New Entry - Replica of Treasury"
 #Region " Others "

@@ -3,10 +3,10 @@ Imports System.ServiceModel
 Imports System.ServiceModel.Activation
 Imports System.Transactions
 Imports ValmeLor.ClassCommonLib
-Imports DordeLor.DsProGenBo
-Imports DordeLor.DsProGenBoTableAdapters
+Imports RiskkSvc.DsProGenBo
+Imports RiskkSvc.DsProGenBoTableAdapters
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' ====================================================================
 ''' Class Name: ClassCshValuation
 ''' ====================================================================

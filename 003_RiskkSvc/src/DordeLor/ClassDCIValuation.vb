@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Friend Class ClassDCIValuation
     Inherits ClassValuation
 

@@ -5,7 +5,7 @@ Imports DevExpress.Spreadsheet
 Imports System.Transactions
 Imports ValmeLor.TableDefinition.TableDefinitionProduct
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassDerivative
     Dim clsMst As New ClassMaster
     Dim dtBizDt As Date
@@ -156,7 +156,7 @@ Public Class ClassDerivative
         Dim DT_Trn As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
         Dim DR_NewTrn As DsProGenBo.BoDORDAVIOPositionTrnRow = clsTrn.InitTranDR(DT_Trn)
 
-        sTrnID = FendarenUtility.FendarenRunNo(g_CompanyID, "DEV")
+        sTrnID = FendarenUtility.RiskkRunNo(g_CompanyID, "DEV")
         ' A position with no MasterBuyID uses its own new event ID as master ID.
         sMasterID = IIf(sMasterID = "", sTrnID, sMasterID)
 
@@ -672,7 +672,7 @@ Public Class ClassDerivative
         Using Scope As New TransactionScope(TransactionScopeOption.Required, New System.TimeSpan(0, 5, 0))
             Dim Dt_TrnAll As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
             Dim da_Trn As New DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
-            Dim da_ZeroRate As New DordeLor.DsProDevBoTableAdapters.BoAAAIRSCashFlowTrnTableAdapter
+            Dim da_ZeroRate As New Global.RiskkSvc.DsProDevBoTableAdapters.BoAAAIRSCashFlowTrnTableAdapter
             Dim da_Mst As New DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
             da_Mst.Connection = FendarenCommon.GetConnection
 
@@ -1013,7 +1013,7 @@ Public Class ClassDerivative
     Private Sub GetZeroRateTable(ByVal v_dtPurchaseDate As Date, ByVal v_sFloatIndex As String)
         Dim iNoOfDay As Integer
         Dim sTemp As String
-        Dim da As New DordeLor.dsSDFRateRefTableAdapters.paaDORDAVIOFloatIndexRateSDFSelectTableAdapter
+        Dim da As New Global.RiskkSvc.dsSDFRateRefTableAdapters.paaDORDAVIOFloatIndexRateSDFSelectTableAdapter
         Dim DT As New dsSDFRateRef.paaDORDAVIOFloatIndexRateSDFSelectDataTable
         Dim dtNewDate As Date
 

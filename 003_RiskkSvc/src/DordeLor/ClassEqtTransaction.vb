@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassEqtTransaction
     Inherits ClassTransaction
 
@@ -77,7 +77,7 @@ Public Class ClassEqtTransaction
         With v_DR
             ' Each save draws a new stock transaction ID. This needs a WCF call with a security
             ' context, because Current is Nothing otherwise.
-            .qStkTrnID = FendarenUtility.FendarenRunNo(System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, "EQT")
+            .qStkTrnID = FendarenUtility.RiskkRunNo(System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, "EQT")
             .qIssuerCode = v_sIssuerCode
             .qIssuerGrpCode = v_sIssuerGrp
             .qManagerCode = FendarenUtility.GetDesc("qManagerCode", "aaDORDAVIOFundSDf", "qFundCode", .qFundCode)
@@ -123,13 +123,13 @@ Public Class ClassEqtTransaction
             If v_sMergeEvtID = "" Then
                 If v_EqtCalc.CorpCheck(r_DRTran.qTrnCode) = True Then
                     If r_DRTran.qTrnCode = "SZ" Then
-                        .qEventTrxID = FendarenUtility.FendarenRunNo(g_CompanyID, "EQZ")
+                        .qEventTrxID = FendarenUtility.RiskkRunNo(g_CompanyID, "EQZ")
                     Else
-                        .qEventTrxID = FendarenUtility.FendarenRunNo(g_CompanyID, "EQC")
+                        .qEventTrxID = FendarenUtility.RiskkRunNo(g_CompanyID, "EQC")
                     End If
                 Else
                     If .qEventTrxID.Length = 0 Then
-                        .qEventTrxID = FendarenUtility.FendarenRunNo(g_CompanyID, "EQT")
+                        .qEventTrxID = FendarenUtility.RiskkRunNo(g_CompanyID, "EQT")
                     End If
                 End If
             Else

@@ -1,9 +1,9 @@
 Imports System.Transactions
 Imports ValmeLor.ClassCommonLib
-Imports DordeLor.DsProGenBo
-Imports DordeLor.DsProGenBoTableAdapters
+Imports RiskkSvc.DsProGenBo
+Imports RiskkSvc.DsProGenBoTableAdapters
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassEqtValuation
     Inherits ClassValuation
 

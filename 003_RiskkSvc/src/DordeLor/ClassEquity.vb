@@ -2,7 +2,7 @@
 #If TransactionScope10 Then
 Imports System.Transactions
 Imports System.ServiceModel
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassEquity
    Inherits EqtCalValue
 
@@ -388,7 +388,7 @@ Public Class ClassEquity
             ' An SP in a fund whose EQTProcess setting is 0 gets its own event ID. Its master is
             ' keyed by that ID instead of the stock, so each such deal is a separate position.
             If v_sTrnCode = "SP" And (CInt(GetDesc("EQTProcess", "aaDORDAVIOFundSdf", "qFundCode", v_sFundCode)) = 0) Then
-               r_DRTran.qEventTrxID = FendarenRunNo(g_CompanyID, "EQT")
+               r_DRTran.qEventTrxID = RiskkRunNo(g_CompanyID, "EQT")
                VarsSourceMasterID = v_sFundCode & "*" & r_DRTran.qEventTrxID
             Else
                VarsSourceMasterID = v_sFundCode & "*" & v_sStockCode
@@ -599,7 +599,7 @@ Public Class ClassEquity
       Dim dmCEmstHst As New DsProGenBo.BoDORDAVIOPositionMstHstDataTable
 
       Dim VarbDSCApplied As Boolean
-      Dim varaFundRD As New DordeLor.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectCurCorpTableAdapter
+      Dim varaFundRD As New Global.RiskkSvc.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectCurCorpTableAdapter
       Dim varmBoDORDAVIOInvEventTrn As New DsProGenBo.pBoDORDAVIOPositionMstHstSelectCurCorpDataTable
       ''SD fix
       Dim v_sTrnCodeConst As String
@@ -610,7 +610,7 @@ Public Class ClassEquity
       Dim v_DCapHoldings As Double
       Dim v_bLive As Boolean = False
 
-      Dim varaTran As New DordeLor.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectCurCorpTableAdapter
+      Dim varaTran As New Global.RiskkSvc.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectCurCorpTableAdapter
       Dim varmTran As New DsProGenBo.pBoDORDAVIOPositionMstHstSelectCurCorpDataTable
       Dim v_iTransMultiporposeExist As Integer = 1
 
@@ -940,11 +940,11 @@ Public Class ClassEquity
 
                ' LOADING DATA INTO TRANSACTION DATATABLE (Equity)
                If vOrderGrpID1 Is Nothing Then
-                  vOrderGrpID1 = FendarenRunNo(g_CompanyID, "SOG")
+                  vOrderGrpID1 = RiskkRunNo(g_CompanyID, "SOG")
                End If
                With drEqtFo
 
-                  .qOrderID = FendarenRunNo(g_CompanyID, "SOR")
+                  .qOrderID = RiskkRunNo(g_CompanyID, "SOR")
                   .OrderGrpID = vOrderGrpID1
                   .qInstructionID = "N/A"
                   .qTrnCode = vqcodetran
@@ -1180,7 +1180,7 @@ CommitTran:
       RowCount = v_DTInvEvt.Rows.Count
       ' A new EGP group number is drawn only when no group ID is passed.
       If v_sGroupID = "" Then
-         vrgroupID = FendarenRunNo(g_CompanyID, "EGP")
+         vrgroupID = RiskkRunNo(g_CompanyID, "EGP")
       End If
 
       Using ts
@@ -1192,7 +1192,7 @@ CommitTran:
             ' The table from the lookup also receives any new row.
             If Trim(v_DTInvEvt(varJ).qEventMainID) = "" Then
                drBoDORDAVIOInvEventTrn = vSD.NewBoDORDAVIOInvEventTrnRow()
-               drBoDORDAVIOInvEventTrn.qEventMainID = FendarenRunNo(g_CompanyID, "EGM")
+               drBoDORDAVIOInvEventTrn.qEventMainID = RiskkRunNo(g_CompanyID, "EGM")
                drBoDORDAVIOInvEventTrn.qEventGroupID = vrgroupID
                drBoDORDAVIOInvEventTrn.qEventType = v_DTInvEvt(varJ).qEventType
                drBoDORDAVIOInvEventTrn.EventName = v_DTInvEvt(varJ).EventName
@@ -1280,7 +1280,7 @@ CommitTran:
       Dim dmCEmstHst As New DsProGenBo.BoDORDAVIOPositionMstHstDataTable
 
       Dim VarbDSCApplied As Boolean
-      Dim varaFundRD As New DordeLor.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectCurCorpTableAdapter
+      Dim varaFundRD As New Global.RiskkSvc.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectCurCorpTableAdapter
       Dim varmBoDORDAVIOInvEventTrn As New DsProGenBo.pBoDORDAVIOPositionMstHstSelectCurCorpDataTable
       Dim v_bT1 As Boolean = False
       Dim v_dtValueDate2 As Date
@@ -1385,7 +1385,7 @@ CommitTran:
 
                   drCalled = dtCalled.NewBoDORDAVIOPositionTrnRow
                   drCalled.ItemArray = dtBoDORDAVIOPositionTrn(0).ItemArray
-                  drCalled.qEventTrxID = FendarenRunNo(g_CompanyID, "PTR")
+                  drCalled.qEventTrxID = RiskkRunNo(g_CompanyID, "PTR")
                   drCalled.SettleID = ""
                   drCalled.SettleGroup = ""
                   drCalled.AccDate = v_dtAccDate

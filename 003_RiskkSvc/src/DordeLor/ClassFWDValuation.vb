@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Values currency forwards ("FWD") for one date and over a date range. Adds a forward curve check
 ''' and a zero-price check to the price and exchange checks.

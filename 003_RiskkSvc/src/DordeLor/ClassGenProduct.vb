@@ -4,7 +4,7 @@ Imports System.Transactions
 Imports ValmeLor.ValmeLor
 Imports System.Data.SqlClient
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' GEN product processing: books GO opening and GC closing trades, reverses events and prepares
 ''' per-fund dealing figures.
@@ -67,7 +67,7 @@ Public Class ClassGenProduct
                                 v_dtLCD As Date, v_dtNCD As Date, v_dt1stPmtDate As Date, v_iPmtMethod As Integer, v_sRemarks As String, v_dExchgRate As Double, ByRef r_sMessage As String)
         Dim DTTran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
         Dim DRTran As DsProGenBo.BoDORDAVIOPositionTrnRow
-        Dim TACheck As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOMasterExtTableAdapter
+        Dim TACheck As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtTableAdapter
         TACheck.Connection = GetConnection()
         Dim DTCheck As New DsProGenBo.BoDORDAVIOMasterExtDataTable
         Dim tsGEN As TransactionScope
@@ -117,7 +117,7 @@ Public Class ClassGenProduct
                                 v_dtLCD As Date, v_dtNCD As Date, v_dt1stPmtDate As Date, v_iPmtMethod As Integer, v_sRemarks As String, v_dExchgRate As Double, ByRef r_sMessage As String)
         ' v_sTrnID is ByRef, so a newly allocated ID is written back to the caller's variable.
         If v_sTrnID = "" Then
-            v_sTrnID = FendarenRunNo(g_CompanyID, "GEN")
+            v_sTrnID = RiskkRunNo(g_CompanyID, "GEN")
         End If
         r_DRTran.qEventTrxID = v_sTrnID
         r_DRTran.qTrnCode = v_sTrnCode
@@ -352,7 +352,7 @@ Public Class ClassGenProduct
         Dim REV As New ClassReverse
         Dim DTTran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
         Dim DTChkTran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
-        Dim TA As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+        Dim TA As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
         TA.Connection = GetConnection()
         TA.Connection = GetConnection()
         DTTran = TA.GetDataByEventID(v_sEventID)
@@ -397,7 +397,7 @@ Public Class ClassGenProduct
         Dim sFundCcy As String
         Dim sStockCcy As String = GetStockCurrency(v_sStockCode)
 
-        Dim TANav As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIONavTwrrHstTableAdapter
+        Dim TANav As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIONavTwrrHstTableAdapter
         Dim DTNav As New DsProGenBo.BoDORDAVIONavTwrrHstDataTable
         TANav.Connection = GetConnection()
 

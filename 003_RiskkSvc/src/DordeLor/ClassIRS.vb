@@ -1,6 +1,6 @@
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Books, reverses and rolls IRS events for fund positions. ExecuteIRSEvt stores the business date
 ''' in dtBizDate, which is shared by all calls on one instance.
@@ -40,7 +40,7 @@ Public Class ClassIRS
             Else
                 ' All other codes draw one new "PCL" run number. It is shared as the parcel ID by
                 ' every row of this call.
-                sMasterID = FendarenUtility.FendarenRunNo(g_CompanyID, "PCL")
+                sMasterID = FendarenUtility.RiskkRunNo(g_CompanyID, "PCL")
             End If
 
             'cause dordavioPostionTrn masterid = eventid, aaacontract will be expired once the transaction done.
@@ -160,7 +160,7 @@ Public Class ClassIRS
         Dim DrTrn As DsProGenBo.BoDORDAVIOPositionTrnRow
         Dim DTMstExt As New DsProGenBo.BoDORDAVIOMasterExtDataTable
         Dim DRMstExt As DsProGenBo.BoDORDAVIOMasterExtRow
-        Dim DTAdpMstExt As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOMasterExtTableAdapter
+        Dim DTAdpMstExt As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtTableAdapter
 
         Dim sCPCustCode As String
         Dim dCPFee As Double
@@ -178,7 +178,7 @@ Public Class ClassIRS
             ' An empty trade ID draws a new "IRS" run number. It becomes qEventTrxID and, for "O"
             ' codes, the master ID.
             If v_sTrnID = "" Then
-                _sTrnID = FendarenUtility.FendarenRunNo(g_CompanyID, "IRS")
+                _sTrnID = FendarenUtility.RiskkRunNo(g_CompanyID, "IRS")
             Else
                 _sTrnID = v_sTrnID
             End If
@@ -782,7 +782,7 @@ Public Class ClassIRS
         Dim sCurr As String
         Dim sFundCurr As String
         Dim r_dtCov As New DsProGenBo.BoDORDAVIONavTwrrHstDataTable
-        Dim r_clsCovTableAdap As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIONavTwrrHstTableAdapter
+        Dim r_clsCovTableAdap As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIONavTwrrHstTableAdapter
         r_clsCovTableAdap.Connection = FendarenCommon.GetConnection()
 
         sCurr = FendarenUtility.GetStockCurrency(v_sStockCode) 'as settle curr
@@ -889,7 +889,7 @@ Public Class ClassIRS
                     Dim _sMasterID As String = CStr(DT(i)("MasterBuyID"))
 
                     Dim DTTran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
-                    Dim AdpTran As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+                    Dim AdpTran As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
 
                     AdpTran.Connection = FendarenCommon.GetConnection()
 

@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Values IRS positions for one date and revalues them over a date range. Both pass the instrument
 ''' type "IRS" to the shared check procedures and the valuation procedure.

@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassInstruction
     Public Shared Function GetInstructionListByProductType(ByVal v_sProductType As String) As DataTable
         Dim oDs As New DsProGenFo.FoDORDAVIOInstructionTrnDataTable

@@ -1,5 +1,5 @@
 Imports DevExpress.Spreadsheet
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassIntegration
     ''' <summary>
     ''' Rows are appended to v_DTFoTrn without clearing it. The result is always True, and bad input

@@ -2,18 +2,18 @@ Imports System.DateTime
 Imports System.Globalization
 Imports System.Transactions
 Imports DevExpress.Spreadsheet
-Imports DordeLor.dsSDFRateRef
-Imports DordeLor.dsSDFRateRefTableAdapters
+Imports RiskkSvc.dsSDFRateRef
+Imports RiskkSvc.dsSDFRateRefTableAdapters
 Imports ValmeLor.FendarenCommon
 Imports ValmeLor.MdlCommon
-Imports DordeLor.DsProGenTableAdapters
+Imports RiskkSvc.DsProGenTableAdapters
 Imports ValmeLor.MdlGlobalVariable
-Imports DordeLor.DbGenTableAdapters
+Imports RiskkSvc.DbGenTableAdapters
 Imports Renci.SshNet
 Imports System.Data.Common
 
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassIntegration
 
 
@@ -375,7 +375,7 @@ Partial Public Class ClassIntegration
     Public Shared Function InitFoDORDAVIOTransactionTrnRow(ByVal v_DTTran As DsProGenFo.FoDORDAVIOTransactionTrnDataTable) As DsProGenFo.FoDORDAVIOTransactionTrnRow
         Dim row As DsProGenFo.FoDORDAVIOTransactionTrnRow = v_DTTran.NewFoDORDAVIOTransactionTrnRow()
 
-        row.qTempTrnID = FendarenUtility.FendarenRunNo(g_CompanyID, "TID")
+        row.qTempTrnID = FendarenUtility.RiskkRunNo(g_CompanyID, "TID")
         row.qBatchID = ""
         row.qFundCode = ""
         row.qStockCode = ""

@@ -9,7 +9,7 @@ Imports Newtonsoft.Json
 Imports System.Data.OleDb
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassIntegration
 
     Public Shared Function ImportBloombergTrades(ByVal v_sfilePath As String, ByVal v_sFileName As String, ByRef r_sMsg As String) As Boolean
@@ -104,9 +104,9 @@ Partial Public Class ClassIntegration
 
 
                         dr.qFundCode = qFundCode
-                        dr.qOrderID = FendarenUtility.FendarenRunNo(g_CompanyID, "SOR")
-                        dr.qStkTrnID = FendarenUtility.FendarenRunNo(g_CompanyID, "EQT")
-                        dr.OrderGrpID = FendarenUtility.FendarenRunNo(g_CompanyID, "SOG")
+                        dr.qOrderID = FendarenUtility.RiskkRunNo(g_CompanyID, "SOR")
+                        dr.qStkTrnID = FendarenUtility.RiskkRunNo(g_CompanyID, "EQT")
+                        dr.OrderGrpID = FendarenUtility.RiskkRunNo(g_CompanyID, "SOG")
 
                         dr.qInstructionID = "N/A"
                         ' Type "100" books as SS, and every other code books as SP.

@@ -17,7 +17,7 @@ Imports Newtonsoft.Json
 Imports System.Dynamic
 Imports RTF
 
-Namespace DordeLor
+Namespace RiskkSvc
 
 Partial Public Class ClassIntegration
 
@@ -64,7 +64,7 @@ Partial Public Class ClassIntegration
         ValidateBloombergAIMFund = False
 
         Dim dtBloombergAIMFunds As New dsSDFTran.aaDORDAVIOFundGrpAssignSdfDataTable
-        Dim adpBloombergAIMFunds As New DordeLor.dsSDFTranTableAdapters.aaDORDAVIOFundGrpAssignSdfTableAdapter
+        Dim adpBloombergAIMFunds As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundGrpAssignSdfTableAdapter
         adpBloombergAIMFunds.Connection = FendarenCommon.GetConnection
 
         dtBloombergAIMFunds = adpBloombergAIMFunds.GetDataByFundGrpCode(v_sFundCode, "Bloomberg_AIM")
@@ -196,7 +196,7 @@ Partial Public Class ClassIntegration
             Dim sPath As String
             Dim Row, Col As Integer
             Dim dtHolding As New DsProGenBo.sp_GetBloombergIntegrationPositionDataTable
-            Dim adpHolding As New DordeLor.DsProGenBoTableAdapters.sp_GetBloombergIntegrationPositionTableAdapter
+            Dim adpHolding As New Global.RiskkSvc.DsProGenBoTableAdapters.sp_GetBloombergIntegrationPositionTableAdapter
             Dim sFileDestination As String
             Dim sFileOriginal As String
             Dim isDoubleExtension As Boolean
@@ -305,7 +305,7 @@ Partial Public Class ClassIntegration
     Public Shared Function GetProductTypeByStockCode(v_sStockCode As String) As String
 
         Dim dtSecuritySDFData As New dsSDFTran.TmpSecuritySdfDataTable
-        Dim dtSecuritySDFAdpt As New DordeLor.dsSDFTranTableAdapters.TmpSecuritySdfTableAdapter
+        Dim dtSecuritySDFAdpt As New Global.RiskkSvc.dsSDFTranTableAdapters.TmpSecuritySdfTableAdapter
         dtSecuritySDFAdpt.Connection = FendarenCommon.GetConnection
 
         dtSecuritySDFData = dtSecuritySDFAdpt.GetDataBySEDOL(v_sStockCode)
@@ -329,7 +329,7 @@ Partial Public Class ClassIntegration
     Public Shared Function GetXenosStockCurrencyBySedol(v_sSedol As String) As String
 
         Dim dtSecuritySDFData As New dsSDFTran.TmpSecuritySdfDataTable
-        Dim dtSecuritySDFAdpt As New DordeLor.dsSDFTranTableAdapters.TmpSecuritySdfTableAdapter
+        Dim dtSecuritySDFAdpt As New Global.RiskkSvc.dsSDFTranTableAdapters.TmpSecuritySdfTableAdapter
         dtSecuritySDFAdpt.Connection = FendarenCommon.GetConnection
 
         dtSecuritySDFData = dtSecuritySDFAdpt.GetDataBySEDOL(v_sSedol)
@@ -345,7 +345,7 @@ Partial Public Class ClassIntegration
 
     Public Shared Function GetStockLocalCodeByExtCode(v_sExtCode As String) As String
         Dim dtSecuritySDF As New dsSDFTran.aaDORDAVIOSecuritySdfDataTable
-        Dim adpSecuritySDF As New DordeLor.dsSDFTranTableAdapters.aaDORDAVIOSecuritySdfTableAdapter
+        Dim adpSecuritySDF As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOSecuritySdfTableAdapter
         adpSecuritySDF.Connection = FendarenCommon.GetConnection
 
         dtSecuritySDF = adpSecuritySDF.GetDataByStockCode(v_sExtCode)
@@ -356,7 +356,7 @@ Partial Public Class ClassIntegration
             GetStockLocalCodeByExtCode = dtSecuritySDF.Item(0).qStockCode
         Else
             Dim dtPRILEDORMapStock As New DsProGenFo.FoPRILEDORMapStockPdfDataTable
-            Dim dtPRILEDORMapStockAdpt As New DordeLor.DsProGenFoTableAdapters.FoPRILEDORMapStockPdfTableAdapter
+            Dim dtPRILEDORMapStockAdpt As New Global.RiskkSvc.DsProGenFoTableAdapters.FoPRILEDORMapStockPdfTableAdapter
             dtPRILEDORMapStockAdpt.Connection = FendarenCommon.GetConnection
 
             dtPRILEDORMapStock = dtPRILEDORMapStockAdpt.GetDataByExtCode(v_sExtCode)
@@ -374,7 +374,7 @@ Partial Public Class ClassIntegration
     Public Shared Function GetMapStockCodeBySource_LocalCode(v_sSource As String, v_sLocalCode As String) As String
 
         Dim dtPRILEDORMapStock As New DsProGenFo.FoPRILEDORMapStockPdfDataTable
-        Dim dtPRILEDORMapStockAdpt As New DordeLor.DsProGenFoTableAdapters.FoPRILEDORMapStockPdfTableAdapter
+        Dim dtPRILEDORMapStockAdpt As New Global.RiskkSvc.DsProGenFoTableAdapters.FoPRILEDORMapStockPdfTableAdapter
         dtPRILEDORMapStockAdpt.Connection = FendarenCommon.GetConnection
 
         dtPRILEDORMapStock = dtPRILEDORMapStockAdpt.GetExtCodeByLocalCodeAndSourceType(v_sLocalCode, v_sSource)
@@ -390,7 +390,7 @@ Partial Public Class ClassIntegration
     Public Shared Function GetMapFundCodeBySource_ExtCode(v_sSource As String, v_sExtCode As String) As String
 
         Dim dtPRILEDORMapFund As New DsProGenFo.FoPRILEDORMapFundPdfDataTable
-        Dim dtPRILEDORMapFundAdpt As New DordeLor.DsProGenFoTableAdapters.FoPRILEDORMapFundPdfTableAdapter
+        Dim dtPRILEDORMapFundAdpt As New Global.RiskkSvc.DsProGenFoTableAdapters.FoPRILEDORMapFundPdfTableAdapter
         dtPRILEDORMapFundAdpt.Connection = FendarenCommon.GetConnection
 
         dtPRILEDORMapFund = dtPRILEDORMapFundAdpt.GetDataBySourceType_ExtCode(v_sSource, v_sExtCode)
@@ -405,7 +405,7 @@ Partial Public Class ClassIntegration
 
     Public Shared Function ValidateFundCode(ByVal v_sFundCode As String) As Boolean
         Dim dtFund As New dsSDFTran.aaDORDAVIOFundSdfDataTable
-        Dim adpFund As New DordeLor.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+        Dim adpFund As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
         adpFund.Connection = FendarenCommon.GetConnection
 
         dtFund = adpFund.GetDataByCode(v_sFundCode)
@@ -418,7 +418,7 @@ Partial Public Class ClassIntegration
 
     Public Shared Function ValidateCurrencyCode(ByVal v_sCurrencyCode As String) As Boolean
         Dim dtCurrency As New dsSDFCommon.aaDORDAVIOCurrencySdfDataTable
-        Dim adpCurrency As New DordeLor.dsSDFCommonTableAdapters.aaDORDAVIOCurrencySdfTableAdapter
+        Dim adpCurrency As New Global.RiskkSvc.dsSDFCommonTableAdapters.aaDORDAVIOCurrencySdfTableAdapter
         adpCurrency.Connection = FendarenCommon.GetConnection
 
         dtCurrency = adpCurrency.GetDataByCurrCode(v_sCurrencyCode)
@@ -432,7 +432,7 @@ Partial Public Class ClassIntegration
     Public Shared Function CheckRefNoExistReversalFlag0(v_sRefNo As String) As Boolean
 
         Dim dtBoTrnFileFo As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
-        Dim adpBoTrnFileFo As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+        Dim adpBoTrnFileFo As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
         adpBoTrnFileFo.Connection = FendarenCommon.GetConnection
 
         ' Uses the ReversalFlag0 voucher query, unlike CheckRefNoExist, and deletes nothing.
@@ -457,7 +457,7 @@ Partial Public Class ClassIntegration
             ' including an empty or unknown one, is looked up as a position voucher ID.
             Case "XenosCashInOut"
                 Dim dtBoJournal As New DsProGenBo.BoDORDAVIOManualJournalTrnDataTable
-                Dim adpBoJournal As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOManualJournalTrnTableAdapter
+                Dim adpBoJournal As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOManualJournalTrnTableAdapter
                 adpBoJournal.Connection = FendarenCommon.GetConnection
 
                 dtBoJournal = adpBoJournal.GetDataByJournalID(v_sRefNo)
@@ -468,7 +468,7 @@ Partial Public Class ClassIntegration
                     ' When the reference is absent from the back office, every front-office
                     ' transaction row carrying the same reference is deleted before False is
                     ' returned, so this check changes data.
-                    Dim adpFoTran As New DordeLor.DsProGenFoTableAdapters.FoDORDAVIOTransactionTrnTableAdapter
+                    Dim adpFoTran As New Global.RiskkSvc.DsProGenFoTableAdapters.FoDORDAVIOTransactionTrnTableAdapter
                     Dim dtFoTran As New DsProGenFo.FoDORDAVIOTransactionTrnDataTable
                     adpFoTran.Connection = FendarenCommon.GetConnection
 
@@ -486,7 +486,7 @@ Partial Public Class ClassIntegration
                 End If
             Case Else
                 Dim dtBoTrnFileFo As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
-                Dim adpBoTrnFileFo As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+                Dim adpBoTrnFileFo As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
                 adpBoTrnFileFo.Connection = FendarenCommon.GetConnection
 
                 dtBoTrnFileFo = adpBoTrnFileFo.GetDataByVoucherID(v_sRefNo)
@@ -495,7 +495,7 @@ Partial Public Class ClassIntegration
                 Else
                     ' Same deletion as the XenosCashInOut branch: front-office rows with this
                     ' reference are removed whenever the voucher ID is not found.
-                    Dim adpFoTran As New DordeLor.DsProGenFoTableAdapters.FoDORDAVIOTransactionTrnTableAdapter
+                    Dim adpFoTran As New Global.RiskkSvc.DsProGenFoTableAdapters.FoDORDAVIOTransactionTrnTableAdapter
                     Dim dtFoTran As New DsProGenFo.FoDORDAVIOTransactionTrnDataTable
                     adpFoTran.Connection = FendarenCommon.GetConnection
 
@@ -517,7 +517,7 @@ Partial Public Class ClassIntegration
 
     Public Shared Sub FetchTransactionDataByReferenceNumber(ByRef row As DsProGenFo.FoDORDAVIOTransactionTrnRow)
 
-        Dim adpTran As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+        Dim adpTran As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
         Dim dtTran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
 
         adpTran.Connection = FendarenCommon.GetConnection
@@ -559,7 +559,7 @@ Partial Public Class ClassIntegration
     Public Shared Function CheckCurrencyPair(ByVal v_sCurrencyPair As String) As Boolean
 
         Dim dtCurrencyPair As New dsSDFRateRef.aaDORDAVIOCurrencyPairSdfDataTable
-        Dim adpCurrencyPair As New DordeLor.dsSDFRateRefTableAdapters.aaDORDAVIOCurrencyPairSdfTableAdapter
+        Dim adpCurrencyPair As New Global.RiskkSvc.dsSDFRateRefTableAdapters.aaDORDAVIOCurrencyPairSdfTableAdapter
         adpCurrencyPair.Connection = FendarenCommon.GetConnection
 
         dtCurrencyPair = adpCurrencyPair.GetDataByCurrencyPair(v_sCurrencyPair)
@@ -575,7 +575,7 @@ Partial Public Class ClassIntegration
     Public Shared Sub ValidateCurrencyPair(ByVal v_sBuyCurrency As String, ByVal v_sSellCurrency As String, ByRef r_sCurrencyPair As String)
 
         Dim dtCurrencyPair As New dsSDFRateRef.aaDORDAVIOCurrencyPairSdfDataTable
-        Dim adpCurrencyPair As New DordeLor.dsSDFRateRefTableAdapters.aaDORDAVIOCurrencyPairSdfTableAdapter
+        Dim adpCurrencyPair As New Global.RiskkSvc.dsSDFRateRefTableAdapters.aaDORDAVIOCurrencyPairSdfTableAdapter
         adpCurrencyPair.Connection = FendarenCommon.GetConnection
 
         dtCurrencyPair = adpCurrencyPair.GetDataByCurrencyPair(v_sBuyCurrency & "/" & v_sSellCurrency)
@@ -616,7 +616,7 @@ Partial Public Class ClassIntegration
 
     Public Shared Function ValidateCPCode(ByVal v_sCPCode As String) As Boolean
         Dim dtCP As New dsSDFCP.aaDORDAVIOCounterPartySdfDataTable
-        Dim adpCP As New DordeLor.dsSDFCPTableAdapters.aaDORDAVIOCounterPartySdfTableAdapter
+        Dim adpCP As New Global.RiskkSvc.dsSDFCPTableAdapters.aaDORDAVIOCounterPartySdfTableAdapter
         adpCP.Connection = FendarenCommon.GetConnection
 
         dtCP = adpCP.GetDataByCPCode(v_sCPCode)
@@ -628,7 +628,7 @@ Partial Public Class ClassIntegration
     End Function
 
     Public Shared Function GetCounterPartyCodeByBICCode(v_sBICCode As String) As String
-        Dim adpCP As New DordeLor.dsSDFCPTableAdapters.aaDORDAVIOCounterPartySdfTableAdapter
+        Dim adpCP As New Global.RiskkSvc.dsSDFCPTableAdapters.aaDORDAVIOCounterPartySdfTableAdapter
         Dim dtCP As New dsSDFCP.aaDORDAVIOCounterPartySdfDataTable
 
         adpCP.Connection = FendarenCommon.GetConnection
@@ -645,7 +645,7 @@ Partial Public Class ClassIntegration
 
     Public Shared Function GetBndSecuritysByStockCodeView(ByVal StockCode As String) As dsSDFBond.viewaaBNDSecuritySDFDataTable
         Dim dt As New dsSDFBond.viewaaBNDSecuritySDFDataTable
-        Dim da As New DordeLor.dsSDFBondTableAdapters.viewaaBNDSecuritySDFTableAdapter
+        Dim da As New Global.RiskkSvc.dsSDFBondTableAdapters.viewaaBNDSecuritySDFTableAdapter
 
         da.Connection = FendarenCommon.GetConnection
 
@@ -656,7 +656,7 @@ Partial Public Class ClassIntegration
     Public Shared Function ValidateProductType(ByVal v_sProductType As String) As Boolean
 
         Dim dtProductType As New dsSDFSystem.aaDORDAVIOProductTypeSdfDataTable
-        Dim adpProductType As New DordeLor.dsSDFSystemTableAdapters.aaDORDAVIOProductTypeSdfTableAdapter
+        Dim adpProductType As New Global.RiskkSvc.dsSDFSystemTableAdapters.aaDORDAVIOProductTypeSdfTableAdapter
         adpProductType.Connection = FendarenCommon.GetConnection
 
         dtProductType = adpProductType.GetDataByProductType(v_sProductType)

@@ -15,7 +15,7 @@ Imports ValmeLor.WebLogUtil
 Imports ValmeLor.FendarenUtility
 
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassLNK
     Private sMsg As String = ""
     Private sErrMsg As String = ""
@@ -457,7 +457,7 @@ Public Class ClassLNK
         If v_sTrnID = "" Then
             ' A new deal takes a fresh LNK run number as both event ID and master ID, so a
             ' purchase starts its own master.
-            DrTran.qEventTrxID = FendarenRunNo(g_CompanyID, "LNK")
+            DrTran.qEventTrxID = RiskkRunNo(g_CompanyID, "LNK")
             DrTran.qMasterID = DrTran.qEventTrxID
             v_sTrnID = DrTran.qEventTrxID
         Else

@@ -1,18 +1,18 @@
-Imports DordeLor.dsProBndFo
-Imports DordeLor.dsProBndFoTableAdapters
-Imports DordeLor.dsSDFBondTableAdapters
-Imports DordeLor.dsSDFCPTableAdapters
-Imports DordeLor.dsSDFTranTableAdapters
+Imports RiskkSvc.dsProBndFo
+Imports RiskkSvc.dsProBndFoTableAdapters
+Imports RiskkSvc.dsSDFBondTableAdapters
+Imports RiskkSvc.dsSDFCPTableAdapters
+Imports RiskkSvc.dsSDFTranTableAdapters
 Imports System.Transactions
 Imports System.ServiceModel
 Imports System.Net.Mail
-Imports DordeLor.dsProGenBoTableAdapters
-Imports DordeLor.DsProGenFoTableAdapters
+Imports RiskkSvc.dsProGenBoTableAdapters
+Imports RiskkSvc.DsProGenFoTableAdapters
 Imports System.Text.RegularExpressions
 Imports System.Runtime.InteropServices
 Imports Excel = Microsoft.Office.Interop.Excel
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Captures, amends and uploads front-office bond trades per fund, records back-dated trades with
 ''' settlement, and imports bond securities from a spreadsheet.
@@ -75,7 +75,7 @@ Public Class ClassRadarBond
         Dim sErrMsg As String = ""
 
         'gen run No 
-        sRunNo = FendarenUtility.FendarenRunNo(sCompanyID, "PCL")
+        sRunNo = FendarenUtility.RiskkRunNo(sCompanyID, "PCL")
 
         For i As Integer = 0 To v_DTdataGrid.Rows.Count - 1
             sMsg = ""
@@ -97,7 +97,7 @@ Public Class ClassRadarBond
                 With DRFoBnd
                     .qTrnCode = v_sTran
                     ' Each row gets its own BND id, even when rows share a lot key.
-                    .qBndTrnID = FendarenUtility.FendarenRunNo(sCompanyID, "BND")
+                    .qBndTrnID = FendarenUtility.RiskkRunNo(sCompanyID, "BND")
 
                     ' For a sell, BndBuyTrnID links to the lot being sold, taken from the grid's
                     ' qMasterID. For a buy in a fund whose BondProcess is 1, all buys of that fund
@@ -134,7 +134,7 @@ Public Class ClassRadarBond
                     Call BndFoChangeableField(DRFoBnd, v_DTdataGrid.Rows(i), v_sStockCode, v_sSettCurr, v_iFrequency, v_dtTradeDate, v_dtValueDate, v_sCPCode, v_dYield, v_dPrice, v_dMaxPrice, v_dtLCD, v_dtNCD, v_iTranMethod, CDbl(v_DTdataGrid.Rows(i).Item("ExchangeRate")), v_dWSPrice, v_iCrossTrade, ov_bOrder, v_sRemark, v_sDealerName)
 
                     If ov_bOrder Then
-                        .qBndOrderID = FendarenUtility.FendarenRunNo(sCompanyID, "BOR")
+                        .qBndOrderID = FendarenUtility.RiskkRunNo(sCompanyID, "BOR")
                         .qInstructionID = v_DTdataGrid.Rows(i).Item("InstructionID").ToString
                     Else
                         .qBndOrderID = "N/A"
@@ -415,7 +415,7 @@ Public Class ClassRadarBond
         Dim clsSettlement As New ClassSettlement
 
         'gen run No 
-        sRunNo = FendarenUtility.FendarenRunNo(sCompanyID, "PCL")
+        sRunNo = FendarenUtility.RiskkRunNo(sCompanyID, "PCL")
 
         For t As Integer = 0 To v_DT.Rows.Count - 1
 
@@ -431,7 +431,7 @@ Public Class ClassRadarBond
             If ov_sEventTrxID <> "" Then
                 sBndTrnID = ov_sEventTrxID
             Else
-                sBndTrnID = FendarenUtility.FendarenRunNo(sCompanyID, "BND")
+                sBndTrnID = FendarenUtility.RiskkRunNo(sCompanyID, "BND")
             End If
             sRunNo = IIf(CStr(v_DT(t).Item("ParcID")) = "", sRunNo, v_DT(t).Item("ParcID").ToString).ToString
 
@@ -1267,7 +1267,7 @@ Public Class ClassRadarBond
         Dim iCloseCycle As Integer
 
         'gen run No 
-        sRunNo = FendarenUtility.FendarenRunNo(sCompanyID, "PCL")
+        sRunNo = FendarenUtility.RiskkRunNo(sCompanyID, "PCL")
 
         iCloseCycle = GetCloseCycle(v_sfundcode, v_sStockCode)
         If clsSODEOD.ChkEodEnt(iCloseCycle, sMsg) = False Then
@@ -1286,7 +1286,7 @@ Public Class ClassRadarBond
             ' The code is prefixed "T" when the bond's Term is 0 and "B" otherwise. For example,
             ' Term 1 with "P" gives "BP".
             .qTrnCode = CStr(IIf(iTerm = 0, "T", "B")) & v_sTrnCode
-            .qBndTrnID = FendarenUtility.FendarenRunNo(sCompanyID, "BND")
+            .qBndTrnID = FendarenUtility.RiskkRunNo(sCompanyID, "BND")
             ' Only exactly "S" is a sell, linked to lot "EXTERNAL". Every other code is booked as
             ' a buy that opens its own lot.
             If v_sTrnCode = "S" Then

@@ -14,7 +14,7 @@ Imports System.Net.Mail
 Imports System.Data.OleDb
 
 
-Namespace DordeLor
+Namespace RiskkSvc
 
 Public Class ClassRadarCash
 
@@ -204,13 +204,13 @@ Public Class ClassRadarCash
     Public Function UploadNorrotorCashFlow(ByVal v_sDT As DataTable) As Boolean
         Dim bRet As Boolean = False
         If v_sDT.Rows.Count > 0 Then
-            Dim DA_Row As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIODailyTrialBalanceMstTableAdapter
+            Dim DA_Row As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIODailyTrialBalanceMstTableAdapter
             DA_Row.Connection = FendarenCommon.GetConnection
 
-            Dim DACshFlow As New DordeLor.DsProCshBoTableAdapters.aaDORDAVIOCashFlowTrnTableAdapter
+            Dim DACshFlow As New Global.RiskkSvc.DsProCshBoTableAdapters.aaDORDAVIOCashFlowTrnTableAdapter
             DACshFlow.Connection = FendarenCommon.GetConnection
 
-            Dim DACshBankTrn As New DordeLor.DsProCshFoTableAdapters._FoCshBankDetailTableAdapter
+            Dim DACshBankTrn As New Global.RiskkSvc.DsProCshFoTableAdapters._FoCshBankDetailTableAdapter
             DACshBankTrn.Connection = FendarenCommon.GetConnection
 
             ' Bank details and cash flows are cleared in full before the upload, so the given

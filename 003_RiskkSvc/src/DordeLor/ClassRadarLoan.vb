@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Posts loan events, values loan positions and rebuilds daily loan positions.
 ''' </summary>
@@ -20,8 +20,8 @@ Public Class ClassRadarLoan
         ' Both adapter updates share one scope. If either throws, Complete is skipped and both
         ' roll back. Failure surfaces as an exception, never as a False return.
         Using tsCoreTran As New TransactionScope
-            Dim daApp As New DordeLor.DSProLonBoTableAdapters.BoLonApplicationSdfTableAdapter
-            Dim daAppMst As New DordeLor.DSProLonBoTableAdapters.BoLonApplicationMstSdfTableAdapter
+            Dim daApp As New Global.RiskkSvc.DSProLonBoTableAdapters.BoLonApplicationSdfTableAdapter
+            Dim daAppMst As New Global.RiskkSvc.DSProLonBoTableAdapters.BoLonApplicationMstSdfTableAdapter
             daApp.Connection = FendarenCommon.GetConnection
             daAppMst.Connection = FendarenCommon.GetConnection
 
@@ -46,7 +46,7 @@ Public Class ClassRadarLoan
         Dim lsMasterID As String
 
         ' A blank parcel ID gets a new PCL run number.
-        If v_sParcelID = "" Then v_sParcelID = FendarenUtility.FendarenRunNo(g_CompanyID, "PCL")
+        If v_sParcelID = "" Then v_sParcelID = FendarenUtility.RiskkRunNo(g_CompanyID, "PCL")
 
 
         ' The posting, reversal and roll must finish within five minutes or the scope aborts.
@@ -87,12 +87,12 @@ Public Class ClassRadarLoan
         Dim dtMst As New DsProGenBo.BoDORDAVIOPositionMstHstDataTable
         Dim drTrn As DsProGenBo.BoDORDAVIOPositionTrnRow
         Dim dtTrn As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
-        Dim daMstExtHst As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOMasterExtHstTableAdapter
+        Dim daMstExtHst As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtHstTableAdapter
         Dim dtMstExtHst As New DsProGenBo.BoDORDAVIOMasterExtHstDataTable
         Dim drMstExtHst As DsProGenBo.BoDORDAVIOMasterExtHstRow
-        Dim daLson As New DordeLor.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter
+        Dim daLson As New Global.RiskkSvc.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter
         Dim dtLoan As New DSProLonBo.pvBoLonApplicationMstSdfDataTable
-        Dim daMstExt As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOMasterExtTableAdapter
+        Dim daMstExt As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtTableAdapter
         Dim drLoan As DSProLonBo.pvBoLonApplicationMstSdfRow
         Dim dtMstExt As New DsProGenBo.BoDORDAVIOMasterExtDataTable
 
@@ -101,7 +101,7 @@ Public Class ClassRadarLoan
         daLson.Connection = FendarenCommon.GetConnection
         daMstExt.Connection = FendarenCommon.GetConnection
 
-        If v_sTrnID = "" Then v_sTrnID = FendarenUtility.FendarenRunNo(g_CompanyID, "LON")
+        If v_sTrnID = "" Then v_sTrnID = FendarenUtility.RiskkRunNo(g_CompanyID, "LON")
 
         'LOAD LOAN ACC'S DETAILS
         dtLoan = daLson.GetDataByLoanAccCode(v_sLoanAccCode)
@@ -472,19 +472,19 @@ Public Class ClassRadarLoan
         Dim dtLoanAcc As New DSProLonBo.pvBoLonApplicationMstSdfDataTable
         Dim drMstExtHst As DsProGenBo.BoDORDAVIOMasterExtHstRow
         Dim dtMstExtHst As New DsProGenBo.BoDORDAVIOMasterExtHstDataTable
-        Dim daLson As New DordeLor.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter With {
+        Dim daLson As New Global.RiskkSvc.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter With {
             .Connection = FendarenCommon.GetConnection
         }
-        Dim daMstExtHst As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOMasterExtHstTableAdapter
+        Dim daMstExtHst As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtHstTableAdapter
         daMstExtHst.Connection = FendarenCommon.GetConnection
-        Dim daMst As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter With {
+        Dim daMst As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter With {
             .Connection = FendarenCommon.GetConnection
         }
-        Dim daTrn As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter With {
+        Dim daTrn As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter With {
             .Connection = FendarenCommon.GetConnection
         }
         Dim dtPos As New DsProDevBo.sp_GetMstTrnDistinctByFundStockMasterIDDataTable
-        Dim daPos As New DordeLor.DsProDevBoTableAdapters.sp_GetMstTrnDistinctByFundStockMasterIDTableAdapter
+        Dim daPos As New Global.RiskkSvc.DsProDevBoTableAdapters.sp_GetMstTrnDistinctByFundStockMasterIDTableAdapter
         daPos.Connection = FendarenCommon.GetConnection
 
         Dim dtRollBizDate As Date

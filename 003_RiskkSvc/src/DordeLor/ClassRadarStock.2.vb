@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassRadarStock
 
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining Or System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)>
@@ -111,7 +111,7 @@ Partial Public Class ClassRadarStock
                         ' position history.
                         If FendarenUtility.CheckRecExist("qStockCode", sStockCode, "BoDORDAVIOPositionMstHst", " And qMasterFlag=1") Then
                             Dim EvtRow As DsProEqtBo.BoEqtEvtDeclareManualTrnRow = DTEvt.NewBoEqtEvtDeclareManualTrnRow
-                            sEvtID = FendarenUtility.FendarenRunNo(g_CompanyID, "TID")
+                            sEvtID = FendarenUtility.RiskkRunNo(g_CompanyID, "TID")
                             EvtRow.qEvtID = sEvtID
                             EvtRow.qStockCode = sStockCode
                             EvtRow.ExDate = dtExDate
@@ -176,7 +176,7 @@ Partial Public Class ClassRadarStock
                 ' A fund qualifies only if floor(cash × ratio) is strictly greater than the order
                 ' price.
                 If Math.Floor(CDbl(v_DT(i).CashAvailable) * v_dRatio) > v_dOrderPrice Then
-                    Dim lID As String = FendarenUtility.FendarenRunNo(g_CompanyID, "SOR")
+                    Dim lID As String = FendarenUtility.RiskkRunNo(g_CompanyID, "SOR")
                     Dim POSTR As DsProEqtFo.FoEqtPositionTrnRow
                     POSTR = DTPos.NewFoEqtPositionTrnRow
 

@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassRadarStock
     ''' <summary>
     ''' Saves a cross-trade allocation grid for one stock. Withdrawal rows update an existing fund
@@ -27,7 +27,7 @@ Partial Public Class ClassRadarStock
                 Dim DT_Withdrawal As DsProEqtFo.FoEqtPositionTrnDataTable = g_db_Withdrawal.GetWithdrawalTrnByFundStock(v_DT(iCnt)("Fund Code").ToString, v_sStockCode)
 
                 If DT_Withdrawal.Rows.Count > 0 Then
-                    DT_Withdrawal(0).qInstructionID = FendarenRunNo(g_CompanyID, "STM")
+                    DT_Withdrawal(0).qInstructionID = RiskkRunNo(g_CompanyID, "STM")
                     DT_Withdrawal(0).AlloQty = v_DT(iCnt)("Allocated Qty")
                     DT_Withdrawal(0).AlloMv = CurrencyRound(v_DT(iCnt)("Allocated Qty") * v_DT(iCnt)("Deal Price"), GetStockCurrency(v_sStockCode))
                     DT_Withdrawal(0).AlloCost = CurrencyRound(v_DT(iCnt)("Allocated Qty") * v_DT(iCnt)("Deal Price"), GetStockCurrency(v_sStockCode))
@@ -52,7 +52,7 @@ Partial Public Class ClassRadarStock
                     g_db_Withdrawal.Update(DT_Withdrawal)
                 End If
             Else
-                Dim sID As String = FendarenRunNo(g_CompanyID, "EQT")
+                Dim sID As String = RiskkRunNo(g_CompanyID, "EQT")
                 ' "BUY" in any case maps to SP. Every other value maps to SS.
                 Dim strTrnCode As String = IIf(v_DT(iCnt)("Buy|Sell").ToString.ToUpper = "BUY", "SP", "SS")
                 ' The trade date comes from the pool fund's cycle, not from the allocated fund's.
@@ -62,7 +62,7 @@ Partial Public Class ClassRadarStock
                 ' The order ID and the stock transaction ID share one run number.
                 rData.qStkTrnID = sID
                 rData.OrderGrpID = ""
-                rData.qInstructionID = FendarenRunNo(g_CompanyID, "STM")
+                rData.qInstructionID = RiskkRunNo(g_CompanyID, "STM")
                 rData.qTrnCode = strTrnCode
                 rData.qManagerCode = ""
                 rData.qFundCode = v_DT(iCnt)("Fund Code").ToString

@@ -6,7 +6,7 @@ Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling
 Imports System.ServiceModel.Channels
 Imports System.ServiceModel.Web
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassRadarStock
 
     ''' <summary>
@@ -315,7 +315,7 @@ Partial Public Class ClassRadarStock
         For i = 0 To v_DT.Rows.Count - 1
             If v_DT(i)("Veto").ToString = "True" Then
                 dtStockPrice = New DsSDFRateRef.aaDORDAVIOPriceSdfDataTable
-                Dim ADP As New DordeLor.dsSDFRateRefTableAdapters.aaDORDAVIOPriceSdfTableAdapter
+                Dim ADP As New Global.RiskkSvc.dsSDFRateRefTableAdapters.aaDORDAVIOPriceSdfTableAdapter
                 ADP.Connection = FendarenCommon.GetConnection()
                 dtStockPrice = ADP.GetDataByDateCodeTopSource(FendarenUtility.GetBoBizDate(GetDesc("StockCycle", "aaDORDAVIOSecuritySdf", "qStockCode", v_DT(i)("qStockCode").ToString, ""), -1), v_DT(i)("qStockCode").ToString)
                 If dtStockPrice.Rows.Count > 0 Then

@@ -9,7 +9,7 @@ Imports ValmeLor.FendarenCustomMessage
 Imports ValmeLor.FendarenCustomMessageException
 Imports ValmeLor.FendarenEnums
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassRadarStock
 
     ''' <summary>
@@ -229,9 +229,9 @@ Partial Public Class ClassRadarStock
 
                         ' Each broker split is a separate order with its own order number and its
                         ' own group number. qStkTrnID reuses the order number.
-                        DrFoEqtPositionTrn.qOrderID = FendarenUtility.FendarenRunNo(g_CompanyID, "SOR")
+                        DrFoEqtPositionTrn.qOrderID = FendarenUtility.RiskkRunNo(g_CompanyID, "SOR")
                         DrFoEqtPositionTrn.qStkTrnID = DrFoEqtPositionTrn.qOrderID
-                        DrFoEqtPositionTrn.OrderGrpID = FendarenUtility.FendarenRunNo(g_CompanyID, "SOG")
+                        DrFoEqtPositionTrn.OrderGrpID = FendarenUtility.RiskkRunNo(g_CompanyID, "SOG")
                         DrFoEqtPositionTrn.qInstructionID = "N/A"
                         ' A buy is stored as transaction code "SP" and a sell as "SS".
                         If v_DT(ix)("BuySell").ToString = "BUY" Then
@@ -286,7 +286,7 @@ Partial Public Class ClassRadarStock
                         Else
                             DrFoEqtPositionTrn.Uploaded = "OB"
                             'To get qBreachID
-                            DrFoEqtPositionTrn.qOrderBreachID = FendarenUtility.FendarenRunNo(g_CompanyID, "BRT")
+                            DrFoEqtPositionTrn.qOrderBreachID = FendarenUtility.RiskkRunNo(g_CompanyID, "BRT")
 
                             'Insert FoDORDAVIOBreachAprTrn table
                             Dim DrFoDORDAVIOBreachAprTrn As DsProRskMo._FoDORDAVIOBreachAprTrnRow = DTFoDORDAVIOBreachAprTrn.New_FoDORDAVIOBreachAprTrnRow()

@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' This class books lending deals and recalls, rolls daily position history, computes the interest
 ''' due on recall, and raises and flags billing transactions.
@@ -65,7 +65,7 @@ Public Class ClassSBL
                 Dim dRank As Double = CDbl(GetDesc("qRank", "aaDORDAVIOCounterPartySdf", "qCPCode", v_sCLACode, ""))
                 DRTran = clsTrn.InitTranDR(DTTran)
                 With DRTran
-                    .qEventTrxID = FendarenRunNo(g_CompanyID, "SBL")
+                    .qEventTrxID = RiskkRunNo(g_CompanyID, "SBL")
                     .qTranMethod = v_iRecallReturn
                     .qTrnCode = v_sTrnCode
                     .qProductType = "SBL"
@@ -109,7 +109,7 @@ Public Class ClassSBL
                 Dim clsTrn As New ClassTransaction
                 DRTran = clsTrn.InitTranDR(DTTran)
                 With DRTran
-                    .qEventTrxID = FendarenRunNo(g_CompanyID, "SBL")
+                    .qEventTrxID = RiskkRunNo(g_CompanyID, "SBL")
                     .qTrnCode = v_sTrnCode
                     .qProductType = "SBL"
                     .qAssetAccType = "600"
@@ -206,7 +206,7 @@ Public Class ClassSBL
         Dim dtEPrev As Date
         dtFr = GetWeekDay(v_dtStartDate, 0)
         dtTo = GetWeekDay(GetBoBizDate(0, 0), 0)
-        Dim MstHstTA As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
+        Dim MstHstTA As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
         Dim dtOnly As New Date
         MstHstTA.Connection = FendarenCommon.GetConnection
         ' History from the start date is removed first, so the loop below rebuilds it rather than
@@ -228,21 +228,21 @@ Public Class ClassSBL
             ' Master balance is maintained at weekday level no weekend 
             ' so if the next day is a holiday (e.g. sat or sun) we need to 
             ' apply the sbl interest on these days
-            Dim DupMstHstTA As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
+            Dim DupMstHstTA As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
             DupMstHstTA.Connection = FendarenCommon.GetConnection
             DupMstHstTA.DuplicateLastMst(dtEPrev, dtOnly, v_sFundCode, v_sStockCode, "SBL", "%%", cntMst)
 
             Dim DTMstHst As New DsProGenBo.BoDORDAVIOPositionMstHstDataTable
-            Dim MstTA As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
+            Dim MstTA As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
 
             MstTA.Connection = FendarenCommon.GetConnection
-            Dim TranTA As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+            Dim TranTA As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
             TranTA.Connection = FendarenCommon.GetConnection
             Dim DTTran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
             Dim ClsTran As New ClassTransaction
             DTTran = TranTA.GetDataByFundNStockNAccDTNProdType_SBL(sCID, v_sFundCode, v_sStockCode, dtOnly, "SBL")
             Dim DTTranEvent As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
-            Dim TranTA_EventID As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+            Dim TranTA_EventID As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
             TranTA_EventID.Connection = FendarenCommon.GetConnection
             For Each DRTran As DsProGenBo.BoDORDAVIOPositionTrnRow In DTTran.Rows
                 DTTranEvent = TranTA_EventID.GetDataByEventID(DRTran.qEventTrxID)
@@ -280,7 +280,7 @@ Public Class ClassSBL
                 MstTA.Update(DTMstHst)
             Next
             If dtOnly = dtTo Then
-                Dim LastMstHstTA As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
+                Dim LastMstHstTA As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
                 LastMstHstTA.Connection = FendarenCommon.GetConnection
                 ' On the last day, the final balance is copied forward to a far-future date so the
                 ' position stays open beyond the rolled range.
@@ -307,7 +307,7 @@ Public Class ClassSBL
         DTTran = DTTranTA.GetDataByEventID(v_sParcelID)
         If DTTran.Rows.Count > 0 Then
             Dim DRMstHst As New DsProGenBo.BoDORDAVIOPositionMstHstDataTable
-            Dim DTMstHstTA As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
+            Dim DTMstHstTA As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter
             DTMstHstTA.Connection = FendarenCommon.GetConnection
             Dim dtAccDate As Date = v_dtSettleDate
             ' Interest is taken as accrued up to the day before settlement.
@@ -385,9 +385,9 @@ Public Class ClassSBL
     ''' </summary>
     Public Sub SBLBillingEvent(ByVal v_sStockcode As String, ByVal v_sCPCode As String, ByVal v_dtAccDate As Date, ByVal v_dtSettDate As Date, ByVal v_dtBillDate As Date, ByVal v_sRemarks As String)
         Dim clstrx As New ClassTransaction
-        Dim fILE As New DordeLor.dsBelnoVelBoTableAdapters.pSBLBillingandArchiveMasterTableAdapter
+        Dim fILE As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.pSBLBillingandArchiveMasterTableAdapter
         fILE.Connection = FendarenCommon.GetConnection
-        Dim dtaSBLBilling As New DordeLor.dsBelnoVelBoTableAdapters.fn_GetSBLBillingAmtTrnTableAdapter
+        Dim dtaSBLBilling As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.fn_GetSBLBillingAmtTrnTableAdapter
         Dim dtSBLBilling As New dsBelnoVelBo.fn_GetSBLBillingAmtTrnDataTable
         Dim dPreAcq As Double
         Dim DRTran As DsProGenBo.BoDORDAVIOPositionTrnRow
@@ -398,7 +398,7 @@ Public Class ClassSBL
             DRTran = Tran.NewBoDORDAVIOPositionTrnRow
             DRTran = clstrx.InitTranDR(Tran)
             With DRTran
-                .qEventTrxID = FendarenRunNo(g_CompanyID, "SBL")
+                .qEventTrxID = RiskkRunNo(g_CompanyID, "SBL")
                 .qTrnCode = "ZB"
                 .qProductType = "SBL"
                 .Remarks = IIf(v_sRemarks = "", "Monthly Billing", v_sRemarks).ToString
@@ -453,7 +453,7 @@ Public Class ClassSBL
     Public Sub AddSBLBillingTrn(ByVal v_sStockcode As String, ByVal v_sCPCode As String, ByVal v_dtAccDate As Date, ByVal v_dtSettDate As Date, ByVal v_sRemarks As String, ByVal v_dBillAmt As Double, ByVal v_sMasterID As String)
         Dim Tran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
         Dim DRTran As DsProGenBo.BoDORDAVIOPositionTrnRow
-        Dim daBillingData As New DordeLor.dsBelnoVelBoTableAdapters.SBLMasterData
+        Dim daBillingData As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.SBLMasterData
         daBillingData.Connection = FendarenCommon.GetConnection
         Dim dtSBLBilling As New dsBelnoVelBo.SBLMasterDataDataTable
         Dim clstrx As New ClassTransaction
@@ -462,7 +462,7 @@ Public Class ClassSBL
 
         DRTran = clstrx.InitTranDR(Tran)
         With DRTran
-            .qEventTrxID = FendarenRunNo(g_CompanyID, "SBL")
+            .qEventTrxID = RiskkRunNo(g_CompanyID, "SBL")
             .qTrnCode = "ZB"
             .qProductType = "SBL"
             .Remarks = IIf(v_sRemarks = "", "Monthly Billing", v_sRemarks).ToString
@@ -505,9 +505,9 @@ Public Class ClassSBL
         End Using
     End Sub
     Public Sub UpdateTransMstBillingStatus(ByVal v_iFlag As Integer, ByVal v_dtAccDate As Date, ByVal v_sStock As String, ByVal v_sCPCode As String, ByVal v_sMstID As String)
-        Dim dtaSBLLatestBillInt As New DordeLor.dsBelnoVelBoTableAdapters.BoSblDailyIntTrnUpdateProcessFlagTableAdapter
+        Dim dtaSBLLatestBillInt As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.BoSblDailyIntTrnUpdateProcessFlagTableAdapter
         Dim DtfnGetLstMthEndSBLBilling As New dsBelnoVelBo.fn_GetLstMthEndSBLBillingDataTable
-        Dim dtafnGetLstMthEndSBLBilling As New DordeLor.dsBelnoVelBoTableAdapters.fn_GetLstMthEndSBLBilling
+        Dim dtafnGetLstMthEndSBLBilling As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.fn_GetLstMthEndSBLBilling
         dtafnGetLstMthEndSBLBilling.Connection = FendarenCommon.GetConnection
         Dim dtLstBil As Date
         ' The previous bill date is read before any flag changes. A row must come back, because
@@ -515,7 +515,7 @@ Public Class ClassSBL
         dtLstBil = dtafnGetLstMthEndSBLBilling.GetLstBillingDate(v_dtAccDate, v_sMstID, v_sStock).Item(0).LstBillDate
         dtaSBLLatestBillInt.Connection = FendarenCommon.GetConnection
 
-        Dim dtaBoDORDAVIOPositionTrn As New DordeLor.dsBelnoVelBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+        Dim dtaBoDORDAVIOPositionTrn As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
         dtaBoDORDAVIOPositionTrn.Connection = FendarenCommon.GetConnection
         ' Accruals on this billing date get v_iFlag, and those on the previous bill date get
         ' v_iFlag + 1. For example, a flag of 1 marks the current date 1 and the previous date 2.

@@ -10,7 +10,7 @@ Imports ValmeLor.FendarenAudit
 Imports CrystalDecisions.CrystalReports.Engine
 Imports ValmeLor
 Imports ValmeLor.ClassReportBuilder
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
 
     ''' <summary>
@@ -210,7 +210,7 @@ Partial Public Class ClassSODEOD
                         'AUDIT
                         Dim dtEom As New dsSDFCompliance._Limit_TransactionLimitSdfDataTable
                         ' The AdditionalLimit reset runs whatever CheckUnDecEvt returned.
-                        Dim taEom As New DordeLor.dsSDFComplianceTableAdapters._Limit_TransactionLimitSdfTableAdapter
+                        Dim taEom As New Global.RiskkSvc.dsSDFComplianceTableAdapters._Limit_TransactionLimitSdfTableAdapter
                         taEom.Connection = FendarenCommon.GetConnection
                         dtEom = taEom.GetData
                         For i As Integer = 0 To dtEom.Rows.Count - 1
@@ -374,7 +374,7 @@ Partial Public Class ClassSODEOD
                         transScope.Dispose()
 
                         Dim iCount As Integer = 0
-                        Dim DsEqtTA As New DordeLor.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
+                        Dim DsEqtTA As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
                         DsEqtTA.Connection = FendarenCommon.GetConnection()
                         ' Equity transactions must be copied into the common transaction table
                         ' before DORDAVIOTrnProcess runs. If this order is reversed, the copied rows
@@ -387,7 +387,7 @@ Partial Public Class ClassSODEOD
                     Case "EODSECURITYLOSSMONITORING"
                         Dim bSetting As String = FendarenUtility.GetSetting(g_CompanyID, "SecurityLossMonitoringPct")
                         Dim Ds As New DsProRskMo.sp_RptSecurityLossMonitoringDataTable
-                        Dim Ta As New DordeLor.DsProRskMoTableAdapters.sp_RptSecurityLossMonitoringTableAdapter
+                        Dim Ta As New Global.RiskkSvc.DsProRskMoTableAdapters.sp_RptSecurityLossMonitoringTableAdapter
                         Ta.Connection = FendarenCommon.GetConnection
                         Ds = Ta.GetData(GetBoBizDate(v_iCycle, 0), "%%", v_iCycle)
                         If Ds.Rows.Count > 0 Then
@@ -405,7 +405,7 @@ Partial Public Class ClassSODEOD
                         blnSODOK = True
 
                     Case "EODGENMBBCUSTTRADEFILE"
-                        blnSODOK = DordeLor.ClassIntegration.GenerateMaybankCustodyTradeFile(GetBoBizDate(v_iCycle, 0), r_sRtnMesg)
+                        blnSODOK = Global.RiskkSvc.ClassIntegration.GenerateMaybankCustodyTradeFile(GetBoBizDate(v_iCycle, 0), r_sRtnMesg)
 
                 End Select
 

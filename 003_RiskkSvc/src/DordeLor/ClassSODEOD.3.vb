@@ -6,7 +6,7 @@ Imports System.ServiceModel
 Imports DevExpress
 Imports System.Net.Mail
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
 
     Private Function DuplicatePrice(ByVal v_dtLstDate As Date, ByVal v_dtCurDate As Date) As Boolean
@@ -99,14 +99,14 @@ Partial Public Class ClassSODEOD
             dblAMt = dsSettle(i).TotAdjustment
             ' One JV number per settlement row is shared by the debit and credit lines below,
             ' while each line gets its own GLKey.
-            sNewRunNo = FendarenRunNo(g_CompanyID, "JV")
+            sNewRunNo = RiskkRunNo(g_CompanyID, "JV")
 
             Dim drNewDr As DsProGenBo.BoDORDAVIOManualJournalTrnRow
 
             drNewDr = dtBoJournalTmp.NewBoDORDAVIOManualJournalTrnRow
 
             With drNewDr
-                .GLKey = FendarenRunNo(g_CompanyID, "MAN")
+                .GLKey = RiskkRunNo(g_CompanyID, "MAN")
                 .JournalID = sNewRunNo
                 .GLCode = sGLAccCode
                 .qFundCode = sFundCode
@@ -134,7 +134,7 @@ Partial Public Class ClassSODEOD
 
             drNewDr = dtBoJournalTmp.NewBoDORDAVIOManualJournalTrnRow
             With drNewDr
-                .GLKey = FendarenRunNo(g_CompanyID, "MAN")
+                .GLKey = RiskkRunNo(g_CompanyID, "MAN")
                 .JournalID = sNewRunNo
                 .GLCode = "0" & "-" & sFundCode & "-" & sCurrencyCode & "-" & sAutoPostDebCrGLCode
                 .qFundCode = sFundCode

@@ -1,15 +1,15 @@
-Imports DordeLor.dsSDFRateRefTableAdapters
-Imports DordeLor.DsProGenBoTableAdapters
-Imports DordeLor.DsProGenUpTableAdapters
-Imports DordeLor.dsClSettingTableAdapters
+Imports RiskkSvc.dsSDFRateRefTableAdapters
+Imports RiskkSvc.DsProGenBoTableAdapters
+Imports RiskkSvc.DsProGenUpTableAdapters
+Imports RiskkSvc.dsClSettingTableAdapters
 Imports ValmeLor
-Imports referenceDs = DordeLor.dsSDFRateRef
-Imports prsTableAdap = DordeLor.DsProEqtBoTableAdapters
-Imports DordeLor.dsSDFSODEODTableAdapters
+Imports referenceDs = RiskkSvc.dsSDFRateRef
+Imports prsTableAdap = RiskkSvc.DsProEqtBoTableAdapters
+Imports RiskkSvc.dsSDFSODEODTableAdapters
 Imports System.Transactions
 Imports System.ServiceModel
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
     ''' <summary>
     ''' Runs each declared corporate event for the cycle's business date and marks it uploaded.
@@ -99,7 +99,7 @@ Partial Public Class ClassSODEOD
     Public Function RollNav(ByVal v_iCycle As Integer, ByVal v_dtStartDate As Date, ByVal v_sFundCode As String, ByRef r_sRtnMesg As String, ByRef r_sRtnErr As String, ByVal v_iFundGrp As Integer) As Boolean
         RollNav = False
 
-        Dim adpRollNav As New DordeLor.DsProGenUpTableAdapters.spRollNAVTableAdapter
+        Dim adpRollNav As New Global.RiskkSvc.DsProGenUpTableAdapters.spRollNAVTableAdapter
         With adpRollNav
             .Connection = FendarenCommon.GetConnection
             ' 3600 seconds gives the procedure up to one hour. The result is True whenever GetData
@@ -114,7 +114,7 @@ Partial Public Class ClassSODEOD
 
     Public Function RollGains(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByRef r_RtnErr As String, Optional ByVal ov_sFund As String = "%%", Optional ByVal ov_sStock As String = "%%") As Boolean
 
-        Dim adpMainStp As New DordeLor.DsProGenUpTableAdapters.spRollGainsTableAdapter
+        Dim adpMainStp As New Global.RiskkSvc.DsProGenUpTableAdapters.spRollGainsTableAdapter
         With adpMainStp
             .Connection = FendarenCommon.GetConnection
             ' Same one-hour limit. The "%%" defaults are passed to the procedure unchanged when no
@@ -132,7 +132,7 @@ Partial Public Class ClassSODEOD
 
         Dim Distribution As Double
 
-        Dim dtManualJrnl As New DordeLor.DsProGenBoTableAdapters.BoDORDAVIOManualJournalTrnTableAdapter
+        Dim dtManualJrnl As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOManualJournalTrnTableAdapter
         With dtManualJrnl
             .Connection = FendarenCommon.GetConnection
             Distribution = .GetDistribution(v_sFundCode, v_dtValDate)
@@ -147,7 +147,7 @@ Partial Public Class ClassSODEOD
                                  , ByRef r_dEVG As Double, ByRef r_dBVG As Double, ByRef r_dCVG As Double, ByRef r_dDVG As Double)
 
 
-        Dim adpNav As New DordeLor.DsProGenUpTableAdapters.sp_BoGenerateGAVTableAdapter
+        Dim adpNav As New Global.RiskkSvc.DsProGenUpTableAdapters.sp_BoGenerateGAVTableAdapter
         adpNav.Connection = FendarenCommon.GetConnection
         Dim dtNav As New DsProGenUp.sp_BoGenerateGAVDataTable
 
@@ -180,7 +180,7 @@ Partial Public Class ClassSODEOD
             r_dDVG = 0
         End If
 
-        Dim adpMVCost As New DordeLor.DsProGenBoTableAdapters.pGetTotFVByFundByDateTableAdapter
+        Dim adpMVCost As New Global.RiskkSvc.DsProGenBoTableAdapters.pGetTotFVByFundByDateTableAdapter
         adpMVCost.Connection = FendarenCommon.GetConnection
         Dim dtMVCost As New DsProGenBo.pGetTotFVByFundByDateDataTable
         ' Cost comes from a separate query and is 0 when that query returns no row.
@@ -418,7 +418,7 @@ Partial Public Class ClassSODEOD
         CheckUnDecEvt = False
 
         Dim dtGetUnDec As New DsProEqtBo.BoEqtEvtDecTmpDataTable
-        Dim adpGetUnDec As New DordeLor.DsProEqtBoTableAdapters.BoEqtEvtDecTmpTableAdapter
+        Dim adpGetUnDec As New Global.RiskkSvc.DsProEqtBoTableAdapters.BoEqtEvtDecTmpTableAdapter
         adpGetUnDec.Connection = FendarenCommon.GetConnection
 
         Dim iItem As Integer = 0

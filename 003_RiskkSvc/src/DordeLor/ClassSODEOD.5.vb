@@ -1,7 +1,7 @@
 Imports System.Math
 Imports System.Transactions
-Imports DordeLor.FendarenCommon
-Imports DordeLor.AppConst
+Imports RiskkSvc.FendarenCommon
+Imports RiskkSvc.AppConst
 Imports System.ServiceModel
 Imports Renci.SshNet
 Imports Renci.SshNet.Sftp
@@ -10,7 +10,7 @@ Imports DevExpress.Spreadsheet
 Imports DevExpress.Office
 Imports DevExpress.Compatibility.System.Drawing
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
 
     ''' <summary>
@@ -33,8 +33,8 @@ Partial Public Class ClassSODEOD
 
         Dim dt_Pb As New DsProCshFo.FoCshPositionTrnDataTable
         Dim dt_Po As New DsProCshFo.FoCshProposeTrnDataTable
-        Dim ta_Po As New DordeLor.DsProCshFoTableAdapters.FoCshProposeTrnTableAdapter
-        Dim ta_Pb As New DordeLor.DsProCshFoTableAdapters.FoCshPositionTrnTableAdapter
+        Dim ta_Po As New Global.RiskkSvc.DsProCshFoTableAdapters.FoCshProposeTrnTableAdapter
+        Dim ta_Pb As New Global.RiskkSvc.DsProCshFoTableAdapters.FoCshPositionTrnTableAdapter
         Dim iRount As Integer = CInt(GetSetting(g_CompanyID, "RoundOption"))
         Dim iRoundDec As Integer = GetSetting(g_CompanyID, "RoundDecPoint")
 
@@ -59,8 +59,8 @@ Partial Public Class ClassSODEOD
             Dim dr_Ap As dsClSecurity.BoDORDAVIOProcessLogRow
 
             Dim dt_Cpb As New DsProCshFo.FoCshPositionTrnDataTable
-            Dim ta_ap As New DordeLor.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
-            Dim ta_CPb As New DordeLor.DsProCshFoTableAdapters.FoCshPositionTrnTableAdapter
+            Dim ta_ap As New Global.RiskkSvc.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+            Dim ta_CPb As New Global.RiskkSvc.DsProCshFoTableAdapters.FoCshPositionTrnTableAdapter
 
             ta_ap.Connection = GetConnection()
             ta_CPb.Connection = GetConnection()
@@ -208,8 +208,8 @@ Partial Public Class ClassSODEOD
             Dim dr_Ap As dsClSecurity.BoDORDAVIOProcessLogRow
 
             Dim dt_Cpo As New DsProCshFo.FoCshProposeTrnDataTable
-            Dim ta_ap As New DordeLor.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
-            Dim ta_CPo As New DordeLor.DsProCshFoTableAdapters.FoCshProposeTrnTableAdapter
+            Dim ta_ap As New Global.RiskkSvc.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+            Dim ta_CPo As New Global.RiskkSvc.DsProCshFoTableAdapters.FoCshProposeTrnTableAdapter
 
             ta_ap.Connection = GetConnection()
             ta_CPo.Connection = GetConnection()
@@ -338,7 +338,7 @@ Partial Public Class ClassSODEOD
 
         ' Summary: up to four entries, each written only when its count is nonzero.
         Dim dt_Ap0 As New dsClSecurity.BoDORDAVIOProcessLogDataTable
-        Dim ta_ap0 As New DordeLor.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+        Dim ta_ap0 As New Global.RiskkSvc.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
 
         ta_ap0.Connection = GetConnection()
 
@@ -415,7 +415,7 @@ Partial Public Class ClassSODEOD
         Dim dt = GetBoBizDate(v_iCycle, 0)
 
         Dim _dt As New DsProDevFo.FoCurOrderTrnDataTable
-        Dim ta_OrderTrn As New DordeLor.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
+        Dim ta_OrderTrn As New Global.RiskkSvc.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
         Dim _sMsg As String
 
         ta_OrderTrn.Connection = GetConnection()
@@ -433,8 +433,8 @@ Partial Public Class ClassSODEOD
             Dim dr_Ap As dsClSecurity.BoDORDAVIOProcessLogRow
 
             Dim dt_Cp As New DsProDevFo.FoCurOrderTrnDataTable
-            Dim ta_ap As New DordeLor.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
-            Dim ta_Cp As New DordeLor.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
+            Dim ta_ap As New Global.RiskkSvc.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+            Dim ta_Cp As New Global.RiskkSvc.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
 
             ta_ap.Connection = GetConnection()
             ta_Cp.Connection = GetConnection()
@@ -520,7 +520,7 @@ Partial Public Class ClassSODEOD
         _dtNow = G_dtSysNow()
 
         Dim dt_Ap0 As New dsClSecurity.BoDORDAVIOProcessLogDataTable
-        Dim ta_ap0 As New DordeLor.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+        Dim ta_ap0 As New Global.RiskkSvc.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
 
         ta_ap0.Connection = GetConnection()
 
@@ -590,7 +590,7 @@ Partial Public Class ClassSODEOD
         Dim _bS As Boolean = False
 
         Dim _dt As New DsProDevFo.FoCurOrderTrnDataTable
-        Dim ta_OrderTrn As New DordeLor.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
+        Dim ta_OrderTrn As New Global.RiskkSvc.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
         Dim _sMsg As String
 
         ta_OrderTrn.Connection = GetConnection()
@@ -605,7 +605,7 @@ Partial Public Class ClassSODEOD
 
         For Each _dr As DsProDevFo.FoCurOrderTrnRow In _dt
             Dim _dtP As New DsProDevFo.FoCurOrderTrnDataTable
-            Dim ta_P As New DordeLor.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
+            Dim ta_P As New Global.RiskkSvc.DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter
 
             ta_P.Connection = GetConnection()
 
@@ -616,7 +616,7 @@ Partial Public Class ClassSODEOD
             Dim dt_Ap As New dsClSecurity.BoDORDAVIOProcessLogDataTable
             Dim dr_Ap As dsClSecurity.BoDORDAVIOProcessLogRow
 
-            Dim ta_ap As New DordeLor.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+            Dim ta_ap As New Global.RiskkSvc.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
 
             ta_ap.Connection = GetConnection()
 
@@ -744,7 +744,7 @@ Partial Public Class ClassSODEOD
         _dtNow = G_dtSysNow()
 
         Dim dt_Ap0 As New dsClSecurity.BoDORDAVIOProcessLogDataTable
-        Dim ta_ap0 As New DordeLor.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+        Dim ta_ap0 As New Global.RiskkSvc.dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
 
         ta_ap0.Connection = GetConnection()
 

@@ -1,4 +1,4 @@
-Imports DordeLor.FendarenEnum
+Imports RiskkSvc.FendarenEnum
 Imports CrystalDecisions
 Imports CrystalDecisions.CrystalReports
 Imports CrystalDecisions.ReportSource
@@ -6,7 +6,7 @@ Imports CrystalDecisions.Shared
 Imports DevExpress.Docs
 Imports System.Reflection
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
 
     ''' <summary>

@@ -1,14 +1,14 @@
 Imports System.Math
 Imports System.IO
 Imports System.ServiceModel
-Imports DordeLor.FendarenCommon
-Imports DordeLor.FendarenUtility
+Imports RiskkSvc.FendarenCommon
+Imports RiskkSvc.FendarenUtility
 Imports DevExpress.Spreadsheet
-Imports DordeLor.clsFa.enmPortCode
-Imports DordeLor.clsFa.enmCostingMethod
+Imports RiskkSvc.clsFa.enmPortCode
+Imports RiskkSvc.clsFa.enmCostingMethod
 Imports DevExpress.Spreadsheet.Functions
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
 
 #Region "End Of Day"

@@ -1,7 +1,7 @@
 Imports System.Transactions
 Imports System.IO
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
 
     ''' <summary>

@@ -4,7 +4,7 @@ Imports DevExpress.Spreadsheet
 Imports ValmeLor
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassSODEOD
 
     ''' <summary>
@@ -12,13 +12,10 @@ Partial Public Class ClassSODEOD
     ''' </summary>
     Public Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hWnd As IntPtr, ByRef lpdwProcessId As Integer) As Integer
     Public iBarRow As Integer
-    Private arErrCode() As String
 
-    Public bAutoCapInjWith As String 'To indicate whether autocapinjwithdraw flag is ON or OFF
     Private iTwrrProgress As Integer
     Private sTwrrProcess As String
     Private iTwrrBarRow As Integer
-    Private bOverwriteExchgRate As Boolean
     Public Sub New()
         Me.bAutoCapInjWith = FendarenUtility.GetSetting(g_CompanyID, "AutoCapInjWith") 'To get setting
         sTwrrProcess = "SODEOD"

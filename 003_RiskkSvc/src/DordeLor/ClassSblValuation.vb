@@ -1,7 +1,7 @@
 Imports System.Transactions
 Imports ValmeLor.ClassCommonLib
 
-Namespace DordeLor
+Namespace RiskkSvc
     Public Class ClassSblValuation
         Inherits ClassValuation
 

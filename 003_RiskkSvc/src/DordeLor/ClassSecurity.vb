@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassSecurity
     Private Const Key1 As String = "FIRST_LAYER_KEY_PLACEHOLDER"
     Private Const Key2 As String = "SECOND_LAYER_KEY_PLACEHOLDER"
@@ -32,7 +32,7 @@ Public Class ClassSecurity
         Dim adpAuthenticationLog As New dsClSecurityTableAdapters._UserAuthenticationLogTableAdapter()
         adpAuthenticationLog.Connection = GetConnection()
         Dim drAuthenticationLog As dsClSecurity._UserAuthenticationLogRow = dtAuthenticationLog.New_UserAuthenticationLogRow()
-        drAuthenticationLog.qAutEvent_ID = FendarenRunNo(g_CompanyID, "AUT")
+        drAuthenticationLog.qAutEvent_ID = RiskkRunNo(g_CompanyID, "AUT")
         drAuthenticationLog.Event_Time = G_dtSysNow()
         drAuthenticationLog.U_ID = v_UserID
         drAuthenticationLog.IP_Address = v_IPAddress

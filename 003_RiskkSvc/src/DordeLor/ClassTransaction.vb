@@ -1,6 +1,6 @@
-Imports DordeLor.DsProGenBo
+Imports RiskkSvc.DsProGenBo
 
-Namespace DordeLor
+Namespace RiskkSvc
     Public Class ClassTransaction
         Public Function InitTranDR(ByVal v_DTTran As BoDORDAVIOPositionTrnDataTable) As BoDORDAVIOPositionTrnRow
             Dim dr As BoDORDAVIOPositionTrnRow = v_DTTran.NewBoDORDAVIOPositionTrnRow
@@ -793,7 +793,7 @@ Namespace DordeLor
                     End Select
 
                     With dr_tran
-                        .qEventTrxID = FendarenRunNo(g_CompanyID, sProdtCode)
+                        .qEventTrxID = RiskkRunNo(g_CompanyID, sProdtCode)
                         .qTrnCode = qSeqN
                         .qProductType = dt_MstHst(0).qProductType
                         .qFundCode = dt_MstHst(0).qFundCode
@@ -1001,7 +1001,7 @@ Namespace DordeLor
                     newDrTrn(i) = dtTrn(0)(i)
                 Next
                 With newDrTrn
-                    .qEventTrxID = FendarenRunNo(g_CompanyID, "PTR")
+                    .qEventTrxID = RiskkRunNo(g_CompanyID, "PTR")
                     RetTRANSACTION = .qEventTrxID
                     .SCGrossProceed = v_SCGrossProceed
                     .SCNetProceed = v_SCNetProceed
@@ -1200,7 +1200,7 @@ Namespace DordeLor
 
                 'Insert first two trn with SplitFX        
                 With newDrTrn
-                    .qEventTrxID = FendarenRunNo(g_CompanyID, "PTR")
+                    .qEventTrxID = RiskkRunNo(g_CompanyID, "PTR")
                     RetTRANSACTIONStr = .qEventTrxID
                     .Remarks = v_Remarks
                     .AccDate = v_AccDate
@@ -1245,7 +1245,7 @@ Namespace DordeLor
 
                 'Insert second two trn without SplitFC = Original Fx - first Trn Fx
                 With newDrTrn2
-                    .qEventTrxID = FendarenRunNo(g_CompanyID, "PTR")
+                    .qEventTrxID = RiskkRunNo(g_CompanyID, "PTR")
                     RetTRANSACTIONStr &= "," & .qEventTrxID
                     .Remarks = v_Remarks
                     .AccDate = v_AccDate

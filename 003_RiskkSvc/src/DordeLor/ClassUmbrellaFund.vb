@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
-Imports DordeLor.DsProGenAc
+Imports RiskkSvc.DsProGenAc
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ClassUmbrellaFund
 
 #Region "Pricing"

@@ -1,13 +1,13 @@
-Imports DordeLor.CommonBoaFunc
+Imports RiskkSvc.CommonBoaFunc
 Imports System.Data
-Imports DordeLor.CommonClass
+Imports RiskkSvc.CommonClass
 Imports ValmeLor
-Imports DordeLor.CommonGroupRefFunc
+Imports RiskkSvc.CommonGroupRefFunc
 Imports System.Data.SqlClient
 Imports System.Transactions
-Imports DordeLor.dsSecurityTableAdapters
-Imports DordeLor.DsSdfStaging.CONTRIBUTION_HISTDataTable
-Namespace DordeLor
+Imports RiskkSvc.dsSecurityTableAdapters
+Imports RiskkSvc.DsSdfStaging.CONTRIBUTION_HISTDataTable
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

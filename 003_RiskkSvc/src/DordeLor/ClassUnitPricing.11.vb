@@ -5,7 +5,7 @@ Imports ValmeLor
 Imports System.ServiceModel
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 
     Partial Public Class ClassUnitPricing
         Implements IDisposable

@@ -3,7 +3,7 @@ Imports System.ServiceModel
 Imports System.Transactions
 Imports ValmeLor.ClassLib
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

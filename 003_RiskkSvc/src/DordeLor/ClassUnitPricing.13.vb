@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Data.SqlTypes
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

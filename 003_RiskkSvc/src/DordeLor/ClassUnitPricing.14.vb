@@ -1,12 +1,12 @@
 Imports ValmeLor
 Imports System.Transactions
-Imports DordeLor.DsProGenUpTableAdapters
+Imports RiskkSvc.DsProGenUpTableAdapters
 Imports System.Data.SqlClient
 Imports System.ServiceModel
 Imports System.ServiceModel.Channels
 Imports WeknowUdont
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

@@ -2,9 +2,9 @@ Imports System.ServiceModel
 Imports ValmeLor.ClassCommonLib
 Imports DevExpress.Spreadsheet
 
-Imports DordeLor.dsSDFTran
+Imports RiskkSvc.dsSDFTran
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

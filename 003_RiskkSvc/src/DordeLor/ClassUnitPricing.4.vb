@@ -2,14 +2,14 @@
 
 Imports System.Configuration
 Imports System.Data.SqlClient
-Imports DordeLor.FendarenCommon
-Imports DordeLor.FendarenCommonData
+Imports RiskkSvc.FendarenCommon
+Imports RiskkSvc.FendarenCommonData
 Imports ValmeLor
 Imports ValmeLor.ClassCommonLib
 
 #End Region
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Class ClassUnitPricing
     Implements IDisposable
 

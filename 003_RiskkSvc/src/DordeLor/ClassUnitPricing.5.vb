@@ -5,7 +5,7 @@ Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraSpreadsheet
 Imports Newtonsoft.Json
 Imports ValmeLor.FendarenShare
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

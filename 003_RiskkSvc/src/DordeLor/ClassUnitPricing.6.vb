@@ -5,10 +5,10 @@ Imports ValmeLor
 Imports ValmeLor.ValmeLor
 
 Imports MDIO.MICACS.SOAP.FundLevelMICA
-Imports DordeLor.SoapMica
+Imports RiskkSvc.SoapMica
 #End Region
 
-Namespace DordeLor
+Namespace RiskkSvc
     Partial Public Class ClassUnitPricing
         Implements IDisposable
 

@@ -4,7 +4,7 @@ Imports ValmeLor
 Imports ValmeLor.ClassCommonLib
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

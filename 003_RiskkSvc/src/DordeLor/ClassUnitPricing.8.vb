@@ -3,7 +3,7 @@ Imports System.ServiceModel
 Imports System.Transactions
 Imports DevExpress.Spreadsheet
 Imports DevExpress.Office.Utils
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

@@ -8,7 +8,7 @@ Imports System.Data.SqlClient
 
 Imports System.Transactions 'Added for initializing transaction
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 

@@ -1,11 +1,10 @@
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing : Implements IDisposable
 
 #Region "Definition"
 
-    Private VarFundCurrency As String
 
     Private VarGAV As Double
     Private VarGAVx As Double
@@ -58,7 +57,6 @@ Partial Public Class ClassUnitPricing : Implements IDisposable
     Private VarCFPerfFeeBF As Double
 
     Private VarBFCashFXBF As Double
-    Private VarBFNAVBF As Double
     Private VarBFFaceValueBF As Double
     Private VarBFSecCostBF As Double
     Private VarBFTotalUnitsBF As Double
@@ -85,19 +83,13 @@ Partial Public Class ClassUnitPricing : Implements IDisposable
     Private VarFeeMngFee As Double
     Private VarFeeMngRebate As Double
     Private VarFeeTrusteeFee As Double
-    Private VarFeeAuditorFee As Double
-    Private VarFeeCustodianFee As Double
-    Private VarFeeBrokerageFee As Double
     Private VarFeeOneDayCustodianFee As Double
     Private VarFeeOneDayMngRebate As Double
     Private VarFeeOneDayBrokerageFee As Double
     Private VarFeeDistribution As Double
     Private VarTotNn As Double
 
-    Private VarFeeOthCharges1 As Double
-    Private VarFeeOthCharges2 As Double
     Private VarFeeLicensesFees As Double
-    Private VarFeeGSTRevCharge As Double
 
     Private VarFeeGSTMngFee As Double
     Private VarFeeGSTTrusteeFee As Double
@@ -259,9 +251,6 @@ Partial Public Class ClassUnitPricing : Implements IDisposable
 
 
     Private VarAccruedVal As Integer = GetSetting(g_CompanyID, "AccruedValuation")
-    Private VarMNAV As Double
-    Private VarMNAVB4CrCn As Double
-    Private VarMReturn As Double
     Private VarCheckVal As Integer = 0
     Private VarHWM As Double = 0
     ''' <summary>
@@ -283,7 +272,6 @@ Partial Public Class ClassUnitPricing : Implements IDisposable
     Private VarSetHurdleRate As Double
     Private VarSetPerFeeCalcMethod As String
 
-    Private VarMCRCapAdj As Double
     Private VarFeePerfFeeC As Double
     Private VarFeeGSTPerfFeeC As Double
     Private VarOvrPerfFeeC As Double
@@ -362,7 +350,6 @@ Partial Public Class ClassUnitPricing : Implements IDisposable
     Private VarSMCCFBrokerageFeeBF As Double
     Private VarSMCCFOthers As Double
     Private VarSMCCFSumCF As Double
-    Private VarSMCGAV As Double
     Private VarSMCCFOthCharges1BF As Double
     Private VarSMCCFOthCharges2BF As Double
     Private VarSMCCFLicensesFeeBF As Double
@@ -375,8 +362,6 @@ Partial Public Class ClassUnitPricing : Implements IDisposable
     Private VarMCRGAVBC As Double
     Private VarMCRNAVBC As Double
     Private VarMCRNAVBFBC As Double
-    Private VarClassNAVBF As Double
-    Private VarTotGains As Double
 
     ''' <summary>
     ''' Follows the IDisposable pattern, where this flag keeps cleanup from running twice.

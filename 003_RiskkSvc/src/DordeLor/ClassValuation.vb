@@ -2,7 +2,7 @@ Imports ValmeLor.ClassCommonLib
 Imports System.Data.SqlClient
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Valuation formulas for fund holdings. Most methods read their inputs through typed table
 ''' adapters on FendarenCommon.GetConnection.

@@ -1,7 +1,7 @@
 Imports System.IdentityModel.Selectors
 Imports System.ServiceModel
 
-Namespace DordeLor
+Namespace RiskkSvc
     Public Class ClsValidation
         Inherits UserNamePasswordValidator
         Public Overrides Sub Validate(userName As String, password As String)

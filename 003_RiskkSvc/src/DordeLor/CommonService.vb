@@ -1,6 +1,6 @@
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class CommonService
     Implements ICommonService
 
@@ -73,7 +73,7 @@ Public Class CommonService
     Public Function GetAuditLogLastBloombergImport(ByVal v_sProductType As String, ByVal v_dtStartDate As Date) As dsSDFGeneral.aaDORDAVIOAuditLogDataTable Implements ICommonService.GetAuditLogLastBloombergImport
 
         Dim dsSDFGeneral1 As dsSDFGeneral.aaDORDAVIOAuditLogDataTable
-        Dim taaudit As DordeLor.dsSDFGeneralTableAdapters.aaDORDAVIOAuditLogTableAdapter = New DordeLor.dsSDFGeneralTableAdapters.aaDORDAVIOAuditLogTableAdapter
+        Dim taaudit As Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIOAuditLogTableAdapter = New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIOAuditLogTableAdapter
         taaudit.Connection = FendarenCommon.GetConnection
         Select Case v_sProductType
             Case "BND"
@@ -97,7 +97,7 @@ Public Class CommonService
     Public Function GetAuditLogLastAladdinExportPOS(ByVal v_dtStartDate As DateTime) As dsSDFGeneral.aaDORDAVIOAuditLogDataTable Implements ICommonService.GetAuditLogLastAladdinExportPOS
 
         Dim ds As New dsSDFGeneral.aaDORDAVIOAuditLogDataTable
-        Dim ta As New DordeLor.dsSDFGeneralTableAdapters.aaDORDAVIOAuditLogTableAdapter
+        Dim ta As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIOAuditLogTableAdapter
         ta.Connection = FendarenCommon.GetConnection
         ds = ta.GetDataByLastAladdinExportPOS(v_dtStartDate)
         Return ds

@@ -4,14 +4,11 @@ Imports System.ServiceModel.Web
 
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class ClassUnitPricing
     Implements IDisposable
 
     ' val date
-    Dim VarValDate As Date
-    Dim VarLstValDate As Date
-    Dim VarFundCode As String
     ''' <summary>
     ''' This is the price that methods A and C convert at, after rounding it to VarSetPubPriceRnding
     ''' decimals.
@@ -22,7 +19,6 @@ Partial Public Class ClassUnitPricing
     ' setup & profile
     Dim VarSetTaxRate As Double
     Dim VarSetTaxCalcMethod As String
-    Dim VarSetUnitCreationMethod As String
     ''' <summary>
     ''' Decimal places for prices. Math.Round accepts only 0 to 15.
     ''' </summary>
@@ -37,8 +33,6 @@ Partial Public Class ClassUnitPricing
     Dim VarTaxGrossIncomeChrg As Double
     Dim VarTaxAggregrateGrossInc As Double
     Dim VarTaxTaxableIncome As Double
-    Dim VarTaxIncToday As Double
-    Dim VarTaxDefToday As Double
     ''' <summary>
     ''' Override values handed to the tax query in CalcTax.
     ''' </summary>

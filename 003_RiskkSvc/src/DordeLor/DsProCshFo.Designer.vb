@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class DsProCshFo
     Inherits Global.System.Data.DataSet
     

@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class DsProGenBo
     Inherits Global.System.Data.DataSet
     

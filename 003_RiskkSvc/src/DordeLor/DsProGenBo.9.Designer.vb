@@ -1,67 +1,38 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class DsProGenBo
     Inherits Global.System.Data.DataSet
     
     Partial Public Class sp_ALD_DailyPositionDataTable
         Inherits Global.System.Data.TypedTableBase(Of sp_ALD_DailyPositionRow)
         
-        Private columnISIN As Global.System.Data.DataColumn
         
-        Private columnPOS_CUR_PAR As Global.System.Data.DataColumn
         
-        Private columnPOS_DATE As Global.System.Data.DataColumn
         
-        Private columnPOS_FACE As Global.System.Data.DataColumn
         
-        Private columnSEDOL As Global.System.Data.DataColumn
         
-        Private columnPORTFOLIO As Global.System.Data.DataColumn
         
-        Private columnBOOK_FX_RATE As Global.System.Data.DataColumn
         
-        Private columnCUSIP As Global.System.Data.DataColumn
         
-        Private columnCLIENT_ID As Global.System.Data.DataColumn
         
-        Private columnBOOK_DATE As Global.System.Data.DataColumn
         
-        Private columnBOOK_PRICE As Global.System.Data.DataColumn
         
-        Private columnBOOK_YIELD As Global.System.Data.DataColumn
         
-        Private columnBOOK_TYPE As Global.System.Data.DataColumn
         
-        Private columnBOOK_VALUE As Global.System.Data.DataColumn
         
-        Private columnBOOK_TYPE_2 As Global.System.Data.DataColumn
         
-        Private columnBOOK_DATE_2 As Global.System.Data.DataColumn
         
-        Private columnBOOK_YIELD_2 As Global.System.Data.DataColumn
         
-        Private columnBOOK_PRICE_2 As Global.System.Data.DataColumn
         
-        Private columnBOOK_VALUE_2 As Global.System.Data.DataColumn
         
-        Private columnBOOK_TYPE_3 As Global.System.Data.DataColumn
         
-        Private columnBOOK_DATE_3 As Global.System.Data.DataColumn
         
-        Private columnBOOK_YIELD_3 As Global.System.Data.DataColumn
         
-        Private columnBOOK_PRICE_3 As Global.System.Data.DataColumn
         
-        Private columnBOOK_VALUE_3 As Global.System.Data.DataColumn
         
-        Private columnBOOK_TYPE_4 As Global.System.Data.DataColumn
         
-        Private columnBOOK_DATE_4 As Global.System.Data.DataColumn
         
-        Private columnBOOK_YIELD_4 As Global.System.Data.DataColumn
         
-        Private columnBOOK_PRICE_4 As Global.System.Data.DataColumn
         
-        Private columnBOOK_VALUE_4 As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -120,17 +91,9 @@ Partial Public Class DsProGenBo
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Event sp_ALD_DailyPositionRowChanging As sp_ALD_DailyPositionRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Event sp_ALD_DailyPositionRowChanged As sp_ALD_DailyPositionRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Event sp_ALD_DailyPositionRowDeleting As sp_ALD_DailyPositionRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Event sp_ALD_DailyPositionRowDeleted As sp_ALD_DailyPositionRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

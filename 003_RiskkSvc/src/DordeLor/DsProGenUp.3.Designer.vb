@@ -1,208 +1,110 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class DsProGenUp
     Inherits Global.System.Data.DataSet
     
     Partial Public Class pBoDORDAVIOPositionTrnSelectUnsettleTrnByFundCodeDataTable
         Inherits Global.System.Data.TypedTableBase(Of pBoDORDAVIOPositionTrnSelectUnsettleTrnByFundCodeRow)
         
-        Private columnSCMM As Global.System.Data.DataColumn
         
-        Private columnExRate As Global.System.Data.DataColumn
         
-        Private columnqEventTrxID As Global.System.Data.DataColumn
         
-        Private columnqTrnCode As Global.System.Data.DataColumn
         
-        Private columnqProductType As Global.System.Data.DataColumn
         
-        Private columnRemarks As Global.System.Data.DataColumn
         
-        Private columnSettleID As Global.System.Data.DataColumn
         
-        Private columnSettleGroup As Global.System.Data.DataColumn
         
-        Private columnqVoucherID As Global.System.Data.DataColumn
         
-        Private columnMasterBuyID As Global.System.Data.DataColumn
         
-        Private columnqTranMethod As Global.System.Data.DataColumn
         
-        Private columnqFundCode As Global.System.Data.DataColumn
         
-        Private columnqCDSAcc As Global.System.Data.DataColumn
         
-        Private columnTradeDate As Global.System.Data.DataColumn
         
-        Private columnValueDate As Global.System.Data.DataColumn
         
-        Private columnPayDate As Global.System.Data.DataColumn
         
-        Private columnMaturityDate As Global.System.Data.DataColumn
         
-        Private columnAccDate As Global.System.Data.DataColumn
         
-        Private columnRevDate As Global.System.Data.DataColumn
         
-        Private columnqAssetAccType As Global.System.Data.DataColumn
         
-        Private columnqCPCode As Global.System.Data.DataColumn
         
-        Private columnTranPrice As Global.System.Data.DataColumn
         
-        Private columnfTranRefPrice As Global.System.Data.DataColumn
         
-        Private columnWSPrice As Global.System.Data.DataColumn
         
-        Private columnWSYTM As Global.System.Data.DataColumn
         
-        Private columnWSProfit As Global.System.Data.DataColumn
         
-        Private columnWSSettledValue As Global.System.Data.DataColumn
         
-        Private columnSettCurrency As Global.System.Data.DataColumn
         
-        Private columnqBankAccNo As Global.System.Data.DataColumn
         
-        Private columnPaymentEntity As Global.System.Data.DataColumn
         
-        Private columnqStockCode As Global.System.Data.DataColumn
         
-        Private columnContractNote As Global.System.Data.DataColumn
         
-        Private columnExchgRateSF As Global.System.Data.DataColumn
         
-        Private columnTranYTM As Global.System.Data.DataColumn
         
-        Private columnUnitFaceValue As Global.System.Data.DataColumn
         
-        Private columnCummFV As Global.System.Data.DataColumn
         
-        Private columnCostSC As Global.System.Data.DataColumn
         
-        Private columnCostFC As Global.System.Data.DataColumn
         
-        Private columnCummCost As Global.System.Data.DataColumn
         
-        Private columnSCGrossProceed As Global.System.Data.DataColumn
         
-        Private columnTranSCControl As Global.System.Data.DataColumn
         
-        Private columnAccSCControl As Global.System.Data.DataColumn
         
-        Private columnSCNetProceed As Global.System.Data.DataColumn
         
-        Private columnAccSCNetProceed As Global.System.Data.DataColumn
         
-        Private columnTranProceed As Global.System.Data.DataColumn
         
-        Private columnAccProceed As Global.System.Data.DataColumn
         
-        Private columnTranBuyCapital As Global.System.Data.DataColumn
         
-        Private columnAccCapital As Global.System.Data.DataColumn
         
-        Private columnTranIncome As Global.System.Data.DataColumn
         
-        Private columnAccTI As Global.System.Data.DataColumn
         
-        Private columnTranGains As Global.System.Data.DataColumn
         
-        Private columnAccGain As Global.System.Data.DataColumn
         
-        Private columnTranAmortAccre As Global.System.Data.DataColumn
         
-        Private columnAccAmortAccre As Global.System.Data.DataColumn
         
-        Private columnTranPreAcq As Global.System.Data.DataColumn
         
-        Private columnAccPreAcq As Global.System.Data.DataColumn
         
-        Private columnTranExpenses As Global.System.Data.DataColumn
         
-        Private columnAccExpenses As Global.System.Data.DataColumn
         
-        Private columnTranFXGnL As Global.System.Data.DataColumn
         
-        Private columnAccFXGnL As Global.System.Data.DataColumn
         
-        Private columnMarriedDeal As Global.System.Data.DataColumn
         
-        Private columnBrokerageFee As Global.System.Data.DataColumn
         
-        Private columnClearingFee As Global.System.Data.DataColumn
         
-        Private columnStampDuty As Global.System.Data.DataColumn
         
-        Private columnOtherFee As Global.System.Data.DataColumn
         
-        Private columnVAT As Global.System.Data.DataColumn
         
-        Private columnVATF As Global.System.Data.DataColumn
         
-        Private columnSalesTax As Global.System.Data.DataColumn
         
-        Private columnTransactionLevy As Global.System.Data.DataColumn
         
-        Private columnGSTRevCharge As Global.System.Data.DataColumn
         
-        Private columnCustodianFeeCC As Global.System.Data.DataColumn
         
-        Private columnCustodianFeeFC As Global.System.Data.DataColumn
         
-        Private columnCustodianCode As Global.System.Data.DataColumn
         
-        Private columnCustDebitGL As Global.System.Data.DataColumn
         
-        Private columnCustCreditGL As Global.System.Data.DataColumn
         
-        Private columnCustSettleID As Global.System.Data.DataColumn
         
-        Private columnCustCurrency As Global.System.Data.DataColumn
         
-        Private columnSettFlag As Global.System.Data.DataColumn
         
-        Private columnReversalFlag As Global.System.Data.DataColumn
         
-        Private columnTrialBalanceRef As Global.System.Data.DataColumn
         
-        Private columnqMasterID As Global.System.Data.DataColumn
         
-        Private columnqEvtDeclareID As Global.System.Data.DataColumn
         
-        Private columnPurchaseDate As Global.System.Data.DataColumn
         
-        Private columnCapProcDate As Global.System.Data.DataColumn
         
-        Private columnProcessDate As Global.System.Data.DataColumn
         
-        Private columnCrossTrade As Global.System.Data.DataColumn
         
-        Private columnContraTrade As Global.System.Data.DataColumn
         
-        Private columnLCD As Global.System.Data.DataColumn
         
-        Private columnNCD As Global.System.Data.DataColumn
         
-        Private columnParcelID As Global.System.Data.DataColumn
         
-        Private columnCshRollOverFlag As Global.System.Data.DataColumn
         
-        Private columnShortSellStatus As Global.System.Data.DataColumn
         
-        Private columnqInvType As Global.System.Data.DataColumn
         
-        Private columnBCC As Global.System.Data.DataColumn
         
-        Private columnDealerKeyInDate As Global.System.Data.DataColumn
         
-        Private columnDealerKeyInBy As Global.System.Data.DataColumn
         
-        Private columnKeyInDate As Global.System.Data.DataColumn
         
-        Private columnKeyInBy As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event pBoDORDAVIOPositionTrnSelectUnsettleTrnByFundCodeRowDeleting As pBoDORDAVIOPositionTrnSelectUnsettleTrnByFundCodeRowChangeEventHandler

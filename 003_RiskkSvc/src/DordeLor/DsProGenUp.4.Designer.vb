@@ -1,14 +1,13 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Class DsProGenUp
     Inherits Global.System.Data.DataSet
     
     Partial Public Class pBoAAAUPricingTrnSelectMultiClassUPRow
         Inherits Global.System.Data.DataRow
         
-        Private tablepBoAAAUPricingTrnSelectMultiClassUP As pBoAAAUPricingTrnSelectMultiClassUPDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

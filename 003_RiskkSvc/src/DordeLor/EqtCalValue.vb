@@ -1,17 +1,17 @@
 Imports System.Transactions
 Imports ValmeLor.ClassCommonLib
-Imports DordeLor.DsProEqtBo
-Imports DordeLor.DsProEqtBoTableAdapters
-Imports DordeLor.DsProGenBo
-Imports DordeLor.DsProGenBoTableAdapters
-Imports DordeLor.dsSDFEquity
-Imports DordeLor.dsSDFEquityTableAdapters
-Imports DordeLor.dsSDFSystem
-Imports DordeLor.dsSDFSystemTableAdapters
-Imports DordeLor.dsSDFTran
-Imports DordeLor.dsSDFTranTableAdapters
+Imports RiskkSvc.DsProEqtBo
+Imports RiskkSvc.DsProEqtBoTableAdapters
+Imports RiskkSvc.DsProGenBo
+Imports RiskkSvc.DsProGenBoTableAdapters
+Imports RiskkSvc.dsSDFEquity
+Imports RiskkSvc.dsSDFEquityTableAdapters
+Imports RiskkSvc.dsSDFSystem
+Imports RiskkSvc.dsSDFSystemTableAdapters
+Imports RiskkSvc.dsSDFTran
+Imports RiskkSvc.dsSDFTranTableAdapters
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' CalTran reads the event's parameters from these public fields and writes the source units and
 ''' cost back to them.
@@ -962,9 +962,9 @@ Public Class EqtCalValue
             ' number.
             If v_bNewRecFlag Then
                 If v_DTEqtCorpEvt(iCount).qEvtDeclareID.ToString = "L" Then
-                    v_DTEqtCorpEvt(iCount).qEvtDeclareID = FendarenRunNo(g_CompanyID, "LIV")
+                    v_DTEqtCorpEvt(iCount).qEvtDeclareID = RiskkRunNo(g_CompanyID, "LIV")
                 Else
-                    v_DTEqtCorpEvt(iCount).qEvtDeclareID = FendarenRunNo(g_CompanyID, "DSC")
+                    v_DTEqtCorpEvt(iCount).qEvtDeclareID = RiskkRunNo(g_CompanyID, "DSC")
                 End If
             End If
             If sEvtDecID = String.Empty Then

@@ -4,7 +4,7 @@ Imports System.Text
 
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
     Public Class FendarenCommon
 
         Public Shared ApplicationLanguage As String

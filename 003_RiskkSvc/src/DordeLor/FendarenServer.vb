@@ -4,7 +4,7 @@ Imports System.ServiceModel.Description
 Imports System.Collections.Concurrent
 Imports System.Collections.Generic
 Imports Microsoft.VisualBasic.FileIO
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Hosts every back-office WCF service in one process, one ServiceHost per field below. Run builds
 ''' and opens them all, and StopService closes them. The session members are Shared, so every
@@ -153,7 +153,7 @@ Public Class FendarenServer
         ' The same ServiceMetadataBehavior object is added to every host. Changing its settings
         ' after set-up changes them for all hosts.
         SH.Description.Behaviors.Add(Ba)
-        SH.Description.Behaviors.Add(New DordeLor.RiskSvc.ExtractHeadersBehaviourExtension)
+        SH.Description.Behaviors.Add(New Global.RiskkSvc.RiskSvc.ExtractHeadersBehaviourExtension)
         Dim ep As ServiceEndpoint
         ep = SH.AddServiceEndpoint(ServiceInterface, customBinding1, "")
         ' The endpoint identity "FendarenCA" matches the subject name of the certificate loaded
@@ -194,7 +194,7 @@ Public Class FendarenServer
     ''' </summary>
     Private Sub SetServiceHostSettingDuplex(ByRef SH As ServiceHost, ByVal ServiceInterface As Type, ByVal Ba As ServiceMetadataBehavior, ByVal r_WSDualHttpBinding As WSDualHttpBinding, ByVal Va As ClsValidation, ByVal Address As String)
         SH.Description.Behaviors.Add(Ba)
-        SH.Description.Behaviors.Add(New DordeLor.RiskSvc.ExtractHeadersBehaviourExtension)
+        SH.Description.Behaviors.Add(New Global.RiskkSvc.RiskSvc.ExtractHeadersBehaviourExtension)
         Dim ep As ServiceEndpoint
         ep = SH.AddServiceEndpoint(ServiceInterface, r_WSDualHttpBinding, "")
         ep.Address = New EndpointAddress(New Uri(Address), System.ServiceModel.EndpointIdentity.CreateDnsIdentity("FendarenCA"))
@@ -227,7 +227,7 @@ Public Class FendarenServer
             Else
                 _HttpsEnabled = False
             End If
-            Dim va As New DordeLor.ClsValidation
+            Dim va As New Global.RiskkSvc.ClsValidation
             Dim basicMetadataExchangeBinding As HttpBindingBase
             ' One CustomBinding instance is shared by all hosts that go through
             ' SetServiceHostSetting, so its timeouts and elements apply to each of them.
@@ -389,7 +389,7 @@ Public Class FendarenServer
             Else
                 svSecurityService.AddServiceEndpoint(GetType(IMetadataExchange), MetadataExchangeBindings.CreateMexHttpBinding, "MEX")
             End If
-            svSecurityService.Description.Behaviors.Add(New DordeLor.RiskSvc.ExtractHeadersBehaviourExtension)
+            svSecurityService.Description.Behaviors.Add(New Global.RiskkSvc.RiskSvc.ExtractHeadersBehaviourExtension)
 
             If WriteToConsole Then
                 Console.WriteLine("Services initialized.")

@@ -7,7 +7,7 @@ Imports System.ServiceModel.Security
 Imports Microsoft.ServiceModel.Samples
 
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class IISConfiguration
 
     Dim Va As New ClsValidation

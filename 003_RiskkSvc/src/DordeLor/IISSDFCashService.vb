@@ -2,7 +2,7 @@ Imports System.ServiceModel
 Imports System.ServiceModel.Activation
 
 
-Namespace DordeLor
+Namespace RiskkSvc
 
 Public Class IISSDFCashService
     Inherits ServiceHostFactory

@@ -2,7 +2,7 @@ Imports System.ServiceModel
 Imports ValmeLor
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
 
-Namespace DordeLor
+Namespace RiskkSvc
 <ServiceContract()>
 <ExceptionShielding()>
 Public Interface IRadarUTFService

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.ServiceModel
 Imports System.ServiceModel.Web
 Imports Newtonsoft.Json
-Namespace DordeLor
+Namespace RiskkSvc
 Partial Public Interface IRiskkmanager
 
     <OperationContract()>

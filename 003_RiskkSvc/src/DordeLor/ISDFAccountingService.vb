@@ -2,7 +2,7 @@ Imports System.ServiceModel
 Imports ValmeLor
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Same shielding as the bond contract. Faults arrive as ServiceFault, while Boolean results such
 ''' as those of UpDateGLChart and CreatePMPmtJournal are a separate channel, so callers must handle

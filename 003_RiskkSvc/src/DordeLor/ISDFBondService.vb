@@ -2,7 +2,7 @@ Imports ValmeLor
 Imports System.ServiceModel
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Exceptions that escape any operation pass through Enterprise Library exception shielding and
 ''' reach clients as faults. Each operation declares ServiceFault so that the fault arrives typed.

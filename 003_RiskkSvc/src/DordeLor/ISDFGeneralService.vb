@@ -6,7 +6,7 @@ Imports System.IO
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Operation names come from the method names, so WCF allows no overloads in this contract. A new
 ''' variant needs its own name, or an explicit Name on its OperationContract. Renaming an operation

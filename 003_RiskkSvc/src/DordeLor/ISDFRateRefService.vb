@@ -3,7 +3,7 @@ Imports System.ServiceModel
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Operation names come from the method names, so overloads are not allowed. A new variant needs a
 ''' distinct name or an explicit Name on its OperationContract. Renaming an operation or parameter

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.ServiceModel
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
 
-Namespace DordeLor
+Namespace RiskkSvc
 <ExceptionShielding()>
     <ServiceContract()>
 Public Interface IUtilityService

@@ -1,8 +1,8 @@
 Imports OmgeoAdapter
 Imports System.IO
-Imports DordeLor.DsProEqtFo
+Imports RiskkSvc.DsProEqtFo
 
-Namespace DordeLor
+Namespace RiskkSvc
     Public Class OmgeoService
         Implements IOmgeoService
 
@@ -350,7 +350,7 @@ Namespace DordeLor
                 .TotalBlockCommission = totalBlockCommission
                 .SettlementInstructionsSourceIndicator = settlementInstructionsSourceIndicator
 
-                Dim aaDORDAVIOFundSdfAdapter = New DordeLor.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+                Dim aaDORDAVIOFundSdfAdapter = New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
                 aaDORDAVIOFundSdfAdapter.Connection = FendarenCommon.GetConnection()
 
 
@@ -468,7 +468,7 @@ Namespace DordeLor
 #Region "Read equity trades and send Inband Message"
         Function GetEquityTrades(ByVal OmgeoFlag As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IOmgeoService.GetEquityTrades
 
-            Dim c_adpPosition As New DordeLor.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
+            Dim c_adpPosition As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -486,7 +486,7 @@ Namespace DordeLor
 
         Private Function GetEquityTradesOmgeoPendingCancel() As DsProEqtFo.FoEqtPositionTrnDataTable
 
-            Dim c_adpPosition As New DordeLor.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
+            Dim c_adpPosition As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -499,7 +499,7 @@ Namespace DordeLor
             Return v_dtTransaction
         End Function
         Private Function GetBondTradesOmgeoPendingCancel() As dsProBndFo.FoBndPositionTrnDataTable
-            Dim c_adpPosition As New DordeLor.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
+            Dim c_adpPosition As New Global.RiskkSvc.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -512,7 +512,7 @@ Namespace DordeLor
         End Function
 
         Function UpdateEquityTrades(ByVal v_dtTable As FoEqtPositionTrnDataTable) As Integer Implements IOmgeoService.UpdateEquityTrades
-            Dim v_daPosition As New DordeLor.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
+            Dim v_daPosition As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -540,7 +540,7 @@ Namespace DordeLor
 #Region "Read bond trades and send Inband Message"
         Function GetBondTrades(ByVal OmgeoFlag As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IOmgeoService.GetBondTrades
 
-            Dim c_adpPosition As New DordeLor.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
+            Dim c_adpPosition As New Global.RiskkSvc.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -557,7 +557,7 @@ Namespace DordeLor
         End Function
 
         Function UpdateBondTrades(ByVal v_dtTable As dsProBndFo.FoBndPositionTrnDataTable) As Integer Implements IOmgeoService.UpdateBondTrades
-            Dim v_daPosition As New DordeLor.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
+            Dim v_daPosition As New Global.RiskkSvc.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -568,7 +568,7 @@ Namespace DordeLor
 #Region "FoDORDAVIOOmgeo data table"
 
         Function UpdateOmegoLog(ByVal v_dtTable As dsOmegoAdapter.FoDORDAVIOOmgeoDataTable) As Integer Implements IOmgeoService.UpdateOmegoLog
-            Dim daFoDORDAVIOOmgeo As New DordeLor.dsOmegoAdapterTableAdapters.FoDORDAVIOOmgeoTableAdapter With {
+            Dim daFoDORDAVIOOmgeo As New Global.RiskkSvc.dsOmegoAdapterTableAdapters.FoDORDAVIOOmgeoTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -576,7 +576,7 @@ Namespace DordeLor
         End Function
 
         Function GetOmgeoLogs(ByVal v_sAllocationReference As String) As dsOmegoAdapter.FoDORDAVIOOmgeoDataTable Implements IOmgeoService.GetOmgeoLogs
-            Dim daFoDORDAVIOOmgeo As New DordeLor.dsOmegoAdapterTableAdapters.FoDORDAVIOOmgeoTableAdapter With {
+            Dim daFoDORDAVIOOmgeo As New Global.RiskkSvc.dsOmegoAdapterTableAdapters.FoDORDAVIOOmgeoTableAdapter With {
                 .Connection = GetConnection()
             }
             Dim tbFoDORDAVIOOmgeo As New dsOmegoAdapter.FoDORDAVIOOmgeoDataTable
@@ -722,12 +722,12 @@ Namespace DordeLor
 #Region "Update Tables for Response Messages"
         Sub UpdateTablesForResponseMessages(ByVal v_sPath As String)
             Dim lstInMessage As IEnumerable(Of OmgeoAdapter.OmgeoResponse) = ReadResponseMessages(v_sPath)
-            Dim daFoEqtPositionTrn As New DordeLor.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
+            Dim daFoEqtPositionTrn As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
             Dim tbFoEqtPositionTrn As New FoEqtPositionTrnDataTable
 
-            Dim daFoBndPositionTrn As New DordeLor.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
+            Dim daFoBndPositionTrn As New Global.RiskkSvc.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
             Dim tbFoBndPositionTrn As New dsProBndFo.FoBndPositionTrnDataTable
@@ -824,12 +824,12 @@ Namespace DordeLor
         Sub UpdateTablesForInboundMessages(ByVal v_sPath As String)
             Dim lstInMessage As IEnumerable(Of OmgeoAdapter.OmgeoInboundStatus) = ReadInboundStatusMessages(v_sPath)
 
-            Dim daFoEqtPositionTrn As New DordeLor.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
+            Dim daFoEqtPositionTrn As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
             Dim tbFoEqtPositionTrn As New FoEqtPositionTrnDataTable
 
-            Dim daFoBndPositionTrn As New DordeLor.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
+            Dim daFoBndPositionTrn As New Global.RiskkSvc.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
             Dim tbFoBndPositionTrn As New dsProBndFo.FoBndPositionTrnDataTable
@@ -908,7 +908,7 @@ Namespace DordeLor
 
 #Region "Get GetEquityByOrderID"
         Function GetEquityByOrderID(ByVal v_sOrderID As String) As DsProEqtFo.FoEqtPositionTrnDataTable
-            Dim daFoEqtPositionTrn As New DordeLor.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
+            Dim daFoEqtPositionTrn As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -918,7 +918,7 @@ Namespace DordeLor
         End Function
         Function GetBondByOrderID(ByVal v_sOrderID As String) As dsProBndFo.FoBndPositionTrnDataTable
 
-            Dim daFoBndPositionTrn As New DordeLor.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
+            Dim daFoBndPositionTrn As New Global.RiskkSvc.dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter With {
                 .Connection = GetConnection()
             }
 
@@ -972,7 +972,7 @@ Namespace DordeLor
             End If
 
             Dim t1 As dsClSetting._SettingDataTable
-            Dim da1 As New DordeLor.dsClSettingTableAdapters._SettingTableAdapter With {
+            Dim da1 As New Global.RiskkSvc.dsClSettingTableAdapters._SettingTableAdapter With {
                 .Connection = GetConnection()
             }
             t1 = da1.GetDataByType("GLOBAL")

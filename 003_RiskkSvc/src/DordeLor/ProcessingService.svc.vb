@@ -1,9 +1,9 @@
 Imports System.Data.SqlClient
 Imports DevExpress.Spreadsheet
-Imports DordeLor
+Imports RiskkSvc
 Imports Renci.SshNet.Sftp
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class ProcessingService
     Implements IProcessingService
 

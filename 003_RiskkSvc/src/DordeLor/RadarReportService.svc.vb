@@ -1,6 +1,6 @@
 Imports System.ServiceModel
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class RadarReportService
     Implements IRadarReportService
 

@@ -1,5 +1,5 @@
 Imports System.ServiceModel
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class RadarUTFService
 
     Implements IRadarUTFService

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.ServiceModel
 
-Namespace DordeLor
+Namespace RiskkSvc
     <MessageContract()>
     Public Class RemoteFileInfo
 

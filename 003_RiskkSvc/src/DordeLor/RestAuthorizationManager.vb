@@ -6,7 +6,7 @@ Imports System.ServiceModel.Description
 Imports System.ServiceModel.Dispatcher
 Imports System.ServiceModel.Web
 
-Namespace DordeLor
+Namespace RiskkSvc
     Public Class RestAuthorizationManager
         Inherits ServiceAuthorizationManager
 

@@ -1,8 +1,8 @@
 Imports System.ServiceModel
-Imports DordeLor.dsSDFAccounting
-Imports DordeLor.dsSDFAccountingTableAdapters
+Imports RiskkSvc.dsSDFAccounting
+Imports RiskkSvc.dsSDFAccountingTableAdapters
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Each method creates its own table adapter and points it at FendarenCommon.GetConnection before
 ''' any query or update, so no adapter or connection is shared between calls. Every write here goes

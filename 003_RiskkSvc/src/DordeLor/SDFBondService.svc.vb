@@ -1,8 +1,8 @@
 Imports System.ServiceModel
-Imports DordeLor.dsSDFBond
-Imports DordeLor.dsSDFBondTableAdapters
+Imports RiskkSvc.dsSDFBond
+Imports RiskkSvc.dsSDFBondTableAdapters
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' Same pattern as SDFAccountingService: a new adapter per call on FendarenCommon.GetConnection, and
 ''' each audited write logs before it changes the database.

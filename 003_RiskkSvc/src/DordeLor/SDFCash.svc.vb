@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 Imports System.Data.SqlClient
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class SDFCashService
     Implements ISDFCashService
 

@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 Imports System.Data.SqlClient
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class SDFCommonService
     Implements ISDFCommonService
 
@@ -75,7 +75,7 @@ Public Class SDFCommonService
         tasv.Connection = FendarenCommon.GetConnection
         Dim str As String
         Dim Id As String
-        Id = FendarenUtility.FendarenRunNo(g_CompanyID, "CH")
+        Id = FendarenUtility.RiskkRunNo(g_CompanyID, "CH")
         str = Format(HolidayDate.Day, "00") & Format(HolidayDate.Month, "00")
 
         Dim ds As New dsSDFCommon.aaDORDAVIOCommonHolidaySdfDataTable
@@ -133,7 +133,7 @@ Public Class SDFCommonService
             Dim tasv As New dsSDFCommonTableAdapters.aaDORDAVIOHolidaySdfTableAdapter
             tasv.Connection = FendarenCommon.GetConnection
             Dim Id As String
-            Id = FendarenUtility.FendarenRunNo(g_CompanyID, "PH")
+            Id = FendarenUtility.RiskkRunNo(g_CompanyID, "PH")
 
             Dim ds As New dsSDFCommon.aaDORDAVIOHolidaySdfDataTable
             Dim dr As dsSDFCommon.aaDORDAVIOHolidaySdfRow

@@ -25,7 +25,7 @@ Imports System.Threading
 Imports Newtonsoft.Json
 
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class SDFGeneralService
     Implements ISDFGeneralService
 
@@ -136,7 +136,7 @@ Public Class SDFGeneralService
         Dim _DT As New dsSDFGeneral.aaDORDAVIOEventLogDataTable
         Dim _DR As dsSDFGeneral.aaDORDAVIOEventLogRow = _DT.NewaaDORDAVIOEventLogRow
 
-        _DR.qEventId = FendarenUtility.FendarenRunNo(MdlGlobalVariable.g_CompanyID, "EVT")
+        _DR.qEventId = FendarenUtility.RiskkRunNo(MdlGlobalVariable.g_CompanyID, "EVT")
         _DR.EventDateTime = FendarenUtility.G_dtSysNow()
         _DR.qEventType = v_sEvtType
         _DR.EventSource = v_sEvtSource
@@ -394,7 +394,6 @@ Public Class SDFGeneralService
                             Dim doc As PdfDocument = PdfReader.Open(s)
                             Dim secSetting As PdfSecuritySettings = doc.SecuritySettings
                             secSetting.UserPassword = password
-                            secSetting.PermitAccessibilityExtractContent = True
                             secSetting.PermitAnnotations = True
                             secSetting.PermitAssembleDocument = False
                             secSetting.PermitExtractContent = True
@@ -626,7 +625,6 @@ Public Class SDFGeneralService
                             Dim doc As PdfDocument = PdfReader.Open(s)
                             Dim secSetting As PdfSecuritySettings = doc.SecuritySettings
                             secSetting.UserPassword = AttachPassword
-                            secSetting.PermitAccessibilityExtractContent = True
                             secSetting.PermitAnnotations = True
                             secSetting.PermitAssembleDocument = False
                             secSetting.PermitExtractContent = True
@@ -670,7 +668,7 @@ Public Class SDFGeneralService
                         daEmailLog.InsertQuery(nrEmail.GroupIdentifier, nrEmail.EmailTo, nrEmail.EmailCc, nrEmail.EmailSubject, nrEmail.EmailBody, nrEmail.Status, nrEmail.LastKeyInDate, nrEmail.LastKeyInBy, nrEmail.MsgId, nrEmail.StatusReason, nrEmail.ReportType, FundCode)
 
                         If nrEmail.Status = "S" OrElse nrEmail.Status = "P" Then
-                            Dim sAdp As New DordeLor.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+                            Dim sAdp As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
                             sAdp.Connection = FendarenCommon.GetConnection()
 
                             dsQueryResult = _SDFTranService.GetFundByCode(FundCode)

@@ -11,7 +11,7 @@ Imports DevExpress.Spreadsheet.Charts
 Imports DevExpress.XtraSpreadsheet.Commands
 Imports DevExpress.Export
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class SDFRateRefService
     Implements ISDFRateRefService
 

@@ -1,10 +1,10 @@
 Imports DevExpress.Docs
 Imports DevExpress.Office.Utils
-Imports DordeLor.DsProGenBoTableAdapters
+Imports RiskkSvc.DsProGenBoTableAdapters
 Imports System.ServiceModel
 Imports System.Transactions
 
-Namespace DordeLor
+Namespace RiskkSvc
 ''' <summary>
 ''' WCF implementation of ISDFTranService. Each method builds a new table adapter and gives it a
 ''' connection from GetConnection on every call, so no adapter outlives a single request.

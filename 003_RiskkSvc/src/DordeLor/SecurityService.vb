@@ -1,6 +1,6 @@
 Imports ValmeLor
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class SecurityService
     Implements ISecurityService
 

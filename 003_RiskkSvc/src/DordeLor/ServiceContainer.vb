@@ -3,7 +3,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
 Imports GZipEncoder
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
 
-Namespace DordeLor
+Namespace RiskkSvc
 
     <ServiceContract()> _
     <ExceptionShielding()> _

@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 <System.Runtime.Serialization.DataContract()>
 Public Class ServiceFault
     Private message As String

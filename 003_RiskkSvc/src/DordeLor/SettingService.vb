@@ -1,10 +1,10 @@
 Imports System.Data
 Imports System.ServiceModel
-Imports DordeLor.dsClSecurity
-Imports DordeLor.dsClSetting
-Imports DordeLor.dsSDFGeneral
+Imports RiskkSvc.dsClSecurity
+Imports RiskkSvc.dsClSetting
+Imports RiskkSvc.dsSDFGeneral
 
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class SettingService
     Implements ISettingService
     Public Function Get_UserList() As dsClSecurity._UserDataTable Implements ISettingService.Get_UserList

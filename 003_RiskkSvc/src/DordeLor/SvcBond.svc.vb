@@ -1,7 +1,7 @@
 Imports Newtonsoft.Json
 Imports System.ServiceModel.Activation
-Imports DordeLor.dsProBndFoTableAdapters
-Namespace DordeLor
+Imports RiskkSvc.dsProBndFoTableAdapters
+Namespace RiskkSvc
 Partial Public Class ServiceFendaren
 
     Public Sub DeleteBondFo() Implements IRiskkmanager.DeleteBondFo

@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 Public Class UserSecurityInfo
     Public U_ID As String
     Public Password As String

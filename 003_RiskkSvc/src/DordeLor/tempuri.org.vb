@@ -1,4 +1,4 @@
-Namespace DordeLor
+Namespace RiskkSvc
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>

@@ -88,7 +88,7 @@ Public Class ClassBond
         Dim rowAAAposmsthst As DsProGenBo.BoDORDAVIOPositionMstHstRow
 
         Dim boAAApostrn As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
-        Dim dtBondsdf As New RiskkSvc.dsSDFBondTableAdapters.viewaaBNDSecuritySDFTableAdapter
+        Dim dtBondsdf As New Global.RiskkSvc.dsSDFBondTableAdapters.viewaaBNDSecuritySDFTableAdapter
         Dim rowAAApostrn As DsProGenBo.BoDORDAVIOPositionTrnRow
         Dim dsbondsdf As New dsSDFBond.viewaaBNDSecuritySDFDataTable
 
@@ -298,7 +298,7 @@ Public Class ClassBond
                 rowAAApostrn.SCNetProceed = -(rowAAApostrn.TranBuyCapital + rowAAApostrn.TranIncome + rowAAApostrn.TranGains + rowAAApostrn.TranAmortAccre + rowAAApostrn.TranPreAcq + rowAAApostrn.TranFXGnL + rowAAApostrn.TranFXGnL)
 
             ElseIf rowAAApostrn.qTrnCode = "BB" Then
-                Dim datrn As New RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+                Dim datrn As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
                 datrn.Connection = RiskkCommon.GetConnection
                 Dim boAAATRN As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
                 boAAATRN = datrn.GetDataByTrnCodeMasterID("BC", ov_dtOldMasTerID)
@@ -723,7 +723,7 @@ Public Class ClassBond
 
             Dim dsMstDistinct As New DsProGenBo.sp_GetMstDistinctByFundStockMasterIDDataTable
 
-            dsMstDistinct = (New RiskkSvc.DsProGenBoTableAdapters.sp_GetMstDistinctByFundStockMasterIDTableAdapter With {.Connection = RiskkCommon.GetConnection}).GetData(v_dtBackDated, Nothing,
+            dsMstDistinct = (New Global.RiskkSvc.DsProGenBoTableAdapters.sp_GetMstDistinctByFundStockMasterIDTableAdapter With {.Connection = RiskkCommon.GetConnection}).GetData(v_dtBackDated, Nothing,
                                                                         v_sStock, Nothing, "BND", g_CompanyID)
             For i As Integer = 0 To dsMstDistinct.Rows.Count - 1
 

@@ -339,7 +339,7 @@ Partial Public Class ClassCash
             End Using
             Return True
         Catch ex As Exception
-            RiskkSvc.ClassSystem.WriteExceptionLogToLocalDB(ex, "UploadCashPoolFund")
+            Global.RiskkSvc.ClassSystem.WriteExceptionLogToLocalDB(ex, "UploadCashPoolFund")
             ' The bare Throw keeps the original stack trace after logging.
             Throw
         End Try

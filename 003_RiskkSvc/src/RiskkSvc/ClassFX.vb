@@ -447,7 +447,7 @@ Partial Public Class ClassFX
         Dim SplitStr() As String
 
         Dim CommitScope As New TransactionScope(Transactions.TransactionScopeOption.Required, New TimeSpan(0, 5, 0))
-        Dim daDORDAVIO As New RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
+        Dim daDORDAVIO As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
         daDORDAVIO.Connection = GetConnection()
         Dim dtTran As New DsProEqtFo.FoEqtPositionTrnDataTable
 

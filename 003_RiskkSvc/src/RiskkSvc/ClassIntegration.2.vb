@@ -23,7 +23,7 @@ Partial Public Class ClassIntegration
     ''' </summary>
     Private Shared Sub ImportAllTranXML(ByVal v_dtTran As DataTable, ByRef r_sBatchID As String)
         Dim dsIntgTrans As DsProGenFo.FoIntBloombergAIMTrnDataTable = New DsProGenFo.FoIntBloombergAIMTrnDataTable
-        Dim adptr As New RiskkSvc.DsProGenFoTableAdapters.FoIntBloombergAIMTrnTableAdapter
+        Dim adptr As New Global.RiskkSvc.DsProGenFoTableAdapters.FoIntBloombergAIMTrnTableAdapter
         adptr.Connection = GetConnection()
         ' The batch number is taken once per call and stamped on every row.
         Dim sBatchID As String = RiskkRunNo(g_CompanyID, "SEC")

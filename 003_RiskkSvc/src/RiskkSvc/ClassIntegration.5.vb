@@ -301,7 +301,7 @@ Partial Public Class ClassIntegration
         ' One reference-number collection and one transaction table are shared by every importer
         ' in this run.
         Dim m_sRefNoCollection = RiskkUtility.RiskkRunNo(g_CompanyID, "SEC")
-        Dim m_taTrnFile As New RiskkSvc.DsProGenFoTableAdapters.FoDORDAVIOTransactionTrnTableAdapter
+        Dim m_taTrnFile As New Global.RiskkSvc.DsProGenFoTableAdapters.FoDORDAVIOTransactionTrnTableAdapter
         m_taTrnFile.Connection = RiskkCommon.GetConnection
         Dim m_dtTrnFile As New DsProGenFo.FoDORDAVIOTransactionTrnDataTable
         Dim m_sProcessDate As New ArrayList

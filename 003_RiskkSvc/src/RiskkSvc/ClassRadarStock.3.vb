@@ -223,9 +223,9 @@ Partial Public Class ClassRadarStock
         ' A non-empty fund code takes precedence, and the strategy list is used only when the fund
         ' code is empty.
         If v_sFundCode.Length > 0 Then
-            dtRTCHolding = New RiskkSvc.DsProEqtFoTableAdapters.GetRTCHoldingSummaryTableAdapter With {.Connection = RiskkCommon.GetConnection}.GetDataByFundCode(GetBoBizDate(0, -1), v_sFundCode)
+            dtRTCHolding = New Global.RiskkSvc.DsProEqtFoTableAdapters.GetRTCHoldingSummaryTableAdapter With {.Connection = RiskkCommon.GetConnection}.GetDataByFundCode(GetBoBizDate(0, -1), v_sFundCode)
         Else
-            dtRTCHolding = New RiskkSvc.DsProEqtFoTableAdapters.GetRTCHoldingSummaryTableAdapter With {.Connection = RiskkCommon.GetConnection}.GetDataByStrategyList(GetBoBizDate(0, -1), v_sStrategyList)
+            dtRTCHolding = New Global.RiskkSvc.DsProEqtFoTableAdapters.GetRTCHoldingSummaryTableAdapter With {.Connection = RiskkCommon.GetConnection}.GetDataByStrategyList(GetBoBizDate(0, -1), v_sStrategyList)
 
         End If
 
@@ -247,9 +247,9 @@ Partial Public Class ClassRadarStock
         Dim strB3 As String = ""
         Dim strB4 As String = ""
         Dim strB5 As String = ""
-        Dim drFavBroker As New RiskkSvc.dsSDFEquity._FoEqtFavBrokerPdfDataTable
+        Dim drFavBroker As New Global.RiskkSvc.dsSDFEquity._FoEqtFavBrokerPdfDataTable
 
-        drFavBroker = New RiskkSvc.dsSDFEquityTableAdapters._FoEqtFavBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByUserID(v_strUserId)
+        drFavBroker = New Global.RiskkSvc.dsSDFEquityTableAdapters._FoEqtFavBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByUserID(v_strUserId)
 
         ' A selection of one character or less, no favourite row, or no funds each return an empty
         ' table with no columns.
@@ -328,7 +328,7 @@ Partial Public Class ClassRadarStock
                             dr(1) = False
                         Else
                             Dim dtBrokerChecking As New dsSDFEquity.FoEqtBrokerPdfDataTable
-                            dtBrokerChecking = New RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB1, v_sExchange)
+                            dtBrokerChecking = New Global.RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB1, v_sExchange)
                             If dtBrokerChecking.Rows.Count > 0 Then
                                 If CInt(GetDesc("Inactive", "aaDORDAVIOCounterPartySdf", "qCPCode", strB1, "")) = 0 Then
                                     dr(1) = True
@@ -345,7 +345,7 @@ Partial Public Class ClassRadarStock
                             dr(2) = False
                         Else
                             Dim dtBrokerChecking As New dsSDFEquity.FoEqtBrokerPdfDataTable
-                            dtBrokerChecking = New RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB2, v_sExchange)
+                            dtBrokerChecking = New Global.RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB2, v_sExchange)
                             If dtBrokerChecking.Rows.Count > 0 Then
                                 If CInt(GetDesc("Inactive", "aaDORDAVIOCounterPartySdf", "qCPCode", strB2, "")) = 0 Then
                                     dr(2) = True
@@ -360,7 +360,7 @@ Partial Public Class ClassRadarStock
                             dr(3) = False
                         Else
                             Dim dtBrokerChecking As New dsSDFEquity.FoEqtBrokerPdfDataTable
-                            dtBrokerChecking = New RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB3, v_sExchange)
+                            dtBrokerChecking = New Global.RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB3, v_sExchange)
                             If dtBrokerChecking.Rows.Count > 0 Then
                                 If CInt(GetDesc("Inactive", "aaDORDAVIOCounterPartySdf", "qCPCode", strB3, "")) = 0 Then
                                     dr(3) = True
@@ -375,7 +375,7 @@ Partial Public Class ClassRadarStock
                             dr(4) = False
                         Else
                             Dim dtBrokerChecking As New dsSDFEquity.FoEqtBrokerPdfDataTable
-                            dtBrokerChecking = New RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB4, v_sExchange)
+                            dtBrokerChecking = New Global.RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB4, v_sExchange)
                             If dtBrokerChecking.Rows.Count > 0 Then
                                 If CInt(GetDesc("Inactive", "aaDORDAVIOCounterPartySdf", "qCPCode", strB4, "")) = 0 Then
                                     dr(4) = True
@@ -390,7 +390,7 @@ Partial Public Class ClassRadarStock
                             dr(5) = False
                         Else
                             Dim dtBrokerChecking As New dsSDFEquity.FoEqtBrokerPdfDataTable
-                            dtBrokerChecking = New RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB5, v_sExchange)
+                            dtBrokerChecking = New Global.RiskkSvc.dsSDFEquityTableAdapters.FoEqtBrokerPdfTableAdapter With {.Connection = GetConnection}.GetDataByPKeys(dtFund(i).Item("qFundCode").ToString, strB5, v_sExchange)
                             If dtBrokerChecking.Rows.Count > 0 Then
                                 If CInt(GetDesc("Inactive", "aaDORDAVIOCounterPartySdf", "qCPCode", strB5, "")) = 0 Then
                                     dr(5) = True
@@ -459,7 +459,7 @@ Partial Public Class ClassRadarStock
                 Dim dHoldingBase As Double = (dPosition * v_dOrderPrice) / CDbl(v_DT(i).Item("ERate"))
 
                 Dim dgLimitEngine As New DsProRskMo.sp_LimitEngineDataTable
-                Dim daTranMapping As New RiskkSvc.DsProRskMoTableAdapters.sp_LimitEngineTableAdapter
+                Dim daTranMapping As New Global.RiskkSvc.DsProRskMoTableAdapters.sp_LimitEngineTableAdapter
 
                 Dim nSettleDays As Integer
                 nSettleDays = GetNoOfSettleDays(GetDesc("Exchange", "aaEqtSecurityPdf", "qEqtLink", v_strStockCode, ""))
@@ -490,7 +490,7 @@ Partial Public Class ClassRadarStock
                 Dim dHoldingBase As Double = (dPosition * v_dOrderPrice) / CDbl(v_DT(i).Item("ERate"))
 
                 Dim dgLimitEngine As New DsProRskMo.sp_LimitEngineDataTable
-                Dim daTranMapping As New RiskkSvc.DsProRskMoTableAdapters.sp_LimitEngineTableAdapter
+                Dim daTranMapping As New Global.RiskkSvc.DsProRskMoTableAdapters.sp_LimitEngineTableAdapter
 
                 Dim nSettleDays As Integer
                 nSettleDays = GetNoOfSettleDays(GetDesc("Exchange", "aaEqtSecurityPdf", "qEqtLink", v_strStockCode, ""))

@@ -271,7 +271,7 @@ Partial Public Class ClassRadarStock
     ''' upper-cased first, so "o" and "O" are treated alike.
     ''' </summary>
     Public Shared Function GetPoolFundCashAvailable(v_sPoolFundCode As String, v_iWithFrontOfficeMovement As Integer, v_sOrderAllo As String) As Double
-        Dim adpCash As New RiskkSvc.DsProEqtFoTableAdapters.GenFundListWithCashAvailableTableAdapter
+        Dim adpCash As New Global.RiskkSvc.DsProEqtFoTableAdapters.GenFundListWithCashAvailableTableAdapter
         adpCash.Connection = GetConnection()
         Dim dTotalCash As Double = 0
         adpCash.GetPoolFundCashAvailable(g_CompanyID, v_sPoolFundCode, v_iWithFrontOfficeMovement, v_sOrderAllo.ToUpper(), dTotalCash)

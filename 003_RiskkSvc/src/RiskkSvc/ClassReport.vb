@@ -140,7 +140,7 @@ Public Class ClassReport
     End Function
 
     Public Sub SaveReportGroup(ByVal v_DT As DataTable, ByVal v_DT_ReportList As DataTable)
-        Dim daData As New RiskkSvc.dsSDFGeneralTableAdapters._ReportWizardTreeTableAdapter
+        Dim daData As New Global.RiskkSvc.dsSDFGeneralTableAdapters._ReportWizardTreeTableAdapter
         Dim dtData As New dsSDFGeneral._ReportWizardTreeDataTable
         daData.Connection = RiskkCommon.GetConnection
         Dim iNewID As Integer
@@ -208,13 +208,13 @@ Public Class ClassReport
     End Function
 
     Public Function GetReportType(ByVal v_sRptType As String) As dsSDFGeneral.paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.paaDORDAVIORptTypeSelectByAssociateByRptTypeTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.paaDORDAVIORptTypeSelectByAssociateByRptTypeTableAdapter
         adt.Connection = RiskkCommon.GetConnection()
         Return adt.GetData(v_sRptType)
     End Function
 
     Public Sub UpdateRptType(ByVal v_sRptType As String, ByVal v_sDesc As String, ByVal v_sAssociate As String)
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptTypeSDFTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptTypeSDFTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptTypeSDFDataTable
 
         adt.Connection = RiskkCommon.GetConnection()
@@ -250,7 +250,7 @@ Public Class ClassReport
                                  ByVal v_sLink As String,
                                  Optional v_sFileStream As String = "")
 
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
         Dim dr As dsSDFGeneral.aaDORDAVIORptWizardTemplateSaveRow
 
@@ -298,7 +298,7 @@ Public Class ClassReport
     End Sub
 
     Public Sub DeleteRptTemplate(ByVal v_sRptName As String)
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
 
         adt.Connection = RiskkCommon.GetConnection()
@@ -309,7 +309,7 @@ Public Class ClassReport
     End Sub
 
     Public Sub SaveUserDefinedRptFile(ByVal v_sRptName As String, ByVal v_sFileStream As String)
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
 
         adt.Connection = RiskkCommon.GetConnection()
@@ -323,7 +323,7 @@ Public Class ClassReport
     End Sub
 
     Public Sub UserReportParamTag(ByVal v_sRptName As String, ByVal v_sParamList As String, ByVal v_sParamTag As String, ByVal v_sControl As String, ByVal v_sDefVal As String)
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
 
         adt.Connection = RiskkCommon.GetConnection
@@ -341,7 +341,7 @@ Public Class ClassReport
     End Sub
 
     Public Sub UserReportSecurityAssign(ByVal v_sRptName As String, ByVal v_sEditorList As String, ByVal v_sViewerList As String)
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptWizardTemplateSaveTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
 
         adt.Connection = RiskkCommon.GetConnection
@@ -357,14 +357,14 @@ Public Class ClassReport
     End Sub
 
     Public Function GetProcSetting(ByVal v_sProcName As String) As dsClReportWizard.aaDORDAVIORptUserRptProcSettingDataTable
-        Dim adt As New RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
+        Dim adt As New Global.RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
         adt.Connection = RiskkCommon.GetConnection
         Return adt.GetDataByProcName(v_sProcName)
     End Function
 
     Public Sub SaveProcSetting(ByVal v_sProcName As String, ByVal v_sType As String, ByVal v_sExternalLink As String, ByVal v_sParam As String, ByVal v_sAutoValue As String, ByVal v_sPath As String, v_sTemplate As String, v_sFileFormat As String, ByVal v_sDefValue As String, ByVal v_sCaption As String)
         Dim dt As New dsClReportWizard.aaDORDAVIORptUserRptProcSettingDataTable
-        Dim adt As New RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
+        Dim adt As New Global.RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
         Dim dr As dsClReportWizard.aaDORDAVIORptUserRptProcSettingRow
 
         adt.Connection = RiskkCommon.GetConnection
@@ -401,7 +401,7 @@ Public Class ClassReport
     End Sub
 
     Public Sub DeleteRptType(ByVal v_sRptType As String)
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptTypeSDFTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptTypeSDFTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptTypeSDFDataTable
 
         adt.Connection = RiskkCommon.GetConnection
@@ -411,7 +411,7 @@ Public Class ClassReport
     End Sub
 
     Public Sub DeleteProcSetting(ByVal v_sProcName As String)
-        Dim adt As New RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
+        Dim adt As New Global.RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
         adt.Connection = RiskkCommon.GetConnection
         Dim dt As New dsClReportWizard.aaDORDAVIORptUserRptProcSettingDataTable
 
@@ -428,7 +428,7 @@ Public Class ClassReport
         Dim sCommand() As String
         Dim sCondition() As String
         Dim iCount As Integer = 0
-        Dim adt As New RiskkSvc.dsSDFSystemTableAdapters.sp_DynamicSQLTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFSystemTableAdapters.sp_DynamicSQLTableAdapter
         adt.Connection = RiskkCommon.GetConnection()
         Dim sInValue() As String
         Dim sTableParts() As String = v_sTableName.Split("."c)
@@ -507,7 +507,7 @@ Public Class ClassReport
 
     'remark : function to track report whether it is used by other report
     Public Sub ReportTrack(ByVal v_sFunction As String, ByRef Optional r_DT As dsSDFGeneral.aaDORDAVIORptDataDependencyListDataTable = Nothing)
-        Dim adt As New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptDataDependencyListTableAdapter
+        Dim adt As New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIORptDataDependencyListTableAdapter
         Dim dt As New dsSDFGeneral.aaDORDAVIORptDataDependencyListDataTable
         Dim sReportName As String
         Dim sProcName As String
@@ -557,7 +557,7 @@ Public Class ClassReport
         Try
 
             Dim dtData As New dsClReportWizard.aaDORDAVIORptUserRptProcSettingDataTable
-            Dim daData As New RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
+            Dim daData As New Global.RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptUserRptProcSettingTableAdapter
             daData.Connection = RiskkCommon.GetConnection()
 
             dtData = daData.GetDataByProcName(sProcName)
@@ -572,14 +572,14 @@ Public Class ClassReport
             Dim dtqData As New dsSDFSystem.sp_DynamicSQLDataTable
             Dim datReportingDate As Date
 
-            Dim daSetting As New RiskkSvc.dsClSettingTableAdapters._aaDORDAVIOCycleSdfTableAdapter
+            Dim daSetting As New Global.RiskkSvc.dsClSettingTableAdapters._aaDORDAVIOCycleSdfTableAdapter
             daSetting.Connection = RiskkCommon.GetConnection
             Dim dtSetting As New dsClSetting._aaDORDAVIOCycleSdfDataTable
 
-            Dim daQuery As New RiskkSvc.dsSDFSystemTableAdapters.sp_DynamicSQLTableAdapter
+            Dim daQuery As New Global.RiskkSvc.dsSDFSystemTableAdapters.sp_DynamicSQLTableAdapter
             daQuery.Connection = RiskkCommon.GetConnection()
 
-            Dim daSODEOD As New RiskkSvc.dsSDFSODEODTableAdapters.BoAAASODEODSdfTableAdapter
+            Dim daSODEOD As New Global.RiskkSvc.dsSDFSODEODTableAdapters.BoAAASODEODSdfTableAdapter
             daSODEOD.Connection = RiskkCommon.GetConnection()
             Dim dtSODEOD As New dsSDFSODEOD.BoAAASODEODSdfDataTable
             Dim iNextCurSeq As Integer
@@ -683,7 +683,7 @@ Public Class ClassReport
 
 
 
-            Dim daftp As New RiskkSvc.dsClSettingTableAdapters._SettingTableAdapter
+            Dim daftp As New Global.RiskkSvc.dsClSettingTableAdapters._SettingTableAdapter
             daftp.Connection = RiskkCommon.GetConnection()
             Dim dtftp As New dsClSetting._SettingDataTable
             Dim FTPdetail As String()
@@ -733,7 +733,7 @@ Public Class ClassReport
             Dim dtHistorical As Date
             Dim sStockCode As String
             Dim sCategory As String
-            Dim daTmpBloombergHst As New RiskkSvc.dsClReportWizardTableAdapters.tmpBloombergDataHstTableAdapter
+            Dim daTmpBloombergHst As New Global.RiskkSvc.dsClReportWizardTableAdapters.tmpBloombergDataHstTableAdapter
             Dim dtTmpBloombergHst As New dsClReportWizard.tmpBloombergDataHstDataTable
             Dim rowTmpBloombergHst As dsClReportWizard.tmpBloombergDataHstRow
 
@@ -786,7 +786,7 @@ Public Class ClassReport
 
     Public Function GetUserList() As DataTable
         Dim dt As New dsClSecurity._UserRoleDataTable
-        Dim da As New RiskkSvc.dsClSecurityTableAdapters._UserRoleTableAdapter
+        Dim da As New Global.RiskkSvc.dsClSecurityTableAdapters._UserRoleTableAdapter
         Dim dtU As New DataTable
         Dim dr As dsClSecurity._UserRoleRow
 

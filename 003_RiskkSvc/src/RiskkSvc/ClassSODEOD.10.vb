@@ -37,7 +37,7 @@ Partial Public Class ClassSODEOD
         ' the company's country. Only announcements whose ex-date equals it are staged.
         l_dtDecDate = RiskkUtility.WorkDay(l_dtBizDate, 1, l_sCountryID)
 
-        Dim ta_BoEqtEvtDecTmp As New RiskkSvc.DsProEqtBoTableAdapters.BoEqtEvtDecTmpTableAdapter With {.Connection = RiskkCommon.GetConnection}
+        Dim ta_BoEqtEvtDecTmp As New Global.RiskkSvc.DsProEqtBoTableAdapters.BoEqtEvtDecTmpTableAdapter With {.Connection = RiskkCommon.GetConnection}
         Dim da_BoEqtEvtDecTmp As New DsProEqtBo.BoEqtEvtDecTmpDataTable
 
         ' Converting through ShortDate and back keeps only the date part of the file's last write
@@ -303,7 +303,7 @@ Partial Public Class ClassSODEOD
                 End Using
 
                 RiskkUtility.BcpIntoDBTable(l_dtTable, "BoDORDAVIOTempPriceSCBVCAM", True, False)
-                Dim ta_CommandTimeout As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertTORVATOR_SCBPriceTableAdapter
+                Dim ta_CommandTimeout As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertTORVATOR_SCBPriceTableAdapter
                 ta_CommandTimeout.Connection = RiskkCommon.GetConnection
                 ' 300 seconds gives the stored procedure time to process a full day's file.
                 ta_CommandTimeout.CommandTimeout = 300
@@ -374,7 +374,7 @@ Partial Public Class ClassSODEOD
                 End Using
 
                 RiskkUtility.BcpIntoDBTable(l_dtTable, "BoDORDAVIOTempPriceSCBVCAM", True, False)
-                Dim ta_CommandTimeout As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertTORVATOR_SCBPriceTableAdapter
+                Dim ta_CommandTimeout As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertTORVATOR_SCBPriceTableAdapter
                 ta_CommandTimeout.Connection = RiskkCommon.GetConnection
                 ta_CommandTimeout.CommandTimeout = 300
                 ta_CommandTimeout.GetDataPriceTorvatorSCB(l_dtBizDate, l_sFileFormat, ServiceSecurityContext.Current.PrimaryIdentity.Name)
@@ -455,7 +455,7 @@ Partial Public Class ClassSODEOD
                 End Using
 
                 RiskkUtility.BcpIntoDBTable(l_dtTable, "TmpBursaStation", True, False)
-                Dim ta_CommandTimeout As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaStationPriceTableAdapter
+                Dim ta_CommandTimeout As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaStationPriceTableAdapter
                 ta_CommandTimeout.Connection = RiskkCommon.GetConnection
                 ta_CommandTimeout.CommandTimeout = 300
                 ta_CommandTimeout.GetDataPriceBursaStation(l_dtBizDate, l_sWorkingFilePath, ServiceSecurityContext.Current.PrimaryIdentity.Name)
@@ -535,7 +535,7 @@ Partial Public Class ClassSODEOD
                 End Using
 
                 RiskkUtility.BcpIntoDBTable(l_dtTable, "TmpBursaStation", True, False)
-                Dim ta_CommandTimeout As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaStationIndicesTableAdapter
+                Dim ta_CommandTimeout As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaStationIndicesTableAdapter
                 ta_CommandTimeout.Connection = RiskkCommon.GetConnection
                 ta_CommandTimeout.CommandTimeout = 300
                 ta_CommandTimeout.GetDataIndicesBursaStation(l_dtBizDate, l_sWorkingFilePath, ServiceSecurityContext.Current.PrimaryIdentity.Name)
@@ -607,7 +607,7 @@ Partial Public Class ClassSODEOD
                 End Using
 
                 RiskkUtility.BcpIntoDBTable(l_dtTable, "TmpPriceBursaSTMB", True, False)
-                Dim ta_CommandTimeout As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertNextViewIndicesSTMBTableAdapter
+                Dim ta_CommandTimeout As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertNextViewIndicesSTMBTableAdapter
                 ta_CommandTimeout.Connection = RiskkCommon.GetConnection
                 ta_CommandTimeout.CommandTimeout = 300
                 ta_CommandTimeout.GetDataIndicesNextView(l_dtBizDate, l_sFilePath, ServiceSecurityContext.Current.PrimaryIdentity.Name)

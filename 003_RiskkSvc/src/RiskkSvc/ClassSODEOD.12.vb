@@ -32,8 +32,8 @@ Partial Public Class ClassSODEOD
 
         Try
 
-            Dim dtAtt As RiskkSvc.dsClReportWizard.aaDORDAVIORptAttributeSdfDataTable = New RiskkSvc.dsClReportWizard.aaDORDAVIORptAttributeSdfDataTable
-            Dim taAtt As RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptAttributeSdfTableAdapter = New RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptAttributeSdfTableAdapter
+            Dim dtAtt As Global.RiskkSvc.dsClReportWizard.aaDORDAVIORptAttributeSdfDataTable = New Global.RiskkSvc.dsClReportWizard.aaDORDAVIORptAttributeSdfDataTable
+            Dim taAtt As Global.RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptAttributeSdfTableAdapter = New Global.RiskkSvc.dsClReportWizardTableAdapters.aaDORDAVIORptAttributeSdfTableAdapter
             Dim rowAtt As dsClReportWizard.aaDORDAVIORptAttributeSdfRow
 
             taAtt.Connection = RiskkCommon.GetConnection
@@ -103,7 +103,7 @@ Partial Public Class ClassSODEOD
 
     Public Function GetCheckTran(ByVal v_dtAccDate As Date, ByVal v_iCloseCycle As Integer, ByVal v_iMaxPerc As Integer, ByVal v_iMinPerc As Integer) As DsProGenBo.pBoDORDAVIOPositionTrnCheckTranDataTable
         Try
-            Dim ta As New RiskkSvc.DsProGenBoTableAdapters.pBoDORDAVIOPositionTrnCheckTranTableAdapter
+            Dim ta As New Global.RiskkSvc.DsProGenBoTableAdapters.pBoDORDAVIOPositionTrnCheckTranTableAdapter
             ta.Connection = RiskkCommon.GetConnection
             Dim dt As New DsProGenBo.pBoDORDAVIOPositionTrnCheckTranDataTable
             dt = ta.GetData(v_dtAccDate, v_iCloseCycle, v_iMaxPerc, v_iMinPerc)
@@ -120,7 +120,7 @@ Partial Public Class ClassSODEOD
                                     Optional ByVal v_iAddExc As Integer = 0,
                                     Optional ByVal v_sSeqNo As String = "") As DsProGenBo.sp_BoHoldingCheckDataTable
         Try
-            Dim ta As New RiskkSvc.DsProGenBoTableAdapters.sp_BoHoldingCheckTableAdapter
+            Dim ta As New Global.RiskkSvc.DsProGenBoTableAdapters.sp_BoHoldingCheckTableAdapter
             ta.Connection = RiskkCommon.GetConnection
             Dim dt As New DsProGenBo.sp_BoHoldingCheckDataTable
             ' The stored procedure takes the current date before the previous one, which is the
@@ -136,7 +136,7 @@ Partial Public Class ClassSODEOD
     Public Function NAVCheck(ByVal v_dtValueDate As Date,
                              ByVal v_dtLstValueDate As Date,
                              ByVal v_sFundCode As String) As DsProGenUp.sp_BoNAVCheckDataTable
-        Dim ta As New RiskkSvc.DsProGenUpTableAdapters.sp_BoNAVCheckTableAdapter
+        Dim ta As New Global.RiskkSvc.DsProGenUpTableAdapters.sp_BoNAVCheckTableAdapter
         ta.Connection = RiskkCommon.GetConnection
         Dim dt As New DsProGenUp.sp_BoNAVCheckDataTable
         dt = ta.GetData(v_dtValueDate, v_dtLstValueDate, v_sFundCode, g_CompanyID, ServiceSecurityContext.Current.PrimaryIdentity.Name, 0, "")
@@ -144,7 +144,7 @@ Partial Public Class ClassSODEOD
     End Function
 
     Public Function CorpEvtCheck(ByVal v_dtValueDate As Date) As DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable
-        Dim ta As New RiskkSvc.DsProGenUpTableAdapters.sp_CorpEvtCheck2SecurityExerciseTableAdapter
+        Dim ta As New Global.RiskkSvc.DsProGenUpTableAdapters.sp_CorpEvtCheck2SecurityExerciseTableAdapter
         ta.Connection = RiskkCommon.GetConnection
         Dim dt As New DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable
         dt = ta.GetDataByDate(v_dtValueDate, ServiceSecurityContext.Current.PrimaryIdentity.Name, 0, "")
@@ -152,7 +152,7 @@ Partial Public Class ClassSODEOD
     End Function
 
     Public Function GetValuationCheck(ByVal v_dtValueDate As Date, ByVal v_sFundCode As String, ByVal v_iCycle As Integer) As DsProGenUp.sp_BoValuationCheckDataTable
-        Dim ta As New RiskkSvc.DsProGenUpTableAdapters.sp_BoValuationCheckTableAdapter
+        Dim ta As New Global.RiskkSvc.DsProGenUpTableAdapters.sp_BoValuationCheckTableAdapter
         ta.Connection = RiskkCommon.GetConnection
         Dim dt As New DsProGenUp.sp_BoValuationCheckDataTable
         dt = ta.GetData(v_dtValueDate, v_sFundCode, v_iCycle, ServiceSecurityContext.Current.PrimaryIdentity.Name, 0, "")
@@ -162,7 +162,7 @@ Partial Public Class ClassSODEOD
     Public Function TargetEODCorrection(ByVal v_iCycle As Integer, ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sProductType As String, ByRef r_sMesg As String, ByRef r_sErrMesg As String) As Boolean
         TargetEODCorrection = False
 
-        Dim ta As New RiskkSvc.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectFundDistintByHistoryDateNStockTableAdapter
+        Dim ta As New Global.RiskkSvc.DsProGenBoTableAdapters.pBoDORDAVIOPositionMstHstSelectFundDistintByHistoryDateNStockTableAdapter
         Dim dtPreDate, dtAccDate As Date
         Dim clBndValuation As New ClassBndValuation
         Dim clEqtValuation As New ClassEqtValuation
@@ -253,7 +253,7 @@ Partial Public Class ClassSODEOD
             If RiskkUtility.GetSetting(g_CompanyID, "EODCheckTran") = "True" Then
                 'SP_GetTranMVCheck                          
                 'with @bUpdateTran = 1, will add to Exception - Transaction MV exceeds & Below Pre-set Limits
-                Dim ta As New RiskkSvc.DsProRskMoTableAdapters.sp_GetTranMVCheckTableAdapter
+                Dim ta As New Global.RiskkSvc.DsProRskMoTableAdapters.sp_GetTranMVCheckTableAdapter
                 ta.Connection = RiskkCommon.GetConnection
                 Dim dt As New DsProRskMo.sp_GetTranMVCheckDataTable
                 dt = ta.GetData(RiskkUtility.GetBoBizDate(v_iCycle, 0), ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, v_sQueueNo)
@@ -264,7 +264,7 @@ Partial Public Class ClassSODEOD
 
             If RiskkUtility.GetSetting(g_CompanyID, "EODCheckNAV") = "True" Then
                 'sp_BoNAVCheck
-                Dim ta As New RiskkSvc.DsProGenUpTableAdapters.sp_BoNAVCheckTableAdapter
+                Dim ta As New Global.RiskkSvc.DsProGenUpTableAdapters.sp_BoNAVCheckTableAdapter
                 ta.Connection = RiskkCommon.GetConnection
                 Dim dt As New DsProGenUp.sp_BoNAVCheckDataTable
                 dt = ta.GetData(RiskkUtility.GetBoBizDate(v_iCycle, 0), RiskkUtility.GetBoBizDate(v_iCycle, -1), "%%", g_CompanyID, ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, v_sQueueNo)
@@ -277,7 +277,7 @@ Partial Public Class ClassSODEOD
 
             If RiskkUtility.GetSetting(g_CompanyID, "EODCheckValuation") = "True" Then
                 'sp_BoValuationCheck  (Complete & Latest Available Val) 
-                Dim ta As New RiskkSvc.DsProGenUpTableAdapters.sp_BoValuationCheckTableAdapter
+                Dim ta As New Global.RiskkSvc.DsProGenUpTableAdapters.sp_BoValuationCheckTableAdapter
                 ta.Connection = RiskkCommon.GetConnection
                 Dim dt As New DsProGenUp.sp_BoValuationCheckDataTable
                 dt = ta.GetData(RiskkUtility.GetBoBizDate(v_iCycle, 0), "%%", v_iCycle, ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, v_sQueueNo)
@@ -291,7 +291,7 @@ Partial Public Class ClassSODEOD
 
             If RiskkUtility.GetSetting(g_CompanyID, "EODCheckCorpEvt") = "True" Then
                 'sp_CorpEvtCheck2SecurityExercise
-                Dim ta As New RiskkSvc.DsProGenUpTableAdapters.sp_CorpEvtCheck2SecurityExerciseTableAdapter
+                Dim ta As New Global.RiskkSvc.DsProGenUpTableAdapters.sp_CorpEvtCheck2SecurityExerciseTableAdapter
                 ta.Connection = RiskkCommon.GetConnection
                 Dim dt As New DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable
                 dt = ta.GetDataByDate(RiskkUtility.GetBoBizDate(v_iCycle, 0), ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, v_sQueueNo)
@@ -337,7 +337,7 @@ Partial Public Class ClassSODEOD
         Dim sCPCode As String
         Dim clLNK As New ClassLNK
 
-        Dim taLNK As New RiskkSvc.DsProGenBoTableAdapters.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityTableAdapter
+        Dim taLNK As New Global.RiskkSvc.DsProGenBoTableAdapters.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityTableAdapter
         Dim dtLNK As New DsProGenBo.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityDataTable
         taLNK.Connection = RiskkCommon.GetConnection
 
@@ -387,7 +387,7 @@ Partial Public Class ClassSODEOD
         Dim dPL As Double
         Dim dFixingPrice As Double
 
-        Dim taFWD As New RiskkSvc.DsProGenBoTableAdapters.pvBoDORDAVIOPositionMstHstGetFWDHoldingForMaturityTableAdapter
+        Dim taFWD As New Global.RiskkSvc.DsProGenBoTableAdapters.pvBoDORDAVIOPositionMstHstGetFWDHoldingForMaturityTableAdapter
         Dim dtFWD As New DsProGenBo.pvBoDORDAVIOPositionMstHstGetFWDHoldingForMaturityDataTable
         Dim bAutoGenFWDMaturity As Boolean
         Dim dtUserCurrTime As Date
@@ -443,7 +443,7 @@ Partial Public Class ClassSODEOD
         ' The NM reconciliation runs whenever auto-generation is on, even when no forwards
         ' matured.
         If bAutoGenFWDMaturity And g_CompanyID = "NM" Then
-            Dim taXenosFWD As New RiskkSvc.DsProGenBoTableAdapters.spXenosFWDMaturityReconTableAdapter
+            Dim taXenosFWD As New Global.RiskkSvc.DsProGenBoTableAdapters.spXenosFWDMaturityReconTableAdapter
             taXenosFWD.Connection = RiskkCommon.GetConnection
 
             taXenosFWD.GetData(v_iCycle, dtPrevSysDate, dtSysTranDate, g_CompanyID, ServiceSecurityContext.Current.PrimaryIdentity.Name)
@@ -457,7 +457,7 @@ Partial Public Class ClassSODEOD
 
     Public Function SodAutoGenFundWithdrawal(ByVal v_iCycle As Integer, ByRef r_sMesg As String, ByRef r_sErrMesg As String) As Boolean
 
-        Dim taWithdrawal As New RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
+        Dim taWithdrawal As New Global.RiskkSvc.DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
         taWithdrawal.Connection = RiskkCommon.GetConnection
 
         ' The stored procedure does all the withdrawal work for the cycle and company under the

@@ -19,7 +19,7 @@ Partial Public Class ClassSODEOD
         Dim i As Integer, iCount As Integer
         Dim sFLOW As String = Nothing, sPath As String, iProcess As Integer
         Dim dtPriceUploadSdf As New dsSDFSODEOD.aaDORDAVIOPriceUploadSdfDataTable
-        Dim daPriceUploadSdf As New RiskkSvc.dsSDFSODEODTableAdapters.aaDORDAVIOPriceUploadSdfTableAdapter
+        Dim daPriceUploadSdf As New Global.RiskkSvc.dsSDFSODEODTableAdapters.aaDORDAVIOPriceUploadSdfTableAdapter
         daPriceUploadSdf.Connection = RiskkCommon.GetConnection()
         ' When v_sEODCall is not "Yes", its text becomes the first query criterion. With "Yes"
         ' that criterion stays Nothing.

@@ -14,7 +14,7 @@ Partial Public Class ClassSODEOD
                                    ByVal v_dtPriceDate As Date) As Boolean
         Dim bRtn As Boolean = False
         Dim dtaaDORDAVIOPriceUploadSdf As New dsSDFSODEOD.aaDORDAVIOPriceUploadSdfDataTable
-        Dim taaDORDAVIOPriceUploadSdf As New RiskkSvc.dsSDFSODEODTableAdapters.aaDORDAVIOPriceUploadSdfTableAdapter
+        Dim taaDORDAVIOPriceUploadSdf As New Global.RiskkSvc.dsSDFSODEODTableAdapters.aaDORDAVIOPriceUploadSdfTableAdapter
         Dim iCntPriceUpload As Integer
         Dim iCntLoop As Integer
 
@@ -419,7 +419,7 @@ Partial Public Class ClassSODEOD
 
             RiskkUtility.BcpIntoDBTable(dtWork, "BoDORDAVIOTempBndWebPrice", True, False)
 
-            Dim taGetData As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBondWebPriceTableAdapter
+            Dim taGetData As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBondWebPriceTableAdapter
             taGetData.Connection = RiskkCommon.GetConnection
             ' Raised to 300 seconds because the stored procedure works on the whole staged file in
             ' one call.
@@ -487,7 +487,7 @@ Partial Public Class ClassSODEOD
 
             RiskkUtility.BcpIntoDBTable(dtWork, "TmpBPAMERP", True, False)
 
-            Dim taGetData As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBondWebPriceATableAdapter
+            Dim taGetData As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBondWebPriceATableAdapter
             taGetData.Connection = RiskkCommon.GetConnection
             taGetData.CommandTimeout = 300
             taGetData.GetDataPriceBondWebA(dtPriceDate, sFileNameConv, ServiceSecurityContext.Current.PrimaryIdentity.Name)
@@ -558,7 +558,7 @@ Partial Public Class ClassSODEOD
 
             RiskkUtility.BcpIntoDBTable(dtWork, "BoDORDAVIOTempBndWebPrice", True, False)
 
-            Dim taGetData As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBondWebPriceTableAdapter
+            Dim taGetData As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBondWebPriceTableAdapter
             taGetData.Connection = RiskkCommon.GetConnection
             taGetData.CommandTimeout = 300
             taGetData.GetDataPriceBondWeb(dtPriceDate, sFileNameConv, ServiceSecurityContext.Current.PrimaryIdentity.Name)

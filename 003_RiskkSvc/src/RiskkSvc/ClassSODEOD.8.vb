@@ -147,7 +147,7 @@ Partial Public Class ClassSODEOD
             ' date.
             BcpIntoDBTable(dt, "BoDORDAVIOTempPriceBursaDRANEZA", True, False)
 
-            Dim ta As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBernamaEquitiesPriceDRANEZATableAdapter
+            Dim ta As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBernamaEquitiesPriceDRANEZATableAdapter
             ta.Connection = GetConnection()
             ' 300 seconds replaces the ADO.NET default of 30 so that long procedure runs are not
             ' cut off.
@@ -219,7 +219,7 @@ Partial Public Class ClassSODEOD
 
             BcpIntoDBTable(dt, "BoDORDAVIOTempPriceBursaTORVATOR", True, False)
 
-            Dim ta As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBernamaEquitiesPriceTORVATORTableAdapter
+            Dim ta As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBernamaEquitiesPriceTORVATORTableAdapter
             ta.Connection = GetConnection()
             ta.CommandTimeout = 300
             ta.GetDataPriceBursaTORVATOR2(dtPriceDate, sBNFile, ServiceSecurityContext.Current.PrimaryIdentity.Name, ov_sChoice)
@@ -285,7 +285,7 @@ Partial Public Class ClassSODEOD
 
             BcpIntoDBTable(dt, "BoDORDAVIOTempPriceBursaIVCAP", True, False)
 
-            Dim ta As New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBernamaEquitiesPriceIVCAPTableAdapter
+            Dim ta As New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBernamaEquitiesPriceIVCAPTableAdapter
             ta.Connection = GetConnection()
             ta.CommandTimeout = 300
             ta.GetDataPriceBursaIVCAP(dtPriceDate, sBNFile, ServiceSecurityContext.Current.PrimaryIdentity.Name, ov_sChoice)
@@ -675,7 +675,7 @@ Continue_For:
             ' C3 must hold a number. Text fails the implicit conversion and is reported through
             ' the catch.
             Dim dblPrice As Double = xlBook.Worksheets(0).Range.Item("C3").Value.ToString
-            Dim dtBIndexTrn As New RiskkSvc.dsSDFRateRefTableAdapters.BoDORDAVIOIndexTrnTableAdapter
+            Dim dtBIndexTrn As New Global.RiskkSvc.dsSDFRateRefTableAdapters.BoDORDAVIOIndexTrnTableAdapter
             dtBIndexTrn.Connection = GetConnection()
 
             Dim dtBIndex As New dsSDFRateRef.BoDORDAVIOIndexTrnDataTable

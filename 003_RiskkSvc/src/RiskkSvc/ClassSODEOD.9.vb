@@ -264,7 +264,7 @@ Partial Public Class ClassSODEOD
         Dim v_sSystem As String
         v_sSystem = ServiceSecurityContext.Current.PrimaryIdentity.Name
 
-        Dim doDec As RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaCorpEvtTableAdapter = New RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaCorpEvtTableAdapter With {.Connection = GetConnection(), .CommandTimeout = 300}
+        Dim doDec As Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaCorpEvtTableAdapter = New Global.RiskkSvc.dsSDFSODEODTableAdapters.sp_BulkInsertBursaCorpEvtTableAdapter With {.Connection = GetConnection(), .CommandTimeout = 300}
         doDec.GetDataBursaCorpEvtDec(v_dtDeclareDate, v_sDir & "format\bursa.txt", v_sSystem)
 
         r_sMsg = "Match Corp Event from Bursa PDF Done"

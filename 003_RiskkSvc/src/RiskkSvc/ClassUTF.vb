@@ -102,7 +102,7 @@ Public Class ClassUTF
             Dim vl_sUTFTrnID As String
             Dim DR As DsProUTFFo.FoUTFPositionTrnRow
             Dim DT As New DsProUTFFo.FoUTFPositionTrnDataTable
-            Dim Da As New RiskkSvc.DsProUTFFoTableAdapters.FoUTFPositionTrnTableAdapter
+            Dim Da As New Global.RiskkSvc.DsProUTFFoTableAdapters.FoUTFPositionTrnTableAdapter
             Da.Connection = RiskkCommon.GetConnection
             If v_DT.Rows.Count > 0 Then
                 ' One order ID is shared by every row in the call, and a new one is drawn only
@@ -206,7 +206,7 @@ Public Class ClassUTF
         Dim vl_bAns As Boolean = False
         Dim aScope As New System.Transactions.TransactionScope
         Using aScope
-            Dim Da As New RiskkSvc.DsProUTFFoTableAdapters.FoUTFPositionTrnTableAdapter
+            Dim Da As New Global.RiskkSvc.DsProUTFFoTableAdapters.FoUTFPositionTrnTableAdapter
             Da.Connection = RiskkCommon.GetConnection
             Da.UpdateStatusByUTFTrnID("C", v_sUTFTrnID)
             vl_bAns = True

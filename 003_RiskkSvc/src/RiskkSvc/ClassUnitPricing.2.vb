@@ -27,7 +27,6 @@ Partial Public Class ClassUnitPricing
     Private VarMCRCapAdj As Double
     Private VarSMCGAV As Double
 
-    Private DTMCFund As DsProGenUp.BoAAAUPricingMultiClassSdfDataTable
     Private VarClassNAVBF, VarTotGains As Double
 
     ''' <summary>

@@ -17,8 +17,6 @@ Partial Public Class ClassUnitPricing
     ''' </summary>
     Private VarSetUnitCreationMethod As String
 
-    Private VarUPSplitFeeCheckDate As Date
-    Private VarUPInputTm1CrMthdA As String
 
     Private Function CheckCreationTempFile(ByVal v_sFundCode As String, ByVal v_dtValDate As Date, ByVal v_dtKeyInDate As Date, ByVal v_dtLstValDate As Date) As String
         Dim sMesg As String = ""

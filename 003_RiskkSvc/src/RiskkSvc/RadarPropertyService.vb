@@ -4,7 +4,7 @@ Namespace RiskkSvc
 ''' table adapter and takes a connection from RiskkCommon.GetConnection, and calls share no state.
 ''' </summary>
 Public Class RadarPropertyService
-    Implements RiskkSvc.IRadarPropertyService
+    Implements Global.RiskkSvc.IRadarPropertyService
 
 #Region "RiskkDB"
     ''' <summary>

@@ -93,7 +93,7 @@ Public Class RiskkUtility
     Public Shared Function GetBoBizDate(ByVal v_iCycle As Integer, ByVal v_iDateRange As Integer) As Date
         Try
 
-            Dim ta_Cycle As New RiskkSvc.dsClSettingTableAdapters._aaDORDAVIOCycleSdfTableAdapter
+            Dim ta_Cycle As New Global.RiskkSvc.dsClSettingTableAdapters._aaDORDAVIOCycleSdfTableAdapter
             Dim tb_Cycle As New dsClSetting._aaDORDAVIOCycleSdfDataTable
             ta_Cycle.Connection = RiskkCommon.GetConnection
             tb_Cycle = ta_Cycle.GetDataByqCycle(v_iCycle)
@@ -389,7 +389,7 @@ Public Class RiskkUtility
     ' #######################
     '2.Get Fund Cycle--------------------------------
     Public Shared Function GetFundCycle(ByVal v_sFundCode As String) As Integer
-        Dim ta_FundCycle As New RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+        Dim ta_FundCycle As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
         ta_FundCycle.Connection = RiskkCommon.GetConnection
         GetFundCycle = (ta_FundCycle.GetFundCycle(v_sFundCode)).Value
     End Function
@@ -398,7 +398,7 @@ Public Class RiskkUtility
     ' Include with progen
     ' #######################
     Public Shared Function GetFundType(ByVal v_sFundCode As String) As Integer
-        Dim ta_Fund As New RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+        Dim ta_Fund As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
         ta_Fund.Connection = RiskkCommon.GetConnection
         Return ta_Fund.GetFundType(v_sFundCode)
 
@@ -407,7 +407,7 @@ Public Class RiskkUtility
     ' Include with progen
     ' #######################
     Public Shared Function GetFundUTFlag(ByVal v_sFundCode As String) As Integer
-        Dim ta_Fund As New RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+        Dim ta_Fund As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
         ta_Fund.Connection = RiskkCommon.GetConnection
         Return ta_Fund.GetFundUTFlag(v_sFundCode)
 
@@ -416,7 +416,7 @@ Public Class RiskkUtility
     ' Include with progen
     ' #######################
     Public Shared Function GetFundUPMultiClassType(ByVal v_sFundCode As String) As Integer
-        Dim ta_Fund As New RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+        Dim ta_Fund As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
         ta_Fund.Connection = RiskkCommon.GetConnection
         Return ta_Fund.GetFundUPMultiClassType(v_sFundCode)
 
@@ -425,7 +425,7 @@ Public Class RiskkUtility
     ' Include with progen
     ' #######################
     Public Shared Function GetFundBaseFundCode(ByVal v_sFundCode As String) As String
-        Dim ta_Fund As New RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+        Dim ta_Fund As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
         ta_Fund.Connection = RiskkCommon.GetConnection
         Return ta_Fund.GetFundBaseFundCode(v_sFundCode)
 
@@ -473,7 +473,7 @@ Public Class RiskkUtility
     ' Include with progen
     ' #######################
     Public Shared Function GetFundCshAccruedValuation(ByVal v_sFundCode As String) As Integer
-        Dim ta_FundCycle As New RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
+        Dim ta_FundCycle As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOFundSdfTableAdapter
         ta_FundCycle.Connection = RiskkCommon.GetConnection
         GetFundCshAccruedValuation = ta_FundCycle.GetFundCshAccruedValuation(v_sFundCode)
     End Function
@@ -1909,7 +1909,7 @@ Public Class RiskkUtility
                                             ByVal v_sStockCode As String) As Double
         Dim v_iCloseCycle As Integer = GetCloseCycle(v_sFundCode, v_sStockCode)
         Dim v_dtValDate As Date = GetBoBizDate(v_iCloseCycle, 0)
-        Dim ta_Position As New RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+        Dim ta_Position As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
         Dim tb_Position As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
         ta_Position.Connection = RiskkCommon.GetConnection
         If IsNothing(ta_Position.GetTotUnitSBLByFundByStock(v_sFundCode, v_sStockCode, v_dtValDate)) Then
@@ -1922,7 +1922,7 @@ Public Class RiskkUtility
     Public Shared Function GetGSTRateByCountryNDate(ByVal v_sCountryID As String, ByVal v_sSettCurrency As String, ByVal v_dtValueDate As Date) As Double
         'if currency is not MYR and SkipSSTForForeign is set, system defaulted to 0% GST Rate
         Dim v_dGSTRate As Double = 0
-        Dim ta_VatRateSdf As New RiskkSvc.DsProGenGSTTableAdapters.aaAAAVATRateSdfTableAdapter
+        Dim ta_VatRateSdf As New Global.RiskkSvc.DsProGenGSTTableAdapters.aaAAAVATRateSdfTableAdapter
         ta_VatRateSdf.Connection = RiskkCommon.GetConnection
         v_dGSTRate = CDbl(ta_VatRateSdf.GetGSTRate(v_sCountryID, v_dtValueDate))
 
@@ -1933,7 +1933,7 @@ Public Class RiskkUtility
     End Function
 
     Public Shared Function GetBndYieldTolerance() As Double
-        Select Case CInt(RiskkSvc.RiskkUtility.GetSetting(g_CompanyID, "BndYieldTolerance"))
+        Select Case CInt(Global.RiskkSvc.RiskkUtility.GetSetting(g_CompanyID, "BndYieldTolerance"))
             Case Is = 0
                 GetBndYieldTolerance = 0.2
             Case Is = 1
@@ -2011,7 +2011,7 @@ Public Class RiskkUtility
     ' #############################################################################
     Public Shared Function GetFundAmortMethod(ByVal v_sFundCode As String) As Integer
         Try
-            GetFundAmortMethod = CInt(RiskkSvc.RiskkUtility.GetDesc("AmortMethod", "aaDORDAVIOFundSdf", "qFundCode", v_sFundCode, ""))
+            GetFundAmortMethod = CInt(Global.RiskkSvc.RiskkUtility.GetDesc("AmortMethod", "aaDORDAVIOFundSdf", "qFundCode", v_sFundCode, ""))
         Catch ex As Exception
             Throw New Exception(ex.Message)
         End Try
@@ -2021,7 +2021,7 @@ Public Class RiskkUtility
     ' Include with progen
     ' #############################################################################
     Public Shared Function GetFinYearEnd(ByVal v_FundCode As String, ByVal v_ValDate As Date) As Date
-        Dim ta_sp As New RiskkSvc.DsProGenBoTableAdapters.sp_GetFinYearEndTableAdapter
+        Dim ta_sp As New Global.RiskkSvc.DsProGenBoTableAdapters.sp_GetFinYearEndTableAdapter
         Dim tb_sp As DsProGenBo.sp_GetFinYearEndDataTable
         ta_sp.Connection = RiskkCommon.GetConnection
         tb_sp = ta_sp.GetData(v_FundCode, v_ValDate)
@@ -2035,7 +2035,7 @@ Public Class RiskkUtility
     ' #############################################################################
 
     Public Shared Function GetFinYearStart(ByVal v_FundCode As String, ByVal v_ValDate As Date) As Date
-        Dim ta_sp As New RiskkSvc.DsProGenBoTableAdapters.sp_GetFinYearStartTableAdapter
+        Dim ta_sp As New Global.RiskkSvc.DsProGenBoTableAdapters.sp_GetFinYearStartTableAdapter
         Dim tb_sp As DsProGenBo.sp_GetFinYearStartDataTable
         ta_sp.Connection = RiskkCommon.GetConnection
         tb_sp = ta_sp.GetData(v_FundCode, v_ValDate)
@@ -2045,7 +2045,7 @@ Public Class RiskkUtility
     End Function
 
     Public Shared Function GetLstQtrDate(ByVal v_dtValDate As Date, ByVal v_iBizDay As Integer) As Date
-        Dim ta_sp As New RiskkSvc.DsProGenUpTableAdapters.fn_GetLstQtrDateTableAdapter
+        Dim ta_sp As New Global.RiskkSvc.DsProGenUpTableAdapters.fn_GetLstQtrDateTableAdapter
         Dim tb_sp As DsProGenUp.fn_GetLstQtrDateDataTable
         ta_sp.Connection = RiskkCommon.GetConnection
         tb_sp = ta_sp.GetData(v_dtValDate, v_iBizDay, g_CompanyID)
@@ -2059,7 +2059,7 @@ Public Class RiskkUtility
 
         Dim dbmsTransOpt As New TransactionScope
         Using dbmsTransOpt
-            Dim ta_position As New RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
+            Dim ta_position As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
             ta_position.Connection = RiskkCommon.GetConnection
             Dim tbFxCashHolding As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
             Dim iCnt As Integer = 0
@@ -2095,7 +2095,7 @@ Public Class RiskkUtility
     End Function
 
     Public Shared Function GetCountryIDByStockCode(ByVal v_sStockCode As String) As String
-        Dim ta_sendata As New RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOSecuritySdfTableAdapter
+        Dim ta_sendata As New Global.RiskkSvc.dsSDFTranTableAdapters.aaDORDAVIOSecuritySdfTableAdapter
         Dim tb_secData As New dsSDFTran.aaDORDAVIOSecuritySdfDataTable
         ta_sendata.Connection = RiskkCommon.GetConnection
         tb_secData = ta_sendata.GetDataByStockCode(v_sStockCode)
@@ -2109,7 +2109,7 @@ Public Class RiskkUtility
 
     Public Shared Function GetGLItemCode(ByVal v_sInvType As String, ByVal v_sGLItem As String) As String
         Try
-            Dim ta_GLItemCode As New RiskkSvc.dsSDFAccountingTableAdapters.sp_GetGLItemCodeTableAdapter
+            Dim ta_GLItemCode As New Global.RiskkSvc.dsSDFAccountingTableAdapters.sp_GetGLItemCodeTableAdapter
             Dim tb_GLItemCode As dsSDFAccounting.sp_GetGLItemCodeDataTable
             Dim v_iGLCode As Integer
             ta_GLItemCode.Connection = RiskkCommon.GetConnection
@@ -2126,7 +2126,7 @@ Public Class RiskkUtility
 
     Public Shared Function GetTranInvType(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sProductType As String, ByVal v_dtAccDate As Date, Optional ByVal v_sMasterID As String = "", Optional ByVal v_bDefault As Boolean = Nothing) As String
         Try
-            Dim ta_Proc As New RiskkSvc.dsSDFSystemTableAdapters.spGetTranInvTypeTableAdapter
+            Dim ta_Proc As New Global.RiskkSvc.dsSDFSystemTableAdapters.spGetTranInvTypeTableAdapter
             ta_Proc.Connection = RiskkCommon.GetConnection
             Return ta_Proc.GetData(v_sFundCode, v_sStockCode, v_sProductType, v_sMasterID, v_dtAccDate, g_CompanyID, v_bDefault).Item(0).qInvType
         Catch ex As Exception
@@ -2137,7 +2137,7 @@ Public Class RiskkUtility
 
     Public Shared Function GetCurrencyPair(ByVal v_sCur1 As String, ByVal v_sCur2 As String) As String
         Try
-            Dim ta_CurrencyPair As New RiskkSvc.dsSDFRateRefTableAdapters.aaDORDAVIOCurrencyPairSdfTableAdapter
+            Dim ta_CurrencyPair As New Global.RiskkSvc.dsSDFRateRefTableAdapters.aaDORDAVIOCurrencyPairSdfTableAdapter
             ta_CurrencyPair.Connection = RiskkCommon.GetConnection
             Dim tb_CurrencyPair As dsSDFRateRef.aaDORDAVIOCurrencyPairSdfDataTable
             tb_CurrencyPair = ta_CurrencyPair.GetDataByCurrencyPair(v_sCur1 & "/" & v_sCur2)
@@ -2283,7 +2283,7 @@ Public Class RiskkUtility
     End Function
 
     Public Shared Function GetAgencyLstCLoseDate(ByVal v_dtValueDate As Date) As Date
-        Dim t As New RiskkSvc.DsProAgyBoTableAdapters._AgencyClosingDateHstTableAdapter
+        Dim t As New Global.RiskkSvc.DsProAgyBoTableAdapters._AgencyClosingDateHstTableAdapter
         t.Connection = RiskkCommon.GetConnection
         Return t.GetLstClosingDate(v_dtValueDate)
     End Function

@@ -582,7 +582,7 @@ Namespace RiskkSvc
             ' Reverses the approval records of one event transaction after a trade cancellation.
             ' The approval type is read from the setting for the service's own company, not the
             ' caller's, so every call on this host follows the same mode.
-            Dim _sApprovalType As String = RiskkUtility.GetSetting(RiskkSvc.MdlGlobalVariable.g_CompanyID, "TranApprovalType")
+            Dim _sApprovalType As String = RiskkUtility.GetSetting(Global.RiskkSvc.MdlGlobalVariable.g_CompanyID, "TranApprovalType")
 
             ' Only this exact setting value switches reversal off. Any other value, including an
             ' unset one, goes on to flag the rows.

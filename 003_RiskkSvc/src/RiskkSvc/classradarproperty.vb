@@ -101,8 +101,8 @@ Public Class ClassRadarProperty
             ' Its Complete alone does not commit; the outer scope decides.
             Using txnscope As New System.Transactions.TransactionScope
                 Dim drTran As DsProGenBo.BoDORDAVIOPositionTrnRow
-                Dim clsTransaction As RiskkSvc.ClassTransaction
-                clsTransaction = New RiskkSvc.ClassTransaction
+                Dim clsTransaction As Global.RiskkSvc.ClassTransaction
+                clsTransaction = New Global.RiskkSvc.ClassTransaction
                 drTran = clsTransaction.InitTranDR(travoodoo)
 
                 '-------------------------------------------------------------------------------

@@ -15,7 +15,6 @@ Imports System.Xml.Serialization
 Imports ValmeLor
 Imports RiskkUtility
 Imports PdfSharp
-Imports PdfSharp.Pdf
 Imports PdfSharp.Drawing
 
 #Region "ITS"
@@ -51,7 +50,7 @@ Public Class UtilityService
         Return RiskkUtility.GetLstBizDateByDate(v_dtBizDate)
     End Function
 
-    Public Function GetRiskkRunNo(ByVal v_ModeCode As String) As String Implements IUtilityService.GetRiskkRunNo
+    Public Function GetRiskkRunNo(ByVal v_ModeCode As String) As String Implements IUtilityService.GetFendarenRunNo
         Return RiskkUtility.RiskkRunNo(g_CompanyID, v_ModeCode)
     End Function
 
@@ -343,7 +342,7 @@ Public Class UtilityService
     End Function
 
     Public Sub UploadFile(fileInfo As RemoteFileInfo) Implements IUtilityService.UploadFile
-        Dim dtFileUploadOption = New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIOFileUploadOptionSdfTableAdapter() With {.Connection = GetConnection}.GetDataByOptionCode(fileInfo.FileOption)
+        Dim dtFileUploadOption = New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIOFileUploadOptionSdfTableAdapter() With {.Connection = GetConnection}.GetDataByOptionCode(fileInfo.FileOption)
         If dtFileUploadOption.Rows.Count <= 0 Then
             Throw New Collections.Generic.KeyNotFoundException($"Error when UploadFile - aaDORDAVIOFileUploadOptionSdf.FileOption type not found : '{fileInfo.FileOption}'")
         Else
@@ -374,7 +373,7 @@ Public Class UtilityService
             File.SetAttributes(filePath, FileAttributes.Normal)
 
             'Update aaDORDAVIOFileUploadHst with current filepath, user & local time
-            Dim taFileUploadHst = New RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIOFileUploadHstTableAdapter() With {.Connection = GetConnection}
+            Dim taFileUploadHst = New Global.RiskkSvc.dsSDFGeneralTableAdapters.aaDORDAVIOFileUploadHstTableAdapter() With {.Connection = GetConnection}
             taFileUploadHst.Insert(fileInfo.FileOption, filePath, fileInfo.UserId, DateTime.Now())
 
         End If

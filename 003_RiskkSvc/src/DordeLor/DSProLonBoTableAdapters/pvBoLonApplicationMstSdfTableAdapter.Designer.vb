@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.DSProLonBoTableAdapters
+Namespace RiskkSvc.DSProLonBoTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
@@ -188,11 +188,11 @@ Namespace DordeLor.DSProLonBoTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        BoLonApplicationMstSdf.*, BoLonApplicationSdf.AppDate, BoLonApplicationSd"& _ 
                 "f.qClientBankAcc, BoLonApplicationSdf.qBorrowerCode, BoLonApplicationSdf.qCountry"& _ 
-                "Cal, BoLonApplicationSdf.CollateralFlag, "&CChar(13)&CChar(10)&"                         BoL"& _ 
+                "Cal, BoLonApplicationSdf.CollateralFlag, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoL"& _ 
                 "onApplicationSdf.qSecAgentCode, BoLonApplicationSdf.qCurrencyCode, BoLonApplicat"& _ 
                 "ionSdf.AccPolicy, BoLonApplicationSdf.HoldingBasis, BoLonApplicationSdf.RndOptio"& _ 
-                "n, "&CChar(13)&CChar(10)&"                         BoLonApplicationSdf.RndDecPoint, BoLonApplicati"& _ 
-                "onSdf.Status"&CChar(13)&CChar(10)&"FROM            BoLonApplicationMstSdf INNER JOIN"&CChar(13)&CChar(10)&"                    "& _ 
+                "n, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoLonApplicationSdf.RndDecPoint, BoLonApplicati"& _ 
+                "onSdf.Status"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoLonApplicationMstSdf INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
                 "     BoLonApplicationSdf ON BoLonApplicationMstSdf.qLoanAccCode = BoLonApplicationSd"& _ 
                 "f.qLoanAccCode WHERE BoLonApplicationMstSdf.qLoanAccCode = @LoanAccCode"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text

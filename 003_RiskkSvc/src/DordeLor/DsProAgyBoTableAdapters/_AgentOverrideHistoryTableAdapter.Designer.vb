@@ -1,4 +1,4 @@
-Namespace DordeLor.DsProAgyBoTableAdapters
+Namespace RiskkSvc.DsProAgyBoTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace DordeLor.DsProGenBoTableAdapters
+Namespace RiskkSvc.DsProGenBoTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

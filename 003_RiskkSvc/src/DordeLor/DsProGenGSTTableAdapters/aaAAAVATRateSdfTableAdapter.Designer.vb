@@ -1,4 +1,4 @@
-Namespace DordeLor.DsProGenGSTTableAdapters
+Namespace RiskkSvc.DsProGenGSTTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

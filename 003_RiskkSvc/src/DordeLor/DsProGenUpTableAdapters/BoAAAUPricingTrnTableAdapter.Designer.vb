@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.DsProGenUpTableAdapters
+Namespace RiskkSvc.DsProGenUpTableAdapters
     
     Partial Public Class BoAAAUPricingTrnTableAdapter
         Inherits Global.System.ComponentModel.Component

@@ -1,4 +1,4 @@
-Namespace DordeLor.DsProGenUpTableAdapters
+Namespace RiskkSvc.DsProGenUpTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

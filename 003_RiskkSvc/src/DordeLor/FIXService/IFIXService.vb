@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Namespace DordeLor.FIXService
+Namespace RiskkSvc.FIXService
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ServiceModel.ServiceContractAttribute(ConfigurationName:="FIXService.IFIXService")>  _

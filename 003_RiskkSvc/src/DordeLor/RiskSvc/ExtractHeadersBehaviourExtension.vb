@@ -5,7 +5,7 @@ Imports System.ServiceModel.Dispatcher
 Imports System.ServiceModel.Channels
 Imports System.ServiceModel
 
-Namespace DordeLor.RiskSvc
+Namespace RiskkSvc.RiskSvc
 Public Class ExtractHeadersBehaviourExtension
     Inherits BehaviorExtensionElement
     Implements IServiceBehavior

@@ -4,7 +4,7 @@ Imports System.ServiceModel
 
 
 
-Namespace DordeLor.RiskSvc
+Namespace RiskkSvc.RiskSvc
 Public Class MessageInspector
     Implements IDispatchMessageInspector
 

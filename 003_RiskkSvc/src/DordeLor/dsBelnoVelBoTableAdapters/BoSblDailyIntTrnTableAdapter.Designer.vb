@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsBelnoVelBoTableAdapters
+Namespace RiskkSvc.dsBelnoVelBoTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsBelnoVelBoTableAdapters
+Namespace RiskkSvc.dsBelnoVelBoTableAdapters
     
     Partial Public Class v_BoDORDAVIOPositionTrnXtraTableAdapter
         Inherits Global.System.ComponentModel.Component

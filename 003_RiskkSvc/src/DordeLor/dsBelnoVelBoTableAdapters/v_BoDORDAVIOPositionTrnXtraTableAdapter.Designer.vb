@@ -1,4 +1,4 @@
-Namespace DordeLor.dsBelnoVelBoTableAdapters
+Namespace RiskkSvc.dsBelnoVelBoTableAdapters
     
     Partial Public Class v_BoDORDAVIOPositionTrnXtraTableAdapter
         Inherits Global.System.ComponentModel.Component

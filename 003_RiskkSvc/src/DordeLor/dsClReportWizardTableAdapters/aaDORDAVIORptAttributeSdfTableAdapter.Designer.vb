@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsClReportWizardTableAdapters
+Namespace RiskkSvc.dsClReportWizardTableAdapters
     
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.ComponentModel.ToolboxItem(true),  _

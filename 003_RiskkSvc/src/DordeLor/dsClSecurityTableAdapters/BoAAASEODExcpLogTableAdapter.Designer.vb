@@ -1,4 +1,4 @@
-Namespace DordeLor.dsClSecurityTableAdapters
+Namespace RiskkSvc.dsClSecurityTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace DordeLor.dsClSettingTableAdapters
+Namespace RiskkSvc.dsClSettingTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace DordeLor.dsProBndFoTableAdapters
+Namespace RiskkSvc.dsProBndFoTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

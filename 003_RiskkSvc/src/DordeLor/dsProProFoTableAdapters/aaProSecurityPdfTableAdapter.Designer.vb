@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsProProFoTableAdapters
+Namespace RiskkSvc.dsProProFoTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
@@ -209,9 +209,9 @@ Namespace DordeLor.dsProProFoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As DordeLor.dsProProFo.aaProSecurityPdfDataTable
+        Public Overloads Overridable Function GetData() As Global.RiskkSvc.dsProProFo.aaProSecurityPdfDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As DordeLor.dsProProFo.aaProSecurityPdfDataTable = New DordeLor.dsProProFo.aaProSecurityPdfDataTable()
+            Dim dataTable As Global.RiskkSvc.dsProProFo.aaProSecurityPdfDataTable = New Global.RiskkSvc.dsProProFo.aaProSecurityPdfDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
@@ -220,14 +220,14 @@ Namespace DordeLor.dsProProFoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataByCode(ByVal StockCode As String) As DordeLor.dsProProFo.aaProSecurityPdfDataTable
+        Public Overloads Overridable Function GetDataByCode(ByVal StockCode As String) As Global.RiskkSvc.dsProProFo.aaProSecurityPdfDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             If (StockCode Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("StockCode")
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(StockCode,String)
             End If
-            Dim dataTable As DordeLor.dsProProFo.aaProSecurityPdfDataTable = New DordeLor.dsProProFo.aaProSecurityPdfDataTable()
+            Dim dataTable As Global.RiskkSvc.dsProProFo.aaProSecurityPdfDataTable = New Global.RiskkSvc.dsProProFo.aaProSecurityPdfDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
@@ -235,14 +235,14 @@ Namespace DordeLor.dsProProFoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataTable As DordeLor.dsProProFo.aaProSecurityPdfDataTable) As Integer
+        Public Overloads Overridable Function Update(ByVal dataTable As Global.RiskkSvc.dsProProFo.aaProSecurityPdfDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataSet As DordeLor.dsProProFo) As Integer
+        Public Overloads Overridable Function Update(ByVal dataSet As Global.RiskkSvc.dsProProFo) As Integer
             Return Me.Adapter.Update(dataSet, "aaProSecurityPdf")
         End Function
         

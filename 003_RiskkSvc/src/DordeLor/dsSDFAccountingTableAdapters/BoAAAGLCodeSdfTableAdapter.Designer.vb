@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsSDFAccountingTableAdapters
+Namespace RiskkSvc.dsSDFAccountingTableAdapters
     
     Public Class BoAAAGLCodeSdfTableAdapter
         

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsSDFBondTableAdapters
+Namespace RiskkSvc.dsSDFBondTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsSDFCommonTableAdapters
+Namespace RiskkSvc.dsSDFCommonTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
@@ -250,9 +250,9 @@ Namespace DordeLor.dsSDFCommonTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overridable Function GetData() As Global.DordeLor.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable
+        Public Overridable Function GetData() As Global.RiskkSvc.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As Global.DordeLor.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable = New Global.DordeLor.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable()
+            Dim dataTable As Global.RiskkSvc.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable = New Global.RiskkSvc.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
@@ -261,14 +261,14 @@ Namespace DordeLor.dsSDFCommonTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overridable Function GetDataByCurrCode(ByVal qCurrencyCode As String) As Global.DordeLor.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable
+        Public Overridable Function GetDataByCurrCode(ByVal qCurrencyCode As String) As Global.RiskkSvc.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
             If (qCurrencyCode Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("qCurrencyCode")
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(qCurrencyCode,String)
             End If
-            Dim dataTable As Global.DordeLor.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable = New Global.DordeLor.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable()
+            Dim dataTable As Global.RiskkSvc.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable = New Global.RiskkSvc.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
@@ -276,14 +276,14 @@ Namespace DordeLor.dsSDFCommonTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataTable As Global.DordeLor.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable) As Integer
+        Public Overridable Function Update(ByVal dataTable As Global.RiskkSvc.dsSDFCommon.aaDORDAVIOCurrencySdfDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataSet As Global.DordeLor.dsSDFCommon) As Integer
+        Public Overridable Function Update(ByVal dataSet As Global.RiskkSvc.dsSDFCommon) As Integer
             Return Me.Adapter.Update(dataSet, "aaDORDAVIOCurrencySdf")
         End Function
         

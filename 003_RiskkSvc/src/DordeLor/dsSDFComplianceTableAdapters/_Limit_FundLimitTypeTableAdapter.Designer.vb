@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordeLor.dsSDFComplianceTableAdapters
+Namespace RiskkSvc.dsSDFComplianceTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace DordeLor.dsSDFComplianceTableAdapters
+Namespace RiskkSvc.dsSDFComplianceTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace DordeLor.dsSDFDerTableAdapters
+Namespace RiskkSvc.dsSDFDerTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace DordeLor.dsSDFEquityTableAdapters
+Namespace RiskkSvc.dsSDFEquityTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

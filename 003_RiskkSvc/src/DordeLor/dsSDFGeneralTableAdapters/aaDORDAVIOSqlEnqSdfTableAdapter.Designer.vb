@@ -1,4 +1,4 @@
-Namespace DordeLor.dsSDFGeneralTableAdapters
+Namespace RiskkSvc.dsSDFGeneralTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace DordeLor.dsSDFRateRefTableAdapters
+Namespace RiskkSvc.dsSDFRateRefTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

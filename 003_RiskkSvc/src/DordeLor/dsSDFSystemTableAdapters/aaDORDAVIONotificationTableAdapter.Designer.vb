@@ -1,4 +1,4 @@
-Namespace DordeLor.dsSDFSystemTableAdapters
+Namespace RiskkSvc.dsSDFSystemTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

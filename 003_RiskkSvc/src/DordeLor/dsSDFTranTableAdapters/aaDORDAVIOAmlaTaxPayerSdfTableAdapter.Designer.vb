@@ -1,4 +1,4 @@
-Namespace DordeLor.dsSDFTranTableAdapters
+Namespace RiskkSvc.dsSDFTranTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

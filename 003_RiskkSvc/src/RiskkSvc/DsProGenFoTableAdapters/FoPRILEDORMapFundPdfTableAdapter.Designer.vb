@@ -182,7 +182,7 @@ Namespace RiskkSvc.DsProGenFoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection
-            Me._connection.ConnectionString = Global.My.MySettings.Default.NewRiskkNetConnectionString1
+            Me._connection.ConnectionString = Global.My.MySettings.Default.NewFendarenNetConnectionString1
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

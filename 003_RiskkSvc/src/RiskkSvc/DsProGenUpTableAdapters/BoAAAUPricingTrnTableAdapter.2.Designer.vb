@@ -23,33 +23,33 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(0).CommandText = "SELECT BoAAAUPricingTrn.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     BoAAAUPricingTrn"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(1).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(1).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(1).CommandText = "DELETE FROM BoAAAUPricingTrn"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  (qValDate = @Original_qValDate"& _ 
                 ") AND (qFundCode = @Original_qFundCode)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qFundCode", Global.System.Data.SqlDbType.NVarChar, 18, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(2).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(2).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(2).CommandText = "SELECT BoAAAUPricingTrn.* FROM BoAAAUPricingTrn WHERE (qValDate = @ValDate)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(3).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(3).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(3).CommandText = "SELECT BoAAAUPricingTrn.* FROM BoAAAUPricingTrn WHERE (qValDate = @ValDate) AND ("& _ 
                 "qFundCode = @FundCode)"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 18, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(4).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(4).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(4).CommandText = "SELECT BoAAAUPricingTrn.* FROM BoAAAUPricingTrn WHERE (LastValDate = @LstValDate)"& _ 
                 " AND (qFundCode = @FundCode)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LstValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "LastValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 18, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(5).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(5).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(5).CommandText = "SELECT BoAAAUPricingTrn.* FROM BoAAAUPricingTrn WHERE (RefFundCode = @FundCode) A"& _ 
                 "ND (qValDate = @ValDate) AND (CloseFlag LIKE @CloseFlag) AND (UPMethod = 2 OR UP"& _ 
                 "Method = 4) AND (qFundCode <> RefFundCode)"
@@ -58,13 +58,13 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CloseFlag", Global.System.Data.SqlDbType.NVarChar, 5, Global.System.Data.ParameterDirection.Input, 0, 0, "CloseFlag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(6) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(6).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(6).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(6).CommandText = "dbo.sp_RptUPricingTrn"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(6).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(6).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 23, 3, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(7) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(7).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(7).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(7).CommandText = "Select CASE WHEN @TDate = @YDate THEN SUM(TDisri)  ELSE (SUM(TDisri) - SUM(YDistr"& _ 
                 "i)) END  as TotDistri From"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Select ISNULL(Case When TBDate = @TDate THEN Sum(D"& _ 
                 "ebitAmt+CreditAmt) ELSE 0 END,0) as TDisri,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       ISNULL(Case When TBDate = @"& _ 
@@ -76,7 +76,7 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(7).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(7).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@YDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(8) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(8).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(8).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(8).CommandText = "Select ISNULL(CASE WHEN (@TDate = @YDate) OR (@YDate<= dbo.fn_GetFinYearEnd(@FundC"& _ 
                 "ode,@YDate) AND @TDate > dbo.fn_GetFinYearEnd(@FundCode,@YDate) AND ISNULL(SUM(T"& _ 
                 "RE),0)<>ISNULL(SUM(YRE),0)) THEN SUM(TDisri)  ELS"& _ 
@@ -94,14 +94,14 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(8).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(8).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@YDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(9) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(9).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(9).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(9).CommandText = "dbo.pBoAAAUPricingTrnSelectLstValDate"
             Me._commandCollection(9).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(9).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(9).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CurDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 23, 3, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(9).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 15, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(10) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(10).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(10).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(10).CommandText = "dbo.pBoAAAUPricingTrnUpdateDynamic"
             Me._commandCollection(10).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(10).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -110,7 +110,7 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(10).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Fund", Global.System.Data.SqlDbType.NVarChar, 15, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(10).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Date", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 23, 3, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(11) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(11).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(11).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(11).CommandText = "UPDATE BoAAAUPricingTrn"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SET          MngFeeRate = @ManagementFee, TrusteeFeeRate = @TrusteeF"& _ 
                 "ee, CustodianFeeRate = @CustodianFee, BrokerageFeeRate = @BrokerageFee, OthCharg"& _ 
                 "es1Rate = @MngRebate, LicenseFeeRate = @LicensesFee"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  (qFundCode = @PFundCode) AND (qVal"& _ 
@@ -125,7 +125,7 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(11).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PFundCode", Global.System.Data.SqlDbType.NVarChar, 18, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._commandCollection(11).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._commandCollection(12) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(12).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewRiskkNetConnectionString1)
+            Me._commandCollection(12).Connection = New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.NewFendarenNetConnectionString1)
             Me._commandCollection(12).CommandText = "dbo.pBoAAAUPricingTrnUpdatePARM"
             Me._commandCollection(12).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(12).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

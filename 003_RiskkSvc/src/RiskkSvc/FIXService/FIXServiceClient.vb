@@ -11,8 +11,8 @@ Namespace RiskkSvc.FIXService
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
     Public Class FIXServiceClient
-        Inherits System.ServiceModel.ClientBase(Of RiskkSvc.FIXService.IFIXService)
-        Implements RiskkSvc.FIXService.IFIXService
+        Inherits System.ServiceModel.ClientBase(Of Global.RiskkSvc.FIXService.IFIXService)
+        Implements Global.RiskkSvc.FIXService.IFIXService
         
         ''' <summary>
         ''' The constructors pass their arguments unchanged to the matching ClientBase overloads. A
@@ -42,7 +42,7 @@ Namespace RiskkSvc.FIXService
         ''' Returns the remote result. After a fault the channel cannot be reused, and a new client
         ''' is needed.
         ''' </summary>
-        Public Function CheckConnection() As Boolean Implements RiskkSvc.FIXService.IFIXService.CheckConnection
+        Public Function CheckConnection() As Boolean Implements Global.RiskkSvc.FIXService.IFIXService.CheckConnection
             Return MyBase.Channel.CheckConnection
         End Function
         
@@ -50,7 +50,7 @@ Namespace RiskkSvc.FIXService
         ''' All fifteen arguments go over in the same order, and the string returned is whatever the
         ''' remote service sends back.
         ''' </summary>
-        Public Function NewOrderRequest(ByVal v_sOrderRefID As String, ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String, ByVal v_sFundCode As String, ByVal v_StockCode As String, ByVal v_sCurrCode As String, ByVal v_dOrderQty As Double, ByVal v_dOrderPrice As Double, ByVal v_sBrokerCode As String, ByVal v_sAccount As String, ByVal v_sHandInst As String, ByVal v_sIDSource As String, ByVal v_cOrdType As Char, ByVal v_sSettCurr As String, ByVal v_sSecureExchg As String) As String Implements RiskkSvc.FIXService.IFIXService.NewOrderRequest
+        Public Function NewOrderRequest(ByVal v_sOrderRefID As String, ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String, ByVal v_sFundCode As String, ByVal v_StockCode As String, ByVal v_sCurrCode As String, ByVal v_dOrderQty As Double, ByVal v_dOrderPrice As Double, ByVal v_sBrokerCode As String, ByVal v_sAccount As String, ByVal v_sHandInst As String, ByVal v_sIDSource As String, ByVal v_cOrdType As Char, ByVal v_sSettCurr As String, ByVal v_sSecureExchg As String) As String Implements Global.RiskkSvc.FIXService.IFIXService.NewOrderRequest
             Return MyBase.Channel.NewOrderRequest(v_sOrderRefID, v_dtTradeDate, v_sTrnCode, v_sFundCode, v_StockCode, v_sCurrCode, v_dOrderQty, v_dOrderPrice, v_sBrokerCode, v_sAccount, v_sHandInst, v_sIDSource, v_cOrdType, v_sSettCurr, v_sSecureExchg)
         End Function
     End Class

@@ -471,7 +471,7 @@ Namespace RiskkSvc.dsProBndFoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.NewRiskkNetConnectionStringAdmin
+            Me._connection.ConnectionString = My.MySettings.Default.NewFendarenNetConnectionStringAdmin
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
