@@ -2,7 +2,7 @@ Imports ValmeLor.BO
 Imports ValmeLor.Constant
 Imports ValmeLor.Check
 Imports ValmeLor.Common
-Imports DsProGenBo
+Imports RiskkSvc.DsProGenBo
 Imports System.ServiceModel
 Namespace RiskkSvc
 ''' <summary>

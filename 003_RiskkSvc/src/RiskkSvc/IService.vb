@@ -1,8 +1,8 @@
 Imports System.ServiceModel
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF
-Imports DsProGenFo
-Imports dsSDFSystem
-Imports dsProBndFo
+Imports RiskkSvc.DsProGenFo
+Imports RiskkSvc.dsSDFSystem
+Imports RiskkSvc.dsProBndFo
 
 Namespace RiskkSvc
     ''' <summary>
