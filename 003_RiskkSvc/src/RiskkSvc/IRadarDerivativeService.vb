@@ -4,12 +4,12 @@ Imports CALDANOProProject.DAL
 Imports System.ServiceModel
 Imports System.Transactions
 Imports DSProDev
-Imports DSProDevBo
+Imports RiskkSvc.DsProDevBo
 Imports DSProDevT25
 Imports DevExpress.Spreadsheet
 Imports System.Math
 Imports WeknowUdont
-Imports DsProDevFo
+Imports RiskkSvc.DsProDevFo
 Imports ValmeLor.Templates.HtmlEmail
 Imports ValmeLor.Managers.EmailHandler
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF

@@ -4,7 +4,7 @@ Imports CALDANOProProject.DAL
 Imports System.ServiceModel
 Imports System.Transactions
 Imports DSProLon
-Imports DSProLonBo
+Imports RiskkSvc.DSProLonBo
 Imports DSProLonT25
 Imports DevExpress.Spreadsheet
 Imports System.Math

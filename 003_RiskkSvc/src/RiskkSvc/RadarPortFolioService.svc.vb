@@ -1230,11 +1230,10 @@ Public Class RadarPortFolioService
     End Sub
 
     ''' <summary>
-    ''' This method implements no interface member, so it is callable only in-process, not over the
-    ''' service. The typed result is converted into a plain DataTable named "IRSHoldingwithLimit"
-    ''' before ClassIRS adds limit columns with mode "S" and the limit flag off.
+    ''' The typed result is converted into a plain DataTable named "IRSHoldingwithLimit" before
+    ''' ClassIRS adds limit columns with mode "S" and the limit flag off.
     ''' </summary>
-    Public Function LoadIRSHoldingbyStock(v_sStockCode As String, v_sStockCurr As String, v_dtAccDate As Date, v_iRange As Integer) As DataTable
+    Public Function LoadIRSHoldingbyStock(v_sStockCode As String, v_sStockCurr As String, v_dtAccDate As Date, v_iRange As Integer) As DataTable Implements IRadarPortFolioService.LoadIRSHoldingbyStock
 
         Dim dtHst As New DsProGenBo.pvBoDORDAVIOPositionMstHstSelectCurrentIRSHoldingbyStockDataTable
         Dim da As New DsProGenBoTableAdapters.pvBoDORDAVIOPositionMstHstSelectCurrentIRSHoldingbyStockTableAdapter
@@ -1254,10 +1253,9 @@ Public Class RadarPortFolioService
     End Function
 
     ''' <summary>
-    ''' This method fulfils the contract member IRSDataTablewithLimit under a different local name,
-    ''' so clients call it by the interface name.
+    ''' Adds the limit columns through ClassIRS.IRSDataTablewithLimit.
     ''' </summary>
-    Public Sub IRSDTwithLimit(ByRef v_DT As DataTable, v_sStockCode As String, v_sStockCurr As String, v_sTrnMode As String, v_iRange As Integer, v_dtTradeDate As Date, Optional ov_bLimit As Boolean = True) Implements IRadarPortFolioService.IRSDataTablewithLimit
+    Public Sub IRSDTwithLimit(ByRef v_DT As DataTable, v_sStockCode As String, v_sStockCurr As String, v_sTrnMode As String, v_iRange As Integer, v_dtTradeDate As Date, Optional ov_bLimit As Boolean = True) Implements IRadarPortFolioService.IRSDTwithLimit
         Dim clsIRS As New ClassIRS
         clsIRS.IRSDataTablewithLimit(v_DT, v_sStockCode, v_sTrnMode, v_iRange, v_dtTradeDate, v_sStockCurr, ov_bLimit)
     End Sub

@@ -106,10 +106,9 @@ Public Class SDFSODEODService
 
 #Region "PriceUpload"
     ''' <summary>
-    ''' This is not part of ISDFSODEODService, so only code inside the service can reach it. The
-    ''' integer filters default to 0 and are passed to the query as 0, not as null.
+    ''' The integer filters default to 0 and are passed to the query as 0, not as null.
     ''' </summary>
-    Public Function GetPriceUploadSettingByCommonCriteria(Optional v_sFuncName As String = Nothing, Optional v_sPath As String = Nothing, Optional v_iCycle As Integer = 0, Optional v_sProcess As Integer = 0, Optional v_iSequence As Integer = 0, Optional v_iUseFlag As Integer = 0, Optional v_iInActive As Integer = 0, Optional v_dtLastUploadDate As Date = Nothing) As dsSDFSODEOD.aaDORDAVIOPriceUploadSdfDataTable
+    Public Function GetPriceUploadSettingByCommonCriteria(Optional v_sFuncName As String = Nothing, Optional v_sPath As String = Nothing, Optional v_iCycle As Integer = 0, Optional v_sProcess As Integer = 0, Optional v_iSequence As Integer = 0, Optional v_iUseFlag As Integer = 0, Optional v_iInActive As Integer = 0, Optional v_dtLastUploadDate As Date = Nothing) As dsSDFSODEOD.aaDORDAVIOPriceUploadSdfDataTable Implements ISDFSODEODService.GetPriceUploadSettingByCommonCriteria
         Dim _taScript As New dsSDFSODEODTableAdapters.aaDORDAVIOPriceUploadSdfTableAdapter
         Dim _dtMasterAcct As New dsSDFSODEOD.aaDORDAVIOPriceUploadSdfDataTable
         Dim _dtLastUploadDate As Date?

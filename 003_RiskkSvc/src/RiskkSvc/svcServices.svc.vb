@@ -426,7 +426,7 @@ Public Class UtilityService
         Return RiskkUtility.GetAgencyCurrCloseDate()
     End Function
 
-    Public Function GenerateMaybankCustodyClientOnBoardingFile(startDate As Date, endDate As Date) As Boolean Implements IUtilityService.GenerateMaybankCustodyClientOnBoardingFile
+    Public Function GenerateMaybankCustodyClientOnBoardingFile(startDate As Date, endDate As Date) As Boolean Implements IUtilityService.GenerateValnenixCustodyClientOnBoardingFile
         Return ClassIntegration.GenerateMaybankCustodyClientOnBoardingFile(startDate, endDate)
 
     End Function
