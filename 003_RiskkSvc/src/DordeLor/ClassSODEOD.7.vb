@@ -42,7 +42,7 @@ Partial Public Class ClassSODEOD
         Dim dtNow As Date = G_dtSysNow()
 
         For i As Integer = 0 To dsLNKTran.Rows.Count - 1
-            Dim drLNKTran As Global.DsProDevFo.FoLnkPositionTrnRow
+            Dim drLNKTran As Global.RiskkSvc.DsProDevFo.FoLnkPositionTrnRow
             drLNKTran = dsLNKTran(i)
 
             ' Each trade is read again by its ID into its own table, so the status update below

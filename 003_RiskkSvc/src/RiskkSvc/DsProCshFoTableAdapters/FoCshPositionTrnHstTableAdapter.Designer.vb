@@ -1,0 +1,198 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RiskkSvc.DsProCshFoTableAdapters
+
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class FoCshPositionTrnHstTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+
+        Private _clearBeforeFill As Boolean
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "FoCshPositionTrnHst"
+            tableMapping.ColumnMappings.Add("qCshType", "qCshType")
+            tableMapping.ColumnMappings.Add("Tenor", "Tenor")
+            tableMapping.ColumnMappings.Add("InterestRM", "InterestRM")
+            tableMapping.ColumnMappings.Add("qOrderBreachID", "qOrderBreachID")
+            tableMapping.ColumnMappings.Add("KeyInBy", "KeyInBy")
+            tableMapping.ColumnMappings.Add("FoCshAccruedValuation", "FoCshAccruedValuation")
+            tableMapping.ColumnMappings.Add("qStockCode", "qStockCode")
+            tableMapping.ColumnMappings.Add("TradeDate", "TradeDate")
+            tableMapping.ColumnMappings.Add("Remarks", "Remarks")
+            tableMapping.ColumnMappings.Add("qTranMethod", "qTranMethod")
+            tableMapping.ColumnMappings.Add("FaceValue", "FaceValue")
+            tableMapping.ColumnMappings.Add("Uploaded", "Uploaded")
+            tableMapping.ColumnMappings.Add("DealerKeyInBy", "DealerKeyInBy")
+            tableMapping.ColumnMappings.Add("FIDealer", "FIDealer")
+            tableMapping.ColumnMappings.Add("MaturityPrinciple", "MaturityPrinciple")
+            tableMapping.ColumnMappings.Add("qCPCode", "qCPCode")
+            tableMapping.ColumnMappings.Add("qFundCode", "qFundCode")
+            tableMapping.ColumnMappings.Add("Cost", "Cost")
+            tableMapping.ColumnMappings.Add("ValueDate", "ValueDate")
+            tableMapping.ColumnMappings.Add("SettleGroup", "SettleGroup")
+            tableMapping.ColumnMappings.Add("PayDate", "PayDate")
+            tableMapping.ColumnMappings.Add("qTrnCode", "qTrnCode")
+            tableMapping.ColumnMappings.Add("Rate", "Rate")
+            tableMapping.ColumnMappings.Add("ErrDesc", "ErrDesc")
+            tableMapping.ColumnMappings.Add("RolloverFlag", "RolloverFlag")
+            tableMapping.ColumnMappings.Add("qCshTrnID", "qCshTrnID")
+            tableMapping.ColumnMappings.Add("ExchgRateSF", "ExchgRateSF")
+            tableMapping.ColumnMappings.Add("MaturityDate", "MaturityDate")
+            tableMapping.ColumnMappings.Add("Proceed", "Proceed")
+            tableMapping.ColumnMappings.Add("CustodianCode", "CustodianCode")
+            tableMapping.ColumnMappings.Add("SettCurrency", "SettCurrency")
+            tableMapping.ColumnMappings.Add("HistoryDate", "HistoryDate")
+            tableMapping.ColumnMappings.Add("OmgeoFlag", "OmgeoFlag")
+            tableMapping.ColumnMappings.Add("KeyInDate", "KeyInDate")
+            tableMapping.ColumnMappings.Add("LiquidityProceed", "LiquidityProceed")
+            tableMapping.ColumnMappings.Add("SourceBankAccNo", "SourceBankAccNo")
+            tableMapping.ColumnMappings.Add("CustodianFee", "CustodianFee")
+            tableMapping.ColumnMappings.Add("DealerKeyInDate", "DealerKeyInDate")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.My.MySettings.Default.NORROTORConnectionString
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT * FROM FoCshPositionTrnHst"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT COUNT(*) FROM FoCshPositionTrnHst WHERE Cycle = @Cycle AND BizDate = @BizDate AND Name = @Name"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Name", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overridable Function ArchFoCshPosTrn(ByVal Cycle As Integer, ByVal BizDate As Date, ByVal Name As String) As Object
+            Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
+            command.Parameters(0).Value = CType(Cycle,Integer)
+            command.Parameters(1).Value = CType(BizDate,Date)
+            If (Name Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(Name,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open) _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Object
+            Try
+                returnValue = command.ExecuteScalar
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            If ((returnValue Is Nothing) _
+                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                Return Nothing
+            Else
+                Return returnValue
+            End If
+        End Function
+    End Class
+End Namespace

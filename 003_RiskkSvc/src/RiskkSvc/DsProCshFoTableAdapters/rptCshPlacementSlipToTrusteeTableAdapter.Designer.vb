@@ -1,0 +1,219 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RiskkSvc.DsProCshFoTableAdapters
+
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class rptCshPlacementSlipToTrusteeTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+
+        Private _clearBeforeFill As Boolean
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "rptCshPlacementSlipToTrustee"
+            tableMapping.ColumnMappings.Add("LiquidityProceed", "LiquidityProceed")
+            tableMapping.ColumnMappings.Add("Adjustment", "Adjustment")
+            tableMapping.ColumnMappings.Add("CPStateName", "CPStateName")
+            tableMapping.ColumnMappings.Add("MaturityDate", "MaturityDate")
+            tableMapping.ColumnMappings.Add("Proceed", "Proceed")
+            tableMapping.ColumnMappings.Add("FaceValue", "FaceValue")
+            tableMapping.ColumnMappings.Add("PrintPageFlag", "PrintPageFlag")
+            tableMapping.ColumnMappings.Add("SourceBankCode", "SourceBankCode")
+            tableMapping.ColumnMappings.Add("CPAccNo", "CPAccNo")
+            tableMapping.ColumnMappings.Add("Tenor", "Tenor")
+            tableMapping.ColumnMappings.Add("CPName", "CPName")
+            tableMapping.ColumnMappings.Add("InterestRM", "InterestRM")
+            tableMapping.ColumnMappings.Add("TrusteeCode", "TrusteeCode")
+            tableMapping.ColumnMappings.Add("MaturityPrinciple", "MaturityPrinciple")
+            tableMapping.ColumnMappings.Add("qOrderBreachID", "qOrderBreachID")
+            tableMapping.ColumnMappings.Add("KeyInBy", "KeyInBy")
+            tableMapping.ColumnMappings.Add("qFundCode", "qFundCode")
+            tableMapping.ColumnMappings.Add("SourceBankAccNo", "SourceBankAccNo")
+            tableMapping.ColumnMappings.Add("SettCurrency", "SettCurrency")
+            tableMapping.ColumnMappings.Add("FundName", "FundName")
+            tableMapping.ColumnMappings.Add("qCshType", "qCshType")
+            tableMapping.ColumnMappings.Add("CPPostCode", "CPPostCode")
+            tableMapping.ColumnMappings.Add("qCPCode", "qCPCode")
+            tableMapping.ColumnMappings.Add("TradeDate", "TradeDate")
+            tableMapping.ColumnMappings.Add("TrusteeName", "TrusteeName")
+            tableMapping.ColumnMappings.Add("ValueDate", "ValueDate")
+            tableMapping.ColumnMappings.Add("PayDate", "PayDate")
+            tableMapping.ColumnMappings.Add("qTrnCode", "qTrnCode")
+            tableMapping.ColumnMappings.Add("Rate", "Rate")
+            tableMapping.ColumnMappings.Add("SettleGroup", "SettleGroup")
+            tableMapping.ColumnMappings.Add("TrusteePostCode", "TrusteePostCode")
+            tableMapping.ColumnMappings.Add("qTranMethod", "qTranMethod")
+            tableMapping.ColumnMappings.Add("TrusteeAddress", "TrusteeAddress")
+            tableMapping.ColumnMappings.Add("Uploaded", "Uploaded")
+            tableMapping.ColumnMappings.Add("TrusteeCityName", "TrusteeCityName")
+            tableMapping.ColumnMappings.Add("FIDealer", "FIDealer")
+            tableMapping.ColumnMappings.Add("DealerKeyInDate", "DealerKeyInDate")
+            tableMapping.ColumnMappings.Add("CPAddress", "CPAddress")
+            tableMapping.ColumnMappings.Add("TrusteeStateName", "TrusteeStateName")
+            tableMapping.ColumnMappings.Add("CustodianCode", "CustodianCode")
+            tableMapping.ColumnMappings.Add("qCshTrnID", "qCshTrnID")
+            tableMapping.ColumnMappings.Add("ExchgRateSF", "ExchgRateSF")
+            tableMapping.ColumnMappings.Add("Cost", "Cost")
+            tableMapping.ColumnMappings.Add("CPCityName", "CPCityName")
+            tableMapping.ColumnMappings.Add("CshTypeDesc", "CshTypeDesc")
+            tableMapping.ColumnMappings.Add("DealerKeyInBy", "DealerKeyInBy")
+            tableMapping.ColumnMappings.Add("KeyInDate", "KeyInDate")
+            tableMapping.ColumnMappings.Add("ErrDesc", "ErrDesc")
+            tableMapping.ColumnMappings.Add("PlaceFlag", "PlaceFlag")
+            tableMapping.ColumnMappings.Add("CPContactPerson", "CPContactPerson")
+            tableMapping.ColumnMappings.Add("CustodianFee", "CustodianFee")
+            tableMapping.ColumnMappings.Add("qStockCode", "qStockCode")
+            tableMapping.ColumnMappings.Add("RolloverFlag", "RolloverFlag")
+            tableMapping.ColumnMappings.Add("TrusteeContactCP", "TrusteeContactCP")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.My.MySettings.Default.NORROTORConnectionString
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT * FROM rptCshPlacementSlipToTrustee"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT * FROM rptCshPlacementSlipToTrustee WHERE Trustee = @Trustee AND qCPCode = @qCPCode AND g_CompanyID = @g_CompanyID AND PrintPage = @PrintPage AND UTFlag = @UTFlag"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Trustee", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCPCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCPCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@g_CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PrintPage", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UTFlag", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData(ByVal Trustee As String, ByVal qCPCode As String, ByVal g_CompanyID As String, ByVal PrintPage As String, ByVal UTFlag As String) As DsProCshFo.rptCshPlacementSlipToTrusteeDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (Trustee Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(Trustee,String)
+            End If
+            If (qCPCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(qCPCode,String)
+            End If
+            If (g_CompanyID Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(g_CompanyID,String)
+            End If
+            If (PrintPage Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(PrintPage,String)
+            End If
+            If (UTFlag Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(UTFlag,String)
+            End If
+            Dim dataTable As DsProCshFo.rptCshPlacementSlipToTrusteeDataTable = New DsProCshFo.rptCshPlacementSlipToTrusteeDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+    End Class
+End Namespace
