@@ -148,28 +148,28 @@ Namespace RiskkSvc.dsSDFTranTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataTable As dsSDFTran.aaDORDAVIOAmlaPrincipalSdfDataTable) As Integer
+        Public Overloads Overridable Function Update(ByVal dataTable As dsSDFTran.aaDORDAVIOAmlaPrincipalSdfDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataSet As dsSDFTran) As Integer
+        Public Overloads Overridable Function Update(ByVal dataSet As dsSDFTran) As Integer
             Return Me.Adapter.Update(dataSet, "aaDORDAVIOAmlaPrincipalSdf")
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(dataRows)
         End Function
 
