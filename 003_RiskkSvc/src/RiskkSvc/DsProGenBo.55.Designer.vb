@@ -2084,7 +2084,7 @@ Partial Public Class DsProGenBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnUnitCheck = New Global.System.Data.DataColumn("UnitCheck", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitCheck = New Global.System.Data.DataColumn("UnitCheck", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitCheck)
             Me.columnDebitGL = New Global.System.Data.DataColumn("DebitGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDebitGL)
@@ -2131,10 +2131,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitCheck() As String
+        Public Property UnitCheck() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablespTransferFXGains.UnitCheckColumn),String)
+                    Return CType(Me(Me.tablespTransferFXGains.UnitCheckColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitCheck' in table 'spTransferFXGains' is DBNull.", e)
                 End Try

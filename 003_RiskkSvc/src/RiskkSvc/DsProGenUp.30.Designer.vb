@@ -2517,9 +2517,9 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnUnitFrom)
             Me.columnUnitTo = New Global.System.Data.DataColumn("UnitTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitTo)
-            Me.columnAmountFrom = New Global.System.Data.DataColumn("AmountFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmountFrom = New Global.System.Data.DataColumn("AmountFrom", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmountFrom)
-            Me.columnAmountTo = New Global.System.Data.DataColumn("AmountTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmountTo = New Global.System.Data.DataColumn("AmountTo", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmountTo)
             Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
@@ -2684,10 +2684,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AmountFrom() As String
+        Public Property AmountFrom() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.AmountFromColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.AmountFromColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AmountFrom' in table 'BoAAAUPricingSwitchTrn' is DBNull.", e)
                 End Try
@@ -2699,10 +2699,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AmountTo() As String
+        Public Property AmountTo() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.AmountToColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.AmountToColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AmountTo' in table 'BoAAAUPricingSwitchTrn' is DBNull.", e)
                 End Try
@@ -12761,47 +12761,47 @@ Partial Public Class DsProGenUp
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnManagementFee = New Global.System.Data.DataColumn("ManagementFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnManagementFee = New Global.System.Data.DataColumn("ManagementFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnManagementFee)
-            Me.columnTrusteeFee = New Global.System.Data.DataColumn("TrusteeFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTrusteeFee = New Global.System.Data.DataColumn("TrusteeFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTrusteeFee)
-            Me.columnAuditorFee = New Global.System.Data.DataColumn("AuditorFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAuditorFee = New Global.System.Data.DataColumn("AuditorFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAuditorFee)
-            Me.columnCustodianFee = New Global.System.Data.DataColumn("CustodianFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCustodianFee = New Global.System.Data.DataColumn("CustodianFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustodianFee)
-            Me.columnBrokerageFee = New Global.System.Data.DataColumn("BrokerageFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBrokerageFee = New Global.System.Data.DataColumn("BrokerageFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBrokerageFee)
-            Me.columnMngRebate = New Global.System.Data.DataColumn("MngRebate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMngRebate = New Global.System.Data.DataColumn("MngRebate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMngRebate)
-            Me.columnOneDayCustodianFee = New Global.System.Data.DataColumn("OneDayCustodianFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOneDayCustodianFee = New Global.System.Data.DataColumn("OneDayCustodianFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOneDayCustodianFee)
-            Me.columnOneDayMngRebate = New Global.System.Data.DataColumn("OneDayMngRebate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOneDayMngRebate = New Global.System.Data.DataColumn("OneDayMngRebate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOneDayMngRebate)
-            Me.columnOneDayBrokerageFee = New Global.System.Data.DataColumn("OneDayBrokerageFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOneDayBrokerageFee = New Global.System.Data.DataColumn("OneDayBrokerageFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOneDayBrokerageFee)
-            Me.columnOthCharges1Fee = New Global.System.Data.DataColumn("OthCharges1Fee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOthCharges1Fee = New Global.System.Data.DataColumn("OthCharges1Fee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOthCharges1Fee)
-            Me.columnOthCharges2Fee = New Global.System.Data.DataColumn("OthCharges2Fee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOthCharges2Fee = New Global.System.Data.DataColumn("OthCharges2Fee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOthCharges2Fee)
-            Me.columnLicenseFee = New Global.System.Data.DataColumn("LicenseFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLicenseFee = New Global.System.Data.DataColumn("LicenseFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLicenseFee)
-            Me.columnGSTRevCharge = New Global.System.Data.DataColumn("GSTRevCharge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTRevCharge = New Global.System.Data.DataColumn("GSTRevCharge", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTRevCharge)
-            Me.columnGSTMngFee = New Global.System.Data.DataColumn("GSTMngFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTMngFee = New Global.System.Data.DataColumn("GSTMngFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTMngFee)
-            Me.columnGSTTrusteeFee = New Global.System.Data.DataColumn("GSTTrusteeFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTTrusteeFee = New Global.System.Data.DataColumn("GSTTrusteeFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTTrusteeFee)
-            Me.columnGSTAuditorFee = New Global.System.Data.DataColumn("GSTAuditorFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTAuditorFee = New Global.System.Data.DataColumn("GSTAuditorFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTAuditorFee)
-            Me.columnGSTCustodianFee = New Global.System.Data.DataColumn("GSTCustodianFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTCustodianFee = New Global.System.Data.DataColumn("GSTCustodianFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTCustodianFee)
-            Me.columnGSTBrokerageFee = New Global.System.Data.DataColumn("GSTBrokerageFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTBrokerageFee = New Global.System.Data.DataColumn("GSTBrokerageFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTBrokerageFee)
-            Me.columnGSTOthCharges1 = New Global.System.Data.DataColumn("GSTOthCharges1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTOthCharges1 = New Global.System.Data.DataColumn("GSTOthCharges1", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTOthCharges1)
-            Me.columnGSTOthCharges2 = New Global.System.Data.DataColumn("GSTOthCharges2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTOthCharges2 = New Global.System.Data.DataColumn("GSTOthCharges2", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTOthCharges2)
-            Me.columnGSTLicensesFee = New Global.System.Data.DataColumn("GSTLicensesFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTLicensesFee = New Global.System.Data.DataColumn("GSTLicensesFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTLicensesFee)
         End Sub
         
@@ -12836,10 +12836,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ManagementFee() As String
+        Public Property ManagementFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.ManagementFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.ManagementFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ManagementFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12851,10 +12851,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TrusteeFee() As String
+        Public Property TrusteeFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.TrusteeFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.TrusteeFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TrusteeFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12866,10 +12866,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AuditorFee() As String
+        Public Property AuditorFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.AuditorFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.AuditorFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AuditorFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12881,10 +12881,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CustodianFee() As String
+        Public Property CustodianFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.CustodianFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.CustodianFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CustodianFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12896,10 +12896,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property BrokerageFee() As String
+        Public Property BrokerageFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.BrokerageFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.BrokerageFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'BrokerageFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12911,10 +12911,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MngRebate() As String
+        Public Property MngRebate() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.MngRebateColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.MngRebateColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MngRebate' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12926,10 +12926,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OneDayCustodianFee() As String
+        Public Property OneDayCustodianFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayCustodianFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayCustodianFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OneDayCustodianFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12941,10 +12941,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OneDayMngRebate() As String
+        Public Property OneDayMngRebate() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayMngRebateColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayMngRebateColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OneDayMngRebate' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12956,10 +12956,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OneDayBrokerageFee() As String
+        Public Property OneDayBrokerageFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayBrokerageFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayBrokerageFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OneDayBrokerageFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12971,10 +12971,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OthCharges1Fee() As String
+        Public Property OthCharges1Fee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OthCharges1FeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OthCharges1FeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OthCharges1Fee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -12986,10 +12986,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OthCharges2Fee() As String
+        Public Property OthCharges2Fee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OthCharges2FeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OthCharges2FeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OthCharges2Fee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13001,10 +13001,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property LicenseFee() As String
+        Public Property LicenseFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.LicenseFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.LicenseFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'LicenseFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13016,10 +13016,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTRevCharge() As String
+        Public Property GSTRevCharge() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTRevChargeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTRevChargeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTRevCharge' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13031,10 +13031,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTMngFee() As String
+        Public Property GSTMngFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTMngFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTMngFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTMngFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13046,10 +13046,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTTrusteeFee() As String
+        Public Property GSTTrusteeFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTTrusteeFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTTrusteeFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTTrusteeFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13061,10 +13061,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTAuditorFee() As String
+        Public Property GSTAuditorFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTAuditorFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTAuditorFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTAuditorFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13076,10 +13076,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTCustodianFee() As String
+        Public Property GSTCustodianFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTCustodianFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTCustodianFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTCustodianFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13091,10 +13091,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTBrokerageFee() As String
+        Public Property GSTBrokerageFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTBrokerageFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTBrokerageFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTBrokerageFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13106,10 +13106,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTOthCharges1() As String
+        Public Property GSTOthCharges1() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges1Column),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges1Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTOthCharges1' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13121,10 +13121,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTOthCharges2() As String
+        Public Property GSTOthCharges2() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges2Column),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges2Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTOthCharges2' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13136,10 +13136,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTLicensesFee() As String
+        Public Property GSTLicensesFee() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTLicensesFeeColumn),String)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTLicensesFeeColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTLicensesFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13301,11 +13301,11 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnRealInc)
             Me.columnUnRealInc = New Global.System.Data.DataColumn("UnRealInc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnRealInc)
-            Me.columnPermittedExpA = New Global.System.Data.DataColumn("PermittedExpA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPermittedExpA = New Global.System.Data.DataColumn("PermittedExpA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPermittedExpA)
             Me.columnTExp = New Global.System.Data.DataColumn("TExp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTExp)
-            Me.columnTInc = New Global.System.Data.DataColumn("TInc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTInc = New Global.System.Data.DataColumn("TInc", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTInc)
             Me.columnDivGain = New Global.System.Data.DataColumn("DivGain", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDivGain)
@@ -13313,23 +13313,23 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnTExit)
             Me.columnAllGainExcDiv = New Global.System.Data.DataColumn("AllGainExcDiv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAllGainExcDiv)
-            Me.columnAggreGrossInc = New Global.System.Data.DataColumn("AggreGrossInc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAggreGrossInc = New Global.System.Data.DataColumn("AggreGrossInc", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAggreGrossInc)
             Me.columnPermittedExp1 = New Global.System.Data.DataColumn("PermittedExp1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPermittedExp1)
             Me.columnPermittedExp2 = New Global.System.Data.DataColumn("PermittedExp2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPermittedExp2)
-            Me.columnTaxableIncome = New Global.System.Data.DataColumn("TaxableIncome", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTaxableIncome = New Global.System.Data.DataColumn("TaxableIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxableIncome)
             Me.columnTCumTaxTdy = New Global.System.Data.DataColumn("TCumTaxTdy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTCumTaxTdy)
             Me.columnTCumTaxYtdy = New Global.System.Data.DataColumn("TCumTaxYtdy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTCumTaxYtdy)
-            Me.columnTaxIncToday = New Global.System.Data.DataColumn("TaxIncToday", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTaxIncToday = New Global.System.Data.DataColumn("TaxIncToday", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxIncToday)
             Me.columnTCumDefYtdy = New Global.System.Data.DataColumn("TCumDefYtdy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTCumDefYtdy)
-            Me.columnTaxDefToday = New Global.System.Data.DataColumn("TaxDefToday", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTaxDefToday = New Global.System.Data.DataColumn("TaxDefToday", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxDefToday)
         End Sub
         
@@ -13433,10 +13433,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PermittedExpA() As String
+        Public Property PermittedExpA() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_UPCalcTax.PermittedExpAColumn),String)
+                    Return CType(Me(Me.tablesp_UPCalcTax.PermittedExpAColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PermittedExpA' in table 'sp_UPCalcTax' is DBNull.", e)
                 End Try
@@ -13448,10 +13448,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TInc() As String
+        Public Property TInc() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_UPCalcTax.TIncColumn),String)
+                    Return CType(Me(Me.tablesp_UPCalcTax.TIncColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TInc' in table 'sp_UPCalcTax' is DBNull.", e)
                 End Try
@@ -13463,10 +13463,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AggreGrossInc() As String
+        Public Property AggreGrossInc() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_UPCalcTax.AggreGrossIncColumn),String)
+                    Return CType(Me(Me.tablesp_UPCalcTax.AggreGrossIncColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AggreGrossInc' in table 'sp_UPCalcTax' is DBNull.", e)
                 End Try
@@ -13478,10 +13478,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TaxableIncome() As String
+        Public Property TaxableIncome() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_UPCalcTax.TaxableIncomeColumn),String)
+                    Return CType(Me(Me.tablesp_UPCalcTax.TaxableIncomeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TaxableIncome' in table 'sp_UPCalcTax' is DBNull.", e)
                 End Try
@@ -13493,10 +13493,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TaxIncToday() As String
+        Public Property TaxIncToday() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_UPCalcTax.TaxIncTodayColumn),String)
+                    Return CType(Me(Me.tablesp_UPCalcTax.TaxIncTodayColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TaxIncToday' in table 'sp_UPCalcTax' is DBNull.", e)
                 End Try
@@ -13508,10 +13508,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TaxDefToday() As String
+        Public Property TaxDefToday() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_UPCalcTax.TaxDefTodayColumn),String)
+                    Return CType(Me(Me.tablesp_UPCalcTax.TaxDefTodayColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TaxDefToday' in table 'sp_UPCalcTax' is DBNull.", e)
                 End Try

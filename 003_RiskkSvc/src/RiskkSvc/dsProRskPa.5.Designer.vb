@@ -1678,11 +1678,11 @@ Partial Public Class dsProRskPa
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnValueDate = New Global.System.Data.DataColumn("ValueDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnValueDate = New Global.System.Data.DataColumn("ValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValueDate)
             Me.columnqBenchmarkCode = New Global.System.Data.DataColumn("qBenchmarkCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBenchmarkCode)
-            Me.columnTenorYr = New Global.System.Data.DataColumn("TenorYr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTenorYr = New Global.System.Data.DataColumn("TenorYr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTenorYr)
             Me.columnYield = New Global.System.Data.DataColumn("Yield", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYield)

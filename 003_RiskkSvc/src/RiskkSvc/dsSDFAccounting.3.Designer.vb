@@ -6207,7 +6207,7 @@ Partial Public Class dsSDFAccounting
             MyBase.Columns.Add(Me.columnAccDate)
             Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCurrencyCode)
-            Me.columnJouFlag = New Global.System.Data.DataColumn("JouFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnJouFlag = New Global.System.Data.DataColumn("JouFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJouFlag)
         End Sub
         
@@ -6412,10 +6412,10 @@ Partial Public Class dsSDFAccounting
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property JouFlag() As String
+        Public Property JouFlag() As Integer
             Get
                 Try
-                    Return CType(Me(Me.tablespCreateFeeAccrualJournal.JouFlagColumn),String)
+                    Return CType(Me(Me.tablespCreateFeeAccrualJournal.JouFlagColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'JouFlag' in table 'spCreateFeeAccrualJournal' is DBNull.", e)
                 End Try

@@ -1028,5 +1028,45 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                 Return CType(returnValue,Object)
             End If
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByCorpHoldingByStock(ByVal SourceDate As Global.System.Nullable(Of Date), ByVal CorpStockCode As String, ByVal Cycle As Global.System.Nullable(Of Integer), ByVal bTBasis As Global.System.Nullable(Of Integer)) As DsProGenBo.BoDORDAVIOPositionMstHstDataTable
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand()
+            command.Connection = Me.Connection
+            command.Transaction = Me._transaction
+            command.CommandText = "dbo.pBoDORDAVIOPositionMstHstSelectByCorpHoldingByStock"
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SourceDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CorpStockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@bTBasis", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me.Adapter.SelectCommand = command
+            If (SourceDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(SourceDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (CorpStockCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(CorpStockCode,String)
+            End If
+            If (Cycle.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(Cycle.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
+            End If
+            If (bTBasis.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(bTBasis.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionMstHstDataTable = New DsProGenBo.BoDORDAVIOPositionMstHstDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
     End Class
 End Namespace

@@ -1015,5 +1015,249 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                 Return New Global.System.Nullable(Of Decimal)(CType(returnValue,Decimal))
             End If
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByCycleEvtDecID(ByVal EvtDecID As String, ByVal CloseCycle As Global.System.Nullable(Of Integer)) As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand()
+            command.Connection = Me.Connection
+            command.Transaction = Me._transaction
+            command.CommandText = "dbo.pBoDORDAVIOPositionTrnSelectByCycleEvtDecID"
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EvtDecID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CloseCycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me.Adapter.SelectCommand = command
+            If (EvtDecID Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(EvtDecID,String)
+            End If
+            If (CloseCycle.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(CloseCycle.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionTrnDataTable = New DsProGenBo.BoDORDAVIOPositionTrnDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal sCPCode As String, ByVal TradeDate As Global.System.Nullable(Of Date), ByVal TrnCode As String) As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand()
+            command.Connection = Me.Connection
+            command.Transaction = Me._transaction
+            command.CommandText = "dbo.pBoDORDAVIOPositionTrnSelectByFund_Stock_CP_TradeDate_TrnCode"
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@sCPCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TrnCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me.Adapter.SelectCommand = command
+            If (FundCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(FundCode,String)
+            End If
+            If (StockCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(StockCode,String)
+            End If
+            If (sCPCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(sCPCode,String)
+            End If
+            If (TradeDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(TradeDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            If (TrnCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(TrnCode,String)
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionTrnDataTable = New DsProGenBo.BoDORDAVIOPositionTrnDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByPurchaseDate_ContraTrade(ByVal FundCode As String, ByVal StockCode As String, ByVal sCPCode As String, ByVal PurchaseDate As Global.System.Nullable(Of Date), ByVal TradeDate As Global.System.Nullable(Of Date)) As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand()
+            command.Connection = Me.Connection
+            command.Transaction = Me._transaction
+            command.CommandText = "dbo.pBoDORDAVIOPositionTrnSelectByPurchaseDate_ContraTrade"
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@sCPCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PurchaseDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me.Adapter.SelectCommand = command
+            If (FundCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(FundCode,String)
+            End If
+            If (StockCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(StockCode,String)
+            End If
+            If (sCPCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(sCPCode,String)
+            End If
+            If (PurchaseDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(PurchaseDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            If (TradeDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(TradeDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionTrnDataTable = New DsProGenBo.BoDORDAVIOPositionTrnDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByTradeDateCP_EQTSBL(ByVal TradeDate As Global.System.Nullable(Of Date), ByVal sCPCode As String) As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand()
+            command.Connection = Me.Connection
+            command.Transaction = Me._transaction
+            command.CommandText = "dbo.pBoDORDAVIOPositionTrnSelectByTradeDateCP_EQTSBL"
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@sCPCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me.Adapter.SelectCommand = command
+            If (TradeDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(TradeDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (sCPCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(sCPCode,String)
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionTrnDataTable = New DsProGenBo.BoDORDAVIOPositionTrnDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataBySBLOutstanding(ByVal BizDate As Global.System.Nullable(Of Date), ByVal StockCode As String, ByVal FundCode As String) As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand()
+            command.Connection = Me.Connection
+            command.Transaction = Me._transaction
+            command.CommandText = "dbo.pBoDORDAVIOPositionTrnSelectBySBLOutstanding"
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me.Adapter.SelectCommand = command
+            If (BizDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(BizDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (StockCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(StockCode,String)
+            End If
+            If (FundCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(FundCode,String)
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionTrnDataTable = New DsProGenBo.BoDORDAVIOPositionTrnDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByFundNStockNAccDTNProdNTrnCode(ByVal CompanyID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal AccDate As Global.System.Nullable(Of Date), ByVal ProdType As String, ByVal TrnCode As String) As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(13)
+            If (CompanyID Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(CompanyID,String)
+            End If
+            If (FundCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(FundCode,String)
+            End If
+            If (StockCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(StockCode,String)
+            End If
+            If (AccDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(AccDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
+            End If
+            If (ProdType Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(ProdType,String)
+            End If
+            If (TrnCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(TrnCode,String)
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionTrnDataTable = New DsProGenBo.BoDORDAVIOPositionTrnDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        Public Overloads Overridable Function GetDataByTrnCodeNTradeDate(ByVal TrnCode As String, ByVal TradeDate As Global.System.Nullable(Of Date)) As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(39)
+            If (TrnCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(TrnCode,String)
+            End If
+            If (TradeDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(TradeDate.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            Dim dataTable As DsProGenBo.BoDORDAVIOPositionTrnDataTable = New DsProGenBo.BoDORDAVIOPositionTrnDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
     End Class
 End Namespace
