@@ -131,11 +131,27 @@ Public Class FendarenMsg
                 cpt = "Error"
                 Btn = MessageBoxButtons.OK
                 Ico = MessageBoxExIcon.Stop
+            Case MessageType.SystemErr0011
+                Txt = "Error! Unable to retrieve {0}."
+                cpt = "System Error"
+                Btn = MessageBoxButtons.OK
+                Ico = MessageBoxExIcon.Stop
+            Case MessageType.FundPricingMissinginDB
+                Txt = "Error! Unit Pricing record for Fund {0} on {1} is missing in the database."
+                cpt = "Error, Unit Pricing Not Found"
+                Btn = MessageBoxButtons.OK
+                Ico = MessageBoxExIcon.Stop
+            Case MessageType.no_record_found
+                Txt = "Error! No record found for {0}."
+                cpt = "Error"
+                Btn = MessageBoxButtons.OK
+                Ico = MessageBoxExIcon.Stop
         End Select
         ' Params fill the {n} placeholders in order, so each message needs as many params as its
         ' highest index plus one or String.Format throws FormatException;
-        ' UnitPricingErrorUnableToLocateSetting needs two. Extra params are ignored. For example,
-        ' DeleteItem with "Fund A" gives "Are you sure you want to delete Fund A ?".
+        ' UnitPricingErrorUnableToLocateSetting and FundPricingMissinginDB need two. Extra params
+        ' are ignored. For example, DeleteItem with "Fund A" gives "Are you sure you want to
+        ' delete Fund A ?".
         Txt = String.Format(Txt, Params)
         Dim Msg2 As MessageBoxEx = MessageBoxExManager.CreateMessageBox(Nothing)
         Msg2.Icon = Ico
@@ -177,6 +193,10 @@ Public Class FendarenMsg
 
         UnitPricingErrorUnableToLocateSetting
         UnitPricingQuesRecloseUnitPricing
+
+        SystemErr0011
+        FundPricingMissinginDB
+        no_record_found
     End Enum
 
     ''' <summary>

@@ -27,7 +27,7 @@ Partial Public Class ClassSODEOD
             ' Ten-minute limit on the transaction. Steps that might run longer dispose the scope
             ' first (see the PDC...TRNPROC cases).
             Dim t As TimeSpan = New TimeSpan(0, 10, 0)
-            transOptions.IsolationLevel = IsolationLevel.Serializable
+            transOptions.IsolationLevel = Transactions.IsolationLevel.Serializable
             transOptions.Timeout = t
             Using transScope As New TransactionScope(TransactionScopeOption.Required, transOptions)
                 ' 3 means "not yet validated". If v_bCheckUpdSeq is False, iChk stays 3, but the

@@ -481,7 +481,7 @@ Partial Public Class ClassUnitPricing
             ' Rate between the fund currency and the class currency. Dividing a class amount by it
             ' gives the fund-currency amount; for example, 300.00 at a rate of 1.50 adds 200.00. A
             ' zero rate stops the run instead of dividing by zero below.
-            MCAExchRt = FendarenUtility.GetExchgRate(VarValDate, VarFundCurrency, aBoAAAUPricingTrnDataTable(i).qCurrencyCode, 1, "V", 3, , , FendarenUtility.GetFundFxSource(VarFundCode))
+            MCAExchRt = FendarenUtility.GetExchgRate(VarValDate, VarFundCurrency, aBoAAAUPricingTrnDataTable(i).qCurrencyCode, 1, "V", 3, "", "", FendarenUtility.GetFundFxSource(VarFundCode))
 
             If MCAExchRt = 0 Then
 
@@ -490,7 +490,7 @@ Partial Public Class ClassUnitPricing
             End If
 
             'Value Price BF rates will follow last day rate (next day rate)
-            MCABFExchRt = FendarenUtility.GetExchgRate(aBoAAAUPricingTrnDataTable(i).LastValDate, VarFundCurrency, aBoAAAUPricingTrnDataTable(i).qCurrencyCode, 1, "V", 3, , , FendarenUtility.GetFundFxSource(VarFundCode))
+            MCABFExchRt = FendarenUtility.GetExchgRate(aBoAAAUPricingTrnDataTable(i).LastValDate, VarFundCurrency, aBoAAAUPricingTrnDataTable(i).qCurrencyCode, 1, "V", 3, "", "", FendarenUtility.GetFundFxSource(VarFundCode))
 
             ' Both rates must exist for every class. This holds even though the brought-forward
             ' rate is used only by method 4, and even when the method is neither 2 nor 4 and every

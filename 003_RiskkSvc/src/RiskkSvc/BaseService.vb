@@ -18,7 +18,7 @@ Namespace RiskkSvc
             ' Requests without a web operation context skip the token check entirely.
             If WebOperationContext.Current IsNot Nothing AndAlso WebOperationContext.Current.IncomingRequest IsNot Nothing Then
                 SecToken = WebOperationContext.Current.IncomingRequest.Headers("SecToken")
-                ' Reads the setting "Global.RiskkSvc.AuthKey"; the empty default means no key is
+                ' Reads the setting "RiskkSvc.AuthKey"; the empty default means no key is
                 ' configured.
                 Dim svcAuthKey As String = CfgUtil.GetAppSetting(_svcName & ".AuthKey", "")
                 ' With no key configured, every request passes.

@@ -23,7 +23,7 @@ Partial Public Class ClassIntegration
         ' Loads one spreadsheet and appends pending rows to v_DTFoTrn, at most three per sheet
         ' row. The XenosPath setting is joined straight onto the file name, so it must end with a
         ' path separator.
-        Dim sPath As String = ValmeLor.RiskkUtility.GetSetting(MdlGlobalVariable.g_CompanyID, "XenosPath")
+        Dim sPath As String = RiskkUtility.GetSetting(MdlGlobalVariable.g_CompanyID, "XenosPath")
         ' This is the business date for v_iCycle. Dividend rows dated on or before it, and
         ' re-issued bonus and rights rows, are booked on this date.
         Dim dtCurrentDate As Date = RiskkUtility.GetBoBizDate(v_iCycle, 0)

@@ -163,7 +163,7 @@ Partial Public Class ClassSODEOD
     Private Function BNDTrnProcess(ByVal v_iCycle As Int32, ByRef r_iPend As Int32, ByRef r_iDone As Int32, ByRef r_iFailed As Int32, ByRef r_sMsg As String) As Boolean
         BNDTrnProcess = False
 
-        Dim v_sBizDate As Date = RiskkCommon.RiskkUtility.GetBoBizDate(v_iCycle, 0)
+        Dim v_sBizDate As Date = RiskkUtility.GetBoBizDate(v_iCycle, 0)
         Dim v_tblView As New dsProBndFo.FoBndPositionTrnDataTable
         Dim v_adpBoBndTrn As New dsProBndFoTableAdapters.FoBndPositionTrnTableAdapter
         v_adpBoBndTrn.Connection = RiskkCommon.GetConnection()

@@ -16,6 +16,10 @@ Module MdlGlobalVariable
     Public g_AlertCoutryCodes As List(Of OmgeoAdapter.CountryCode) = Nothing
     Public g_AlertMethodByCountry As List(Of OmgeoAdapter.AlertMethodByCountry) = Nothing
     Public g_ConnectionString As String = ""
+    ' Date text kept in settings (e.g. AgencyCurrCloseDate) and written into SQL, read with
+    ' English month names: 05-Jan-2024.
+    Public Const g_DefaultDateFormatString As String = "dd-MMM-yyyy"
+    Public Const g_DefaultLocalization As String = "en-US"
     Public RS_FixService As FIXService.FIXServiceClient
     ''' <summary>
     ''' RS_FixService is Nothing until this runs.

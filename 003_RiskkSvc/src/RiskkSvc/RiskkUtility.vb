@@ -90,7 +90,7 @@ Public Class RiskkUtility
     ' #######################
     ' Include with progen
     ' #######################
-    Public Shared Function GetBoBizDate(ByVal v_iCycle As Integer, ByVal v_iDateRange As Integer) As Date
+    Public Shared Function GetBoBizDate(Optional ByVal v_iCycle As Integer = 0, Optional ByVal v_iDateRange As Integer = 0) As Date
         Try
 
             Dim ta_Cycle As New Global.RiskkSvc.dsClSettingTableAdapters._aaDORDAVIOCycleSdfTableAdapter
@@ -122,7 +122,7 @@ Public Class RiskkUtility
     ' #######################
     ' Include with progen
     ' #######################
-    Public Shared Function GetWeekDay(ByVal v_dtBeginDate As Date, ByVal v_iNoOfDay As Integer) As Date
+    Public Shared Function GetWeekDay(ByVal v_dtBeginDate As Date, Optional ByVal v_iNoOfDay As Integer = 0) As Date
         Try
             Dim ta_WeekDay As New dsClSettingTableAdapters.sp_GetWeekDaysTableAdapter
             Dim tb_WeekDay As dsClSetting.sp_GetWeekDaysDataTable
@@ -857,7 +857,7 @@ Public Class RiskkUtility
     ' Include with progen
     ' #######################
     Public Shared Function GetDesc(ByVal v_Field As String, ByVal v_Table As String, _
-                        ByVal v_PKey As String, ByVal v_KeyRecord As String, ByVal v_ExtraCondition As String) As String
+                        ByVal v_PKey As String, ByVal v_KeyRecord As String, Optional ByVal v_ExtraCondition As String = "") As String
         Try
 
             Dim tb_Desc As New DataTable
@@ -1309,7 +1309,7 @@ Public Class RiskkUtility
         End If
         Dim dbmsOptions As New TransactionOptions
         Dim dbmsTimeOut As New TimeSpan(0, 0, 50)
-        dbmsOptions.IsolationLevel = IsolationLevel.Serializable
+        dbmsOptions.IsolationLevel = Transactions.IsolationLevel.Serializable
         Dim dbmsTS As New TransactionScope()
         Using dbmsTS
 
@@ -1534,7 +1534,7 @@ Public Class RiskkUtility
 
         Dim dbmsTimeOut As New TimeSpan(0, 0, 50)
         Dim dbmsOptions As New TransactionOptions
-        dbmsOptions.IsolationLevel = IsolationLevel.Serializable
+        dbmsOptions.IsolationLevel = Transactions.IsolationLevel.Serializable
         Dim dbmsTS As New TransactionScope()
 
         'Encapsulate begin and end transaction statements within Transaction Scope context

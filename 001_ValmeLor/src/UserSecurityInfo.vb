@@ -1,4 +1,3 @@
-Namespace RiskkSvc
 Public Class UserSecurityInfo
     Public U_ID As String
     Public Password As String
@@ -6,4 +5,3 @@ Public Class UserSecurityInfo
     Public RequestTime As DateTime
     Public clientIPAddress As String
 End Class
-End Namespace
