@@ -6,6 +6,9 @@ Namespace RiskkSvc
     ''' </summary>
     Public Module Start
         Public Sub Main()
+            ' Mono's WCF holds a pool thread for each listener of the open hosts: a larger pool
+            ' keeps the first calls from waiting for it to grow.
+            Threading.ThreadPool.SetMinThreads(200, 200)
             Dim r_Server As New FendarenServer
             r_Server.Run(True)
             If Console.ReadLine() Is Nothing Then

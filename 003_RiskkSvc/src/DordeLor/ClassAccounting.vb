@@ -1268,11 +1268,11 @@ Public Class ClassAccounting
         Dim dMaxDate As Date
 
         Dim iTotalRec As Double
-        Dim iRollCheckDate As Integer
+        Dim iRollCheckDate As Date
         iRollCheckDate = GetRollCheckDate()
         'Get Processing date and reject date
 
-        dMaxDate = GetWeekDay(GetBoBizDate(BzDate, 0), 0)
+        dMaxDate = GetWeekDay(GetBoBizDate(0, 0), 0)
         iTotalRec = IIf(GetWorkDayDiff(v_dtStartDate, dMaxDate) + 1 = 1, 1.1, GetWorkDayDiff(v_dtStartDate, dMaxDate) + 1)
 
         Do While dStartDate <= dMaxDate

@@ -403,6 +403,44 @@ Public Class ClassCapital
 
     End Function
 
+    ''' <summary>
+    ''' Books the capital movement of each bank detail row whose CapitalInOut is not zero and not yet
+    ''' uploaded ("F"), as the batch auto capital does: CR for money in, CN for money out, at the
+    ''' business date through the fund's defaulted bank. Each booked row is marked "T" and the rows
+    ''' are saved with their flags in the same scope, so the caller gets them back as saved.
+    ''' </summary>
+    Function SaveCapTrn(ByRef r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable) As Boolean
+        Dim l_dtBizDate As Date = GetBoBizDate(0, 0)
+        Dim l_dtSysNow As Date = FendarenUtility.G_dtSysNow
+        Dim l_sCurrency As String
+        Dim l_sBank As String
+        Dim l_sTrnCode As String
+        Dim l_taBankDetail As New DsProCshFoTableAdapters._FoCshBankDetailTableAdapter
+        l_taBankDetail.Connection = FendarenCommon.GetConnection()
+
+        Using l_Tran As New Transactions.TransactionScope
+            For Each l_DR As DsProCshFo._FoCshBankDetailRow In r_DTCAPTrn
+                If l_DR.RowState <> DataRowState.Deleted AndAlso l_DR.CapitalInOut <> 0 AndAlso l_DR.UploadedFlag = "F" Then
+                    l_sCurrency = GetFundCurrency(l_DR.qFundCode)
+                    l_sBank = GetFundDefaultedBankForAutoCapitalProcess(GetPaymetEntity(l_DR.qFundCode, l_sCurrency), l_sCurrency)
+                    If l_DR.CapitalInOut > 0 Then
+                        l_sTrnCode = "CR"
+                    Else
+                        l_sTrnCode = "CN"
+                    End If
+                    CapitalInjectionDriver(l_DR.qFundCode, "CAP*" & l_sCurrency, l_sBank, "DF", l_DR.CapitalInOut, l_dtBizDate, l_dtBizDate, l_dtBizDate, "CAPT", l_sTrnCode)
+                    l_DR.UploadedFlag = "T"
+                    l_DR.KeyInDate = l_dtSysNow
+                    l_DR.KeyInBy = ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
+                End If
+            Next
+            l_taBankDetail.Update(r_DTCAPTrn)
+            l_Tran.Complete()
+        End Using
+        Return True
+
+    End Function
+
     Function SaveBatchCapTrn(ByVal v_DTCAPTrn As DataTable) As Boolean
         Dim l_Tran As Transactions.TransactionScope
         l_Tran = New Transactions.TransactionScope()

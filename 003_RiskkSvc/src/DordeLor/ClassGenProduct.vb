@@ -417,7 +417,7 @@ Public Class ClassGenProduct
             ' amounts through unconverted.
             DR("ExchangeRate") = CDbl(IIf(CDbl(DR("ExchangeRate")) = 0, 1, CDbl(DR("ExchangeRate"))))
 
-            DR("MaxLimit") = GetLimit(blnLimitFlag, DR("qFundcode").ToString, v_sStockCode, v_sTrn, v_sAction, v_iRange, 1, dLimit, Nothing, "", "", 0)
+            DR("MaxLimit") = FendarenLimitEngine.GetLimit(blnLimitFlag, DR("qFundcode").ToString, v_sStockCode, v_sTrn, v_sAction, v_iRange, 1, dLimit, Nothing, "", "", 0)
             ' The limit is converted with the fund rate. Example: a limit of 1,000,000 at rate 4
             ' gives a threshold of 250,000.
             DR("Threshold") = dLimit / CDbl(DR("ExchangeRate"))

@@ -349,7 +349,7 @@ Partial Public Class ClassRadarStock
             For i = 0 To v_DT.Rows.Count - 1
                 Dim sVetoMsg As String = ""
 
-                v_DT(i)("Veto") = VetoChecking(v_DT(i)("qFundCode").ToString, v_sStockCode, sVetoMsg, "EQT", False, v_bCrossTrade)
+                v_DT(i)("Veto") = FendarenLimitEngine.VetoChecking(v_DT(i)("qFundCode").ToString, v_sStockCode, sVetoMsg, "EQT", False, v_bCrossTrade)
 
                 ' Appending the message stops the value from equalling "True", so the rate and
                 ' price steps treat the row as failing.
@@ -380,7 +380,7 @@ Partial Public Class ClassRadarStock
 
             For i = 0 To v_DT.Rows.Count - 1
                 Dim sVetoMsg As String = ""
-                v_DT(i)("Veto") = VetoChecking(v_sFundCode, v_DT(i)("qStockCode").ToString, sVetoMsg, "EQT", False, False)
+                v_DT(i)("Veto") = FendarenLimitEngine.VetoChecking(v_sFundCode, v_DT(i)("qStockCode").ToString, sVetoMsg, "EQT", False, False)
                 If sVetoMsg <> "" Then
                     v_DT(i)("Veto") = String.Format("{0} - {1}", v_DT(i)("Veto"), sVetoMsg)
                 End If

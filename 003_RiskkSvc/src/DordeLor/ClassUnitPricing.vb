@@ -441,6 +441,389 @@ Partial Public Class ClassUnitPricing : Implements IDisposable
         End Try
     End Function
 
+    ''' <summary>
+    ''' Prices one fund for v_dtValDate and saves its pricing row (and, for ExtFlag 1, its base
+    ''' unit extension row) in one scope. Settings come from GetPriceSetting and brought-forward
+    ''' values from the last valuation row; the day's asset and cash-flow items, FX gains, checks,
+    ''' fees, tax, capital and prices are worked out by the helpers of this class in the order each
+    ''' one needs. With v_bOpenOnly the row is only opened: settings and brought-forward values are
+    ''' saved, every figure of the day is zero and CalcFlag stays False until the fund is priced.
+    ''' Returns False with r_sErrMesg set when the fund is dormant, deactivated or closed for the
+    ''' date, or when a step fails; nothing of that fund is then saved. r_sMesg names the setting
+    ''' used, plus the warning when nothing was brought forward.
+    ''' </summary>
+    Function UpdUnitPricing(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_bOpenOnly As Boolean, ByRef r_sMesg As String, ByRef r_sErrMesg As String) As Boolean
+
+        UpdUnitPricing = False
+        r_sMesg = ""
+        r_sErrMesg = ""
+
+        ' Quotes in the fund code are doubled because it is spliced into the filter text.
+        If CBool(GetDesc("Value", "aaDORDAVIORptAttributeSdf", "qRptAttGrp", "FUND", " And qFundCode ='" & Replace(v_sFundCode, "'", "''") & "' and Attribute = 'Dormant'")) Then
+            r_sErrMesg = "Unable to Perform Update, " & v_sFundCode & " is a Dormant Fund"
+            Exit Function
+        End If
+        If CBool(GetDesc("Inactive", "aaDORDAVIOFundSdf", "qFundCode", v_sFundCode, "")) Then
+            r_sErrMesg = "Fund Deactivated, Unable to Update"
+            Exit Function
+        End If
+
+        Dim adpt As New DsProGenUpTableAdapters.BoAAAUPricingTrnTableAdapter
+        adpt.Connection = FendarenCommon.GetConnection()
+        Dim dtToday As DsProGenUp.BoAAAUPricingTrnDataTable = adpt.GetDataByDateByFund(v_dtValDate, v_sFundCode)
+        ' A closed record is left as it is; it has to be reopened before it is priced again.
+        If dtToday.Rows.Count > 0 AndAlso (dtToday(0).CloseFlag = "T" Or dtToday(0).CloseFlag = "CT") Then
+            r_sErrMesg = v_sFundCode & " Fund already Closed. kindly please Open for Re-Pricing"
+            Exit Function
+        End If
+
+        Try
+            Using l_tsScope As New System.Transactions.TransactionScope
+                VarFundCode = v_sFundCode
+                VarValDate = v_dtValDate
+                VarFundCurrency = FendarenUtility.GetFundCurrency(v_sFundCode)
+                VarMCType = CInt(GetDesc("UPMultiClassType", "aaDORDAVIOFundSdf", "qFundCode", v_sFundCode, ""))
+                ' The base fund row is in its own currency.
+                VarExchgRate = 1
+                ' The default settings do not set the extension flag, so a normal fund starts at 0.
+                VarExtFlag = 0
+                VarLstValDate = GetUPricingLstVal()
+                r_sMesg = GetPriceSetting()
+                Dim l_sBFMesg As String = GetUPBFValue()
+                If l_sBFMesg <> "" Then r_sMesg = r_sMesg & " - " & l_sBFMesg
+
+                If Not v_bOpenOnly Then
+                    ' The helpers below add onto these totals or read them before they set them,
+                    ' so each fund starts from zero rather than from the fund priced before it.
+                    VarSMCEquityLocal = 0
+                    VarSMCEquityFX = 0
+                    VarSMCBondLocal = 0
+                    VarSMCBondFX = 0
+                    VarSMCTrusts = 0
+                    VarSMCRepo = 0
+                    VarSMCDev = 0
+                    VarSMCOthersMV = 0
+                    VarSMCTotAssetClass = 0
+                    VarSMCCFCashC = 0
+                    VarSMCCFCashFX = 0
+                    VarSMCCFTradeDebtor = 0
+                    VarSMCCFTradeCreditor = 0
+                    VarSMCCFMngtDebtor = 0
+                    VarSMCCFMngtCreditor = 0
+                    VarSMCCFDivAccrual = 0
+                    VarSMCCFDivAccrualFX = 0
+                    VarSMCCFDivTaxRec = 0
+                    VarSMCCFOthDebtor = 0
+                    VarSMCCFOthCreditor = 0
+                    VarSMCCFProTax = 0
+                    VarSMCCFProDefTax = 0
+                    VarSMCCFProDistri = 0
+                    VarSMCCFMngFeeBF = 0
+                    VarSMCCFMngRebateBF = 0
+                    VarSMCCFTrusteeFeeBF = 0
+                    VarSMCCFAuditorFeeBF = 0
+                    VarSMCCFCustodianFeeBF = 0
+                    VarSMCCFBrokerageFeeBF = 0
+                    VarSMCCFOthers = 0
+                    VarSMCCFSumCF = 0
+                    VarSMCCFOthCharges1BF = 0
+                    VarSMCCFOthCharges2BF = 0
+                    VarSMCCFLicensesFeeBF = 0
+                    VarSMCCFGSTRevChargeBF = 0
+                    VarSMCCFPerfFeeBF = 0
+                    VarSMCGAV = 0
+                    VarFeeDistribution = 0
+                    VarFeeGSTMngFee = 0
+                    VarFeeGSTTrusteeFee = 0
+                    VarFeeGSTAuditorFee = 0
+                    VarFeeGSTCustodianFee = 0
+                    VarFeeGSTBrokerageFee = 0
+                    VarFeeGSTOthCharges1 = 0
+                    VarFeeGSTOthCharges2 = 0
+                    VarFeeGSTLicensesFees = 0
+                    VarFeePerfFee = 0
+                    VarFeeGSTPerfFee = 0
+                    VarFeePerfFeeC = 0
+                    VarFeeGSTPerfFeeC = 0
+                    VarNAVAdj = 0
+                    VarPrGrossPerfFeePrice = 0
+                    VarRetBenchReturn = 0
+
+                    GetMCFund()
+                    GetMCBaseUnitPrice()
+                    ' Method 4 prices the base fund together with its classes, converted into the
+                    ' base currency.
+                    If VarUPMethod = 4 Then
+                        r_sErrMesg = GetMCUPGav(VarValDate, VarLstValDate, VarFundCode)
+                        If r_sErrMesg <> "" Then Return False
+                    End If
+                    GetUPGav(VarValDate, VarLstValDate, VarFundCode)
+                    VarCheckZeroAll = GetZeroAll()
+                    GetFXCalc()
+                    ' The zero check compares the GAV before the day's flows and fees are added.
+                    VarCheckZero = GetCheckZero()
+                    GetCheckVal()
+                    CalcPrice()
+                    CalcReturn(r_sErrMesg)
+                    CalcMultiClassValue()
+                    ' The trial balance checks need the final GAV, fees, tax and flows.
+                    GetCheckTBBS(r_sMesg, r_sErrMesg)
+                End If
+
+                Dim dtNew As New DsProGenUp.BoAAAUPricingTrnDataTable
+                Dim drNew As DsProGenUp.BoAAAUPricingTrnRow = dtNew.NewBoAAAUPricingTrnRow
+
+                drNew.qValDate = VarValDate
+                drNew.qFundCode = VarFundCode
+                drNew.LastValDate = VarLstValDate
+                drNew.qCurrencyCode = VarFundCurrency
+                drNew.RefFundCode = VarFundCode
+                drNew.ExchgRate = VarExchgRate
+                drNew.UnitRatio = VarUnitRatio
+                drNew.UPMethod = VarUPMethod
+                drNew.ExtFlag = VarExtFlag
+                drNew.Frequency = VarSetFrequency
+                drNew.TaxRate = VarSetTaxRate
+                drNew.MngFeeRate = VarSetManagerFeeRate
+                drNew.TrusteeFeeRate = VarSetTrusteeFeeRate
+                drNew.AuditorFeeAmt = VarSetAuditorFeeAmt
+                drNew.CustodianFeeRate = VarSetCustodianFeeRate
+                drNew.CustodianFeeAmt = VarSetCustodianFeeAmt
+                drNew.BrokerageFeeRate = VarSetBrokerageFeeRate
+                drNew.OthCharges1Rate = VarSetOthCharges1Rate
+                drNew.OthCharges2Rate = VarSetOthCharges2Rate
+                drNew.LicenseFeeRate = VarSetLicenseFeeRate
+                drNew.GSTFeeRate = VarSetGSTFeeRate
+                drNew.PerfFeeRate = VarSetPerfFeeRate
+                drNew.HurdleRate = VarSetHurdleRate
+                drNew.OtherFeeAmt = VarSetOtherFeeAmt
+                drNew.MinTrusteeFeeAmt = VarSetMinTrusteeFeeAmt
+                drNew.BenchmarkIndex = VarSetBenchmarkIndex
+                drNew.BuySellDiff = VarSetBuySellDiff
+                drNew.FeeCalcMethod = VarSetFeeCalcMethod
+                drNew.TaxCalcMethod = VarSetTaxCalcMethod
+                drNew.RebateMethod = VarSetRebateMethod
+                drNew.UnitCreationMethod = VarSetUnitCreationMethod
+                drNew.PerfFeeCalcMethod = VarSetPerFeeCalcMethod
+                drNew.UnitCreationSettLag = VarSetUnitCreationSettLag
+                drNew.UnitCancellationSettLag = VarSetUnitCancellationSettLag
+                drNew.PubPriceRnding = VarSetPubPriceRnding
+                drNew.PublishPriceRoundOption = VarSetPublishRnd
+                drNew.CrCnFXGainInClass = VarSetCrCnFXGainInClass
+                drNew.DistriStatus = VarDistriStatus
+                drNew.Remarks = VarRemarks
+                drNew.HWM = VarHWM
+                drNew.HWMDate = VarHWMDate
+                drNew.OvrHWM = VarOvrHWM
+                drNew.OvrHWMDate = VarOvrHWMDate
+                drNew.OvrMngFee = VarOvrMngFee
+                drNew.OvrMngRebate = VarOvrMngRebate
+                drNew.OvrTrusteeFee = VarOvrTrusteeFee
+                drNew.OvrCustodianFee = VarOvrCustodianFee
+                drNew.OvrTaxIncToday = VarOvrTaxIncToday
+                drNew.OvrTaxDefToday = VarOvrTaxDefToday
+                drNew.OvrDistribution = VarOvrDistributionToday
+                drNew.OvrAuditorFee = VarOvrAuditorFee
+                drNew.OvrOthCharges1 = VarOvrOthCharges1
+                drNew.OvrOthCharges2 = VarOvrOthCharges2
+                drNew.OvrLicenseFee = VarOvrLicenseFee
+                drNew.OvrGSTRevCharge = VarOvrGSTRevCharge
+                drNew.OvrBrokerageFee = VarOvrBrokerageFee
+                drNew.OvrPerfFee = VarOvrPerfFee
+                drNew.OvrPerfFeeC = VarOvrPerfFeeC
+                drNew.OvrBuyPrice = VarOvrBuyPrice
+                drNew.OvrMCR = VarOvrMCR
+                drNew.GSTFlagMngFee = VarGSTFlagMngFee
+                drNew.GSTFlagTrusteeFee = VarGSTFlagTrusteeFee
+                drNew.GSTFlagCustodianFee = VarGSTFlagCustodianFee
+                drNew.GSTFlagAuditorFee = VarGSTFlagAuditorFee
+                drNew.GSTFlagOthCharges1 = VarGSTFlagOthCharges1
+                drNew.GSTFlagOthCharges2 = VarGSTFlagOthCharges2
+                drNew.GSTFlagLicenseFee = VarGSTFlagLicenseFee
+                drNew.GSTFlagBrokerageFee = VarGSTFlagBrokerageFee
+                drNew.GSTFlagPerfFee = VarGSTFlagPerfFee
+                drNew.GSTFlagPerfFeeC = VarGSTFlagPerfFeeC
+                drNew.ValPriceBF = VarBFValPriceBF
+                drNew.NAVBF = VarBFNAVBF
+                drNew.TotalUnitsBF = VarBFTotalUnitsBF
+                drNew.CshFXNGainBF = VarBFCashFXBF
+                drNew.FaceValueBF = VarBFFaceValueBF
+                drNew.SecCostBF = VarBFSecCostBF
+                drNew.CloseFlag = "N"
+                drNew.CalcFlag = Not v_bOpenOnly
+                drNew.LastCalculation = G_dtSysNow()
+                drNew.KeyInDate = G_dtSysNow()
+                drNew.KeyInBy = System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
+
+                If Not v_bOpenOnly Then
+                    drNew.BuyPrice = VarPrBuyPrice
+                    drNew.SellPrice = VarPrSellPrice
+                    drNew.ValPrice = VarPrValPrice
+                    drNew.ValPriceB4Dist = VarPrValPriceB4Dist
+                    drNew.GrossPerfFeePrice = VarPrGrossPerfFeePrice
+                    drNew.PriceChange = VarPrPriceChange
+                    drNew.PriceChangeChk = VarPrPriceChangeCheck
+                    drNew.SecReturn = VarRetSecReturn
+                    drNew.BenchReturn = VarRetBenchReturn
+                    drNew.CshFXNGain = VarFXCashFXGains
+                    drNew.TranPnL = VarTranPnL
+                    drNew.UnrealisedGains = VarUnrealisedGains
+                    drNew.ManJournal = VarCheckManualJournal
+                    drNew.CheckZero = VarCheckZero
+                    drNew.FaceValue = VarFaceValue
+                    drNew.FaceValueTran = VarFaceValueTrn
+                    drNew.SecCost = VarSecCost
+                    drNew.SecCostTran = VarSecCostTrn
+                    drNew.CheckZeroAll = VarCheckZeroAll
+                    drNew.CheckTB = VarCheckTBCheck
+                    drNew.CheckBS = VarCheckBSCheck
+                    drNew.CheckBFTB = VarCheckBFTB
+                    drNew.CheckVal = VarCheckVal
+                    drNew.TotalUnits = VarPrTotalUnits
+                    drNew.UnitsCreated = VarInUnitsCreated
+                    drNew.UnitsReInvest = VarInUnitsReInvest
+                    drNew.UnitsRedeem = VarInUnitsRedeem
+                    drNew.UnitsBonus = VarInUnitsBonus
+                    drNew.EqualCreditUnit = VarInUnitsEqualCredit
+                    drNew.ContRedeemUnit = VarInUnitsContRedeem
+                    drNew.DollarCreated = VarInDollarCreated
+                    drNew.DollarReinvest = VarInDollarReInvest
+                    drNew.DollarRedeem = VarInDollarRedeem
+                    drNew.DollarBonus = VarInDollarBonus
+                    drNew.EqualCreditAmt = VarInDollarEqualCredit
+                    drNew.ContRedeemAmt = VarInDollarContRedeem
+                    drNew.GAV = VarGAV
+                    drNew.GAVx = VarGAVx
+                    drNew.NAV = VarNAV
+                    drNew.NAVx = VarNAVx
+                    drNew.NAVAdj = VarNAVAdj
+                    drNew.EquityLoc = VarEquityLocal
+                    drNew.EquityFXN = VarEquityFX
+                    drNew.BondLoc = VarBondLocal
+                    drNew.BondFXN = VarBondFX
+                    drNew.Trusts = VarTrusts
+                    drNew.Repo = VarRepo
+                    drNew.DevMV = VarDev
+                    drNew.OthersMV = VarOthersMV
+                    drNew.Cash = VarCFCashC
+                    drNew.CashFX = VarCFCashFX
+                    drNew.TradeDebtor = VarCFTradeDebtor
+                    drNew.TradeCreditor = VarCFTradeCreditor
+                    drNew.MngtDebtor = VarCFMngtDebtor
+                    drNew.MngtCreditor = VarCFMngtCreditor
+                    drNew.DivAccrual = VarCFDivAccrual
+                    drNew.DivTaxRec = VarCFDivTaxRec
+                    drNew.OthDebtor = VarCFOthDebtor
+                    drNew.OthCreditor = VarCFOthCreditor
+                    drNew.ProTax = VarCFProTax
+                    drNew.ProDefTax = VarCFProDefTax
+                    drNew.ProDistri = VarCFProDistri
+                    drNew.Others = VarCFOthers
+                    drNew.SumCF = VarCFSumCF
+                    drNew.MngFeeBF = VarCFMngFeeBF
+                    drNew.MngRebateBF = VarCFMngRebateBF
+                    drNew.TrusteeFeeBF = VarCFTrusteeFeeBF
+                    drNew.AuditorFeeBF = VarCFAuditorFeeBF
+                    drNew.CustodianFeeBF = VarCFCustodianFeeBF
+                    drNew.BrokerageFeeBF = VarCFBrokerageFeeBF
+                    drNew.OthCharges1BF = VarCFOthCharges1BF
+                    drNew.OthCharges2BF = VarCFOthCharges2BF
+                    drNew.LicensesFeesBF = VarCFLicensesFeeBF
+                    drNew.GSTRevChargeBF = VarCFGSTRevChargeBF
+                    drNew.PerfFeeBF = VarCFPerfFeeBF
+                    drNew.MngFee = VarFeeMngFee
+                    drNew.MngRebate = VarFeeMngRebate
+                    drNew.OneDayMngRebate = VarFeeOneDayMngRebate
+                    drNew.Distribution = VarFeeDistribution
+                    drNew.TrusteeFee = VarFeeTrusteeFee
+                    drNew.AuditorFee = VarFeeAuditorFee
+                    drNew.CustodianFee = VarFeeCustodianFee
+                    drNew.OneDayCustodianFee = VarFeeOneDayCustodianFee
+                    drNew.BrokerageFee = VarFeeBrokerageFee
+                    drNew.OneDayBrokerageFee = VarFeeOneDayBrokerageFee
+                    drNew.OthCharges1 = VarFeeOthCharges1
+                    drNew.OthCharges2 = VarFeeOthCharges2
+                    drNew.LicensesFees = VarFeeLicensesFees
+                    drNew.PerfFee = VarFeePerfFee
+                    drNew.PerfFeeC = VarFeePerfFeeC
+                    drNew.GSTRevCharge = VarFeeGSTRevCharge
+                    drNew.GSTMngFee = VarFeeGSTMngFee
+                    drNew.GSTTrusteeFee = VarFeeGSTTrusteeFee
+                    drNew.GSTAuditorFee = VarFeeGSTAuditorFee
+                    drNew.GSTCustodianFee = VarFeeGSTCustodianFee
+                    drNew.GSTBrokerageFee = VarFeeGSTBrokerageFee
+                    drNew.GSTOthCharges1 = VarFeeGSTOthCharges1
+                    drNew.GSTOthCharges2 = VarFeeGSTOthCharges2
+                    drNew.GSTLicensesFees = VarFeeGSTLicensesFees
+                    drNew.GSTPerfFee = VarFeeGSTPerfFee
+                    drNew.GSTPerfFeeC = VarFeeGSTPerfFeeC
+                    drNew.TaxAllowExp = VarTaxAllowExp
+                    drNew.TaxGrossIncomeChrg = VarTaxGrossIncomeChrg
+                    drNew.TaxAggregrateGrossInc = VarTaxAggregrateGrossInc
+                    drNew.TaxInc = VarTaxTaxableIncome
+                    drNew.TaxIncToday = VarTaxIncToday
+                    drNew.TaxDefToday = VarTaxDefToday
+                    drNew.FXDivDebtors = VarFXDivFXGains
+                    drNew.FXDebtors = VarFXDebFXGains
+                    drNew.FXCreditors = VarFXCredFXGains
+                Else
+                    ' An opened record holds only its settings and brought-forward values. Every
+                    ' figure of the day, the columns still unset here, starts at zero.
+                    For Each l_dcColumn As DataColumn In dtNew.Columns
+                        If drNew.IsNull(l_dcColumn) AndAlso l_dcColumn.DataType IsNot GetType(String) Then drNew(l_dcColumn) = 0
+                    Next
+                End If
+                drNew.BCC = callWeKnowUDont(drNew)
+
+                ' The row is accepted first because SetAdded and SetModified work only on an
+                ' Unchanged row. An existing record for the date is replaced by this one.
+                dtNew.Rows.Add(drNew)
+                drNew.AcceptChanges()
+                If dtToday.Count = 0 Then
+                    drNew.SetAdded()
+                Else
+                    drNew.SetModified()
+                End If
+                adpt.Update(dtNew)
+
+                ' ExtFlag 1 funds keep their base fund holding in the extension row that
+                ' GetUPBFValue brings forward on the next valuation date.
+                If VarExtFlag = 1 And Not v_bOpenOnly Then
+                    Dim adptExt As New DsProGenUpTableAdapters.BoAAAUPricingTrnExtTableAdapter
+                    adptExt.Connection = FendarenCommon.GetConnection()
+                    Dim dtExtToday As DsProGenUp.BoAAAUPricingTrnExtDataTable = adptExt.GetDataByDateNFund(VarValDate, VarFundCode)
+                    Dim dtExt As New DsProGenUp.BoAAAUPricingTrnExtDataTable
+                    Dim drExt As DsProGenUp.BoAAAUPricingTrnExtRow = dtExt.NewBoAAAUPricingTrnExtRow
+                    drExt.qValDate = VarValDate
+                    drExt.qFundCode = VarFundCode
+                    drExt.BaseFundCode = VarBaseFundCode
+                    drExt.UnitMultiple = VarUnitMultiple
+                    drExt.BaseUnitHold = VarBaseUnitHold
+                    drExt.UnitPrice = VarBaseUnitPrice
+                    drExt.BaseUnitBF = VarBaseUnitBF
+                    drExt.NewBaseUnit = VarNewBaseUnit
+                    drExt.NewCapital = VarNewCapital
+                    drExt.BaseMV = VarBaseMV
+                    drExt.OtherAssetValue = VarOtherAssetValue
+                    dtExt.Rows.Add(drExt)
+                    drExt.AcceptChanges()
+                    If dtExtToday.Count = 0 Then
+                        drExt.SetAdded()
+                    Else
+                        drExt.SetModified()
+                    End If
+                    adptExt.Update(dtExt)
+                End If
+
+                l_tsScope.Complete()
+            End Using
+            UpdUnitPricing = True
+        Catch ex As Exception
+            ' The scope was left without Complete, so nothing of this fund is saved.
+            r_sErrMesg = ex.Message
+        End Try
+    End Function
+
 #End Region
 
 End Class

@@ -156,6 +156,7 @@ Public Class FendarenServer
         SH.Description.Behaviors.Add(New Global.RiskkSvc.RiskSvc.ExtractHeadersBehaviourExtension)
         Dim ep As ServiceEndpoint
         ep = SH.AddServiceEndpoint(ServiceInterface, customBinding1, "")
+        AddContractBehaviors(ep)
         ' The endpoint identity "FendarenCA" matches the subject name of the certificate loaded
         ' below. Clients that check the DNS identity need both to carry the same name.
         ep.Address = New EndpointAddress(New Uri(Address), System.ServiceModel.EndpointIdentity.CreateDnsIdentity("FendarenCA"))
@@ -187,6 +188,17 @@ Public Class FendarenServer
         throttlingBehavior.MaxConcurrentCalls = 100
         throttlingBehavior.MaxConcurrentInstances = 500
         throttlingBehavior.MaxConcurrentSessions = 400
+    End Sub
+    ''' <summary>
+    ''' Adds the behaviour attributes of the endpoint's contract interface (ExceptionShielding) to its
+    ''' contract, where the framework has not done so already: Mono does not.
+    ''' </summary>
+    Private Sub AddContractBehaviors(ByVal ep As ServiceEndpoint)
+        For Each r_Behavior As IContractBehavior In ep.Contract.ContractType.GetCustomAttributes(GetType(IContractBehavior), True)
+            If Not ep.Contract.Behaviors.Contains(r_Behavior.GetType()) Then
+                ep.Contract.Behaviors.Add(r_Behavior)
+            End If
+        Next
     End Sub
     ''' <summary>
     ''' Same set-up as SetServiceHostSetting, but for a WSDualHttpBinding endpoint. MEX is always
@@ -228,6 +240,7 @@ Public Class FendarenServer
                 _HttpsEnabled = False
             End If
             Dim va As New Global.RiskkSvc.ClsValidation
+            Global.RiskkSvc.ClsCallerIdentity.Install()
             Dim basicMetadataExchangeBinding As HttpBindingBase
             ' One CustomBinding instance is shared by all hosts that go through
             ' SetServiceHostSetting, so its timeouts and elements apply to each of them.
@@ -254,6 +267,9 @@ Public Class FendarenServer
             ' 2147483647 is Int32.MaxValue, so messages of up to about 2 GB are accepted.
             httpBinding.MaxReceivedMessageSize = 2147483647
             customBinding.Elements.Add(httpBinding)
+            ' Mono takes a binding's scheme from the elements it is built with, so the binding is
+            ' built again from its elements, under the same name.
+            customBinding = New CustomBinding(customBinding.Elements) With {.Name = customBinding.Name}
             ' Minutes, applied to all four binding timeouts. For example, a setting of 10 gives
             ' 10-minute open, close, send and receive timeouts.
             Dim timeout As UInteger = My.Settings.ServiceTimeout
@@ -377,7 +393,7 @@ Public Class FendarenServer
             ' validator, no service certificate and no throttling override.
             svSecurityService = New ServiceHost(GetType(SecurityService), New Uri(serviceAddress + "/SecurityService.svc"))
             svSecurityService.Description.Behaviors.Add(ba)
-            svSecurityService.AddServiceEndpoint(GetType(ISecurityService), basicMetadataExchangeBinding, "")
+            AddContractBehaviors(svSecurityService.AddServiceEndpoint(GetType(ISecurityService), basicMetadataExchangeBinding, ""))
 
             ' No endpoint is added to this host here. When it opens, it depends on endpoints
             ' declared in configuration for this service type, and Open throws if there are none.

@@ -86,7 +86,7 @@ Public Class ProcessingService
     Public Sub UploadCcySCBVCAMTranProc(dtProcessDate As Date, ByRef r_sMesg As String, ByRef r_sErrMesg As String) Implements IProcessingService.UploadCcySCBVCAMTranProc
         Dim objSODEOD As New ClassSODEOD
         Dim sPath As String = FendarenUtility.GetDesc("Path", "aaDORDAVIOPriceUploadSdf", "qFunctionName", "xlsCCYVCSCB")
-        objSODEOD.ImportCcyXlsTORVATOR(1, sPath, 0, r_sMesg, r_sErrMesg, dtProcessDate)
+        objSODEOD.ImportCcyXlsVCAM(1, sPath, 0, r_sMesg, r_sErrMesg, dtProcessDate)
     End Sub
     Public Sub UpdateBetaXls(ByRef r_sMesg As String, ByRef r_sErrMesg As String) Implements IProcessingService.UpdateBetaXls
         Dim objSODEOD As New ClassSODEOD
@@ -95,7 +95,7 @@ Public Class ProcessingService
 
     Public Sub UpdateRatingBondWeb(ByRef r_sMesg As String, ByRef r_sErrMesg As String) Implements IProcessingService.UpdateRatingBondWeb
         Dim objSODEOD As New ClassSODEOD
-        objSODEOD.ImportRatingBulkBondWeb(0, , r_sMesg, r_sErrMesg)
+        objSODEOD.ImportRatingBulkBondWeb(0, "", r_sMesg, r_sErrMesg)
     End Sub
 
     Public Sub UpdateIssuerSizeXls(ByRef r_sMesg As String, ByRef r_sErrMesg As String) Implements IProcessingService.UpdateIssuerSizeXls

@@ -3,6 +3,14 @@ Imports System.ServiceModel.Activation
 Imports RiskkSvc.dsProBndFoTableAdapters
 Namespace RiskkSvc
 Partial Public Class ServiceFendaren
+    Implements IRiskkmanager
+
+    ' The caller's user name keys that user's rows of the bond working table.
+    Private ReadOnly Property USERID As String
+        Get
+            Return GetPrimaryIdentity()
+        End Get
+    End Property
 
     Public Sub DeleteBondFo() Implements IRiskkmanager.DeleteBondFo
 

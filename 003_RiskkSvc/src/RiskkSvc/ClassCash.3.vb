@@ -113,7 +113,7 @@ Partial Public Class ClassCash
     ''' recorded under the facility is walked and the same pair is booked to return it. Always
     ''' returns True.
     ''' </summary>
-    Public Function ReverseRepoCreateBBBC(ByRef DTCol As DataTable, ByVal v_sqFundCode As String, ByVal v_sPlaceDate As DateTime, ByVal v_sMaturityDate As DateTime, ByVal v_sFacilityID As String, Optional ByVal v_sIsMature As Boolean = False) As Boolean
+    Public Function ReverseRepoCreateBBBC(ByRef DTCol As DataTable, ByVal v_sqFundCode As String, ByVal v_sPlaceDate As DateTime, ByVal v_sMaturityDate As DateTime, Optional ByVal v_sFacilityID As String = "", Optional ByVal v_sIsMature As Boolean = False) As Boolean
         Dim ClassBond As New ClassBond
         Dim clsMaster As New ClassMaster
         Dim clsGenRoll As New ClassGenRoll

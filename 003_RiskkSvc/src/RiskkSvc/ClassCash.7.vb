@@ -135,7 +135,7 @@ Partial Public Class ClassCash
                             ' with several rows is rolled several times. The roll runs after the
                             ' day's rows are removed and before new ones are saved, so a rerun
                             ' replaces the day's postings instead of adding to them.
-                            c_Classequity.RollEQT(g_dtPrevDate, dtPoolFundList.Rows(i).Item("qFundCode"), "ILCF", "")
+                            c_Classequity.RollEQT(g_dtPrevDate, dtPoolFundList.Rows(i).Item("qFundCode"), "ILCF", "", True)
                         Next
                     End If
 

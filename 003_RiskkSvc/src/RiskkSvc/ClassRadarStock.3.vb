@@ -72,7 +72,7 @@ Partial Public Class ClassRadarStock
                     ' divided by the rounded base unit price to get units. Example: limit 50000 +
                     ' 1000 × 10 / 2 = 55000; 55000 / 5 = 11000 units. bVeto and dEstCommision stay
                     ' False and 0 unless GetLimit sets them.
-                    dRuleMax = (GetLimit(bVeto, v_sFundCode, v_DR("qStockCode").ToString, sTranMode, "O", nSettleDays, 1, dEstCommision, v_DT, v_DR("BuySell").ToString, "", CDbl(v_DR("Price"))) + CDbl(v_DR("OrderQty")) * CDbl(v_DR("Price")) / CDbl(v_DR("ERate"))) / (Math.Round(CDbl(v_DR("Price")) / CDbl(v_DR("ERate")), 4, MidpointRounding.AwayFromZero))
+                    dRuleMax = (RiskkLimitEngine.GetLimit(bVeto, v_sFundCode, v_DR("qStockCode").ToString, sTranMode, "O", nSettleDays, 1, dEstCommision, v_DT, v_DR("BuySell").ToString, "", CDbl(v_DR("Price"))) + CDbl(v_DR("OrderQty")) * CDbl(v_DR("Price")) / CDbl(v_DR("ERate"))) / (Math.Round(CDbl(v_DR("Price")) / CDbl(v_DR("ERate")), 4, MidpointRounding.AwayFromZero))
                     ' Converts the estimated commission amount into units at the same rounded base
                     ' unit price.
                     dThreshold = dEstCommision / (Math.Round(CDbl(v_DR("Price")) / CDbl(v_DR("ERate")), 4, MidpointRounding.AwayFromZero))

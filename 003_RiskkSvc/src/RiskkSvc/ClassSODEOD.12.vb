@@ -416,7 +416,7 @@ Partial Public Class ClassSODEOD
                     ' A zero fixing price stops the whole run. It also guards the division by the
                     ' fixing price in the default method below.
                     If dFixingPrice = 0 Then
-                        Throw New Exception("Generate FWD Maturity: Master ID " & .qMasterID & vbCrLf & Format(.NCD, "dd-MMM-yyyy") & ": Forward Price for " & .ValCode & " not found!")
+                        Throw New Exception("Generate FWD Maturity: Master ID " & .qMasterID & vbCrLf & Strings.Format(.NCD, "dd-MMM-yyyy") & ": Forward Price for " & .ValCode & " not found!")
                     End If
 
                     If .iCalcMethod = 1 Then

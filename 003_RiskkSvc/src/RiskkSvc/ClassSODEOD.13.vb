@@ -144,7 +144,7 @@ Partial Public Class ClassSODEOD
                 ' The fixing period ends one coupon period after the business date, moved to a
                 ' working day for the stock's country. Frequency 4 gives 3 months; Frequency 2
                 ' gives 6.
-                l_dtEndDate = RiskkUtility.WorkDay(DateAdd(DateInterval.Month, 12 / .Frequency, l_dtBoBizDate), , l_sCountryCode)
+                l_dtEndDate = RiskkUtility.WorkDay(DateAdd(DateInterval.Month, 12 / .Frequency, l_dtBoBizDate), 0, l_sCountryCode)
 
                 Select Case .DerType
                     Case "1", "2"

@@ -91,7 +91,7 @@ Partial Public Class ClassSODEOD
                         .Del = 0.0
                         ' The cell text is rounded to 9 decimals. Non-numeric text throws and ends
                         ' in the generic data error message.
-                        .Price = Math.Round(Trim(xlApp.Range("H" & iR).Value), 9)
+                        .Price = Math.Round(CDbl(Trim(xlApp.Range("H" & iR).Value)), 9)
                         .YTM = 0.0
                         .Sequence = 0
                         .KeyInDate = dtKeyInDate

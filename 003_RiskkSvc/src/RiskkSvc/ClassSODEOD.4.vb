@@ -128,37 +128,37 @@ Partial Public Class ClassSODEOD
                     Case "BULKKLSEVC"
                         ' Same naming rule as above. Here AVG adds "A", e.g. LASTAVGBIDMID gives
                         ' "ABM".
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "")
                     Case "BULKKLSEVCLASTAVG"
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "A")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "A")
                     Case "BULKKLSEVCLASTBID"
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "B")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "B")
                     Case "BULKKLSEVCLASTMID"
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "M")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "M")
                     Case "BULKKLSEVCLASTAVGBID"
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AB")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AB")
                     Case "BULKKLSEVCLASTAVGMID"
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AM")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AM")
                     Case "BULKKLSEVCLASTBIDMID"
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "BM")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "BM")
                     Case "BULKKLSEVCLASTAVGBIDMID"
-                        bReturnValue = ImportBnXlsBulkVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "ABM")
+                        bReturnValue = ImportBnXlsBulkTORVATOR(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "ABM")
                     Case "BULKKLSEVC2"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "")
                     Case "BULKKLSEVC2LASTAVG"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "A")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "A")
                     Case "BULKKLSEVC2LASTBID"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "B")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "B")
                     Case "BULKKLSEVC2LASTMID"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "M")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "M")
                     Case "BULKKLSEVC2LASTAVGBID"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AB")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AB")
                     Case "BULKKLSEVC2LASTAVGMID"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AM")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "AM")
                     Case "BULKKLSEVC2LASTBIDMID"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "BM")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "BM")
                     Case "BULKKLSEVC2LASTAVGBIDMID"
-                        bReturnValue = ImportBnXlsBulkVCAM2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "ABM")
+                        bReturnValue = ImportBnXlsBulkTORVATOR2(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "ABM")
                     Case "BULKKLSEIV"
                         bReturnValue = ImportBnXlsBulkIVCAP(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "")
                     Case "BULKKLSEIVLASTBID"
@@ -178,7 +178,7 @@ Partial Public Class ClassSODEOD
                     Case "BULKKLSEIPAMLASTBID"
                         bReturnValue = ImportPriceTxtBulkCYDATRA(v_iCycle, sPath, r_sRtnMesg, r_sRtnErr, v_dtPriceDate, "B")
                     Case "BULKVCSCBP"
-                        bReturnValue = ImportPriceBulkVcamSCBPrice(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
+                        bReturnValue = ImportPriceBulkTorvatorSCBPrice(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "BULKKLSEBS"
                         bReturnValue = ImportPriceBulkBursaStation(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "BULKINDEXBS"
@@ -204,9 +204,9 @@ Partial Public Class ClassSODEOD
                     Case "TXTEQTDTBIDTA"
                         bReturnValue = ImportPriceTxtDateBidTA(v_iCycle, sPath, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "CSVPRICEPBSN"
-                        bReturnValue = ImportPriceCsvPBSN(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
+                        bReturnValue = ImportPriceCsvCYMEREN(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "CSVINDEXPBSN"
-                        bReturnValue = ImportIndexCsvPBSN(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
+                        bReturnValue = ImportIndexCsvCYMEREN(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "CSVINDEXBERNAMA"
                         ' The only importer here that gets no price date. It uses just the cycle
                         ' and path.
@@ -214,7 +214,7 @@ Partial Public Class ClassSODEOD
                     Case "XLSBNDLABRE"
                         bReturnValue = ImportBndLabReXls(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "XLSBONDINDEXVCAM"
-                        bReturnValue = ImportBondIndexVCAMXls(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
+                        bReturnValue = ImportBondIndexTORVATORXls(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "XLSCCYVCSCB"
                         bReturnValue = ImportCcyXlsVCAM(v_iCycle, sPath, iProcess, r_sRtnMesg, r_sRtnErr, v_dtPriceDate)
                     Case "XLSEQTIPAM"

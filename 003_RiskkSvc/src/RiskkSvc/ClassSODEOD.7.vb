@@ -7,7 +7,6 @@ Imports WeknowUdont
 Imports ValmeLor
 Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling
 Imports System.Data.SqlClient
-Imports System.ServiceModel.MessageHeader
 Imports DevExpress.XtraSpreadsheet
 Imports DevExpress.Spreadsheet
 Imports System.ServiceModel.Channels
@@ -322,6 +321,10 @@ Partial Public Class ClassSODEOD
 
         Dim v_dtBizDate As Date = GetBoBizDate(v_iCycle, 0)
 
+        ' The custodian's currency workbook carries the layout ImportCcyXls reads (date, currency
+        ' pair, bid, ask, calculation type, source), so it is loaded the same way, for the re-upload
+        ' date when one is given.
+        ImportCcyXlsVCAM = ImportCcyXls(v_iCycle, v_sLocaNFile, v_iProcess, r_sMesg, r_sErrMesg, ov_dtReUploadPriceDate)
     End Function
 
     Public Function ImportPriceXlsUpdate(ByVal v_iCycle As Integer, ByVal v_sLocaNFile As String, ByVal v_iProcess As Integer, ByRef r_sMesg As String, ByRef r_sErrMesg As String, Optional ByVal v_dtReUploadPriceDate As Date = Nothing) As Boolean

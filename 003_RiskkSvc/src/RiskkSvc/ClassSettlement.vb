@@ -60,7 +60,7 @@ Public Class ClassSettlement
 
     End Sub
 
-    Sub AutoSettle(ByVal v_sTrnID As String, ByVal v_dSettleAmt As Double, ByVal v_dAdjustment As Double, ByVal v_bBackDated As Boolean, ByVal v_dtAccDate As Date, ByVal v_sPayMode As String, ByVal v_sPayRef As String, ByVal v_sRemarks As String, Optional ByVal v_bIgnoreEODFlag As Boolean = False)
+    Sub AutoSettle(ByVal v_sTrnID As String, ByVal v_dSettleAmt As Double, ByVal v_dAdjustment As Double, ByVal v_bBackDated As Boolean, ByVal v_dtAccDate As Date, Optional ByVal v_sPayMode As String = "DDT", Optional ByVal v_sPayRef As String = "", Optional ByVal v_sRemarks As String = "", Optional ByVal v_bIgnoreEODFlag As Boolean = False)
 
         Dim asSimSettle(1) As String
         asSimSettle(0) = v_sTrnID & "," & v_dSettleAmt & "," & v_dAdjustment & ",," & "CSH" '9 Feb 2016: tag AccType for auto settle for cash deposit/withdrawal

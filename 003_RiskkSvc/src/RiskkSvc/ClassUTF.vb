@@ -220,7 +220,7 @@ Public Class ClassUTF
                                         ByVal v_TradeDate As Date, ByVal v_PayDate As Date, ByVal v_AccDate As Date, _
                                         ByVal v_BrokerageFee As Double, ByVal v_ClearingFee As Double, ByVal v_StampDuty As Double, ByVal v_OtherFee As Double, ByVal v_VAT As Double, _
                                         ByVal v_GSTRevCharge As Double, ByVal v_CustodianFeeCC As Double, ByVal v_SettCurrency As String, ByVal v_ExchgRateSF As Double, _
-                                        ByVal v_Status As String, ByRef v_sErrMsg As String) As Boolean
+                                        ByVal v_Status As String, Optional ByRef v_sErrMsg As String = "") As Boolean
         Dim ClassEQ As New ClassEquity
         Dim clssSODEOD As New ClassSODEOD
         ' Rounding settings are per company and are passed into the posting.

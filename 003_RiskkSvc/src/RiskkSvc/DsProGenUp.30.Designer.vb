@@ -7331,9 +7331,33 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qValDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqValDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqFundCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property BaseFundCodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBaseFundCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property UnitMultipleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitMultiple
             End Get
         End Property
         
@@ -7347,9 +7371,49 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property UnitPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property BaseUnitBFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBaseUnitBF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property NewBaseUnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNewBaseUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property NewCapitalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNewCapital
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property BaseMVColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBaseMV
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property OtherAssetValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtherAssetValue
             End Get
         End Property
         
@@ -7429,6 +7493,12 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewBoAAAUPricingTrnExtRow() As BoAAAUPricingTrnExtRow
+            Return CType(Me.NewRow,BoAAAUPricingTrnExtRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New BoAAAUPricingTrnExtRow(builder)
         End Function
@@ -7458,6 +7528,36 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property qValDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.qValDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'qValDate' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.qValDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.qFundCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'qFundCode' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property BaseFundCode() As String
             Get
                 Try 
@@ -7468,6 +7568,21 @@ Partial Public Class DsProGenUp
             End Get
             Set
                 Me(Me.tableBoAAAUPricingTrnExt.BaseFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property UnitMultiple() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.UnitMultipleColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UnitMultiple' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.UnitMultipleColumn) = value
             End Set
         End Property
         
@@ -7488,6 +7603,66 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property UnitPrice() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.UnitPriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UnitPrice' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.UnitPriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property BaseUnitBF() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.BaseUnitBFColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BaseUnitBF' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.BaseUnitBFColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NewBaseUnit() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.NewBaseUnitColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NewBaseUnit' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.NewBaseUnitColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NewCapital() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.NewCapitalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NewCapital' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.NewCapitalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property BaseMV() As Decimal
             Get
                 Try 
@@ -7498,6 +7673,21 @@ Partial Public Class DsProGenUp
             End Get
             Set
                 Me(Me.tableBoAAAUPricingTrnExt.BaseMVColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property OtherAssetValue() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableBoAAAUPricingTrnExt.OtherAssetValueColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtherAssetValue' in table 'BoAAAUPricingTrnExt' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBoAAAUPricingTrnExt.OtherAssetValueColumn) = value
             End Set
         End Property
         

@@ -1178,15 +1178,15 @@ Partial Public Class dsClSecurity
             MyBase.Columns.Add(Me.columnLocked)
             Me.columnActive = New Global.System.Data.DataColumn("Active", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnActive)
-            Me.columnStartDate = New Global.System.Data.DataColumn("StartDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnStartDate = New Global.System.Data.DataColumn("StartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStartDate)
-            Me.columnEndDate = New Global.System.Data.DataColumn("EndDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEndDate = New Global.System.Data.DataColumn("EndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEndDate)
             Me.columnPasswordExpiry = New Global.System.Data.DataColumn("PasswordExpiry", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPasswordExpiry)
-            Me.columnLastLogin = New Global.System.Data.DataColumn("LastLogin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLastLogin = New Global.System.Data.DataColumn("LastLogin", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastLogin)
-            Me.columnLastPasswordChange = New Global.System.Data.DataColumn("LastPasswordChange", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLastPasswordChange = New Global.System.Data.DataColumn("LastPasswordChange", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastPasswordChange)
             Me.columnWrongPasswordCount = New Global.System.Data.DataColumn("WrongPasswordCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWrongPasswordCount)
@@ -1289,9 +1289,9 @@ Partial Public Class dsClSecurity
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property StartDate() As String
+        Public Property StartDate() As Date
             Get
-                Return CType(Me(Me.table_User.StartDateColumn),String)
+                Return CType(Me(Me.table_User.StartDateColumn),Date)
             End Get
             Set
                 Me(Me.table_User.StartDateColumn) = value
@@ -1300,9 +1300,9 @@ Partial Public Class dsClSecurity
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property EndDate() As String
+        Public Property EndDate() As Date
             Get
-                Return CType(Me(Me.table_User.EndDateColumn),String)
+                Return CType(Me(Me.table_User.EndDateColumn),Date)
             End Get
             Set
                 Me(Me.table_User.EndDateColumn) = value
@@ -1322,9 +1322,9 @@ Partial Public Class dsClSecurity
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property LastLogin() As String
+        Public Property LastLogin() As Date
             Get
-                Return CType(Me(Me.table_User.LastLoginColumn),String)
+                Return CType(Me(Me.table_User.LastLoginColumn),Date)
             End Get
             Set
                 Me(Me.table_User.LastLoginColumn) = value
@@ -1333,9 +1333,9 @@ Partial Public Class dsClSecurity
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property LastPasswordChange() As String
+        Public Property LastPasswordChange() As Date
             Get
-                Return CType(Me(Me.table_User.LastPasswordChangeColumn),String)
+                Return CType(Me(Me.table_User.LastPasswordChangeColumn),Date)
             End Get
             Set
                 Me(Me.table_User.LastPasswordChangeColumn) = value

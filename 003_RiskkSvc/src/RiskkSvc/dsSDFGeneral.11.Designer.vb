@@ -2360,9 +2360,9 @@ Partial Public Class dsSDFGeneral
             MyBase.Columns.Add(Me.columnAWT_ToolTip)
             Me.columnAWT_Title = New Global.System.Data.DataColumn("AWT_Title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAWT_Title)
-            Me.columnAWT_Icon = New Global.System.Data.DataColumn("AWT_Icon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAWT_Icon = New Global.System.Data.DataColumn("AWT_Icon", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAWT_Icon)
-            Me.columnAWT_AWT_ID = New Global.System.Data.DataColumn("AWT_AWT_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAWT_AWT_ID = New Global.System.Data.DataColumn("AWT_AWT_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAWT_AWT_ID)
             Me.columnAWT_AW_ID = New Global.System.Data.DataColumn("AWT_AW_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAWT_AW_ID)
@@ -2423,9 +2423,9 @@ Partial Public Class dsSDFGeneral
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AWT_Icon() As String
+        Public Property AWT_Icon() As Integer
             Get
-                Return CType(Me(Me.table_ReportWizardTree.AWT_IconColumn),String)
+                Return CType(Me(Me.table_ReportWizardTree.AWT_IconColumn),Integer)
             End Get
             Set
                 Me(Me.table_ReportWizardTree.AWT_IconColumn) = value
@@ -2434,9 +2434,9 @@ Partial Public Class dsSDFGeneral
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AWT_AWT_ID() As String
+        Public Property AWT_AWT_ID() As Integer
             Get
-                Return CType(Me(Me.table_ReportWizardTree.AWT_AWT_IDColumn),String)
+                Return CType(Me(Me.table_ReportWizardTree.AWT_AWT_IDColumn),Integer)
             End Get
             Set
                 Me(Me.table_ReportWizardTree.AWT_AWT_IDColumn) = value

@@ -3666,19 +3666,19 @@ Partial Public Class dsSDFSODEOD
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnResetByYear = New Global.System.Data.DataColumn("ResetByYear", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnResetByYear = New Global.System.Data.DataColumn("ResetByYear", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnResetByYear)
-            Me.columnFinYear = New Global.System.Data.DataColumn("FinYear", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFinYear = New Global.System.Data.DataColumn("FinYear", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFinYear)
-            Me.columnCurRunNo = New Global.System.Data.DataColumn("CurRunNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCurRunNo = New Global.System.Data.DataColumn("CurRunNo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCurRunNo)
-            Me.columnNoOfYear = New Global.System.Data.DataColumn("NoOfYear", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNoOfYear = New Global.System.Data.DataColumn("NoOfYear", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNoOfYear)
-            Me.columnResetByMth = New Global.System.Data.DataColumn("ResetByMth", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnResetByMth = New Global.System.Data.DataColumn("ResetByMth", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnResetByMth)
-            Me.columnFinMth = New Global.System.Data.DataColumn("FinMth", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFinMth = New Global.System.Data.DataColumn("FinMth", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFinMth)
-            Me.columnRunNoLength = New Global.System.Data.DataColumn("RunNoLength", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRunNoLength = New Global.System.Data.DataColumn("RunNoLength", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRunNoLength)
             Me.columnqPrefix = New Global.System.Data.DataColumn("qPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqPrefix)
@@ -3717,9 +3717,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ResetByYear() As String
+        Public Property ResetByYear() As Integer
             Get
-                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.ResetByYearColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.ResetByYearColumn),Integer)
             End Get
             Set
                 Me(Me.tableaaDORDAVIORunningNoPrefSdf.ResetByYearColumn) = value
@@ -3728,9 +3728,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FinYear() As String
+        Public Property FinYear() As Integer
             Get
-                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.FinYearColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.FinYearColumn),Integer)
             End Get
             Set
                 Me(Me.tableaaDORDAVIORunningNoPrefSdf.FinYearColumn) = value
@@ -3739,9 +3739,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CurRunNo() As String
+        Public Property CurRunNo() As Decimal
             Get
-                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.CurRunNoColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.CurRunNoColumn),Decimal)
             End Get
             Set
                 Me(Me.tableaaDORDAVIORunningNoPrefSdf.CurRunNoColumn) = value
@@ -3750,9 +3750,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NoOfYear() As String
+        Public Property NoOfYear() As Integer
             Get
-                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.NoOfYearColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.NoOfYearColumn),Integer)
             End Get
             Set
                 Me(Me.tableaaDORDAVIORunningNoPrefSdf.NoOfYearColumn) = value
@@ -3761,9 +3761,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ResetByMth() As String
+        Public Property ResetByMth() As Integer
             Get
-                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.ResetByMthColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.ResetByMthColumn),Integer)
             End Get
             Set
                 Me(Me.tableaaDORDAVIORunningNoPrefSdf.ResetByMthColumn) = value
@@ -3772,9 +3772,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FinMth() As String
+        Public Property FinMth() As Integer
             Get
-                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.FinMthColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.FinMthColumn),Integer)
             End Get
             Set
                 Me(Me.tableaaDORDAVIORunningNoPrefSdf.FinMthColumn) = value
@@ -3783,9 +3783,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property RunNoLength() As String
+        Public Property RunNoLength() As Integer
             Get
-                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.RunNoLengthColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIORunningNoPrefSdf.RunNoLengthColumn),Integer)
             End Get
             Set
                 Me(Me.tableaaDORDAVIORunningNoPrefSdf.RunNoLengthColumn) = value

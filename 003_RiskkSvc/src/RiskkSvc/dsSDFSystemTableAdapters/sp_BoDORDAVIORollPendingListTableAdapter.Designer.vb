@@ -117,18 +117,18 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param3", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RollStartDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TriggerFrom", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserDefinetType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param7", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param7", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function AddBoDORDAVIORollPendingList(ByVal FundCode As String, ByVal StockCode As String, ByVal Param3 As String, ByVal TriggerFrom As String, ByVal UserDefinetType As String, ByVal KeyInBy As String, ByVal Param7 As String, ByVal CompanyID As String) As Integer
+        Public Overloads Overridable Function AddBoDORDAVIORollPendingList(ByVal FundCode As String, ByVal StockCode As String, ByVal RollStartDate As Global.System.Nullable(Of Date), ByVal TriggerFrom As String, ByVal UserDefinetType As String, ByVal KeyInBy As String, ByVal Param7 As Global.System.Nullable(Of Boolean), ByVal CompanyID As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(0)
             If (FundCode Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
@@ -140,10 +140,10 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
             Else
                 command.Parameters(2).Value = CType(StockCode,String)
             End If
-            If (Param3 Is Nothing) Then
-                command.Parameters(3).Value = Global.System.DBNull.Value
+            If (RollStartDate.HasValue = true) Then
+                command.Parameters(3).Value = CType(RollStartDate.Value,Date)
             Else
-                command.Parameters(3).Value = CType(Param3,String)
+                command.Parameters(3).Value = Global.System.DBNull.Value
             End If
             If (TriggerFrom Is Nothing) Then
                 command.Parameters(4).Value = Global.System.DBNull.Value
@@ -160,10 +160,10 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
             Else
                 command.Parameters(6).Value = CType(KeyInBy,String)
             End If
-            If (Param7 Is Nothing) Then
-                command.Parameters(7).Value = Global.System.DBNull.Value
+            If (Param7.HasValue = true) Then
+                command.Parameters(7).Value = CType(Param7.Value,Boolean)
             Else
-                command.Parameters(7).Value = CType(Param7,String)
+                command.Parameters(7).Value = Global.System.DBNull.Value
             End If
             If (CompanyID Is Nothing) Then
                 command.Parameters(8).Value = Global.System.DBNull.Value

@@ -1,0 +1,96 @@
+Imports System.Net
+Imports System.ServiceModel.Channels
+
+''' <summary>
+''' Starts the program as its Sub Main does, once for all tests: FendarenServer.Run on a free port of
+''' this machine, every connection setting pointing at a SQL Server on this machine that answers at
+''' once that it is not there. Channel gives a client of one service over the wire, carrying the
+''' sessionHeader (user;IP) the clients send. The exceptions the services shield from their callers
+''' are kept (Shielded) so a test can see that a call went as far as the database.
+''' </summary>
+Public Class ServiceHostFixture
+    Implements IDisposable
+
+    Public Const User As String = "tester"
+    Public ReadOnly Address As String
+    Private ReadOnly r_Server As FendarenServer
+    Private Shared ReadOnly r_Shielded As New List(Of String)
+
+    Public Sub New()
+        Dim r_Listener As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        r_Listener.Start()
+        Address = "http://localhost:" & CType(r_Listener.LocalEndpoint, IPEndPoint).Port & "/DordeLor"
+        r_Listener.Stop()
+        Dim r_Settings = CType(GetType(FendarenServer).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), Global.System.Configuration.ApplicationSettingsBase)
+        r_Settings("BaseWebServiceAddress") = Address
+        For Each r_Property As Global.System.Configuration.SettingsProperty In r_Settings.Properties
+            If r_Property.Name.EndsWith("ConnectionString") OrElse r_Property.Name.Contains("ConnectionString") Then
+                r_Settings(r_Property.Name) = "Data Source=localhost;Initial Catalog=NewFendarenNet;Integrated Security=True;Connect Timeout=1"
+            End If
+        Next
+        FendarenCommon.ConnectionString = "Data Source=localhost;Initial Catalog=NewFendarenNet;Integrated Security=True;Connect Timeout=1"
+        Diagnostics.Trace.Listeners.Add(New ShieldedListener)
+        Threading.ThreadPool.SetMinThreads(200, 200)
+        r_Server = New FendarenServer
+        r_Server.Run(False)
+    End Sub
+
+    ''' <summary>A client of the service at Address/svcName.svc, over the binding FendarenServer serves it with.</summary>
+    Public Function Channel(Of T)(ByVal v_sSvcName As String) As T
+        Dim r_Binding As Binding
+        If v_sSvcName = "SecurityService" Then
+            r_Binding = New BasicHttpBinding() With {.MaxReceivedMessageSize = Integer.MaxValue}
+        Else
+            r_Binding = New CustomBinding(New Microsoft.ServiceModel.Samples.GZipMessageEncodingBindingElement(New BinaryMessageEncodingBindingElement()), New HttpTransportBindingElement() With {.MaxReceivedMessageSize = Integer.MaxValue})
+        End If
+        r_Binding.SendTimeout = TimeSpan.FromMinutes(5)
+        Dim r_Channel As T = New ChannelFactory(Of T)(r_Binding, New EndpointAddress(Address & "/" & v_sSvcName & ".svc")).CreateChannel()
+        Return r_Channel
+    End Function
+
+    ''' <summary>Calls v_Call on the channel with the sessionHeader of User.</summary>
+    Public Function [Call](Of T, TResult)(ByVal r_Channel As T, ByVal v_Call As Func(Of T, TResult)) As TResult
+        Using New OperationContextScope(CType(r_Channel, IContextChannel))
+            OperationContext.Current.OutgoingMessageHeaders.Add(MessageHeader.CreateHeader("sessionHeader", "", User))
+            Return v_Call(r_Channel)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Asserts that the call fails with a shielded fault whose server-side exception is SQL Server not
+    ''' answering on this machine: the job is joined up to its database, and got as far as it.
+    ''' </summary>
+    Public Sub AssertReachesDatabase(Of T)(ByVal r_Channel As T, ByVal v_Call As Action(Of T))
+        Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Sub() [Call](r_Channel, Function(c) As Object
+                                                                                            v_Call(c)
+                                                                                            Return Nothing
+                                                                                        End Function))
+        Dim v_sId As String = r_Fault.Message.Split(" "c).SkipWhile(Function(w) w <> "ID").Skip(1).FirstOrDefault()
+        Dim v_sLogged As String
+        SyncLock r_Shielded
+            v_sLogged = r_Shielded.LastOrDefault(Function(s) v_sId IsNot Nothing AndAlso s.Contains(v_sId))
+        End SyncLock
+        Assert.NotNull(v_sLogged)
+        Assert.Matches("SqlException|SNI_|network-related|server was not found", v_sLogged)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        r_Server.StopService()
+    End Sub
+
+    Private Class ShieldedListener
+        Inherits Diagnostics.TraceListener
+        Public Overrides Sub Write(message As String)
+        End Sub
+        Public Overrides Sub WriteLine(message As String)
+            SyncLock r_Shielded
+                r_Shielded.Add(message)
+            End SyncLock
+        End Sub
+    End Class
+End Class
+
+<CollectionDefinition("Service")>
+Public Class ServiceCollection
+    Implements ICollectionFixture(Of ServiceHostFixture)
+End Class

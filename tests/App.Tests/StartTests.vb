@@ -1,0 +1,20 @@
+''' <summary>The start: the hosts FendarenServer.Run opens answer over the wire.</summary>
+<Collection("Service")>
+Public Class StartTests
+    Private ReadOnly r_Host As ServiceHostFixture
+
+    Public Sub New(ByVal r_Fixture As ServiceHostFixture)
+        r_Host = r_Fixture
+    End Sub
+
+    <Fact>
+    Public Sub SecurityService_GetServerTime_AnswersWithThisMachinesTime()
+        Dim dtServer As Date = r_Host.Channel(Of ISecurityService)("SecurityService").GetServerTime()
+        Assert.InRange(dtServer, Now.AddMinutes(-1), Now.AddMinutes(1))
+    End Sub
+
+    <Fact>
+    Public Sub SDFTranService_GetStrategySdf_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.GetStrategySdf())
+    End Sub
+End Class
