@@ -128,7 +128,7 @@ Namespace RiskkSvc.DsProDevBoTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ov_sFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ov_sStockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ov_sMasterID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param5", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@g_CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
@@ -136,7 +136,7 @@ Namespace RiskkSvc.DsProDevBoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDistinctMstTrn_qFundCodeqStockCodeqMasterID(ByVal [Date] As Date, ByVal ov_sFundCode As String, ByVal ov_sStockCode As String, ByVal ov_sMasterID As String, ByVal Param5 As String, ByVal g_CompanyID As String) As DsProDevBo.sp_GetMstTrnDistinctByFundStockMasterIDDataTable
+        Public Overloads Overridable Function GetDistinctMstTrn_qFundCodeqStockCodeqMasterID(ByVal [Date] As Date, ByVal ov_sFundCode As String, ByVal ov_sStockCode As String, ByVal ov_sMasterID As String, ByVal ProductType As String, ByVal g_CompanyID As String) As DsProDevBo.sp_GetMstTrnDistinctByFundStockMasterIDDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType([Date],Date)
             If (ov_sFundCode Is Nothing) Then
@@ -154,10 +154,10 @@ Namespace RiskkSvc.DsProDevBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(4).Value = CType(ov_sMasterID,String)
             End If
-            If (Param5 Is Nothing) Then
+            If (ProductType Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(5).Value = CType(Param5,String)
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(ProductType,String)
             End If
             If (g_CompanyID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(6).Value = Global.System.DBNull.Value

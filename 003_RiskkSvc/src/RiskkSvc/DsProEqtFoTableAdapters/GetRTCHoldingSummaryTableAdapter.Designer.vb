@@ -122,7 +122,7 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.ReturnValue, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PoolFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Qty", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Qty", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.InputOutput, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "dbo.GetRTCTotalHoldingByPctFloor"
@@ -131,7 +131,7 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PoolFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Pct", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Qty", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Qty", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.InputOutput, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "dbo.GetRTCHoldingSummary"
@@ -151,7 +151,7 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetRTCTotalHolding(ByVal PoolFundCode As String, ByVal StockCode As String, ByVal Qty As Double) As Integer
+        Public Overloads Overridable Function GetRTCTotalHolding(ByVal PoolFundCode As String, ByVal StockCode As String, ByRef Qty As Double) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             If (PoolFundCode Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
@@ -177,13 +177,19 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
                     command.Connection.Close
                 End If
             End Try
+            If ((command.Parameters(3).Value Is Nothing)  _
+                        OrElse (command.Parameters(3).Value.GetType Is GetType(Global.System.DBNull))) Then
+                Qty = Nothing
+            Else
+                Qty = CType(command.Parameters(3).Value,Double)
+            End If
             Return returnValue
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetRTCTotalHoldingByPctFloor(ByVal PoolFundCode As String, ByVal StockCode As String, ByVal Pct As Double, ByVal Qty As Double) As Integer
+        Public Overloads Overridable Function GetRTCTotalHoldingByPctFloor(ByVal PoolFundCode As String, ByVal StockCode As String, ByVal Pct As Double, ByRef Qty As Double) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(2)
             If (PoolFundCode Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
@@ -210,6 +216,12 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
                     command.Connection.Close
                 End If
             End Try
+            If ((command.Parameters(4).Value Is Nothing)  _
+                        OrElse (command.Parameters(4).Value.GetType Is GetType(Global.System.DBNull))) Then
+                Qty = Nothing
+            Else
+                Qty = CType(command.Parameters(4).Value,Double)
+            End If
             Return returnValue
         End Function
 

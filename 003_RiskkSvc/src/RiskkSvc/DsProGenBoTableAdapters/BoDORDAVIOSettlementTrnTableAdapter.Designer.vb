@@ -270,7 +270,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCurrencyCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCPCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param4", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AccDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT A.* FROM BoDORDAVIOSettlementTrn AS A WHERE (A.AccDate >= @StartDate) AND (A.AccDate <= @EndDate) AND (A.qFundCode = @FundGrpCode)"
@@ -363,7 +363,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataByFundnCurrencynCPnAccDate(ByVal qFundCode As String, ByVal qCurrencyCode As String, ByVal qCPCode As String, ByVal Param4 As String) As DsProGenBo.BoDORDAVIOSettlementTrnDataTable
+        Public Overloads Overridable Function GetDataByFundnCurrencynCPnAccDate(ByVal qFundCode As String, ByVal qCurrencyCode As String, ByVal qCPCode As String, ByVal AccDate As Global.System.Nullable(Of Date)) As DsProGenBo.BoDORDAVIOSettlementTrnDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
             If (qFundCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
@@ -380,10 +380,10 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(3).Value = CType(qCPCode,String)
             End If
-            If (Param4 Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
+            If (AccDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(AccDate.Value,Date)
             Else
-                Me.Adapter.SelectCommand.Parameters(4).Value = CType(Param4,String)
+                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
             End If
             Dim dataTable As DsProGenBo.BoDORDAVIOSettlementTrnDataTable = New DsProGenBo.BoDORDAVIOSettlementTrnDataTable()
             Me.Adapter.Fill(dataTable)

@@ -153,17 +153,17 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(1).CommandText = "dbo.pCheckRecordCountCheckAllFrontPos"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProdType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ChkRecCount", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ChkRecCount", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.InputOutput, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "dbo.pCheckRecordCountCheckUnsettleRecord"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ChkRecCount", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ChkRecCount", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.InputOutput, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
@@ -173,18 +173,18 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Fund", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProdType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExtUpload", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExtUpload", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.InputOutput, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function CheckAllFrontPos(ByVal Param1 As String, ByVal Cycle As Global.System.Nullable(Of Integer), ByVal ChkRecCount As Global.System.Nullable(Of Integer), ByVal CompanyID As String) As Integer
+        Public Overloads Overridable Function CheckAllFrontPos(ByVal ProdType As String, ByVal Cycle As Global.System.Nullable(Of Integer), ByRef ChkRecCount As Global.System.Nullable(Of Integer), ByVal CompanyID As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
-            If (Param1 Is Nothing) Then
+            If (ProdType Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(Param1,String)
+                command.Parameters(1).Value = CType(ProdType,String)
             End If
             If (Cycle.HasValue = true) Then
                 command.Parameters(2).Value = CType(Cycle.Value,Integer)
@@ -214,18 +214,24 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                     command.Connection.Close
                 End If
             End Try
+            If ((command.Parameters(3).Value Is Nothing)  _
+                        OrElse (command.Parameters(3).Value.GetType Is GetType(Global.System.DBNull))) Then
+                ChkRecCount = New Global.System.Nullable(Of Integer)()
+            Else
+                ChkRecCount = New Global.System.Nullable(Of Integer)(CType(command.Parameters(3).Value,Integer))
+            End If
             Return returnValue
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function CheckUnsettleRecord(ByVal Param1 As String, ByVal ChkRecCount As Global.System.Nullable(Of Integer), ByVal CompanyID As String) As Integer
+        Public Overloads Overridable Function CheckUnsettleRecord(ByVal BizDate As Global.System.Nullable(Of Date), ByRef ChkRecCount As Global.System.Nullable(Of Integer), ByVal CompanyID As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(2)
-            If (Param1 Is Nothing) Then
-                command.Parameters(1).Value = Global.System.DBNull.Value
+            If (BizDate.HasValue = true) Then
+                command.Parameters(1).Value = CType(BizDate.Value,Date)
             Else
-                command.Parameters(1).Value = CType(Param1,String)
+                command.Parameters(1).Value = Global.System.DBNull.Value
             End If
             If (ChkRecCount.HasValue = true) Then
                 command.Parameters(2).Value = CType(ChkRecCount.Value,Integer)
@@ -250,13 +256,19 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                     command.Connection.Close
                 End If
             End Try
+            If ((command.Parameters(2).Value Is Nothing)  _
+                        OrElse (command.Parameters(2).Value.GetType Is GetType(Global.System.DBNull))) Then
+                ChkRecCount = New Global.System.Nullable(Of Integer)()
+            Else
+                ChkRecCount = New Global.System.Nullable(Of Integer)(CType(command.Parameters(2).Value,Integer))
+            End If
             Return returnValue
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function CheckDoubleUpload(ByVal Fund As String, ByVal ProdType As String, ByVal TradeDate As Global.System.Nullable(Of Date), ByVal ExtUpload As String) As Integer
+        Public Overloads Overridable Function CheckDoubleUpload(ByVal Fund As String, ByVal ProdType As String, ByVal TradeDate As Global.System.Nullable(Of Date), ByRef ExtUpload As Global.System.Nullable(Of Integer)) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(3)
             If (Fund Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
@@ -273,10 +285,10 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 command.Parameters(3).Value = Global.System.DBNull.Value
             End If
-            If (ExtUpload Is Nothing) Then
-                command.Parameters(4).Value = Global.System.DBNull.Value
+            If (ExtUpload.HasValue = true) Then
+                command.Parameters(4).Value = CType(ExtUpload.Value,Integer)
             Else
-                command.Parameters(4).Value = CType(ExtUpload,String)
+                command.Parameters(4).Value = Global.System.DBNull.Value
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -291,6 +303,12 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                     command.Connection.Close
                 End If
             End Try
+            If ((command.Parameters(4).Value Is Nothing)  _
+                        OrElse (command.Parameters(4).Value.GetType Is GetType(Global.System.DBNull))) Then
+                ExtUpload = New Global.System.Nullable(Of Integer)()
+            Else
+                ExtUpload = New Global.System.Nullable(Of Integer)(CType(command.Parameters(4).Value,Integer))
+            End If
             Return returnValue
         End Function
     End Class

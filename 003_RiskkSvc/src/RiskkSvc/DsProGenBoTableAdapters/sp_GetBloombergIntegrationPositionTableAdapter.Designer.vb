@@ -163,15 +163,15 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HistDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Record", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Column", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Record", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.InputOutput, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Column", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.InputOutput, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetBIPositionByDate(ByVal HistDate As Global.System.Nullable(Of Date), ByVal Record As Global.System.Nullable(Of Integer), ByVal Column As Global.System.Nullable(Of Integer)) As DsProGenBo.sp_GetBloombergIntegrationPositionDataTable
+        Public Overloads Overridable Function GetBIPositionByDate(ByVal HistDate As Global.System.Nullable(Of Date), ByRef Record As Global.System.Nullable(Of Integer), ByRef Column As Global.System.Nullable(Of Integer)) As DsProGenBo.sp_GetBloombergIntegrationPositionDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (HistDate.HasValue = true) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(HistDate.Value,Date)
@@ -190,6 +190,18 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             End If
             Dim dataTable As DsProGenBo.sp_GetBloombergIntegrationPositionDataTable = New DsProGenBo.sp_GetBloombergIntegrationPositionDataTable()
             Me.Adapter.Fill(dataTable)
+            If ((Me.Adapter.SelectCommand.Parameters(3).Value Is Nothing)  _
+                        OrElse (Me.Adapter.SelectCommand.Parameters(3).Value.GetType Is GetType(Global.System.DBNull))) Then
+                Column = New Global.System.Nullable(Of Integer)()
+            Else
+                Column = New Global.System.Nullable(Of Integer)(CType(Me.Adapter.SelectCommand.Parameters(3).Value,Integer))
+            End If
+            If ((Me.Adapter.SelectCommand.Parameters(2).Value Is Nothing)  _
+                        OrElse (Me.Adapter.SelectCommand.Parameters(2).Value.GetType Is GetType(Global.System.DBNull))) Then
+                Record = New Global.System.Nullable(Of Integer)()
+            Else
+                Record = New Global.System.Nullable(Of Integer)(CType(Me.Adapter.SelectCommand.Parameters(2).Value,Integer))
+            End If
             Return dataTable
         End Function
     End Class

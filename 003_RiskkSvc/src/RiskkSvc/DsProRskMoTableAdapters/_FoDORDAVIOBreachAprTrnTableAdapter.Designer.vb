@@ -118,9 +118,9 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_FoDORDAVIOBreachAprTrn] WHERE ([TradeDate] = @Original_TradeDate)"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_FoDORDAVIOBreachAprTrn] WHERE ([qBreachID] = @Original_qBreachID)"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qBreachID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qBreachID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [_FoDORDAVIOBreachAprTrn] ([TradeDate], [qBreachID], [qFundCode], [qStockCode], [qProductType], [BreachType], [Price], [ExchangeRate], [ApprovalFlag], [Remarks], [ApprovedTime], [ApprovedBy], [KeyInDate], [KeyInBy], [FaceValue]) VALUES (@TradeDate, @qBreachID, @qFundCode, @qStockCode, @qProductType, @BreachType, @Price, @ExchangeRate, @ApprovalFlag, @Remarks, @ApprovedTime, @ApprovedBy, @KeyInDate, @KeyInBy, @FaceValue)"
@@ -142,7 +142,7 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FaceValue", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "FaceValue", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [_FoDORDAVIOBreachAprTrn] SET [TradeDate] = @TradeDate, [qBreachID] = @qBreachID, [qFundCode] = @qFundCode, [qStockCode] = @qStockCode, [qProductType] = @qProductType, [BreachType] = @BreachType, [Price] = @Price, [ExchangeRate] = @ExchangeRate, [ApprovalFlag] = @ApprovalFlag, [Remarks] = @Remarks, [ApprovedTime] = @ApprovedTime, [ApprovedBy] = @ApprovedBy, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy, [FaceValue] = @FaceValue WHERE ([TradeDate] = @Original_TradeDate)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [_FoDORDAVIOBreachAprTrn] SET [TradeDate] = @TradeDate, [qBreachID] = @qBreachID, [qFundCode] = @qFundCode, [qStockCode] = @qStockCode, [qProductType] = @qProductType, [BreachType] = @BreachType, [Price] = @Price, [ExchangeRate] = @ExchangeRate, [ApprovalFlag] = @ApprovalFlag, [Remarks] = @Remarks, [ApprovedTime] = @ApprovedTime, [ApprovedBy] = @ApprovedBy, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy, [FaceValue] = @FaceValue WHERE ([qBreachID] = @Original_qBreachID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qBreachID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qBreachID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -159,7 +159,7 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FaceValue", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "FaceValue", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qBreachID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qBreachID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

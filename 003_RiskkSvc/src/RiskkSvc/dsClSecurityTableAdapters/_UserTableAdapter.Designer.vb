@@ -121,9 +121,9 @@ Namespace RiskkSvc.dsClSecurityTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_User] WHERE ([Dormant] = @Original_Dormant)"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_User] WHERE ([U_ID] = @Original_U_ID)"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Dormant", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Dormant", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_U_ID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "U_ID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [_User] ([Dormant], [Suspend], [Locked], [Active], [StartDate], [EndDate], [PasswordExpiry], [LastLogin], [LastPasswordChange], [WrongPasswordCount], [Reset], [FirstName], [LastName], [Email], [U_ID], [Password], [MobilePhone], [LoggedOn]) VALUES (@Dormant, @Suspend, @Locked, @Active, @StartDate, @EndDate, @PasswordExpiry, @LastLogin, @LastPasswordChange, @WrongPasswordCount, @Reset, @FirstName, @LastName, @Email, @U_ID, @Password, @MobilePhone, @LoggedOn)"
@@ -148,7 +148,7 @@ Namespace RiskkSvc.dsClSecurityTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LoggedOn", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LoggedOn", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [_User] SET [Dormant] = @Dormant, [Suspend] = @Suspend, [Locked] = @Locked, [Active] = @Active, [StartDate] = @StartDate, [EndDate] = @EndDate, [PasswordExpiry] = @PasswordExpiry, [LastLogin] = @LastLogin, [LastPasswordChange] = @LastPasswordChange, [WrongPasswordCount] = @WrongPasswordCount, [Reset] = @Reset, [FirstName] = @FirstName, [LastName] = @LastName, [Email] = @Email, [U_ID] = @U_ID, [Password] = @Password, [MobilePhone] = @MobilePhone, [LoggedOn] = @LoggedOn WHERE ([Dormant] = @Original_Dormant)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [_User] SET [Dormant] = @Dormant, [Suspend] = @Suspend, [Locked] = @Locked, [Active] = @Active, [StartDate] = @StartDate, [EndDate] = @EndDate, [PasswordExpiry] = @PasswordExpiry, [LastLogin] = @LastLogin, [LastPasswordChange] = @LastPasswordChange, [WrongPasswordCount] = @WrongPasswordCount, [Reset] = @Reset, [FirstName] = @FirstName, [LastName] = @LastName, [Email] = @Email, [U_ID] = @U_ID, [Password] = @Password, [MobilePhone] = @MobilePhone, [LoggedOn] = @LoggedOn WHERE ([U_ID] = @Original_U_ID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Dormant", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Dormant", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Suspend", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Suspend", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -168,7 +168,7 @@ Namespace RiskkSvc.dsClSecurityTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Password", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Password", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MobilePhone", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MobilePhone", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LoggedOn", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LoggedOn", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Dormant", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Dormant", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_U_ID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "U_ID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -188,15 +188,15 @@ Namespace RiskkSvc.dsClSecurityTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT _User.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   _User"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([UserID] = @UserID)"
+            Me._commandCollection(1).CommandText = "SELECT _User.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   _User"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([U_ID] = @UserID)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT _User.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   _User"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([UserID] = @UserID) AND ([Param2] = @Param2)"
+            Me._commandCollection(2).CommandText = "SELECT _User.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   _User"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([U_ID] = @UserID) AND ([Password] = @Password)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Password", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -230,17 +230,17 @@ Namespace RiskkSvc.dsClSecurityTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataByUserID_Password(ByVal UserID As String, ByVal Param2 As String) As dsClSecurity._UserDataTable
+        Public Overloads Overridable Function GetDataByUserID_Password(ByVal UserID As String, ByVal Password As String) As dsClSecurity._UserDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
             If (UserID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(UserID,String)
             End If
-            If (Param2 Is Nothing) Then
+            If (Password Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Param2,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Password,String)
             End If
             Dim dataTable As dsClSecurity._UserDataTable = New dsClSecurity._UserDataTable()
             Me.Adapter.Fill(dataTable)

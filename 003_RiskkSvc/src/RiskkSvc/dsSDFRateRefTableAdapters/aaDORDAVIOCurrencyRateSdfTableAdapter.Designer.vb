@@ -112,9 +112,11 @@ Namespace RiskkSvc.dsSDFRateRefTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [aaDORDAVIOCurrencyRateSdf] WHERE ([CurrencyDate] = @Original_CurrencyDate)"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [aaDORDAVIOCurrencyRateSdf] WHERE ([CurrencyDate] = @Original_CurrencyDate) AND ([qCommodityCurrID] = @Original_qCommodityCurrID) AND ([qPriceCurrID] = @Original_qPriceCurrID)"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_CurrencyDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CurrencyDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qCommodityCurrID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCommodityCurrID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qPriceCurrID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qPriceCurrID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [aaDORDAVIOCurrencyRateSdf] ([CurrencyDate], [qCommodityCurrID], [qPriceCurrID], [BuyRate], [SellRate], [FXSource], [CalcType], [KeyInDate], [KeyInBy]) VALUES (@CurrencyDate, @qCommodityCurrID, @qPriceCurrID, @BuyRate, @SellRate, @FXSource, @CalcType, @KeyInDate, @KeyInBy)"
@@ -130,7 +132,7 @@ Namespace RiskkSvc.dsSDFRateRefTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [aaDORDAVIOCurrencyRateSdf] SET [CurrencyDate] = @CurrencyDate, [qCommodityCurrID] = @qCommodityCurrID, [qPriceCurrID] = @qPriceCurrID, [BuyRate] = @BuyRate, [SellRate] = @SellRate, [FXSource] = @FXSource, [CalcType] = @CalcType, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy WHERE ([CurrencyDate] = @Original_CurrencyDate)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [aaDORDAVIOCurrencyRateSdf] SET [CurrencyDate] = @CurrencyDate, [qCommodityCurrID] = @qCommodityCurrID, [qPriceCurrID] = @qPriceCurrID, [BuyRate] = @BuyRate, [SellRate] = @SellRate, [FXSource] = @FXSource, [CalcType] = @CalcType, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy WHERE ([CurrencyDate] = @Original_CurrencyDate) AND ([qCommodityCurrID] = @Original_qCommodityCurrID) AND ([qPriceCurrID] = @Original_qPriceCurrID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CurrencyDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CurrencyDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCommodityCurrID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCommodityCurrID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -142,6 +144,8 @@ Namespace RiskkSvc.dsSDFRateRefTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_CurrencyDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CurrencyDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qCommodityCurrID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCommodityCurrID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qPriceCurrID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qPriceCurrID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
