@@ -1008,7 +1008,6 @@ Public Class ClassUmbrellaFund
             DR("uFundCode") = v_DTUnit(iY).Item("uFundCode")
             dCashPool = Math.Round(CDbl(v_DTUnit(iY).Item("CashPool")) * CDbl(v_DTPrice(0).Item("CashPool")), 2, MidpointRounding.AwayFromZero)
             DR("CashPool") = dCashPool
-            SumTot(0) = SumTot(0) + dCashPool
             For iX As Integer = 2 To iPoolNo
                 dCashPool = Math.Round(CDbl(v_DTUnit(iY).Item("Pool" & CStr(iX))) * CDbl(v_DTPrice(0).Item("Pool" & CStr(iX))), 2, MidpointRounding.AwayFromZero)
                 DR("Pool" & CStr(iX)) = dCashPool

@@ -1,0 +1,205 @@
+Imports System.Reflection
+
+''' <summary>Jobs C1-C8 and D1-D6: SOD/EOD, roll-forward, revaluation, prices, FX, indices, GST, unit pricing, umbrella funds, fees, journals, performance.</summary>
+<Collection("Service")>
+Public Class BatchAndPricingTests
+    Private ReadOnly r_Host As ServiceHostFixture
+
+    Public Sub New(ByVal r_Fixture As ServiceHostFixture)
+        r_Host = r_Fixture
+    End Sub
+
+    ''' <summary>Calls a private member of r_Obj with v_Args (ByRef arguments come back in v_Args).</summary>
+    Private Shared Function CallPrivate(ByVal r_Obj As Object, ByVal v_sName As String, ByVal v_Args() As Object) As Object
+        Return r_Obj.GetType().GetMethod(v_sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r_Obj, v_Args)
+    End Function
+
+    ' C1
+    <Fact>
+    Public Sub SDFSODEOD_GetMaxCycleSeq_ReachesTheDatabase()
+        Dim iCycle1, iCycle2 As Integer
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) c.GetMaxCycleSeq(iCycle1, iCycle2))
+    End Sub
+
+    ' C2
+    <Fact>
+    Public Sub SDFSODEOD_CheckNAV_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) c.CheckNAV(#2024-03-29#, #2024-03-28#, "%%"))
+    End Sub
+
+    ' C3
+    <Fact>
+    Public Sub Processing_RollTrialBalance_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.RollTrialBalance(#2024-03-29#, "ALL", False))
+    End Sub
+
+    ' C4
+    <Fact>
+    Public Sub Processing_EQTRevaluation_ReachesTheDatabase()
+        Dim sWarning As String = ""
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.EQTRevaluation(1, 1, #2024-03-29#, #2024-03-29#, sWarning, "%%", "%%"))
+    End Sub
+
+    ' C5
+    <Fact>
+    Public Sub SDFRateRef_GetPriceByStockCode_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetPriceByStockCode("1155"))
+    End Sub
+
+    ' C6
+    <Fact>
+    Public Sub SDFRateRef_GetCurrencyRateByDateRange_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetCurrencyRateByDateRange(#2024-03-29#, #2024-03-28#, 1))
+    End Sub
+
+    ' C7
+    <Fact>
+    Public Sub SDFRateRef_GetIndexReturn_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetIndexReturn(#2024-01-02#, #2024-03-29#, "KLCI", "D"))
+    End Sub
+
+    ' C8
+    <Fact>
+    Public Sub SDFRateRef_GetGSTGAFByDate_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetGSTGAFByDate(#2024-03-01#, #2024-03-31#, "CO1"))
+    End Sub
+
+    ' D1
+    <Fact>
+    Public Sub UnitPricing_ProcessUnitPricing_ReachesTheDatabase()
+        Dim sMesg As String = "", sErr As String = ""
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False))
+    End Sub
+
+    ' D2
+    <Fact>
+    Public Sub UnitPricing_GetUnitPricingTrnByDateByFund_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) c.GetUnitPricingTrnByDateByFund("F1", #2024-03-29#))
+    End Sub
+
+    ' D3
+    <Fact>
+    Public Sub AssetClassPricing_GetUFundList_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IAssetClassPricingService)("AssetClassPricingService"), Sub(c) c.GetUFundList())
+    End Sub
+
+    ' D4
+    <Fact>
+    Public Sub SDFAccounting_GetFeeAccrualListByFund_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFAccountingService)("SDFAccountingService"), Sub(c) c.GetFeeAccrualListByFund("F1"))
+    End Sub
+
+    ' D5
+    <Fact>
+    Public Sub Accounting_GetManualJournalTrnByJournalID_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) c.GetBoDORDAVIOManualJournalTrnByJournalID("MJ1"))
+    End Sub
+
+    ' D6
+    <Fact>
+    Public Sub RadarPortFolio_PerfAttrProcess_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService"), Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"))
+    End Sub
+
+    ''' <summary>C4: year length per day basis; basis 1 counts actual days to the same date a year on (Feb 28/29 to the next Feb end).</summary>
+    <Fact>
+    Public Sub Valuation_GetDayCount_FollowsTheBasis()
+        Dim r_Val As New ClassValuation
+        Assert.Equal(360.0, r_Val.GetDayCount(#2024-01-01#, 0))
+        Assert.Equal(360.0, r_Val.GetDayCount(#2024-01-01#, 2))
+        Assert.Equal(365.0, r_Val.GetDayCount(#2024-01-01#, 3))
+        Assert.Equal(360.0, r_Val.GetDayCount(#2024-01-01#, 4))
+        Assert.Equal(1.0, r_Val.GetDayCount(#2024-01-01#, 9))
+        Assert.Equal(366.0, r_Val.GetDayCount(#2023-06-15#, 1))
+        Assert.Equal(366.0, r_Val.GetDayCount(#2023-02-28#, 1))
+        Assert.Equal(365.0, r_Val.GetDayCount(#2024-02-29#, 1))
+    End Sub
+
+    ''' <summary>C4: discount price and discount rate are inverses; NIDC is simple-interest discounting to 2 dp; premium adds the interest.</summary>
+    <Fact>
+    Public Sub Valuation_DiscountPricesAndRates()
+        Dim r_Val As New ClassValuation
+        ' 1 Jan to 31 Mar 2024 is 90 days; basis 3 is 365.
+        Dim dPrice As Double = r_Val.GetPriceDisc(#2024-01-01#, #2024-03-31#, 3, 0.05)
+        Assert.Equal(100 - 5 * 90 / 365.0, dPrice, 9)
+        Assert.Equal(0.05, r_Val.GetDisc(#2024-01-01#, #2024-03-31#, 3, dPrice), 9)
+        Assert.Equal(98.78, r_Val.GetPriceNIDC(#2024-01-01#, #2024-03-31#, 3, 0.05))
+        Assert.Equal(100 + 5 * 90 / 365.0, r_Val.GetPricePrm(#2024-01-01#, #2024-03-31#, 3, 0.05), 9)
+    End Sub
+
+    ''' <summary>C4: the smooth-yield constant puts book value at cost on the purchase date and par at maturity;
+    ''' a premium holding is never carried below par.</summary>
+    <Fact>
+    Public Sub Valuation_SmoothYTMBookValue_RunsFromCostToPar()
+        Dim r_Val As New ClassValuation
+        Dim dC As Double = r_Val.GetC_SmoothYTM(100, 95, 0.05, #2024-01-01#, #2025-01-01#, 0)
+        Assert.Equal(95.0, r_Val.GetSmoothYTMBookValue(100, 95, 0.05, #2024-01-01#, #2025-01-01#, dC))
+        Assert.InRange(r_Val.GetSmoothYTMBookValue(100, 95, 0.05, #2024-07-01#, #2025-01-01#, dC), 95.01, 99.99)
+        Assert.Equal(100.0, r_Val.GetSmoothYTMBookValue(100, 95, 0.05, #2025-01-01#, #2025-01-01#, dC))
+        ' C 0 leaves M = X below par: a premium cost (1.05) falls back to the cost ratio.
+        Assert.Equal(105.0, r_Val.GetSmoothYTMBookValue(100, 105, 0.05, #2024-01-01#, #2025-01-01#, 0))
+        Assert.Equal(0.0, r_Val.GetC_SmoothYTM(100, 95, 0, #2024-01-01#, #2025-01-01#, 0))
+    End Sub
+
+    ''' <summary>C5: price files are re-delimited on commas outside quotes only; quoted commas and quotes stay.</summary>
+    <Fact>
+    Public Sub ConvertExcelFileDelimiter_SplitsOnlyOutsideQuotes()
+        Dim sSrc As String = IO.Path.GetTempFileName(), sDst As String = IO.Path.GetTempFileName()
+        Try
+            IO.File.WriteAllLines(sSrc, {"1155,""1,000.50"",MYR", "A,,B"})
+            ClassSODEOD.ConvertExcelFileDelimiter(sSrc, sDst, "|")
+            Dim sLines = IO.File.ReadAllLines(sDst)
+            Assert.Equal("1155|""1,000.50""|MYR", sLines(0))
+            Assert.Equal("A||B", sLines(1))
+        Finally
+            IO.File.Delete(sSrc) : IO.File.Delete(sDst)
+        End Try
+    End Sub
+
+    ''' <summary>C7: the index year end follows the value date; the absolute-return divisor runs from inception to a year end,
+    ''' on to the next one for a short first period over one year, else across the last full year.</summary>
+    <Fact>
+    Public Sub Index_AbsReturnDaysAndYearEnds()
+        Dim r_Index As New ClassIndex
+        Assert.Equal(#2025-06-30#, CallPrivate(r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-08-15#, 0}))
+        Assert.Equal(#2024-06-30#, CallPrivate(r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-08-15#, -1}))
+        Assert.Equal(#2024-06-30#, CallPrivate(r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-06-30#, 0}))
+        Dim v_Args() As Object = {#2024-08-15#, #2020-12-31#, #2024-03-01#, False, Nothing, Nothing}
+        Assert.Equal(305, CallPrivate(r_Index, "GetAbsReturnNoOfDays", v_Args))
+        Assert.Equal(#2024-03-01#, v_Args(4))
+        Assert.Equal(#2024-12-31#, v_Args(5))
+        v_Args = {#2024-11-15#, #2020-12-31#, #2024-10-01#, True, Nothing, Nothing}
+        Assert.Equal(456, CallPrivate(r_Index, "GetAbsReturnNoOfDays", v_Args))
+        Assert.Equal(#2025-12-31#, v_Args(5))
+        v_Args = {#2024-08-15#, #2020-12-31#, #2020-05-01#, False, Nothing, Nothing}
+        Assert.Equal(366, CallPrivate(r_Index, "GetAbsReturnNoOfDays", v_Args))
+        Assert.Equal(#2023-12-31#, v_Args(4))
+    End Sub
+
+    ''' <summary>D3: a fund's actual cash is its NAV less its pool values, and the "Current Sector Asset" total row
+    ''' sums exactly those per-fund figures (NetAssetTran is target less this total).</summary>
+    <Fact>
+    Public Sub UmbrellaFund_GetFundActualValue_TotalsMatchFundRows()
+        ' The constructor reads the company country from the database; GetFundActualValue itself needs only its fields.
+        Dim r_UF = Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(ClassUmbrellaFund))
+        Dim tFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        GetType(ClassUmbrellaFund).GetField("iPoolNo", tFlags).SetValue(r_UF, 2)
+        Dim DTTot As New DataTable
+        GetType(ClassUmbrellaFund).GetField("DTTotACValPvt", tFlags).SetValue(r_UF, DTTot)
+        Dim DTUnit As New DataTable, DTPrice As New DataTable
+        For Each sCol In {"CashPool", "Pool2", "NAV"}
+            DTUnit.Columns.Add(sCol, GetType(Double))
+        Next
+        DTUnit.Columns.Add("uFundCode", GetType(String))
+        DTPrice.Columns.Add("CashPool", GetType(Double)) : DTPrice.Columns.Add("Pool2", GetType(Double))
+        DTUnit.Rows.Add(1000, 500, 2000.004, "F1")
+        DTUnit.Rows.Add(300, 100, 700, "F2")
+        DTPrice.Rows.Add(1.0, 2.0)
+        Dim DT = CType(CallPrivate(r_UF, "GetFundActualValue", {DTUnit, DTPrice}), DataTable)
+        Assert.Equal(1000.0, CDbl(DT.Rows(0)("Pool2")))
+        Assert.Equal(1000.0, CDbl(DT.Rows(0)("CashPool")))
+        Assert.Equal(500.0, CDbl(DT.Rows(1)("CashPool")))
+        Assert.Equal(1200.0, CDbl(DTTot.Rows(0)("Pool2")))
+        Assert.Equal(1500.0, CDbl(DTTot.Rows(0)("CashPool")))
+    End Sub
+End Class
