@@ -1,0 +1,222 @@
+Imports System.Reflection
+
+''' <summary>
+''' Jobs F1-F3 (limit engine, vetoes, breach approvals, temp drafts) and G1-G8 (cash, FX, IRS, LNK):
+''' one call per job over the wire, then the DB-free rules they rest on.
+''' </summary>
+<Collection("Service")>
+Public Class LimitAndCashTests
+    Private ReadOnly r_Host As ServiceHostFixture
+
+    Public Sub New(ByVal r_Fixture As ServiceHostFixture)
+        r_Host = r_Fixture
+    End Sub
+
+    ' F1
+    <Fact>
+    Public Sub LimitEngine_GetVetoByFundStock_ReachesTheDatabase()
+        Dim v_sVeto As String = ""
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT"))
+    End Sub
+
+    ' F2
+    <Fact>
+    Public Sub LimitEngine_GetBreachAprTrnByBreachID_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) c.GetBreachAprTrnByBreachID("BR1"))
+    End Sub
+
+    ' F3
+    <Fact>
+    Public Sub LimitEngine_GetFoTempWorkingTrnByTempTrnID_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) c.GetFoTempWorkingTrnByTempTrnID("T1"))
+    End Sub
+
+    ' G1
+    <Fact>
+    Public Sub Cash_DownloadPlacement_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"), Sub(c) c.DownloadPlacement("CO1", #1/2/2024#, "CP1", "F1", 0, "MYR", ServiceHostFixture.User))
+    End Sub
+
+    ' G2
+    <Fact>
+    Public Sub RadarCash_GetCashProjection_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IRadarCashService)("RadarCashService"), Sub(c) c.GetCashProjection(#1/2/2024#, "F1", 1))
+    End Sub
+
+    ' G3
+    <Fact>
+    Public Sub Cash_ExecuteUpliftProcess_ReachesTheDatabase()
+        Dim v_sErr As String = ""
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"),
+            Sub(c) c.executeUpliftProcess("RW", "M1", "S1", 0.05, 100000, False, #1/2/2024#, #1/2/2024#, #4/1/2024#, "CP1", 1, "F1", "CU1", "B1", "MYR",
+                                          100000, 100000, 100000, 1, 100000, 100000, "", 0, True, "F2", "CP1", "B2", #1/2/2024#, "", ServiceHostFixture.User, #1/2/2024#, v_sErr))
+    End Sub
+
+    ' G4
+    <Fact>
+    Public Sub Cash_ListCashReservationTrn_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"), Sub(c) c.ListCashReservationTrn("F1", #1/2/2024#))
+    End Sub
+
+    ' G5
+    <Fact>
+    Public Sub Cash_GetCshMaturityForNorrotor_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"), Sub(c) c.GetCshMaturityForNorrotor("F1", "CP1", #1/2/2024#, #4/1/2024#, 100000, 0.05, "MYR"))
+    End Sub
+
+    ' G6
+    <Fact>
+    Public Sub Processing_FRXBatchUpload_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.FRXBatchUpload(FRXRows(), False, False))
+    End Sub
+
+    ' G7
+    <Fact>
+    Public Sub RadarPortFolio_LoadIRSHoldingbyStock_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService"), Sub(c) c.LoadIRSHoldingbyStock("IRS1", "MYR", #1/2/2024#, 0))
+    End Sub
+
+    ' G8: status codes map to instruction states; anything else, lower case included, gives "".
+    <Fact>
+    Public Sub RadarDerivative_GetLNKStatusDesc_MapsEveryUploadCode()
+        Dim r_Channel = r_Host.Channel(Of IRadarDerivativeService)("RadarDerivativeService")
+        Dim v_sCodes() As String = {"I", "O", "F", "C", "ND", "OV", "f", "X"}
+        Dim v_sDescs = v_sCodes.Select(Function(s) r_Host.Call(r_Channel, Function(c) c.GetLNKStatusDesc(s))).ToArray()
+        Assert.Equal(New String() {"PENDING", "IN_QUEUE", "DONE", "CANCELLED", "NOT_DONE", "OVER_NIGHT", "", ""}, v_sDescs)
+    End Sub
+
+    ' G6: ClassFX.FRXBatchUpload reads every upload column of the row (qCurrencyPair, Amt, SettleAmt,
+    ' ExRate...) before booking, which first asks the database for a run number.
+    <Fact>
+    Public Sub ClassFX_FRXBatchUpload_BuildsTheRowThenAsksForARunNumber()
+        Dim r_DT As New DataTable("FRX")
+        For Each v_sCol In {"qCurrencyPair", "qTrnCode", "qFundCode", "qCPCode", "Remarks"}
+            r_DT.Columns.Add(v_sCol, GetType(String))
+        Next
+        For Each v_sCol In {"Amt", "SettleAmt", "ExRate"}
+            r_DT.Columns.Add(v_sCol, GetType(Double))
+        Next
+        r_DT.Columns.Add("TradeDate", GetType(Date))
+        r_DT.Columns.Add("SettleDate", GetType(Date))
+        r_DT.Rows.Add("USD/MYR", "XP", "F1", "CP1", "", 1000, -4700, 4.7, #1/2/2024#, #1/4/2024#)
+        Dim r_Ex = Assert.ThrowsAny(Of Exception)(Sub() Call New ClassFX().FRXBatchUpload(r_DT))
+        Assert.Matches("SqlException|SNI_|network-related|server was not found", r_Ex.ToString())
+    End Sub
+
+    ' G7: a purchase ("I...") rolls the trade into the master, then derives expenses, gross, gains and FX
+    ' rounding from the fees and rate.
+    <Fact>
+    Public Sub ClassIRS_CalcValue_PurchaseDerivesExpensesGrossGainsAndFX()
+        Dim r_Trn = NewTrn("IP", 1000, -1000, -1000, -499.99)
+        r_Trn.VAT = 2 : r_Trn.StampDuty = 3 : r_Trn.ClearingFee = 1 : r_Trn.BrokerageFee = 4
+        Dim r_Mst = NewMst(500, -200, -100)
+        CallPrivate(New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, True)
+        Assert.Equal(1500D, CDec(r_Mst.UnitFaceValue))
+        Assert.Equal(-1200D, CDec(r_Mst.CostSC))
+        Assert.Equal(-599.99D, CDec(r_Mst.CostFC))
+        Assert.Equal(1500D, CDec(r_Trn.CummFV))
+        Assert.Equal(-599.99D, CDec(r_Trn.CummCost))
+        Assert.Equal(5D, CDec(r_Trn.TranExpenses))         ' (2 + 3 + 1 + 4) / 2
+        Assert.Equal(-990D, CDec(r_Trn.SCGrossProceed))    ' -1000 + 10
+        Assert.Equal(505D, CDec(r_Trn.TranGains))          ' 1000 / 2 + 5
+        Assert.Equal(-0.01D, CDec(r_Trn.TranFXGnL))        ' -1000 / 2 + 499.99
+    End Sub
+
+    ' G7: an "X..." code only carries the face value; without ov_bCalcTrn only the master moves.
+    <Fact>
+    Public Sub ClassIRS_CalcValue_XCodeCarriesFaceOnly_AndNoCalcMovesOnlyTheMaster()
+        Dim r_Trn = NewTrn("XS", -300, -1000, -1000, -500)
+        r_Trn.CummFV = 7 : r_Trn.TranGains = 9
+        Dim r_Mst = NewMst(500, -200, -100)
+        CallPrivate(New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, True)
+        Assert.Equal(200D, CDec(r_Trn.CummFV))
+        Assert.Equal(9D, CDec(r_Trn.TranGains))
+
+        r_Trn = NewTrn("IP", 100, -1000, -1000, -500)
+        r_Trn.CummFV = 7
+        r_Mst = NewMst(500, -200, -100)
+        CallPrivate(New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, False)
+        Assert.Equal(600D, CDec(r_Mst.UnitFaceValue))
+        Assert.Equal(7D, CDec(r_Trn.CummFV))
+    End Sub
+
+    ' G7: the zero rate is interpolated on days purchase->NCD and discounts over days valuation->NCD;
+    ' basis 1 compounds by frequency, other bases are simple.
+    <Fact>
+    Public Sub ClassDerivative_GetDiscountFactor_InterpolatesAndDiscounts()
+        Dim dtBuy As Date = #1/1/2024#
+        Dim dtNCD As Date = dtBuy.AddDays(120)
+        ' 120 days: bid 3.0 + 30 * 0.6 / 90 = 3.2; (1 + 0.032 / 4) ^ (-4 * 90 / 365)
+        Assert.Equal(0.992172, DiscountFactor("1", dtBuy, dtBuy.AddDays(30), dtNCD, 4, "BID"), 6)
+        ' offer 3.2 + 0.2 = 3.4; 1 / (1 + 0.034 * 90 / 365); the side ignores case
+        Assert.Equal(0.991686, DiscountFactor("0", dtBuy, dtBuy.AddDays(30), dtNCD, 4, "offer"), 6)
+    End Sub
+
+    ' G7: no discounting beyond the last tenor, before the first, or for a side that is neither BID nor OFFER.
+    <Fact>
+    Public Sub ClassDerivative_GetDiscountFactor_IsOneOutsideTheCurveOrForAnUnknownSide()
+        Dim dtBuy As Date = #1/1/2024#
+        Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(400), 4, "BID"))
+        Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(30), 4, "BID"))
+        Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(120), 4, "MID"))
+    End Sub
+
+    Private Shared Function FRXRows() As DataTable
+        Dim r_DT As New DataTable("FRX")
+        For Each v_sCol In {"CurrencyPair", "qTrnCode", "qFundCode", "qCPCode", "Remarks", "qStockCode"}
+            r_DT.Columns.Add(v_sCol, GetType(String))
+        Next
+        For Each v_sCol In {"BuyAmt", "SellAmt", "ExchgRateRetail", "WSProfit"}
+            r_DT.Columns.Add(v_sCol, GetType(Double))
+        Next
+        r_DT.Columns.Add("TradeDate", GetType(Date))
+        r_DT.Columns.Add("SettleDate", GetType(Date))
+        r_DT.Rows.Add("USD/MYR", "XP", "F1", "CP1", "", "", 1000, 4700, 4.7, 0, #1/2/2024#, #1/4/2024#)
+        Return r_DT
+    End Function
+
+    Private Shared Function NewTrn(ByVal v_sTrnCode As String, ByVal v_dUFV As Decimal, ByVal v_dNet As Decimal, ByVal v_dCostSC As Decimal, ByVal v_dCostFC As Decimal) As Object
+        Dim r_Trn As Object = NewRow("DsProGenBo+BoDORDAVIOPositionTrnDataTable")
+        r_Trn.qTrnCode = v_sTrnCode : r_Trn.UnitFaceValue = v_dUFV : r_Trn.SCNetProceed = v_dNet
+        r_Trn.CostSC = v_dCostSC : r_Trn.CostFC = v_dCostFC : r_Trn.ExchgRateSF = 2
+        Return r_Trn
+    End Function
+
+    Private Shared Function NewMst(ByVal v_dUFV As Decimal, ByVal v_dCostSC As Decimal, ByVal v_dCostFC As Decimal) As Object
+        Dim r_Mst As Object = NewRow("DsProGenBo+BoDORDAVIOPositionMstHstDataTable")
+        r_Mst.UnitFaceValue = v_dUFV : r_Mst.CostSC = v_dCostSC : r_Mst.CostFC = v_dCostFC
+        Return r_Mst
+    End Function
+
+    ''' <summary>Tenors 90/180/365 days: bid 3.0/3.6/4.0, offer 3.2/3.8/4.2, deltas the per-day slope to the next.</summary>
+    Private Shared Function DiscountFactor(ByVal v_sBasis As String, ByVal v_dtBuy As Date, ByVal v_dtVal As Date, ByVal v_dtNCD As Date, ByVal v_iFreq As Integer, ByVal v_sSide As String) As Double
+        Dim r_Der As New ClassDerivative
+        Dim r_Curve As New DataTable("ZeroRateTable")
+        r_Curve.Columns.Add("Tenor", GetType(Integer))
+        For Each v_sCol In {"Bid", "Offer", "BidDelta", "OfferDelta"}
+            r_Curve.Columns.Add(v_sCol, GetType(Double))
+        Next
+        r_Curve.Rows.Add(90, 3.0, 3.2, 0.6 / 90, 0.6 / 90)
+        r_Curve.Rows.Add(180, 3.6, 3.8, 0.4 / 185, 0.4 / 185)
+        r_Curve.Rows.Add(365, 4.0, 4.2, 0, 0)
+        Dim r_Row As DataRow = NewRow("dsSDFDer+pvaaDerSecurityPDFSelectDataTable")
+        r_Row("Basis") = v_sBasis
+        r_Row.Table.Rows.Add(r_Row)
+        GetType(ClassDerivative).GetField("DTZRate", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(r_Der, r_Curve)
+        GetType(ClassDerivative).GetField("DT_DevDetail", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(r_Der, r_Row.Table)
+        Return CDbl(CallPrivate(r_Der, "GetDiscountFactor", v_dtBuy, v_dtVal, v_dtNCD, v_iFreq, v_sSide))
+    End Function
+
+    ''' <summary>A new detached row of the App's typed table v_sTable (the test project has no DataSetExtensions).</summary>
+    Private Shared Function NewRow(ByVal v_sTable As String) As DataRow
+        Return CType(Activator.CreateInstance(GetType(ClassIRS).Assembly.GetType("RiskkSvc." & v_sTable, True)), DataTable).NewRow()
+    End Function
+
+    Private Shared Function CallPrivate(ByVal r_Obj As Object, ByVal v_sName As String, ByVal ParamArray v_Args() As Object) As Object
+        Try
+            Return r_Obj.GetType().GetMethod(v_sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r_Obj, v_Args)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+End Class
