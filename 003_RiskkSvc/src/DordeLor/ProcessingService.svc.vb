@@ -275,8 +275,7 @@ Public Class ProcessingService
 
     Public Sub CSHReDiminution(ByVal v_intCycle As Integer, ByVal v_intValuationType As Integer, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, Optional ByVal o_strFundCode As String = "", Optional ByVal o_strStockCode As String = "") Implements IProcessingService.CSHReDiminution
         Dim objCshVal As New ClassCshValuation
-        Dim dtEnd As Object
-        objCshVal.CSHReDiminution(v_intCycle, v_intValuationType, v_dtStartDate, CDate(dtEnd), o_strFundCode, o_strStockCode)
+        objCshVal.CSHReDiminution(v_intCycle, v_intValuationType, v_dtStartDate, v_dtEndDate, o_strFundCode, o_strStockCode)
     End Sub
 
     Public Sub BondReDiminution(ByVal v_intCycle As Integer, ByVal v_intValuationType As Integer, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, Optional ByVal o_strFundCode As String = "", Optional ByVal o_strStockCode As String = "", Optional ByVal o_bReCalcInt As Boolean = False) Implements IProcessingService.BondReDiminution
