@@ -1,0 +1,183 @@
+Imports System.Security.Cryptography
+Imports System.Text
+Imports ValmeLor
+
+''' <summary>Jobs A1-A7, B10 and K2: sign-in and sessions, users and logs, settings and encryption, generic SQL, calendar and FX helpers, auto-wizard, notifications.</summary>
+<Collection("Service")>
+Public Class SecurityAndSettingTests
+    Private ReadOnly r_Host As ServiceHostFixture
+
+    Public Sub New(ByVal r_Fixture As ServiceHostFixture)
+        r_Host = r_Fixture
+    End Sub
+
+    ' A1
+    <Fact>
+    Public Sub SecurityService_AnswersAuthenticationPeriodServerNameAndDatePattern()
+        Dim r_Security = r_Host.Channel(Of ISecurityService)("SecurityService")
+        Assert.Equal(ClassSecurity.AuthenticationPeriod, r_Security.GetAuthenticationPeriod())
+        Assert.Equal(Environment.MachineName, r_Security.GetServerName())
+        Assert.Equal(Threading.Thread.CurrentThread.CurrentCulture.DateTimeFormat.ShortDatePattern, r_Security.GetServerLocal())
+    End Sub
+
+    <Fact>
+    Public Sub Authentication_DecodesTheTokenThenReachesTheDatabase()
+        Dim r_Security = r_Host.Channel(Of ISecurityService)("SecurityService")
+        r_Host.AssertReachesDatabase(r_Security, Sub(c) c.Authentication(Token("USER01", "secret", #3/5/2024 10:07:00 AM#), "10.0.0.9", "PC01", "", "DEBUG"))
+        Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Security.Authentication("not a token", "10.0.0.9", "PC01", "", "DEBUG"))
+        Assert.Contains("Authentication String is Wrong", ServerError(r_Fault))
+    End Sub
+
+    <Fact>
+    Public Sub GetUserInfo_DecodesBothLayersAndRejectsAnyOtherToken()
+        Dim r_Info As UserSecurityInfo = ClassSecurity.GetUserInfo(Token("USER01", "p@ss###word", #3/5/2024 10:07:00 AM#))
+        Assert.Equal("USER01", r_Info.U_ID)
+        Assert.Equal("p@ss###word", r_Info.Password)
+        Assert.Equal(#3/5/2024 10:07:00 AM#, r_Info.NextAuthenticationTime)
+        ' the inner layer's key takes the hour and minute written in the outer layer
+        Dim v_sInner As String = CCryptorEngine.Encrypt("USER01###secret", True, Key("Key1") & "GGG108")
+        Assert.Throws(Of Exception)(Function() ClassSecurity.GetUserInfo(CCryptorEngine.Encrypt("2024-03-05 10:07:00@@@" & v_sInner, True, Key("Key2"))))
+        Assert.Throws(Of Exception)(Function() ClassSecurity.GetUserInfo(CCryptorEngine.Encrypt("2024-03-05 10:07:00 USER01 secret", True, Key("Key2"))))
+        Assert.Throws(Of Exception)(Function() ClassSecurity.GetUserInfo(CCryptorEngine.Encrypt("2024-03-05 10:07:00@@@" & CCryptorEngine.Encrypt("USER01 secret", True, Key("Key1") & "GGG107"), True, Key("Key2"))))
+    End Sub
+
+    <Fact>
+    Public Sub RemoveUserSession_DropsTheUsersSessionAtThatAddressOnce()
+        Dim r_Setting = r_Host.Channel(Of ISettingService)("SettingService")
+        Dim r_Session As New UserSecurityInfo With {.U_ID = "gone", .clientIPAddress = "10.0.0.5", .RequestTime = Now}
+        FendarenServer.userSessionList.TryAdd("gone", r_Session)
+        FendarenServer.userSessionConcurrentLogin.Add(r_Session)
+        Assert.True(r_Host.Call(r_Setting, Function(c) c.RemoveUserSession("gone", "10.0.0.5")))
+        Assert.False(FendarenServer.userSessionList.ContainsKey("gone"))
+        Assert.DoesNotContain(r_Session, FendarenServer.userSessionConcurrentLogin)
+        Assert.False(r_Host.Call(r_Setting, Function(c) c.RemoveUserSession("gone", "10.0.0.5")))
+    End Sub
+
+    ' A2
+    <Fact>
+    Public Sub SettingService_Get_UserByUserID_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) c.Get_UserByUserID("tester"))
+    End Sub
+
+    ' A3
+    <Fact>
+    Public Sub SettingService_Get_User_AuthenticationLogByU_ID_Event_Type_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) c.Get_User_AuthenticationLogByU_ID_Event_Type("tester", "Login"))
+    End Sub
+
+    ' A4
+    <Fact>
+    Public Sub SettingService_EncryptString_DecryptString_RoundTrip()
+        Dim r_Setting = r_Host.Channel(Of ISettingService)("SettingService")
+        Dim v_sCipher As String = r_Host.Call(r_Setting, Function(c) c.EncryptString("smtp-password", "Fendaren"))
+        Assert.NotEqual("smtp-password", v_sCipher)
+        Assert.Equal("smtp-password", r_Host.Call(r_Setting, Function(c) c.DecryptString(v_sCipher, "Fendaren")))
+    End Sub
+
+    <Fact>
+    Public Sub EncryptString_KeepsItsKeyFromMD5_AndDecryptStringGivesEmptyOnWrongKeyOrText()
+        ' AES-256-ECB whose key is the key text's MD5 hash at bytes 0-15 and again at 15-30: text stored so must still decrypt
+        Dim r_Hash As Byte() = MD5.Create().ComputeHash(Encoding.ASCII.GetBytes("Fendaren"))
+        Dim r_Key(31) As Byte
+        Array.Copy(r_Hash, 0, r_Key, 0, 16)
+        Array.Copy(r_Hash, 0, r_Key, 15, 16)
+        Dim r_Aes As New RijndaelManaged With {.Key = r_Key, .Mode = CipherMode.ECB}
+        Dim r_Plain As Byte() = Encoding.ASCII.GetBytes("smtp-password")
+        Dim v_sStored As String = Convert.ToBase64String(r_Aes.CreateEncryptor().TransformFinalBlock(r_Plain, 0, r_Plain.Length))
+        Dim r_Setting = r_Host.Channel(Of ISettingService)("SettingService")
+        Assert.Equal(v_sStored, r_Host.Call(r_Setting, Function(c) c.EncryptString("smtp-password", "Fendaren")))
+        Assert.Equal("", r_Host.Call(r_Setting, Function(c) c.DecryptString(v_sStored, "Fendaren2")))
+        Assert.Equal("", r_Host.Call(r_Setting, Function(c) c.DecryptString("not base64!", "Fendaren")))
+    End Sub
+
+    ' A5
+    <Fact>
+    Public Sub CommonService_ExecuteSP_ParsesItsParametersAndReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICommonService)("CommonService"), Sub(c) c.ExecuteSP("usp_GetFund", {"@FundCode|VarChar|F001", "@Cycle|int|1"}))
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteSP_RejectsAnUnknownTypeOrMissingValueBeforeTheDatabase()
+        Dim r_Common = r_Host.Channel(Of ICommonService)("CommonService")
+        Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Host.Call(r_Common, Function(c) c.ExecuteSP("usp_GetFund", {"@FundCode|Text2|F001"})))
+        Assert.Contains("ArgumentException", ServerError(r_Fault))
+        r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Host.Call(r_Common, Function(c) c.ExecuteSP("usp_GetFund", {"@FundCode|VarChar"})))
+        Assert.Contains("IndexOutOfRangeException", ServerError(r_Fault))
+    End Sub
+
+    ' A6
+    <Fact>
+    Public Sub UtilityService_GetBoBizDate_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IUtilityService)("UtilityService"), Sub(c) c.GetBoBizDate(1, 0))
+    End Sub
+
+    <Fact>
+    Public Sub LastDayOfMonth_CheckEOMDate_GetMaxDate()
+        Assert.Equal(#1/31/2024#, RiskkUtility.LastDayOfMonth(#1/31/2024#))
+        Assert.Equal(#2/29/2024#, RiskkUtility.LastDayOfMonth(#2/15/2024#))
+        Assert.Equal(#2/28/2023#, RiskkUtility.LastDayOfMonth(#2/1/2023#))
+        Assert.Equal(#12/31/2023#, RiskkUtility.LastDayOfMonth(#12/15/2023#))
+        ' the next date is held to the month end unless the previous date is the month end
+        Assert.Equal(#6/30/2024#, RiskkUtility.CheckEOMDate(#6/28/2024#, #7/1/2024#))
+        Assert.Equal(#6/28/2024#, RiskkUtility.CheckEOMDate(#6/27/2024#, #6/28/2024#))
+        Assert.Equal(#7/1/2024#, RiskkUtility.CheckEOMDate(#6/30/2024#, #7/1/2024#))
+        ' dates compare as dates, not as text
+        Assert.Equal(#1/15/2024#, RiskkUtility.GetMaxDate("01-Dec-2023,15-Jan-2024,02-Jan-2024"))
+        Assert.Equal(#3/9/2024#, RiskkUtility.GetMaxDate("09-Mar-2024"))
+    End Sub
+
+    ' A7
+    <Fact>
+    Public Sub UtilityService_CalcCcyPairExchgRate_QuotesThePairTo2Decimals()
+        Dim r_Utility = r_Host.Channel(Of IUtilityService)("UtilityService")
+        Assert.Equal(4.2, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "USD", 100, "MYR", 420)))
+        Assert.Equal(4.2, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "MYR", 420, "USD", 100)))
+        Assert.Equal(4.13, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "USD", 8, "MYR", 33)))
+    End Sub
+
+    <Fact>
+    Public Sub CcyPairExchg_ZeroForNoAmountRateOrCurrency_AndFaultsOnABadPair()
+        Dim r_Utility = r_Host.Channel(Of IUtilityService)("UtilityService")
+        Assert.Equal(0.0, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "USD", 0, "MYR", 420)))
+        Assert.Equal(0.0, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "SGD", 100, "MYR", 420)))
+        Assert.Equal(0.0, r_Host.Call(r_Utility, Function(c) c.GetAmountByCcyPairExchg("USDMYR", "USD", 100, 0)))
+        Assert.Equal(0.0, r_Host.Call(r_Utility, Function(c) c.GetAmountByCcyPairExchg("USD/MYR", "SGD", 100, 4.2)))
+        Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USDMYR", "USD", 100, "MYR", 420)))
+        Assert.Contains("Invalid Currency Pair", ServerError(r_Fault))
+        r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Host.Call(r_Utility, Function(c) c.GetAmountByCcyPairExchg("USD-MYR", "USD", 100, 4.2)))
+        Assert.Contains("Invalid Currency Pair", ServerError(r_Fault))
+        ' a matching currency rounds by the currency's decimals, read from the database
+        r_Host.AssertReachesDatabase(r_Utility, Sub(c) c.GetAmountByCcyPairExchg("USD/MYR", "USD", 100, 4.2))
+    End Sub
+
+    ' B10
+    <Fact>
+    Public Sub AutoWizardService_GetAutoWizardTree_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of IAutoWizardService)("AutoWizardService"), Sub(c) c.GetAutoWizardTree())
+    End Sub
+
+    ' K2
+    <Fact>
+    Public Sub SDFSystemService_GetNotificationByU_ID_ReachesTheDatabase()
+        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFSystemService)("SDFSystemService"), Sub(c) c.GetNotificationByU_ID("tester"))
+    End Sub
+
+    ''' <summary>The exception the server logged under the error ID a shielded fault names.</summary>
+    Private Shared Function ServerError(ByVal r_Fault As FaultException) As String
+        Dim v_sId As String = r_Fault.Message.Split(" "c).SkipWhile(Function(w) w <> "ID").Skip(1).First()
+        Dim r_Logged = CType(GetType(ServiceHostFixture).GetField("r_Shielded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), List(Of String))
+        SyncLock r_Logged
+            Return r_Logged.LastOrDefault(Function(s) s.Contains(v_sId))
+        End SyncLock
+    End Function
+
+    Private Shared Function Key(ByVal v_sName As String) As String
+        Return GetType(ClassSecurity).GetField(v_sName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+    End Function
+
+    ''' <summary>The login token a client sends: date@@@(user###password under the first key, the hour and the minute), under the second key.</summary>
+    Private Shared Function Token(ByVal v_sUser As String, ByVal v_sPassword As String, ByVal dtToken As Date) As String
+        Dim v_sInner As String = CCryptorEngine.Encrypt(v_sUser & "###" & v_sPassword, True, Key("Key1") & "GGG" & dtToken.Hour & dtToken.Minute)
+        Return CCryptorEngine.Encrypt(dtToken.ToString("yyyy-MM-dd HH:mm:ss") & "@@@" & v_sInner, True, Key("Key2"))
+    End Function
+End Class
