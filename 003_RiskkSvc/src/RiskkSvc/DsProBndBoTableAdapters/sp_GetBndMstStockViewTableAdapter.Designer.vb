@@ -124,14 +124,14 @@ Namespace RiskkSvc.DsProBndBoTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qStockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HistoryDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Name", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetBndMstStockView(ByVal qStockCode As String, ByVal HistoryDate As Date, ByVal qProductType As String, ByVal Name As String) As DsProBndBo.sp_GetBndMstStockViewDataTable
+        Public Overloads Overridable Function GetBndMstStockView(ByVal qStockCode As String, ByVal HistoryDate As Date, ByVal qProductType As String, ByVal UserID As String) As DsProBndBo.sp_GetBndMstStockViewDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             If (qStockCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
@@ -144,10 +144,10 @@ Namespace RiskkSvc.DsProBndBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(3).Value = CType(qProductType,String)
             End If
-            If (Name Is Nothing) Then
+            If (UserID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(4).Value = CType(Name,String)
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(UserID,String)
             End If
             Dim dataTable As DsProBndBo.sp_GetBndMstStockViewDataTable = New DsProBndBo.sp_GetBndMstStockViewDataTable()
             Me.Adapter.Fill(dataTable)

@@ -127,8 +127,8 @@ Namespace RiskkSvc.DsProCshBoTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CurBoWorkDay31", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CurBoWorkDay1", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LstBoWorkDay31", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@g_CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param8", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -149,7 +149,7 @@ Namespace RiskkSvc.DsProCshBoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GenCshFlowTrn(ByVal StkCycle As Integer, ByVal Body As Date, ByVal LstBody As Date, ByVal CurBoWorkDay31 As Date, ByVal CurBoWorkDay1 As Date, ByVal LstBoWorkDay31 As Date, ByVal g_CompanyID As String, ByVal Param8 As String) As Integer
+        Public Overloads Overridable Function GenCshFlowTrn(ByVal StkCycle As Integer, ByVal Body As Date, ByVal LstBody As Date, ByVal CurBoWorkDay31 As Date, ByVal CurBoWorkDay1 As Date, ByVal LstBoWorkDay31 As Date, ByVal CompanyID As String, ByVal FundCode As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             command.Parameters(1).Value = CType(StkCycle,Integer)
             command.Parameters(2).Value = CType(Body,Date)
@@ -157,15 +157,15 @@ Namespace RiskkSvc.DsProCshBoTableAdapters
             command.Parameters(4).Value = CType(CurBoWorkDay31,Date)
             command.Parameters(5).Value = CType(CurBoWorkDay1,Date)
             command.Parameters(6).Value = CType(LstBoWorkDay31,Date)
-            If (g_CompanyID Is Nothing) Then
+            If (CompanyID Is Nothing) Then
                 command.Parameters(7).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(7).Value = CType(g_CompanyID,String)
+                command.Parameters(7).Value = CType(CompanyID,String)
             End If
-            If (Param8 Is Nothing) Then
+            If (FundCode Is Nothing) Then
                 command.Parameters(8).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(8).Value = CType(Param8,String)
+                command.Parameters(8).Value = CType(FundCode,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open) _

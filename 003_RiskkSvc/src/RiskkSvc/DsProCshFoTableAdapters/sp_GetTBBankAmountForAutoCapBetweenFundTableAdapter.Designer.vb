@@ -128,27 +128,27 @@ Namespace RiskkSvc.DsProCshFoTableAdapters
             Me._commandCollection(1).CommandText = "dbo.sp_GetTBBankAmountForAutoCapBetweenFund"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.ReturnValue, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@g_CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TBDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@l_strBaseCurrency", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BaseCurrency", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetTBBankAmountForAutoCapBetweenFund(ByVal g_CompanyID As String, ByVal TBDate As Date, ByVal l_strBaseCurrency As String) As DsProCshFo.sp_GetTBBankAmountForAutoCapBetweenFundDataTable
+        Public Overloads Overridable Function GetTBBankAmountForAutoCapBetweenFund(ByVal CompanyID As String, ByVal TBDate As Date, ByVal BaseCurrency As String) As DsProCshFo.sp_GetTBBankAmountForAutoCapBetweenFundDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            If (g_CompanyID Is Nothing) Then
+            If (CompanyID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(g_CompanyID,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(CompanyID,String)
             End If
             Me.Adapter.SelectCommand.Parameters(2).Value = CType(TBDate,Date)
-            If (l_strBaseCurrency Is Nothing) Then
+            If (BaseCurrency Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(3).Value = CType(l_strBaseCurrency,String)
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(BaseCurrency,String)
             End If
             Dim dataTable As DsProCshFo.sp_GetTBBankAmountForAutoCapBetweenFundDataTable = New DsProCshFo.sp_GetTBBankAmountForAutoCapBetweenFundDataTable()
             Me.Adapter.Fill(dataTable)

@@ -148,14 +148,14 @@ Namespace RiskkSvc.DsProEqtBoTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EvtID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@vaUploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@g_CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal ExeDate As Date, ByVal Cycle As Integer, ByVal EvtID As String, ByVal vaUploaded As String, ByVal g_CompanyID As String) As DsProEqtBo.pBoEqtEvtDeclareTrnSelectStatusDataTable
+        Public Overloads Overridable Function GetData(ByVal ExeDate As Date, ByVal Cycle As Integer, ByVal EvtID As String, ByVal vaUploaded As String, ByVal CompanyID As String) As DsProEqtBo.pBoEqtEvtDeclareTrnSelectStatusDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(ExeDate,Date)
             Me.Adapter.SelectCommand.Parameters(2).Value = CType(Cycle,Integer)
@@ -169,10 +169,10 @@ Namespace RiskkSvc.DsProEqtBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(4).Value = CType(vaUploaded,String)
             End If
-            If (g_CompanyID Is Nothing) Then
+            If (CompanyID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(5).Value = CType(g_CompanyID,String)
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(CompanyID,String)
             End If
             Dim dataTable As DsProEqtBo.pBoEqtEvtDeclareTrnSelectStatusDataTable = New DsProEqtBo.pBoEqtEvtDeclareTrnSelectStatusDataTable()
             Me.Adapter.Fill(dataTable)

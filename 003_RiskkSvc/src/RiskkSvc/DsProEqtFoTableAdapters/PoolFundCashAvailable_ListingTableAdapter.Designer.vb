@@ -117,12 +117,13 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT * FROM PoolFundCashAvailable_Listing WHERE g_CompanyID = @g_CompanyID AND FundCode = @FundCode AND Param3 = @Param3 AND Param4 = @Param4 AND AlloPct = @AlloPct AND TotalQuantity = @TotalQuantity AND Price = @Price AND TotalExpenses = @TotalExpenses AND ExchangeRate = @ExchangeRate AND NetProceed = @NetProceed AND SubPoolList = @SubPoolList AND SubPoolQuantity = @SubPoolQuantity"
-            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@g_CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param3", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param4", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).CommandText = "dbo.PoolFundCashAvailable_Listing"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.ReturnValue, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PoolFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@WithFrontOfficeMovement", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OrderAllo", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AlloPct", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TotalQuantity", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Price", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -152,39 +153,39 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal g_CompanyID As String, ByVal FundCode As String, ByVal Param3 As Integer, ByVal Param4 As String, ByVal AlloPct As Double, ByVal TotalQuantity As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal NetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolQuantity As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable
+        Public Overloads Overridable Function GetData(ByVal CompanyID As String, ByVal PoolFundCode As String, ByVal WithFrontOfficeMovement As Integer, ByVal OrderAllo As String, ByVal AlloPct As Double, ByVal TotalQuantity As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal NetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolQuantity As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            If (g_CompanyID Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(g_CompanyID,String)
-            End If
-            If (FundCode Is Nothing) Then
+            If (CompanyID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(FundCode,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(CompanyID,String)
             End If
-            Me.Adapter.SelectCommand.Parameters(2).Value = CType(Param3,Integer)
-            If (Param4 Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
+            If (PoolFundCode Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(3).Value = CType(Param4,String)
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(PoolFundCode,String)
             End If
-            Me.Adapter.SelectCommand.Parameters(4).Value = CType(AlloPct,Double)
-            Me.Adapter.SelectCommand.Parameters(5).Value = CType(TotalQuantity,Double)
-            Me.Adapter.SelectCommand.Parameters(6).Value = CType(Price,Double)
-            Me.Adapter.SelectCommand.Parameters(7).Value = CType(TotalExpenses,Double)
-            Me.Adapter.SelectCommand.Parameters(8).Value = CType(ExchangeRate,Double)
-            Me.Adapter.SelectCommand.Parameters(9).Value = CType(NetProceed,Double)
+            Me.Adapter.SelectCommand.Parameters(3).Value = CType(WithFrontOfficeMovement,Integer)
+            If (OrderAllo Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(OrderAllo,String)
+            End If
+            Me.Adapter.SelectCommand.Parameters(5).Value = CType(AlloPct,Double)
+            Me.Adapter.SelectCommand.Parameters(6).Value = CType(TotalQuantity,Double)
+            Me.Adapter.SelectCommand.Parameters(7).Value = CType(Price,Double)
+            Me.Adapter.SelectCommand.Parameters(8).Value = CType(TotalExpenses,Double)
+            Me.Adapter.SelectCommand.Parameters(9).Value = CType(ExchangeRate,Double)
+            Me.Adapter.SelectCommand.Parameters(10).Value = CType(NetProceed,Double)
             If (SubPoolList Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(10).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.SelectCommand.Parameters(10).Value = CType(SubPoolList,String)
-            End If
-            If (SubPoolQuantity Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(11).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(11).Value = CType(SubPoolQuantity,String)
+                Me.Adapter.SelectCommand.Parameters(11).Value = CType(SubPoolList,String)
+            End If
+            If (SubPoolQuantity Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(12).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(12).Value = CType(SubPoolQuantity,String)
             End If
             Dim dataTable As DsProEqtFo.PoolFundCashAvailable_ListingDataTable = New DsProEqtFo.PoolFundCashAvailable_ListingDataTable()
             Me.Adapter.Fill(dataTable)

@@ -131,10 +131,6 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "BoAAAPHMTrn"
             Me._adapter.TableMappings.Add(tableMapping)
-            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
-            Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [BoAAAPHMTrn] () VALUES ()"
-            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -158,14 +158,14 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LiveHolding", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HoldDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EntStkCodeConst", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param4", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetCurEqtCorp(ByVal LiveHolding As Global.System.Nullable(Of Boolean), ByVal HoldDate As Global.System.Nullable(Of Date), ByVal EntStkCodeConst As String, ByVal Param4 As String) As DsProGenBo.pBoDORDAVIOPositionMstHstSelectCurCorpDataTable
+        Public Overloads Overridable Function GetCurEqtCorp(ByVal LiveHolding As Global.System.Nullable(Of Boolean), ByVal HoldDate As Global.System.Nullable(Of Date), ByVal EntStkCodeConst As String, ByVal FundCode As String) As DsProGenBo.pBoDORDAVIOPositionMstHstSelectCurCorpDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (LiveHolding.HasValue = true) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(LiveHolding.Value,Boolean)
@@ -182,10 +182,10 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(3).Value = CType(EntStkCodeConst,String)
             End If
-            If (Param4 Is Nothing) Then
+            If (FundCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(4).Value = CType(Param4,String)
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(FundCode,String)
             End If
             Dim dataTable As DsProGenBo.pBoDORDAVIOPositionMstHstSelectCurCorpDataTable = New DsProGenBo.pBoDORDAVIOPositionMstHstSelectCurCorpDataTable()
             Me.Adapter.Fill(dataTable)

@@ -151,31 +151,31 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).CommandText = "dbo.pGetTrnTotFVCostByFundByDate"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarLstValDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarValDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LstValDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal VarLstValDate As Global.System.Nullable(Of Date), ByVal VarValDate As Global.System.Nullable(Of Date), ByVal VarFundCode As String) As DsProGenBo.pGetTrnTotFVCostByFundByDateDataTable
+        Public Overloads Overridable Function GetData(ByVal LstValDate As Global.System.Nullable(Of Date), ByVal ValDate As Global.System.Nullable(Of Date), ByVal FundCode As String) As DsProGenBo.pGetTrnTotFVCostByFundByDateDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (VarLstValDate.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(VarLstValDate.Value,Date)
+            If (LstValDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(LstValDate.Value,Date)
             Else
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             End If
-            If (VarValDate.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(2).Value = CType(VarValDate.Value,Date)
+            If (ValDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(ValDate.Value,Date)
             Else
                 Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
-            If (VarFundCode Is Nothing) Then
+            If (FundCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(3).Value = CType(VarFundCode,String)
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(FundCode,String)
             End If
             Dim dataTable As DsProGenBo.pGetTrnTotFVCostByFundByDateDataTable = New DsProGenBo.pGetTrnTotFVCostByFundByDateDataTable()
             Me.Adapter.Fill(dataTable)

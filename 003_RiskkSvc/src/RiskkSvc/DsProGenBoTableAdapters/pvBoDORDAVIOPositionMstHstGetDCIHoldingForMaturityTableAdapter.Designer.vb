@@ -220,55 +220,55 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).CommandText = "dbo.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturity"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param1", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PreDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AccDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param6", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param7", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@iMasterFlag", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dtMin_MaturityDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dtMax_MaturityDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@iCloseCycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@vaCOID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal Param1 As Global.System.Nullable(Of Integer), ByVal PreDate As Global.System.Nullable(Of Date), ByVal AccDate As Global.System.Nullable(Of Date), ByVal Cycle As Global.System.Nullable(Of Integer), ByVal CompanyID As String, ByVal Param6 As String, ByVal Param7 As String) As DsProGenBo.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityDataTable
+        Public Overloads Overridable Function GetData(ByVal iMasterFlag As Global.System.Nullable(Of Integer), ByVal dtMin_MaturityDate As Global.System.Nullable(Of Date), ByVal dtMax_MaturityDate As Global.System.Nullable(Of Date), ByVal iCloseCycle As Global.System.Nullable(Of Integer), ByVal vaCOID As String, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (Param1.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Param1.Value,Integer)
+            If (iMasterFlag.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(iMasterFlag.Value,Integer)
             Else
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             End If
-            If (PreDate.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(2).Value = CType(PreDate.Value,Date)
+            If (dtMin_MaturityDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(dtMin_MaturityDate.Value,Date)
             Else
                 Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
-            If (AccDate.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(3).Value = CType(AccDate.Value,Date)
+            If (dtMax_MaturityDate.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(dtMax_MaturityDate.Value,Date)
             Else
                 Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
             End If
-            If (Cycle.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(4).Value = CType(Cycle.Value,Integer)
+            If (iCloseCycle.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(iCloseCycle.Value,Integer)
             Else
                 Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
             End If
-            If (CompanyID Is Nothing) Then
+            If (vaCOID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(5).Value = CType(CompanyID,String)
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(vaCOID,String)
             End If
-            If (Param6 Is Nothing) Then
+            If (FundCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(6).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(6).Value = CType(Param6,String)
+                Me.Adapter.SelectCommand.Parameters(6).Value = CType(FundCode,String)
             End If
-            If (Param7 Is Nothing) Then
+            If (StockCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(7).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(7).Value = CType(Param7,String)
+                Me.Adapter.SelectCommand.Parameters(7).Value = CType(StockCode,String)
             End If
             Dim dataTable As DsProGenBo.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityDataTable = New DsProGenBo.pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityDataTable()
             Me.Adapter.Fill(dataTable)

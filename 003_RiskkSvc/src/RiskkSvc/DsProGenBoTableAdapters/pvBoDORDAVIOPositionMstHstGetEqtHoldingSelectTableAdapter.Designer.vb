@@ -285,7 +285,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param7", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PriceCheckFlag", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OvrValExchCheck", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
@@ -382,7 +382,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function EodSblValuationTotalRecordCount(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal HstDate As Global.System.Nullable(Of Date), ByVal Historical As Global.System.Nullable(Of Integer), ByVal FundCode As String, ByVal StockCode As String, ByVal CompanyID As String, ByVal Param7 As String, ByVal PriceCheckFlag As Global.System.Nullable(Of Integer), ByVal OvrValExchCheck As Global.System.Nullable(Of Integer)) As Integer
+        Public Overloads Overridable Function EodSblValuationTotalRecordCount(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal HstDate As Global.System.Nullable(Of Date), ByVal Historical As Global.System.Nullable(Of Integer), ByVal FundCode As String, ByVal StockCode As String, ByVal CompanyID As String, ByVal UserID As String, ByVal PriceCheckFlag As Global.System.Nullable(Of Integer), ByVal OvrValExchCheck As Global.System.Nullable(Of Integer)) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             If (Cycle.HasValue = true) Then
                 command.Parameters(1).Value = CType(Cycle.Value,Integer)
@@ -414,10 +414,10 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 command.Parameters(6).Value = CType(CompanyID,String)
             End If
-            If (Param7 Is Nothing) Then
+            If (UserID Is Nothing) Then
                 command.Parameters(7).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(7).Value = CType(Param7,String)
+                command.Parameters(7).Value = CType(UserID,String)
             End If
             If (PriceCheckFlag.HasValue = true) Then
                 command.Parameters(8).Value = CType(PriceCheckFlag.Value,Integer)

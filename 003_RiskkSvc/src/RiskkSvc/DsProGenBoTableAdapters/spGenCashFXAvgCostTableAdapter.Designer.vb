@@ -153,14 +153,14 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValueDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LstValDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param5", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PostJournal", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal FundCode As String, ByVal ValueDate As Global.System.Nullable(Of Date), ByVal LstValDate As Global.System.Nullable(Of Date), ByVal CompanyID As String, ByVal Param5 As Global.System.Nullable(Of Integer)) As DsProGenBo.spGenCashFXAvgCostDataTable
+        Public Overloads Overridable Function GetData(ByVal FundCode As String, ByVal ValueDate As Global.System.Nullable(Of Date), ByVal LstValDate As Global.System.Nullable(Of Date), ByVal CompanyID As String, ByVal PostJournal As Global.System.Nullable(Of Integer)) As DsProGenBo.spGenCashFXAvgCostDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (FundCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
@@ -182,8 +182,8 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(4).Value = CType(CompanyID,String)
             End If
-            If (Param5.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(5).Value = CType(Param5.Value,Integer)
+            If (PostJournal.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(PostJournal.Value,Integer)
             Else
                 Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
             End If

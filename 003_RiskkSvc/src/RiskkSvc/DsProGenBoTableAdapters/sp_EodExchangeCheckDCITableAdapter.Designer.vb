@@ -156,7 +156,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CurrDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param3", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PriceType", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -167,7 +167,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal CurrDate As Global.System.Nullable(Of Date), ByVal Param3 As String, ByVal PriceType As Global.System.Nullable(Of Integer), ByVal FundCode As String, ByVal StockCode As String, ByVal OvrValExchCheck As Global.System.Nullable(Of Integer)) As DsProGenBo.sp_EodExchangeCheckDCIDataTable
+        Public Overloads Overridable Function GetData(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal CurrDate As Global.System.Nullable(Of Date), ByVal ProductType As String, ByVal PriceType As Global.System.Nullable(Of Integer), ByVal FundCode As String, ByVal StockCode As String, ByVal OvrValExchCheck As Global.System.Nullable(Of Integer)) As DsProGenBo.sp_EodExchangeCheckDCIDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Cycle.HasValue = true) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(Cycle.Value,Integer)
@@ -179,10 +179,10 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
-            If (Param3 Is Nothing) Then
+            If (ProductType Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(3).Value = CType(Param3,String)
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(ProductType,String)
             End If
             If (PriceType.HasValue = true) Then
                 Me.Adapter.SelectCommand.Parameters(4).Value = CType(PriceType.Value,Integer)

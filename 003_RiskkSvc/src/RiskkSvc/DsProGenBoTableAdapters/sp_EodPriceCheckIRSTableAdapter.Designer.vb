@@ -156,7 +156,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValuationDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UseLastAvailablePriceGenerateError", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param5", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
@@ -165,7 +165,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal ValuationDate As Global.System.Nullable(Of Date), ByVal ValDate As Global.System.Nullable(Of Integer), ByVal UseLastAvailablePriceGenerateError As String, ByVal Param5 As String, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.sp_EodPriceCheckIRSDataTable
+        Public Overloads Overridable Function GetData(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal ValuationDate As Global.System.Nullable(Of Date), ByVal ValDate As Global.System.Nullable(Of Integer), ByVal UseLastAvailablePriceGenerateError As String, ByVal ProductType As String, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.sp_EodPriceCheckIRSDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Cycle.HasValue = true) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(Cycle.Value,Integer)
@@ -187,10 +187,10 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(4).Value = CType(UseLastAvailablePriceGenerateError,String)
             End If
-            If (Param5 Is Nothing) Then
+            If (ProductType Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(5).Value = CType(Param5,String)
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(ProductType,String)
             End If
             If (FundCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(6).Value = Global.System.DBNull.Value

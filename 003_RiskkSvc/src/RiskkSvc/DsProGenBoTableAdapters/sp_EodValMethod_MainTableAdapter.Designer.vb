@@ -156,17 +156,17 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param8", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@iAcc1Day", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PriceERateMethod", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AmortMethod", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param11", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OvrValExchCheck", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function EodValMethod_Main(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal CurrDate As Global.System.Nullable(Of Date), ByVal PriceType As Global.System.Nullable(Of Integer), ByVal FundCode As String, ByVal StockCode As String, ByVal CompanyID As String, ByVal UserID As String, ByVal Param8 As Global.System.Nullable(Of Integer), ByVal PriceERateMethod As Global.System.Nullable(Of Integer), ByVal AmortMethod As Global.System.Nullable(Of Integer), ByVal Param11 As String, ByVal OvrValExchCheck As Global.System.Nullable(Of Integer)) As Integer
+        Public Overloads Overridable Function EodValMethod_Main(ByVal Cycle As Global.System.Nullable(Of Integer), ByVal CurrDate As Global.System.Nullable(Of Date), ByVal PriceType As Global.System.Nullable(Of Integer), ByVal FundCode As String, ByVal StockCode As String, ByVal CompanyID As String, ByVal UserID As String, ByVal iAcc1Day As Global.System.Nullable(Of Integer), ByVal PriceERateMethod As Global.System.Nullable(Of Integer), ByVal AmortMethod As Global.System.Nullable(Of Integer), ByVal ProductType As String, ByVal OvrValExchCheck As Global.System.Nullable(Of Integer)) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(0)
             If (Cycle.HasValue = true) Then
                 command.Parameters(1).Value = CType(Cycle.Value,Integer)
@@ -203,8 +203,8 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 command.Parameters(7).Value = CType(UserID,String)
             End If
-            If (Param8.HasValue = true) Then
-                command.Parameters(8).Value = CType(Param8.Value,Integer)
+            If (iAcc1Day.HasValue = true) Then
+                command.Parameters(8).Value = CType(iAcc1Day.Value,Integer)
             Else
                 command.Parameters(8).Value = Global.System.DBNull.Value
             End If
@@ -218,10 +218,10 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Else
                 command.Parameters(10).Value = Global.System.DBNull.Value
             End If
-            If (Param11 Is Nothing) Then
+            If (ProductType Is Nothing) Then
                 command.Parameters(11).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(11).Value = CType(Param11,String)
+                command.Parameters(11).Value = CType(ProductType,String)
             End If
             If (OvrValExchCheck.HasValue = true) Then
                 command.Parameters(12).Value = CType(OvrValExchCheck.Value,Integer)

@@ -212,7 +212,7 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SettleDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "SettleDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
-            Me._commandCollection(4).CommandText = "INSERT INTO [BoAAAUPricingInputTrn] ([qValDate], [qFundCode], [UnitsCreated], [UnitsReInvest], [UnitsRedeem], [UnitsBonus], [FlagUnitBonus], [FlagUnitOnly], [FlagRedeemUnitOnly], [DollarCreated], [DollarReinvest], [DollarRedeem], [DollarBonus], [SettleDate], [EqualCreditAmt], [EqualCreditUnit], [ContRedeemAmt], [ContRedeemUnit], [Param19], [Name]) VALUES (@qValDate, @qFundCode, @UnitsCreated, @UnitsReInvest, @UnitsRedeem, @UnitsBonus, @FlagUnitBonus, @FlagUnitOnly, @FlagRedeemUnitOnly, @DollarCreated, @DollarReinvest, @DollarRedeem, @DollarBonus, @SettleDate, @EqualCreditAmt, @EqualCreditUnit, @ContRedeemAmt, @ContRedeemUnit, @Param19, @Name)"
+            Me._commandCollection(4).CommandText = "INSERT INTO [BoAAAUPricingInputTrn] ([qValDate], [qFundCode], [UnitsCreated], [UnitsReInvest], [UnitsRedeem], [UnitsBonus], [FlagUnitBonus], [FlagUnitOnly], [FlagRedeemUnitOnly], [DollarCreated], [DollarReinvest], [DollarRedeem], [DollarBonus], [SettleDate], [EqualCreditAmt], [EqualCreditUnit], [ContRedeemAmt], [ContRedeemUnit], [KeyInDate], [KeyInBy]) VALUES (@qValDate, @qFundCode, @UnitsCreated, @UnitsReInvest, @UnitsRedeem, @UnitsBonus, @FlagUnitBonus, @FlagUnitOnly, @FlagRedeemUnitOnly, @DollarCreated, @DollarReinvest, @DollarRedeem, @DollarBonus, @SettleDate, @EqualCreditAmt, @EqualCreditUnit, @ContRedeemAmt, @ContRedeemUnit, @KeyInDate, @KeyInBy)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -232,8 +232,8 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EqualCreditUnit", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "EqualCreditUnit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ContRedeemAmt", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "ContRedeemAmt", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ContRedeemUnit", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "ContRedeemUnit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param19", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Name", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -288,7 +288,7 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Insert(ByVal qValDate As Date, ByVal qFundCode As String, ByVal UnitsCreated As Decimal, ByVal UnitsReInvest As Decimal, ByVal UnitsRedeem As Decimal, ByVal UnitsBonus As Decimal, ByVal FlagUnitBonus As Boolean, ByVal FlagUnitOnly As Boolean, ByVal FlagRedeemUnitOnly As Boolean, ByVal DollarCreated As Decimal, ByVal DollarReinvest As Decimal, ByVal DollarRedeem As Decimal, ByVal DollarBonus As Decimal, ByVal SettleDate As Date, ByVal EqualCreditAmt As Decimal, ByVal EqualCreditUnit As Decimal, ByVal ContRedeemAmt As Decimal, ByVal ContRedeemUnit As Decimal, ByVal Param19 As Date, ByVal Name As String) As Integer
+        Public Overloads Overridable Function Insert(ByVal qValDate As Date, ByVal qFundCode As String, ByVal UnitsCreated As Decimal, ByVal UnitsReInvest As Decimal, ByVal UnitsRedeem As Decimal, ByVal UnitsBonus As Decimal, ByVal FlagUnitBonus As Boolean, ByVal FlagUnitOnly As Boolean, ByVal FlagRedeemUnitOnly As Boolean, ByVal DollarCreated As Decimal, ByVal DollarReinvest As Decimal, ByVal DollarRedeem As Decimal, ByVal DollarBonus As Decimal, ByVal SettleDate As Date, ByVal EqualCreditAmt As Decimal, ByVal EqualCreditUnit As Decimal, ByVal ContRedeemAmt As Decimal, ByVal ContRedeemUnit As Decimal, ByVal KeyInDate As Date, ByVal KeyInBy As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(4)
             command.Parameters(0).Value = CType(qValDate,Date)
             If (qFundCode Is Nothing) Then
@@ -312,11 +312,11 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             command.Parameters(15).Value = CType(EqualCreditUnit,Decimal)
             command.Parameters(16).Value = CType(ContRedeemAmt,Decimal)
             command.Parameters(17).Value = CType(ContRedeemUnit,Decimal)
-            command.Parameters(18).Value = CType(Param19,Date)
-            If (Name Is Nothing) Then
+            command.Parameters(18).Value = CType(KeyInDate,Date)
+            If (KeyInBy Is Nothing) Then
                 command.Parameters(19).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(19).Value = CType(Name,String)
+                command.Parameters(19).Value = CType(KeyInBy,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then

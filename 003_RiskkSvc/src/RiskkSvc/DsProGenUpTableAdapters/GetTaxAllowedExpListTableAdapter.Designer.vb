@@ -124,18 +124,18 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(1).CommandText = "dbo.GetTaxAllowedExpList"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarJournalGrp", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@JournalGrp", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetData(ByVal VarJournalGrp As String) As DsProGenUp.GetTaxAllowedExpListDataTable
+        Public Overloads Overridable Function GetData(ByVal JournalGrp As String) As DsProGenUp.GetTaxAllowedExpListDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
-            If (VarJournalGrp Is Nothing) Then
+            If (JournalGrp Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(VarJournalGrp,String)
+                command.Parameters(1).Value = CType(JournalGrp,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProGenUp.GetTaxAllowedExpListDataTable = New DsProGenUp.GetTaxAllowedExpListDataTable()

@@ -127,19 +127,19 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(1).CommandText = "dbo.spCalcUPPerfFee"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MstFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarSetPerFeeCalcMethod", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PerFeeCalcMethod", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GrossPerfFeePrice", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HWM", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PerfFeeRate", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HurdleRate", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarSetGSTFeeRate", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GSTFeeRate", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TotalUnits", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PerfFee", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "PerfFee", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GSTFlagPerfFee", Global.System.Data.SqlDbType.Bit, 1, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VarUPSplitFeeCheckDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UPSplitFeeCheckDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MCR", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@NAV", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UnitsRedeem", Global.System.Data.SqlDbType.Float, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -154,9 +154,9 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetData(ByVal VarValDate As Date, ByVal FundCode As String, ByVal MstFundCode As String, ByVal VarSetPerFeeCalcMethod As String, ByVal GrossPerfFeePrice As Double, ByVal HWM As Double, ByVal PerfFeeRate As Double, ByVal HurdleRate As Double, ByVal VarSetGSTFeeRate As Double, ByVal TotalUnits As Double, ByVal PerfFee As Double, ByVal GSTFlagPerfFee As Boolean, ByVal VarUPSplitFeeCheckDate As Date, ByVal MCR As Double, ByVal NAV As Double, ByVal UnitsRedeem As Double, ByVal PerfFeeC As Double, ByVal GSTFlagPerfFeeC As Boolean, ByVal PubPriceRnd As Integer, ByVal RoundOption As String, ByVal GAV As Double, ByVal HWMDate As Date) As DsProGenUp.spCalcUPPerfFeeDataTable
+        Public Overloads Overridable Function GetData(ByVal ValDate As Date, ByVal FundCode As String, ByVal MstFundCode As String, ByVal PerFeeCalcMethod As String, ByVal GrossPerfFeePrice As Double, ByVal HWM As Double, ByVal PerfFeeRate As Double, ByVal HurdleRate As Double, ByVal GSTFeeRate As Double, ByVal TotalUnits As Double, ByVal PerfFee As Double, ByVal GSTFlagPerfFee As Boolean, ByVal UPSplitFeeCheckDate As Date, ByVal MCR As Double, ByVal NAV As Double, ByVal UnitsRedeem As Double, ByVal PerfFeeC As Double, ByVal GSTFlagPerfFeeC As Boolean, ByVal PubPriceRnd As Integer, ByVal RoundOption As String, ByVal GAV As Double, ByVal HWMDate As Date) As DsProGenUp.spCalcUPPerfFeeDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
-            command.Parameters(1).Value = CType(VarValDate,Date)
+            command.Parameters(1).Value = CType(ValDate,Date)
             If (FundCode Is Nothing) Then
                 command.Parameters(2).Value = Global.System.DBNull.Value
             Else
@@ -167,20 +167,20 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Else
                 command.Parameters(3).Value = CType(MstFundCode,String)
             End If
-            If (VarSetPerFeeCalcMethod Is Nothing) Then
+            If (PerFeeCalcMethod Is Nothing) Then
                 command.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(4).Value = CType(VarSetPerFeeCalcMethod,String)
+                command.Parameters(4).Value = CType(PerFeeCalcMethod,String)
             End If
             command.Parameters(5).Value = CType(GrossPerfFeePrice,Double)
             command.Parameters(6).Value = CType(HWM,Double)
             command.Parameters(7).Value = CType(PerfFeeRate,Double)
             command.Parameters(8).Value = CType(HurdleRate,Double)
-            command.Parameters(9).Value = CType(VarSetGSTFeeRate,Double)
+            command.Parameters(9).Value = CType(GSTFeeRate,Double)
             command.Parameters(10).Value = CType(TotalUnits,Double)
             command.Parameters(11).Value = CType(PerfFee,Double)
             command.Parameters(12).Value = CType(GSTFlagPerfFee,Boolean)
-            command.Parameters(13).Value = CType(VarUPSplitFeeCheckDate,Date)
+            command.Parameters(13).Value = CType(UPSplitFeeCheckDate,Date)
             command.Parameters(14).Value = CType(MCR,Double)
             command.Parameters(15).Value = CType(NAV,Double)
             command.Parameters(16).Value = CType(UnitsRedeem,Double)

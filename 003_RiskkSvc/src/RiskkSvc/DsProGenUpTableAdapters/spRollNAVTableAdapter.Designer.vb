@@ -142,13 +142,13 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundGrp", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GetPrimaryIdentity", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetData(ByVal StartDate As Date, ByVal FundCode As String, ByVal FundGrp As Integer, ByVal CompanyID As String, ByVal GetPrimaryIdentity As String) As DsProGenUp.spRollNAVDataTable
+        Public Overloads Overridable Function GetData(ByVal StartDate As Date, ByVal FundCode As String, ByVal FundGrp As Integer, ByVal CompanyID As String, ByVal UserID As String) As DsProGenUp.spRollNAVDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             command.Parameters(1).Value = CType(StartDate,Date)
             If (FundCode Is Nothing) Then
@@ -162,10 +162,10 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Else
                 command.Parameters(4).Value = CType(CompanyID,String)
             End If
-            If (GetPrimaryIdentity Is Nothing) Then
+            If (UserID Is Nothing) Then
                 command.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(5).Value = CType(GetPrimaryIdentity,String)
+                command.Parameters(5).Value = CType(UserID,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProGenUp.spRollNAVDataTable = New DsProGenUp.spRollNAVDataTable()

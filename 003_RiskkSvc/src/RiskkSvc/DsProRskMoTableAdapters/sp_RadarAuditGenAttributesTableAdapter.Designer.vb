@@ -123,15 +123,15 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._commandCollection(1).CommandText = "dbo.sp_RadarAuditGenAttributes"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param1", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Process", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataAttributes(ByVal Param1 As Integer) As DsProRskMo.sp_RadarAuditGenAttributesDataTable
+        Public Overloads Overridable Function GetDataAttributes(ByVal Process As Integer) As DsProRskMo.sp_RadarAuditGenAttributesDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
-            command.Parameters(1).Value = CType(Param1,Integer)
+            command.Parameters(1).Value = CType(Process,Integer)
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProRskMo.sp_RadarAuditGenAttributesDataTable = New DsProRskMo.sp_RadarAuditGenAttributesDataTable()
             Me.Adapter.Fill(dataTable)

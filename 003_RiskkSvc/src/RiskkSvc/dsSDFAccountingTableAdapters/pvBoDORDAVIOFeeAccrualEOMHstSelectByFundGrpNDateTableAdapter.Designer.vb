@@ -137,7 +137,7 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Name", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
@@ -145,7 +145,7 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetData(ByVal ValDate As String, ByVal qFundCode As String, ByVal Name As Date, ByVal CompanyID As Date) As dsSDFAccounting.pvBoDORDAVIOFeeAccrualEOMHstSelectByFundGrpNDateDataTable
+        Public Overloads Overridable Function GetData(ByVal ValDate As String, ByVal qFundCode As String, ByVal UserID As Date, ByVal CompanyID As Date) As dsSDFAccounting.pvBoDORDAVIOFeeAccrualEOMHstSelectByFundGrpNDateDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (ValDate Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
@@ -157,7 +157,7 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(2).Value = CType(qFundCode,String)
             End If
-            Me.Adapter.SelectCommand.Parameters(3).Value = CType(Name,Date)
+            Me.Adapter.SelectCommand.Parameters(3).Value = CType(UserID,Date)
             Me.Adapter.SelectCommand.Parameters(4).Value = CType(CompanyID,Date)
             Dim dataTable As dsSDFAccounting.pvBoDORDAVIOFeeAccrualEOMHstSelectByFundGrpNDateDataTable = New dsSDFAccounting.pvBoDORDAVIOFeeAccrualEOMHstSelectByFundGrpNDateDataTable()
             Me.Adapter.Fill(dataTable)

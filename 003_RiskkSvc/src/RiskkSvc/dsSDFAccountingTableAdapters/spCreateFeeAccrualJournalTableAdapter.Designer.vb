@@ -140,7 +140,7 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UTFlag", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SkipEODCheck", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FeeType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Name", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PostJou", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
@@ -148,7 +148,7 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal FeeFlag As Short, ByVal qFundCode As String, ByVal CompanyID As String, ByVal CloseCycle As Short, ByVal UTFlag As Short, ByVal SkipEODCheck As Boolean, ByVal FeeType As String, ByVal Name As String, ByVal PostJou As Boolean) As dsSDFAccounting.spCreateFeeAccrualJournalDataTable
+        Public Overloads Overridable Function GetData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal FeeFlag As Short, ByVal qFundCode As String, ByVal CompanyID As String, ByVal CloseCycle As Short, ByVal UTFlag As Short, ByVal SkipEODCheck As Boolean, ByVal FeeType As String, ByVal UserID As String, ByVal PostJou As Boolean) As dsSDFAccounting.spCreateFeeAccrualJournalDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(StartDate,Date)
             Me.Adapter.SelectCommand.Parameters(2).Value = CType(EndDate,Date)
@@ -171,10 +171,10 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(9).Value = CType(FeeType,String)
             End If
-            If (Name Is Nothing) Then
+            If (UserID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(10).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(10).Value = CType(Name,String)
+                Me.Adapter.SelectCommand.Parameters(10).Value = CType(UserID,String)
             End If
             Me.Adapter.SelectCommand.Parameters(11).Value = CType(PostJou,Boolean)
             Dim dataTable As dsSDFAccounting.spCreateFeeAccrualJournalDataTable = New dsSDFAccounting.spCreateFeeAccrualJournalDataTable()

@@ -130,14 +130,14 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EndDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param5", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PostJournal", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function CalculateDistributionEqualisation(ByVal StartDate As Date, ByVal EndDate As Date, ByVal qFundCode As String, ByVal CompanyID As String, ByVal Param5 As Integer) As dsSDFAccounting.spRptDEWithDistDataTable
+        Public Overloads Overridable Function CalculateDistributionEqualisation(ByVal StartDate As Date, ByVal EndDate As Date, ByVal qFundCode As String, ByVal CompanyID As String, ByVal PostJournal As Integer) As dsSDFAccounting.spRptDEWithDistDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(StartDate,Date)
             Me.Adapter.SelectCommand.Parameters(2).Value = CType(EndDate,Date)
@@ -151,7 +151,7 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(4).Value = CType(CompanyID,String)
             End If
-            Me.Adapter.SelectCommand.Parameters(5).Value = CType(Param5,Integer)
+            Me.Adapter.SelectCommand.Parameters(5).Value = CType(PostJournal,Integer)
             Dim dataTable As dsSDFAccounting.spRptDEWithDistDataTable = New dsSDFAccounting.spRptDEWithDistDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable

@@ -123,19 +123,19 @@ Namespace RiskkSvc.dsSDFBondTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@valdate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MatDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Freq", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param4", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@NCDFlag", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataLCDNCD(ByVal valdate As Date, ByVal MatDate As Date, ByVal Freq As Integer, ByVal Param4 As Integer) As dsSDFBond.sp_GetLCDDataTable
+        Public Overloads Overridable Function GetDataLCDNCD(ByVal valdate As Date, ByVal MatDate As Date, ByVal Freq As Integer, ByVal NCDFlag As Integer) As dsSDFBond.sp_GetLCDDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(valdate,Date)
             Me.Adapter.SelectCommand.Parameters(2).Value = CType(MatDate,Date)
             Me.Adapter.SelectCommand.Parameters(3).Value = CType(Freq,Integer)
-            Me.Adapter.SelectCommand.Parameters(4).Value = CType(Param4,Integer)
+            Me.Adapter.SelectCommand.Parameters(4).Value = CType(NCDFlag,Integer)
             Dim dataTable As dsSDFBond.sp_GetLCDDataTable = New dsSDFBond.sp_GetLCDDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable

@@ -137,14 +137,14 @@ Namespace RiskkSvc.dsSDFSODEODTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dtPriceDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BNFile", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ov_sChoice", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Choice", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataPriceBursaTORVATOR2(ByVal dtPriceDate As Date, ByVal BNFile As String, ByVal KeyInBy As String, ByVal ov_sChoice As String) As dsSDFSODEOD.sp_BulkInsertBernamaEquitiesPriceTORVATORDataTable
+        Public Overloads Overridable Function GetDataPriceBursaTORVATOR2(ByVal dtPriceDate As Date, ByVal BNFile As String, ByVal KeyInBy As String, ByVal Choice As String) As dsSDFSODEOD.sp_BulkInsertBernamaEquitiesPriceTORVATORDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(dtPriceDate,Date)
             If (BNFile Is Nothing) Then
@@ -157,10 +157,10 @@ Namespace RiskkSvc.dsSDFSODEODTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(3).Value = CType(KeyInBy,String)
             End If
-            If (ov_sChoice Is Nothing) Then
+            If (Choice Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(4).Value = CType(ov_sChoice,String)
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(Choice,String)
             End If
             Dim dataTable As dsSDFSODEOD.sp_BulkInsertBernamaEquitiesPriceTORVATORDataTable = New dsSDFSODEOD.sp_BulkInsertBernamaEquitiesPriceTORVATORDataTable()
             Me.Adapter.Fill(dataTable)

@@ -134,23 +134,23 @@ Namespace RiskkSvc.dsSDFSODEODTableAdapters
             Me._commandCollection(0).CommandText = "dbo.sp_BulkInsertHLEquitiesPrice"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@o_dtPriceDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dtPriceDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@File", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserResponse", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ov_sChoice", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Choice", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataPriceBursaHL(ByVal o_dtPriceDate As String, ByVal File As String, ByVal UserResponse As Integer, ByVal KeyInBy As String, ByVal ov_sChoice As String) As dsSDFSODEOD.sp_BulkInsertHLEquitiesPriceDataTable
+        Public Overloads Overridable Function GetDataPriceBursaHL(ByVal dtPriceDate As String, ByVal File As String, ByVal UserResponse As Integer, ByVal KeyInBy As String, ByVal Choice As String) As dsSDFSODEOD.sp_BulkInsertHLEquitiesPriceDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (o_dtPriceDate Is Nothing) Then
+            If (dtPriceDate Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(o_dtPriceDate,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(dtPriceDate,String)
             End If
             If (File Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
@@ -163,10 +163,10 @@ Namespace RiskkSvc.dsSDFSODEODTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(4).Value = CType(KeyInBy,String)
             End If
-            If (ov_sChoice Is Nothing) Then
+            If (Choice Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(5).Value = CType(ov_sChoice,String)
+                Me.Adapter.SelectCommand.Parameters(5).Value = CType(Choice,String)
             End If
             Dim dataTable As dsSDFSODEOD.sp_BulkInsertHLEquitiesPriceDataTable = New dsSDFSODEOD.sp_BulkInsertHLEquitiesPriceDataTable()
             Me.Adapter.Fill(dataTable)

@@ -119,19 +119,19 @@ Namespace RiskkSvc.dsSDFSODEODTableAdapters
             Me._commandCollection(0).CommandText = "dbo.sp_UpdaaDORDAVIOSecSdffrmTmpSecSdf"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetData(ByVal Param1 As String) As dsSDFSODEOD.sp_UpdaaDORDAVIOSecSdffrmTmpSecSdfDataTable
+        Public Overloads Overridable Function GetData(ByVal StockCode As String) As dsSDFSODEOD.sp_UpdaaDORDAVIOSecSdffrmTmpSecSdfDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (Param1 Is Nothing) Then
+            If (StockCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Param1,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(StockCode,String)
             End If
             Dim dataTable As dsSDFSODEOD.sp_UpdaaDORDAVIOSecSdffrmTmpSecSdfDataTable = New dsSDFSODEOD.sp_UpdaaDORDAVIOSecSdffrmTmpSecSdfDataTable()
             Me.Adapter.Fill(dataTable)

@@ -121,14 +121,14 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TriggerFrom", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserDefinetType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param7", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RollFlag", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function AddBoDORDAVIORollPendingList(ByVal FundCode As String, ByVal StockCode As String, ByVal RollStartDate As Global.System.Nullable(Of Date), ByVal TriggerFrom As String, ByVal UserDefinetType As String, ByVal KeyInBy As String, ByVal Param7 As Global.System.Nullable(Of Boolean), ByVal CompanyID As String) As Integer
+        Public Overloads Overridable Function AddBoDORDAVIORollPendingList(ByVal FundCode As String, ByVal StockCode As String, ByVal RollStartDate As Global.System.Nullable(Of Date), ByVal TriggerFrom As String, ByVal UserDefinetType As String, ByVal KeyInBy As String, ByVal RollFlag As Global.System.Nullable(Of Boolean), ByVal CompanyID As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(0)
             If (FundCode Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
@@ -160,8 +160,8 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
             Else
                 command.Parameters(6).Value = CType(KeyInBy,String)
             End If
-            If (Param7.HasValue = true) Then
-                command.Parameters(7).Value = CType(Param7.Value,Boolean)
+            If (RollFlag.HasValue = true) Then
+                command.Parameters(7).Value = CType(RollFlag.Value,Boolean)
             Else
                 command.Parameters(7).Value = Global.System.DBNull.Value
             End If
