@@ -17,4 +17,11 @@ Public Class StartTests
     Public Sub SDFTranService_GetStrategySdf_ReachesTheDatabase()
         r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.GetStrategySdf())
     End Sub
+    ' I3: the client onboarding host lets no caller through without its credentials.
+    <Fact>
+    Public Sub RestClientOnBoardingService_RefusesACallerWithoutCredentials()
+        Dim r_Channel = New ChannelFactory(Of IRestClientOnBoardingService)(New BasicHttpBinding(), New EndpointAddress(r_Host.Address & "/RestClientOnboardingService.svc")).CreateChannel()
+        Dim r_Fault = Assert.Throws(Of FaultException)(Sub() r_Channel.TestConnection())
+        Assert.Contains("Access is denied", r_Fault.Message)
+    End Sub
 End Class

@@ -399,6 +399,9 @@ Public Class FendarenServer
             ' declared in configuration for this service type, and Open throws if there are none.
             ' Its path also differs in case from the other .svc addresses.
             svClientOnBoardingService = New ServiceHost(GetType(RestClientOnBoardingService), New Uri(serviceAddress + "/RestClientOnboardingService.svc"))
+            ' Every call must pass RestAuthorizationManager's basic-authentication check.
+            svClientOnBoardingService.Authorization.ServiceAuthorizationManager = New RestAuthorizationManager
+            svClientOnBoardingService.Description.Behaviors.Add(New RestAuthorizationBehavior)
 
             If _HttpsEnabled Then
                 svSecurityService.AddServiceEndpoint(GetType(IMetadataExchange), MetadataExchangeBindings.CreateMexHttpsBinding, "MEX")
