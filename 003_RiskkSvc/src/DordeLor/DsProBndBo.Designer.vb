@@ -8,6 +8,7 @@ Partial Public Class DsProBndBo
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class sp_RPTMSTTRNDetailsDataTable
         Inherits Global.System.Data.TypedTableBase(Of sp_RPTMSTTRNDetailsRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProCshBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class pBoCshDownloadAllSettledMaturityTransactionDataTable
         Inherits Global.System.Data.TypedTableBase(Of pBoCshDownloadAllSettledMaturityTransactionRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProGenBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class pvBoDORDAVIOPositionMstHstSelectCurrentIRSHoldingbyStockDataTable
         Inherits Global.System.Data.TypedTableBase(Of pvBoDORDAVIOPositionMstHstSelectCurrentIRSHoldingbyStockRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DSProLonBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BoLonApplicationMstSdfDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoLonApplicationMstSdfRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProAgyBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class _AgentSdfDataTable
         Inherits Global.System.Data.TypedTableBase(Of _AgentSdfRow)
         

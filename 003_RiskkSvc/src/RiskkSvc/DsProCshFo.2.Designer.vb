@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProCshFo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class FoCshPositionTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of FoCshPositionTrnRow)
         

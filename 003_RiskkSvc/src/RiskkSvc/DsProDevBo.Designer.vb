@@ -2,6 +2,7 @@ Namespace RiskkSvc
 Partial Public Class DsProDevBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BoAAAIRSCashFlowTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoAAAIRSCashFlowTrnRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProEqtBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class pvaaEqtBonusFreezeUnitTrnViewDataTable
         Inherits Global.System.Data.TypedTableBase(Of pvaaEqtBonusFreezeUnitTrnViewRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProEqtFo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class FoEqtPositionTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of FoEqtPositionTrnRow)
         

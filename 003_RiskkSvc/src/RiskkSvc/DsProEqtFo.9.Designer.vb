@@ -2,6 +2,7 @@ Namespace RiskkSvc
 Partial Public Class DsProEqtFo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class FoEqtPositionTrn_PRILEDORDataTable
         Inherits Global.System.Data.TypedTableBase(Of FoEqtPositionTrn_PRILEDORRow)
         

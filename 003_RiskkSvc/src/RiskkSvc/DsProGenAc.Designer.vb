@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProGenAc
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BoAAAACUnitPricingTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoAAAACUnitPricingTrnRow)
         

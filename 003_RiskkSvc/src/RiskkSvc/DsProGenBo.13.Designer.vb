@@ -2,6 +2,7 @@ Namespace RiskkSvc
 Partial Public Class DsProGenBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BoDORDAVIOPositionMstHstDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoDORDAVIOPositionMstHstRow)
         

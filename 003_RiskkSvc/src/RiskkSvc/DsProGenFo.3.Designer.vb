@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProGenFo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class FoIntBloombergAIMTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of FoIntBloombergAIMTrnRow)
         

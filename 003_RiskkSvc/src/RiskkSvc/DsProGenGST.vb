@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProGenGST
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BoAAAGSTPaymentTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoAAAGSTPaymentTrnRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class DsProGenUp
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BoAAAUPricingInputTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoAAAUPricingInputTrnRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class dsProBndFo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class FoBndPositionTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of FoBndPositionTrnRow)
         

@@ -5,6 +5,7 @@ Namespace RiskkSvc
 Partial Public Class dsProRskPa
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class spBondAnalyticsDataTable
         Inherits Global.System.Data.TypedTableBase(Of spBondAnalyticsRow)
         

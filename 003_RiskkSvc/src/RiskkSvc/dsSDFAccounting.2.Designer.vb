@@ -2,6 +2,7 @@ Namespace RiskkSvc
 Partial Public Class dsSDFAccounting
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class pvBoDORDAVIOFeeAccrualEOMHstSelectByFundGrpNDateDataTable
         Inherits Global.System.Data.TypedTableBase(Of pvBoDORDAVIOFeeAccrualEOMHstSelectByFundGrpNDateRow)
         
