@@ -200,6 +200,9 @@ Public Class UtilityService
     Public Function GetFixProtocolConnect() As Boolean Implements IUtilityService.GetFixProtocolConnect
         Dim isConnect As Boolean
         Try
+            If RS_FixService Is Nothing Then
+                InitialFixService()
+            End If
             isConnect = RS_FixService.CheckConnection
         Catch ex As Exception
             isConnect = False
