@@ -9,11 +9,6 @@ Public Class BatchAndPricingTests
         r_Host = r_Fixture
     End Sub
 
-    ''' <summary>Calls a private member of r_Obj with v_Args (ByRef arguments come back in v_Args).</summary>
-    Private Shared Function CallPrivate(ByVal r_Obj As Object, ByVal v_sName As String, ByVal v_Args() As Object) As Object
-        Return r_Obj.GetType().GetMethod(v_sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r_Obj, v_Args)
-    End Function
-
     ' C1
     <Fact>
     Public Sub SDFSODEOD_GetMaxCycleSeq_ReachesTheDatabase()
@@ -161,18 +156,18 @@ Public Class BatchAndPricingTests
     <Fact>
     Public Sub Index_AbsReturnDaysAndYearEnds()
         Dim r_Index As New ClassIndex
-        Assert.Equal(#2025-06-30#, CallPrivate(r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-08-15#, 0}))
-        Assert.Equal(#2024-06-30#, CallPrivate(r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-08-15#, -1}))
-        Assert.Equal(#2024-06-30#, CallPrivate(r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-06-30#, 0}))
+        Assert.Equal(#2025-06-30#, ServiceHostFixture.CallPrivate(r_Index.GetType(), r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-08-15#, 0}))
+        Assert.Equal(#2024-06-30#, ServiceHostFixture.CallPrivate(r_Index.GetType(), r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-08-15#, -1}))
+        Assert.Equal(#2024-06-30#, ServiceHostFixture.CallPrivate(r_Index.GetType(), r_Index, "GetIndexFinYrEnd", {#2020-06-30#, #2024-06-30#, 0}))
         Dim v_Args() As Object = {#2024-08-15#, #2020-12-31#, #2024-03-01#, False, Nothing, Nothing}
-        Assert.Equal(305, CallPrivate(r_Index, "GetAbsReturnNoOfDays", v_Args))
+        Assert.Equal(305, ServiceHostFixture.CallPrivate(r_Index.GetType(), r_Index, "GetAbsReturnNoOfDays", v_Args))
         Assert.Equal(#2024-03-01#, v_Args(4))
         Assert.Equal(#2024-12-31#, v_Args(5))
         v_Args = {#2024-11-15#, #2020-12-31#, #2024-10-01#, True, Nothing, Nothing}
-        Assert.Equal(456, CallPrivate(r_Index, "GetAbsReturnNoOfDays", v_Args))
+        Assert.Equal(456, ServiceHostFixture.CallPrivate(r_Index.GetType(), r_Index, "GetAbsReturnNoOfDays", v_Args))
         Assert.Equal(#2025-12-31#, v_Args(5))
         v_Args = {#2024-08-15#, #2020-12-31#, #2020-05-01#, False, Nothing, Nothing}
-        Assert.Equal(366, CallPrivate(r_Index, "GetAbsReturnNoOfDays", v_Args))
+        Assert.Equal(366, ServiceHostFixture.CallPrivate(r_Index.GetType(), r_Index, "GetAbsReturnNoOfDays", v_Args))
         Assert.Equal(#2023-12-31#, v_Args(4))
     End Sub
 
@@ -195,7 +190,7 @@ Public Class BatchAndPricingTests
         DTUnit.Rows.Add(1000, 500, 2000.004, "F1")
         DTUnit.Rows.Add(300, 100, 700, "F2")
         DTPrice.Rows.Add(1.0, 2.0)
-        Dim DT = CType(CallPrivate(r_UF, "GetFundActualValue", {DTUnit, DTPrice}), DataTable)
+        Dim DT = CType(ServiceHostFixture.CallPrivate(r_UF.GetType(), r_UF, "GetFundActualValue", {DTUnit, DTPrice}), DataTable)
         Assert.Equal(1000.0, CDbl(DT.Rows(0)("Pool2")))
         Assert.Equal(1000.0, CDbl(DT.Rows(0)("CashPool")))
         Assert.Equal(500.0, CDbl(DT.Rows(1)("CashPool")))

@@ -110,7 +110,7 @@ Public Class LimitAndCashTests
         Dim r_Trn = NewTrn("IP", 1000, -1000, -1000, -499.99)
         r_Trn.VAT = 2 : r_Trn.StampDuty = 3 : r_Trn.ClearingFee = 1 : r_Trn.BrokerageFee = 4
         Dim r_Mst = NewMst(500, -200, -100)
-        CallPrivate(New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, True)
+        ServiceHostFixture.CallPrivate(GetType(ClassIRS), New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, True)
         Assert.Equal(1500D, CDec(r_Mst.UnitFaceValue))
         Assert.Equal(-1200D, CDec(r_Mst.CostSC))
         Assert.Equal(-599.99D, CDec(r_Mst.CostFC))
@@ -128,14 +128,14 @@ Public Class LimitAndCashTests
         Dim r_Trn = NewTrn("XS", -300, -1000, -1000, -500)
         r_Trn.CummFV = 7 : r_Trn.TranGains = 9
         Dim r_Mst = NewMst(500, -200, -100)
-        CallPrivate(New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, True)
+        ServiceHostFixture.CallPrivate(GetType(ClassIRS), New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, True)
         Assert.Equal(200D, CDec(r_Trn.CummFV))
         Assert.Equal(9D, CDec(r_Trn.TranGains))
 
         r_Trn = NewTrn("IP", 100, -1000, -1000, -500)
         r_Trn.CummFV = 7
         r_Mst = NewMst(500, -200, -100)
-        CallPrivate(New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, False)
+        ServiceHostFixture.CallPrivate(GetType(ClassIRS), New ClassIRS, "CalcValue", r_Trn, r_Mst, Nothing, False)
         Assert.Equal(600D, CDec(r_Mst.UnitFaceValue))
         Assert.Equal(7D, CDec(r_Trn.CummFV))
     End Sub
@@ -204,7 +204,7 @@ Public Class LimitAndCashTests
         r_Row.Table.Rows.Add(r_Row)
         GetType(ClassDerivative).GetField("DTZRate", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(r_Der, r_Curve)
         GetType(ClassDerivative).GetField("DT_DevDetail", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(r_Der, r_Row.Table)
-        Return CDbl(CallPrivate(r_Der, "GetDiscountFactor", v_dtBuy, v_dtVal, v_dtNCD, v_iFreq, v_sSide))
+        Return CDbl(ServiceHostFixture.CallPrivate(r_Der.GetType(), r_Der, "GetDiscountFactor", v_dtBuy, v_dtVal, v_dtNCD, v_iFreq, v_sSide))
     End Function
 
     ''' <summary>A new detached row of the App's typed table v_sTable (the test project has no DataSetExtensions).</summary>
@@ -212,11 +212,4 @@ Public Class LimitAndCashTests
         Return CType(Activator.CreateInstance(GetType(ClassIRS).Assembly.GetType("RiskkSvc." & v_sTable, True)), DataTable).NewRow()
     End Function
 
-    Private Shared Function CallPrivate(ByVal r_Obj As Object, ByVal v_sName As String, ByVal ParamArray v_Args() As Object) As Object
-        Try
-            Return r_Obj.GetType().GetMethod(v_sName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r_Obj, v_Args)
-        Catch ex As TargetInvocationException
-            Throw ex.InnerException
-        End Try
-    End Function
 End Class

@@ -74,6 +74,20 @@ Public Class ServiceHostFixture
         Assert.Matches("SqlException|SNI_|network-related|server was not found", v_sLogged)
     End Sub
 
+    ''' <summary>
+    ''' Calls the member v_sName of r_Type, private ones too, on r_Target (Nothing for a Shared one) with
+    ''' v_Args, throwing what it throws; ByRef results are left in v_Args.
+    ''' </summary>
+    Public Shared Function CallPrivate(ByVal r_Type As Type, ByVal r_Target As Object, ByVal v_sName As String, ByVal ParamArray v_Args() As Object) As Object
+        Dim r_Method = r_Type.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance).
+            Single(Function(m) m.Name = v_sName AndAlso m.GetParameters().Length = v_Args.Length)
+        Try
+            Return r_Method.Invoke(r_Target, v_Args)
+        Catch ex As Reflection.TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         r_Server.StopService()
     End Sub
