@@ -239,25 +239,25 @@ Namespace RiskkSvc.DsProEqtBoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT * FROM BoEqtEvtDeclareTrn WHERE BizDate = @BizDate AND Cycle = @Cycle AND Param3 = @Param3 AND Param4 = @Param4"
+            Me._commandCollection(1).CommandText = "SELECT * FROM BoEqtEvtDeclareTrn WHERE ExecuteDate = @ExDate AND CloseCycle = @Cycle AND Uploaded = @Uploaded AND qEvtDeclareID = ISNULL(@qEvtDeclareID, qEvtDeclareID)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param3", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param4", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Uploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qEvtDeclareID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT * FROM BoEqtEvtDeclareTrn WHERE ExeDate = @ExeDate"
+            Me._commandCollection(2).CommandText = "SELECT * FROM BoEqtEvtDeclareTrn WHERE ExecuteDate = @ExeDate"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExeDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
-            Me._commandCollection(3).CommandText = "SELECT * FROM BoEqtEvtDeclareTrn WHERE ID = @ID"
+            Me._commandCollection(3).CommandText = "SELECT * FROM BoEqtEvtDeclareTrn WHERE qEvtDeclareID = @ID"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
-            Me._commandCollection(4).CommandText = "UPDATE BoEqtEvtDeclareTrn SET ReinvestmentPrice = @ReinvestmentPrice WHERE EvtDecID = @EvtDecID"
+            Me._commandCollection(4).CommandText = "UPDATE BoEqtEvtDeclareTrn SET ReinvestmentPrice = @ReinvestmentPrice WHERE qEvtDeclareID = @EvtDecID"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ReinvestmentPrice", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ReinvestmentPrice", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EvtDecID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -267,19 +267,19 @@ Namespace RiskkSvc.DsProEqtBoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetByExDateNCycleNUploadedNqEvtTrnID(ByVal BizDate As Date, ByVal Cycle As Integer, ByVal Param3 As String, ByVal Param4 As String) As DsProEqtBo.BoEqtEvtDeclareTrnDataTable
+        Public Overloads Overridable Function GetByExDateNCycleNUploadedNqEvtTrnID(ByVal ExDate As Date, ByVal Cycle As Integer, ByVal Uploaded As String, ByVal qEvtDeclareID As String) As DsProEqtBo.BoEqtEvtDeclareTrnDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(BizDate,Date)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(ExDate,Date)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(Cycle,Integer)
-            If (Param3 Is Nothing) Then
+            If (Uploaded Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(2).Value = CType(Param3,String)
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(Uploaded,String)
             End If
-            If (Param4 Is Nothing) Then
+            If (qEvtDeclareID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(3).Value = CType(Param4,String)
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(qEvtDeclareID,String)
             End If
             Dim dataTable As DsProEqtBo.BoEqtEvtDeclareTrnDataTable = New DsProEqtBo.BoEqtEvtDeclareTrnDataTable()
             Me.Adapter.Fill(dataTable)

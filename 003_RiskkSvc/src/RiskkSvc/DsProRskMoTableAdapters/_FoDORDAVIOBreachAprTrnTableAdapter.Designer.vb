@@ -179,19 +179,19 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT TradeDate, qBreachID, qFundCode, qStockCode, qProductType, BreachType, Price, ExchangeRate, ApprovalFlag, Remarks, ApprovedTime, ApprovedBy, KeyInDate, KeyInBy, FaceValue FROM _FoDORDAVIOBreachAprTrn WHERE ([AdditionalLimitRequest] = @AdditionalLimitRequest) AND ([Dealer] = @Dealer) AND ([AssetClass] = @AssetClass) AND ([qProductType] = @qProductType) AND ([Param5] = @Param5) AND ([Param6] = @Param6)"
+            Me._commandCollection(1).CommandText = "SELECT TradeDate, qBreachID, qFundCode, qStockCode, qProductType, BreachType, Price, ExchangeRate, ApprovalFlag, Remarks, ApprovedTime, ApprovedBy, KeyInDate, KeyInBy, FaceValue FROM _FoDORDAVIOBreachAprTrn WHERE ([TradeDate] = @TradeDate) AND ([KeyInBy] = @Dealer) AND ([ComplianceAssetClass] = @ComplianceAssetClass) AND ([BreachType] = @BreachType) AND ([ApprovalFlag] = @ApprovalFlag) AND ([qProductType] = @Type)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AdditionalLimitRequest", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Dealer", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AssetClass", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qProductType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param5", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param6", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ComplianceAssetClass", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BreachType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BreachType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ApprovalFlag", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Type", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT TradeDate, qBreachID, qFundCode, qStockCode, qProductType, BreachType, Price, ExchangeRate, ApprovalFlag, Remarks, ApprovedTime, ApprovedBy, KeyInDate, KeyInBy, FaceValue FROM _FoDORDAVIOBreachAprTrn WHERE ([AdditionalLimitRequestList] = @AdditionalLimitRequestList)"
+            Me._commandCollection(2).CommandText = "SELECT TradeDate, qBreachID, qFundCode, qStockCode, qProductType, BreachType, Price, ExchangeRate, ApprovalFlag, Remarks, ApprovedTime, ApprovedBy, KeyInDate, KeyInBy, FaceValue FROM _FoDORDAVIOBreachAprTrn WHERE ([TradeDate] = @TradeDate)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AdditionalLimitRequestList", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT TradeDate, qBreachID, qFundCode, qStockCode, qProductType, BreachType, Price, ExchangeRate, ApprovalFlag, Remarks, ApprovedTime, ApprovedBy, KeyInDate, KeyInBy, FaceValue FROM _FoDORDAVIOBreachAprTrn WHERE ([qBreachID] = @qBreachID)"
@@ -227,33 +227,33 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByAdditionalLimitRequestByDealer_AssetClass_Type(ByVal AdditionalLimitRequest As Date, ByVal Dealer As String, ByVal AssetClass As String, ByVal qProductType As String, ByVal Param5 As String, ByVal Param6 As String) As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable
+        Public Overloads Overridable Function GetDataByAdditionalLimitRequestByDealer_AssetClass_Type(ByVal TradeDate As Date, ByVal Dealer As String, ByVal ComplianceAssetClass As String, ByVal BreachType As String, ByVal ApprovalFlag As String, ByVal Type As String) As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
-            command.Parameters(0).Value = CType(AdditionalLimitRequest,Date)
+            command.Parameters(0).Value = CType(TradeDate,Date)
             If (Dealer Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
                 command.Parameters(1).Value = CType(Dealer,String)
             End If
-            If (AssetClass Is Nothing) Then
+            If (ComplianceAssetClass Is Nothing) Then
                 command.Parameters(2).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(2).Value = CType(AssetClass,String)
+                command.Parameters(2).Value = CType(ComplianceAssetClass,String)
             End If
-            If (qProductType Is Nothing) Then
+            If (BreachType Is Nothing) Then
                 command.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(3).Value = CType(qProductType,String)
+                command.Parameters(3).Value = CType(BreachType,String)
             End If
-            If (Param5 Is Nothing) Then
+            If (ApprovalFlag Is Nothing) Then
                 command.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(4).Value = CType(Param5,String)
+                command.Parameters(4).Value = CType(ApprovalFlag,String)
             End If
-            If (Param6 Is Nothing) Then
+            If (Type Is Nothing) Then
                 command.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(5).Value = CType(Param6,String)
+                command.Parameters(5).Value = CType(Type,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable = New DsProRskMo._FoDORDAVIOBreachAprTrnDataTable()
@@ -264,9 +264,9 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByAdditionalLimitRequestListByTradeDate(ByVal AdditionalLimitRequestList As Date) As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable
+        Public Overloads Overridable Function GetDataByAdditionalLimitRequestListByTradeDate(ByVal TradeDate As Date) As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(2)
-            command.Parameters(0).Value = CType(AdditionalLimitRequestList,Date)
+            command.Parameters(0).Value = CType(TradeDate,Date)
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable = New DsProRskMo._FoDORDAVIOBreachAprTrnDataTable()
             Me.Adapter.Fill(dataTable)

@@ -120,38 +120,38 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT * FROM _Limit_DelegationHst_User WHERE ([ToUser] = @ToUser) AND ([Param2] = @Param2) AND ([CAClass] = @CAClass) AND ([ToShortDateString] = @ToShortDateString)"
+            Me._commandCollection(1).CommandText = "SELECT        _Limit_DelegationHst_User.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            _Limit_DelegationHst_User"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (ToUser = @ToUser) AND (TypeOfLimit = @Type) AND (ComplianceAssetClass = @CAClass) AND (StartDate <= @Date) AND (ReversalFlag = 0) AND (EndDate >= @Date)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ToUser", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Type", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CAClass", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ToShortDateString", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Date", Global.System.Data.SqlDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByUserTypeCAClassDate(ByVal ToUser As String, ByVal Param2 As String, ByVal CAClass As String, ByVal ToShortDateString As String) As DsProRskMo._Limit_DelegationHst_UserDataTable
+        Public Overloads Overridable Function GetDataByUserTypeCAClassDate(ByVal ToUser As String, ByVal Type As String, ByVal CAClass As String, ByVal _Date As String) As DsProRskMo._Limit_DelegationHst_UserDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             If (ToUser Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
                 command.Parameters(0).Value = CType(ToUser,String)
             End If
-            If (Param2 Is Nothing) Then
+            If (Type Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(Param2,String)
+                command.Parameters(1).Value = CType(Type,String)
             End If
             If (CAClass Is Nothing) Then
                 command.Parameters(2).Value = Global.System.DBNull.Value
             Else
                 command.Parameters(2).Value = CType(CAClass,String)
             End If
-            If (ToShortDateString Is Nothing) Then
+            If (_Date Is Nothing) Then
                 command.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(3).Value = CType(ToShortDateString,String)
+                command.Parameters(3).Value = CType(_Date,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProRskMo._Limit_DelegationHst_UserDataTable = New DsProRskMo._Limit_DelegationHst_UserDataTable()

@@ -233,12 +233,12 @@ Namespace RiskkSvc.DsProUTFFoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT qUTFTrnID, qStockCode, qFundCode, ValueDate, ErrDesc, Uploaded, TranPrice, NetProceed, TranUnit, ExchgRateSF, qTrnCode, TradeDate, qCPCode, SettleDate, Remarks, DealerKeyInDate, DealerKeyInBy, KeyInDate, KeyInBy, ReconKey, UpfrontRate, GrossProceed, TranCost, UpfrontCharge, qBreachID, qApprovalID, ApprovedDate, ApprovedBy, qOrderBreachID, qUTFOrderID, OrderUnit, OrderProceed, BankCharges FROM FoUTFPositionTrn WHERE ([qFundCode] = @qFundCode) AND ([TradeDate] = @TradeDate) AND ([Uploaded] = @Uploaded) AND ([Name] = @Name)"
+            Me._commandCollection(1).CommandText = "SELECT qUTFTrnID, qStockCode, qFundCode, ValueDate, ErrDesc, Uploaded, TranPrice, NetProceed, TranUnit, ExchgRateSF, qTrnCode, TradeDate, qCPCode, SettleDate, Remarks, DealerKeyInDate, DealerKeyInBy, KeyInDate, KeyInBy, ReconKey, UpfrontRate, GrossProceed, TranCost, UpfrontCharge, qBreachID, qApprovalID, ApprovedDate, ApprovedBy, qOrderBreachID, qUTFOrderID, OrderUnit, OrderProceed, BankCharges FROM FoUTFPositionTrn WHERE ([qFundCode] = @qFundCode) AND ([TradeDate] = @TradeDate) AND ([Uploaded] = @Uploaded) AND ([DealerKeyInBy] = @DealerKeyInBy)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Uploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Uploaded", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Name", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DealerKeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT qUTFTrnID, qStockCode, qFundCode, ValueDate, ErrDesc, Uploaded, TranPrice, NetProceed, TranUnit, ExchgRateSF, qTrnCode, TradeDate, qCPCode, SettleDate, Remarks, DealerKeyInDate, DealerKeyInBy, KeyInDate, KeyInBy, ReconKey, UpfrontRate, GrossProceed, TranCost, UpfrontCharge, qBreachID, qApprovalID, ApprovedDate, ApprovedBy, qOrderBreachID, qUTFOrderID, OrderUnit, OrderProceed, BankCharges FROM FoUTFPositionTrn WHERE ([qUTFOrderID] = @qUTFOrderID)"
@@ -268,7 +268,7 @@ Namespace RiskkSvc.DsProUTFFoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByFundNTradeDateStatusNUserID(ByVal qFundCode As String, ByVal TradeDate As Date, ByVal Uploaded As String, ByVal Name As String) As DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Overloads Overridable Function GetDataByFundNTradeDateStatusNUserID(ByVal qFundCode As String, ByVal TradeDate As Date, ByVal Uploaded As String, ByVal DealerKeyInBy As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             If (qFundCode Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
@@ -281,10 +281,10 @@ Namespace RiskkSvc.DsProUTFFoTableAdapters
             Else
                 command.Parameters(2).Value = CType(Uploaded,String)
             End If
-            If (Name Is Nothing) Then
+            If (DealerKeyInBy Is Nothing) Then
                 command.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(3).Value = CType(Name,String)
+                command.Parameters(3).Value = CType(DealerKeyInBy,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProUTFFo.FoUTFPositionTrnDataTable = New DsProUTFFo.FoUTFPositionTrnDataTable()
