@@ -23,8 +23,8 @@ Public Class SecurityAndSettingTests
     <Fact>
     Public Sub Authentication_DecodesTheTokenThenReachesTheDatabase()
         Dim r_Security = r_Host.Channel(Of ISecurityService)("SecurityService")
-        r_Host.AssertReachesDatabase(r_Security, Sub(c) c.Authentication(Token("USER01", "secret", #3/5/2024 10:07:00 AM#), "10.0.0.9", "PC01", "", "DEBUG"))
-        Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Security.Authentication("not a token", "10.0.0.9", "PC01", "", "DEBUG"))
+        r_Host.AssertReachesDatabase(r_Security, Sub(c) c.Authentication(Token("USER01", "secret", #3/5/2024 10:07:00 AM#), "127.0.0.1", "PC01", "", "DEBUG"))
+        Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Security.Authentication("not a token", "127.0.0.1", "PC01", "", "DEBUG"))
         Assert.Contains("Authentication String is Wrong", ServerError(r_Fault))
     End Sub
 
@@ -44,13 +44,13 @@ Public Class SecurityAndSettingTests
     <Fact>
     Public Sub RemoveUserSession_DropsTheUsersSessionAtThatAddressOnce()
         Dim r_Setting = r_Host.Channel(Of ISettingService)("SettingService")
-        Dim r_Session As New UserSecurityInfo With {.U_ID = "gone", .clientIPAddress = "10.0.0.5", .RequestTime = Now}
+        Dim r_Session As New UserSecurityInfo With {.U_ID = "gone", .clientIPAddress = "127.0.0.1", .RequestTime = Now}
         FendarenServer.userSessionList.TryAdd("gone", r_Session)
         FendarenServer.userSessionConcurrentLogin.Add(r_Session)
-        Assert.True(r_Host.Call(r_Setting, Function(c) c.RemoveUserSession("gone", "10.0.0.5")))
+        Assert.True(r_Host.Call(r_Setting, Function(c) c.RemoveUserSession("gone", "127.0.0.1")))
         Assert.False(FendarenServer.userSessionList.ContainsKey("gone"))
         Assert.DoesNotContain(r_Session, FendarenServer.userSessionConcurrentLogin)
-        Assert.False(r_Host.Call(r_Setting, Function(c) c.RemoveUserSession("gone", "10.0.0.5")))
+        Assert.False(r_Host.Call(r_Setting, Function(c) c.RemoveUserSession("gone", "127.0.0.1")))
     End Sub
 
     ' A2
