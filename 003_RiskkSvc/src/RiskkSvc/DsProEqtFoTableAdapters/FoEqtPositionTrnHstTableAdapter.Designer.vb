@@ -328,10 +328,10 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT * FROM FoEqtPositionTrnHst WHERE OrderGrpID = @OrderGrpID AND OmnibusFundGrpCode = @OmnibusFundGrpCode"
+            Me._commandCollection(2).CommandText = "SELECT        FoEqtPositionTrnHst.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            FoEqtPositionTrnHst"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (qStkTrnID IN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             (SELECT        Trn.qStkTrnID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                               FROM            FoEqtPositionTrnHst AS Trn LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                                         aaDORDAVIOFundGrpAssignSdf AS FGA ON Trn.qFundCode = FGA.qFundCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                                         aaDORDAVIOFundGrpSdf AS FG ON FGA.qFundGrpCode = FG.qFundGrpCode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                               WHERE        (FG.FundGrpType = 'OMNIBUS') AND (FG.qFundGrpCode = @FundGrpCode) AND (Trn.OrderGrpID = @OrderGrpID) AND (Trn.Inactive = 0) AND (Trn.Uploaded IN ('F', 'T'))))"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY OrderQty DESC"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundGrpCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OrderGrpID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OrderGrpID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OmnibusFundGrpCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT * FROM FoEqtPositionTrnHst WHERE qStkTrnID = @qStkTrnID"
@@ -370,17 +370,17 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataByOrderGrpID_OmnibusFundGrpCode(ByVal OrderGrpID As String, ByVal OmnibusFundGrpCode As String) As DsProEqtFo.FoEqtPositionTrnHstDataTable
+        Public Overloads Overridable Function GetDataByOrderGrpID_OmnibusFundGrpCode(ByVal FundGrpCode As String, ByVal OrderGrpID As String) As DsProEqtFo.FoEqtPositionTrnHstDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
-            If (OrderGrpID Is Nothing) Then
+            If (FundGrpCode Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(OrderGrpID,String)
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(FundGrpCode,String)
             End If
-            If (OmnibusFundGrpCode Is Nothing) Then
+            If (OrderGrpID Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(OmnibusFundGrpCode,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(OrderGrpID,String)
             End If
             Dim dataTable As DsProEqtFo.FoEqtPositionTrnHstDataTable = New DsProEqtFo.FoEqtPositionTrnHstDataTable()
             Me.Adapter.Fill(dataTable)

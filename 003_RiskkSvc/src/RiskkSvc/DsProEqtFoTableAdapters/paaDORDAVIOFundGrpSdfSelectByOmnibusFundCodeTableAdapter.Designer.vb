@@ -118,8 +118,9 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT * FROM paaDORDAVIOFundGrpSdfSelectByOmnibusFundCode WHERE OmnibusFundCode = @OmnibusFundCode"
-            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).CommandText = "dbo.paaDORDAVIOFundGrpSdfSelectByOmnibusFundCode"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.ReturnValue, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OmnibusFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
@@ -130,9 +131,9 @@ Namespace RiskkSvc.DsProEqtFoTableAdapters
         Public Overloads Overridable Function GetDataByOmnibusFundCode(ByVal OmnibusFundCode As String) As DsProEqtFo.paaDORDAVIOFundGrpSdfSelectByOmnibusFundCodeDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             If (OmnibusFundCode Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(OmnibusFundCode,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(OmnibusFundCode,String)
             End If
             Dim dataTable As DsProEqtFo.paaDORDAVIOFundGrpSdfSelectByOmnibusFundCodeDataTable = New DsProEqtFo.paaDORDAVIOFundGrpSdfSelectByOmnibusFundCodeDataTable()
             Me.Adapter.Fill(dataTable)

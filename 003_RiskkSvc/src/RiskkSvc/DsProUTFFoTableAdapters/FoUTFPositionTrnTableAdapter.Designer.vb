@@ -251,17 +251,18 @@ Namespace RiskkSvc.DsProUTFFoTableAdapters
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qUTFTrnID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qUTFTrnID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
-            Me._commandCollection(4).CommandText = "SELECT qUTFTrnID, qStockCode, qFundCode, ValueDate, ErrDesc, Uploaded, TranPrice, NetProceed, TranUnit, ExchgRateSF, qTrnCode, TradeDate, qCPCode, SettleDate, Remarks, DealerKeyInDate, DealerKeyInBy, KeyInDate, KeyInBy, ReconKey, UpfrontRate, GrossProceed, TranCost, UpfrontCharge, qBreachID, qApprovalID, ApprovedDate, ApprovedBy, qOrderBreachID, qUTFOrderID, OrderUnit, OrderProceed, BankCharges FROM FoUTFPositionTrn WHERE ([Uploaded] = @Uploaded) AND ([Cycle] = @Cycle) AND ([CompanyID] = @CompanyID) AND ([Startdate] = @Startdate)"
-            Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Uploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Uploaded", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(4).CommandText = "dbo.pFoUTFPositionTrnSelect_UploadedNCloseCycle"
+            Me._commandCollection(4).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.ReturnValue, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@vaUploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Uploaded", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@iCycle", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Startdate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(5).Connection = Me.Connection
-            Me._commandCollection(5).CommandText = "UPDATE [FoUTFPositionTrn] SET [Status] = @Status WHERE ([qUTFTrnID] = @qUTFTrnID)"
+            Me._commandCollection(5).CommandText = "UPDATE [FoUTFPositionTrn] SET [Uploaded] = @Uploaded WHERE ([qUTFTrnID] = @qUTFTrnID)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Status", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Uploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qUTFTrnID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qUTFTrnID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
@@ -327,20 +328,20 @@ Namespace RiskkSvc.DsProUTFFoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByUploadedNCloseCycle(ByVal Uploaded As String, ByVal Cycle As Integer, ByVal CompanyID As String, ByVal Startdate As Date) As DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Overloads Overridable Function GetDataByUploadedNCloseCycle(ByVal vaUploaded As String, ByVal iCycle As Integer, ByVal CompanyID As String, ByVal Startdate As Date) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(4)
-            If (Uploaded Is Nothing) Then
-                command.Parameters(0).Value = Global.System.DBNull.Value
+            If (vaUploaded Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(0).Value = CType(Uploaded,String)
+                command.Parameters(1).Value = CType(vaUploaded,String)
             End If
-            command.Parameters(1).Value = CType(Cycle,Integer)
+            command.Parameters(2).Value = CType(iCycle,Integer)
             If (CompanyID Is Nothing) Then
-                command.Parameters(2).Value = Global.System.DBNull.Value
+                command.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(2).Value = CType(CompanyID,String)
+                command.Parameters(3).Value = CType(CompanyID,String)
             End If
-            command.Parameters(3).Value = CType(Startdate,Date)
+            command.Parameters(4).Value = CType(Startdate,Date)
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProUTFFo.FoUTFPositionTrnDataTable = New DsProUTFFo.FoUTFPositionTrnDataTable()
             Me.Adapter.Fill(dataTable)
@@ -364,12 +365,12 @@ Namespace RiskkSvc.DsProUTFFoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function UpdateStatusByUTFTrnID(ByVal Status As String, ByVal qUTFTrnID As String) As Integer
+        Public Overloads Overridable Function UpdateStatusByUTFTrnID(ByVal Uploaded As String, ByVal qUTFTrnID As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(5)
-            If (Status Is Nothing) Then
+            If (Uploaded Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(0).Value = CType(Status,String)
+                command.Parameters(0).Value = CType(Uploaded,String)
             End If
             If (qUTFTrnID Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value

@@ -120,8 +120,9 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT paaDORDAVIOTransactionSdfCorpLookUp.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   paaDORDAVIOTransactionSdfCorpLookUp"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([TranCode] = @TranCode) AND ([SelectTop] = @SelectTop)"
-            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).CommandText = "dbo.paaDORDAVIOTransactionSdfCorpLookUp"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.ReturnValue, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TranCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SelectTop", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
@@ -133,14 +134,14 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
         Public Overloads Overridable Function GetDataCorpTranLookUp(ByVal TranCode As String, ByVal SelectTop As String) As dsSDFSystem.paaDORDAVIOTransactionSdfCorpLookUpDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             If (TranCode Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(TranCode,String)
-            End If
-            If (SelectTop Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(SelectTop,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(TranCode,String)
+            End If
+            If (SelectTop Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(SelectTop,String)
             End If
             Dim dataTable As dsSDFSystem.paaDORDAVIOTransactionSdfCorpLookUpDataTable = New dsSDFSystem.paaDORDAVIOTransactionSdfCorpLookUpDataTable()
             Me.Adapter.Fill(dataTable)

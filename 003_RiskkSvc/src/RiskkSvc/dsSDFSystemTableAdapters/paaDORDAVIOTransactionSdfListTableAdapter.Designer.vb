@@ -120,8 +120,9 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT paaDORDAVIOTransactionSdfList.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   paaDORDAVIOTransactionSdfList"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([ProductType] = @ProductType)"
-            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).CommandText = "dbo.paaDORDAVIOTransactionSdfList"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.ReturnValue, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
@@ -132,9 +133,9 @@ Namespace RiskkSvc.dsSDFSystemTableAdapters
         Public Overloads Overridable Function GetData(ByVal ProductType As String) As dsSDFSystem.paaDORDAVIOTransactionSdfListDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             If (ProductType Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(ProductType,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(ProductType,String)
             End If
             Dim dataTable As dsSDFSystem.paaDORDAVIOTransactionSdfListDataTable = New dsSDFSystem.paaDORDAVIOTransactionSdfListDataTable()
             Me.Adapter.Fill(dataTable)
