@@ -11,89 +11,125 @@ Public Class BatchAndPricingTests
 
     ' C1
     <Fact>
-    Public Sub SDFSODEOD_GetMaxCycleSeq_ReachesTheDatabase()
+    Public Sub SDFSODEOD_GetMaxCycleSeq_ReadsMaxCycleSeq_AndNeedsARow()
         Dim iCycle1, iCycle2 As Integer
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) c.GetMaxCycleSeq(iCycle1, iCycle2))
+        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) c.GetMaxCycleSeq(iCycle1, iCycle2), "^SELECT MaxCycleSeq\.\*\s+FROM\s+MaxCycleSeq")
+        Assert.Contains("There is no row at position 0", sStopped)
     End Sub
 
     ' C2
     <Fact>
-    Public Sub SDFSODEOD_CheckNAV_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) c.CheckNAV(#2024-03-29#, #2024-03-28#, "%%"))
+    Public Sub SDFSODEOD_CheckNAV_RunsspBoNAVCheckForTheCaller()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) DT = c.CheckNAV(#2024-03-29#, #2024-03-28#, "%%"),
+            "^dbo\.sp_BoNAVCheck @ValueDate='2024-03-29 00:00:00', @LstValueDate='2024-03-28 00:00:00', @FundCode='%%'.*@UserID='tester'"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' C3
     <Fact>
-    Public Sub Processing_RollTrialBalance_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.RollTrialBalance(#2024-03-29#, "ALL", False))
+    Public Sub Processing_RollTrialBalance_RunsspRollTBOnAllFundsForTheCaller()
+        ' "ALL" rolls every fund: the pattern %% in fund group 0.
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.RollTrialBalance(#2024-03-29#, "ALL", False),
+            "^dbo\.spRollTB @StartDate='2024-03-29 00:00:00', @FundCode='%%', @FundGrp=0,.*@UserID='tester'"))
     End Sub
 
     ' C4
     <Fact>
-    Public Sub Processing_EQTRevaluation_ReachesTheDatabase()
+    Public Sub Processing_EQTRevaluation_ReadsTheCycleBusinessDate()
         Dim sWarning As String = ""
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.EQTRevaluation(1, 1, #2024-03-29#, #2024-03-29#, sWarning, "%%", "%%"))
+        ' Runs in a TransactionScope, which stops under Mono's runtime (SqlDelegatedTransaction): only the statements are checked.
+        r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.EQTRevaluation(1, 1, #2024-03-29#, #2024-03-29#, sWarning, "%%", "%%"),
+            "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=1")
     End Sub
 
     ' C5
     <Fact>
-    Public Sub SDFRateRef_GetPriceByStockCode_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetPriceByStockCode("1155"))
+    Public Sub SDFRateRef_GetPriceByStockCode_RunsThePriceProcedureForTheStock()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) DT = c.GetPriceByStockCode("1155"),
+            "^dbo\.paaDORDAVIOPriceSdfGetDataByStockCode @StockCode='1155'"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' C6
     <Fact>
-    Public Sub SDFRateRef_GetCurrencyRateByDateRange_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetCurrencyRateByDateRange(#2024-03-29#, #2024-03-28#, 1))
+    Public Sub SDFRateRef_GetCurrencyRateByDateRange_ReadsTheRatesBetweenTheDates()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) DT = c.GetCurrencyRateByDateRange(#2024-03-29#, #2024-03-28#, 1),
+            "FROM\s+aaDORDAVIOCurrencyRateSdf\s+WHERE .*@LstValDay='2024-03-28 00:00:00', @ValDay='2024-03-29 00:00:00', @Source=1"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' C7
     <Fact>
-    Public Sub SDFRateRef_GetIndexReturn_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetIndexReturn(#2024-01-02#, #2024-03-29#, "KLCI", "D"))
+    Public Sub SDFRateRef_GetIndexReturn_ReadsTheIndexOnTheStartDate()
+        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetIndexReturn(#2024-01-02#, #2024-03-29#, "KLCI", "D"),
+            "FROM\s+BoDORDAVIOIndexTrn\s+WHERE .*@BaseDate='2024-01-02 00:00:00', @IndexBenchmark='KLCI'")
+        Assert.Contains("No available data for Start Date selected", sStopped)
     End Sub
 
     ' C8
     <Fact>
-    Public Sub SDFRateRef_GetGSTGAFByDate_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetGSTGAFByDate(#2024-03-01#, #2024-03-31#, "CO1"))
+    Public Sub SDFRateRef_GetGSTGAFByDate_RunsspGenerateGSTGAFForTheCompany()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) DT = c.GetGSTGAFByDate(#2024-03-01#, #2024-03-31#, "CO1"),
+            "^dbo\.sp_GenerateGSTGAF @StartDate='2024-03-01 00:00:00', @EndDate='2024-03-31 00:00:00', @COID='CO1'"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' D1
     <Fact>
-    Public Sub UnitPricing_ProcessUnitPricing_ReachesTheDatabase()
+    Public Sub UnitPricing_ProcessUnitPricing_NeedsTheSplitFeeCheckDateSetting()
         Dim sMesg As String = "", sErr As String = ""
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False))
+        ' The unit-pricing class reads the split-fee check date setting as it is made; with no such setting it stops there.
+        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
+            "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'")
+        Assert.Contains("String was not recognized as a valid DateTime", sStopped)
+        Assert.Contains("ClassUnitPricing..ctor", sStopped)
     End Sub
 
     ' D2
     <Fact>
-    Public Sub UnitPricing_GetUnitPricingTrnByDateByFund_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) c.GetUnitPricingTrnByDateByFund("F1", #2024-03-29#))
+    Public Sub UnitPricing_GetUnitPricingTrnByDateByFund_ReadsTheFundsPricingOnTheDate()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) DT = c.GetUnitPricingTrnByDateByFund("F1", #2024-03-29#),
+            "FROM BoAAAUPricingTrn WHERE \(qValDate = @ValDate\) AND \(qFundCode = @FundCode\) @ValDate='2024-03-29 00:00:00', @FundCode='F1'"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' D3
     <Fact>
-    Public Sub AssetClassPricing_GetUFundList_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IAssetClassPricingService)("AssetClassPricingService"), Sub(c) c.GetUFundList())
+    Public Sub AssetClassPricing_GetUFundList_RunsTheUmbrellaFundProcedure()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAssetClassPricingService)("AssetClassPricingService"), Sub(c) DT = c.GetUFundList(), "^dbo\.paaAAAACFundSdfSelect"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' D4
     <Fact>
-    Public Sub SDFAccounting_GetFeeAccrualListByFund_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFAccountingService)("SDFAccountingService"), Sub(c) c.GetFeeAccrualListByFund("F1"))
+    Public Sub SDFAccounting_GetFeeAccrualListByFund_ReadsTheFundsFeeAccruals()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFAccountingService)("SDFAccountingService"), Sub(c) DT = c.GetFeeAccrualListByFund("F1"),
+            "FROM BoDORDAVIOFeeAccrualSdf WHERE \(qFundCode LIKE @FundCode\) @FundCode='F1'"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' D5
     <Fact>
-    Public Sub Accounting_GetManualJournalTrnByJournalID_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) c.GetBoDORDAVIOManualJournalTrnByJournalID("MJ1"))
+    Public Sub Accounting_GetManualJournalTrnByJournalID_ReadsTheJournal()
+        Dim DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) DT = c.GetBoDORDAVIOManualJournalTrnByJournalID("MJ1"),
+            "FROM BoDORDAVIOManualJournalTrn WHERE \(JournalID = @JournalID\) @JournalID='MJ1'"))
+        Assert.Equal(0, DT.Rows.Count)
     End Sub
 
     ' D6
     <Fact>
-    Public Sub RadarPortFolio_PerfAttrProcess_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService"), Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"))
+    Public Sub RadarPortFolio_PerfAttrProcess_ReadsThePositionHistoryOfTheFund()
+        ' No history rows: nothing to attribute, and the job returns.
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService"), Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"),
+            "^dbo\.pBoDORDAVIOPositionMstHstSelectPerfAttrData @StartDate='2024-01-02 00:00:00', @EndDate='2024-03-29 00:00:00', @StockCode='%%', @FundCode='F1'"))
     End Sub
 
     ''' <summary>C4: year length per day basis; basis 1 counts actual days to the same date a year on (Feb 28/29 to the next Feb end).</summary>

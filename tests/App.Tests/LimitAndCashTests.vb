@@ -14,66 +14,96 @@ Public Class LimitAndCashTests
 
     ' F1
     <Fact>
-    Public Sub LimitEngine_GetVetoByFundStock_ReachesTheDatabase()
-        Dim v_sVeto As String = ""
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT"))
+    Public Sub LimitEngine_GetVetoByFundStock_WithNoVetoRowsPassesWithAnEmptyVeto()
+        Dim v_sVeto As String = "X"
+        Dim v_bPass As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) v_bPass = c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT"),
+            "^dbo\.pv_VetoFund_VetoStockSelectByFundCodeStockCode @VetoFund='F1', @VetoStock='S1'"))
+        Assert.True(v_bPass)
+        Assert.Equal("", v_sVeto)
     End Sub
 
     ' F2
     <Fact>
-    Public Sub LimitEngine_GetBreachAprTrnByBreachID_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) c.GetBreachAprTrnByBreachID("BR1"))
+    Public Sub LimitEngine_GetBreachAprTrnByBreachID_SelectsTheBreachAndAnswersNoRows()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) r_DT = c.GetBreachAprTrnByBreachID("BR1"),
+            "FROM _FoDORDAVIOBreachAprTrn WHERE \(\[qBreachID\] = @qBreachID\) @qBreachID='BR1'"))
+        Assert.Empty(r_DT.Rows)
     End Sub
 
     ' F3
     <Fact>
-    Public Sub LimitEngine_GetFoTempWorkingTrnByTempTrnID_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) c.GetFoTempWorkingTrnByTempTrnID("T1"))
+    Public Sub LimitEngine_GetFoTempWorkingTrnByTempTrnID_SelectsTheDraftAndAnswersNoRows()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) r_DT = c.GetFoTempWorkingTrnByTempTrnID("T1"),
+            "FROM\s+FoTempWorkingTrn\s+WHERE qTempTrnID = @TempTrnID @TempTrnID='T1'"))
+        Assert.Empty(r_DT.Rows)
     End Sub
 
     ' G1
     <Fact>
-    Public Sub Cash_DownloadPlacement_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"), Sub(c) c.DownloadPlacement("CO1", #1/2/2024#, "CP1", "F1", 0, "MYR", ServiceHostFixture.User))
+    Public Sub Cash_DownloadPlacement_SelectsTheCallersPlacementsAndAnswersNoRows()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) r_DT = c.DownloadPlacement("CO1", #1/2/2024#, "CP1", "F1", 0, "MYR", ServiceHostFixture.User),
+            "FROM FoCshPositionTrn WHERE .* @CompanyID='CO1', @PlaceDate='2024-01-02 00:00:00', @qCPCode='CP1', @Fund='F1', @OmnibusFlag=0, @Currency='MYR', @User='tester'"))
+        Assert.Empty(r_DT.Rows)
     End Sub
 
     ' G2
     <Fact>
-    Public Sub RadarCash_GetCashProjection_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IRadarCashService)("RadarCashService"), Sub(c) c.GetCashProjection(#1/2/2024#, "F1", 1))
+    Public Sub RadarCash_GetCashProjection_RunsspGenCashProjectionAndAnswersNoRows()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarCashService)("RadarCashService"), Sub(c) r_DT = c.GetCashProjection(#1/2/2024#, "F1", 1),
+            "^dbo\.sp_GenCashProjection .*@BizDate='2024-01-02 00:00:00', @Cycle=1, @qFundCode='F1'"))
+        Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G3
+    ' G3: only the statements sent; the TransactionScope stops under Mono on a fault of its runtime.
     <Fact>
-    Public Sub Cash_ExecuteUpliftProcess_ReachesTheDatabase()
+    Public Sub Cash_ExecuteUpliftProcess_LooksUpTheTransferFundAndTheStock()
         Dim v_sErr As String = ""
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"),
+        r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"),
             Sub(c) c.executeUpliftProcess("RW", "M1", "S1", 0.05, 100000, False, #1/2/2024#, #1/2/2024#, #4/1/2024#, "CP1", 1, "F1", "CU1", "B1", "MYR",
-                                          100000, 100000, 100000, 1, 100000, 100000, "", 0, True, "F2", "CP1", "B2", #1/2/2024#, "", ServiceHostFixture.User, #1/2/2024#, v_sErr))
+                                          100000, 100000, 100000, 1, 100000, 100000, "", 0, True, "F2", "CP1", "B2", #1/2/2024#, "", ServiceHostFixture.User, #1/2/2024#, v_sErr),
+            "FROM aaDORDAVIOFundSdf WHERE qCPCode = @KeyRecord\s+@KeyRecord='F2'", "FROM\s+aaDORDAVIOSecuritySdf\s+WHERE\s+\(\[qStockCode\] = @StockCode\) @StockCode='S1'")
     End Sub
 
     ' G4
     <Fact>
-    Public Sub Cash_ListCashReservationTrn_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"), Sub(c) c.ListCashReservationTrn("F1", #1/2/2024#))
+    Public Sub Cash_ListCashReservationTrn_SelectsTheFundsDayAndAnswersNoRows()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) r_DT = c.ListCashReservationTrn("F1", #1/2/2024#),
+            "FROM BoDORDAVIOCashReservationTrn WHERE ReserveDate = @ReserveDate AND qFundCode = @qFundCode @ReserveDate='2024-01-02 00:00:00', @qFundCode='F1'"))
+        Assert.Empty(r_DT.Rows)
     End Sub
 
     ' G5
     <Fact>
-    Public Sub Cash_GetCshMaturityForNorrotor_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICashService)("CashService"), Sub(c) c.GetCshMaturityForNorrotor("F1", "CP1", #1/2/2024#, #4/1/2024#, 100000, 0.05, "MYR"))
+    Public Sub Cash_GetCshMaturityForNorrotor_SelectsTheMaturityAndAnswersNoRows()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) r_DT = c.GetCshMaturityForNorrotor("F1", "CP1", #1/2/2024#, #4/1/2024#, 100000, 0.05, "MYR"),
+            "FROM BoDORDAVIOPositionTrn AS mt .* @CPCode='CP1', @FundCode='F1', @TradeDate='2024-01-02 00:00:00', @MaturityDate='2024-04-01 00:00:00', @UFV=100000, @InterestRate=0.05, @Currency='MYR'"))
+        Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G6
+    ' G6: the group's run number is drawn inside the new scope, before its Using, and with no business
+    ' date of cycle 0 it stops there.
     <Fact>
-    Public Sub Processing_FRXBatchUpload_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.FRXBatchUpload(FRXRows(), False, False))
+    Public Sub Processing_FRXBatchUpload_StopsOnTheRunNumberWithNoBusinessDate()
+        Dim v_sStopped As String = r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.FRXBatchUpload(FRXRows(), False, False),
+            "^BEGIN TRANSACTION$", "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=0")
+        Assert.Contains("There is no row at position 0", v_sStopped)
+        Assert.Contains("RiskkUtility.RiskkRunNo", v_sStopped)
     End Sub
 
     ' G7
     <Fact>
-    Public Sub RadarPortFolio_LoadIRSHoldingbyStock_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService"), Sub(c) c.LoadIRSHoldingbyStock("IRS1", "MYR", #1/2/2024#, 0))
+    Public Sub RadarPortFolio_LoadIRSHoldingbyStock_SelectsTheStocksHoldingsAndAnswersNoRows()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService"), Sub(c) r_DT = c.LoadIRSHoldingbyStock("IRS1", "MYR", #1/2/2024#, 0),
+            "FROM BoDORDAVIOPositionMstHst AS Mst .*\(Mst\.qStockCode = @StockCode\).* @StockCode='IRS1'"))
+        Assert.Empty(r_DT.Rows)
     End Sub
 
     ' G8: status codes map to instruction states; anything else, lower case included, gives "".
@@ -86,7 +116,8 @@ Public Class LimitAndCashTests
     End Sub
 
     ' G6: ClassFX.FRXBatchUpload reads every upload column of the row (qCurrencyPair, Amt, SettleAmt,
-    ' ExRate...) before booking, which first asks the database for a run number.
+    ' ExRate...) before booking, which first asks the database for a run number: the business date of
+    ' cycle 0. Only the statements sent; the TransactionScope stops under Mono on a fault of its runtime.
     <Fact>
     Public Sub ClassFX_FRXBatchUpload_BuildsTheRowThenAsksForARunNumber()
         Dim r_DT As New DataTable("FRX")
@@ -99,8 +130,9 @@ Public Class LimitAndCashTests
         r_DT.Columns.Add("TradeDate", GetType(Date))
         r_DT.Columns.Add("SettleDate", GetType(Date))
         r_DT.Rows.Add("USD/MYR", "XP", "F1", "CP1", "", 1000, -4700, 4.7, #1/2/2024#, #1/4/2024#)
-        Dim r_Ex = Assert.ThrowsAny(Of Exception)(Sub() Call New ClassFX().FRXBatchUpload(r_DT))
-        Assert.Matches("SqlException|SNI_|network-related|server was not found", r_Ex.ToString())
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        Assert.ThrowsAny(Of Exception)(Sub() Call New ClassFX().FRXBatchUpload(r_DT))
+        Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) Text.RegularExpressions.Regex.IsMatch(s, "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=0"))
     End Sub
 
     ' G7: a purchase ("I...") rolls the trade into the master, then derives expenses, gross, gains and FX

@@ -21,9 +21,15 @@ Public Class SecurityAndSettingTests
     End Sub
 
     <Fact>
-    Public Sub Authentication_DecodesTheTokenThenReachesTheDatabase()
+    Public Sub Authentication_DecodesTheTokenThenLooksUpTheUserAndPassword()
         Dim r_Security = r_Host.Channel(Of ISecurityService)("SecurityService")
-        r_Host.AssertReachesDatabase(r_Security, Sub(c) c.Authentication(Token("USER01", "secret", #3/5/2024 10:07:00 AM#), "127.0.0.1", "PC01", "", "DEBUG"))
+        Dim v_sErrMesg As String = ""
+        Dim r_Result As ClassSecurity.AuthenticationResult
+        Assert.Null(r_Host.AssertSends(r_Security, Sub(c) r_Result = c.Authentication(Token("USER01", "secret", #3/5/2024 10:07:00 AM#), "127.0.0.1", "PC01", v_sErrMesg, "DEBUG"),
+                                       "^SELECT _User\.\*\s+FROM\s+_User\s+WHERE\s+\(\[U_ID\] = @UserID\) AND \(\[Password\] = @Password\) @UserID='USER01', @Password='"))
+        ' no such user: the failed login's log entry takes a run number, whose business date the empty cycle table lacks
+        Assert.Equal(ClassSecurity.AuthenticationResult.ErrorHappened, r_Result)
+        Assert.Contains("There is no row at position 0", v_sErrMesg)
         Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Security.Authentication("not a token", "127.0.0.1", "PC01", "", "DEBUG"))
         Assert.Contains("Authentication String is Wrong", ServerError(r_Fault))
     End Sub
@@ -55,14 +61,20 @@ Public Class SecurityAndSettingTests
 
     ' A2
     <Fact>
-    Public Sub SettingService_Get_UserByUserID_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) c.Get_UserByUserID("tester"))
+    Public Sub SettingService_Update_UserPasswordHst_InsertsTheNewPasswordOfTheUser()
+        Dim r_Hst As New dsClSecurity._UserPasswordHstDataTable
+        r_Hst.Rows.Add("tester", "hst-cipher")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) c.Update_UserPasswordHst(r_Hst),
+                                       "^INSERT INTO \[_UserPasswordHst\] \(\[UserID\], \[Password\]\) VALUES \(@UserID, @Password\) @UserID='tester', @Password='hst-cipher'$"))
     End Sub
 
     ' A3
     <Fact>
-    Public Sub SettingService_Get_User_AuthenticationLogByU_ID_Event_Type_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) c.Get_User_AuthenticationLogByU_ID_Event_Type("tester", "Login"))
+    Public Sub SettingService_Get_User_AuthenticationLogByU_ID_Event_Type_ReadsTheUsersEvents()
+        Dim r_Log As dsClSecurity._UserAuthenticationLogDataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) r_Log = c.Get_User_AuthenticationLogByU_ID_Event_Type("tester", "Login"),
+                                       "FROM\s+_UserAuthenticationLog\s+WHERE\s+\(\[U_ID\] = @U_ID\) AND \(\[Event_Type\] = @Event_Type\) @U_ID='tester', @Event_Type='Login'"))
+        Assert.Empty(r_Log)
     End Sub
 
     ' A4
@@ -92,8 +104,11 @@ Public Class SecurityAndSettingTests
 
     ' A5
     <Fact>
-    Public Sub CommonService_ExecuteSP_ParsesItsParametersAndReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ICommonService)("CommonService"), Sub(c) c.ExecuteSP("usp_GetFund", {"@FundCode|VarChar|F001", "@Cycle|int|1"}))
+    Public Sub CommonService_ExecuteSP_CallsTheProcedureWithItsParsedParameters()
+        Dim r_Result As DataSet = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICommonService)("CommonService"), Sub(c) r_Result = c.ExecuteSP("usp_GetFund", {"@FundCode|VarChar|F001", "@Cycle|int|1"}),
+                                       "^usp_GetFund @FundCode='F001', @Cycle=1$"))
+        Assert.Empty(r_Result.Tables(0).Rows)
     End Sub
 
     <Fact>
@@ -107,8 +122,9 @@ Public Class SecurityAndSettingTests
 
     ' A6
     <Fact>
-    Public Sub UtilityService_GetBoBizDate_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IUtilityService)("UtilityService"), Sub(c) c.GetBoBizDate(1, 0))
+    Public Sub UtilityService_GetBoBizDate_ReadsTheCycleAndStopsWithoutIt()
+        Assert.Contains("There is no row at position 0", r_Host.AssertSends(r_Host.Channel(Of IUtilityService)("UtilityService"), Sub(c) c.GetBoBizDate(1, 0),
+                                                                            "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=1$"))
     End Sub
 
     <Fact>
@@ -146,20 +162,27 @@ Public Class SecurityAndSettingTests
         Assert.Contains("Invalid Currency Pair", ServerError(r_Fault))
         r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Host.Call(r_Utility, Function(c) c.GetAmountByCcyPairExchg("USD-MYR", "USD", 100, 4.2)))
         Assert.Contains("Invalid Currency Pair", ServerError(r_Fault))
-        ' a matching currency rounds by the currency's decimals, read from the database
-        r_Host.AssertReachesDatabase(r_Utility, Sub(c) c.GetAmountByCcyPairExchg("USD/MYR", "USD", 100, 4.2))
+        ' a matching currency rounds by the other currency's decimals, read from the database, where none is found
+        Assert.Contains("Sequence contains no elements", r_Host.AssertSends(r_Utility, Sub(c) c.GetAmountByCcyPairExchg("USD/MYR", "USD", 100, 4.2),
+                                                                            "FROM\s+aaDORDAVIOCurrencySdf\s+WHERE\s+\(qCurrencyCode = @qCurrencyCode\) @qCurrencyCode='MYR'$"))
     End Sub
 
     ' B10
     <Fact>
-    Public Sub AutoWizardService_GetAutoWizardTree_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IAutoWizardService)("AutoWizardService"), Sub(c) c.GetAutoWizardTree())
+    Public Sub AutoWizardService_GetAutoWizardTree_ReadsTheWholeTree()
+        Dim r_Tree As dsClAutoWizard._AutoWizardTreeDataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAutoWizardService)("AutoWizardService"), Sub(c) r_Tree = c.GetAutoWizardTree(),
+                                       "^SELECT _AutoWizardTree\.\*\s+FROM\s+_AutoWizardTree$"))
+        Assert.Empty(r_Tree)
     End Sub
 
     ' K2
     <Fact>
-    Public Sub SDFSystemService_GetNotificationByU_ID_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFSystemService)("SDFSystemService"), Sub(c) c.GetNotificationByU_ID("tester"))
+    Public Sub SDFSystemService_GetNotificationByU_ID_ReadsTheUsersNotifications()
+        Dim r_Notes As dsSDFSystem.aaDORDAVIONotificationDataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFSystemService)("SDFSystemService"), Sub(c) r_Notes = c.GetNotificationByU_ID("tester"),
+                                       "FROM\s+aaDORDAVIONotification\s+WHERE U_ID = @U_ID @U_ID='tester'$"))
+        Assert.Empty(r_Notes)
     End Sub
 
     ''' <summary>The exception the server logged under the error ID a shielded fault names.</summary>

@@ -2,17 +2,18 @@ Imports System.Net
 Imports System.ServiceModel.Channels
 
 ''' <summary>
-''' Starts the program as its Sub Main does, once for all tests: FendarenServer.Run on a free port of
-''' this machine, every connection setting pointing at a SQL Server on this machine that answers at
-''' once that it is not there. Channel gives a client of one service over the wire, carrying the
-''' sessionHeader (user;IP) the clients send. The exceptions the services shield from their callers
-''' are kept (Shielded) so a test can see that a call went as far as the database.
+''' Starts the program as its Sub Main does, once for all tests: the SQL Server stand-in (stubs/SqlServer)
+''' and FendarenServer.Run, each on a free port of this machine, every connection setting pointing at the
+''' stand-in. Channel gives a client of one service over the wire, carrying the sessionHeader (user;IP)
+''' the clients send. The exceptions the services shield from their callers are kept, so a test can see
+''' where a call stopped.
 ''' </summary>
 Public Class ServiceHostFixture
     Implements IDisposable
 
     Public Const User As String = "tester"
     Public ReadOnly Address As String
+    Public ReadOnly Sql As New SqlServer.Server(0)
     Private ReadOnly r_Server As FendarenServer
     Private Shared ReadOnly r_Shielded As New List(Of String)
 
@@ -21,16 +22,19 @@ Public Class ServiceHostFixture
         r_Listener.Start()
         Address = "http://localhost:" & CType(r_Listener.LocalEndpoint, IPEndPoint).Port & "/DordeLor"
         r_Listener.Stop()
+        Sql.Start()
+        Dim v_sConnection As String = "Data Source=localhost," & Sql.Port & ";Initial Catalog=NewFendarenNet;User ID=riskk;Password=riskk"
         Dim r_Settings = CType(GetType(FendarenServer).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), Global.System.Configuration.ApplicationSettingsBase)
         r_Settings("BaseWebServiceAddress") = Address
         For Each r_Property As Global.System.Configuration.SettingsProperty In r_Settings.Properties
             If r_Property.Name.EndsWith("ConnectionString") OrElse r_Property.Name.Contains("ConnectionString") Then
-                r_Settings(r_Property.Name) = "Data Source=localhost;Initial Catalog=NewFendarenNet;Integrated Security=True;Connect Timeout=1"
+                r_Settings(r_Property.Name) = v_sConnection
             End If
         Next
-        FendarenCommon.ConnectionString = "Data Source=localhost;Initial Catalog=NewFendarenNet;Integrated Security=True;Connect Timeout=1"
+        FendarenCommon.ConnectionString = v_sConnection
         Diagnostics.Trace.Listeners.Add(New ShieldedListener)
         Threading.ThreadPool.SetMinThreads(200, 200)
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
         r_Server = New FendarenServer
         r_Server.Run(False)
     End Sub
@@ -57,22 +61,30 @@ Public Class ServiceHostFixture
     End Function
 
     ''' <summary>
-    ''' Asserts that the call fails with a shielded fault whose server-side exception is SQL Server not
-    ''' answering on this machine: the job is joined up to its database, and got as far as it.
+    ''' Calls v_Call as User and asserts that meanwhile the SQL Server stand-in received, for each of
+    ''' v_sStatements (regular expressions), a statement that matches it: the job sent its own statements.
+    ''' Returns the server-side exception the call stopped on (as the shielded fault logged it), or Nothing.
     ''' </summary>
-    Public Sub AssertReachesDatabase(Of T)(ByVal r_Channel As T, ByVal v_Call As Action(Of T))
-        Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Sub() [Call](r_Channel, Function(c) As Object
-                                                                                            v_Call(c)
-                                                                                            Return Nothing
-                                                                                        End Function))
-        Dim v_sId As String = r_Fault.Message.Split(" "c).SkipWhile(Function(w) w <> "ID").Skip(1).FirstOrDefault()
-        Dim v_sLogged As String
-        SyncLock r_Shielded
-            v_sLogged = r_Shielded.LastOrDefault(Function(s) v_sId IsNot Nothing AndAlso s.Contains(v_sId))
-        End SyncLock
-        Assert.NotNull(v_sLogged)
-        Assert.Matches("SqlException|SNI_|network-related|server was not found", v_sLogged)
-    End Sub
+    Public Function AssertSends(Of T)(ByVal r_Channel As T, ByVal v_Call As Action(Of T), ByVal ParamArray v_sStatements() As String) As String
+        Dim iFrom As Integer = Sql.Statements.Length
+        Dim v_sStopped As String = Nothing
+        Try
+            [Call](r_Channel, Function(c) As Object
+                                  v_Call(c)
+                                  Return Nothing
+                              End Function)
+        Catch r_Fault As FaultException
+            Dim v_sId As String = r_Fault.Message.Split(" "c).SkipWhile(Function(w) w <> "ID").Skip(1).FirstOrDefault()
+            SyncLock r_Shielded
+                v_sStopped = If(r_Shielded.LastOrDefault(Function(s) v_sId IsNot Nothing AndAlso s.Contains(v_sId)), r_Fault.Message)
+            End SyncLock
+        End Try
+        Dim v_sSent = Sql.Statements.Skip(iFrom).ToArray()
+        For Each v_sStatement In v_sStatements
+            Assert.True(v_sSent.Any(Function(s) Text.RegularExpressions.Regex.IsMatch(s, v_sStatement)), v_sStatement & " was not sent; sent: " & String.Join(" | ", v_sSent))
+        Next
+        Return v_sStopped
+    End Function
 
     ''' <summary>
     ''' Calls the member v_sName of r_Type, private ones too, on r_Target (Nothing for a Shared one) with
@@ -90,6 +102,7 @@ Public Class ServiceHostFixture
 
     Public Sub Dispose() Implements IDisposable.Dispose
         r_Server.StopService()
+        Sql.Stop()
     End Sub
 
     Private Class ShieldedListener

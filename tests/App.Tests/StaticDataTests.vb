@@ -14,7 +14,9 @@ Public Class StaticDataTests
     ' B1
     <Fact>
     Public Sub SDFTranService_DupFund_ChecksTheTargetFundInTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.DupFund("FUNDA", "FUNDB", "FB", "Fund B", "Copy of fund A"))
+        ' opens a TransactionScope, which stops under Mono (SqlDelegatedTransaction): only the statements sent are checked
+        r_Host.AssertSends(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.DupFund("FUNDA", "FUNDB", "FB", "Fund B", "Copy of fund A"),
+                           "FROM aaDORDAVIOFundSdf WHERE \(qFundCode = @FundCode\) @FundCode='FUNDB'$", "FROM aaDORDAVIOFundSdf WHERE \(qFundCode = @FundCode\) @FundCode='FUNDA'$")
     End Sub
 
     ' B2
@@ -22,19 +24,27 @@ Public Class StaticDataTests
     Public Sub SDFTranService_AddGeneralSecurity_AuditsAndSavesTheRowInTheDatabase()
         Dim r_Table As New dsSDFTran.aaDORDAVIOSecuritySdfDataTable
         AddOneRow(r_Table)
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.AddGeneralSecurity(r_Table))
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.AddGeneralSecurity(r_Table),
+                                       "^INSERT INTO \[aaDORDAVIOAuditLog\] .* @StatementQuery='INSERT aaDORDAVIOSecuritySdf', .*@TableName='aaDORDAVIOSecuritySdf', @UserID='tester'",
+                                       "^INSERT INTO \[aaDORDAVIOSecuritySdf\] .* @qAssetAccType='T', @qStockCode='T', "))
     End Sub
 
     ' B3
     <Fact>
-    Public Sub SDFBondService_InsertSecurityRating_StampsTheCallerAndReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFBondService)("SDFBondService"), Sub(c) c.InsertaaBNDSecurityRatingPDF(Today, "BND1", "RAM", 1, "AAA", Now, "someone"))
+    Public Sub SDFBondService_InsertSecurityRating_InsertsTheRatingStampedWithTheCaller()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFBondService)("SDFBondService"), Sub(c) c.InsertaaBNDSecurityRatingPDF(Today, "BND1", "RAM", 1, "AAA", Now, "someone"),
+                                       "^INSERT INTO \[aaBNDSecurityRatingPDF\] .* @qStockCode='BND1', @Agency='RAM', @qRank=1, @Rating='AAA', @KeyInDate='[^']+', @KeyInBy='tester'$"))
     End Sub
 
     ' B4
     <Fact>
-    Public Sub SDFCPService_GetCustodianFee_LooksUpTheExchangeCountryInTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFCPService)("SDFCPService"), Sub(c) c.GetCustodianFee("FUNDA", "MY", "CUST1", "KLSE", "SS"))
+    Public Sub SDFCPService_GetCustodianFee_LooksUpTheExchangeCountryThenTheFee()
+        Dim v_dFee As Double = -1
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFCPService)("SDFCPService"), Sub(c) v_dFee = c.GetCustodianFee("FUNDA", "MY", "CUST1", "KLSE", "SS"),
+                                       "^SELECT qCountryID FROM aaDORDAVIOExchangeSdf WHERE qExchgCode = @KeyRecord\s+@KeyRecord='KLSE'$",
+                                       "FROM aaDORDAVIOCustodianSdf WHERE \(qCPCode = @v_sqCPCode\) AND \(qFundCode = @v_sqFundCode\) AND \(qCountryID = @sqCountryID\) @v_sqCPCode='CUST1', @v_sqFundCode='FUNDA'"))
+        ' no custodian row: no fee
+        Assert.Equal(0.0, v_dFee)
     End Sub
 
     ' B5
@@ -42,31 +52,42 @@ Public Class StaticDataTests
     Public Sub SDFCommonService_UpdateCompany_AuditsAndSavesTheRowInTheDatabase()
         Dim r_Table As New dsSDFCommon.aaDORDAVIOCompanySdfDataTable
         AddOneRow(r_Table)
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFCommonService)("SDFCommonService"), Sub(c) c.UpdateCompany(r_Table))
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFCommonService)("SDFCommonService"), Sub(c) c.UpdateCompany(r_Table),
+                                       "^INSERT INTO \[aaDORDAVIOAuditLog\] .* @StatementQuery='INSERT aaDORDAVIOCompanySdf', .*@TableName='aaDORDAVIOCompanySdf', @UserID='tester'",
+                                       "^INSERT INTO \[aaDORDAVIOCompanySdf\] .* @qCompanyID='T', @CompanyCode='T', "))
     End Sub
 
     ' B6
     <Fact>
     Public Sub AccountingService_AddNewGLChart_ReadsTheGLMappingInTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) c.AddNewGLChart("601001", True, "EQ"))
+        ' no mapping row for the code's first three characters: it stops there
+        Assert.Contains("There is no row at position 0", r_Host.AssertSends(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) c.AddNewGLChart("601001", True, "EQ"),
+                                                                            "FROM\s+BoAAAGLMapLibrarySdf\s+WHERE\s+\(GLMapLib = @GLMapLib\) @GLMapLib='601'$"))
     End Sub
 
     ' B7
     <Fact>
-    Public Sub SDFSystemService_AddFundCharge_ChecksForAnExistingChargeInTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFSystemService)("SDFSystemService"), Sub(c) c.AddFundCharge("FUNDA", "MGT"))
+    Public Sub SDFSystemService_AddFundCharge_ChecksForAnExistingChargeThenInsertsItForTheCaller()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFSystemService)("SDFSystemService"), Sub(c) c.AddFundCharge("FUNDA", "MGT"),
+                                       "FROM\s+BoDORDAVIOChargesChart\s+WHERE\s+\(\[FundCode\] = @FundCode\) AND \(\[ChargeType\] = @ChargeType\) @FundCode='FUNDA', @ChargeType='MGT'$",
+                                       "^INSERT INTO BoDORDAVIOChargesChart .* @FundCode='FUNDA', @ChargeType='MGT', @KeyInDate='[^']+', @KeyInBy='tester'$"))
     End Sub
 
     ' B8
     <Fact>
     Public Sub SDFComplianceService_CheckDealerLimitByUser_ReadsTheUsersLimitsInTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFComplianceService)("SDFComplianceService"), Sub(c) c.CheckDealerLimitByUser(ServiceHostFixture.User))
+        Dim v_bDealer As Boolean = True
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFComplianceService)("SDFComplianceService"), Sub(c) v_bDealer = c.CheckDealerLimitByUser(ServiceHostFixture.User),
+                                       "FROM\s+_Limit_TransactionLimitSdf\s+WHERE\s+\(UserID = @UserID\) @UserID='tester'$"))
+        Assert.False(v_bDealer)
     End Sub
 
     ' B9
     <Fact>
     Public Sub SDFGeneralService_UpdatePriceChangeLimit_ReadsTheStoredLimitInTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFGeneralService)("SDFGeneralService"), Sub(c) c.UpdateaaDORDAVIOPriceChangeLimitSdf("PCT", "BONUS", 10))
+        ' no stored limit to update: it stops there
+        Assert.Contains("There is no row at position 0", r_Host.AssertSends(r_Host.Channel(Of ISDFGeneralService)("SDFGeneralService"), Sub(c) c.UpdateaaDORDAVIOPriceChangeLimitSdf("PCT", "BONUS", 10),
+                                                                            "FROM\s+aaDORDAVIOPriceChangeLimitSdf\s+WHERE\s+\(\[LimitType\] = @LimitType\) AND \(\[CorpEvt\] = @CorpEvt\) @LimitType='PCT', @CorpEvt='BONUS'$"))
     End Sub
 
     ''' <summary>

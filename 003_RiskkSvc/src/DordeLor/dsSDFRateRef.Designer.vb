@@ -94,6 +94,14 @@ Partial Public Class dsSDFRateRef
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TmpNorrotorXenosFAMRow
+            Get
+                Return CType(Me.Rows(index),TmpNorrotorXenosFAMRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As TmpNorrotorXenosFAMDataTable = CType(MyBase.Clone,TmpNorrotorXenosFAMDataTable)
             cln.InitVars

@@ -497,6 +497,14 @@ Partial Public Class DSProLonBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pvBoLonApplicationMstSdfRow
+            Get
+                Return CType(Me.Rows(index),pvBoLonApplicationMstSdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pvBoLonApplicationMstSdfDataTable = CType(MyBase.Clone,pvBoLonApplicationMstSdfDataTable)
             cln.InitVars

@@ -1109,6 +1109,14 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _AgencyClosingDateHstRow
+            Get
+                Return CType(Me.Rows(index),_AgencyClosingDateHstRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As _AgencyClosingDateHstDataTable = CType(MyBase.Clone,_AgencyClosingDateHstDataTable)
             cln.InitVars
@@ -1256,6 +1264,14 @@ Partial Public Class DsProAgyBo
         Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKeyInDate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _AgencyProcessSequenceSdfRow
+            Get
+                Return CType(Me.Rows(index),_AgencyProcessSequenceSdfRow)
             End Get
         End Property
 
@@ -3200,6 +3216,14 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spCalcAgentBaseCommRow
+            Get
+                Return CType(Me.Rows(index),spCalcAgentBaseCommRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As spCalcAgentBaseCommDataTable = CType(MyBase.Clone,spCalcAgentBaseCommDataTable)
             cln.InitVars
@@ -4930,6 +4954,14 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spCalcCapitalInjSalesChargeRow
+            Get
+                Return CType(Me.Rows(index),spCalcCapitalInjSalesChargeRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As spCalcCapitalInjSalesChargeDataTable = CType(MyBase.Clone,spCalcCapitalInjSalesChargeDataTable)
             cln.InitVars
@@ -5563,6 +5595,14 @@ Partial Public Class DsProAgyBo
         Public ReadOnly Property TotRecordsColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTotRecords
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spReCalcAgentBaseCommTrnRow
+            Get
+                Return CType(Me.Rows(index),spReCalcAgentBaseCommTrnRow)
             End Get
         End Property
 

@@ -72,6 +72,14 @@ Partial Public Class DsProCshBo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoCshCollateralMstTrnRow
+            Get
+                Return CType(Me.Rows(index),BoCshCollateralMstTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoCshCollateralMstTrnDataTable = CType(MyBase.Clone,BoCshCollateralMstTrnDataTable)
             cln.InitVars

@@ -1249,6 +1249,14 @@ Partial Public Class DsProCshBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOPositionTrnRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOPositionTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property qEventTrxIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnqEventTrxID
@@ -1895,6 +1903,14 @@ Partial Public Class DsProCshBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoCshFacilityTrnRow
+            Get
+                Return CType(Me.Rows(index),BoCshFacilityTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoCshFacilityTrnDataTable = CType(MyBase.Clone,BoCshFacilityTrnDataTable)
             cln.InitVars
@@ -2323,6 +2339,14 @@ Partial Public Class DsProCshBo
         Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKeyInDate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOCashReservationTrnRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOCashReservationTrnRow)
             End Get
         End Property
 
@@ -3169,6 +3193,14 @@ Partial Public Class DsProCshBo
         Public ReadOnly Property BankChargesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBankCharges
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_CalcBankChargesRow
+            Get
+                Return CType(Me.Rows(index),sp_CalcBankChargesRow)
             End Get
         End Property
 

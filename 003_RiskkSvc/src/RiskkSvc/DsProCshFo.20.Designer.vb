@@ -1011,6 +1011,14 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GetMaxPrintPageFlagRow
+            Get
+                Return CType(Me.Rows(index),sp_GetMaxPrintPageFlagRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sp_GetMaxPrintPageFlagDataTable = CType(MyBase.Clone,sp_GetMaxPrintPageFlagDataTable)
             cln.InitVars
@@ -3302,6 +3310,14 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GetTBBankAmountForAutoCapBetweenFundRow
+            Get
+                Return CType(Me.Rows(index),sp_GetTBBankAmountForAutoCapBetweenFundRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sp_GetTBBankAmountForAutoCapBetweenFundDataTable = CType(MyBase.Clone,sp_GetTBBankAmountForAutoCapBetweenFundDataTable)
             cln.InitVars
@@ -5108,6 +5124,14 @@ Partial Public Class DsProCshFo
         Public ReadOnly Property CapitalInOutColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCapitalInOut
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _FoCshBankDetail_BloombergAIM_CNCRRow
+            Get
+                Return CType(Me.Rows(index),_FoCshBankDetail_BloombergAIM_CNCRRow)
             End Get
         End Property
 
@@ -7080,6 +7104,14 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As FoCshBufferSettingSdfRow
+            Get
+                Return CType(Me.Rows(index),FoCshBufferSettingSdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FoCshBufferSettingSdfDataTable = CType(MyBase.Clone,FoCshBufferSettingSdfDataTable)
             cln.InitVars
@@ -7491,6 +7523,14 @@ Partial Public Class DsProCshFo
             MyBase.New(info, context)
             Me.InitVars
         End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BreachDTRow
+            Get
+                Return CType(Me.Rows(index),BreachDTRow)
+            End Get
+        End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

@@ -208,6 +208,14 @@ Partial Public Class DsProDevBo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pDEVBoDORDAVIOPositionTrnSelectRow
+            Get
+                Return CType(Me.Rows(index),pDEVBoDORDAVIOPositionTrnSelectRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pDEVBoDORDAVIOPositionTrnSelectDataTable = CType(MyBase.Clone,pDEVBoDORDAVIOPositionTrnSelectDataTable)
             cln.InitVars

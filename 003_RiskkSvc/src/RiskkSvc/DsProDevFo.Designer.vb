@@ -16,6 +16,14 @@ Partial Public Class DsProDevFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As FoLnkPositionTrnRow
+            Get
+                Return CType(Me.Rows(index),FoLnkPositionTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FoLnkPositionTrnDataTable = CType(MyBase.Clone,FoLnkPositionTrnDataTable)
             cln.InitVars

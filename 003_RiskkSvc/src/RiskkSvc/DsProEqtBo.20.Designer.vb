@@ -1779,6 +1779,14 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoEqtEvtDeclareTrnRow
+            Get
+                Return CType(Me.Rows(index),BoEqtEvtDeclareTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoEqtEvtDeclareTrnDataTable = CType(MyBase.Clone,BoEqtEvtDeclareTrnDataTable)
             cln.InitVars
@@ -3017,6 +3025,14 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOInvEventTrnRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOInvEventTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoDORDAVIOInvEventTrnDataTable = CType(MyBase.Clone,BoDORDAVIOInvEventTrnDataTable)
             cln.InitVars
@@ -4079,6 +4095,14 @@ Partial Public Class DsProEqtBo
         Public ReadOnly Property FreezeUnitColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnFreezeUnit
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaEqtBonusFreezeUnitTrnRow
+            Get
+                Return CType(Me.Rows(index),aaEqtBonusFreezeUnitTrnRow)
             End Get
         End Property
 

@@ -937,6 +937,14 @@ Partial Public Class DsProEqtFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As paaDORDAVIOFundGrpSdfSelectByOmnibusFundCodeRow
+            Get
+                Return CType(Me.Rows(index),paaDORDAVIOFundGrpSdfSelectByOmnibusFundCodeRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As paaDORDAVIOFundGrpSdfSelectByOmnibusFundCodeDataTable = CType(MyBase.Clone,paaDORDAVIOFundGrpSdfSelectByOmnibusFundCodeDataTable)
             cln.InitVars
@@ -1173,6 +1181,14 @@ Partial Public Class DsProEqtFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pFoEqtBatchTrnSelectLimitTypeAttributeRow
+            Get
+                Return CType(Me.Rows(index),pFoEqtBatchTrnSelectLimitTypeAttributeRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pFoEqtBatchTrnSelectLimitTypeAttributeDataTable = CType(MyBase.Clone,pFoEqtBatchTrnSelectLimitTypeAttributeDataTable)
             cln.InitVars
@@ -1336,6 +1352,14 @@ Partial Public Class DsProEqtFo
             MyBase.New(info, context)
             Me.InitVars
         End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pv_FoEqtPositionTrnSelectForPrintConfirmationRow
+            Get
+                Return CType(Me.Rows(index),pv_FoEqtPositionTrnSelectForPrintConfirmationRow)
+            End Get
+        End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -1526,6 +1550,14 @@ Partial Public Class DsProEqtFo
         Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnqStockCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pFoEqtBatchTrnSelectSumStockRow
+            Get
+                Return CType(Me.Rows(index),pFoEqtBatchTrnSelectSumStockRow)
             End Get
         End Property
 
@@ -5689,6 +5721,14 @@ Partial Public Class DsProEqtFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_FoEqtHoldingMst_BrokerRow
+            Get
+                Return CType(Me.Rows(index),sp_FoEqtHoldingMst_BrokerRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sp_FoEqtHoldingMst_BrokerDataTable = CType(MyBase.Clone,sp_FoEqtHoldingMst_BrokerDataTable)
             cln.InitVars
@@ -6592,6 +6632,14 @@ Partial Public Class DsProEqtFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As GenFundListWithCashAvailableRow
+            Get
+                Return CType(Me.Rows(index),GenFundListWithCashAvailableRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As GenFundListWithCashAvailableDataTable = CType(MyBase.Clone,GenFundListWithCashAvailableDataTable)
             cln.InitVars
@@ -7417,6 +7465,14 @@ Partial Public Class DsProEqtFo
         Public ReadOnly Property TotalHoldingColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTotalHolding
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GetPoolSellHoldingCheckTotalRow
+            Get
+                Return CType(Me.Rows(index),sp_GetPoolSellHoldingCheckTotalRow)
             End Get
         End Property
 

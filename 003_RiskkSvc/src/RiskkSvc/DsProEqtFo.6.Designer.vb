@@ -227,6 +227,14 @@ Partial Public Class DsProEqtFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As FoEqtPositionTrnRow
+            Get
+                Return CType(Me.Rows(index),FoEqtPositionTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FoEqtPositionTrnDataTable = CType(MyBase.Clone,FoEqtPositionTrnDataTable)
             cln.InitVars

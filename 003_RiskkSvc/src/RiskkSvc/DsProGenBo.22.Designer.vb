@@ -377,6 +377,14 @@ Partial Public Class DsProGenBo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pvBoDORDAVIOPositionMstHstGetEqtHoldingSelectRow
+            Get
+                Return CType(Me.Rows(index),pvBoDORDAVIOPositionMstHstGetEqtHoldingSelectRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pvBoDORDAVIOPositionMstHstGetEqtHoldingSelectDataTable = CType(MyBase.Clone,pvBoDORDAVIOPositionMstHstGetEqtHoldingSelectDataTable)
             cln.InitVars

@@ -307,6 +307,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIOBankAccountOmnibusGrpExceptionSdfRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIOBankAccountOmnibusGrpExceptionSdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIOBankAccountOmnibusGrpExceptionSdfDataTable = CType(MyBase.Clone,aaDORDAVIOBankAccountOmnibusGrpExceptionSdfDataTable)
             cln.InitVars
@@ -2606,6 +2614,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOMasterExtRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOMasterExtRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoDORDAVIOMasterExtDataTable = CType(MyBase.Clone,BoDORDAVIOMasterExtDataTable)
             cln.InitVars
@@ -3317,6 +3333,14 @@ Partial Public Class DsProGenBo
         Public ReadOnly Property ExpensePaidColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnExpensePaid
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOMasterExtHstRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOMasterExtHstRow)
             End Get
         End Property
 

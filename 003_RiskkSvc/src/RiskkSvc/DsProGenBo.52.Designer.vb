@@ -4496,6 +4496,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIONavTwrrHst_BloombergAIMRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIONavTwrrHst_BloombergAIMRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pBoDORDAVIONavTwrrHst_BloombergAIMDataTable = CType(MyBase.Clone,pBoDORDAVIONavTwrrHst_BloombergAIMDataTable)
             cln.InitVars
@@ -5093,6 +5101,14 @@ Partial Public Class DsProGenBo
         Public ReadOnly Property CostSCColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCostSC
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOPositionMstHstSelectCurCorpRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOPositionMstHstSelectCurCorpRow)
             End Get
         End Property
 
@@ -6050,6 +6066,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOPositionMstHstSelectPerfAttrDataRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOPositionMstHstSelectPerfAttrDataRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pBoDORDAVIOPositionMstHstSelectPerfAttrDataDataTable = CType(MyBase.Clone,pBoDORDAVIOPositionMstHstSelectPerfAttrDataDataTable)
             cln.InitVars
@@ -6908,6 +6932,14 @@ Partial Public Class DsProGenBo
         Public ReadOnly Property qCPCodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnqCPCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOPositionTrnComBrokerExpRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOPositionTrnComBrokerExpRow)
             End Get
         End Property
 

@@ -67,6 +67,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOPositionTrnFundBrokerExpRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOPositionTrnFundBrokerExpRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pBoDORDAVIOPositionTrnFundBrokerExpDataTable = CType(MyBase.Clone,pBoDORDAVIOPositionTrnFundBrokerExpDataTable)
             cln.InitVars
@@ -565,6 +573,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOPositionTrnSelectSumGainsRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOPositionTrnSelectSumGainsRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pBoDORDAVIOPositionTrnSelectSumGainsDataTable = CType(MyBase.Clone,pBoDORDAVIOPositionTrnSelectSumGainsDataTable)
             cln.InitVars
@@ -929,6 +945,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOSettlementTrnSelectSumGainsRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOSettlementTrnSelectSumGainsRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pBoDORDAVIOSettlementTrnSelectSumGainsDataTable = CType(MyBase.Clone,pBoDORDAVIOSettlementTrnSelectSumGainsDataTable)
             cln.InitVars
@@ -1061,6 +1085,14 @@ Partial Public Class DsProGenBo
         Public ReadOnly Property TotAdjustmentColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTotAdjustment
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOSettlementTrnSelectTotRoundingAdjRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOSettlementTrnSelectTotRoundingAdjRow)
             End Get
         End Property
 
@@ -2152,6 +2184,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pGetTotFVByFundByDateRow
+            Get
+                Return CType(Me.Rows(index),pGetTotFVByFundByDateRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As pGetTotFVByFundByDateDataTable = CType(MyBase.Clone,pGetTotFVByFundByDateDataTable)
             cln.InitVars
@@ -2292,6 +2332,14 @@ Partial Public Class DsProGenBo
         Public ReadOnly Property TotCostFCColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTotCostFC
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pGetTrnTotFVCostByFundByDateRow
+            Get
+                Return CType(Me.Rows(index),pGetTrnTotFVCostByFundByDateRow)
             End Get
         End Property
 
@@ -4095,6 +4143,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event pvBoDORDAVIOPositionMstHstGetBNDHoldingRowDeleted As pvBoDORDAVIOPositionMstHstGetBNDHoldingRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pvBoDORDAVIOPositionMstHstGetBNDHoldingRow
+            Get
+                Return CType(Me.Rows(index),pvBoDORDAVIOPositionMstHstGetBNDHoldingRow)
+            End Get
+        End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -6086,6 +6142,14 @@ Partial Public Class DsProGenBo
 
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityRowDeleted As pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityRow
+            Get
+                Return CType(Me.Rows(index),pvBoDORDAVIOPositionMstHstGetDCIHoldingForMaturityRow)
+            End Get
+        End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

@@ -1793,6 +1793,14 @@ Partial Public Class dsBelnoVelBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As fn_GetSBLBillingAmtTrnRow
+            Get
+                Return CType(Me.Rows(index),fn_GetSBLBillingAmtTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As fn_GetSBLBillingAmtTrnDataTable = CType(MyBase.Clone,fn_GetSBLBillingAmtTrnDataTable)
             cln.InitVars
@@ -2183,6 +2191,14 @@ Partial Public Class dsBelnoVelBo
         Public ReadOnly Property qMasterIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnqMasterID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As SBLMasterDataRow
+            Get
+                Return CType(Me.Rows(index),SBLMasterDataRow)
             End Get
         End Property
 
@@ -2929,6 +2945,14 @@ Partial Public Class dsBelnoVelBo
         Public ReadOnly Property AccruedInterestColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAccruedInterest
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoSblDailyIntTrnRow
+            Get
+                Return CType(Me.Rows(index),BoSblDailyIntTrnRow)
             End Get
         End Property
 

@@ -1395,6 +1395,14 @@ Partial Public Class dsClReportWizard
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIORptUserRptProcSettingRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIORptUserRptProcSettingRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIORptUserRptProcSettingDataTable = CType(MyBase.Clone,aaDORDAVIORptUserRptProcSettingDataTable)
             cln.InitVars

@@ -1200,6 +1200,14 @@ Partial Public Class dsClSecurity
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _UserRow
+            Get
+                Return CType(Me.Rows(index),_UserRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As _UserDataTable = CType(MyBase.Clone,_UserDataTable)
             cln.InitVars
@@ -1692,6 +1700,14 @@ Partial Public Class dsClSecurity
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _UserAuthenticationLogRow
+            Get
+                Return CType(Me.Rows(index),_UserAuthenticationLogRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As _UserAuthenticationLogDataTable = CType(MyBase.Clone,_UserAuthenticationLogDataTable)
             cln.InitVars
@@ -1923,6 +1939,10 @@ Partial Public Class dsClSecurity
     Partial Public Class _UserPasswordHstDataTable
         Inherits Global.System.Data.TypedTableBase(Of _UserPasswordHstRow)
 
+        Private columnUserID As Global.System.Data.DataColumn
+
+        Private columnPassword As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -1975,11 +1995,17 @@ Partial Public Class dsClSecurity
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnPassword = MyBase.Columns("Password")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnPassword = New Global.System.Data.DataColumn("Password", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPassword)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2507,6 +2533,14 @@ Partial Public Class dsClSecurity
         Public ReadOnly Property DescriptionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDescription
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _UserRoleRow
+            Get
+                Return CType(Me.Rows(index),_UserRoleRow)
             End Get
         End Property
 
@@ -3405,6 +3439,14 @@ Partial Public Class dsClSecurity
         Public ReadOnly Property qRoleIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnqRoleID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _User_UserRoleRow
+            Get
+                Return CType(Me.Rows(index),_User_UserRoleRow)
             End Get
         End Property
 

@@ -1604,6 +1604,14 @@ Partial Public Class dsClSetting
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GetWeekDaysRow
+            Get
+                Return CType(Me.Rows(index),sp_GetWeekDaysRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sp_GetWeekDaysDataTable = CType(MyBase.Clone,sp_GetWeekDaysDataTable)
             cln.InitVars
@@ -1725,6 +1733,14 @@ Partial Public Class dsClSetting
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GetWeekDaysCashRow
+            Get
+                Return CType(Me.Rows(index),sp_GetWeekDaysCashRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As sp_GetWeekDaysCashDataTable = CType(MyBase.Clone,sp_GetWeekDaysCashDataTable)
             cln.InitVars
@@ -1841,6 +1857,14 @@ Partial Public Class dsClSetting
         Public ReadOnly Property WorkDayColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnWorkDay
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GetWorkDayRow
+            Get
+                Return CType(Me.Rows(index),sp_GetWorkDayRow)
             End Get
         End Property
 

@@ -561,6 +561,14 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As FoDORDAVIOOmgeoRow
+            Get
+                Return CType(Me.Rows(index),FoDORDAVIOOmgeoRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FoDORDAVIOOmgeoDataTable = CType(MyBase.Clone,FoDORDAVIOOmgeoDataTable)
             cln.InitVars

@@ -2408,6 +2408,14 @@ Partial Public Class dsSDFGeneral
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _EmailSettingRow
+            Get
+                Return CType(Me.Rows(index),_EmailSettingRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As _EmailSettingDataTable = CType(MyBase.Clone,_EmailSettingDataTable)
             cln.InitVars
@@ -2794,6 +2802,14 @@ Partial Public Class dsSDFGeneral
         Public ReadOnly Property AWT_IDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAWT_ID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _ReportWizardTreeRow
+            Get
+                Return CType(Me.Rows(index),_ReportWizardTreeRow)
             End Get
         End Property
 
@@ -4436,6 +4452,14 @@ Partial Public Class dsSDFGeneral
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIOGeneralStaticHstRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIOGeneralStaticHstRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIOGeneralStaticHstDataTable = CType(MyBase.Clone,aaDORDAVIOGeneralStaticHstDataTable)
             cln.InitVars
@@ -4722,6 +4746,14 @@ Partial Public Class dsSDFGeneral
         Public ReadOnly Property qColumnColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnqColumn
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIOGeneralStaticSdfRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIOGeneralStaticSdfRow)
             End Get
         End Property
 
@@ -6138,6 +6170,14 @@ Partial Public Class dsSDFGeneral
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIORptDataDependencyListRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIORptDataDependencyListRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIORptDataDependencyListDataTable = CType(MyBase.Clone,aaDORDAVIORptDataDependencyListDataTable)
             cln.InitVars
@@ -6354,6 +6394,14 @@ Partial Public Class dsSDFGeneral
         Public ReadOnly Property vaAssociateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvaAssociate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIORptTypeSDFRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIORptTypeSDFRow)
             End Get
         End Property
 
@@ -6700,6 +6748,14 @@ Partial Public Class dsSDFGeneral
         Public ReadOnly Property dtLastModifiedColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndtLastModified
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIORptWizardTemplateSaveRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIORptWizardTemplateSaveRow)
             End Get
         End Property
 

@@ -472,6 +472,14 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOIndexSdfRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOIndexSdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoDORDAVIOIndexSdfDataTable = CType(MyBase.Clone,BoDORDAVIOIndexSdfDataTable)
             cln.InitVars
@@ -846,6 +854,14 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As paaDORDAVIOFloatIndexRateSDFSelectRow
+            Get
+                Return CType(Me.Rows(index),paaDORDAVIOFloatIndexRateSDFSelectRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As paaDORDAVIOFloatIndexRateSDFSelectDataTable = CType(MyBase.Clone,paaDORDAVIOFloatIndexRateSDFSelectDataTable)
             cln.InitVars
@@ -1056,6 +1072,14 @@ Partial Public Class dsSDFRateRef
         Public ReadOnly Property IndexReturnColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnIndexReturn
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pBoDORDAVIOIndexTrnCalcIndexReturnRow
+            Get
+                Return CType(Me.Rows(index),pBoDORDAVIOIndexTrnCalcIndexReturnRow)
             End Get
         End Property
 
@@ -1308,6 +1332,14 @@ Partial Public Class dsSDFRateRef
         Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKeyInBy
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOSpecialIndexSdfRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOSpecialIndexSdfRow)
             End Get
         End Property
 
@@ -3546,6 +3578,14 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spGenIndexByIndexBasketDefRow
+            Get
+                Return CType(Me.Rows(index),spGenIndexByIndexBasketDefRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As spGenIndexByIndexBasketDefDataTable = CType(MyBase.Clone,spGenIndexByIndexBasketDefDataTable)
             cln.InitVars
@@ -4076,6 +4116,14 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIOCurrencyRateSdfRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIOCurrencyRateSdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIOCurrencyRateSdfDataTable = CType(MyBase.Clone,aaDORDAVIOCurrencyRateSdfDataTable)
             cln.InitVars
@@ -4447,6 +4495,14 @@ Partial Public Class dsSDFRateRef
         Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKeyInBy
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOIndexBasketDefSdfRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOIndexBasketDefSdfRow)
             End Get
         End Property
 

@@ -2096,6 +2096,14 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoAAASODEODSdfRow
+            Get
+                Return CType(Me.Rows(index),BoAAASODEODSdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoAAASODEODSdfDataTable = CType(MyBase.Clone,BoAAASODEODSdfDataTable)
             cln.InitVars
@@ -2352,6 +2360,14 @@ Partial Public Class dsSDFSODEOD
         Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnqFundCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoAAAUTPriceUploadSdfRow
+            Get
+                Return CType(Me.Rows(index),BoAAAUTPriceUploadSdfRow)
             End Get
         End Property
 
@@ -2822,6 +2838,14 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOShariahReClassTrnRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOShariahReClassTrnRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoDORDAVIOShariahReClassTrnDataTable = CType(MyBase.Clone,BoDORDAVIOShariahReClassTrnDataTable)
             cln.InitVars
@@ -3032,6 +3056,14 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOShariahReClassUploadPdfRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOShariahReClassUploadPdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoDORDAVIOShariahReClassUploadPdfDataTable = CType(MyBase.Clone,BoDORDAVIOShariahReClassUploadPdfDataTable)
             cln.InitVars
@@ -3172,6 +3204,14 @@ Partial Public Class dsSDFSODEOD
         Public ReadOnly Property MaxSeq2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnMaxSeq2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As MaxCycleSeqRow
+            Get
+                Return CType(Me.Rows(index),MaxCycleSeqRow)
             End Get
         End Property
 
@@ -3838,6 +3878,14 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIORunningNoPrefSdfRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIORunningNoPrefSdfRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIORunningNoPrefSdfDataTable = CType(MyBase.Clone,aaDORDAVIORunningNoPrefSdfDataTable)
             cln.InitVars
@@ -4474,6 +4522,14 @@ Partial Public Class dsSDFSODEOD
         Public ReadOnly Property EODFlagColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnEODFlag
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GetCycleInfoByCycleRootScriptIDRow
+            Get
+                Return CType(Me.Rows(index),sp_GetCycleInfoByCycleRootScriptIDRow)
             End Get
         End Property
 

@@ -909,6 +909,14 @@ Partial Public Class dsSDFSystem
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOChargesChartRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOChargesChartRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoDORDAVIOChargesChartDataTable = CType(MyBase.Clone,BoDORDAVIOChargesChartDataTable)
             cln.InitVars
@@ -1122,6 +1130,14 @@ Partial Public Class dsSDFSystem
         Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoDORDAVIOChargesCodeRow
+            Get
+                Return CType(Me.Rows(index),BoDORDAVIOChargesCodeRow)
             End Get
         End Property
 
@@ -2516,6 +2532,14 @@ Partial Public Class dsSDFSystem
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIONotification_UserListRow
+            Get
+                Return CType(Me.Rows(index),aaDORDAVIONotification_UserListRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIONotification_UserListDataTable = CType(MyBase.Clone,aaDORDAVIONotification_UserListDataTable)
             cln.InitVars
@@ -3775,6 +3799,14 @@ Partial Public Class dsSDFSystem
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spGetTranValMethodRow
+            Get
+                Return CType(Me.Rows(index),spGetTranValMethodRow)
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As spGetTranValMethodDataTable = CType(MyBase.Clone,spGetTranValMethodDataTable)
             cln.InitVars
@@ -3931,6 +3963,14 @@ Partial Public Class dsSDFSystem
         Public ReadOnly Property RollPairColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRollPair
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spSelectRollPendingListRow
+            Get
+                Return CType(Me.Rows(index),spSelectRollPendingListRow)
             End Get
         End Property
 
