@@ -14,14 +14,47 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub SDFTranService_GetStrategySdf_ReachesTheDatabase()
-        r_Host.AssertReachesDatabase(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.GetStrategySdf())
+    Public Sub SDFTranService_GetStrategySdf_ReadsTheStrategies()
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) r_DT = c.GetStrategySdf(), "^SELECT aaDORDAVIOStrategySdf\.\*\s+FROM\s+aaDORDAVIOStrategySdf$"))
+        Assert.Empty(r_DT.Rows)
     End Sub
-    ' I3: the client onboarding host lets no caller through without its credentials.
+    ' I3: the client onboarding host answers REST (JSON over HTTP), and only to the credentials
+    ' RestAuthorizationManager names: none gives 401 asking for Basic, a wrong password is refused.
     <Fact>
-    Public Sub RestClientOnBoardingService_RefusesACallerWithoutCredentials()
-        Dim r_Channel = New ChannelFactory(Of IRestClientOnBoardingService)(New BasicHttpBinding(), New EndpointAddress(r_Host.Address & "/RestClientOnboardingService.svc")).CreateChannel()
-        Dim r_Fault = Assert.Throws(Of FaultException)(Sub() r_Channel.TestConnection())
-        Assert.Contains("Access is denied", r_Fault.Message)
+    Public Sub RestClientOnBoardingService_TestConnection_AnswersJsonToItsCredentialsOnly()
+        Using r_Client As New Net.Http.HttpClient With {.BaseAddress = New Uri(r_Host.Address & "/RestClientOnboardingService.svc/"), .Timeout = TimeSpan.FromMinutes(5)}
+            Dim r_Answer = r_Client.GetAsync("TestConnection").Result
+            Assert.Equal(Net.HttpStatusCode.Unauthorized, r_Answer.StatusCode)
+            Assert.Equal("Basic", r_Answer.Headers.WwwAuthenticate.Single().Scheme)
+            r_Client.DefaultRequestHeaders.Authorization = BasicAuthorization(RestCredentials(0), "wrong")
+            Assert.Equal(Net.HttpStatusCode.Forbidden, r_Client.GetAsync("TestConnection").Result.StatusCode)
+            r_Client.DefaultRequestHeaders.Authorization = BasicAuthorization(RestCredentials(0), RestCredentials(1))
+            r_Answer = r_Client.GetAsync("TestConnection").Result
+            Assert.Equal(Net.HttpStatusCode.OK, r_Answer.StatusCode)
+            Assert.StartsWith("""Test success - RiskkServer - ", r_Answer.Content.ReadAsStringAsync().Result)
+        End Using
     End Sub
+
+    ' I3: a wrapped JSON body reaches SubmitNewClientOnBoard's own code: it looks up the fund the body
+    ' names, and answers its JSON (the fund code), or its 400 with the message.
+    <Fact>
+    Public Sub RestClientOnBoardingService_SubmitNewClientOnBoard_TakesTheWrappedJsonBody()
+        Using r_Client As New Net.Http.HttpClient With {.BaseAddress = New Uri(r_Host.Address & "/RestClientOnboardingService.svc/"), .Timeout = TimeSpan.FromMinutes(5)}
+            r_Client.DefaultRequestHeaders.Authorization = BasicAuthorization(RestCredentials(0), RestCredentials(1))
+            Dim iFrom As Integer = r_Host.Sql.Statements.Length
+            Dim r_Answer = r_Client.PostAsync("SubmitNewClientOnBoard", New Net.Http.StringContent("{""mainAccount"":""{\""QFundCode\"":\""F9\""}""}", Text.Encoding.UTF8, "application/json")).Result
+            Dim v_sAnswer As String = r_Answer.Content.ReadAsStringAsync().Result
+            Assert.True(r_Answer.StatusCode = Net.HttpStatusCode.OK OrElse r_Answer.StatusCode = Net.HttpStatusCode.BadRequest, r_Answer.StatusCode & " " & v_sAnswer)
+            Assert.StartsWith("""", v_sAnswer)
+            Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.Contains("aaDORDAVIOFundSdf") AndAlso s.Contains("'F9'"))
+        End Using
+    End Sub
+
+    ''' <summary>The user name and password RestAuthorizationManager lets through.</summary>
+    Private Shared ReadOnly RestCredentials() As String = {"<ADMIN_USER_NAME>", "<ADMIN_PASSWORD>"}
+
+    Private Shared Function BasicAuthorization(ByVal v_sUser As String, ByVal v_sPassword As String) As Net.Http.Headers.AuthenticationHeaderValue
+        Return New Net.Http.Headers.AuthenticationHeaderValue("Basic", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes(v_sUser & ":" & v_sPassword)))
+    End Function
 End Class
