@@ -49,6 +49,7 @@ Public Class FendarenServer
     Private svRadarPropertyService As ServiceHost
     Private svRadarDerivativeService As ServiceHost
     Private svOmgeoService As ServiceHost
+    Private svSvcBond As ServiceHost
     Private svMatchingEngineService As ServiceHost
     Private svClientOnBoardingService As ServiceHost
 
@@ -386,6 +387,9 @@ Public Class FendarenServer
             svOmgeoService = New ServiceHost(GetType(OmgeoService), New Uri(serviceAddress + "/OmgeoService.svc"))
             SetServiceHostSetting(svOmgeoService, GetType(IOmgeoService), ba, customBinding, va, serviceAddress + "/OmgeoService.svc")
 
+            svSvcBond = New ServiceHost(GetType(ServiceFendaren), New Uri(serviceAddress + "/SvcBond.svc"))
+            SetServiceHostSetting(svSvcBond, GetType(IRiskkmanager), ba, customBinding, va, serviceAddress + "/SvcBond.svc")
+
             svMatchingEngineService = New ServiceHost(GetType(MatchingEngineService), New Uri(serviceAddress + "/MatchingEngineService.svc"))
             SetServiceHostSetting(svMatchingEngineService, GetType(IMatchingEngineService), ba, customBinding, va, serviceAddress + "/MatchingEngineService.svc")
             ' The security service is set up by hand rather than through SetServiceHostSetting. It
@@ -395,9 +399,8 @@ Public Class FendarenServer
             svSecurityService.Description.Behaviors.Add(ba)
             AddContractBehaviors(svSecurityService.AddServiceEndpoint(GetType(ISecurityService), basicMetadataExchangeBinding, ""))
 
-            ' No endpoint is added to this host here. When it opens, it depends on endpoints
-            ' declared in configuration for this service type, and Open throws if there are none.
-            ' Its path also differs in case from the other .svc addresses.
+            ' No endpoint is added to this host here: its REST (webHttp) endpoint is declared in
+            ' App.config. Its path also differs in case from the other .svc addresses.
             svClientOnBoardingService = New ServiceHost(GetType(RestClientOnBoardingService), New Uri(serviceAddress + "/RestClientOnboardingService.svc"))
             ' Every call must pass RestAuthorizationManager's basic-authentication check.
             svClientOnBoardingService.Authorization.ServiceAuthorizationManager = New RestAuthorizationManager
@@ -589,6 +592,10 @@ Public Class FendarenServer
             If WriteToConsole Then
                 Console.WriteLine("Omgeo Service started.")
             End If
+            svSvcBond.Open()
+            If WriteToConsole Then
+                Console.WriteLine("SvcBond started.")
+            End If
             ' The client onboarding host opens before the matching engine, which is the reverse of
             ' the order in which they were created.
             svClientOnBoardingService.Open()
@@ -664,6 +671,7 @@ Public Class FendarenServer
         Me.svRadarPropertyService.Close()
         Me.svRadarDerivativeService.Close()
         Me.svOmgeoService.Close()
+        Me.svSvcBond.Close()
         Me.svMatchingEngineService.Close()
         Me.svClientOnBoardingService.Close()
 

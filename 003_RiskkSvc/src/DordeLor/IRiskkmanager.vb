@@ -3,6 +3,8 @@ Imports System.ServiceModel
 Imports System.ServiceModel.Web
 Imports Newtonsoft.Json
 Namespace RiskkSvc
+<ServiceContract()>
+<Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.WCF.ExceptionShielding()>
 Partial Public Interface IRiskkmanager
 
     <OperationContract()>
