@@ -87,7 +87,7 @@ Public Class StaticDataTests
     Public Sub SDFGeneralService_UpdatePriceChangeLimit_ReadsTheStoredLimitInTheDatabase()
         ' no stored limit to update: it stops there
         Assert.Contains("There is no row at position 0", r_Host.AssertSends(r_Host.Channel(Of ISDFGeneralService)("SDFGeneralService"), Sub(c) c.UpdateaaDORDAVIOPriceChangeLimitSdf("PCT", "BONUS", 10),
-                                                                            "FROM\s+aaDORDAVIOPriceChangeLimitSdf\s+WHERE\s+\(\[LimitType\] = @LimitType\) AND \(\[CorpEvt\] = @CorpEvt\) @LimitType='PCT', @CorpEvt='BONUS'$"))
+                                                                            "FROM\s+aaDORDAVIOPriceChangeLimitSdf\s+WHERE\s+\(\[LimitType\] = @LimitType\) AND \(\[ABFCorpEvent\] = @CorpEvt\) @LimitType='PCT', @CorpEvt='BONUS'$"))
     End Sub
 
     ''' <summary>
