@@ -34,7 +34,6 @@ Public Class ServiceHostFixture
         FendarenCommon.ConnectionString = v_sConnection
         Diagnostics.Trace.Listeners.Add(New ShieldedListener)
         Threading.ThreadPool.SetMinThreads(200, 200)
-        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
         r_Server = New FendarenServer
         r_Server.Run(False)
     End Sub
