@@ -22,6 +22,7 @@ namespace SqlServer
         private readonly TcpListener _listener;
         private readonly List<string> _statements = new List<string>();
         private readonly Dictionary<int, string> _prepared = new Dictionary<int, string>();
+        private readonly Dictionary<string, string> _tables = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
         private int _nextHandle;
         private long _nextTransaction;
 
@@ -36,6 +37,19 @@ namespace SqlServer
         public string[] Statements
         {
             get { lock (_statements) return _statements.ToArray(); }
+        }
+
+        // Gives the stand-in the rows of one table, view, function or procedure: tab-separated, the first
+        // line the column names, then one row a line, an empty field NULL (as a data-folder file holds them).
+        public void SetRows(string name, string tsv)
+        {
+            lock (_tables) _tables[name] = tsv;
+        }
+
+        // Forgets every row given so far.
+        public void ClearRows()
+        {
+            lock (_tables) _tables.Clear();
         }
 
         public static void Main(string[] args)

@@ -7,6 +7,7 @@ Public Class BatchAndPricingTests
 
     Public Sub New(ByVal r_Fixture As ServiceHostFixture)
         r_Host = r_Fixture
+        r_Host.Sql.ClearRows()
     End Sub
 
     ' C1

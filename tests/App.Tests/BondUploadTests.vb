@@ -8,6 +8,7 @@ Public Class BondUploadTests
 
     Public Sub New(ByVal r_Fixture As ServiceHostFixture)
         r_Host = r_Fixture
+        r_Host.Sql.ClearRows()
     End Sub
 
     <Fact>

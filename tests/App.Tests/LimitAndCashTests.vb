@@ -10,6 +10,7 @@ Public Class LimitAndCashTests
 
     Public Sub New(ByVal r_Fixture As ServiceHostFixture)
         r_Host = r_Fixture
+        r_Host.Sql.ClearRows()
     End Sub
 
     ' F1

@@ -9,6 +9,7 @@ Public Class SecurityAndSettingTests
 
     Public Sub New(ByVal r_Fixture As ServiceHostFixture)
         r_Host = r_Fixture
+        r_Host.Sql.ClearRows()
     End Sub
 
     ' A1

@@ -23,7 +23,7 @@ Public Class ServiceHostFixture
         Address = "http://localhost:" & CType(r_Listener.LocalEndpoint, IPEndPoint).Port & "/DordeLor"
         r_Listener.Stop()
         Sql.Start()
-        Dim v_sConnection As String = "Data Source=localhost," & Sql.Port & ";Initial Catalog=NewFendarenNet;User ID=riskk;Password=riskk"
+        Dim v_sConnection As String = "Data Source=localhost," & Sql.Port & ";Initial Catalog=NewFendarenNet;User ID=riskk;Password=riskk;Enlist=false"
         Dim r_Settings = CType(GetType(FendarenServer).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), Global.System.Configuration.ApplicationSettingsBase)
         r_Settings("BaseWebServiceAddress") = Address
         For Each r_Property As Global.System.Configuration.SettingsProperty In r_Settings.Properties
@@ -84,6 +84,14 @@ Public Class ServiceHostFixture
         Next
         Return v_sStopped
     End Function
+
+    ''' <summary>
+    ''' Gives the SQL Server stand-in the rows of one table, view, function or procedure: v_sLines(0) holds its
+    ''' column names, then one row a line, fields split by "|" (an empty one is NULL).
+    ''' </summary>
+    Public Sub Give(ByVal v_sName As String, ByVal ParamArray v_sLines() As String)
+        Sql.SetRows(v_sName, String.Join(vbLf, v_sLines).Replace("|", vbTab))
+    End Sub
 
     ''' <summary>
     ''' Calls the member v_sName of r_Type, private ones too, on r_Target (Nothing for a Shared one) with

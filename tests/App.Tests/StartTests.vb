@@ -5,6 +5,7 @@ Public Class StartTests
 
     Public Sub New(ByVal r_Fixture As ServiceHostFixture)
         r_Host = r_Fixture
+        r_Host.Sql.ClearRows()
     End Sub
 
     <Fact>
