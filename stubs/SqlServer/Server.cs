@@ -1,10 +1,19 @@
-// Stand-in for Microsoft SQL Server: a plain TDS listener on this machine that holds no data. It speaks as
-// much TDS as System.Data.SqlClient uses (PRELOGIN without encryption, LOGIN7 with any SQL login, SQL
-// batches, RPC requests, transaction-manager requests, ATTENTION). A statement that reads answers one
-// result set of one nvarchar column and no rows; INSERT, UPDATE and DELETE answer one row affected; a
-// procedure answers return status 0 and its output parameters NULL. Every statement it receives is
-// written to the console, one line each, and kept in Statements for an in-process caller.
-// Run: SqlServer.exe [port]   (port 1433 unless told another)
+// Stand-in for Microsoft SQL Server: a plain TDS listener on this machine, not a database engine. It speaks
+// as much TDS as System.Data.SqlClient uses (PRELOGIN without encryption, LOGIN7 with any SQL login, SQL
+// batches, RPC requests, transaction-manager requests, ATTENTION). It holds no schema, only the rows its
+// user gives it: a data folder of tab-separated files, one per table, view, function or procedure named
+// after it (<name>.tsv: first line the column names, then one row a line, an empty field NULL), or the
+// same text from an in-process caller (SetRows). A batch's statements (split at ';') answer in turn: a
+// statement that reads answers the rows named after the procedure it calls, else after the first table,
+// view or function it reads FROM (schema and brackets aside), all columns as nvarchar, only the rows that
+// match its plain equality conditions after WHERE (col = @param, 'text' or number); a procedure's
+// parameters filter on the columns of their name. No joins, ordering or other conditions are evaluated.
+// Without rows the answer is one nvarchar column and no rows; a SELECT of COUNT(...) alone answers the
+// number of matching rows. INSERT, UPDATE and DELETE answer one row affected and store nothing. A
+// procedure answers return status 0 and each output parameter from the column of its name in the first
+// matching row, else NULL. Every statement it receives is written to the console, one line each, and
+// kept in Statements for an in-process caller.
+// Run: SqlServer.exe [port] [folder]   (port 1433 unless told another; rows from folder/*.tsv)
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -13,6 +22,7 @@ using System.Net;
 using System.Net.Sockets;
 using System.Numerics;
 using System.Text;
+using System.Text.RegularExpressions;
 using System.Threading;
 
 namespace SqlServer
@@ -55,6 +65,13 @@ namespace SqlServer
         public static void Main(string[] args)
         {
             var server = new Server(args.Length > 0 ? int.Parse(args[0], CultureInfo.InvariantCulture) : 1433);
+            if (args.Length > 1)
+            {
+                foreach (string file in Directory.GetFiles(args[1], "*.tsv"))
+                {
+                    server.SetRows(Path.GetFileNameWithoutExtension(file), File.ReadAllText(file));
+                }
+            }
             server.Start();
             Console.WriteLine("SQL Server stand-in listening on localhost:" + server.Port);
             Thread.Sleep(Timeout.Infinite);
@@ -210,28 +227,182 @@ namespace SqlServer
             int start = BitConverter.ToInt32(message, 0);
             string text = Encoding.Unicode.GetString(message, start, message.Length - start);
             Log(text);
-            Answer(reply, text, 0xFD);
+            Answer(reply, text, null, 0xFD);
         }
 
-        // The answer to one statement: one row affected for a write, else an empty result set.
-        private static void Answer(MemoryStream reply, string text, byte doneToken)
+        // The answer to a batch or statement text: each of its statements in turn, values the parameters sent.
+        private void Answer(MemoryStream reply, string text, Dictionary<string, object> values, byte doneToken)
+        {
+            List<string> statements = Split(text);
+            for (int i = 0; i < statements.Count; i++)
+            {
+                AnswerStatement(reply, statements[i], values, doneToken, i < statements.Count - 1 ? 0x01 : 0);
+            }
+        }
+
+        // The answer to one statement: one row affected for a write, else the rows it reads.
+        private void AnswerStatement(MemoryStream reply, string text, Dictionary<string, object> values, byte doneToken, int more)
         {
             string verb = FirstWord(text);
             int command = verb == "INSERT" ? 0xC3 : verb == "DELETE" ? 0xC4 : verb == "UPDATE" ? 0xC5 : 0;
             if (command != 0)
             {
-                Done(reply, doneToken, 0x10, command, 1);
+                Done(reply, doneToken, 0x10 | more, command, 1);
                 return;
             }
+            Match name = verb == "EXEC" || verb == "EXECUTE" ? ExecName.Match(text) : FromName.Match(text);
+            Rows rows = name.Success ? Read(name.Groups["name"].Value) : null;
+            var conditions = new List<KeyValuePair<string, object>>();
+            Match where = Regex.Match(text, @"\bWHERE\b", RegexOptions.IgnoreCase);
+            for (Match m = Condition.Match(text, where.Success ? where.Index : text.Length); m.Success; m = m.NextMatch())
+            {
+                if (!m.Groups["col"].Success) continue;
+                string value = m.Groups["value"].Value;
+                object v;
+                if (value.StartsWith("@"))
+                {
+                    if (values == null || !values.TryGetValue(value, out v)) continue;
+                }
+                else
+                {
+                    v = value.EndsWith("'") ? value.Substring(value.IndexOf('\'') + 1, value.Length - value.IndexOf('\'') - 2).Replace("''", "'") : value;
+                }
+                conditions.Add(new KeyValuePair<string, object>(m.Groups["col"].Value, v));
+            }
+            List<string[]> matching = rows == null ? new List<string[]>() : Matching(rows, conditions);
+            Match count = CountOnly.Match(text);
+            if (count.Success)
+            {
+                reply.WriteByte(0x81);
+                WriteUInt16(reply, 1);
+                WriteUInt32(reply, 0);
+                WriteUInt16(reply, 1);
+                reply.Write(new byte[] { 0x26, 4 }, 0, 2);
+                byte[] alias = BVarChar(count.Groups["alias"].Value);
+                reply.Write(alias, 0, alias.Length);
+                reply.WriteByte(0xD1);
+                reply.WriteByte(4);
+                WriteUInt32(reply, (uint)matching.Count);
+                Done(reply, doneToken, 0x10 | more, 0xC1, 1);
+                return;
+            }
+            Result(reply, rows == null ? new[] { "" } : rows.Columns, matching, doneToken, more);
+        }
+
+        // One result set: nvarchar columns and the rows given, a null field as NULL.
+        private static void Result(MemoryStream reply, string[] columns, List<string[]> rows, byte doneToken, int more)
+        {
             reply.WriteByte(0x81);
-            WriteUInt16(reply, 1);
-            WriteUInt32(reply, 0);
-            WriteUInt16(reply, 1);
-            reply.WriteByte(0xE7);
-            WriteUInt16(reply, 8000);
-            reply.Write(new byte[] { 0x09, 0x04, 0xD0, 0x00, 0x34 }, 0, 5);
-            reply.WriteByte(0);
-            Done(reply, doneToken, 0x10, 0xC1, 0);
+            WriteUInt16(reply, columns.Length);
+            foreach (string column in columns)
+            {
+                WriteUInt32(reply, 0);
+                WriteUInt16(reply, 1);
+                reply.WriteByte(0xE7);
+                WriteUInt16(reply, 8000);
+                reply.Write(new byte[] { 0x09, 0x04, 0xD0, 0x00, 0x34 }, 0, 5);
+                byte[] name = BVarChar(column);
+                reply.Write(name, 0, name.Length);
+            }
+            foreach (string[] row in rows)
+            {
+                reply.WriteByte(0xD1);
+                foreach (string field in row)
+                {
+                    byte[] bytes = field == null ? null : Encoding.Unicode.GetBytes(field);
+                    WriteUInt16(reply, bytes == null ? 0xFFFF : bytes.Length);
+                    if (bytes != null) reply.Write(bytes, 0, bytes.Length);
+                }
+            }
+            Done(reply, doneToken, 0x10 | more, 0xC1, rows.Count);
+        }
+
+        // A statement's name after EXEC, after its first FROM, and its plain equality conditions (string literals
+        // skipped whole, so that their text is never taken for a condition); a SELECT of COUNT(...) alone.
+        private const string NamePattern = @"(?:(?:\[[^\]]+\]|[\w#$@]+)\s*\.\s*)*(?:\[(?<name>[^\]]+)\]|(?<name>[\w#$@]+))";
+        private static readonly Regex ExecName = new Regex(@"^\s*EXEC(?:UTE)?\s+(?:@\w+\s*=\s*)?" + NamePattern, RegexOptions.IgnoreCase);
+        private static readonly Regex FromName = new Regex(@"\bFROM\s+" + NamePattern, RegexOptions.IgnoreCase);
+        private static readonly Regex Condition = new Regex(@"N?'(?:[^']|'')*'|(?<![\w@#$.\]])(?:(?:\[[^\]]+\]|\w+)\s*\.\s*)*(?:\[(?<col>[^\]]+)\]|(?<col>\w+))\s*=\s*(?<value>@\w+|N?'(?:[^']|'')*'|[-+]?\d+(?:\.\d+)?(?![\w.]))", RegexOptions.IgnoreCase);
+        private static readonly Regex CountOnly = new Regex(@"^\s*SELECT\s+COUNT\s*\((?:[^()]|\([^()]*\))*\)\s*(?:AS\s+)?(?:\[(?<alias>[^\]]*)\]|(?<alias>\w+))?\s*(?:FROM\b|$)", RegexOptions.IgnoreCase);
+
+        // A text's statements, split at each ';' outside string literals; the whole text if it holds none.
+        private static List<string> Split(string text)
+        {
+            var statements = new List<string>();
+            bool quoted = false;
+            int start = 0;
+            for (int i = 0; i <= text.Length; i++)
+            {
+                if (i < text.Length && text[i] == '\'') quoted = !quoted;
+                if (i < text.Length && (text[i] != ';' || quoted)) continue;
+                if (text.Substring(start, i - start).Trim().Length > 0) statements.Add(text.Substring(start, i - start));
+                start = i + 1;
+            }
+            if (statements.Count == 0) statements.Add(text);
+            return statements;
+        }
+
+        private class Rows
+        {
+            public string[] Columns;
+            public readonly List<string[]> Data = new List<string[]>();
+        }
+
+        // The rows given under a name (null if none): a blank line is skipped, an empty field is NULL.
+        private Rows Read(string name)
+        {
+            string tsv;
+            lock (_tables)
+            {
+                if (!_tables.TryGetValue(name, out tsv)) return null;
+            }
+            var rows = new Rows();
+            foreach (string line in tsv.Split('\n'))
+            {
+                if (line.TrimEnd('\r').Length == 0) continue;
+                string[] fields = line.TrimEnd('\r').Split('\t');
+                if (rows.Columns == null)
+                {
+                    rows.Columns = fields;
+                    continue;
+                }
+                var row = new string[rows.Columns.Length];
+                for (int i = 0; i < row.Length && i < fields.Length; i++) row[i] = fields[i].Length == 0 ? null : fields[i];
+                rows.Data.Add(row);
+            }
+            return rows.Columns == null ? null : rows;
+        }
+
+        // The rows equal to every condition on a column they have; a NULL on either side is equal to nothing.
+        private static List<string[]> Matching(Rows rows, List<KeyValuePair<string, object>> conditions)
+        {
+            var matching = new List<string[]>();
+            foreach (string[] row in rows.Data)
+            {
+                bool match = true;
+                foreach (KeyValuePair<string, object> condition in conditions)
+                {
+                    int i = Array.FindIndex(rows.Columns, c => string.Equals(c, condition.Key, StringComparison.OrdinalIgnoreCase));
+                    if (i >= 0 && !Same(condition.Value, row[i])) match = false;
+                }
+                if (match) matching.Add(row);
+            }
+            return matching;
+        }
+
+        // A value against a field: as numbers when both read as numbers, as dates when both read as dates, else
+        // as text without regard to case or trailing spaces.
+        private static bool Same(object value, string field)
+        {
+            if (value == null || field == null) return false;
+            string a = value is bool ? ((bool)value ? "1" : "0") : value is DateTime ? ((DateTime)value).ToString("o") : Convert.ToString(value, CultureInfo.InvariantCulture);
+            string b = field.Equals("true", StringComparison.OrdinalIgnoreCase) ? "1" : field.Equals("false", StringComparison.OrdinalIgnoreCase) ? "0" : field;
+            const NumberStyles number = NumberStyles.AllowLeadingWhite | NumberStyles.AllowTrailingWhite | NumberStyles.AllowLeadingSign | NumberStyles.AllowDecimalPoint;
+            decimal x, y;
+            if (decimal.TryParse(a, number, CultureInfo.InvariantCulture, out x) && decimal.TryParse(b, number, CultureInfo.InvariantCulture, out y)) return x == y;
+            DateTime d, e;
+            if (DateTime.TryParse(a, CultureInfo.InvariantCulture, DateTimeStyles.None, out d) && DateTime.TryParse(b, CultureInfo.InvariantCulture, DateTimeStyles.None, out e)) return d == e;
+            return string.Equals(a.TrimEnd(' '), b.TrimEnd(' '), StringComparison.OrdinalIgnoreCase);
         }
 
         private static string FirstWord(string text)
@@ -299,13 +470,33 @@ namespace SqlServer
                 lock (_prepared) _prepared.TryGetValue(Convert.ToInt32(parameters[0].Value), out text);
                 first = 1;
             }
-            var values = new List<string>();
+            var sent = new List<string>();
+            var values = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
             for (int i = first; i < parameters.Count; i++)
             {
-                values.Add(parameters[i].Name + "=" + Format(parameters[i].Value));
+                sent.Add(parameters[i].Name + "=" + Format(parameters[i].Value));
+                values[parameters[i].Name] = parameters[i].Value;
             }
-            Log((text ?? name) + " " + string.Join(", ", values));
-            Answer(reply, text ?? "", 0xFF);
+            Log((text ?? name) + " " + string.Join(", ", sent));
+            Rows rows = null;
+            List<string[]> matching = null;
+            if (text != null)
+            {
+                Answer(reply, text, values, 0xFF);
+            }
+            else
+            {
+                // A procedure: its rows, filtered by its input parameters on the columns of their name.
+                string[] parts = name.Split('.');
+                rows = Read(parts[parts.Length - 1].Trim('[', ']'));
+                var conditions = new List<KeyValuePair<string, object>>();
+                foreach (Parameter p in parameters)
+                {
+                    if ((p.Status & 1) == 0 && p.Value != null) conditions.Add(new KeyValuePair<string, object>(p.Name.TrimStart('@'), p.Value));
+                }
+                matching = rows == null ? new List<string[]>() : Matching(rows, conditions);
+                Result(reply, rows == null ? new[] { "" } : rows.Columns, matching, 0xFF, 0);
+            }
             reply.WriteByte(0x79);
             WriteUInt32(reply, 0);
             for (int i = 0; i < parameters.Count; i++)
@@ -326,8 +517,9 @@ namespace SqlServer
                     continue;
                 }
                 reply.Write(p.TypeInfo, 0, p.TypeInfo.Length);
-                byte[] nullValue = NullValue(p.TypeInfo);
-                reply.Write(nullValue, 0, nullValue.Length);
+                int column = rows == null ? -1 : Array.FindIndex(rows.Columns, c => string.Equals(c, p.Name.TrimStart('@'), StringComparison.OrdinalIgnoreCase));
+                byte[] value = Value(p.TypeInfo, column >= 0 && matching.Count > 0 ? matching[0][column] : null);
+                reply.Write(value, 0, value.Length);
             }
             Done(reply, 0xFE, more ? 0x01 : 0, 0, 0);
         }
@@ -350,6 +542,97 @@ namespace SqlServer
                 default:
                     return new byte[] { 0 };
             }
+        }
+
+        // A value from its text as its TYPE_INFO writes it; NULL for no text, a text that does not convert, or
+        // a type not written here.
+        private static byte[] Value(byte[] typeInfo, string text)
+        {
+            var b = new MemoryStream();
+            try
+            {
+                if (text == null) return NullValue(typeInfo);
+                CultureInfo c = CultureInfo.InvariantCulture;
+                int length = typeInfo.Length > 1 ? typeInfo[1] : 0;
+                switch (typeInfo[0])
+                {
+                    case 0x26:
+                        b.WriteByte((byte)length);
+                        b.Write(BitConverter.GetBytes((long)decimal.Parse(text, NumberStyles.Float, c)), 0, length);
+                        break;
+                    case 0x68:
+                        b.WriteByte(1);
+                        b.WriteByte((byte)(text == "1" || text.Equals("true", StringComparison.OrdinalIgnoreCase) ? 1 : 0));
+                        break;
+                    case 0x6D:
+                        b.WriteByte((byte)length);
+                        byte[] real = length == 4 ? BitConverter.GetBytes(float.Parse(text, c)) : BitConverter.GetBytes(double.Parse(text, c));
+                        b.Write(real, 0, length);
+                        break;
+                    case 0x6E:
+                        long money = (long)Math.Round(decimal.Parse(text, NumberStyles.Float, c) * 10000m);
+                        b.WriteByte((byte)length);
+                        if (length == 8) WriteUInt32(b, (uint)(money >> 32));
+                        WriteUInt32(b, (uint)money);
+                        break;
+                    case 0x6F:
+                        DateTime date = DateTime.Parse(text, c);
+                        TimeSpan since = date - new DateTime(1900, 1, 1);
+                        b.WriteByte((byte)length);
+                        if (length == 4)
+                        {
+                            WriteUInt16(b, since.Days);
+                            WriteUInt16(b, (int)date.TimeOfDay.TotalMinutes);
+                        }
+                        else
+                        {
+                            b.Write(BitConverter.GetBytes((int)Math.Floor(since.TotalDays)), 0, 4);
+                            WriteUInt32(b, (uint)Math.Round(date.TimeOfDay.Ticks * 300m / TimeSpan.TicksPerSecond));
+                        }
+                        break;
+                    case 0x6A: case 0x6C:
+                        decimal number = decimal.Parse(text, NumberStyles.Float, c);
+                        BigInteger units = BigInteger.Parse(Math.Abs(number).ToString("F" + typeInfo[3], c).Replace(".", ""), c);
+                        var magnitude = new byte[length - 1];
+                        byte[] digits = units.ToByteArray();
+                        Buffer.BlockCopy(digits, 0, magnitude, 0, Math.Min(digits.Length, magnitude.Length));
+                        b.WriteByte((byte)length);
+                        b.WriteByte((byte)(number < 0 ? 0 : 1));
+                        b.Write(magnitude, 0, magnitude.Length);
+                        break;
+                    case 0xE7: case 0xEF: case 0xA7: case 0xAF:
+                        byte[] chars = typeInfo[0] > 0xE0 ? Encoding.Unicode.GetBytes(text) : Encoding.GetEncoding(1252).GetBytes(text);
+                        if (typeInfo[1] == 0xFF && typeInfo[2] == 0xFF)
+                        {
+                            b.Write(BitConverter.GetBytes((long)chars.Length), 0, 8);
+                            if (chars.Length > 0) WriteUInt32(b, (uint)chars.Length);
+                            b.Write(chars, 0, chars.Length);
+                            WriteUInt32(b, 0);
+                        }
+                        else
+                        {
+                            WriteUInt16(b, chars.Length);
+                            b.Write(chars, 0, chars.Length);
+                        }
+                        break;
+                    case 0x28: case 0x2A:
+                        DateTime day = DateTime.Parse(text, c);
+                        int timeLength = typeInfo[0] == 0x28 ? 0 : length <= 2 ? 3 : length <= 4 ? 4 : 5;
+                        b.WriteByte((byte)(timeLength + 3));
+                        b.Write(BitConverter.GetBytes(day.TimeOfDay.Ticks / (long)Math.Pow(10, 7 - length)), 0, timeLength);
+                        b.Write(BitConverter.GetBytes((int)(day.Date - DateTime.MinValue).TotalDays), 0, 3);
+                        break;
+                    case 0x24:
+                        b.WriteByte(16);
+                        b.Write(new Guid(text).ToByteArray(), 0, 16);
+                        break;
+                    default:
+                        return NullValue(typeInfo);
+                }
+            }
+            catch (FormatException) { return NullValue(typeInfo); }
+            catch (OverflowException) { return NullValue(typeInfo); }
+            return b.ToArray();
         }
 
         private void TransactionRequest(byte[] message, MemoryStream reply)
