@@ -49,6 +49,18 @@ Public Class SecurityAndSettingTests
     End Sub
 
     <Fact>
+    Public Sub UtilityService_GetUserSession_AnswersTheCallersSession()
+        FendarenServer.userSessionList(ServiceHostFixture.User) = New UserSecurityInfo With {.U_ID = ServiceHostFixture.User, .clientIPAddress = "10.0.0.5", .RequestTime = Now}
+        Try
+            Dim r_Session As UserSecurityInfo = r_Host.Call(r_Host.Channel(Of IUtilityService)("UtilityService"), Function(c) c.GetUserSession())
+            Assert.Equal(ServiceHostFixture.User, r_Session.U_ID)
+            Assert.Equal("10.0.0.5", r_Session.clientIPAddress)
+        Finally
+            FendarenServer.userSessionList.TryRemove(ServiceHostFixture.User, Nothing)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RemoveUserSession_DropsTheUsersSessionAtThatAddressOnce()
         Dim r_Setting = r_Host.Channel(Of ISettingService)("SettingService")
         Dim r_Session As New UserSecurityInfo With {.U_ID = "gone", .clientIPAddress = "127.0.0.1", .RequestTime = Now}

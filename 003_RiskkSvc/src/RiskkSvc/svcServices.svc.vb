@@ -194,7 +194,7 @@ Public Class UtilityService
     End Function
 
     Public Function GetUserSession() As UserSecurityInfo Implements IUtilityService.GetUserSession
-        Return ClassSecurity.CurrentSessions(ServiceSecurityContext.Current.PrimaryIdentity.Name)
+        Return FendarenServer.userSessionList(ServiceSecurityContext.Current.PrimaryIdentity.Name)
     End Function
 
     Public Function GetFixProtocolConnect() As Boolean Implements IUtilityService.GetFixProtocolConnect
