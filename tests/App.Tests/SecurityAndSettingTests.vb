@@ -141,6 +141,15 @@ Public Class SecurityAndSettingTests
     End Sub
 
     <Fact>
+    Public Sub UtilityService_GetCounterPartyCode_ReadsTheBankAccountsCounterparty()
+        r_Host.Give("aaDORDAVIOBankAccountSdf", "qCPCode|qBankAccNo", "MBB|5140-1234-5678", "CIMB|5140-0000-0000")
+        Dim v_sCPCode As String = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUtilityService)("UtilityService"), Sub(c) v_sCPCode = c.GetCounterPartyCode("5140-1234-5678"),
+                                       "^SELECT qCPCode FROM aaDORDAVIOBankAccountSdf WHERE \(qBankAccNo = @qBankAccNo\) @qBankAccNo='5140-1234-5678'$"))
+        Assert.Equal("MBB", v_sCPCode)
+    End Sub
+
+    <Fact>
     Public Sub LastDayOfMonth_CheckEOMDate_GetMaxDate()
         Assert.Equal(#1/31/2024#, RiskkUtility.LastDayOfMonth(#1/31/2024#))
         Assert.Equal(#2/29/2024#, RiskkUtility.LastDayOfMonth(#2/15/2024#))

@@ -175,7 +175,7 @@ Public Class UtilityService
     End Function
 
     Public Function GetCounterPartyCode(ByVal v_sAccNumber As String) As String Implements IUtilityService.GetCounterPartyCode
-        Return RiskkUtility.GetStockCurrency(v_sAccNumber)
+        Return RiskkUtility.GetCounterPartyCode(v_sAccNumber)
     End Function
 
     Public Function GetDBServerName() As String Implements IUtilityService.GetDBServerName
