@@ -189,6 +189,14 @@ Public Class SecurityAndSettingTests
                                                                             "FROM\s+aaDORDAVIOCurrencySdf\s+WHERE\s+\(qCurrencyCode = @qCurrencyCode\) @qCurrencyCode='MYR'$"))
     End Sub
 
+    <Fact>
+    Public Sub UtilityService_CustomRound_With99TakesTheRoundDecPointSetting()
+        r_Host.Give("_Setting", "S_Name|S_Value", "RoundDecPoint|2")
+        Dim r_Utility = r_Host.Channel(Of IUtilityService)("UtilityService")
+        Assert.Equal("2.34", r_Host.Call(r_Utility, Function(c) c.CustomRound(2.345, 99, 1)))
+        Assert.Equal("2.35", r_Host.Call(r_Utility, Function(c) c.CustomRound(2.341, 99, 2)))
+    End Sub
+
     ' B10
     <Fact>
     Public Sub AutoWizardService_GetAutoWizardTree_ReadsTheWholeTree()

@@ -701,6 +701,7 @@ Public Class RiskkUtility
         Try
             If v_iRoundDecPoint = 99 Then
                 v_iDecimal = GetSetting(g_CompanyID, "RoundDecPoint")
+                v_iNoPt = If(v_iDecimal = 3, 100, 10 ^ v_iDecimal)
             Else
                 If v_iRoundDecPoint = 0 Then
                     v_iDecimal = 0
