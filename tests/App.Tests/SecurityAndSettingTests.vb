@@ -22,15 +22,35 @@ Public Class SecurityAndSettingTests
     End Sub
 
     <Fact>
-    Public Sub Authentication_DecodesTheTokenThenLooksUpTheUserAndPassword()
+    Public Sub Authentication_OpensTheSessionOfAValidUser_AndCountsThenLocksWrongPasswords()
+        ' the log entry of each login takes a run number, drawn on the business date
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate", "0|2024-03-05")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|FinYear|NoOfYear|ResetByMth|FinMth|RunNoLength|CurRunNo", "AUT|-|0|2024|0|0|3|6|7")
+        r_Host.Give("_Setting", "S_Name|S_Value", "Security_MaxWrongPasswordCount|3")
+        r_Host.Give("_User", "U_ID|Password|Dormant|Suspend|Locked|Active|StartDate|EndDate|PasswordExpiry|Reset|WrongPasswordCount",
+                    "USER01|" & FendarenCommon.EncryptString("secret", "USER01") & "|False|False|False|True|2020-01-01|2099-12-31|True|False|1",
+                    "USER02|other|False|False|False|True|2020-01-01|2099-12-31|True|False|2",
+                    "USER03|other|False|False|False|True|2020-01-01|2099-12-31|True|False|3")
         Dim r_Security = r_Host.Channel(Of ISecurityService)("SecurityService")
-        Dim v_sErrMesg As String = ""
         Dim r_Result As ClassSecurity.AuthenticationResult
-        Assert.Null(r_Host.AssertSends(r_Security, Sub(c) r_Result = c.Authentication(Token("USER01", "secret", #3/5/2024 10:07:00 AM#), "127.0.0.1", "PC01", v_sErrMesg, "DEBUG"),
-                                       "^SELECT _User\.\*\s+FROM\s+_User\s+WHERE\s+\(\[U_ID\] = @UserID\) AND \(\[Password\] = @Password\) @UserID='USER01', @Password='"))
-        ' no such user: the failed login's log entry takes a run number, whose business date the empty cycle table lacks
-        Assert.Equal(ClassSecurity.AuthenticationResult.ErrorHappened, r_Result)
-        Assert.Contains("There is no row at position 0", v_sErrMesg)
+        Try
+            Assert.Null(r_Host.AssertSends(r_Security, Sub(c) r_Result = c.Authentication(Token("USER01", "secret", #3/5/2024 10:07:00 AM#), "127.0.0.1", "PC01", "", "DEBUG"),
+                                           "^SELECT _User\.\*\s+FROM\s+_User\s+WHERE\s+\(\[U_ID\] = @UserID\) AND \(\[Password\] = @Password\) @UserID='USER01', @Password='",
+                                           "^UPDATE \[_User\] SET .*@WrongPasswordCount=0, ",
+                                           "^INSERT INTO \[_UserAuthenticationLog\] .* @qAutEvent_ID='AUT-000007', .*@U_ID='USER01', @IP_Address='127.0.0.1', @Machine_Name='PC01', @Event_Type='Login'"))
+            Assert.Equal(ClassSecurity.AuthenticationResult.Authorized, r_Result)
+            Assert.Equal("127.0.0.1", FendarenServer.userSessionList("USER01").clientIPAddress)
+        Finally
+            FendarenServer.userSessionList.TryRemove("USER01", Nothing)
+            FendarenServer.userSessionConcurrentLogin.RemoveAll(Function(x) x.U_ID = "USER01")
+        End Try
+        ' a wrong password counts up to the setting's maximum, which locks the user
+        Assert.Null(r_Host.AssertSends(r_Security, Sub(c) r_Result = c.Authentication(Token("USER02", "wrong", #3/5/2024 10:07:00 AM#), "127.0.0.1", "PC01", "", "DEBUG"),
+                                       "^UPDATE \[_User\] SET .*@Locked=False, .*@WrongPasswordCount=3, ", "@Event_Type='WrongUserPass'"))
+        Assert.Equal(ClassSecurity.AuthenticationResult.WrongUserPass, r_Result)
+        Assert.Null(r_Host.AssertSends(r_Security, Sub(c) r_Result = c.Authentication(Token("USER03", "wrong", #3/5/2024 10:07:00 AM#), "127.0.0.1", "PC01", "", "DEBUG"),
+                                       "^UPDATE \[_User\] SET .*@Locked=True, .*@WrongPasswordCount=3, ", "@Event_Type='Locked'"))
+        Assert.Equal(ClassSecurity.AuthenticationResult.UserLocked, r_Result)
         Dim r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Security.Authentication("not a token", "127.0.0.1", "PC01", "", "DEBUG"))
         Assert.Contains("Authentication String is Wrong", ServerError(r_Fault))
     End Sub
@@ -135,9 +155,17 @@ Public Class SecurityAndSettingTests
 
     ' A6
     <Fact>
-    Public Sub UtilityService_GetBoBizDate_ReadsTheCycleAndStopsWithoutIt()
-        Assert.Contains("There is no row at position 0", r_Host.AssertSends(r_Host.Channel(Of IUtilityService)("UtilityService"), Sub(c) c.GetBoBizDate(1, 0),
-                                                                            "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=1$"))
+    Public Sub UtilityService_GetBoBizDate_GetWeekDay_AnswerTheCyclesAndTheCalendarsDates()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-03-05|2024-03-04|2024-03-01", "1|2024-03-06|2024-03-05|2024-03-04")
+        r_Host.Give("sp_GetWeekDays", "NoOfDay|WeekDays", "1|2024-03-11", "2|2024-03-12")
+        Dim r_Utility = r_Host.Channel(Of IUtilityService)("UtilityService")
+        Dim dtDate As Date
+        Assert.Null(r_Host.AssertSends(r_Utility, Sub(c) dtDate = c.GetBoBizDate(1, 0), "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=1$"))
+        Assert.Equal(#3/6/2024#, dtDate)
+        Assert.Equal(#3/4/2024#, r_Host.Call(r_Utility, Function(c) c.GetBoBizDate(0, -1)))
+        Assert.Equal(#3/1/2024#, r_Host.Call(r_Utility, Function(c) c.GetBoBizDate(0, -2)))
+        Assert.Null(r_Host.AssertSends(r_Utility, Sub(c) dtDate = c.GetWeekDay(#3/8/2024#, 2), "sp_GetWeekDays @BeginDate='2024-03-08[^']*', @NoOfDay=2, @CompanyID="))
+        Assert.Equal(#3/12/2024#, dtDate)
     End Sub
 
     <Fact>
@@ -166,11 +194,18 @@ Public Class SecurityAndSettingTests
 
     ' A7
     <Fact>
-    Public Sub UtilityService_CalcCcyPairExchgRate_QuotesThePairTo2Decimals()
+    Public Sub UtilityService_CalcCcyPairExchgRate_QuotesThePairTo2Decimals_GetAmountByCcyPairExchg_ConvertsByIt()
         Dim r_Utility = r_Host.Channel(Of IUtilityService)("UtilityService")
         Assert.Equal(4.2, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "USD", 100, "MYR", 420)))
         Assert.Equal(4.2, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "MYR", 420, "USD", 100)))
         Assert.Equal(4.13, r_Host.Call(r_Utility, Function(c) c.CalcCcyPairExchgRate("USD/MYR", "USD", 8, "MYR", 33)))
+        ' a matching currency converts into the other one, rounded by that currency's decimals and option (1 down, 2 up)
+        r_Host.Give("aaDORDAVIOCurrencySdf", "qCurrencyCode|RoundDecPoint|RoundOption", "MYR|2|1", "USD|2|2")
+        Dim v_dAmount As Double
+        Assert.Null(r_Host.AssertSends(r_Utility, Sub(c) v_dAmount = c.GetAmountByCcyPairExchg("USD/MYR", "USD", 100.123, 4.2),
+                                       "FROM\s+aaDORDAVIOCurrencySdf\s+WHERE\s+\(qCurrencyCode = @qCurrencyCode\) @qCurrencyCode='MYR'$"))
+        Assert.Equal(420.51, v_dAmount)
+        Assert.Equal(23.81, r_Host.Call(r_Utility, Function(c) c.GetAmountByCcyPairExchg("USD/MYR", "MYR", 100, 4.2)))
     End Sub
 
     <Fact>
@@ -184,9 +219,6 @@ Public Class SecurityAndSettingTests
         Assert.Contains("Invalid Currency Pair", ServerError(r_Fault))
         r_Fault = Assert.ThrowsAny(Of FaultException)(Function() r_Host.Call(r_Utility, Function(c) c.GetAmountByCcyPairExchg("USD-MYR", "USD", 100, 4.2)))
         Assert.Contains("Invalid Currency Pair", ServerError(r_Fault))
-        ' a matching currency rounds by the other currency's decimals, read from the database, where none is found
-        Assert.Contains("Sequence contains no elements", r_Host.AssertSends(r_Utility, Sub(c) c.GetAmountByCcyPairExchg("USD/MYR", "USD", 100, 4.2),
-                                                                            "FROM\s+aaDORDAVIOCurrencySdf\s+WHERE\s+\(qCurrencyCode = @qCurrencyCode\) @qCurrencyCode='MYR'$"))
     End Sub
 
     <Fact>

@@ -14,10 +14,21 @@ Public Class StaticDataTests
 
     ' B1
     <Fact>
-    Public Sub SDFTranService_DupFund_ChecksTheTargetFundInTheDatabase()
-        ' opens a TransactionScope, which stops under Mono (SqlDelegatedTransaction): only the statements sent are checked
-        r_Host.AssertSends(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.DupFund("FUNDA", "FUNDB", "FB", "Fund B", "Copy of fund A"),
-                           "FROM aaDORDAVIOFundSdf WHERE \(qFundCode = @FundCode\) @FundCode='FUNDB'$", "FROM aaDORDAVIOFundSdf WHERE \(qFundCode = @FundCode\) @FundCode='FUNDA'$")
+    Public Sub SDFTranService_DupFund_CopiesTheSourceFundItsLimitsAndReportAttributes_IntoANewFund()
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|FundPrefix|FundName|FundDesc|FundCurrency", "FUNDA|FA|Fund A|Fund A desc|MYR")
+        r_Host.Give("_Limit_FundLimitType", "qFundCode|LimitType|Limit_MAX", "FUNDA|SINGLE|10")
+        r_Host.Give("aaDORDAVIORptAttributeSdf", "qRptAttGrp|qFundCode|Attribute|Value", "FUND|FUNDA|Benchmark|KLCI")
+        Dim r_Tran = r_Host.Channel(Of ISDFTranService)("SDFTranService")
+        Dim v_bDone As Boolean
+        Assert.Null(r_Host.AssertSends(r_Tran, Sub(c) v_bDone = c.DupFund("FUNDA", "FUNDB", "FB", "Fund B", "Copy of fund A"),
+                                       "FROM aaDORDAVIOFundSdf WHERE \(qFundCode = @FundCode\) @FundCode='FUNDB'$",
+                                       "^INSERT INTO \[aaDORDAVIOFundSdf\] .* @qFundCode='FUNDB', @FundPrefix='FB', @FundPrefixMap=NULL, @FundName='Fund B', @FundDesc='Copy of fund A', .*@FundCurrency='MYR', .*@KeyInBy='tester'",
+                                       "^INSERT INTO \[_Limit_FundLimitType\] .* @qFundCode='FUNDB', @LimitType='SINGLE', @Limit_MAX=10",
+                                       "^INSERT INTO \[aaDORDAVIORptAttributeSdf\] .* @qRptAttGrp='FUND', @qStockCode=NULL, @qFundCode='FUNDB', @Attribute='Benchmark', @Value='KLCI'"))
+        Assert.True(v_bDone)
+        ' a target that exists, or a source that does not, copies nothing
+        Assert.Contains("Target Fund Code : FUNDA, already exist", r_Host.AssertSends(r_Tran, Sub(c) c.DupFund("FUNDB", "FUNDA", "FA", "Fund A", "")))
+        Assert.Contains("Source Fund FUNDC Not Exist", r_Host.AssertSends(r_Tran, Sub(c) c.DupFund("FUNDC", "FUNDB", "FB", "Fund B", "")))
     End Sub
 
     ' B2
@@ -39,13 +50,18 @@ Public Class StaticDataTests
 
     ' B4
     <Fact>
-    Public Sub SDFCPService_GetCustodianFee_LooksUpTheExchangeCountryThenTheFee()
+    Public Sub SDFCPService_GetCustodianFee_LooksUpTheExchangeCountryThenTheSellOrBuyFee()
+        r_Host.Give("aaDORDAVIOExchangeSdf", "qCountryID|qExchgCode", "MY|KLSE")
+        r_Host.Give("aaDORDAVIOCustodianSdf", "qCPCode|qFundCode|qCountryID|TranFee|SellTranFee", "CUST1|FUNDA|MY|0.10|0.15", "CUST1|FUNDA|SG|0.30|0.35")
+        Dim r_CP = r_Host.Channel(Of ISDFCPService)("SDFCPService")
         Dim v_dFee As Double = -1
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFCPService)("SDFCPService"), Sub(c) v_dFee = c.GetCustodianFee("FUNDA", "MY", "CUST1", "KLSE", "SS"),
+        Assert.Null(r_Host.AssertSends(r_CP, Sub(c) v_dFee = c.GetCustodianFee("FUNDA", "SG", "CUST1", "KLSE", "SS"),
                                        "^SELECT qCountryID FROM aaDORDAVIOExchangeSdf WHERE qExchgCode = @KeyRecord\s+@KeyRecord='KLSE'$",
-                                       "FROM aaDORDAVIOCustodianSdf WHERE \(qCPCode = @v_sqCPCode\) AND \(qFundCode = @v_sqFundCode\) AND \(qCountryID = @sqCountryID\) @v_sqCPCode='CUST1', @v_sqFundCode='FUNDA'"))
-        ' no custodian row: no fee
-        Assert.Equal(0.0, v_dFee)
+                                       "FROM aaDORDAVIOCustodianSdf WHERE \(qCPCode = @v_sqCPCode\) AND \(qFundCode = @v_sqFundCode\) AND \(qCountryID = @sqCountryID\) @v_sqCPCode='CUST1', @v_sqFundCode='FUNDA', @sqCountryID='MY'"))
+        Assert.Equal(0.15, v_dFee)
+        Assert.Equal(0.3, r_Host.Call(r_CP, Function(c) c.GetCustodianFee("FUNDA", "SG", "CUST1", Nothing, "BS")))
+        ' no custodian row for the country: no fee
+        Assert.Equal(0.0, r_Host.Call(r_CP, Function(c) c.GetCustodianFee("FUNDA", "US", "CUST1", Nothing, "BS")))
     End Sub
 
     ' B5
@@ -60,35 +76,53 @@ Public Class StaticDataTests
 
     ' B6
     <Fact>
-    Public Sub AccountingService_AddNewGLChart_ReadsTheGLMappingInTheDatabase()
-        ' no mapping row for the code's first three characters: it stops there
-        Assert.Contains("There is no row at position 0", r_Host.AssertSends(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) c.AddNewGLChart("601001", True, "EQ"),
-                                                                            "FROM\s+BoAAAGLMapLibrarySdf\s+WHERE\s+\(GLMapLib = @GLMapLib\) @GLMapLib='601'$"))
+    Public Sub AccountingService_AddNewGLChart_InsertsTheChartDescribedByItsGLMapping()
+        r_Host.Give("BoAAAGLMapLibrarySdf", "GLMapLib|GLMapLibDesc|CashFlag|GLType", "601|Dividend income|0|PL ")
+        Dim v_bDone As Boolean
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) v_bDone = c.AddNewGLChart("601001", True, "EQ"),
+                                       "FROM\s+BoAAAGLMapLibrarySdf\s+WHERE\s+\(GLMapLib = @GLMapLib\) @GLMapLib='601'$",
+                                       "^INSERT INTO \[BoAAAGLChartSdf\] .*@qGLCode='601001'",
+                                       "^INSERT INTO \[BoAAAGLChartSdf\] .*@Description='Dividend income: EQ'",
+                                       "^INSERT INTO \[BoAAAGLChartSdf\] .*@TBType='PL'.*@CashFlag=0, @BlockFlag=1, @ExpFlag=0"))
+        Assert.True(v_bDone)
     End Sub
 
     ' B7
     <Fact>
     Public Sub SDFSystemService_AddFundCharge_ChecksForAnExistingChargeThenInsertsItForTheCaller()
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFSystemService)("SDFSystemService"), Sub(c) c.AddFundCharge("FUNDA", "MGT"),
+        r_Host.Give("BoDORDAVIOChargesChart", "FundCode|ChargeType", "FUNDA|TRU")
+        Dim r_System = r_Host.Channel(Of ISDFSystemService)("SDFSystemService")
+        Assert.Null(r_Host.AssertSends(r_System, Sub(c) c.AddFundCharge("FUNDA", "MGT"),
                                        "FROM\s+BoDORDAVIOChargesChart\s+WHERE\s+\(\[FundCode\] = @FundCode\) AND \(\[ChargeType\] = @ChargeType\) @FundCode='FUNDA', @ChargeType='MGT'$",
                                        "^INSERT INTO BoDORDAVIOChargesChart .* @FundCode='FUNDA', @ChargeType='MGT', @KeyInDate='[^']+', @KeyInBy='tester'$"))
+        ' the charge the fund has already is not added again
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        r_Host.Call(r_System, Function(c) As Object
+                                  c.AddFundCharge("FUNDA", "TRU")
+                                  Return Nothing
+                              End Function)
+        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("INSERT INTO BoDORDAVIOChargesChart"))
     End Sub
 
     ' B8
     <Fact>
-    Public Sub SDFComplianceService_CheckDealerLimitByUser_ReadsTheUsersLimitsInTheDatabase()
+    Public Sub SDFComplianceService_CheckDealerLimitByUser_NeedsAnActiveLimitOtherThanNAV()
+        r_Host.Give("_Limit_TransactionLimitSdf", "UserID|Type|ActiveFlag", "tester|NAV|True", "tester|EQT|False", "dealer|NAV|True", "dealer|EQT|True")
+        Dim r_Compliance = r_Host.Channel(Of ISDFComplianceService)("SDFComplianceService")
         Dim v_bDealer As Boolean = True
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFComplianceService)("SDFComplianceService"), Sub(c) v_bDealer = c.CheckDealerLimitByUser(ServiceHostFixture.User),
+        Assert.Null(r_Host.AssertSends(r_Compliance, Sub(c) v_bDealer = c.CheckDealerLimitByUser(ServiceHostFixture.User),
                                        "FROM\s+_Limit_TransactionLimitSdf\s+WHERE\s+\(UserID = @UserID\) @UserID='tester'$"))
         Assert.False(v_bDealer)
+        Assert.True(r_Host.Call(r_Compliance, Function(c) c.CheckDealerLimitByUser("dealer")))
     End Sub
 
     ' B9
     <Fact>
-    Public Sub SDFGeneralService_UpdatePriceChangeLimit_ReadsTheStoredLimitInTheDatabase()
-        ' no stored limit to update: it stops there
-        Assert.Contains("There is no row at position 0", r_Host.AssertSends(r_Host.Channel(Of ISDFGeneralService)("SDFGeneralService"), Sub(c) c.UpdateaaDORDAVIOPriceChangeLimitSdf("PCT", "BONUS", 10),
-                                                                            "FROM\s+aaDORDAVIOPriceChangeLimitSdf\s+WHERE\s+\(\[LimitType\] = @LimitType\) AND \(\[ABFCorpEvent\] = @CorpEvt\) @LimitType='PCT', @CorpEvt='BONUS'$"))
+    Public Sub SDFGeneralService_UpdatePriceChangeLimit_UpdatesTheStoredLimitForTheCaller()
+        r_Host.Give("aaDORDAVIOPriceChangeLimitSdf", "LimitType|ABFCorpEvent|LimitPercentage", "PCT|BONUS|5")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFGeneralService)("SDFGeneralService"), Sub(c) c.UpdateaaDORDAVIOPriceChangeLimitSdf("PCT", "BONUS", 10),
+                                       "FROM\s+aaDORDAVIOPriceChangeLimitSdf\s+WHERE\s+\(\[LimitType\] = @LimitType\) AND \(\[ABFCorpEvent\] = @CorpEvt\) @LimitType='PCT', @CorpEvt='BONUS'$",
+                                       "^UPDATE \[aaDORDAVIOPriceChangeLimitSdf\] SET .*@LimitPercentage=10, .*@KeyInBy='tester'.*@Original_LimitType='PCT'"))
     End Sub
 
     ''' <summary>
