@@ -60,6 +60,40 @@ Public Class SecurityAndSettingTests
         Assert.False(r_Host.Call(r_Setting, Function(c) c.RemoveUserSession("gone", "127.0.0.1")))
     End Sub
 
+    ' with session checks on (a Security_SessionExpiredPeriod setting), a call of a user without a session
+    ' gets a fault whose SessionState header says so; once Authentication has opened it, the same call answers
+    <Fact>
+    Public Sub SessionCheck_RefusesACallWithoutSessionUntilAuthenticationOpensIt()
+        Dim iPeriod As Integer = FendarenServer.sessiontTimeoutPeriod
+        r_Host.Give("_Setting", "S_Name|S_Value", "Security_SessionExpiredPeriod|30")
+        r_Host.Give("_User", "U_ID|Password|Active|Dormant|Suspend|Locked|Reset|PasswordExpiry|StartDate|EndDate", "jdoe|" & FendarenCommon.EncryptString("secret", "jdoe") & "|True|False|False|False|False|True|2024-01-01|2099-12-31")
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate", "0|2024-03-05")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|ResetByMth|RunNoLength|CurRunNo", "AUT|-|0|0|6|1")
+        FendarenServer.sessiontTimeoutPeriod = -1
+        Try
+            Dim r_Reply As Channels.Message = GetServerTime("jdoe;10.0.0.5")
+            Assert.True(r_Reply.IsFault)
+            Assert.Equal("sessionMissing", r_Reply.Headers.GetHeader(Of String)("SessionState", ""))
+            Assert.Equal(ClassSecurity.AuthenticationResult.Authorized, r_Host.Channel(Of ISecurityService)("SecurityService").Authentication(Token("jdoe", "secret", Now), "10.0.0.5", "PC01", "", "DEBUG"))
+            r_Reply = GetServerTime("jdoe;10.0.0.5")
+            Assert.False(r_Reply.IsFault)
+            Assert.Equal(-1, r_Reply.Headers.FindHeader("SessionState", ""))
+        Finally
+            FendarenServer.sessiontTimeoutPeriod = iPeriod
+        End Try
+    End Sub
+
+    ''' <summary>SecurityService.GetServerTime sent over the wire with the sessionHeader v_sSession; the reply as it came back.</summary>
+    Private Function GetServerTime(ByVal v_sSession As String) As Channels.Message
+        Using r_Client As New Net.Http.HttpClient With {.Timeout = TimeSpan.FromMinutes(5)}
+            Dim r_Request As New Net.Http.StringContent("<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Header><sessionHeader xmlns="""">" & v_sSession &
+                                                        "</sessionHeader></s:Header><s:Body><GetServerTime xmlns=""http://tempuri.org/""/></s:Body></s:Envelope>", Encoding.UTF8, "text/xml")
+            r_Request.Headers.Add("SOAPAction", """http://tempuri.org/ISecurityService/GetServerTime""")
+            Dim v_sReply As String = r_Client.PostAsync(r_Host.Address & "/SecurityService.svc", r_Request).Result.Content.ReadAsStringAsync().Result
+            Return Channels.Message.CreateMessage(System.Xml.XmlReader.Create(New IO.StringReader(v_sReply)), Integer.MaxValue, Channels.MessageVersion.Soap11)
+        End Using
+    End Function
+
     ' A2
     <Fact>
     Public Sub SettingService_Update_UserPasswordHst_InsertsTheNewPasswordOfTheUser()

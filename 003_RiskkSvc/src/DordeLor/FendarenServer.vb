@@ -155,6 +155,7 @@ Public Class FendarenServer
         ' after set-up changes them for all hosts.
         SH.Description.Behaviors.Add(Ba)
         SH.Description.Behaviors.Add(New Global.RiskkSvc.RiskSvc.ExtractHeadersBehaviourExtension)
+        SH.Description.Behaviors.Add(New ClsRefusedCall)
         Dim ep As ServiceEndpoint
         ep = SH.AddServiceEndpoint(ServiceInterface, customBinding1, "")
         AddContractBehaviors(ep)
@@ -412,6 +413,7 @@ Public Class FendarenServer
                 svSecurityService.AddServiceEndpoint(GetType(IMetadataExchange), MetadataExchangeBindings.CreateMexHttpBinding, "MEX")
             End If
             svSecurityService.Description.Behaviors.Add(New Global.RiskkSvc.RiskSvc.ExtractHeadersBehaviourExtension)
+            svSecurityService.Description.Behaviors.Add(New ClsRefusedCall)
 
             If WriteToConsole Then
                 Console.WriteLine("Services initialized.")
