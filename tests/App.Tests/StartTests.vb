@@ -38,17 +38,36 @@ Public Class StartTests
     End Sub
 
     ' I3: a wrapped JSON body reaches SubmitNewClientOnBoard's own code: it looks up the fund the body
-    ' names, and answers its JSON (the fund code), or its 400 with the message.
+    ' names, then the currency of its model, and answers its 400 with the message where there is none.
     <Fact>
     Public Sub RestClientOnBoardingService_SubmitNewClientOnBoard_TakesTheWrappedJsonBody()
         Using r_Client As New Net.Http.HttpClient With {.BaseAddress = New Uri(r_Host.Address & "/RestClientOnboardingService.svc/"), .Timeout = TimeSpan.FromMinutes(5)}
             r_Client.DefaultRequestHeaders.Authorization = BasicAuthorization(RestCredentials(0), RestCredentials(1))
             Dim iFrom As Integer = r_Host.Sql.Statements.Length
-            Dim r_Answer = r_Client.PostAsync("SubmitNewClientOnBoard", New Net.Http.StringContent("{""mainAccount"":""{\""QFundCode\"":\""F9\""}""}", Text.Encoding.UTF8, "application/json")).Result
-            Dim v_sAnswer As String = r_Answer.Content.ReadAsStringAsync().Result
-            Assert.True(r_Answer.StatusCode = Net.HttpStatusCode.OK OrElse r_Answer.StatusCode = Net.HttpStatusCode.BadRequest, r_Answer.StatusCode & " " & v_sAnswer)
-            Assert.StartsWith("""", v_sAnswer)
+            Dim r_Answer = r_Client.PostAsync("SubmitNewClientOnBoard", New Net.Http.StringContent("{""mainAccount"":""{\""QFundCode\"":\""F9\"",\""Model\"":\""MYR-Growth\"",\""PrimaryClient\"":{\""Fullname\"":\""Jane Doe\""}}""}", Text.Encoding.UTF8, "application/json")).Result
+            Assert.Equal(Net.HttpStatusCode.BadRequest, r_Answer.StatusCode)
+            Assert.Equal("""Currency not found  MYR for model :MYR-Growth""", r_Answer.Content.ReadAsStringAsync().Result)
             Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.Contains("aaDORDAVIOFundSdf") AndAlso s.Contains("'F9'"))
+        End Using
+    End Sub
+
+    ' I3: a wrapped JSON body of two members reaches SubmitNewTransaction's own code: it takes its two run
+    ' numbers, inserts the transaction of the fund the body names and answers its ID; a transaction that is
+    ' not JSON gets its 400 with the message.
+    <Fact>
+    Public Sub RestClientOnBoardingService_SubmitNewTransaction_TakesBothMembersOfTheWrappedJsonBody()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate", "0|2024-03-05")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|ResetByMth|RunNoLength|CurRunNo", "TID|-|0|0|6|7", "SEC|-|0|0|6|3")
+        Using r_Client As New Net.Http.HttpClient With {.BaseAddress = New Uri(r_Host.Address & "/RestClientOnboardingService.svc/"), .Timeout = TimeSpan.FromMinutes(5)}
+            r_Client.DefaultRequestHeaders.Authorization = BasicAuthorization(RestCredentials(0), RestCredentials(1))
+            Dim iFrom As Integer = r_Host.Sql.Statements.Length
+            Dim r_Answer = r_Client.PostAsync("SubmitNewTransaction", New Net.Http.StringContent("{""transactionJson"":""{\""QTranCode\"":\""UP\"",\""Amount\"":5000,\""ReferenceId\"":\""R1\"",\""TranDate\"":\""2024-03-05\"",\""Currency\"":\""MYR\"",\""BankAccDeposit\"":\""B1\""}"",""fundCode"":""PS0001""}", Text.Encoding.UTF8, "application/json")).Result
+            Assert.Equal(Net.HttpStatusCode.OK, r_Answer.StatusCode)
+            Assert.Equal("""TID-000007""", r_Answer.Content.ReadAsStringAsync().Result)
+            Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("INSERT INTO [FoDORDAVIOTransactionTrn]") AndAlso s.Contains("@qTempTrnID='TID-000007', @qBatchID='SEC-000003', @qFundCode='PS0001'"))
+            r_Answer = r_Client.PostAsync("SubmitNewTransaction", New Net.Http.StringContent("{""transactionJson"":""x"",""fundCode"":""PS0001""}", Text.Encoding.UTF8, "application/json")).Result
+            Assert.Equal(Net.HttpStatusCode.BadRequest, r_Answer.StatusCode)
+            Assert.StartsWith("""Unexpected character encountered while parsing value: x.", r_Answer.Content.ReadAsStringAsync().Result)
         End Using
     End Sub
 
