@@ -47,7 +47,7 @@ Public Class LimitAndCashTests
     Public Sub Cash_DownloadPlacement_SelectsTheCallersPlacementsAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) r_DT = c.DownloadPlacement("CO1", #1/2/2024#, "CP1", "F1", 0, "MYR", ServiceHostFixture.User),
-            "FROM FoCshPositionTrn WHERE .* @CompanyID='CO1', @PlaceDate='2024-01-02 00:00:00', @qCPCode='CP1', @Fund='F1', @OmnibusFlag=0, @Currency='MYR', @User='tester'"))
+            "FROM FoCshPositionTrn Trn .*WHERE .* @CompanyID='CO1', @PlaceDate='2024-01-02 00:00:00', @qCPCode='CP1', @Fund='F1', @OmnibusFlag=0, @Currency='MYR', @User='tester'"))
         Assert.Empty(r_DT.Rows)
     End Sub
 

@@ -987,6 +987,20 @@ Partial Public Class DsProGenBo
     Partial Public Class BoAAAPHMTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoAAAPHMTrnRow)
 
+        Private columnValueDate As Global.System.Data.DataColumn
+
+        Private columnExtFundCode As Global.System.Data.DataColumn
+
+        Private columnExtStockCode As Global.System.Data.DataColumn
+
+        Private columnqFundCode As Global.System.Data.DataColumn
+
+        Private columnqStockCode As Global.System.Data.DataColumn
+
+        Private columnqCPCode As Global.System.Data.DataColumn
+
+        Private columnExtUFV As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -1039,11 +1053,32 @@ Partial Public Class DsProGenBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnValueDate = MyBase.Columns("ValueDate")
+            Me.columnExtFundCode = MyBase.Columns("ExtFundCode")
+            Me.columnExtStockCode = MyBase.Columns("ExtStockCode")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnqCPCode = MyBase.Columns("qCPCode")
+            Me.columnExtUFV = MyBase.Columns("ExtUFV")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnValueDate = New Global.System.Data.DataColumn("ValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValueDate)
+            Me.columnExtFundCode = New Global.System.Data.DataColumn("ExtFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtFundCode)
+            Me.columnExtStockCode = New Global.System.Data.DataColumn("ExtStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtStockCode)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCPCode)
+            Me.columnExtUFV = New Global.System.Data.DataColumn("ExtUFV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtUFV)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

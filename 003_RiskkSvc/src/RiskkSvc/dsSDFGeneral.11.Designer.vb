@@ -4698,6 +4698,8 @@ Partial Public Class dsSDFGeneral
 
         Private columnqColumn As Global.System.Data.DataColumn
 
+        Private columnqTable As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -4776,6 +4778,7 @@ Partial Public Class dsSDFGeneral
         Friend Sub InitVars()
             Me.columnActive = MyBase.Columns("Active")
             Me.columnqColumn = MyBase.Columns("qColumn")
+            Me.columnqTable = MyBase.Columns("qTable")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4785,6 +4788,8 @@ Partial Public Class dsSDFGeneral
             MyBase.Columns.Add(Me.columnActive)
             Me.columnqColumn = New Global.System.Data.DataColumn("qColumn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqColumn)
+            Me.columnqTable = New Global.System.Data.DataColumn("qTable", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqTable)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -238,7 +238,7 @@ Namespace RiskkSvc.DsProCshFoTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCshTrnID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCshTrnID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT * FROM FoCshProposeTrn WHERE qFundCode = @qFundCode AND CompanyID = @CompanyID AND ValueDate = @ValueDate"
+            Me._commandCollection(2).CommandText = "SELECT Trn.* FROM FoCshProposeTrn Trn INNER JOIN aaDORDAVIOFundSdf Fund ON Trn.qFundCode = Fund.qFundCode WHERE Trn.qFundCode = @qFundCode AND Fund.qCompanyID = @CompanyID AND Trn.ValueDate = @ValueDate"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CompanyID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -155,7 +155,7 @@ Namespace RiskkSvc.DsProEqtBoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT * FROM BoEqtEvtDecTmp WHERE StockCycle = @StockCycle AND ExDate = @ExDate AND qStockCode = @qStockCode"
+            Me._commandCollection(1).CommandText = "SELECT Tmp.* FROM BoEqtEvtDecTmp Tmp INNER JOIN aaDORDAVIOSecuritySdf Sec ON Tmp.qStockCode = Sec.qStockCode WHERE Sec.StockCycle = @StockCycle AND Tmp.ExDate = @ExDate AND Tmp.qStockCode = @qStockCode"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@StockCycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ExDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

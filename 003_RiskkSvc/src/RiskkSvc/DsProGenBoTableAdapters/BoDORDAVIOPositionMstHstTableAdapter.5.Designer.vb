@@ -1039,6 +1039,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             command.Transaction = Me._transaction
             command.CommandText = "dbo.pBoDORDAVIOPositionMstHstSelectByCorpHoldingByStock"
             command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SourceDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CorpStockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

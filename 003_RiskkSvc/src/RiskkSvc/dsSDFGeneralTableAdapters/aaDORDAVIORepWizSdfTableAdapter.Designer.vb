@@ -120,7 +120,7 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "DELETE FROM aaDORDAVIORepWizSdf"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([RepID] = @RepID)"
+            Me._commandCollection(1).CommandText = "DELETE FROM aaDORDAVIORepWizSdf"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([qRepID] = @RepID)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RepID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
@@ -135,7 +135,7 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qRepID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
-            Me._commandCollection(4).CommandText = "UPDATE aaDORDAVIORepWizSdf"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SET    [Caption] = @Caption, [CtlType] = @CtlType, [DefValue] = @DefValue, [ParamName] = @ParamName, [SubSearch] = @SubSearch, [Visible] = @Visible, [KeyinDate] = @KeyinDate, [KeyInBy] = @KeyInBy, [RptPath] = @RptPath, [RepDesc] = @RepDesc"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([RepID] = @RepID)"
+            Me._commandCollection(4).CommandText = "UPDATE aaDORDAVIORepWizSdf"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SET    [Caption] = @Caption, [CtlType] = @CtlType, [DefValue] = @DefValue, [ParamName] = @ParamName, [SubSearch] = @SubSearch, [Visible] = @Visible, [KeyinDate] = @KeyinDate, [KeyInBy] = @KeyInBy, [RepPath] = @RptPath, [RepDesc] = @RepDesc"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ([qRepID] = @RepID)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Caption", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CtlType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -150,7 +150,7 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RepDesc", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(5).Connection = Me.Connection
-            Me._commandCollection(5).CommandText = "INSERT INTO aaDORDAVIORepWizSdf ([RepID], [RepDesc], [Caption], [CtlType], [DefValue], [ParamName], [RepPath], [SubSearch], [Visible], [KeyinDate], [KeyInBy])"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES (@RepID, @RepDesc, @Caption, @CtlType, @DefValue, @ParamName, @RepPath, @SubSearch, @Visible, @KeyinDate, @KeyInBy)"
+            Me._commandCollection(5).CommandText = "INSERT INTO aaDORDAVIORepWizSdf ([qRepID], [RepDesc], [Caption], [CtlType], [DefValue], [ParamName], [RepPath], [SubSearch], [Visible], [KeyinDate], [KeyInBy])"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES (@RepID, @RepDesc, @Caption, @CtlType, @DefValue, @ParamName, @RepPath, @SubSearch, @Visible, @KeyinDate, @KeyInBy)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RepID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RepDesc", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
