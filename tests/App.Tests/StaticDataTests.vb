@@ -70,7 +70,7 @@ Public Class StaticDataTests
     <Fact>
     Public Sub SDFSystemService_AddFundCharge_ChecksForAnExistingChargeThenInsertsItForTheCaller()
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFSystemService)("SDFSystemService"), Sub(c) c.AddFundCharge("FUNDA", "MGT"),
-                                       "FROM\s+BoDORDAVIOChargesChart\s+WHERE\s+\(\[FundCode\] = @FundCode\) AND \(\[ChargeType\] = @ChargeType\) @FundCode='FUNDA', @ChargeType='MGT'$",
+                                       "FROM\s+BoDORDAVIOChargesChart\s+WHERE\s+\(\[qFundCode\] = @FundCode\) AND \(\[qChargesType\] = @ChargeType\) @FundCode='FUNDA', @ChargeType='MGT'$",
                                        "^INSERT INTO BoDORDAVIOChargesChart .* @FundCode='FUNDA', @ChargeType='MGT', @KeyInDate='[^']+', @KeyInBy='tester'$"))
     End Sub
 

@@ -311,7 +311,7 @@ Namespace RiskkSvc.DsProGenFoTableAdapters
             Me._commandCollection(12).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cycle", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "Cycle", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(13) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(13).Connection = Me.Connection
-            Me._commandCollection(13).CommandText = "UPDATE [FoPRILEDORPositionTrn] SET [RefNumber] = @RefNumber WHERE ([qCTMID] = @qCTMID)"
+            Me._commandCollection(13).CommandText = "UPDATE [FoPRILEDORPositionTrn] SET [BrokerRefNo] = @RefNumber WHERE ([qCTMID] = @qCTMID)"
             Me._commandCollection(13).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(13).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RefNumber", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(13).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCTMID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCTMID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

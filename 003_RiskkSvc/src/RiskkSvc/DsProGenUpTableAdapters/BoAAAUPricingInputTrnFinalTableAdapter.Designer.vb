@@ -187,8 +187,8 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "DELETE FROM [BoAAAUPricingInputTrnFinal] WHERE ([qFundCode] = @qFundCode) AND ([qValDate] = @qValDate)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT qValDate, qFundCode, SettleDate, UnitsCreated, UnitsReInvest, UnitsRedeem, UnitsBonus, EqualCreditUnit, ContRedeemUnit, DollarCreated, DollarReinvest, DollarRedeem, DollarBonus, EqualCreditAmt, ContRedeemAmt, KeyInBy, KeyInDate FROM BoAAAUPricingInputTrnFinal WHERE ([qFundCode] = @qFundCode) AND ([qValDate] = @qValDate)"
@@ -200,13 +200,13 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function DeleteByFundCodeNDate(ByVal qFundCode As Date, ByVal qValDate As String) As Integer
+        Public Overloads Overridable Function DeleteByFundCodeNDate(ByVal qValDate As Date, ByVal qFundCode As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
-            command.Parameters(0).Value = CType(qFundCode,Date)
-            If (qValDate Is Nothing) Then
+            command.Parameters(0).Value = CType(qValDate,Date)
+            If (qFundCode Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(qValDate,String)
+                command.Parameters(1).Value = CType(qFundCode,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then

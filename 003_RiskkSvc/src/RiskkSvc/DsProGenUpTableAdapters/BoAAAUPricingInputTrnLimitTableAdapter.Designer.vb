@@ -201,8 +201,8 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT qValDate, qFundCode, UnitsCreated, UnitsReinvest, UnitsRedeem, UnitsBonus, FlagUnitBonus, FlagUnitOnly, FlagRedeemUnitOnly, DollarCreated, DollarReinvest, DollarRedeem, DollarBonus, SettleDate, KeyInDate, KeyInBy, EqualCreditAmt, EqualCreditUnit, ContRedeemAmt, ContRedeemUnit FROM BoAAAUPricingInputTrnLimit WHERE ([qFundCode] = @qFundCode) AND ([qValDate] = @qValDate)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -222,13 +222,13 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetLimitDataByFundByDate(ByVal qFundCode As Date, ByVal qValDate As String) As DsProGenUp.BoAAAUPricingInputTrnLimitDataTable
+        Public Overloads Overridable Function GetLimitDataByFundByDate(ByVal qValDate As Date, ByVal qFundCode As String) As DsProGenUp.BoAAAUPricingInputTrnLimitDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(2)
-            command.Parameters(0).Value = CType(qFundCode,Date)
-            If (qValDate Is Nothing) Then
+            command.Parameters(0).Value = CType(qValDate,Date)
+            If (qFundCode Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(qValDate,String)
+                command.Parameters(1).Value = CType(qFundCode,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProGenUp.BoAAAUPricingInputTrnLimitDataTable = New DsProGenUp.BoAAAUPricingInputTrnLimitDataTable()

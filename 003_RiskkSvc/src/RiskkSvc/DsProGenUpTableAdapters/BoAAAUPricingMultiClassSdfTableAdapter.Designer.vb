@@ -146,13 +146,13 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT qFundCode, BaseFundCode, KeyInDate, KeyInBy FROM BoAAAUPricingMultiClassSdf WHERE ([qFundCode] = @qFundCode) AND ([ExBaseFund] = @ExBaseFund)"
+            Me._commandCollection(1).CommandText = "SELECT qFundCode, BaseFundCode, KeyInDate, KeyInBy FROM BoAAAUPricingMultiClassSdf WHERE ([BaseFundCode] = @qFundCode) AND ([qFundCode] <> @ExBaseFund)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExBaseFund", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT qFundCode, BaseFundCode, KeyInDate, KeyInBy FROM BoAAAUPricingMultiClassSdf WHERE ([MCFundCode] = @MCFundCode) AND ([ExMultiClassFund] = @ExMultiClassFund)"
+            Me._commandCollection(2).CommandText = "SELECT qFundCode, BaseFundCode, KeyInDate, KeyInBy FROM BoAAAUPricingMultiClassSdf WHERE ([qFundCode] = @MCFundCode) AND ([qFundCode] <> @ExMultiClassFund)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MCFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExMultiClassFund", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -163,7 +163,7 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BaseFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BaseFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
-            Me._commandCollection(4).CommandText = "DELETE FROM [BoAAAUPricingMultiClassSdf] WHERE ([MultiClassFund] = @MultiClassFund)"
+            Me._commandCollection(4).CommandText = "DELETE FROM [BoAAAUPricingMultiClassSdf] WHERE ([qFundCode] = @MultiClassFund)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MultiClassFund", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5) = New Global.System.Data.SqlClient.SqlCommand()

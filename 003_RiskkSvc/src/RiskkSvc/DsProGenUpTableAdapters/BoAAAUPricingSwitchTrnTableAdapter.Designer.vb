@@ -180,8 +180,8 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT qValDate, FundFrom, FundTo, RefFundCode, qCurrencyPair, SwitchExRate, UnitFrom, UnitTo, AmountFrom, AmountTo, KeyInDate, KeyInBy FROM BoAAAUPricingSwitchTrn WHERE ([RefFundCode] = @RefFundCode) AND ([qValDate] = @qValDate)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RefFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RefFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT qValDate, FundFrom, FundTo, RefFundCode, qCurrencyPair, SwitchExRate, UnitFrom, UnitTo, AmountFrom, AmountTo, KeyInDate, KeyInBy FROM BoAAAUPricingSwitchTrn WHERE ([qValDate] = @qValDate)"
@@ -219,17 +219,13 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByRefFundNDate(ByVal RefFundCode As String, ByVal qValDate As String) As DsProGenUp.BoAAAUPricingSwitchTrnDataTable
+        Public Overloads Overridable Function GetDataByRefFundNDate(ByVal qValDate As Date, ByVal RefFundCode As String) As DsProGenUp.BoAAAUPricingSwitchTrnDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(2)
+            command.Parameters(0).Value = CType(qValDate,Date)
             If (RefFundCode Is Nothing) Then
-                command.Parameters(0).Value = Global.System.DBNull.Value
-            Else
-                command.Parameters(0).Value = CType(RefFundCode,String)
-            End If
-            If (qValDate Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(qValDate,String)
+                command.Parameters(1).Value = CType(RefFundCode,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProGenUp.BoAAAUPricingSwitchTrnDataTable = New DsProGenUp.BoAAAUPricingSwitchTrnDataTable()

@@ -179,7 +179,7 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT TradeDate, qBreachID, qFundCode, qStockCode, qProductType, BreachType, Price, ExchangeRate, ApprovalFlag, Remarks, ApprovedTime, ApprovedBy, KeyInDate, KeyInBy, FaceValue FROM _FoDORDAVIOBreachAprTrn WHERE ([TradeDate] = @TradeDate) AND ([KeyInBy] = @Dealer) AND ([ComplianceAssetClass] = @ComplianceAssetClass) AND ([BreachType] = @BreachType) AND ([ApprovalFlag] = @ApprovalFlag) AND ([qProductType] = @Type)"
+            Me._commandCollection(1).CommandText = "SELECT Apr.TradeDate, Apr.qBreachID, Apr.qFundCode, Apr.qStockCode, Apr.qProductType, Apr.BreachType, Apr.Price, Apr.ExchangeRate, Apr.ApprovalFlag, Apr.Remarks, Apr.ApprovedTime, Apr.ApprovedBy, Apr.KeyInDate, Apr.KeyInBy, Apr.FaceValue FROM _FoDORDAVIOBreachAprTrn AS Apr INNER JOIN aaDORDAVIOSecuritySdf AS Sec ON Apr.qStockCode = Sec.qStockCode WHERE (Apr.TradeDate = @TradeDate) AND (Apr.KeyInBy = @Dealer) AND (Sec.ComplianceAssetClass = @ComplianceAssetClass) AND (Apr.BreachType = @BreachType) AND (Apr.ApprovalFlag = @ApprovalFlag) AND (Apr.qProductType = @Type)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Dealer", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -206,8 +206,8 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "SELECT TradeDate, qBreachID, qFundCode, qStockCode, qProductType, BreachType, Price, ExchangeRate, ApprovalFlag, Remarks, ApprovedTime, ApprovedBy, KeyInDate, KeyInBy, FaceValue FROM _FoDORDAVIOBreachAprTrn WHERE ([qProductType] = @qProductType) AND ([TradeDate] = @TradeDate)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qProductType", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qProductType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qProductType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qProductType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -308,13 +308,13 @@ Namespace RiskkSvc.DsProRskMoTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByProductType_TradeDate(ByVal qProductType As Date, ByVal TradeDate As String) As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable
+        Public Overloads Overridable Function GetDataByProductType_TradeDate(ByVal TradeDate As Date, ByVal qProductType As String) As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(5)
-            command.Parameters(0).Value = CType(qProductType,Date)
-            If (TradeDate Is Nothing) Then
+            command.Parameters(0).Value = CType(TradeDate,Date)
+            If (qProductType Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(TradeDate,String)
+                command.Parameters(1).Value = CType(qProductType,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable = New DsProRskMo._FoDORDAVIOBreachAprTrnDataTable()

@@ -120,7 +120,7 @@ Namespace RiskkSvc.dsProProFoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT * FROM BoDORDAVIOPositionMstHst_CurrentHoldProperty WHERE ([FundCode] = @FundCode)"
+            Me._commandCollection(1).CommandText = "SELECT * FROM BoDORDAVIOPositionMstHst_CurrentHoldProperty WHERE ([qFundCode] = @FundCode)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub

@@ -121,7 +121,7 @@ Namespace RiskkSvc.dsProRskPaTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT qIndexBenchmark FROM aaDORDAVIOModelPortfolioSdf WHERE ([qIndexBenchmark] = @qIndexBenchmark) AND ([KLSESector] = @KLSESector)"
+            Me._commandCollection(1).CommandText = "SELECT qIndexBenchmark FROM aaDORDAVIOModelPortfolioSdf WHERE ([qIndexBenchmark] = @qIndexBenchmark) AND ([qKLSESector] = @KLSESector)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qIndexBenchmark", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qIndexBenchmark", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KLSESector", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

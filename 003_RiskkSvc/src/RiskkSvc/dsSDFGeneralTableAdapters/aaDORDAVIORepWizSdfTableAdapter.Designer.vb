@@ -150,8 +150,9 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RepDesc", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(5).Connection = Me.Connection
-            Me._commandCollection(5).CommandText = "INSERT INTO aaDORDAVIORepWizSdf ([qRepID], [RepDesc], [Caption], [CtlType], [DefValue], [ParamName], [RepPath], [SubSearch], [Visible], [KeyinDate], [KeyInBy])"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES (@RepID, @RepDesc, @Caption, @CtlType, @DefValue, @ParamName, @RepPath, @SubSearch, @Visible, @KeyinDate, @KeyInBy)"
-            Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(5).CommandText = "dbo.paaDORDAVIORepWizSDFInsert"
+            Me._commandCollection(5).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RepID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RepDesc", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Caption", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -318,59 +319,59 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
         Public Overloads Overridable Function paaDORDAVIORepWizSDFInsert(ByVal RepID As String, ByVal RepDesc As String, ByVal Caption As String, ByVal CtlType As String, ByVal DefValue As String, ByVal ParamName As String, ByVal RepPath As String, ByVal SubSearch As String, ByVal Visible As String, ByVal KeyinDate As String, ByVal KeyInBy As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(5)
             If (RepID Is Nothing) Then
-                command.Parameters(0).Value = Global.System.DBNull.Value
-            Else
-                command.Parameters(0).Value = CType(RepID,String)
-            End If
-            If (RepDesc Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(RepDesc,String)
+                command.Parameters(1).Value = CType(RepID,String)
             End If
-            If (Caption Is Nothing) Then
+            If (RepDesc Is Nothing) Then
                 command.Parameters(2).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(2).Value = CType(Caption,String)
+                command.Parameters(2).Value = CType(RepDesc,String)
             End If
-            If (CtlType Is Nothing) Then
+            If (Caption Is Nothing) Then
                 command.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(3).Value = CType(CtlType,String)
+                command.Parameters(3).Value = CType(Caption,String)
             End If
-            If (DefValue Is Nothing) Then
+            If (CtlType Is Nothing) Then
                 command.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(4).Value = CType(DefValue,String)
+                command.Parameters(4).Value = CType(CtlType,String)
             End If
-            If (ParamName Is Nothing) Then
+            If (DefValue Is Nothing) Then
                 command.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(5).Value = CType(ParamName,String)
+                command.Parameters(5).Value = CType(DefValue,String)
             End If
-            If (RepPath Is Nothing) Then
+            If (ParamName Is Nothing) Then
                 command.Parameters(6).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(6).Value = CType(RepPath,String)
+                command.Parameters(6).Value = CType(ParamName,String)
             End If
-            If (SubSearch Is Nothing) Then
+            If (RepPath Is Nothing) Then
                 command.Parameters(7).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(7).Value = CType(SubSearch,String)
+                command.Parameters(7).Value = CType(RepPath,String)
             End If
-            If (Visible Is Nothing) Then
+            If (SubSearch Is Nothing) Then
                 command.Parameters(8).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(8).Value = CType(Visible,String)
+                command.Parameters(8).Value = CType(SubSearch,String)
             End If
-            If (KeyinDate Is Nothing) Then
+            If (Visible Is Nothing) Then
                 command.Parameters(9).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(9).Value = CType(KeyinDate,String)
+                command.Parameters(9).Value = CType(Visible,String)
             End If
-            If (KeyInBy Is Nothing) Then
+            If (KeyinDate Is Nothing) Then
                 command.Parameters(10).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(10).Value = CType(KeyInBy,String)
+                command.Parameters(10).Value = CType(KeyinDate,String)
+            End If
+            If (KeyInBy Is Nothing) Then
+                command.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(11).Value = CType(KeyInBy,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
