@@ -1,8 +1,8 @@
 ''' <summary>
 ''' The SQL of the TableAdapters written for the typed DataSets, one job for each kind of mend: a query
 ''' over the table's own columns, parameters in the order the callers pass them, a procedure call with
-''' its return-value slot, a lookup that runs its procedure, and a save that now inserts the added rows.
-''' Each checks the statement the SQL Server stand-in received.
+''' its return-value slot, a lookup that runs its procedure, a delete keyed on the whole row key, and a
+''' save that now inserts the added rows. Each checks the statement the SQL Server stand-in received.
 ''' </summary>
 <Collection("Service")>
 Public Class DataSetSqlTests
@@ -35,6 +35,17 @@ Public Class DataSetSqlTests
     Public Sub Utility_GetLookUpData_RunsTheGeneralLookUpProcedure()
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUtilityService)("UtilityService"), Sub(c) c.GetLookUpData("qFundCode,FundDesc", "aaDORDAVIOFundSdf", Nothing, "Inactive = 0", Nothing, "qFundCode"),
             "^dbo\.GeneralLookUp @ColumnsList='qFundCode,FundDesc', @TableName='aaDORDAVIOFundSdf', @MaxValue=0, @Key=NULL, @Criteria='Inactive = 0', @OrderBy='qFundCode', @FilterBy=NULL$"))
+    End Sub
+
+    <Fact>
+    Public Sub Setting_Update_User_UserRole_DeletesOnlyTheRemovedRoleOfTheUser()
+        Dim r_DT As New dsClSecurity._User_UserRoleDataTable
+        r_DT.Rows.Add("tester", "R1")
+        r_DT.Rows.Add("tester", "R2")
+        r_DT.AcceptChanges()
+        r_DT.Rows(1).Delete()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) c.Update_User_UserRole(r_DT),
+            "^DELETE FROM \[_User_UserRole\] WHERE \(\[U_ID\] = @Original_U_ID\) AND \(\[qRoleID\] = @Original_qRoleID\) @Original_U_ID='tester', @Original_qRoleID='R2'$"))
     End Sub
 
     <Fact>
