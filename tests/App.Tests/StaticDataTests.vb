@@ -90,10 +90,10 @@ Public Class StaticDataTests
     ' B7
     <Fact>
     Public Sub SDFSystemService_AddFundCharge_ChecksForAnExistingChargeThenInsertsItForTheCaller()
-        r_Host.Give("BoDORDAVIOChargesChart", "FundCode|ChargeType", "FUNDA|TRU")
+        r_Host.Give("BoDORDAVIOChargesChart", "qFundCode|qChargesType", "FUNDA|TRU")
         Dim r_System = r_Host.Channel(Of ISDFSystemService)("SDFSystemService")
         Assert.Null(r_Host.AssertSends(r_System, Sub(c) c.AddFundCharge("FUNDA", "MGT"),
-                                       "FROM\s+BoDORDAVIOChargesChart\s+WHERE\s+\(\[FundCode\] = @FundCode\) AND \(\[ChargeType\] = @ChargeType\) @FundCode='FUNDA', @ChargeType='MGT'$",
+                                       "FROM\s+BoDORDAVIOChargesChart\s+WHERE\s+\(\[qFundCode\] = @FundCode\) AND \(\[qChargesType\] = @ChargeType\) @FundCode='FUNDA', @ChargeType='MGT'$",
                                        "^INSERT INTO BoDORDAVIOChargesChart .* @FundCode='FUNDA', @ChargeType='MGT', @KeyInDate='[^']+', @KeyInBy='tester'$"))
         ' the charge the fund has already is not added again
         Dim iFrom As Integer = r_Host.Sql.Statements.Length

@@ -123,9 +123,11 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [BoAAAUPricingInputTrn] WHERE ([qValDate] = @Original_qValDate)"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [BoAAAUPricingInputTrn] WHERE ([qValDate] = @Original_qValDate) AND ([qFundCode] = @Original_qFundCode) AND ([SettleDate] = @Original_SettleDate)"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_SettleDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "SettleDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [BoAAAUPricingInputTrn] ([qValDate], [qFundCode], [UnitsCreated], [UnitsReInvest], [UnitsRedeem], [UnitsBonus], [FlagUnitBonus], [FlagUnitOnly], [FlagRedeemUnitOnly], [DollarCreated], [DollarReinvest], [DollarRedeem], [DollarBonus], [SettleDate], [KeyInDate], [KeyInBy], [EqualCreditAmt], [EqualCreditUnit], [ContRedeemAmt], [ContRedeemUnit]) VALUES (@qValDate, @qFundCode, @UnitsCreated, @UnitsReInvest, @UnitsRedeem, @UnitsBonus, @FlagUnitBonus, @FlagUnitOnly, @FlagRedeemUnitOnly, @DollarCreated, @DollarReinvest, @DollarRedeem, @DollarBonus, @SettleDate, @KeyInDate, @KeyInBy, @EqualCreditAmt, @EqualCreditUnit, @ContRedeemAmt, @ContRedeemUnit)"
@@ -152,7 +154,7 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ContRedeemUnit", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "ContRedeemUnit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [BoAAAUPricingInputTrn] SET [qValDate] = @qValDate, [qFundCode] = @qFundCode, [UnitsCreated] = @UnitsCreated, [UnitsReInvest] = @UnitsReInvest, [UnitsRedeem] = @UnitsRedeem, [UnitsBonus] = @UnitsBonus, [FlagUnitBonus] = @FlagUnitBonus, [FlagUnitOnly] = @FlagUnitOnly, [FlagRedeemUnitOnly] = @FlagRedeemUnitOnly, [DollarCreated] = @DollarCreated, [DollarReinvest] = @DollarReinvest, [DollarRedeem] = @DollarRedeem, [DollarBonus] = @DollarBonus, [SettleDate] = @SettleDate, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy, [EqualCreditAmt] = @EqualCreditAmt, [EqualCreditUnit] = @EqualCreditUnit, [ContRedeemAmt] = @ContRedeemAmt, [ContRedeemUnit] = @ContRedeemUnit WHERE ([qValDate] = @Original_qValDate)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [BoAAAUPricingInputTrn] SET [qValDate] = @qValDate, [qFundCode] = @qFundCode, [UnitsCreated] = @UnitsCreated, [UnitsReInvest] = @UnitsReInvest, [UnitsRedeem] = @UnitsRedeem, [UnitsBonus] = @UnitsBonus, [FlagUnitBonus] = @FlagUnitBonus, [FlagUnitOnly] = @FlagUnitOnly, [FlagRedeemUnitOnly] = @FlagRedeemUnitOnly, [DollarCreated] = @DollarCreated, [DollarReinvest] = @DollarReinvest, [DollarRedeem] = @DollarRedeem, [DollarBonus] = @DollarBonus, [SettleDate] = @SettleDate, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy, [EqualCreditAmt] = @EqualCreditAmt, [EqualCreditUnit] = @EqualCreditUnit, [ContRedeemAmt] = @ContRedeemAmt, [ContRedeemUnit] = @ContRedeemUnit WHERE ([qValDate] = @Original_qValDate) AND ([qFundCode] = @Original_qFundCode) AND ([SettleDate] = @Original_SettleDate)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -175,6 +177,8 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ContRedeemAmt", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "ContRedeemAmt", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ContRedeemUnit", Global.System.Data.SqlDbType.Decimal, 9, Global.System.Data.ParameterDirection.Input, 0, 0, "ContRedeemUnit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_SettleDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "SettleDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -196,8 +200,8 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT qValDate, qFundCode, UnitsCreated, UnitsReInvest, UnitsRedeem, UnitsBonus, FlagUnitBonus, FlagUnitOnly, FlagRedeemUnitOnly, DollarCreated, DollarReinvest, DollarRedeem, DollarBonus, SettleDate, KeyInDate, KeyInBy, EqualCreditAmt, EqualCreditUnit, ContRedeemAmt, ContRedeemUnit FROM BoAAAUPricingInputTrn WHERE ([qFundCode] = @qFundCode) AND ([qValDate] = @qValDate)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qValDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "qValDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT qValDate, qFundCode, UnitsCreated, UnitsReInvest, UnitsRedeem, UnitsBonus, FlagUnitBonus, FlagUnitOnly, FlagRedeemUnitOnly, DollarCreated, DollarReinvest, DollarRedeem, DollarBonus, SettleDate, KeyInDate, KeyInBy, EqualCreditAmt, EqualCreditUnit, ContRedeemAmt, ContRedeemUnit FROM BoAAAUPricingInputTrn WHERE ([qValDate] = @qValDate)"
@@ -239,13 +243,13 @@ Namespace RiskkSvc.DsProGenUpTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetDataByFundByDate(ByVal qFundCode As Date, ByVal qValDate As String) As DsProGenUp.BoAAAUPricingInputTrnDataTable
+        Public Overloads Overridable Function GetDataByFundByDate(ByVal qValDate As Date, ByVal qFundCode As String) As DsProGenUp.BoAAAUPricingInputTrnDataTable
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
-            command.Parameters(0).Value = CType(qFundCode,Date)
-            If (qValDate Is Nothing) Then
+            command.Parameters(0).Value = CType(qValDate,Date)
+            If (qFundCode Is Nothing) Then
                 command.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                command.Parameters(1).Value = CType(qValDate,String)
+                command.Parameters(1).Value = CType(qFundCode,String)
             End If
             Me.Adapter.SelectCommand = command
             Dim dataTable As DsProGenUp.BoAAAUPricingInputTrnDataTable = New DsProGenUp.BoAAAUPricingInputTrnDataTable()
