@@ -88,14 +88,18 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G6: the group's run number is drawn inside the new scope, before its Using, and with no business
-    ' date of cycle 0 it stops there.
+    ' G6: every row books under the one PCL group number, each under an FRX number (the stand-in keeps no
+    ' running number, so both draw FRX-2400041). XP books the first currency against the settle currency;
+    ' XS the reverse, its net less the wholesale profit.
     <Fact>
-    Public Sub Processing_FRXBatchUpload_StopsOnTheRunNumberWithNoBusinessDate()
-        Dim v_sStopped As String = r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.FRXBatchUpload(FRXRows(), False, False),
-            "^BEGIN TRANSACTION$", "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=0")
-        Assert.Contains("There is no row at position 0", v_sStopped)
-        Assert.Contains("RiskkUtility.RiskkRunNo", v_sStopped)
+    Public Sub Processing_FRXBatchUpload_BooksEachRowUnderOneGroupRunNumber()
+        GiveFRXBooking()
+        Dim r_DT = FRXRows()
+        r_DT.Rows.Add("USD/MYR", "XS", "F1", "CP1", "", "", 4700, 1000, 4.7, 10, #1/2/2024#, #1/4/2024#)
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.FRXBatchUpload(r_DT, False, False),
+            "^UPDATE \[aaDORDAVIORunningNoPrefSdf\] .*@CurRunNo=8, .*@qPrefix='PCL'",
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XP'.*@qStockCode='CUR\*MYR\*USD\*CP1', .*@ExchgRateSF=4\.7, .*@UnitFaceValue=1000, .*@CostSC=1000, @CostFC=4700, .*@SCNetProceed=1000, .*@TranProceed=4700, .*@TranBuyCapital=-4700, .*@CustodianCode='CUST1', .*@ParcelID='PCL-2400007'",
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XS'.*@WSProfit=10, @WSSettledValue=4690, .*@UnitFaceValue=-1000, .*@CostSC=-1000, @CostFC=-4700, .*@SCNetProceed=-1000, .*@TranBuyCapital=4700, .*@ParcelID='PCL-2400007'"))
     End Sub
 
     ' G7
@@ -116,11 +120,11 @@ Public Class LimitAndCashTests
         Assert.Equal(New String() {"PENDING", "IN_QUEUE", "DONE", "CANCELLED", "NOT_DONE", "OVER_NIGHT", "", ""}, v_sDescs)
     End Sub
 
-    ' G6: ClassFX.FRXBatchUpload reads every upload column of the row (qCurrencyPair, Amt, SettleAmt,
-    ' ExRate...) before booking, which first asks the database for a run number: the business date of
-    ' cycle 0. Only the statements sent; the TransactionScope stops under Mono on a fault of its runtime.
+    ' G6: ClassFX.FRXBatchUpload (no service calls it) takes Amt as the buy amount of an XP row and
+    ' SettleAmt for any other code, both without their signs, and books with no group number.
     <Fact>
-    Public Sub ClassFX_FRXBatchUpload_BuildsTheRowThenAsksForARunNumber()
+    Public Sub ClassFX_FRXBatchUpload_SwapsTheAmountsOfAnXSRowAndIgnoresTheirSigns()
+        GiveFRXBooking()
         Dim r_DT As New DataTable("FRX")
         For Each v_sCol In {"qCurrencyPair", "qTrnCode", "qFundCode", "qCPCode", "Remarks"}
             r_DT.Columns.Add(v_sCol, GetType(String))
@@ -130,10 +134,11 @@ Public Class LimitAndCashTests
         Next
         r_DT.Columns.Add("TradeDate", GetType(Date))
         r_DT.Columns.Add("SettleDate", GetType(Date))
-        r_DT.Rows.Add("USD/MYR", "XP", "F1", "CP1", "", 1000, -4700, 4.7, #1/2/2024#, #1/4/2024#)
+        r_DT.Rows.Add("USD/MYR", "XS", "F1", "CP1", "", 1000, -4700, 4.7, #1/2/2024#, #1/4/2024#)
         Dim iFrom As Integer = r_Host.Sql.Statements.Length
-        Assert.ThrowsAny(Of Exception)(Sub() Call New ClassFX().FRXBatchUpload(r_DT))
-        Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) Text.RegularExpressions.Regex.IsMatch(s, "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=0"))
+        Call New ClassFX().FRXBatchUpload(r_DT)
+        Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) Text.RegularExpressions.Regex.IsMatch(s,
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XS'.*@UnitFaceValue=-1000, .*@SCNetProceed=-1000, .*@TranBuyCapital=4700, .*@ParcelID=''"))
     End Sub
 
     ' G7: a purchase ("I...") rolls the trade into the master, then derives expenses, gross, gains and FX
@@ -192,6 +197,34 @@ Public Class LimitAndCashTests
         Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(400), 4, "BID"))
         Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(30), 4, "BID"))
         Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(120), 4, "MID"))
+    End Sub
+
+    ''' <summary>The business date of cycle 0 and the PCL (group) and FRX running-number prefixes that RiskkRunNo reads.</summary>
+    Private Sub GiveRunNumbers()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|FinYear|NoOfYear|ResetByMth|FinMth|RunNoLength|CurRunNo",
+                    "PCL|-|1|2024|2|0|1|5|7", "FRX|-|1|2024|2|0|1|5|41")
+    End Sub
+
+    ''' <summary>
+    ''' What booking an FX deal of fund F1 (MYR, cycle 0) with CP1 reads: run numbers, the deal's security, the
+    ''' custodian of the settle currency's country, investment type, GL codes, valuation method and the codes
+    ''' the transaction is checked against. A lookup of one column answers a given table's first one, so
+    ''' FundCycle leads the fund's row (the fund currency then reads "0": an FX deal's amounts stay the same).
+    ''' </summary>
+    Private Sub GiveFRXBooking()
+        GiveRunNumbers()
+        r_Host.Give("aaDORDAVIOSecuritySdf", "qStockCode|StockCycle", "CUR*MYR*USD*CP1|0")
+        r_Host.Give("aaDORDAVIOCurrencySdf", "qCountryID|qCurrencyCode", "MY|MYR", "US|USD")
+        r_Host.Give("aaDORDAVIOCustodianSdf", "qCPCode|qFundCode|qCountryID", "CUST1|F1|MY")
+        r_Host.Give("aaDORDAVIOFundSdf", "FundCycle|qFundCode|FundCurrency|PaymentEntityLoc|PaymentEntityFor", "0|F1|MYR|PE1|PE2")
+        r_Host.Give("spGetTranInvType", "qInvType", "HFT")
+        r_Host.Give("fn_GetTrnAccGLCode", "qAssestAccType|Acc_TranSCControl|Acc_TranSCNetProceed|Acc_TranProceed|Acc_TranCapital|Acc_TranTI|Acc_TranGain|Acc_TranAmortAccre|Acc_TranPreAcq|Acc_TranExpenses|Acc_TranFXGnL|Acc_TranDbCust|Acc_TranCrCust",
+                    "CSH|1-MYR-10|1-MYR-11|1-USD-12|1-USD-13|1-MYR-14|1-MYR-15|1-MYR-16|1-MYR-17|1-MYR-18|1-MYR-19|1-MYR-20|1-MYR-21")
+        r_Host.Give("aaDORDAVIOTransactionSdf", "qTrnCode", "XP", "XS")
+        r_Host.Give("aaDORDAVIOProductTypeSdf", "qProductType", "FRX")
+        r_Host.Give("aaDORDAVIOCounterPartySdf", "qCPCode", "CP1")
+        r_Host.Give("spGetTranValMethod", "ValMethod", "FV")
     End Sub
 
     Private Shared Function FRXRows() As DataTable

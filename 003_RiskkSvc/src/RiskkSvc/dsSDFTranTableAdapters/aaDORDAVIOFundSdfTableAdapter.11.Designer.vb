@@ -206,7 +206,7 @@ Namespace RiskkSvc.dsSDFTranTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetFundCycle(ByVal FundCode As String) As Object
+        Public Overloads Overridable Function GetFundCycle(ByVal FundCode As String) As Global.System.Nullable(Of Integer)
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(11)
             If (FundCode Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
@@ -228,9 +228,9 @@ Namespace RiskkSvc.dsSDFTranTableAdapters
             End Try
             If ((returnValue Is Nothing)  _
                         OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
-                Return Nothing
+                Return New Global.System.Nullable(Of Integer)()
             Else
-                Return CType(returnValue,Object)
+                Return New Global.System.Nullable(Of Integer)(CType(returnValue,Integer))
             End If
         End Function
 
