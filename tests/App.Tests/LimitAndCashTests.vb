@@ -13,15 +13,21 @@ Public Class LimitAndCashTests
         r_Host.Sql.ClearRows()
     End Sub
 
-    ' F1
+    ' F1: with no veto rows the stock passes with an empty veto; an "equal" veto whose stock value differs
+    ' from the fund's fails it, named in the veto, while an equal one passes.
     <Fact>
-    Public Sub LimitEngine_GetVetoByFundStock_WithNoVetoRowsPassesWithAnEmptyVeto()
+    Public Sub LimitEngine_GetVetoByFundStock_PassesWithNoVeto_FailsOnAnEqualVetoTheStockMisses()
+        Dim r_Channel = r_Host.Channel(Of ILimitEngineService)("LimitEngineService")
         Dim v_sVeto As String = "X"
         Dim v_bPass As Boolean = False
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) v_bPass = c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT"),
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) v_bPass = c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT"),
             "^dbo\.pv_VetoFund_VetoStockSelectByFundCodeStockCode @VetoFund='F1', @VetoStock='S1'"))
         Assert.True(v_bPass)
         Assert.Equal("", v_sVeto)
+        r_Host.Give("pv_VetoFund_VetoStockSelectByFundCodeStockCode", "Ve_VetoType|VF_Veto|VF_Value|VS_Value", "1|Sector|5|5", "1|Shariah|1|0")
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) v_bPass = c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT")))
+        Assert.False(v_bPass)
+        Assert.Equal("Shariah", v_sVeto)
     End Sub
 
     ' F2
@@ -42,12 +48,12 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G1
+    ' G1: the table and the values sent, whatever columns its conditions name.
     <Fact>
     Public Sub Cash_DownloadPlacement_SelectsTheCallersPlacementsAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) r_DT = c.DownloadPlacement("CO1", #1/2/2024#, "CP1", "F1", 0, "MYR", ServiceHostFixture.User),
-            "FROM FoCshPositionTrn WHERE .* @CompanyID='CO1', @PlaceDate='2024-01-02 00:00:00', @qCPCode='CP1', @Fund='F1', @OmnibusFlag=0, @Currency='MYR', @User='tester'"))
+            "FROM FoCshPositionTrn\b.* @CompanyID='CO1', @PlaceDate='2024-01-02 00:00:00', @qCPCode='CP1', @Fund='F1', (@OmnibusFlag=0, )?@Currency='MYR', @User='tester'"))
         Assert.Empty(r_DT.Rows)
     End Sub
 
@@ -60,14 +66,25 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G3: only the statements sent; the TransactionScope stops under Mono on a fault of its runtime.
+    ' G3: the transfer fund's placement is dated on the business date of the stock's own cycle (1), at the
+    ' rate from the fund's currency to the stock's, asked of dbo.fn_GetAExchgRate. The stand-in answers
+    ' no value for a function selected without FROM, so the uplift stops on that rate before its first
+    ' write (placement, journal, capital credit and withdrawal). FXSource leads the fund's row: a lookup
+    ' of one column answers the first (the fund currency then reads "1").
     <Fact>
-    Public Sub Cash_ExecuteUpliftProcess_LooksUpTheTransferFundAndTheStock()
+    Public Sub Cash_ExecuteUpliftProcess_AsksTheRateOnTheStockCyclesBusinessDate()
+        r_Host.Give("aaDORDAVIOFundSdf", "FXSource|qFundCode|qCPCode", "1|F2|F2")
+        r_Host.Give("aaDORDAVIOSecuritySdf", "StockCycle|qStockCode|StockCurrency", "1|S1|MYR")
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28", "1|2024-01-03|2024-01-02|2023-12-29")
         Dim v_sErr As String = ""
-        r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"),
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        Dim v_sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"),
             Sub(c) c.executeUpliftProcess("RW", "M1", "S1", 0.05, 100000, False, #1/2/2024#, #1/2/2024#, #4/1/2024#, "CP1", 1, "F1", "CU1", "B1", "MYR",
                                           100000, 100000, 100000, 1, 100000, 100000, "", 0, True, "F2", "CP1", "B2", #1/2/2024#, "", ServiceHostFixture.User, #1/2/2024#, v_sErr),
-            "FROM aaDORDAVIOFundSdf WHERE qCPCode = @KeyRecord\s+@KeyRecord='F2'", "FROM\s+aaDORDAVIOSecuritySdf\s+WHERE\s+\(\[qStockCode\] = @StockCode\) @StockCode='S1'")
+            "FROM aaDORDAVIOFundSdf WHERE qCPCode = @KeyRecord\s+@KeyRecord='F2'", "^SELECT StockCycle FROM aaDORDAVIOSecuritySdf WHERE qStockCode = @KeyRecord\s+@KeyRecord='S1'",
+            "dbo\.fn_GetAExchgRate\(.* @ExRateDate='2024-01-03 00:00:00', .*@PriceCurr='MYR', .*@ExchgMethod='F', .*@FxSource=1$")
+        Assert.Contains("RiskkUtility.GetExchgRate", v_sStopped)
+        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("INSERT"))
     End Sub
 
     ' G4

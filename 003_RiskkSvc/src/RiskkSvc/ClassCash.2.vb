@@ -445,7 +445,7 @@ Partial Public Class ClassCash
         sStockCurrency = GetStockCurrency(v_sStockCodeTransfer)
         ' CInt throws InvalidCastException when the stock has no StockCycle or the value is not
         ' numeric.
-        Dim iCycle As System.Int32 = CInt(GetDesc("qStockCode", "aaDORDAVIOSecuritySdf", "StockCycle", v_sStockCodeTransfer, ""))
+        Dim iCycle As System.Int32 = CInt(GetDesc("StockCycle", "aaDORDAVIOSecuritySdf", "qStockCode", v_sStockCodeTransfer, ""))
 
         ' Set Transaction Business Date
         dtBizDate = GetBoBizDate(iCycle, 0)
