@@ -237,7 +237,7 @@ Namespace RiskkSvc.dsSDFTranTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function GetFundFxSource(ByVal FundCode As String) As Global.System.Nullable(Of Short)
+        Public Overloads Overridable Function GetFundFxSource(ByVal FundCode As String) As Global.System.Nullable(Of Integer)
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(12)
             If (FundCode Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
@@ -259,9 +259,9 @@ Namespace RiskkSvc.dsSDFTranTableAdapters
             End Try
             If ((returnValue Is Nothing)  _
                         OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
-                Return New Global.System.Nullable(Of Short)()
+                Return New Global.System.Nullable(Of Integer)()
             Else
-                Return New Global.System.Nullable(Of Short)(CType(returnValue,Short))
+                Return New Global.System.Nullable(Of Integer)(CType(returnValue,Integer))
             End If
         End Function
 
