@@ -13,15 +13,21 @@ Public Class LimitAndCashTests
         r_Host.Sql.ClearRows()
     End Sub
 
-    ' F1
+    ' F1: with no veto rows the stock passes with an empty veto; an "equal" veto whose stock value differs
+    ' from the fund's fails it, named in the veto, while an equal one passes.
     <Fact>
-    Public Sub LimitEngine_GetVetoByFundStock_WithNoVetoRowsPassesWithAnEmptyVeto()
+    Public Sub LimitEngine_GetVetoByFundStock_PassesWithNoVeto_FailsOnAnEqualVetoTheStockMisses()
+        Dim r_Channel = r_Host.Channel(Of ILimitEngineService)("LimitEngineService")
         Dim v_sVeto As String = "X"
         Dim v_bPass As Boolean = False
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) v_bPass = c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT"),
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) v_bPass = c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT"),
             "^dbo\.pv_VetoFund_VetoStockSelectByFundCodeStockCode @VetoFund='F1', @VetoStock='S1'"))
         Assert.True(v_bPass)
         Assert.Equal("", v_sVeto)
+        r_Host.Give("pv_VetoFund_VetoStockSelectByFundCodeStockCode", "Ve_VetoType|VF_Veto|VF_Value|VS_Value", "1|Sector|5|5", "1|Shariah|1|0")
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) v_bPass = c.GetVetoByFundStock("F1", "S1", v_sVeto, "EQT")))
+        Assert.False(v_bPass)
+        Assert.Equal("Shariah", v_sVeto)
     End Sub
 
     ' F2
@@ -42,12 +48,12 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G1
+    ' G1: the table and the values sent, whatever columns its conditions name.
     <Fact>
     Public Sub Cash_DownloadPlacement_SelectsTheCallersPlacementsAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) r_DT = c.DownloadPlacement("CO1", #1/2/2024#, "CP1", "F1", 0, "MYR", ServiceHostFixture.User),
-            "FROM FoCshPositionTrn Trn .*WHERE .* @CompanyID='CO1', @PlaceDate='2024-01-02 00:00:00', @qCPCode='CP1', @Fund='F1', @OmnibusFlag=0, @Currency='MYR', @User='tester'"))
+            "FROM FoCshPositionTrn\b.* @CompanyID='CO1', @PlaceDate='2024-01-02 00:00:00', @qCPCode='CP1', @Fund='F1', (@OmnibusFlag=0, )?@Currency='MYR', @User='tester'"))
         Assert.Empty(r_DT.Rows)
     End Sub
 
@@ -60,14 +66,25 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G3: only the statements sent; the TransactionScope stops under Mono on a fault of its runtime.
+    ' G3: the transfer fund's placement is dated on the business date of the stock's own cycle (1), at the
+    ' rate from the fund's currency to the stock's, asked of dbo.fn_GetAExchgRate. The stand-in answers
+    ' no value for a function selected without FROM, so the uplift stops on that rate before its first
+    ' write (placement, journal, capital credit and withdrawal). FXSource leads the fund's row: a lookup
+    ' of one column answers the first (the fund currency then reads "1").
     <Fact>
-    Public Sub Cash_ExecuteUpliftProcess_LooksUpTheTransferFundAndTheStock()
+    Public Sub Cash_ExecuteUpliftProcess_AsksTheRateOnTheStockCyclesBusinessDate()
+        r_Host.Give("aaDORDAVIOFundSdf", "FXSource|qFundCode|qCPCode", "1|F2|F2")
+        r_Host.Give("aaDORDAVIOSecuritySdf", "StockCycle|qStockCode|StockCurrency", "1|S1|MYR")
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28", "1|2024-01-03|2024-01-02|2023-12-29")
         Dim v_sErr As String = ""
-        r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"),
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        Dim v_sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"),
             Sub(c) c.executeUpliftProcess("RW", "M1", "S1", 0.05, 100000, False, #1/2/2024#, #1/2/2024#, #4/1/2024#, "CP1", 1, "F1", "CU1", "B1", "MYR",
                                           100000, 100000, 100000, 1, 100000, 100000, "", 0, True, "F2", "CP1", "B2", #1/2/2024#, "", ServiceHostFixture.User, #1/2/2024#, v_sErr),
-            "FROM aaDORDAVIOFundSdf WHERE qCPCode = @KeyRecord\s+@KeyRecord='F2'", "FROM\s+aaDORDAVIOSecuritySdf\s+WHERE\s+\(\[qStockCode\] = @StockCode\) @StockCode='S1'")
+            "FROM aaDORDAVIOFundSdf WHERE qCPCode = @KeyRecord\s+@KeyRecord='F2'", "^SELECT StockCycle FROM aaDORDAVIOSecuritySdf WHERE qStockCode = @KeyRecord\s+@KeyRecord='S1'",
+            "dbo\.fn_GetAExchgRate\(.* @ExRateDate='2024-01-03 00:00:00', .*@PriceCurr='MYR', .*@ExchgMethod='F', .*@FxSource=1$")
+        Assert.Contains("RiskkUtility.GetExchgRate", v_sStopped)
+        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("INSERT"))
     End Sub
 
     ' G4
@@ -88,14 +105,18 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G6: the group's run number is drawn inside the new scope, before its Using, and with no business
-    ' date of cycle 0 it stops there.
+    ' G6: every row books under the one PCL group number, each under an FRX number (the stand-in keeps no
+    ' running number, so both draw FRX-2400041). XP books the first currency against the settle currency;
+    ' XS the reverse, its net less the wholesale profit.
     <Fact>
-    Public Sub Processing_FRXBatchUpload_StopsOnTheRunNumberWithNoBusinessDate()
-        Dim v_sStopped As String = r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.FRXBatchUpload(FRXRows(), False, False),
-            "^BEGIN TRANSACTION$", "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=0")
-        Assert.Contains("There is no row at position 0", v_sStopped)
-        Assert.Contains("RiskkUtility.RiskkRunNo", v_sStopped)
+    Public Sub Processing_FRXBatchUpload_BooksEachRowUnderOneGroupRunNumber()
+        GiveFRXBooking()
+        Dim r_DT = FRXRows()
+        r_DT.Rows.Add("USD/MYR", "XS", "F1", "CP1", "", "", 4700, 1000, 4.7, 10, #1/2/2024#, #1/4/2024#)
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.FRXBatchUpload(r_DT, False, False),
+            "^UPDATE \[aaDORDAVIORunningNoPrefSdf\] .*@CurRunNo=8, .*@qPrefix='PCL'",
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XP'.*@qStockCode='CUR\*MYR\*USD\*CP1', .*@ExchgRateSF=4\.7, .*@UnitFaceValue=1000, .*@CostSC=1000, @CostFC=4700, .*@SCNetProceed=1000, .*@TranProceed=4700, .*@TranBuyCapital=-4700, .*@CustodianCode='CUST1', .*@ParcelID='PCL-2400007'",
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XS'.*@WSProfit=10, @WSSettledValue=4690, .*@UnitFaceValue=-1000, .*@CostSC=-1000, @CostFC=-4700, .*@SCNetProceed=-1000, .*@TranBuyCapital=4700, .*@ParcelID='PCL-2400007'"))
     End Sub
 
     ' G7
@@ -116,11 +137,11 @@ Public Class LimitAndCashTests
         Assert.Equal(New String() {"PENDING", "IN_QUEUE", "DONE", "CANCELLED", "NOT_DONE", "OVER_NIGHT", "", ""}, v_sDescs)
     End Sub
 
-    ' G6: ClassFX.FRXBatchUpload reads every upload column of the row (qCurrencyPair, Amt, SettleAmt,
-    ' ExRate...) before booking, which first asks the database for a run number: the business date of
-    ' cycle 0. Only the statements sent; the TransactionScope stops under Mono on a fault of its runtime.
+    ' G6: ClassFX.FRXBatchUpload (no service calls it) takes Amt as the buy amount of an XP row and
+    ' SettleAmt for any other code, both without their signs, and books with no group number.
     <Fact>
-    Public Sub ClassFX_FRXBatchUpload_BuildsTheRowThenAsksForARunNumber()
+    Public Sub ClassFX_FRXBatchUpload_SwapsTheAmountsOfAnXSRowAndIgnoresTheirSigns()
+        GiveFRXBooking()
         Dim r_DT As New DataTable("FRX")
         For Each v_sCol In {"qCurrencyPair", "qTrnCode", "qFundCode", "qCPCode", "Remarks"}
             r_DT.Columns.Add(v_sCol, GetType(String))
@@ -130,10 +151,11 @@ Public Class LimitAndCashTests
         Next
         r_DT.Columns.Add("TradeDate", GetType(Date))
         r_DT.Columns.Add("SettleDate", GetType(Date))
-        r_DT.Rows.Add("USD/MYR", "XP", "F1", "CP1", "", 1000, -4700, 4.7, #1/2/2024#, #1/4/2024#)
+        r_DT.Rows.Add("USD/MYR", "XS", "F1", "CP1", "", 1000, -4700, 4.7, #1/2/2024#, #1/4/2024#)
         Dim iFrom As Integer = r_Host.Sql.Statements.Length
-        Assert.ThrowsAny(Of Exception)(Sub() Call New ClassFX().FRXBatchUpload(r_DT))
-        Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) Text.RegularExpressions.Regex.IsMatch(s, "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=0"))
+        Call New ClassFX().FRXBatchUpload(r_DT)
+        Assert.Contains(r_Host.Sql.Statements.Skip(iFrom), Function(s) Text.RegularExpressions.Regex.IsMatch(s,
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XS'.*@UnitFaceValue=-1000, .*@SCNetProceed=-1000, .*@TranBuyCapital=4700, .*@ParcelID=''"))
     End Sub
 
     ' G7: a purchase ("I...") rolls the trade into the master, then derives expenses, gross, gains and FX
@@ -192,6 +214,34 @@ Public Class LimitAndCashTests
         Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(400), 4, "BID"))
         Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(30), 4, "BID"))
         Assert.Equal(1.0, DiscountFactor("1", dtBuy, dtBuy, dtBuy.AddDays(120), 4, "MID"))
+    End Sub
+
+    ''' <summary>The business date of cycle 0 and the PCL (group) and FRX running-number prefixes that RiskkRunNo reads.</summary>
+    Private Sub GiveRunNumbers()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|FinYear|NoOfYear|ResetByMth|FinMth|RunNoLength|CurRunNo",
+                    "PCL|-|1|2024|2|0|1|5|7", "FRX|-|1|2024|2|0|1|5|41")
+    End Sub
+
+    ''' <summary>
+    ''' What booking an FX deal of fund F1 (MYR, cycle 0) with CP1 reads: run numbers, the deal's security, the
+    ''' custodian of the settle currency's country, investment type, GL codes, valuation method and the codes
+    ''' the transaction is checked against. A lookup of one column answers a given table's first one, so
+    ''' FundCycle leads the fund's row (the fund currency then reads "0": an FX deal's amounts stay the same).
+    ''' </summary>
+    Private Sub GiveFRXBooking()
+        GiveRunNumbers()
+        r_Host.Give("aaDORDAVIOSecuritySdf", "qStockCode|StockCycle", "CUR*MYR*USD*CP1|0")
+        r_Host.Give("aaDORDAVIOCurrencySdf", "qCountryID|qCurrencyCode", "MY|MYR", "US|USD")
+        r_Host.Give("aaDORDAVIOCustodianSdf", "qCPCode|qFundCode|qCountryID", "CUST1|F1|MY")
+        r_Host.Give("aaDORDAVIOFundSdf", "FundCycle|qFundCode|FundCurrency|PaymentEntityLoc|PaymentEntityFor", "0|F1|MYR|PE1|PE2")
+        r_Host.Give("spGetTranInvType", "qInvType", "HFT")
+        r_Host.Give("fn_GetTrnAccGLCode", "qAssestAccType|Acc_TranSCControl|Acc_TranSCNetProceed|Acc_TranProceed|Acc_TranCapital|Acc_TranTI|Acc_TranGain|Acc_TranAmortAccre|Acc_TranPreAcq|Acc_TranExpenses|Acc_TranFXGnL|Acc_TranDbCust|Acc_TranCrCust",
+                    "CSH|1-MYR-10|1-MYR-11|1-USD-12|1-USD-13|1-MYR-14|1-MYR-15|1-MYR-16|1-MYR-17|1-MYR-18|1-MYR-19|1-MYR-20|1-MYR-21")
+        r_Host.Give("aaDORDAVIOTransactionSdf", "qTrnCode", "XP", "XS")
+        r_Host.Give("aaDORDAVIOProductTypeSdf", "qProductType", "FRX")
+        r_Host.Give("aaDORDAVIOCounterPartySdf", "qCPCode", "CP1")
+        r_Host.Give("spGetTranValMethod", "ValMethod", "FV")
     End Sub
 
     Private Shared Function FRXRows() As DataTable
