@@ -5,9 +5,10 @@
 // after it (<name>.tsv: first line the column names, then one row a line, an empty field NULL), or the
 // same text from an in-process caller (SetRows). A batch's statements (split at ';') answer in turn: a
 // statement that reads answers the rows named after the procedure it calls, else after the first table,
-// view or function it reads FROM (schema and brackets aside), all columns as nvarchar, only the rows that
-// match its plain equality conditions after WHERE (col = @param, 'text' or number); a procedure's
-// parameters filter on the columns of their name. No joins, ordering or other conditions are evaluated.
+// view or function it reads FROM, else after the function a SELECT without FROM calls (schema and
+// brackets aside), all columns as nvarchar, only the rows that match its plain equality conditions after
+// WHERE (col = @param, 'text' or number); a procedure's parameters filter on the columns of their name.
+// No joins, ordering or other conditions are evaluated.
 // Without rows the answer is one nvarchar column and no rows; a SELECT of COUNT(...) alone answers the
 // number of matching rows. INSERT, UPDATE and DELETE answer one row affected and store nothing. A
 // procedure answers return status 0 and each output parameter from the column of its name in the first
@@ -251,6 +252,7 @@ namespace SqlServer
                 return;
             }
             Match name = verb == "EXEC" || verb == "EXECUTE" ? ExecName.Match(text) : FromName.Match(text);
+            if (!name.Success) name = CallName.Match(text);
             Rows rows = name.Success ? Read(name.Groups["name"].Value) : null;
             var conditions = new List<KeyValuePair<string, object>>();
             Match where = Regex.Match(text, @"\bWHERE\b", RegexOptions.IgnoreCase);
@@ -322,6 +324,7 @@ namespace SqlServer
         private const string NamePattern = @"(?:(?:\[[^\]]+\]|[\w#$@]+)\s*\.\s*)*(?:\[(?<name>[^\]]+)\]|(?<name>[\w#$@]+))";
         private static readonly Regex ExecName = new Regex(@"^\s*EXEC(?:UTE)?\s+(?:@\w+\s*=\s*)?" + NamePattern, RegexOptions.IgnoreCase);
         private static readonly Regex FromName = new Regex(@"\bFROM\s+" + NamePattern, RegexOptions.IgnoreCase);
+        private static readonly Regex CallName = new Regex(@"^\s*SELECT\s+" + NamePattern + @"\s*\(", RegexOptions.IgnoreCase);
         private static readonly Regex Condition = new Regex(@"N?'(?:[^']|'')*'|(?<![\w@#$.\]])(?:(?:\[[^\]]+\]|\w+)\s*\.\s*)*(?:\[(?<col>[^\]]+)\]|(?<col>\w+))\s*=\s*(?<value>@\w+|N?'(?:[^']|'')*'|[-+]?\d+(?:\.\d+)?(?![\w.]))", RegexOptions.IgnoreCase);
         private static readonly Regex CountOnly = new Regex(@"^\s*SELECT\s+COUNT\s*\((?:[^()]|\([^()]*\))*\)\s*(?:AS\s+)?(?:\[(?<alias>[^\]]*)\]|(?<alias>\w+))?\s*(?:FROM\b|$)", RegexOptions.IgnoreCase);
 
