@@ -230,9 +230,9 @@ Public Class ProcessingService
 
 #Region "EOD SERVICE"
     Public Sub RollExchangeRate(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sFundCode As String, ByRef r_sErrMsg As String) Implements IProcessingService.RollExchangeRate
-        Dim objUtility As New FendarenUtility
+        Dim objSODEOD As New ClassSODEOD
         Try
-            objUtility.RollExchangeRate(v_dtStartDate, v_dtEndDate, v_sFundCode)
+            objSODEOD.EodRollExchgCycle2(v_dtStartDate, v_dtEndDate, v_sFundCode, "", r_sErrMsg)
         Catch ex As Exception
             r_sErrMsg = ex.Message
             ClassSystem.WriteExceptionLogToLocalDB(ex, "RollExchangeRate")
@@ -281,7 +281,7 @@ Public Class ProcessingService
     Public Sub BondReDiminution(ByVal v_intCycle As Integer, ByVal v_intValuationType As Integer, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, Optional ByVal o_strFundCode As String = "", Optional ByVal o_strStockCode As String = "", Optional ByVal o_bReCalcInt As Boolean = False) Implements IProcessingService.BondReDiminution
         Dim objBndVal As New ClassBndValuation
         Dim dtEnd As Object
-        objBndVal.BondReDiminution(v_intCycle, v_intValuationType, v_dtStartDate, CDate(dtEnd), o_strFundCode, o_strStockCode, o_bReCalcInt)
+        objBndVal.BondReDiminution(v_intCycle, v_intValuationType, v_dtStartDate, v_dtEndDate, o_strFundCode, o_strStockCode, o_bReCalcInt)
     End Sub
 
     Public Sub BidRevaluation(ByVal v_intCycle As Integer, ByVal v_intValuationType As Integer, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, Optional ByVal o_strFundCode As String = "", Optional ByVal o_strStockCode As String = "") Implements IProcessingService.BidRevaluation
