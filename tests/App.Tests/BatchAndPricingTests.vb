@@ -12,10 +12,12 @@ Public Class BatchAndPricingTests
 
     ' C1
     <Fact>
-    Public Sub SDFSODEOD_GetMaxCycleSeq_ReadsMaxCycleSeq_AndNeedsARow()
+    Public Sub SDFSODEOD_GetMaxCycleSeq_AnswersTheLastStepOfEachCycle()
         Dim iCycle1, iCycle2 As Integer
-        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) c.GetMaxCycleSeq(iCycle1, iCycle2), "^SELECT MaxCycleSeq\.\*\s+FROM\s+MaxCycleSeq")
-        Assert.Contains("There is no row at position 0", sStopped)
+        r_Host.Give("MaxCycleSeq", "MaxSeq1|MaxSeq2", "7|9")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) c.GetMaxCycleSeq(iCycle1, iCycle2), "^SELECT MaxCycleSeq\.\*\s+FROM\s+MaxCycleSeq"))
+        Assert.Equal(7, iCycle1)
+        Assert.Equal(9, iCycle2)
     End Sub
 
     ' C2
@@ -37,11 +39,33 @@ Public Class BatchAndPricingTests
 
     ' C4
     <Fact>
-    Public Sub Processing_EQTRevaluation_ReadsTheCycleBusinessDate()
+    Public Sub Processing_EQTRevaluation_ValuesTheBusinessDate_WarnsOfAMissingPrice_AbortsOnAFailedOne()
         Dim sWarning As String = ""
-        ' Runs in a TransactionScope, which stops under Mono's runtime (SqlDelegatedTransaction): only the statements are checked.
-        r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.EQTRevaluation(1, 1, #2024-03-29#, #2024-03-29#, sWarning, "%%", "%%"),
-            "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=1")
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "1|2024-03-29|2024-03-28|2024-03-27")
+        r_Host.Give("sp_EodPriceCheck", "qStockCode|PassFlag|Message", "STK1|1|use Last Available Price")
+        Dim r_Channel = r_Host.Channel(Of IProcessingService)("ProcessingService")
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) c.EQTRevaluation(1, 1, #2024-03-01#, #2024-03-01#, sWarning, "F1", "%%"),
+            "FROM\s+_aaDORDAVIOCycleSdf\s+WHERE\s+\(\[qCycle\] = @Cycle\) @Cycle=1",
+            "^dbo\.sp_EodValMethod_Main @Cycle=1, @CurrDate='2024-03-29 00:00:00', @PriceType=1, @FundCode='F1'.*@ProductType='EQT'"))
+        Assert.StartsWith("STK1 has No Price on ", sWarning)
+        Assert.EndsWith(", use Last Available Price", sWarning)
+        ' A price the check fails aborts the valuation before it runs.
+        r_Host.Give("sp_EodPriceCheck", "qStockCode|PassFlag|Message", "STK1|0|No quote")
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        Dim sStopped As String = r_Host.AssertSends(r_Channel, Sub(c) c.EQTRevaluation(1, 1, #2024-03-01#, #2024-03-01#, sWarning, "F1", "%%"), "^dbo\.sp_EodPriceCheck")
+        Assert.Contains("Process Aborted! Unable to Get Price on ", sStopped)
+        Assert.Contains(" StockCode STK1", sStopped)
+        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.Contains("sp_EodValMethod_Main"))
+    End Sub
+
+    <Fact>
+    Public Sub Processing_BondReDiminution_RunsEachWeekdayOfTheRange_ThenTheBusinessDate()
+        r_Host.Give("_Setting", "S_Name|S_Value", "CshBndDimAgencyRating|True")
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "1|2024-04-02|2024-04-01|2024-03-29")
+        r_Host.Give("sp_GetWeekDays", "BeginDate|NoOfDay|WeekDays", "2024-03-28|-1|2024-03-27", "2024-03-27|1|2024-03-28", "2024-03-28|1|2024-03-29", "2024-03-29|1|2024-04-01")
+        Dim sDim As String = "^dbo\.pvBoDORDAVIOPositionMstHstGetBndHoldingSelect @Cycle=1, @ValDate='{0} 00:00:00', @HstFlag={1}, @FundCode='F1'"
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.BondReDiminution(1, 2, #2024-03-27#, #2024-03-29#, "F1", "%%", False),
+            String.Format(sDim, "2024-03-27", 0), String.Format(sDim, "2024-03-28", 0), String.Format(sDim, "2024-03-29", 0), String.Format(sDim, "2024-04-02", 1)))
     End Sub
 
     ' C5
@@ -62,11 +86,26 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub Processing_RollExchangeRate_RollsThePositionsOfTheFundOverTheRange()
+        Dim sErr As String = ""
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.RollExchangeRate(#2024-03-28#, #2024-03-29#, "F1", sErr),
+            "^dbo\.sp_RollExchange @StartDate='2024-03-28 00:00:00', @EndDate='2024-03-29 00:00:00', @FundCode='F1', @KeyInBy='tester'"))
+        Assert.Equal("", sErr)
+    End Sub
+
     ' C7
     <Fact>
-    Public Sub SDFRateRef_GetIndexReturn_ReadsTheIndexOnTheStartDate()
-        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetIndexReturn(#2024-01-02#, #2024-03-29#, "KLCI", "D"),
-            "FROM\s+BoDORDAVIOIndexTrn\s+WHERE .*@BaseDate='2024-01-02 00:00:00', @IndexBenchmark='KLCI'")
+    Public Sub SDFRateRef_GetIndexReturn_MonthlyReturnsFromTheBaseToTheEndDate()
+        Dim DT As DataTable = Nothing
+        r_Host.Give("BoDORDAVIOIndexTrn", "ValueDate|qIndexBenchmark|Indices", "2024-01-31|KLCI|100", "2024-02-29|KLCI|110", "2024-03-15|KLCI|99")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) DT = c.GetIndexReturn(#2024-01-31#, #2024-03-15#, "KLCI", "M"),
+            "FROM\s+BoDORDAVIOIndexTrn\s+WHERE .*@BaseDate='2024-01-31 00:00:00', @IndexBenchmark='KLCI'"))
+        ' The base, each month end up to the end date, then the end date against the last month end.
+        Assert.Equal({#2024-01-31#, #2024-01-31#, #2024-02-29#, #2024-03-15#}, DT.Rows.Cast(Of DataRow).Select(Function(r) CDate(r("ValueDate"))))
+        Assert.Equal({0.0, 0.0, 0.1, -0.1}, DT.Rows.Cast(Of DataRow).Select(Function(r) Math.Round(CDbl(r("Return")), 9)))
+        ' Without the base date's index there is nothing to start from.
+        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GetIndexReturn(#2024-01-02#, #2024-03-29#, "KLCI", "D"))
         Assert.Contains("No available data for Start Date selected", sStopped)
     End Sub
 
@@ -81,13 +120,19 @@ Public Class BatchAndPricingTests
 
     ' D1
     <Fact>
-    Public Sub UnitPricing_ProcessUnitPricing_NeedsTheSplitFeeCheckDateSetting()
+    Public Sub UnitPricing_ProcessUnitPricing_LeavesADormantFundUnpriced()
         Dim sMesg As String = "", sErr As String = ""
-        ' The unit-pricing class reads the split-fee check date setting as it is made; with no such setting it stops there.
-        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
-            "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'")
-        Assert.Contains("String was not recognized as a valid DateTime", sStopped)
-        Assert.Contains("ClassUnitPricing..ctor", sStopped)
+        r_Host.Give("_Setting", "S_Name|S_Value", "UPSplitFeeCheckDate|01-Jan-2020")
+        ' GetDesc answers the first column of its read.
+        r_Host.Give("aaDORDAVIORptAttributeSdf", "Value|qRptAttGrp|qFundCode|Attribute", "True|FUND|F1|Dormant")
+        Dim bDone As Boolean
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) bDone = c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
+            "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'", "^SELECT Value FROM aaDORDAVIORptAttributeSdf WHERE qRptAttGrp = @KeyRecord\s+And qFundCode ='F1' and Attribute = 'Dormant' @KeyRecord='FUND'"))
+        Assert.True(bDone)
+        Assert.Equal("Fail - F1 - Unable to Perform Update, F1 is a Dormant Fund", sErr)
+        Assert.Equal("", sMesg)
+        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.Contains("BoAAAUPricingTrn"))
     End Sub
 
     ' D2
@@ -127,10 +172,42 @@ Public Class BatchAndPricingTests
 
     ' D6
     <Fact>
-    Public Sub RadarPortFolio_PerfAttrProcess_ReadsThePositionHistoryOfTheFund()
-        ' No history rows: nothing to attribute, and the job returns.
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService"), Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"),
-            "^dbo\.pBoDORDAVIOPositionMstHstSelectPerfAttrData @StartDate='2024-01-02 00:00:00', @EndDate='2024-03-29 00:00:00', @StockCode='%%', @FundCode='F1'"))
+    Public Sub RadarPortFolio_PerfAttrProcess_SplitsTheDaysGainOverIndexAssetClassAndStock()
+        ' One holding on 29 Mar, worth 500,000 the weekday before, gained 12,000; its benchmark KLCI (return 1%) is a main
+        ' index (M) whose equity sleeve FBMEQ (weight 0.6, return 1.5%) is also the sector index of sector 3 (weight 0.25).
+        GiveRows("pBoDORDAVIOPositionMstHstSelectPerfAttrData", New DsProGenBo.pBoDORDAVIOPositionMstHstSelectPerfAttrDataDataTable,
+            "HistoryDate=2024-03-29|qMasterID=M1|qStockCode=STK1|qFundCode=F1|qIndexBenchmark=KLCI|qAssetClass=EQ|qKLSESector=3|qMasterFlag=1|ValGains=12000")
+        r_Host.Give("sp_GetWeekDays", "BeginDate|NoOfDay|WeekDays", "2024-03-29|-1|2024-03-28")
+        GiveRows("BoDORDAVIOPositionMstHst", New DsProGenBo.BoDORDAVIOPositionMstHstDataTable, "HistoryDate=2024-03-28|qMasterID=M1|qMasterFlag=1|MarketValueFC=500000")
+        GiveRows("BoDORDAVIOIndexSdf", New dsSDFRateRef.BoDORDAVIOIndexSdfDataTable, "Index=KLCI|IndexFlag=M")
+        GiveRows("paaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAsset", New DsProRskPa.paaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAssetDataTable, "qIndexBenchmark=FBMEQ|Weight=0.6")
+        r_Host.Give("aaDORDAVIOModelPortfolioSdf", "qIndexBenchmark|KLSESector", "FBMEQ|3")
+        r_Host.Give("pBoDORDAVIOIndexTrnCalcIndexReturn", "Index|IndexReturn", "KLCI|0.01", "FBMEQ|0.015")
+        GiveRows("BoDORDAVIOIndexTrn", New dsSDFRateRef.BoDORDAVIOIndexTrnDataTable, "Index=FBMEQ|Weight=0.25")
+        ' Excess over the index 12,000 - 5,000 = 7,000 = asset class 2,500 + sector 0 + stock 4,500; the 1,000,000 model
+        ' book gains 10,000 on the index and 5,000 on the asset class; its sector sleeve is 150,000.
+        Dim sAttr As String = "@BaseMV=500000, .*@ValGains=12000, @IndexExcess='7000', @AssetClsExcess='2500', @SectorExcess='0', @StockExcess='4500', @ModelBV=1000000, @IndexGain='10000', @AssetClsGain='5000', @SectorGain='0', @LowIndexBV='150000'"
+        Dim r_Channel = r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService")
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"),
+            "^dbo\.pBoDORDAVIOPositionMstHstSelectPerfAttrData @StartDate='2024-01-02 00:00:00', @EndDate='2024-03-29 00:00:00', @StockCode='%%', @FundCode='F1'",
+            "^INSERT INTO \[BoDORDAVIOPortAttribution\] .*" & sAttr & ", @HistoryDate='2024-03-29 00:00:00', @qMasterID='M1'"))
+        ' The holding's attribution of that day, once stored, is updated in place.
+        GiveRows("BoDORDAVIOPortAttribution", New DsProRskPa.BoDORDAVIOPortAttributionDataTable, "HistoryDate=2024-03-29|qMasterID=M1")
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"), "^UPDATE \[BoDORDAVIOPortAttribution\] .*" & sAttr))
+    End Sub
+
+    ''' <summary>
+    ''' Gives the stand-in rows of v_sName for a read into r_Table: each of v_sRows is "col=value|col=value"; the columns
+    ''' r_Table holds non-null get a plain value of their type where a row leaves them out.
+    ''' </summary>
+    Private Sub GiveRows(ByVal v_sName As String, ByVal r_Table As DataTable, ByVal ParamArray v_sRows() As String)
+        Dim r_Rows = v_sRows.Select(Function(r) r.Split("|"c).ToDictionary(Function(f) f.Split("="c)(0), Function(f) f.Substring(f.IndexOf("="c) + 1))).ToList()
+        Dim v_sCols = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) Not c.AllowDBNull).Select(Function(c) c.ColumnName).Union(r_Rows.SelectMany(Function(r) r.Keys)).ToList()
+        Dim Plain = Function(n As String) As String
+                        Dim t As Type = If(r_Table.Columns.Contains(n), r_Table.Columns(n).DataType, GetType(String))
+                        Return If(t Is GetType(String), "x", If(t Is GetType(Date), "2000-01-01", If(t Is GetType(Boolean), "False", "0")))
+                    End Function
+        r_Host.Give(v_sName, {String.Join("|", v_sCols)}.Concat(r_Rows.Select(Function(r) String.Join("|", v_sCols.Select(Function(c) If(r.ContainsKey(c), r(c), Plain(c)))))).ToArray())
     End Sub
 
     ''' <summary>C4: year length per day basis; basis 1 counts actual days to the same date a year on (Feb 28/29 to the next Feb end).</summary>
