@@ -120,15 +120,30 @@ Public Class BatchAndPricingTests
 
     ' D1
     <Fact>
-    Public Sub UnitPricing_ProcessUnitPricing_LeavesADormantFundUnpriced()
+    Public Sub UnitPricing_ProcessUnitPricing_PricesTheFundsGAV_LeavesADormantFundUnpriced()
         Dim sMesg As String = "", sErr As String = ""
-        r_Host.Give("_Setting", "S_Name|S_Value", "UPSplitFeeCheckDate|01-Jan-2020")
-        ' GetDesc answers the first column of its read.
-        r_Host.Give("aaDORDAVIORptAttributeSdf", "Value|qRptAttGrp|qFundCode|Attribute", "True|FUND|F1|Dormant")
         Dim bDone As Boolean
+        r_Host.Give("_Setting", "S_Name|S_Value", "UPSplitFeeCheckDate|01-Jan-2020")
+        ' The stand-in answers every column it is given whatever a read selects, so the fund's one-column reads (Inactive,
+        ' FundCurrency, UPMultiClassType, EndInitOffPeriod) all take the first one: "0" serves all but the date, where
+        ' the pricing stops, after its GAV, fee and tax steps.
+        r_Host.Give("aaDORDAVIOFundSdf", "Value|qFundCode", "0|F1")
+        GiveRows("sp_BoGenerateGAV", New DsProGenUp.sp_BoGenerateGAVDataTable, "EQT_MVFC=1000000|TOT_MVFC=1000000|CF_CashC=50000|CF_Total=50000|UP_GAV=1050000")
+        r_Host.Give("BoDORDAVIODailyTrialBalanceMst", "TotDistri", "0")
+        GiveRows("sp_UPCalcTax", New DsProGenUp.sp_UPCalcTaxDataTable, "TaxIncToday=0")
+        Dim r_Channel = r_Host.Channel(Of IUnitPricingService)("UnitPricingService")
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) bDone = c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
+            "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'", "^dbo\.sp_BoGenerateGAV @NavDate='2024-03-29 00:00:00', .*@qFundCode='F1'",
+            "^dbo\.sp_GenerateUPFee @PFundCode='F1', @ValDate='2024-03-29 00:00:00', .*@PGAV=1050000, ", "^dbo\.sp_UPCalcTax @FundCode='F1'",
+            "^SELECT EndInitOffPeriod FROM aaDORDAVIOFundSdf"))
+        Assert.True(bDone)
+        Assert.Equal("Successful - F1 - Using Default Unit Pricing Setting - Warning, Last Unit Pricing Tran not found, Brought Foward value will be set to 0", sMesg)
+        Assert.Equal("Fail - F1 - Conversion from string ""0"" to type 'Date' is not valid.", sErr)
+        ' A dormant fund is not priced at all.
+        r_Host.Give("aaDORDAVIORptAttributeSdf", "Value|qRptAttGrp|qFundCode|Attribute", "True|FUND|F1|Dormant")
         Dim iFrom As Integer = r_Host.Sql.Statements.Length
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) bDone = c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
-            "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'", "^SELECT Value FROM aaDORDAVIORptAttributeSdf WHERE qRptAttGrp = @KeyRecord\s+And qFundCode ='F1' and Attribute = 'Dormant' @KeyRecord='FUND'"))
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) bDone = c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
+            "^SELECT Value FROM aaDORDAVIORptAttributeSdf WHERE qRptAttGrp = @KeyRecord\s+And qFundCode ='F1' and Attribute = 'Dormant' @KeyRecord='FUND'"))
         Assert.True(bDone)
         Assert.Equal("Fail - F1 - Unable to Perform Update, F1 is a Dormant Fund", sErr)
         Assert.Equal("", sMesg)
@@ -197,12 +212,12 @@ Public Class BatchAndPricingTests
     End Sub
 
     ''' <summary>
-    ''' Gives the stand-in rows of v_sName for a read into r_Table: each of v_sRows is "col=value|col=value"; the columns
-    ''' r_Table holds non-null get a plain value of their type where a row leaves them out.
+    ''' Gives the stand-in rows of v_sName for a read into r_Table: each of v_sRows is "col=value|col=value"; the other
+    ''' non-null and amount columns of r_Table get a plain value of their type.
     ''' </summary>
     Private Sub GiveRows(ByVal v_sName As String, ByVal r_Table As DataTable, ByVal ParamArray v_sRows() As String)
         Dim r_Rows = v_sRows.Select(Function(r) r.Split("|"c).ToDictionary(Function(f) f.Split("="c)(0), Function(f) f.Substring(f.IndexOf("="c) + 1))).ToList()
-        Dim v_sCols = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) Not c.AllowDBNull).Select(Function(c) c.ColumnName).Union(r_Rows.SelectMany(Function(r) r.Keys)).ToList()
+        Dim v_sCols = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) Not c.AllowDBNull OrElse c.DataType Is GetType(Double) OrElse c.DataType Is GetType(Decimal)).Select(Function(c) c.ColumnName).Union(r_Rows.SelectMany(Function(r) r.Keys)).ToList()
         Dim Plain = Function(n As String) As String
                         Dim t As Type = If(r_Table.Columns.Contains(n), r_Table.Columns(n).DataType, GetType(String))
                         Return If(t Is GetType(String), "x", If(t Is GetType(Date), "2000-01-01", If(t Is GetType(Boolean), "False", "0")))
