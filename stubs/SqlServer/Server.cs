@@ -19,6 +19,7 @@ using System;
 using System.Collections.Generic;
 using System.Globalization;
 using System.IO;
+using System.Linq;
 using System.Net;
 using System.Net.Sockets;
 using System.Numerics;
@@ -288,7 +289,30 @@ namespace SqlServer
                 Done(reply, doneToken, 0x10 | more, 0xC1, 1);
                 return;
             }
-            Result(reply, rows == null ? new[] { "" } : rows.Columns, matching, doneToken, more);
+            string[] columns = rows == null ? new[] { "" } : rows.Columns;
+            string[] listed = rows == null ? null : Listed(text);
+            int[] picked = listed == null ? null : listed.Select(n => Array.FindIndex(rows.Columns, c => string.Equals(c, n, StringComparison.OrdinalIgnoreCase))).ToArray();
+            if (picked != null && picked.All(i => i >= 0))
+            {
+                columns = picked.Select(i => rows.Columns[i]).ToArray();
+                matching = matching.Select(r => picked.Select(i => r[i]).ToArray()).ToList();
+            }
+            Result(reply, columns, matching, doneToken, more);
+        }
+
+        // The columns a SELECT lists by plain name (schema, table and brackets aside); null for any other list.
+        private static string[] Listed(string text)
+        {
+            Match list = SelectList.Match(text);
+            if (!list.Success) return null;
+            var names = new List<string>();
+            foreach (string item in list.Groups["list"].Value.Split(','))
+            {
+                Match column = PlainColumn.Match(item);
+                if (!column.Success) return null;
+                names.Add(column.Groups["name"].Value);
+            }
+            return names.ToArray();
         }
 
         // One result set: nvarchar columns and the rows given, a null field as NULL.
@@ -324,6 +348,8 @@ namespace SqlServer
         private const string NamePattern = @"(?:(?:\[[^\]]+\]|[\w#$@]+)\s*\.\s*)*(?:\[(?<name>[^\]]+)\]|(?<name>[\w#$@]+))";
         private static readonly Regex ExecName = new Regex(@"^\s*EXEC(?:UTE)?\s+(?:@\w+\s*=\s*)?" + NamePattern, RegexOptions.IgnoreCase);
         private static readonly Regex FromName = new Regex(@"\bFROM\s+" + NamePattern, RegexOptions.IgnoreCase);
+        private static readonly Regex SelectList = new Regex(@"^\s*SELECT\s+(?:DISTINCT\s+)?(?:TOP\s*\(?\s*[\w@]+\s*\)?\s+)?(?<list>.*?)\s+FROM\b", RegexOptions.IgnoreCase | RegexOptions.Singleline);
+        private static readonly Regex PlainColumn = new Regex(@"^\s*" + NamePattern + @"\s*$");
         private static readonly Regex CallName = new Regex(@"^\s*SELECT\s+" + NamePattern + @"\s*\(", RegexOptions.IgnoreCase);
         private static readonly Regex Condition = new Regex(@"N?'(?:[^']|'')*'|(?<![\w@#$.\]])(?:(?:\[[^\]]+\]|\w+)\s*\.\s*)*(?:\[(?<col>[^\]]+)\]|(?<col>\w+))\s*=\s*(?<value>@\w+|N?'(?:[^']|'')*'|[-+]?\d+(?:\.\d+)?(?![\w.]))", RegexOptions.IgnoreCase);
         private static readonly Regex CountOnly = new Regex(@"^\s*SELECT\s+COUNT\s*\((?:[^()]|\([^()]*\))*\)\s*(?:AS\s+)?(?:\[(?<alias>[^\]]*)\]|(?<alias>\w+))?\s*(?:FROM\b|$)", RegexOptions.IgnoreCase);
