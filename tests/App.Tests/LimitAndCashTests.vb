@@ -66,25 +66,48 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G3: the transfer fund's placement is dated on the business date of the stock's own cycle (1), at the
-    ' rate from the fund's currency to the stock's, asked of dbo.fn_GetAExchgRate. The stand-in answers
-    ' no value for a function selected without FROM, so the uplift stops on that rate before its first
-    ' write (placement, journal, capital credit and withdrawal). FXSource leads the fund's row: a lookup
-    ' of one column answers the first (the fund currency then reads "1").
+    ' G3: the transfer fund F2 places the stock (RP, settled at once) on the business date of the stock's own
+    ' cycle (1) at the rate fn_GetAExchgRate answers, books the interest as a two-line journal and credits the
+    ' capital (face value plus interest) to F2, then draws the same from F1. A zero rate is passed: the
+    ' withdrawal negates the caller's rate, and a rate below 0 is refused. Each leg runs; still the call
+    ' answers False, for executeUpliftProcess never sets its result (nor completes its scope). The capital
+    ' legs both book CR under the credit's ID. A lookup of one column answers a given table's first column, so
+    ' FXSource leads the fund's row (the fund currency then reads "1"); nothing is stored, so the settlement
+    ' reads the placement from the row given here, and both journal lines draw the same GLKey.
     <Fact>
-    Public Sub Cash_ExecuteUpliftProcess_AsksTheRateOnTheStockCyclesBusinessDate()
-        r_Host.Give("aaDORDAVIOFundSdf", "FXSource|qFundCode|qCPCode", "1|F2|F2")
+    Public Sub Cash_ExecuteUpliftProcess_PlacesInTheTransferFund_BooksTheInterestAndBothCapitalLegs_AndAnswersFalse()
+        r_Host.Give("aaDORDAVIOFundSdf", "FXSource|qFundCode|qCPCode|FundCurrency|PaymentEntityLoc|PaymentEntityFor", "1|F2|F2|MYR|PE1|PE2", "1|F1|F1|MYR|PE1|PE2")
         r_Host.Give("aaDORDAVIOSecuritySdf", "StockCycle|qStockCode|StockCurrency", "1|S1|MYR")
         r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28", "1|2024-01-03|2024-01-02|2023-12-29")
+        r_Host.Give("fn_GetAExchgRate", "Expr1", "4.2")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|FinYear|NoOfYear|ResetByMth|FinMth|RunNoLength|CurRunNo",
+                    "CSH|-|1|2024|2|0|1|5|12", "MAN|-|1|2024|2|0|1|5|30", "JV|-|1|2024|2|0|1|5|40", "STM|-|1|2024|2|0|1|5|50", "VCH|-|1|2024|2|0|1|5|60")
+        r_Host.Give("spGetTranInvType", "qInvType", "HFT")
+        r_Host.Give("spGetTranValMethod", "ValMethod", "FV")
+        r_Host.Give("fn_GetTrnAccGLCode", "qAssestAccType|Acc_TranSCControl|Acc_TranSCNetProceed|Acc_TranProceed|Acc_TranCapital|Acc_TranTI|Acc_TranGain|Acc_TranAmortAccre|Acc_TranPreAcq|Acc_TranExpenses|Acc_TranFXGnL|Acc_TranDbCust|Acc_TranCrCust",
+                    "CSH|1-MYR-10|1-MYR-11|1-MYR-12|1-MYR-13|1-MYR-14|1-MYR-15|1-MYR-16|1-MYR-17|1-MYR-18|1-MYR-19|1-MYR-20|1-MYR-21")
+        r_Host.Give("aaDORDAVIOTransactionSdf", "qTrnCode", "RP", "CR")
+        r_Host.Give("aaDORDAVIOProductTypeSdf", "qProductType", "CSH")
+        r_Host.Give("aaDORDAVIOTranMethodSdf", "qTranMethod", "1")
+        r_Host.Give("aaDORDAVIOCounterPartySdf", "qCPCode", "CP1")
+        GiveAll("BoDORDAVIOPositionTrn", New DsProGenBo.BoDORDAVIOPositionTrnDataTable, "qEventTrxID|qTrnCode|qProductType|qFundCode|qStockCode|qBankAccNo|qInvType|SettCurrency|TranProceed|SCNetProceed|AccSCNetProceed|AccProceed",
+                    "CSH-2400012|RP|CSH|F2|S1|B2|HFT|MYR|-23809.52|-100000|1-MYR-11|1-MYR-12")
+        r_Host.Give("fn_GetSettAccGLCode", "Acc_SettBankGL|Acc_SettFXGainsGL|Acc_SettGL|Acc_SettCostGL", "1-MYR-30|1-MYR-31|1-MYR-32|1-MYR-33")
+        r_Host.Give("sp_GetWeekDays", "WeekDays|BeginDate|NoOfDay", "2024-01-03|2024-01-04|-1", "2024-01-04|2024-01-03|1")
         Dim v_sErr As String = ""
-        Dim iFrom As Integer = r_Host.Sql.Statements.Length
-        Dim v_sStopped As String = r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"),
-            Sub(c) c.executeUpliftProcess("RW", "M1", "S1", 0.05, 100000, False, #1/2/2024#, #1/2/2024#, #4/1/2024#, "CP1", 1, "F1", "CU1", "B1", "MYR",
-                                          100000, 100000, 100000, 1, 100000, 100000, "", 0, True, "F2", "CP1", "B2", #1/2/2024#, "", ServiceHostFixture.User, #1/2/2024#, v_sErr),
+        Dim v_bDone As Boolean = True
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"),
+            Sub(c) v_bDone = c.executeUpliftProcess("RW", "M1", "S1", 0.05, 100000, False, #1/2/2024#, #1/2/2024#, #4/1/2024#, "CP1", 1, "F1", "CU1", "B1", "MYR",
+                                          100000, 100000, 100000, 0, 100000, 100000, "", 2500, True, "F2", "CP1", "B2", #1/2/2024#, "", ServiceHostFixture.User, #1/2/2024#, v_sErr),
             "FROM aaDORDAVIOFundSdf WHERE qCPCode = @KeyRecord\s+@KeyRecord='F2'", "^SELECT StockCycle FROM aaDORDAVIOSecuritySdf WHERE qStockCode = @KeyRecord\s+@KeyRecord='S1'",
-            "dbo\.fn_GetAExchgRate\(.* @ExRateDate='2024-01-03 00:00:00', .*@PriceCurr='MYR', .*@ExchgMethod='F', .*@FxSource=1$")
-        Assert.Contains("RiskkUtility.GetExchgRate", v_sStopped)
-        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("INSERT"))
+            "dbo\.fn_GetAExchgRate\(.* @ExRateDate='2024-01-03 00:00:00', .*@PriceCurr='MYR', .*@ExchgMethod='F', .*@FxSource=1$",
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='CSH-2400012', @qTrnCode='RP'.*@qFundCode='F2', .*@AccDate='2024-01-03 00:00:00', .*@qBankAccNo='B2', .*@ExchgRateSF=4\.2, @TranYTM=0\.05, .*@UnitFaceValue=100000, .*@CostSC=100000, @CostFC=23809\.52, ",
+            "^INSERT INTO \[BoDORDAVIOSettlementTrn\] .*@qEventTrxID='CSH-2400012', .*@SettleBankAcc='B2', @BankedAmt=-100000, ",
+            "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F2-MYR-102101', .*@AccDate='2024-01-02 00:00:00', .*@Amount=2500, ",
+            "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F2-MYR-632101', .*@AccDate='2024-01-02 00:00:00', .*@Amount=-2500, ",
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='CSH-2400012I', @qTrnCode='CR'.*@qFundCode='F2', .*@qBankAccNo='B2', .*@UnitFaceValue=102500, .*@CostFC=-102500, .*@qMasterID='F2\*S1'",
+            "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='CSH-2400012I', @qTrnCode='CR'.*@qFundCode='F1', .*@qBankAccNo='B1', .*@UnitFaceValue=102500, .*@CostFC=-102500, .*@qMasterID='F1\*S1'"))
+        Assert.False(v_bDone)
     End Sub
 
     ' G4
@@ -242,6 +265,16 @@ Public Class LimitAndCashTests
         r_Host.Give("aaDORDAVIOProductTypeSdf", "qProductType", "FRX")
         r_Host.Give("aaDORDAVIOCounterPartySdf", "qCPCode", "CP1")
         r_Host.Give("spGetTranValMethod", "ValMethod", "FV")
+    End Sub
+
+    ''' <summary>
+    ''' Gives v_sName the rows v_sLines (first line the column names) and, in each, the other columns r_Table
+    ''' does not allow NULL in, with a plain value of their type, so the typed table takes the rows.
+    ''' </summary>
+    Private Sub GiveAll(ByVal v_sName As String, ByVal r_Table As DataTable, ByVal ParamArray v_sLines() As String)
+        Dim r_Rest = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) Not c.AllowDBNull AndAlso Not v_sLines(0).Split("|"c).Contains(c.ColumnName)).ToArray()
+        Dim Plain = Function(c As DataColumn) If(c.DataType Is GetType(String), "-", If(c.DataType Is GetType(Date), "2024-01-02", If(c.DataType Is GetType(Boolean), "False", "0")))
+        r_Host.Give(v_sName, v_sLines.Select(Function(l, i) l & String.Concat(r_Rest.Select(Function(c) "|" & If(i = 0, c.ColumnName, Plain(c))))).ToArray())
     End Sub
 
     Private Shared Function FRXRows() As DataTable

@@ -569,8 +569,8 @@ Partial Public Class ClassCash
             .AppDtTime = G_dtSysNow()
             .AppOrRejBy = "N/A"
             .AutoPostFlag = 0
-            .BCC = cAcc.MJWeKnowUDont(drManualJournTran)
             .AccDate = v_dtAccDateTransfer
+            .BCC = cAcc.MJWeKnowUDont(drManualJournTran)
             .KeyInDate = v_dtKeyInDate
             .KeyInBy = v_sKeyInBy
         End With

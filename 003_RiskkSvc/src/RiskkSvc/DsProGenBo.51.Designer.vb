@@ -2096,7 +2096,7 @@ Partial Public Class DsProGenBo
         Private Sub InitClass()
             Me.columnGLKey = New Global.System.Data.DataColumn("GLKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGLKey)
-            Me.columnJournalID = New Global.System.Data.DataColumn("JournalID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnJournalID = New Global.System.Data.DataColumn("JournalID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJournalID)
             Me.columnGLCode = New Global.System.Data.DataColumn("GLCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGLCode)
@@ -2245,10 +2245,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property JournalID() As Integer
+        Public Property JournalID() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOManualJournalTrn.JournalIDColumn),Integer)
+                    Return CType(Me(Me.tableBoDORDAVIOManualJournalTrn.JournalIDColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'JournalID' in table 'BoDORDAVIOManualJournalTrn' is DBNull.", e)
                 End Try
