@@ -8,7 +8,8 @@
 // view or function it reads FROM, else after the function a SELECT without FROM calls (schema and
 // brackets aside), all columns as nvarchar, only the rows that match its plain equality conditions after
 // WHERE (col = @param, 'text' or number); a procedure's parameters filter on the columns of their name.
-// No joins, ordering or other conditions are evaluated.
+// No joins, ordering or other conditions are evaluated. A SELECT that lists plain column names answers those
+// columns, NULL where the rows have none of that name; any other list answers every column of the rows.
 // Without rows the answer is one nvarchar column and no rows; a SELECT of COUNT(...) alone answers the
 // number of matching rows. INSERT, UPDATE and DELETE answer one row affected and store nothing. A
 // procedure answers return status 0 and each output parameter from the column of its name in the first
@@ -292,10 +293,10 @@ namespace SqlServer
             string[] columns = rows == null ? new[] { "" } : rows.Columns;
             string[] listed = rows == null ? null : Listed(text);
             int[] picked = listed == null ? null : listed.Select(n => Array.FindIndex(rows.Columns, c => string.Equals(c, n, StringComparison.OrdinalIgnoreCase))).ToArray();
-            if (picked != null && picked.All(i => i >= 0))
+            if (picked != null)
             {
-                columns = picked.Select(i => rows.Columns[i]).ToArray();
-                matching = matching.Select(r => picked.Select(i => r[i]).ToArray()).ToList();
+                columns = listed;
+                matching = matching.Select(r => picked.Select(i => i < 0 ? null : r[i]).ToArray()).ToList();
             }
             Result(reply, columns, matching, doneToken, more);
         }

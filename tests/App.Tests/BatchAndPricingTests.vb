@@ -128,9 +128,9 @@ Public Class BatchAndPricingTests
         ' FundCurrency, UPMultiClassType, EndInitOffPeriod) all take the first one: "0" serves all but the date, where
         ' the pricing stops, after its GAV, fee and tax steps.
         r_Host.Give("aaDORDAVIOFundSdf", "Value|qFundCode", "0|F1")
-        GiveRows("sp_BoGenerateGAV", New DsProGenUp.sp_BoGenerateGAVDataTable, "EQT_MVFC=1000000|TOT_MVFC=1000000|CF_CashC=50000|CF_Total=50000|UP_GAV=1050000")
+        r_Host.Give("sp_BoGenerateGAV", New DsProGenUp.sp_BoGenerateGAVDataTable, "EQT_MVFC|TOT_MVFC|CF_CashC|CF_Total|UP_GAV", "1000000|1000000|50000|50000|1050000")
         r_Host.Give("BoDORDAVIODailyTrialBalanceMst", "TotDistri", "0")
-        GiveRows("sp_UPCalcTax", New DsProGenUp.sp_UPCalcTaxDataTable, "TaxIncToday=0")
+        r_Host.Give("sp_UPCalcTax", New DsProGenUp.sp_UPCalcTaxDataTable, "TaxIncToday", "0")
         Dim r_Channel = r_Host.Channel(Of IUnitPricingService)("UnitPricingService")
         Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) bDone = c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
             "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'", "^dbo\.sp_BoGenerateGAV @NavDate='2024-03-29 00:00:00', .*@qFundCode='F1'",
@@ -190,15 +190,15 @@ Public Class BatchAndPricingTests
     Public Sub RadarPortFolio_PerfAttrProcess_SplitsTheDaysGainOverIndexAssetClassAndStock()
         ' One holding on 29 Mar, worth 500,000 the weekday before, gained 12,000; its benchmark KLCI (return 1%) is a main
         ' index (M) whose equity sleeve FBMEQ (weight 0.6, return 1.5%) is also the sector index of sector 3 (weight 0.25).
-        GiveRows("pBoDORDAVIOPositionMstHstSelectPerfAttrData", New DsProGenBo.pBoDORDAVIOPositionMstHstSelectPerfAttrDataDataTable,
-            "HistoryDate=2024-03-29|qMasterID=M1|qStockCode=STK1|qFundCode=F1|qIndexBenchmark=KLCI|qAssetClass=EQ|qKLSESector=3|qMasterFlag=1|ValGains=12000")
+        r_Host.Give("pBoDORDAVIOPositionMstHstSelectPerfAttrData", New DsProGenBo.pBoDORDAVIOPositionMstHstSelectPerfAttrDataDataTable,
+            "HistoryDate|qMasterID|qStockCode|qFundCode|qIndexBenchmark|qAssetClass|qKLSESector|qMasterFlag|ValGains", "2024-03-29|M1|STK1|F1|KLCI|EQ|3|1|12000")
         r_Host.Give("sp_GetWeekDays", "BeginDate|NoOfDay|WeekDays", "2024-03-29|-1|2024-03-28")
-        GiveRows("BoDORDAVIOPositionMstHst", New DsProGenBo.BoDORDAVIOPositionMstHstDataTable, "HistoryDate=2024-03-28|qMasterID=M1|qMasterFlag=1|MarketValueFC=500000")
-        GiveRows("BoDORDAVIOIndexSdf", New dsSDFRateRef.BoDORDAVIOIndexSdfDataTable, "Index=KLCI|IndexFlag=M")
-        GiveRows("paaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAsset", New DsProRskPa.paaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAssetDataTable, "qIndexBenchmark=FBMEQ|Weight=0.6")
+        r_Host.Give("BoDORDAVIOPositionMstHst", New DsProGenBo.BoDORDAVIOPositionMstHstDataTable, "HistoryDate|qMasterID|qMasterFlag|MarketValueFC", "2024-03-28|M1|1|500000")
+        r_Host.Give("BoDORDAVIOIndexSdf", New dsSDFRateRef.BoDORDAVIOIndexSdfDataTable, "Index|IndexFlag", "KLCI|M")
+        r_Host.Give("paaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAsset", New DsProRskPa.paaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAssetDataTable, "qIndexBenchmark|Weight", "FBMEQ|0.6")
         r_Host.Give("aaDORDAVIOModelPortfolioSdf", "qIndexBenchmark|KLSESector", "FBMEQ|3")
         r_Host.Give("pBoDORDAVIOIndexTrnCalcIndexReturn", "Index|IndexReturn", "KLCI|0.01", "FBMEQ|0.015")
-        GiveRows("BoDORDAVIOIndexTrn", New dsSDFRateRef.BoDORDAVIOIndexTrnDataTable, "Index=FBMEQ|Weight=0.25")
+        r_Host.Give("BoDORDAVIOIndexTrn", New dsSDFRateRef.BoDORDAVIOIndexTrnDataTable, "Index|Weight", "FBMEQ|0.25")
         ' Excess over the index 12,000 - 5,000 = 7,000 = asset class 2,500 + sector 0 + stock 4,500; the 1,000,000 model
         ' book gains 10,000 on the index and 5,000 on the asset class; its sector sleeve is 150,000.
         Dim sAttr As String = "@BaseMV=500000, .*@ValGains=12000, @IndexExcess='7000', @AssetClsExcess='2500', @SectorExcess='0', @StockExcess='4500', @ModelBV=1000000, @IndexGain='10000', @AssetClsGain='5000', @SectorGain='0', @LowIndexBV='150000'"
@@ -207,22 +207,8 @@ Public Class BatchAndPricingTests
             "^dbo\.pBoDORDAVIOPositionMstHstSelectPerfAttrData @StartDate='2024-01-02 00:00:00', @EndDate='2024-03-29 00:00:00', @StockCode='%%', @FundCode='F1'",
             "^INSERT INTO \[BoDORDAVIOPortAttribution\] .*" & sAttr & ", @HistoryDate='2024-03-29 00:00:00', @qMasterID='M1'"))
         ' The holding's attribution of that day, once stored, is updated in place.
-        GiveRows("BoDORDAVIOPortAttribution", New DsProRskPa.BoDORDAVIOPortAttributionDataTable, "HistoryDate=2024-03-29|qMasterID=M1")
+        r_Host.Give("BoDORDAVIOPortAttribution", New DsProRskPa.BoDORDAVIOPortAttributionDataTable, "HistoryDate|qMasterID", "2024-03-29|M1")
         Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"), "^UPDATE \[BoDORDAVIOPortAttribution\] .*" & sAttr))
-    End Sub
-
-    ''' <summary>
-    ''' Gives the stand-in rows of v_sName for a read into r_Table: each of v_sRows is "col=value|col=value"; the other
-    ''' non-null and amount columns of r_Table get a plain value of their type.
-    ''' </summary>
-    Private Sub GiveRows(ByVal v_sName As String, ByVal r_Table As DataTable, ByVal ParamArray v_sRows() As String)
-        Dim r_Rows = v_sRows.Select(Function(r) r.Split("|"c).ToDictionary(Function(f) f.Split("="c)(0), Function(f) f.Substring(f.IndexOf("="c) + 1))).ToList()
-        Dim v_sCols = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) Not c.AllowDBNull OrElse c.DataType Is GetType(Double) OrElse c.DataType Is GetType(Decimal)).Select(Function(c) c.ColumnName).Union(r_Rows.SelectMany(Function(r) r.Keys)).ToList()
-        Dim Plain = Function(n As String) As String
-                        Dim t As Type = If(r_Table.Columns.Contains(n), r_Table.Columns(n).DataType, GetType(String))
-                        Return If(t Is GetType(String), "x", If(t Is GetType(Date), "2000-01-01", If(t Is GetType(Boolean), "False", "0")))
-                    End Function
-        r_Host.Give(v_sName, {String.Join("|", v_sCols)}.Concat(r_Rows.Select(Function(r) String.Join("|", v_sCols.Select(Function(c) If(r.ContainsKey(c), r(c), Plain(c)))))).ToArray())
     End Sub
 
     ''' <summary>C4: year length per day basis; basis 1 counts actual days to the same date a year on (Feb 28/29 to the next Feb end).</summary>

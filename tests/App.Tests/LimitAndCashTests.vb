@@ -71,12 +71,12 @@ Public Class LimitAndCashTests
     ' capital (face value plus interest) to F2, then draws the same from F1. A zero rate is passed: the
     ' withdrawal negates the caller's rate, and a rate below 0 is refused. Each leg runs; still the call
     ' answers False, for executeUpliftProcess never sets its result (nor completes its scope). The capital
-    ' legs both book CR under the credit's ID. A lookup of one column answers a given table's first column, so
-    ' FXSource leads the fund's row (the fund currency then reads "1"); nothing is stored, so the settlement
-    ' reads the placement from the row given here, and both journal lines draw the same GLKey.
+    ' legs both book CR under the credit's ID. F2 keeps USD, so the placement's cost is 100,000 MYR / 4.2 in
+    ' its currency; nothing is stored, so the settlement reads the placement from the row given here, and both
+    ' journal lines draw the same GLKey.
     <Fact>
     Public Sub Cash_ExecuteUpliftProcess_PlacesInTheTransferFund_BooksTheInterestAndBothCapitalLegs_AndAnswersFalse()
-        r_Host.Give("aaDORDAVIOFundSdf", "FXSource|qFundCode|qCPCode|FundCurrency|PaymentEntityLoc|PaymentEntityFor", "1|F2|F2|MYR|PE1|PE2", "1|F1|F1|MYR|PE1|PE2")
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|qCPCode|FundCurrency|FXSource|FundCycle|PaymentEntityLoc|PaymentEntityFor", "F2|F2|USD|1|1|PE1|PE2", "F1|F1|MYR|1|1|PE1|PE2")
         r_Host.Give("aaDORDAVIOSecuritySdf", "StockCycle|qStockCode|StockCurrency", "1|S1|MYR")
         r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28", "1|2024-01-03|2024-01-02|2023-12-29")
         r_Host.Give("fn_GetAExchgRate", "Expr1", "4.2")
@@ -90,7 +90,7 @@ Public Class LimitAndCashTests
         r_Host.Give("aaDORDAVIOProductTypeSdf", "qProductType", "CSH")
         r_Host.Give("aaDORDAVIOTranMethodSdf", "qTranMethod", "1")
         r_Host.Give("aaDORDAVIOCounterPartySdf", "qCPCode", "CP1")
-        GiveAll("BoDORDAVIOPositionTrn", New DsProGenBo.BoDORDAVIOPositionTrnDataTable, "qEventTrxID|qTrnCode|qProductType|qFundCode|qStockCode|qBankAccNo|qInvType|SettCurrency|TranProceed|SCNetProceed|AccSCNetProceed|AccProceed",
+        r_Host.Give("BoDORDAVIOPositionTrn", New DsProGenBo.BoDORDAVIOPositionTrnDataTable, "qEventTrxID|qTrnCode|qProductType|qFundCode|qStockCode|qBankAccNo|qInvType|SettCurrency|TranProceed|SCNetProceed|AccSCNetProceed|AccProceed",
                     "CSH-2400012|RP|CSH|F2|S1|B2|HFT|MYR|-23809.52|-100000|1-MYR-11|1-MYR-12")
         r_Host.Give("fn_GetSettAccGLCode", "Acc_SettBankGL|Acc_SettFXGainsGL|Acc_SettGL|Acc_SettCostGL", "1-MYR-30|1-MYR-31|1-MYR-32|1-MYR-33")
         r_Host.Give("sp_GetWeekDays", "WeekDays|BeginDate|NoOfDay", "2024-01-03|2024-01-04|-1", "2024-01-04|2024-01-03|1")
@@ -265,16 +265,6 @@ Public Class LimitAndCashTests
         r_Host.Give("aaDORDAVIOProductTypeSdf", "qProductType", "FRX")
         r_Host.Give("aaDORDAVIOCounterPartySdf", "qCPCode", "CP1")
         r_Host.Give("spGetTranValMethod", "ValMethod", "FV")
-    End Sub
-
-    ''' <summary>
-    ''' Gives v_sName the rows v_sLines (first line the column names) and, in each, the other columns r_Table
-    ''' does not allow NULL in, with a plain value of their type, so the typed table takes the rows.
-    ''' </summary>
-    Private Sub GiveAll(ByVal v_sName As String, ByVal r_Table As DataTable, ByVal ParamArray v_sLines() As String)
-        Dim r_Rest = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) Not c.AllowDBNull AndAlso Not v_sLines(0).Split("|"c).Contains(c.ColumnName)).ToArray()
-        Dim Plain = Function(c As DataColumn) If(c.DataType Is GetType(String), "-", If(c.DataType Is GetType(Date), "2024-01-02", If(c.DataType Is GetType(Boolean), "False", "0")))
-        r_Host.Give(v_sName, v_sLines.Select(Function(l, i) l & String.Concat(r_Rest.Select(Function(c) "|" & If(i = 0, c.ColumnName, Plain(c))))).ToArray())
     End Sub
 
     Private Shared Function FRXRows() As DataTable

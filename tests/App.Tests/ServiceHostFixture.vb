@@ -94,6 +94,16 @@ Public Class ServiceHostFixture
     End Sub
 
     ''' <summary>
+    ''' Gives v_sName the rows v_sLines as Give does, for a read into the typed table r_Table: each row also gets the
+    ''' other columns r_Table allows no NULL in, with a plain value of their type, so the typed table takes the rows.
+    ''' </summary>
+    Public Sub Give(ByVal v_sName As String, ByVal r_Table As DataTable, ByVal ParamArray v_sLines() As String)
+        Dim r_Rest = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) Not c.AllowDBNull AndAlso Not v_sLines(0).Split("|"c).Contains(c.ColumnName)).ToArray()
+        Dim Plain = Function(c As DataColumn) If(c.DataType Is GetType(String), "-", If(c.DataType Is GetType(Date), "2024-01-02", If(c.DataType Is GetType(Boolean), "False", "0")))
+        Give(v_sName, v_sLines.Select(Function(l, i) l & String.Concat(r_Rest.Select(Function(c) "|" & If(i = 0, c.ColumnName, Plain(c))))).ToArray())
+    End Sub
+
+    ''' <summary>
     ''' Calls the member v_sName of r_Type, private ones too, on r_Target (Nothing for a Shared one) with
     ''' v_Args, throwing what it throws; ByRef results are left in v_Args.
     ''' </summary>
