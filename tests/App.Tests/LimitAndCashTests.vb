@@ -76,7 +76,7 @@ Public Class LimitAndCashTests
     ' journal lines draw the same GLKey.
     <Fact>
     Public Sub Cash_ExecuteUpliftProcess_PlacesInTheTransferFund_BooksTheInterestAndBothCapitalLegs_AndAnswersFalse()
-        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|qCPCode|FundCurrency|FXSource|FundCycle|PaymentEntityLoc|PaymentEntityFor", "F2|F2|USD|1|1|PE1|PE2", "F1|F1|MYR|1|1|PE1|PE2")
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|qCPCode|FundCurrency|FXSource|FundCycle|ExchangeGnLFlag|PaymentEntityLoc|PaymentEntityFor", "F2|F2|USD|1|1|0|PE1|PE2", "F1|F1|MYR|1|1|0|PE1|PE2")
         r_Host.Give("aaDORDAVIOSecuritySdf", "StockCycle|qStockCode|StockCurrency", "1|S1|MYR")
         r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28", "1|2024-01-03|2024-01-02|2023-12-29")
         r_Host.Give("fn_GetAExchgRate", "Expr1", "4.2")
