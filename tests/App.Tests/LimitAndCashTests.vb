@@ -249,15 +249,14 @@ Public Class LimitAndCashTests
     ''' <summary>
     ''' What booking an FX deal of fund F1 (MYR, cycle 0) with CP1 reads: run numbers, the deal's security, the
     ''' custodian of the settle currency's country, investment type, GL codes, valuation method and the codes
-    ''' the transaction is checked against. A lookup of one column answers a given table's first one, so
-    ''' FundCycle leads the fund's row (the fund currency then reads "0": an FX deal's amounts stay the same).
+    ''' the transaction is checked against.
     ''' </summary>
     Private Sub GiveFRXBooking()
         GiveRunNumbers()
         r_Host.Give("aaDORDAVIOSecuritySdf", "qStockCode|StockCycle", "CUR*MYR*USD*CP1|0")
         r_Host.Give("aaDORDAVIOCurrencySdf", "qCountryID|qCurrencyCode", "MY|MYR", "US|USD")
         r_Host.Give("aaDORDAVIOCustodianSdf", "qCPCode|qFundCode|qCountryID", "CUST1|F1|MY")
-        r_Host.Give("aaDORDAVIOFundSdf", "FundCycle|qFundCode|FundCurrency|PaymentEntityLoc|PaymentEntityFor", "0|F1|MYR|PE1|PE2")
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|FundCycle|FundCurrency|PaymentEntityLoc|PaymentEntityFor", "F1|0|MYR|PE1|PE2")
         r_Host.Give("spGetTranInvType", "qInvType", "HFT")
         r_Host.Give("fn_GetTrnAccGLCode", "qAssestAccType|Acc_TranSCControl|Acc_TranSCNetProceed|Acc_TranProceed|Acc_TranCapital|Acc_TranTI|Acc_TranGain|Acc_TranAmortAccre|Acc_TranPreAcq|Acc_TranExpenses|Acc_TranFXGnL|Acc_TranDbCust|Acc_TranCrCust",
                     "CSH|1-MYR-10|1-MYR-11|1-USD-12|1-USD-13|1-MYR-14|1-MYR-15|1-MYR-16|1-MYR-17|1-MYR-18|1-MYR-19|1-MYR-20|1-MYR-21")
