@@ -120,25 +120,41 @@ Public Class BatchAndPricingTests
 
     ' D1
     <Fact>
-    Public Sub UnitPricing_ProcessUnitPricing_PricesTheFundsGAV_LeavesADormantFundUnpriced()
+    Public Sub UnitPricing_ProcessUnitPricing_WritesTheDaysNAVAndUnitPrice_LeavesADormantFundUnpriced()
         Dim sMesg As String = "", sErr As String = ""
         Dim bDone As Boolean
         r_Host.Give("_Setting", "S_Name|S_Value", "UPSplitFeeCheckDate|01-Jan-2020")
-        ' The stand-in answers every column it is given whatever a read selects, so the fund's one-column reads (Inactive,
-        ' FundCurrency, UPMultiClassType, EndInitOffPeriod) all take the first one: "0" serves all but the date, where
-        ' the pricing stops, after its GAV, fee and tax steps.
-        r_Host.Give("aaDORDAVIOFundSdf", "Value|qFundCode", "0|F1")
-        r_Host.Give("sp_BoGenerateGAV", New DsProGenUp.sp_BoGenerateGAVDataTable, "EQT_MVFC|TOT_MVFC|CF_CashC|CF_Total|UP_GAV", "1000000|1000000|50000|50000|1050000")
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|Inactive|FundCurrency|UPMultiClassType|EndInitOffPeriod", "F1|False|MYR|0|2024-01-31")
+        ' A procedure answers every column of its typed table: the amounts given, 0 for the others.
+        Dim Answer = Function(r_Table As DataTable, v_sCols As String, v_sVals As String) As String()
+                         Dim v_sGiven = v_sCols.Split("|"c), v_sVal = v_sVals.Split("|"c)
+                         Dim r_Cols = r_Table.Columns.Cast(Of DataColumn).Where(Function(c) v_sGiven.Contains(c.ColumnName) OrElse c.DataType IsNot GetType(String)).ToArray()
+                         Return {String.Join("|", r_Cols.Select(Function(c) c.ColumnName)),
+                                 String.Join("|", r_Cols.Select(Function(c) If(v_sGiven.Contains(c.ColumnName), v_sVal(Array.IndexOf(v_sGiven, c.ColumnName)), "0")))}
+                     End Function
+        r_Host.Give("sp_BoGenerateGAV", Answer(New DsProGenUp.sp_BoGenerateGAVDataTable, "qFundCode|EQT_MVFC|TOT_MVFC|CF_CashC|CF_Total|UP_GAV", "F1|1000000|1000000|50000|50000|1050000"))
+        r_Host.Give("sp_GenerateUPFee", Answer(New DsProGenUp.sp_GenerateUPFeeDataTable, "ManagementFee", "-43.15"))
+        r_Host.Give("sp_UPCalcTax", Answer(New DsProGenUp.sp_UPCalcTaxDataTable, "TaxIncToday", "0"))
         r_Host.Give("BoDORDAVIODailyTrialBalanceMst", "TotDistri", "0")
-        r_Host.Give("sp_UPCalcTax", New DsProGenUp.sp_UPCalcTaxDataTable, "TaxIncToday", "0")
+        ' Yesterday's closed pricing gives the settings (method B: the price is on the units brought forward) and 1,000,000
+        ' units at 1; the last financial year's price is looked for on the end of the initial offer and the weekday before.
+        r_Host.Give("pBoAAAUPricingTrnSelectLstValDate", "LstValDate", "2024-03-28")
+        r_Host.Give("BoAAAUPricingTrn", New DsProGenUp.BoAAAUPricingTrnDataTable, "qValDate|qFundCode|ValPrice|NAV|TotalUnits|CloseFlag|UPMethod|UnitRatio|Frequency|UnitCreationMethod|" &
+                    "MngFeeRate|TrusteeFeeRate|CustodianFeeRate|BrokerageFeeRate|OthCharges1Rate|LicenseFeeRate|BenchmarkIndex|FeeCalcMethod|TaxCalcMethod|RebateMethod|" &
+                    "PerfFeeCalcMethod|DistriStatus|CrCnFXGainInClass|PubPriceRnding|PublishPriceRoundOption|RefFundCode|qCurrencyCode|OvrHWMDate",
+                    "2024-03-28|F1|1|1000000|1000000|T|1|1|1|B|1.5|0|0|0|0|0|0|0|0|0|N/A|N/A|No|4|Nearest|F1|MYR|3000-01-01")
+        r_Host.Give("sp_GetFinYearEnd", "YearEnd", "2024-12-31")
+        r_Host.Give("sp_GetWeekDays", "BeginDate|NoOfDay|WeekDays", "2024-01-31|-1|2024-01-30")
         Dim r_Channel = r_Host.Channel(Of IUnitPricingService)("UnitPricingService")
+        ' GAV 1,050,000 less the manager's fee 43.15 is the NAV, 1.04995685 a unit, bought and sold at 1.0500.
         Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) bDone = c.ProcessUnitPricing("F1", "29-Mar-2024", sMesg, sErr, False, False),
-            "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'", "^dbo\.sp_BoGenerateGAV @NavDate='2024-03-29 00:00:00', .*@qFundCode='F1'",
-            "^dbo\.sp_GenerateUPFee @PFundCode='F1', @ValDate='2024-03-29 00:00:00', .*@PGAV=1050000, ", "^dbo\.sp_UPCalcTax @FundCode='F1'",
-            "^SELECT EndInitOffPeriod FROM aaDORDAVIOFundSdf"))
+            "FROM\s+_Setting .*@S_Name='UPSplitFeeCheckDate'", "^dbo\.sp_BoGenerateGAV @NavDate='2024-03-29 00:00:00', @NavDate2='2024-03-28 00:00:00', .*@qFundCode='F1'",
+            "^dbo\.sp_GenerateUPFee @PFundCode='F1', @ValDate='2024-03-29 00:00:00', @LstValDate='2024-03-28 00:00:00', @PGAV=1050000, @PBFNAV=1000000, .*@PManagerFeeRate='1\.5', .*@TotalUnits=1000000, ",
+            "^INSERT INTO \[BoAAAUPricingTrn\] .* @qValDate='2024-03-29 00:00:00', @qFundCode='F1', @LastValDate='2024-03-28 00:00:00', .*@BuyPrice=1\.05000000, @SellPrice=1\.05000000, @ValPrice=1\.049956850000, @ValPriceBF=1\.000000000000, " &
+            ".*@TotalUnits=1000000, .*@GAV=1050000, @GAVx=1050000, @NAV=1049956\.85, .*@MngFee=-43\.15, .*@CloseFlag='N', .*@CalcFlag=True, "))
         Assert.True(bDone)
-        Assert.Equal("Successful - F1 - Using Default Unit Pricing Setting - Warning, Last Unit Pricing Tran not found, Brought Foward value will be set to 0", sMesg)
-        Assert.Equal("Fail - F1 - Conversion from string ""0"" to type 'Date' is not valid.", sErr)
+        Assert.Equal("Successful - F1 - Using Last Unit Pricing Setting", sMesg)
+        Assert.Equal("", sErr)
         ' A dormant fund is not priced at all.
         r_Host.Give("aaDORDAVIORptAttributeSdf", "Value|qRptAttGrp|qFundCode|Attribute", "True|FUND|F1|Dormant")
         Dim iFrom As Integer = r_Host.Sql.Statements.Length
