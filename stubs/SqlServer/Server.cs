@@ -292,7 +292,7 @@ namespace SqlServer
             }
             string[] columns = rows == null ? new[] { "" } : rows.Columns;
             string[] listed = rows == null ? null : Listed(text);
-            int[] picked = listed == null ? null : listed.Select(n => Array.FindIndex(rows.Columns, c => string.Equals(c, n, StringComparison.OrdinalIgnoreCase))).ToArray();
+            int[] picked = listed == null ? null : listed.Select(rows.IndexOf).ToArray();
             if (picked != null)
             {
                 columns = listed;
@@ -376,6 +376,12 @@ namespace SqlServer
         {
             public string[] Columns;
             public readonly List<string[]> Data = new List<string[]>();
+
+            // The position of the column of that name, case aside; -1 if there is none.
+            public int IndexOf(string name)
+            {
+                return Array.FindIndex(Columns, c => string.Equals(c, name, StringComparison.OrdinalIgnoreCase));
+            }
         }
 
         // The rows given under a name (null if none): a blank line is skipped, an empty field is NULL.
@@ -412,7 +418,7 @@ namespace SqlServer
                 bool match = true;
                 foreach (KeyValuePair<string, object> condition in conditions)
                 {
-                    int i = Array.FindIndex(rows.Columns, c => string.Equals(c, condition.Key, StringComparison.OrdinalIgnoreCase));
+                    int i = rows.IndexOf(condition.Key);
                     if (i >= 0 && !Same(condition.Value, row[i])) match = false;
                 }
                 if (match) matching.Add(row);
@@ -547,7 +553,7 @@ namespace SqlServer
                     continue;
                 }
                 reply.Write(p.TypeInfo, 0, p.TypeInfo.Length);
-                int column = rows == null ? -1 : Array.FindIndex(rows.Columns, c => string.Equals(c, p.Name.TrimStart('@'), StringComparison.OrdinalIgnoreCase));
+                int column = rows == null ? -1 : rows.IndexOf(p.Name.TrimStart('@'));
                 byte[] value = Value(p.TypeInfo, column >= 0 && matching.Count > 0 ? matching[0][column] : null);
                 reply.Write(value, 0, value.Length);
             }
