@@ -958,6 +958,16 @@ Partial Public Class dsSDFGeneral
     Partial Public Class FoDORDAVIOQuotationTrnDataTable
         Inherits Global.System.Data.TypedTableBase(Of FoDORDAVIOQuotationTrnRow)
 
+        Private columnqQuotationID As Global.System.Data.DataColumn
+
+        Private columnqStockCode As Global.System.Data.DataColumn
+
+        Private columnqProductType As Global.System.Data.DataColumn
+
+        Private columnqCPCode As Global.System.Data.DataColumn
+
+        Private columnTradeDate As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -1010,11 +1020,26 @@ Partial Public Class dsSDFGeneral
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnqQuotationID = MyBase.Columns("qQuotationID")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnqProductType = MyBase.Columns("qProductType")
+            Me.columnqCPCode = MyBase.Columns("qCPCode")
+            Me.columnTradeDate = MyBase.Columns("TradeDate")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnqQuotationID = New Global.System.Data.DataColumn("qQuotationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqQuotationID)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqProductType)
+            Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCPCode)
+            Me.columnTradeDate = New Global.System.Data.DataColumn("TradeDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTradeDate)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3318,6 +3343,8 @@ Partial Public Class dsSDFGeneral
     Partial Public Class _RptWidgetUserDataTable
         Inherits Global.System.Data.TypedTableBase(Of _RptWidgetUserRow)
 
+        Private columnUserID As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -3370,11 +3397,14 @@ Partial Public Class dsSDFGeneral
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnUserID = MyBase.Columns("UserID")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5083,6 +5113,10 @@ Partial Public Class dsSDFGeneral
     Partial Public Class aaDORDAVIOMngExtMapCashCPPdfDataTable
         Inherits Global.System.Data.TypedTableBase(Of aaDORDAVIOMngExtMapCashCPPdfRow)
 
+        Private columnExtMgrCPCode As Global.System.Data.DataColumn
+
+        Private columnStockCode As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -5135,11 +5169,17 @@ Partial Public Class dsSDFGeneral
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnExtMgrCPCode = MyBase.Columns("ExtMgrCPCode")
+            Me.columnStockCode = MyBase.Columns("StockCode")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnExtMgrCPCode = New Global.System.Data.DataColumn("ExtMgrCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtMgrCPCode)
+            Me.columnStockCode = New Global.System.Data.DataColumn("StockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockCode)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
