@@ -3581,8 +3581,6 @@ Partial Public Class dsSDFCompliance
     Partial Public Class _VetoStockDataTable
         Inherits Global.System.Data.TypedTableBase(Of _VetoStockRow)
         
-        Private columnqStockCode As Global.System.Data.DataColumn
-        
         Private columnVeto As Global.System.Data.DataColumn
         
         Private columnVS_StockCode As Global.System.Data.DataColumn
@@ -3660,7 +3658,6 @@ Partial Public Class dsSDFCompliance
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnqStockCode = MyBase.Columns("qStockCode")
             Me.columnVeto = MyBase.Columns("Veto")
             Me.columnVS_StockCode = MyBase.Columns("VS_StockCode")
             Me.columnKeyInDate = MyBase.Columns("KeyInDate")
@@ -3670,8 +3667,6 @@ Partial Public Class dsSDFCompliance
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqStockCode)
             Me.columnVeto = New Global.System.Data.DataColumn("Veto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVeto)
             Me.columnVS_StockCode = New Global.System.Data.DataColumn("VS_StockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
