@@ -1274,6 +1274,8 @@ Partial Public Class DSProLonBo
     Partial Public Class BoLonBorrowerSdfDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoLonBorrowerSdfRow)
 
+        Private columnqBorrowerCode As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -1311,6 +1313,14 @@ Partial Public Class DSProLonBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qBorrowerCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqBorrowerCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoLonBorrowerSdfDataTable = CType(MyBase.Clone,BoLonBorrowerSdfDataTable)
             cln.InitVars
@@ -1326,11 +1336,14 @@ Partial Public Class DSProLonBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnqBorrowerCode = MyBase.Columns("qBorrowerCode")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnqBorrowerCode = New Global.System.Data.DataColumn("qBorrowerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBorrowerCode)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1431,6 +1444,32 @@ Partial Public Class DSProLonBo
     Partial Public Class BoLonApplicationSdfDataTable
         Inherits Global.System.Data.TypedTableBase(Of BoLonApplicationSdfRow)
 
+        Private columnqLoanAccCode As Global.System.Data.DataColumn
+
+        Private columnAppDate As Global.System.Data.DataColumn
+
+        Private columnqClientBankAcc As Global.System.Data.DataColumn
+
+        Private columnqBorrowerCode As Global.System.Data.DataColumn
+
+        Private columnqCountryCal As Global.System.Data.DataColumn
+
+        Private columnCollateralFlag As Global.System.Data.DataColumn
+
+        Private columnqSecAgentCode As Global.System.Data.DataColumn
+
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+
+        Private columnAccPolicy As Global.System.Data.DataColumn
+
+        Private columnHoldingBasis As Global.System.Data.DataColumn
+
+        Private columnRndOption As Global.System.Data.DataColumn
+
+        Private columnRndDecPoint As Global.System.Data.DataColumn
+
+        Private columnStatus As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -1468,6 +1507,110 @@ Partial Public Class DSProLonBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qLoanAccCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqLoanAccCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AppDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAppDate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qClientBankAccColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqClientBankAcc
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qBorrowerCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqBorrowerCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qCountryCalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqCountryCal
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property CollateralFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCollateralFlag
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qSecAgentCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqSecAgentCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qCurrencyCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqCurrencyCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AccPolicyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccPolicy
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property HoldingBasisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHoldingBasis
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RndOptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRndOption
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RndDecPointColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRndDecPoint
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoLonApplicationSdfDataTable = CType(MyBase.Clone,BoLonApplicationSdfDataTable)
             cln.InitVars
@@ -1483,11 +1626,50 @@ Partial Public Class DSProLonBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnqLoanAccCode = MyBase.Columns("qLoanAccCode")
+            Me.columnAppDate = MyBase.Columns("AppDate")
+            Me.columnqClientBankAcc = MyBase.Columns("qClientBankAcc")
+            Me.columnqBorrowerCode = MyBase.Columns("qBorrowerCode")
+            Me.columnqCountryCal = MyBase.Columns("qCountryCal")
+            Me.columnCollateralFlag = MyBase.Columns("CollateralFlag")
+            Me.columnqSecAgentCode = MyBase.Columns("qSecAgentCode")
+            Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+            Me.columnAccPolicy = MyBase.Columns("AccPolicy")
+            Me.columnHoldingBasis = MyBase.Columns("HoldingBasis")
+            Me.columnRndOption = MyBase.Columns("RndOption")
+            Me.columnRndDecPoint = MyBase.Columns("RndDecPoint")
+            Me.columnStatus = MyBase.Columns("Status")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnqLoanAccCode = New Global.System.Data.DataColumn("qLoanAccCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqLoanAccCode)
+            Me.columnAppDate = New Global.System.Data.DataColumn("AppDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAppDate)
+            Me.columnqClientBankAcc = New Global.System.Data.DataColumn("qClientBankAcc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqClientBankAcc)
+            Me.columnqBorrowerCode = New Global.System.Data.DataColumn("qBorrowerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBorrowerCode)
+            Me.columnqCountryCal = New Global.System.Data.DataColumn("qCountryCal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCountryCal)
+            Me.columnCollateralFlag = New Global.System.Data.DataColumn("CollateralFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCollateralFlag)
+            Me.columnqSecAgentCode = New Global.System.Data.DataColumn("qSecAgentCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqSecAgentCode)
+            Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyCode)
+            Me.columnAccPolicy = New Global.System.Data.DataColumn("AccPolicy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccPolicy)
+            Me.columnHoldingBasis = New Global.System.Data.DataColumn("HoldingBasis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHoldingBasis)
+            Me.columnRndOption = New Global.System.Data.DataColumn("RndOption", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRndOption)
+            Me.columnRndDecPoint = New Global.System.Data.DataColumn("RndDecPoint", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRndDecPoint)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
