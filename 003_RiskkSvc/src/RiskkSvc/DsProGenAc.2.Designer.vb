@@ -2349,6 +2349,24 @@ Partial Public Class DsProGenAc
         
         Private columnCashPool As Global.System.Data.DataColumn
         
+        Private columnPool2 As Global.System.Data.DataColumn
+        
+        Private columnPool3 As Global.System.Data.DataColumn
+        
+        Private columnPool4 As Global.System.Data.DataColumn
+        
+        Private columnPool5 As Global.System.Data.DataColumn
+        
+        Private columnPool6 As Global.System.Data.DataColumn
+        
+        Private columnPool7 As Global.System.Data.DataColumn
+        
+        Private columnPool8 As Global.System.Data.DataColumn
+        
+        Private columnPool9 As Global.System.Data.DataColumn
+        
+        Private columnPool10 As Global.System.Data.DataColumn
+        
         Private columnExtraPool As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2455,6 +2473,15 @@ Partial Public Class DsProGenAc
             Me.columnValueDate = MyBase.Columns("ValueDate")
             Me.columnqPoolID = MyBase.Columns("qPoolID")
             Me.columnCashPool = MyBase.Columns("CashPool")
+            Me.columnPool2 = MyBase.Columns("Pool2")
+            Me.columnPool3 = MyBase.Columns("Pool3")
+            Me.columnPool4 = MyBase.Columns("Pool4")
+            Me.columnPool5 = MyBase.Columns("Pool5")
+            Me.columnPool6 = MyBase.Columns("Pool6")
+            Me.columnPool7 = MyBase.Columns("Pool7")
+            Me.columnPool8 = MyBase.Columns("Pool8")
+            Me.columnPool9 = MyBase.Columns("Pool9")
+            Me.columnPool10 = MyBase.Columns("Pool10")
             Me.columnExtraPool = MyBase.Columns("ExtraPool")
         End Sub
         
@@ -2465,8 +2492,26 @@ Partial Public Class DsProGenAc
             MyBase.Columns.Add(Me.columnValueDate)
             Me.columnqPoolID = New Global.System.Data.DataColumn("qPoolID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqPoolID)
-            Me.columnCashPool = New Global.System.Data.DataColumn("CashPool", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCashPool = New Global.System.Data.DataColumn("CashPool", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCashPool)
+            Me.columnPool2 = New Global.System.Data.DataColumn("Pool2", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool2)
+            Me.columnPool3 = New Global.System.Data.DataColumn("Pool3", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool3)
+            Me.columnPool4 = New Global.System.Data.DataColumn("Pool4", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool4)
+            Me.columnPool5 = New Global.System.Data.DataColumn("Pool5", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool5)
+            Me.columnPool6 = New Global.System.Data.DataColumn("Pool6", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool6)
+            Me.columnPool7 = New Global.System.Data.DataColumn("Pool7", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool7)
+            Me.columnPool8 = New Global.System.Data.DataColumn("Pool8", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool8)
+            Me.columnPool9 = New Global.System.Data.DataColumn("Pool9", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool9)
+            Me.columnPool10 = New Global.System.Data.DataColumn("Pool10", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPool10)
             Me.columnExtraPool = New Global.System.Data.DataColumn("ExtraPool", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExtraPool)
         End Sub
@@ -2538,10 +2583,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CashPool() As Integer
+        Public Property CashPool() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAACPoolPriceSdf.CashPoolColumn),Integer)
+                    Return CType(Me(Me.tableBoAAAACPoolPriceSdf.CashPoolColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CashPool' in table 'BoAAAACPoolPriceSdf' is DBNull.", e)
                 End Try

@@ -2023,6 +2023,7 @@ Partial Public Class dsSDFGeneral
             MyBase.Columns.Add(Me.columnReportType)
             Me.columnMsgId = New Global.System.Data.DataColumn("MsgId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMsgId)
+            Me.columnMsgId.DefaultValue = CType("",String)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -1,0 +1,73 @@
+Imports System.IO
+
+''' <summary>
+''' The typed DataSets mended for issue 32, one job for each: the pool prices of every pool, a check
+''' procedure called with the parameters it takes, the e-mail log of each mail sent, and a year's
+''' holidays up to its last day. Each checks the statement the SQL Server stand-in received.
+''' </summary>
+<Collection("Service")>
+Public Class DataSetFixTests
+    Private ReadOnly r_Host As ServiceHostFixture
+
+    Public Sub New(ByVal r_Fixture As ServiceHostFixture)
+        r_Host = r_Fixture
+        r_Host.Sql.ClearRows()
+    End Sub
+
+    ' Pool P1 of two pools prices CashPool 1.0234 and Pool2 0.9876; the unused Pool3..Pool10 get 1.
+    ' Fund UF1 has no pricing row for the day. The pool data rows carry no Pools column: the stand-in
+    ' would take the job's '%%' for a plain value and match none.
+    <Fact>
+    Public Sub AssetClassPricing_ProcessMACPricing_WritesThePriceOfEachPool()
+        r_Host.Give("sp_GetWorkDay", "WorkDay", "2026-12-16")
+        r_Host.Give("sp_CalcACPoolPrice", "Pools|PoolPrice", "CashPool|1.0234", "Pool2|0.9876")
+        r_Host.Give("pBoAAAACPoolDataTrnSelectByDateNPools", "qPoolID|qFundCode|PoolRatio", "P1|UF1|1")
+        Dim bOK As Boolean
+        Dim v_sMesg As String = ""
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAssetClassPricingService)("AssetClassPricingService"), Sub(c) bOK = c.ProcessMACPricing("UF1", #12/17/2026#, 2, v_sMesg, "P1"),
+            "^INSERT INTO \[BoAAAACPoolPriceSdf\] \(\[ValueDate\], \[qPoolID\], \[CashPool\], \[Pool2\], .*\[Pool10\], \[ExtraPool\]\) VALUES \(.*\) @ValueDate='2026-12-17 00:00:00', @qPoolID='P1', @CashPool=1\.0234, @Pool2=0\.9876, @Pool3=1, .*@Pool10=1, @ExtraPool=''$"))
+        Assert.True(bOK)
+        Assert.Contains("UF1 - No record found!", v_sMesg)
+    End Sub
+
+    <Fact>
+    Public Sub SODEOD_CheckTranMV_SendsTheUserTheExceptionFlagAndTheQueue()
+        r_Host.Give("sp_GetTranMVCheck", "qFundCode|qStockCode|MarketValue", "FUNDA|STK1|1500000")
+        Dim r_DT As DsProRskMo.sp_GetTranMVCheckDataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFSODEODService)("SDFSODEODService"), Sub(c) r_DT = c.CheckTranMV(#12/17/2026#),
+            "^dbo\.sp_GetTranMVCheck @AccDate='2026-12-17 00:00:00', @UserID='tester', @AddExc=0, @QueueNo=''$"))
+        Assert.Equal("FUNDA", Assert.Single(r_DT.Rows.Cast(Of DataRow)())("qFundCode"))
+    End Sub
+
+    ' Two transactions of one temporary ID: each gets its receipt mailed over SMTP and its row in the
+    ' e-mail log, sent ("S") with an empty message ID.
+    <Fact>
+    Public Sub General_EmailNoticeNreceipt_MailsAndLogsEachTransaction()
+        Dim v_sFolder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim r_Mail As New MailServer.Server(0, v_sFolder)
+        Directory.CreateDirectory(v_sFolder)
+        File.WriteAllText(Path.Combine(v_sFolder, "crAccReceipt.rpt"), "report")
+        r_Host.Give("FoDORDAVIOTransactionTrn", "qTempTrnID|qFundCode|FundDesc|Email|AgentName|qAgentCode|AgentEmail",
+            "T1|FUNDA|Fund A|inv1@client.my|Agent One|AG1|ag1@agent.my", "T1|FUNDB|Fund B|inv2@client.my|Agent One|AG1|ag1@agent.my")
+        r_Host.Give("_Setting", "S_Name|S_Value", "CrystalReportPath|" & v_sFolder & Path.DirectorySeparatorChar)
+        r_Mail.Start()
+        r_Host.Give("_EmailSetting", "settleID|EmailSubject|EmailAddress|EmailCc|EmailLine1|EmailLine2|EmailLine3|EmailLine4|EmailLine5|EmailHost|EmailUser|EmailPassword|EmailPort",
+            "WPAY|Receipt|ops@fund.my|N/A|Dear {Agent}|{qFundCode} receipt attached|-|-|-|127.0.0.1|ops|-|" & r_Mail.Port)
+        Try
+            Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFGeneralService)("SDFGeneralService"), Sub(c) c.EmailNoticeNreceipt("T1"),
+                "^INSERT INTO _EmailNotification .* @EmailTo='inv1@client\.my', .*@Status='S', .*@MsgId='', @StatusReason='', @ReportType='Receipt', @FundCode='FUNDA'$",
+                "^INSERT INTO _EmailNotification .* @EmailTo='inv2@client\.my', .*@Status='S', .*@MsgId='', @StatusReason='', @ReportType='Receipt', @FundCode='FUNDB'$"))
+        Finally
+            r_Mail.Stop()
+            Directory.Delete(v_sFolder, True)
+        End Try
+        Assert.Equal({"inv1@client.my", "inv2@client.my"}, r_Mail.Messages.Select(Function(m) m.Message.To.ToString()))
+    End Sub
+
+    ' The stand-in evaluates no range condition: the statement's range is what counts.
+    <Fact>
+    Public Sub Common_GetHoliday_AsksForTheYearUpToThe31stOfDecember()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFCommonService)("SDFCommonService"), Sub(c) c.GetHoliday("MY", "KL", 2026),
+            "FROM\s+aaDORDAVIOHolidaySdf\s+WHERE\s+\(qCountryID = @qCountryID\) AND \(qStateID = @qStateID\) AND \(HolidayDate >= @StartDate\) AND \(HolidayDate <= @EndDate\) @qCountryID='MY', @qStateID='KL', @StartDate='2026-01-01 00:00:00', @EndDate='2026-12-31 00:00:00'$"))
+    End Sub
+End Class
