@@ -142,45 +142,45 @@ Namespace RiskkSvc.DsProCshFoTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qCshTrnID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCshTrnID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [FoCshPositionTrn] ([FaceValue], [CustodianCode], [qCshTrnID], [ValueDate], [qStockCode], [ExchgRateSF], [SettCurrency], [OmgeoFlag], [FoCshAccruedValuation], [KeyInDate], [CustodianFee], [DealerKeyInDate], [TradeDate], [qTranMethod], [LiquidityProceed], [MaturityDate], [Proceed], [Tenor], [KeyInBy], [PayDate], [Rate], [InterestRM], [MaturityPrinciple], [qOrderBreachID], [qFundCode], [SourceBankAccNo], [Remarks], [DealerKeyInBy], [RolloverFlag], [Uploaded], [qCshType], [FIDealer], [qCPCode], [Cost], [SettleGroup], [qTrnCode], [ErrDesc]) VALUES (@FaceValue, @CustodianCode, @qCshTrnID, @ValueDate, @qStockCode, @ExchgRateSF, @SettCurrency, @OmgeoFlag, @FoCshAccruedValuation, @KeyInDate, @CustodianFee, @DealerKeyInDate, @TradeDate, @qTranMethod, @LiquidityProceed, @MaturityDate, @Proceed, @Tenor, @KeyInBy, @PayDate, @Rate, @InterestRM, @MaturityPrinciple, @qOrderBreachID, @qFundCode, @SourceBankAccNo, @Remarks, @DealerKeyInBy, @RolloverFlag, @Uploaded, @qCshType, @FIDealer, @qCPCode, @Cost, @SettleGroup, @qTrnCode, @ErrDesc)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [FoCshPositionTrn] ([qCshTrnID], [SettleGroup], [qStockCode], [qTrnCode], [qTranMethod], [qFundCode], [Rate], [MaturityPrinciple], [FaceValue], [Cost], [SettCurrency], [LiquidityProceed], [Proceed], [TradeDate], [ValueDate], [PayDate], [MaturityDate], [qCshType], [qCPCode], [SourceBankAccNo], [ExchgRateSF], [CustodianCode], [CustodianFee], [Uploaded], [OmgeoFlag], [ErrDesc], [qOrderBreachID], [RolloverFlag], [Tenor], [FIDealer], [InterestRM], [Remarks], [FoCshAccruedValuation], [DealerKeyInDate], [DealerKeyInBy], [KeyInDate], [KeyInBy]) VALUES (@qCshTrnID, @SettleGroup, @qStockCode, @qTrnCode, @qTranMethod, @qFundCode, @Rate, @MaturityPrinciple, @FaceValue, @Cost, @SettCurrency, @LiquidityProceed, @Proceed, @TradeDate, @ValueDate, @PayDate, @MaturityDate, @qCshType, @qCPCode, @SourceBankAccNo, @ExchgRateSF, @CustodianCode, @CustodianFee, @Uploaded, @OmgeoFlag, @ErrDesc, @qOrderBreachID, @RolloverFlag, @Tenor, @FIDealer, @InterestRM, @Remarks, @FoCshAccruedValuation, @DealerKeyInDate, @DealerKeyInBy, @KeyInDate, @KeyInBy)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FaceValue", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FaceValue", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CustodianCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CustodianCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCshTrnID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCshTrnID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValueDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ValueDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qStockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qStockCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExchgRateSF", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ExchgRateSF", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SettCurrency", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SettCurrency", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OmgeoFlag", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OmgeoFlag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FoCshAccruedValuation", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FoCshAccruedValuation", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CustodianFee", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CustodianFee", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DealerKeyInDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DealerKeyInDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qTranMethod", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qTranMethod", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LiquidityProceed", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LiquidityProceed", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MaturityDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MaturityDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Proceed", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Proceed", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Tenor", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tenor", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PayDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PayDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Rate", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Rate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@InterestRM", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "InterestRM", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MaturityPrinciple", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MaturityPrinciple", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qOrderBreachID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qOrderBreachID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SourceBankAccNo", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SourceBankAccNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Remarks", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Remarks", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DealerKeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DealerKeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RolloverFlag", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RolloverFlag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Uploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Uploaded", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCshType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCshType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FIDealer", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FIDealer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCPCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCPCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cost", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Cost", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SettleGroup", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SettleGroup", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qStockCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qStockCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qTrnCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qTrnCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qTranMethod", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qTranMethod", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Rate", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Rate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MaturityPrinciple", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MaturityPrinciple", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FaceValue", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FaceValue", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Cost", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Cost", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SettCurrency", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SettCurrency", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LiquidityProceed", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LiquidityProceed", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Proceed", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Proceed", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TradeDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TradeDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValueDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ValueDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PayDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PayDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MaturityDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MaturityDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCshType", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCshType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qCPCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCPCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SourceBankAccNo", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SourceBankAccNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ExchgRateSF", Global.System.Data.SqlDbType.Float, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ExchgRateSF", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CustodianCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CustodianCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CustodianFee", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CustodianFee", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Uploaded", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Uploaded", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OmgeoFlag", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OmgeoFlag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ErrDesc", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ErrDesc", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qOrderBreachID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qOrderBreachID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RolloverFlag", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RolloverFlag", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Tenor", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tenor", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FIDealer", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FIDealer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@InterestRM", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "InterestRM", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Remarks", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Remarks", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FoCshAccruedValuation", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "FoCshAccruedValuation", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DealerKeyInDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DealerKeyInDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DealerKeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DealerKeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [FoCshPositionTrn] SET [FaceValue] = @FaceValue, [CustodianCode] = @CustodianCode, [qCshTrnID] = @qCshTrnID, [ValueDate] = @ValueDate, [qStockCode] = @qStockCode, [ExchgRateSF] = @ExchgRateSF, [SettCurrency] = @SettCurrency, [OmgeoFlag] = @OmgeoFlag, [FoCshAccruedValuation] = @FoCshAccruedValuation, [KeyInDate] = @KeyInDate, [CustodianFee] = @CustodianFee, [DealerKeyInDate] = @DealerKeyInDate, [TradeDate] = @TradeDate, [qTranMethod] = @qTranMethod, [LiquidityProceed] = @LiquidityProceed, [MaturityDate] = @MaturityDate, [Proceed] = @Proceed, [Tenor] = @Tenor, [KeyInBy] = @KeyInBy, [PayDate] = @PayDate, [Rate] = @Rate, [InterestRM] = @InterestRM, [MaturityPrinciple] = @MaturityPrinciple, [qOrderBreachID] = @qOrderBreachID, [qFundCode] = @qFundCode, [SourceBankAccNo] = @SourceBankAccNo, [Remarks] = @Remarks, [DealerKeyInBy] = @DealerKeyInBy, [RolloverFlag] = @RolloverFlag, [Uploaded] = @Uploaded, [qCshType] = @qCshType, [FIDealer] = @FIDealer, [qCPCode] = @qCPCode, [Cost] = @Cost, [SettleGroup] = @SettleGroup, [qTrnCode] = @qTrnCode, [ErrDesc] = @ErrDesc WHERE ([qCshTrnID] = @Original_qCshTrnID)"
@@ -579,151 +579,151 @@ Namespace RiskkSvc.DsProCshFoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
-        Public Overloads Overridable Function Insert(ByVal Param1 As String, ByVal Param2 As Object, ByVal Param3 As Object, ByVal Type As String, ByVal Param5 As Integer, ByVal Param6 As Object, ByVal Param7 As Double, ByVal Param8 As Decimal, ByVal Param9 As Decimal, ByVal Param10 As Decimal, ByVal Param11 As Object, ByVal Param12 As Decimal, ByVal Param13 As Decimal, ByVal Param14 As Object, ByVal Param15 As Object, ByVal SettleDate As Date, ByVal Param17 As Object, ByVal Param18 As Object, ByVal Param19 As Object, ByVal Param20 As Object, ByVal brate As Double, ByVal Param22 As Object, ByVal Param23 As Integer, ByVal _strLimitChkResult As String, ByVal Param25 As String, ByVal Param26 As String, ByVal Param27 As Object, ByVal Param28 As Object, ByVal Param29 As Object, ByVal Param30 As Object, ByVal Param31 As Object, ByVal Param32 As Object, ByVal Param33 As Object, ByVal Param34 As Object, ByVal Param35 As Object, ByVal Param36 As Object, ByVal Param37 As Object) As Integer
-            If (Param1 Is Nothing) Then
+        Public Overloads Overridable Function Insert(ByVal qCshTrnID As String, ByVal SettleGroup As Object, ByVal qStockCode As Object, ByVal qTrnCode As String, ByVal qTranMethod As Integer, ByVal qFundCode As Object, ByVal Rate As Double, ByVal MaturityPrinciple As Decimal, ByVal FaceValue As Decimal, ByVal Cost As Decimal, ByVal SettCurrency As Object, ByVal LiquidityProceed As Decimal, ByVal Proceed As Decimal, ByVal TradeDate As Object, ByVal ValueDate As Object, ByVal PayDate As Date, ByVal MaturityDate As Object, ByVal qCshType As Object, ByVal qCPCode As Object, ByVal SourceBankAccNo As Object, ByVal ExchgRateSF As Double, ByVal CustodianCode As Object, ByVal CustodianFee As Integer, ByVal Uploaded As String, ByVal OmgeoFlag As String, ByVal ErrDesc As String, ByVal qOrderBreachID As Object, ByVal RolloverFlag As Object, ByVal Tenor As Object, ByVal FIDealer As Object, ByVal InterestRM As Object, ByVal Remarks As Object, ByVal FoCshAccruedValuation As Object, ByVal DealerKeyInDate As Object, ByVal DealerKeyInBy As Object, ByVal KeyInDate As Object, ByVal KeyInBy As Object) As Integer
+            If (qCshTrnID Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(0).Value = CType(Param1,String)
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(qCshTrnID,String)
             End If
-            If (Param2 Is Nothing) Then
+            If (SettleGroup Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(1).Value = CType(Param2,Object)
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(SettleGroup,Object)
             End If
-            If (Param3 Is Nothing) Then
+            If (qStockCode Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(2).Value = CType(Param3,Object)
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(qStockCode,Object)
             End If
-            If (Type Is Nothing) Then
+            If (qTrnCode Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(3).Value = CType(Type,String)
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(qTrnCode,String)
             End If
-            Me.Adapter.InsertCommand.Parameters(4).Value = CType(Param5,Integer)
-            If (Param6 Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(4).Value = CType(qTranMethod,Integer)
+            If (qFundCode Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(5).Value = CType(Param6,Object)
+                Me.Adapter.InsertCommand.Parameters(5).Value = CType(qFundCode,Object)
             End If
-            Me.Adapter.InsertCommand.Parameters(6).Value = CType(Param7,Double)
-            Me.Adapter.InsertCommand.Parameters(7).Value = CType(Param8,Decimal)
-            Me.Adapter.InsertCommand.Parameters(8).Value = CType(Param9,Decimal)
-            Me.Adapter.InsertCommand.Parameters(9).Value = CType(Param10,Decimal)
-            If (Param11 Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(6).Value = CType(Rate,Double)
+            Me.Adapter.InsertCommand.Parameters(7).Value = CType(MaturityPrinciple,Decimal)
+            Me.Adapter.InsertCommand.Parameters(8).Value = CType(FaceValue,Decimal)
+            Me.Adapter.InsertCommand.Parameters(9).Value = CType(Cost,Decimal)
+            If (SettCurrency Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(10).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(10).Value = CType(Param11,Object)
+                Me.Adapter.InsertCommand.Parameters(10).Value = CType(SettCurrency,Object)
             End If
-            Me.Adapter.InsertCommand.Parameters(11).Value = CType(Param12,Decimal)
-            Me.Adapter.InsertCommand.Parameters(12).Value = CType(Param13,Decimal)
-            If (Param14 Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(11).Value = CType(LiquidityProceed,Decimal)
+            Me.Adapter.InsertCommand.Parameters(12).Value = CType(Proceed,Decimal)
+            If (TradeDate Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(13).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(13).Value = CType(Param14,Object)
+                Me.Adapter.InsertCommand.Parameters(13).Value = CType(TradeDate,Object)
             End If
-            If (Param15 Is Nothing) Then
+            If (ValueDate Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(14).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(14).Value = CType(Param15,Object)
+                Me.Adapter.InsertCommand.Parameters(14).Value = CType(ValueDate,Object)
             End If
-            Me.Adapter.InsertCommand.Parameters(15).Value = CType(SettleDate,Date)
-            If (Param17 Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(15).Value = CType(PayDate,Date)
+            If (MaturityDate Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(16).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(16).Value = CType(Param17,Object)
+                Me.Adapter.InsertCommand.Parameters(16).Value = CType(MaturityDate,Object)
             End If
-            If (Param18 Is Nothing) Then
+            If (qCshType Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(17).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(17).Value = CType(Param18,Object)
+                Me.Adapter.InsertCommand.Parameters(17).Value = CType(qCshType,Object)
             End If
-            If (Param19 Is Nothing) Then
+            If (qCPCode Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(18).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(18).Value = CType(Param19,Object)
+                Me.Adapter.InsertCommand.Parameters(18).Value = CType(qCPCode,Object)
             End If
-            If (Param20 Is Nothing) Then
+            If (SourceBankAccNo Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(19).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(19).Value = CType(Param20,Object)
+                Me.Adapter.InsertCommand.Parameters(19).Value = CType(SourceBankAccNo,Object)
             End If
-            Me.Adapter.InsertCommand.Parameters(20).Value = CType(brate,Double)
-            If (Param22 Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(20).Value = CType(ExchgRateSF,Double)
+            If (CustodianCode Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(21).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(21).Value = CType(Param22,Object)
+                Me.Adapter.InsertCommand.Parameters(21).Value = CType(CustodianCode,Object)
             End If
-            Me.Adapter.InsertCommand.Parameters(22).Value = CType(Param23,Integer)
-            If (_strLimitChkResult Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(22).Value = CType(CustodianFee,Integer)
+            If (Uploaded Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(23).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(23).Value = CType(_strLimitChkResult,String)
+                Me.Adapter.InsertCommand.Parameters(23).Value = CType(Uploaded,String)
             End If
-            If (Param25 Is Nothing) Then
+            If (OmgeoFlag Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(24).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(24).Value = CType(Param25,String)
+                Me.Adapter.InsertCommand.Parameters(24).Value = CType(OmgeoFlag,String)
             End If
-            If (Param26 Is Nothing) Then
+            If (ErrDesc Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(25).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(25).Value = CType(Param26,String)
+                Me.Adapter.InsertCommand.Parameters(25).Value = CType(ErrDesc,String)
             End If
-            If (Param27 Is Nothing) Then
+            If (qOrderBreachID Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(26).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(26).Value = CType(Param27,Object)
+                Me.Adapter.InsertCommand.Parameters(26).Value = CType(qOrderBreachID,Object)
             End If
-            If (Param28 Is Nothing) Then
+            If (RolloverFlag Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(27).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(27).Value = CType(Param28,Object)
+                Me.Adapter.InsertCommand.Parameters(27).Value = CType(RolloverFlag,Object)
             End If
-            If (Param29 Is Nothing) Then
+            If (Tenor Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(28).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(28).Value = CType(Param29,Object)
+                Me.Adapter.InsertCommand.Parameters(28).Value = CType(Tenor,Object)
             End If
-            If (Param30 Is Nothing) Then
+            If (FIDealer Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(29).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(29).Value = CType(Param30,Object)
+                Me.Adapter.InsertCommand.Parameters(29).Value = CType(FIDealer,Object)
             End If
-            If (Param31 Is Nothing) Then
+            If (InterestRM Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(30).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(30).Value = CType(Param31,Object)
+                Me.Adapter.InsertCommand.Parameters(30).Value = CType(InterestRM,Object)
             End If
-            If (Param32 Is Nothing) Then
+            If (Remarks Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(31).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(31).Value = CType(Param32,Object)
+                Me.Adapter.InsertCommand.Parameters(31).Value = CType(Remarks,Object)
             End If
-            If (Param33 Is Nothing) Then
+            If (FoCshAccruedValuation Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(32).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(32).Value = CType(Param33,Object)
+                Me.Adapter.InsertCommand.Parameters(32).Value = CType(FoCshAccruedValuation,Object)
             End If
-            If (Param34 Is Nothing) Then
+            If (DealerKeyInDate Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(33).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(33).Value = CType(Param34,Object)
+                Me.Adapter.InsertCommand.Parameters(33).Value = CType(DealerKeyInDate,Object)
             End If
-            If (Param35 Is Nothing) Then
+            If (DealerKeyInBy Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(34).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(34).Value = CType(Param35,Object)
+                Me.Adapter.InsertCommand.Parameters(34).Value = CType(DealerKeyInBy,Object)
             End If
-            If (Param36 Is Nothing) Then
+            If (KeyInDate Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(35).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(35).Value = CType(Param36,Object)
+                Me.Adapter.InsertCommand.Parameters(35).Value = CType(KeyInDate,Object)
             End If
-            If (Param37 Is Nothing) Then
+            If (KeyInBy Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(36).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(36).Value = CType(Param37,Object)
+                Me.Adapter.InsertCommand.Parameters(36).Value = CType(KeyInBy,Object)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open) _
