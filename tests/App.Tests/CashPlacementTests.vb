@@ -1,6 +1,7 @@
 ''' <summary>
-''' The Norrotor cash placements (ClassCash.NorrotorCashPlacementProcessing): what a placement books in
-''' FoCshPositionTrn, checked on the statement the SQL Server stand-in received.
+''' The cash placements and proposed deals: what a Norrotor placement (ClassCash.NorrotorCashPlacementProcessing)
+''' books in FoCshPositionTrn and an uploaded proposal in FoCshProposeTrn, checked on the statement the SQL
+''' Server stand-in received.
 ''' </summary>
 <Collection("Service")>
 Public Class CashPlacementTests
@@ -40,5 +41,26 @@ Public Class CashPlacementTests
             Sub(c) c.NorrotorCashPlacementProcessing(r_DT, Nothing, Nothing, v_sErr, v_iPlaced, v_iSettled, v_iForeign),
             "^INSERT INTO \[FoCshPositionTrn\] .* @qCshTrnID='CSH-2400007', @SettleGroup='', @qStockCode='RPF\*USD\*CPX', @qTrnCode='RP', @qTranMethod=1, @qFundCode='F1', @Rate=3\.25, @MaturityPrinciple=504000, @FaceValue=500000, "))
         Assert.Equal(1, v_iPlaced)
+    End Sub
+
+    ' G1: a proposed deal uploaded from the client is inserted with each of its values in its own column.
+    <Fact>
+    Public Sub RadarCash_UploadProposeTrn_InsertsEachValueInItsColumn()
+        Dim r_DT As New DsProCshFo.FoCshProposeTrnDataTable
+        Dim r_Row = r_DT.NewRow()
+        For Each r_Col As DataColumn In r_DT.Columns
+            r_Row(r_Col) = If(r_Col.DataType Is GetType(String), "", If(r_Col.DataType Is GetType(Date), CObj(#6/28/2024#), Convert.ChangeType(0, r_Col.DataType)))
+        Next
+        r_Row("qCshTrnID") = "CSH-1"
+        r_Row("qStockCode") = "RPF*MYR*CP1"
+        r_Row("qTrnCode") = "RP"
+        r_Row("qFundCode") = "F1"
+        r_Row("Rate") = 3.25
+        r_Row("KeyInBy") = "tester"
+        r_DT.Rows.Add(r_Row)
+        Dim v_bDone As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarCashService)("RadarCashService"), Sub(c) v_bDone = c.UploadProposeTrn(r_DT),
+            "^INSERT INTO \[FoCshProposeTrn\] \(\[qCshTrnID\], \[qStockCode\], \[qTrnCode\], \[qFundCode\], \[Rate\], .* @qCshTrnID='CSH-1', @qStockCode='RPF\*MYR\*CP1', @qTrnCode='RP', @qFundCode='F1', @Rate=3\.25, .*@KeyInBy='tester'$"))
+        Assert.True(v_bDone)
     End Sub
 End Class
