@@ -217,7 +217,7 @@ Public Class BatchAndPricingTests
         r_Host.Give("BoDORDAVIOIndexTrn", New dsSDFRateRef.BoDORDAVIOIndexTrnDataTable, "Index|Weight", "FBMEQ|0.25")
         ' Excess over the index 12,000 - 5,000 = 7,000 = asset class 2,500 + sector 0 + stock 4,500; the 1,000,000 model
         ' book gains 10,000 on the index and 5,000 on the asset class; its sector sleeve is 150,000.
-        Dim sAttr As String = "@BaseMV=500000, .*@ValGains=12000, @IndexExcess='7000', @AssetClsExcess='2500', @SectorExcess='0', @StockExcess='4500', @ModelBV=1000000, @IndexGain='10000', @AssetClsGain='5000', @SectorGain='0', @LowIndexBV='150000'"
+        Dim sAttr As String = "@BaseMV=500000, .*@ValGains=12000, @IndexExcess=7000, @AssetClsExcess=2500, @SectorExcess=0, @StockExcess=4500, @ModelBV=1000000, @IndexGain=10000, @AssetClsGain=5000, @SectorGain=0, @LowIndexBV=150000"
         Dim r_Channel = r_Host.Channel(Of IRadarPortFolioService)("RadarPortFolioService")
         Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"),
             "^dbo\.pBoDORDAVIOPositionMstHstSelectPerfAttrData @StartDate='2024-01-02 00:00:00', @EndDate='2024-03-29 00:00:00', @StockCode='%%', @FundCode='F1'",

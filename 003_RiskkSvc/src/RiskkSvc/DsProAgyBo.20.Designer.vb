@@ -3619,17 +3619,17 @@ Partial Public Class DsProAgyBo
             MyBase.Columns.Add(Me.columnPaymentRef)
             Me.columnqProcessDate = New Global.System.Data.DataColumn("qProcessDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqProcessDate)
-            Me.columnNetAmount = New Global.System.Data.DataColumn("NetAmount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNetAmount = New Global.System.Data.DataColumn("NetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNetAmount)
-            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount)
-            Me.columnReversalFlag = New Global.System.Data.DataColumn("ReversalFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnReversalFlag = New Global.System.Data.DataColumn("ReversalFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReversalFlag)
             Me.columnPaymentDate = New Global.System.Data.DataColumn("PaymentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPaymentDate)
             Me.columnCurrency = New Global.System.Data.DataColumn("Currency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCurrency)
-            Me.columnReversalDate = New Global.System.Data.DataColumn("ReversalDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnReversalDate = New Global.System.Data.DataColumn("ReversalDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReversalDate)
             Me.columnCloseDate = New Global.System.Data.DataColumn("CloseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCloseDate)
@@ -3645,7 +3645,7 @@ Partial Public Class DsProAgyBo
             MyBase.Columns.Add(Me.columnqTranID)
             Me.columnTaxRate = New Global.System.Data.DataColumn("TaxRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxRate)
-            Me.columnTax = New Global.System.Data.DataColumn("Tax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTax = New Global.System.Data.DataColumn("Tax", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTax)
         End Sub
 
@@ -3743,10 +3743,10 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount() As Integer
+        Public Property Amount() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.table_AgentPaymentTrn.AmountColumn),Integer)
+                    Return CType(Me(Me.table_AgentPaymentTrn.AmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount' in table '_AgentPaymentTrn' is DBNull.", e)
                 End Try
@@ -3818,10 +3818,10 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NetAmount() As Integer
+        Public Property NetAmount() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.table_AgentPaymentTrn.NetAmountColumn),Integer)
+                    Return CType(Me(Me.table_AgentPaymentTrn.NetAmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NetAmount' in table '_AgentPaymentTrn' is DBNull.", e)
                 End Try
@@ -3923,10 +3923,10 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ReversalDate() As String
+        Public Property ReversalDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.table_AgentPaymentTrn.ReversalDateColumn),String)
+                    Return CType(Me(Me.table_AgentPaymentTrn.ReversalDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ReversalDate' in table '_AgentPaymentTrn' is DBNull.", e)
                 End Try
@@ -3938,10 +3938,10 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ReversalFlag() As Integer
+        Public Property ReversalFlag() As Short
             Get
                 Try
-                    Return CType(Me(Me.table_AgentPaymentTrn.ReversalFlagColumn),Integer)
+                    Return CType(Me(Me.table_AgentPaymentTrn.ReversalFlagColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ReversalFlag' in table '_AgentPaymentTrn' is DBNull.", e)
                 End Try
@@ -3953,10 +3953,10 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Tax() As Decimal
+        Public Property Tax() As Double
             Get
                 Try
-                    Return CType(Me(Me.table_AgentPaymentTrn.TaxColumn),Decimal)
+                    Return CType(Me(Me.table_AgentPaymentTrn.TaxColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Tax' in table '_AgentPaymentTrn' is DBNull.", e)
                 End Try

@@ -2369,7 +2369,7 @@ Partial Public Class DsProBndBo
             MyBase.Columns.Add(Me.columnNewGL)
             Me.columnRemarks = New Global.System.Data.DataColumn("Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRemarks)
-            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount)
             Me.columnOriGL = New Global.System.Data.DataColumn("OriGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOriGL)
@@ -2402,10 +2402,10 @@ Partial Public Class DsProBndBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount() As Integer
+        Public Property Amount() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablespUpdInvTypeCalc.AmountColumn),Integer)
+                    Return CType(Me(Me.tablespUpdInvTypeCalc.AmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount' in table 'spUpdInvTypeCalc' is DBNull.", e)
                 End Try

@@ -1945,11 +1945,11 @@ Partial Public Class DsProCshBo
             MyBase.Columns.Add(Me.columnHairCut)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
-            Me.columnTotalNetMarginValue = New Global.System.Data.DataColumn("TotalNetMarginValue", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotalNetMarginValue = New Global.System.Data.DataColumn("TotalNetMarginValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotalNetMarginValue)
-            Me.columnReversalDate = New Global.System.Data.DataColumn("ReversalDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnReversalDate = New Global.System.Data.DataColumn("ReversalDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReversalDate)
-            Me.columnReversalFlag = New Global.System.Data.DataColumn("ReversalFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnReversalFlag = New Global.System.Data.DataColumn("ReversalFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReversalFlag)
             Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMaturityDate)
@@ -1957,7 +1957,7 @@ Partial Public Class DsProCshBo
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnqFacilityID = New Global.System.Data.DataColumn("qFacilityID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFacilityID)
-            Me.columnFaceValue = New Global.System.Data.DataColumn("FaceValue", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFaceValue = New Global.System.Data.DataColumn("FaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFaceValue)
             Me.columnTotalCollateralValue = New Global.System.Data.DataColumn("TotalCollateralValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotalCollateralValue)
@@ -2063,10 +2063,10 @@ Partial Public Class DsProCshBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FaceValue() As Double
+        Public Property FaceValue() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableBoCshFacilityTrn.FaceValueColumn),Double)
+                    Return CType(Me(Me.tableBoCshFacilityTrn.FaceValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'FaceValue' in table 'BoCshFacilityTrn' is DBNull.", e)
                 End Try
@@ -2153,10 +2153,10 @@ Partial Public Class DsProCshBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ReversalDate() As String
+        Public Property ReversalDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableBoCshFacilityTrn.ReversalDateColumn),String)
+                    Return CType(Me(Me.tableBoCshFacilityTrn.ReversalDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ReversalDate' in table 'BoCshFacilityTrn' is DBNull.", e)
                 End Try
@@ -2168,10 +2168,10 @@ Partial Public Class DsProCshBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ReversalFlag() As Integer
+        Public Property ReversalFlag() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableBoCshFacilityTrn.ReversalFlagColumn),Integer)
+                    Return CType(Me(Me.tableBoCshFacilityTrn.ReversalFlagColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ReversalFlag' in table 'BoCshFacilityTrn' is DBNull.", e)
                 End Try
@@ -2198,10 +2198,10 @@ Partial Public Class DsProCshBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotalNetMarginValue() As Integer
+        Public Property TotalNetMarginValue() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableBoCshFacilityTrn.TotalNetMarginValueColumn),Integer)
+                    Return CType(Me(Me.tableBoCshFacilityTrn.TotalNetMarginValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotalNetMarginValue' in table 'BoCshFacilityTrn' is DBNull.", e)
                 End Try
@@ -2381,7 +2381,7 @@ Partial Public Class DsProCshBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
@@ -2501,10 +2501,10 @@ Partial Public Class DsProCshBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount() As Double
+        Public Property Amount() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableBoDORDAVIOCashReservationTrn.AmountColumn),Double)
+                    Return CType(Me(Me.tableBoDORDAVIOCashReservationTrn.AmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount' in table 'BoDORDAVIOCashReservationTrn' is DBNull.", e)
                 End Try

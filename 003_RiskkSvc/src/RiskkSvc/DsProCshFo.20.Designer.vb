@@ -512,7 +512,7 @@ Partial Public Class DsProCshFo
             MyBase.Columns.Add(Me.columnNAVFlag)
             Me.columnqTranID = New Global.System.Data.DataColumn("qTranID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqTranID)
-            Me.columnStockCycle = New Global.System.Data.DataColumn("StockCycle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnStockCycle = New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStockCycle)
             Me.columnqTrnCode = New Global.System.Data.DataColumn("qTrnCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqTrnCode)
@@ -2186,9 +2186,9 @@ Partial Public Class DsProCshFo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnActualBankBalance = New Global.System.Data.DataColumn("ActualBankBalance", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnActualBankBalance = New Global.System.Data.DataColumn("ActualBankBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnActualBankBalance)
-            Me.columnGLBankBalance = New Global.System.Data.DataColumn("GLBankBalance", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGLBankBalance = New Global.System.Data.DataColumn("GLBankBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGLBankBalance)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
@@ -2200,7 +2200,7 @@ Partial Public Class DsProCshFo
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnOutflow = New Global.System.Data.DataColumn("Outflow", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOutflow)
-            Me.columnPlaceFlag = New Global.System.Data.DataColumn("PlaceFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPlaceFlag = New Global.System.Data.DataColumn("PlaceFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPlaceFlag)
             Me.columnUploadedFlag = New Global.System.Data.DataColumn("UploadedFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUploadedFlag)
@@ -2210,7 +2210,7 @@ Partial Public Class DsProCshFo
             MyBase.Columns.Add(Me.columnCapitalInOut)
             Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCurrencyCode)
-            Me.columnEffectiveBankBalance = New Global.System.Data.DataColumn("EffectiveBankBalance", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEffectiveBankBalance = New Global.System.Data.DataColumn("EffectiveBankBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEffectiveBankBalance)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -2310,10 +2310,10 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ActualBankBalance() As Integer
+        Public Property ActualBankBalance() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.table_FoCshBankDetail.ActualBankBalanceColumn),Integer)
+                    Return CType(Me(Me.table_FoCshBankDetail.ActualBankBalanceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ActualBankBalance' in table '_FoCshBankDetail' is DBNull.", e)
                 End Try
@@ -2370,10 +2370,10 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property EffectiveBankBalance() As Integer
+        Public Property EffectiveBankBalance() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.table_FoCshBankDetail.EffectiveBankBalanceColumn),Integer)
+                    Return CType(Me(Me.table_FoCshBankDetail.EffectiveBankBalanceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'EffectiveBankBalance' in table '_FoCshBankDetail' is DBNull.", e)
                 End Try
@@ -2385,10 +2385,10 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GLBankBalance() As Integer
+        Public Property GLBankBalance() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.table_FoCshBankDetail.GLBankBalanceColumn),Integer)
+                    Return CType(Me(Me.table_FoCshBankDetail.GLBankBalanceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GLBankBalance' in table '_FoCshBankDetail' is DBNull.", e)
                 End Try
@@ -2460,10 +2460,10 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PlaceFlag() As Integer
+        Public Property PlaceFlag() As Short
             Get
                 Try
-                    Return CType(Me(Me.table_FoCshBankDetail.PlaceFlagColumn),Integer)
+                    Return CType(Me(Me.table_FoCshBankDetail.PlaceFlagColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PlaceFlag' in table '_FoCshBankDetail' is DBNull.", e)
                 End Try
@@ -3008,9 +3008,9 @@ Partial Public Class DsProCshFo
             MyBase.Columns.Add(Me.columnqCurrencyCode)
             Me.columnOutflow = New Global.System.Data.DataColumn("Outflow", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOutflow)
-            Me.columnGLBankBalance = New Global.System.Data.DataColumn("GLBankBalance", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGLBankBalance = New Global.System.Data.DataColumn("GLBankBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGLBankBalance)
-            Me.columnPlaceFlag = New Global.System.Data.DataColumn("PlaceFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPlaceFlag = New Global.System.Data.DataColumn("PlaceFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPlaceFlag)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
@@ -3110,10 +3110,10 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GLBankBalance() As Integer
+        Public Property GLBankBalance() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablesp_GenRCBankDetail.GLBankBalanceColumn),Integer)
+                    Return CType(Me(Me.tablesp_GenRCBankDetail.GLBankBalanceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GLBankBalance' in table 'sp_GenRCBankDetail' is DBNull.", e)
                 End Try
@@ -3155,10 +3155,10 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PlaceFlag() As Integer
+        Public Property PlaceFlag() As Short
             Get
                 Try
-                    Return CType(Me(Me.tablesp_GenRCBankDetail.PlaceFlagColumn),Integer)
+                    Return CType(Me(Me.tablesp_GenRCBankDetail.PlaceFlagColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PlaceFlag' in table 'sp_GenRCBankDetail' is DBNull.", e)
                 End Try
@@ -3355,7 +3355,7 @@ Partial Public Class DsProCshFo
             MyBase.Columns.Add(Me.columnqCurrencyCode)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
-            Me.columnUPMultiClassType = New Global.System.Data.DataColumn("UPMultiClassType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUPMultiClassType = New Global.System.Data.DataColumn("UPMultiClassType", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUPMultiClassType)
             Me.columnPaymentEntityLoc = New Global.System.Data.DataColumn("PaymentEntityLoc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPaymentEntityLoc)
@@ -3478,10 +3478,10 @@ Partial Public Class DsProCshFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UPMultiClassType() As Integer
+        Public Property UPMultiClassType() As Short
             Get
                 Try
-                    Return CType(Me(Me.tablesp_GetTBBankAmountForAutoCapBetweenFund.UPMultiClassTypeColumn),Integer)
+                    Return CType(Me(Me.tablesp_GetTBBankAmountForAutoCapBetweenFund.UPMultiClassTypeColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UPMultiClassType' in table 'sp_GetTBBankAmountForAutoCapBetweenFund' is DBNull.", e)
                 End Try
@@ -3777,21 +3777,21 @@ Partial Public Class DsProCshFo
             MyBase.Columns.Add(Me.columnStockName)
             Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitFaceValue)
-            Me.columnFreezeUnit = New Global.System.Data.DataColumn("FreezeUnit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFreezeUnit = New Global.System.Data.DataColumn("FreezeUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFreezeUnit)
-            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMarketValueFC)
-            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCostFC)
-            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCostSC)
             Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqKLSESector)
             Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrice)
-            Me.columnUnGnL = New Global.System.Data.DataColumn("UnGnL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnGnL = New Global.System.Data.DataColumn("UnGnL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnGnL)
-            Me.columnTTrade = New Global.System.Data.DataColumn("TTrade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTTrade = New Global.System.Data.DataColumn("TTrade", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTTrade)
             Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccruedInterest)
@@ -3805,7 +3805,7 @@ Partial Public Class DsProCshFo
             MyBase.Columns.Add(Me.columnMaturityDate)
             Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqMasterID)
-            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqIntSector)
             Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStockCurrency)

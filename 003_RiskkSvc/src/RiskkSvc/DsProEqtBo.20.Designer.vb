@@ -1843,15 +1843,15 @@ Partial Public Class DsProEqtBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnRoundOption = New Global.System.Data.DataColumn("RoundOption", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRoundOption = New Global.System.Data.DataColumn("RoundOption", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRoundOption)
             Me.columnReinvestmentPrice = New Global.System.Data.DataColumn("ReinvestmentPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReinvestmentPrice)
             Me.columnCustodianCode = New Global.System.Data.DataColumn("CustodianCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustodianCode)
-            Me.columnDivRate = New Global.System.Data.DataColumn("DivRate", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDivRate = New Global.System.Data.DataColumn("DivRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDivRate)
-            Me.columnRoundDecPoint = New Global.System.Data.DataColumn("RoundDecPoint", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRoundDecPoint = New Global.System.Data.DataColumn("RoundDecPoint", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRoundDecPoint)
             Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqProductType)
@@ -1869,11 +1869,11 @@ Partial Public Class DsProEqtBo
             MyBase.Columns.Add(Me.columnOthDivFeeRate)
             Me.columnqTrnCode = New Global.System.Data.DataColumn("qTrnCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqTrnCode)
-            Me.columnTEDivRate = New Global.System.Data.DataColumn("TEDivRate", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTEDivRate = New Global.System.Data.DataColumn("TEDivRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTEDivRate)
             Me.columnUploaded = New Global.System.Data.DataColumn("Uploaded", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUploaded)
-            Me.columnCustodianFeeCC = New Global.System.Data.DataColumn("CustodianFeeCC", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCustodianFeeCC = New Global.System.Data.DataColumn("CustodianFeeCC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustodianFeeCC)
             Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqStockCode)
@@ -1887,7 +1887,7 @@ Partial Public Class DsProEqtBo
             MyBase.Columns.Add(Me.columnErrDesc)
             Me.columnRightsCode = New Global.System.Data.DataColumn("RightsCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRightsCode)
-            Me.columnqTranMethod = New Global.System.Data.DataColumn("qTranMethod", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqTranMethod = New Global.System.Data.DataColumn("qTranMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqTranMethod)
             Me.columnTaxRate = New Global.System.Data.DataColumn("TaxRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxRate)
@@ -1897,7 +1897,7 @@ Partial Public Class DsProEqtBo
             MyBase.Columns.Add(Me.columnRightsName)
             Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMaturityDate)
-            Me.columnTBasis = New Global.System.Data.DataColumn("TBasis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTBasis = New Global.System.Data.DataColumn("TBasis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTBasis)
             Me.columnSettleCurr = New Global.System.Data.DataColumn("SettleCurr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSettleCurr)
@@ -2035,10 +2035,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CustodianFeeCC() As Integer
+        Public Property CustodianFeeCC() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.CustodianFeeCCColumn),Integer)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.CustodianFeeCCColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CustodianFeeCC' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try
@@ -2050,10 +2050,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DivRate() As Integer
+        Public Property DivRate() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.DivRateColumn),Integer)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.DivRateColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DivRate' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try
@@ -2215,10 +2215,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qTranMethod() As Integer
+        Public Property qTranMethod() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.qTranMethodColumn),Integer)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.qTranMethodColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'qTranMethod' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try
@@ -2335,10 +2335,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property RoundDecPoint() As String
+        Public Property RoundDecPoint() As Integer
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.RoundDecPointColumn),String)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.RoundDecPointColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'RoundDecPoint' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try
@@ -2350,10 +2350,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property RoundOption() As String
+        Public Property RoundOption() As Integer
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.RoundOptionColumn),String)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.RoundOptionColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'RoundOption' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try
@@ -2410,10 +2410,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TBasis() As String
+        Public Property TBasis() As Integer
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.TBasisColumn),String)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.TBasisColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TBasis' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try
@@ -2425,10 +2425,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TEDivRate() As Integer
+        Public Property TEDivRate() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.TEDivRateColumn),Integer)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.TEDivRateColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TEDivRate' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try

@@ -5518,23 +5518,23 @@ Partial Public Class DsProEqtFo
             MyBase.Columns.Add(Me.columnqFundCode)
             Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitFaceValue)
-            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCostSC)
-            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCostFC)
-            Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMarketValueSC)
-            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMarketValueFC)
             Me.columnAvgCost = New Global.System.Data.DataColumn("AvgCost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAvgCost)
             Me.columnAveragePriceSC = New Global.System.Data.DataColumn("AveragePriceSC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAveragePriceSC)
-            Me.columnUnGnL = New Global.System.Data.DataColumn("UnGnL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnGnL = New Global.System.Data.DataColumn("UnGnL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnGnL)
-            Me.columnTTrade = New Global.System.Data.DataColumn("TTrade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTTrade = New Global.System.Data.DataColumn("TTrade", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTTrade)
-            Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPriceCurr)
             Me.columnFundCurrency = New Global.System.Data.DataColumn("FundCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundCurrency)
@@ -5753,7 +5753,7 @@ Partial Public Class DsProEqtFo
         Private Sub InitClass()
             Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCPCode)
-            Me.columnUnit = New Global.System.Data.DataColumn("Unit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnit = New Global.System.Data.DataColumn("Unit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnit)
         End Sub
 
@@ -5799,10 +5799,10 @@ Partial Public Class DsProEqtFo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Unit() As Double
+        Public Property Unit() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablesp_FoEqtHoldingMst_Broker.UnitColumn),Double)
+                    Return CType(Me(Me.tablesp_FoEqtHoldingMst_Broker.UnitColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unit' in table 'sp_FoEqtHoldingMst_Broker' is DBNull.", e)
                 End Try

@@ -3432,7 +3432,7 @@ Partial Public Class DsProGenAc
             MyBase.Columns.Add(Me.columnExtraPool)
             Me.columnuFundCode = New Global.System.Data.DataColumn("uFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnuFundCode)
-            Me.columnGAV = New Global.System.Data.DataColumn("GAV", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGAV = New Global.System.Data.DataColumn("GAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGAV)
         End Sub
         
@@ -3497,10 +3497,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GAV() As Double
+        Public Property GAV() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoAAAACUnitPricingTrnSelectNAVNStrategy.GAVColumn),Double)
+                    Return CType(Me(Me.tablepBoAAAACUnitPricingTrnSelectNAVNStrategy.GAVColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GAV' in table 'pBoAAAACUnitPricingTrnSelectNAVNStrategy' is DBNull.", e)
                 End Try
@@ -3812,13 +3812,13 @@ Partial Public Class DsProGenAc
             MyBase.Columns.Add(Me.columnqFundCode)
             Me.columnPoolValue = New Global.System.Data.DataColumn("PoolValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPoolValue)
-            Me.columnMarketValue = New Global.System.Data.DataColumn("MarketValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMarketValue = New Global.System.Data.DataColumn("MarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMarketValue)
             Me.columnCashValue = New Global.System.Data.DataColumn("CashValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCashValue)
-            Me.columnCapital = New Global.System.Data.DataColumn("Capital", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCapital = New Global.System.Data.DataColumn("Capital", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCapital)
-            Me.columnPoolRatio = New Global.System.Data.DataColumn("PoolRatio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPoolRatio = New Global.System.Data.DataColumn("PoolRatio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPoolRatio)
             Me.columnTotPoolTV = New Global.System.Data.DataColumn("TotPoolTV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotPoolTV)
@@ -3902,10 +3902,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MarketValue() As String
+        Public Property MarketValue() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GetACPoolDetails.MarketValueColumn),String)
+                    Return CType(Me(Me.tablesp_GetACPoolDetails.MarketValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MarketValue' in table 'sp_GetACPoolDetails' is DBNull.", e)
                 End Try
@@ -3932,10 +3932,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Capital() As Double
+        Public Property Capital() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GetACPoolDetails.CapitalColumn),Double)
+                    Return CType(Me(Me.tablesp_GetACPoolDetails.CapitalColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Capital' in table 'sp_GetACPoolDetails' is DBNull.", e)
                 End Try
@@ -3947,10 +3947,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PoolRatio() As String
+        Public Property PoolRatio() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GetACPoolDetails.PoolRatioColumn),String)
+                    Return CType(Me(Me.tablesp_GetACPoolDetails.PoolRatioColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PoolRatio' in table 'sp_GetACPoolDetails' is DBNull.", e)
                 End Try
@@ -4084,7 +4084,7 @@ Partial Public Class DsProGenAc
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnGAV = New Global.System.Data.DataColumn("GAV", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGAV = New Global.System.Data.DataColumn("GAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGAV)
         End Sub
         
@@ -4119,10 +4119,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GAV() As Double
+        Public Property GAV() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GetUFundGAV.GAVColumn),Double)
+                    Return CType(Me(Me.tablesp_GetUFundGAV.GAVColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GAV' in table 'sp_GetUFundGAV' is DBNull.", e)
                 End Try

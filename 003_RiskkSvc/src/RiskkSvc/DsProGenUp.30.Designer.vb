@@ -1316,31 +1316,31 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnSettleDate)
             Me.columnUnitsCreated = New Global.System.Data.DataColumn("UnitsCreated", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsCreated)
-            Me.columnUnitsReInvest = New Global.System.Data.DataColumn("UnitsReInvest", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsReInvest = New Global.System.Data.DataColumn("UnitsReInvest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsReInvest)
-            Me.columnUnitsRedeem = New Global.System.Data.DataColumn("UnitsRedeem", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsRedeem = New Global.System.Data.DataColumn("UnitsRedeem", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsRedeem)
             Me.columnUnitsBonus = New Global.System.Data.DataColumn("UnitsBonus", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsBonus)
-            Me.columnEqualCreditUnit = New Global.System.Data.DataColumn("EqualCreditUnit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEqualCreditUnit = New Global.System.Data.DataColumn("EqualCreditUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEqualCreditUnit)
-            Me.columnContRedeemUnit = New Global.System.Data.DataColumn("ContRedeemUnit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContRedeemUnit = New Global.System.Data.DataColumn("ContRedeemUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContRedeemUnit)
             Me.columnDollarCreated = New Global.System.Data.DataColumn("DollarCreated", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarCreated)
-            Me.columnDollarReinvest = New Global.System.Data.DataColumn("DollarReinvest", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDollarReinvest = New Global.System.Data.DataColumn("DollarReinvest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarReinvest)
-            Me.columnDollarRedeem = New Global.System.Data.DataColumn("DollarRedeem", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDollarRedeem = New Global.System.Data.DataColumn("DollarRedeem", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarRedeem)
             Me.columnDollarBonus = New Global.System.Data.DataColumn("DollarBonus", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarBonus)
-            Me.columnEqualCreditAmt = New Global.System.Data.DataColumn("EqualCreditAmt", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEqualCreditAmt = New Global.System.Data.DataColumn("EqualCreditAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEqualCreditAmt)
-            Me.columnContRedeemAmt = New Global.System.Data.DataColumn("ContRedeemAmt", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContRedeemAmt = New Global.System.Data.DataColumn("ContRedeemAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContRedeemAmt)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
         End Sub
         
@@ -1441,10 +1441,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsReInvest() As Double
+        Public Property UnitsReInvest() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.UnitsReInvestColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.UnitsReInvestColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsReInvest' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1456,10 +1456,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsRedeem() As Double
+        Public Property UnitsRedeem() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.UnitsRedeemColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.UnitsRedeemColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsRedeem' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1486,10 +1486,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property EqualCreditUnit() As Double
+        Public Property EqualCreditUnit() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.EqualCreditUnitColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.EqualCreditUnitColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'EqualCreditUnit' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1501,10 +1501,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ContRedeemUnit() As Double
+        Public Property ContRedeemUnit() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.ContRedeemUnitColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.ContRedeemUnitColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ContRedeemUnit' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1531,10 +1531,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DollarReinvest() As Double
+        Public Property DollarReinvest() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.DollarReinvestColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.DollarReinvestColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DollarReinvest' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1546,10 +1546,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DollarRedeem() As Double
+        Public Property DollarRedeem() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.DollarRedeemColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.DollarRedeemColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DollarRedeem' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1576,10 +1576,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property EqualCreditAmt() As Double
+        Public Property EqualCreditAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.EqualCreditAmtColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.EqualCreditAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'EqualCreditAmt' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1591,10 +1591,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ContRedeemAmt() As Double
+        Public Property ContRedeemAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.ContRedeemAmtColumn),Double)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.ContRedeemAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ContRedeemAmt' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -1621,10 +1621,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.KeyInDateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnFinal.KeyInDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table 'BoAAAUPricingInputTrnFinal' is DBNull.", e)
                 End Try
@@ -2253,7 +2253,7 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnqFundCode)
             Me.columnBaseFundCode = New Global.System.Data.DataColumn("BaseFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBaseFundCode)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -2392,10 +2392,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingMultiClassSdf.KeyInDateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingMultiClassSdf.KeyInDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table 'BoAAAUPricingMultiClassSdf' is DBNull.", e)
                 End Try
@@ -2636,7 +2636,7 @@ Partial Public Class DsProGenUp
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnqValDate = New Global.System.Data.DataColumn("qValDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqValDate = New Global.System.Data.DataColumn("qValDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqValDate)
             Me.columnFundFrom = New Global.System.Data.DataColumn("FundFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundFrom)
@@ -2656,7 +2656,7 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnAmountFrom)
             Me.columnAmountTo = New Global.System.Data.DataColumn("AmountTo", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmountTo)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -2765,10 +2765,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qValDate() As String
+        Public Property qValDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.qValDateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.qValDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'qValDate' in table 'BoAAAUPricingSwitchTrn' is DBNull.", e)
                 End Try
@@ -2915,10 +2915,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.KeyInDateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.KeyInDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table 'BoAAAUPricingSwitchTrn' is DBNull.", e)
                 End Try
@@ -8999,7 +8999,7 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnCnAdj)
             Me.columnIOPCRCNFXAdj = New Global.System.Data.DataColumn("IOPCRCNFXAdj", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIOPCRCNFXAdj)
-            Me.columnNAV = New Global.System.Data.DataColumn("NAV", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNAV = New Global.System.Data.DataColumn("NAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNAV)
         End Sub
         
@@ -9094,10 +9094,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NAV() As Double
+        Public Property NAV() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoAAAUPricingTrnGetMCRNAV.NAVColumn),Double)
+                    Return CType(Me(Me.tablepBoAAAUPricingTrnGetMCRNAV.NAVColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NAV' in table 'pBoAAAUPricingTrnGetMCRNAV' is DBNull.", e)
                 End Try
@@ -12961,7 +12961,7 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnTodayCF)
             Me.columnYesterdayCF = New Global.System.Data.DataColumn("YesterdayCF", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYesterdayCF)
-            Me.columnCshFXNGain = New Global.System.Data.DataColumn("CshFXNGain", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCshFXNGain = New Global.System.Data.DataColumn("CshFXNGain", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCshFXNGain)
         End Sub
         
@@ -13026,10 +13026,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CshFXNGain() As Double
+        Public Property CshFXNGain() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateCshFXGains.CshFXNGainColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateCshFXGains.CshFXNGainColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CshFXNGain' in table 'sp_GenerateCshFXGains' is DBNull.", e)
                 End Try
@@ -13353,23 +13353,23 @@ Partial Public Class DsProGenUp
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnManagementFee = New Global.System.Data.DataColumn("ManagementFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnManagementFee = New Global.System.Data.DataColumn("ManagementFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnManagementFee)
-            Me.columnTrusteeFee = New Global.System.Data.DataColumn("TrusteeFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTrusteeFee = New Global.System.Data.DataColumn("TrusteeFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTrusteeFee)
-            Me.columnAuditorFee = New Global.System.Data.DataColumn("AuditorFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAuditorFee = New Global.System.Data.DataColumn("AuditorFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAuditorFee)
-            Me.columnCustodianFee = New Global.System.Data.DataColumn("CustodianFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCustodianFee = New Global.System.Data.DataColumn("CustodianFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustodianFee)
-            Me.columnBrokerageFee = New Global.System.Data.DataColumn("BrokerageFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBrokerageFee = New Global.System.Data.DataColumn("BrokerageFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBrokerageFee)
-            Me.columnMngRebate = New Global.System.Data.DataColumn("MngRebate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMngRebate = New Global.System.Data.DataColumn("MngRebate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMngRebate)
-            Me.columnOneDayCustodianFee = New Global.System.Data.DataColumn("OneDayCustodianFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOneDayCustodianFee = New Global.System.Data.DataColumn("OneDayCustodianFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOneDayCustodianFee)
-            Me.columnOneDayMngRebate = New Global.System.Data.DataColumn("OneDayMngRebate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOneDayMngRebate = New Global.System.Data.DataColumn("OneDayMngRebate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOneDayMngRebate)
-            Me.columnOneDayBrokerageFee = New Global.System.Data.DataColumn("OneDayBrokerageFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOneDayBrokerageFee = New Global.System.Data.DataColumn("OneDayBrokerageFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOneDayBrokerageFee)
             Me.columnOthCharges1Fee = New Global.System.Data.DataColumn("OthCharges1Fee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOthCharges1Fee)
@@ -13377,21 +13377,21 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnOthCharges2Fee)
             Me.columnLicenseFee = New Global.System.Data.DataColumn("LicenseFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLicenseFee)
-            Me.columnGSTRevCharge = New Global.System.Data.DataColumn("GSTRevCharge", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTRevCharge = New Global.System.Data.DataColumn("GSTRevCharge", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTRevCharge)
-            Me.columnGSTMngFee = New Global.System.Data.DataColumn("GSTMngFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTMngFee = New Global.System.Data.DataColumn("GSTMngFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTMngFee)
-            Me.columnGSTTrusteeFee = New Global.System.Data.DataColumn("GSTTrusteeFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTTrusteeFee = New Global.System.Data.DataColumn("GSTTrusteeFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTTrusteeFee)
-            Me.columnGSTAuditorFee = New Global.System.Data.DataColumn("GSTAuditorFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTAuditorFee = New Global.System.Data.DataColumn("GSTAuditorFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTAuditorFee)
-            Me.columnGSTCustodianFee = New Global.System.Data.DataColumn("GSTCustodianFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTCustodianFee = New Global.System.Data.DataColumn("GSTCustodianFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTCustodianFee)
-            Me.columnGSTBrokerageFee = New Global.System.Data.DataColumn("GSTBrokerageFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTBrokerageFee = New Global.System.Data.DataColumn("GSTBrokerageFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTBrokerageFee)
-            Me.columnGSTOthCharges1 = New Global.System.Data.DataColumn("GSTOthCharges1", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTOthCharges1 = New Global.System.Data.DataColumn("GSTOthCharges1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTOthCharges1)
-            Me.columnGSTOthCharges2 = New Global.System.Data.DataColumn("GSTOthCharges2", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTOthCharges2 = New Global.System.Data.DataColumn("GSTOthCharges2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTOthCharges2)
             Me.columnGSTLicensesFee = New Global.System.Data.DataColumn("GSTLicensesFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTLicensesFee)
@@ -13428,10 +13428,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ManagementFee() As Double
+        Public Property ManagementFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.ManagementFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.ManagementFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ManagementFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13443,10 +13443,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TrusteeFee() As Double
+        Public Property TrusteeFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.TrusteeFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.TrusteeFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TrusteeFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13458,10 +13458,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AuditorFee() As Double
+        Public Property AuditorFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.AuditorFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.AuditorFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AuditorFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13473,10 +13473,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CustodianFee() As Double
+        Public Property CustodianFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.CustodianFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.CustodianFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CustodianFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13488,10 +13488,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property BrokerageFee() As Double
+        Public Property BrokerageFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.BrokerageFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.BrokerageFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'BrokerageFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13503,10 +13503,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MngRebate() As Double
+        Public Property MngRebate() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.MngRebateColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.MngRebateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MngRebate' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13518,10 +13518,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OneDayCustodianFee() As Double
+        Public Property OneDayCustodianFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayCustodianFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayCustodianFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OneDayCustodianFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13533,10 +13533,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OneDayMngRebate() As Double
+        Public Property OneDayMngRebate() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayMngRebateColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayMngRebateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OneDayMngRebate' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13548,10 +13548,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OneDayBrokerageFee() As Double
+        Public Property OneDayBrokerageFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayBrokerageFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.OneDayBrokerageFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OneDayBrokerageFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13608,10 +13608,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTRevCharge() As Double
+        Public Property GSTRevCharge() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTRevChargeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTRevChargeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTRevCharge' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13623,10 +13623,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTMngFee() As Double
+        Public Property GSTMngFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTMngFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTMngFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTMngFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13638,10 +13638,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTTrusteeFee() As Double
+        Public Property GSTTrusteeFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTTrusteeFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTTrusteeFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTTrusteeFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13653,10 +13653,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTAuditorFee() As Double
+        Public Property GSTAuditorFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTAuditorFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTAuditorFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTAuditorFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13668,10 +13668,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTCustodianFee() As Double
+        Public Property GSTCustodianFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTCustodianFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTCustodianFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTCustodianFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13683,10 +13683,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTBrokerageFee() As Double
+        Public Property GSTBrokerageFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTBrokerageFeeColumn),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTBrokerageFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTBrokerageFee' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13698,10 +13698,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTOthCharges1() As Double
+        Public Property GSTOthCharges1() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges1Column),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges1Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTOthCharges1' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -13713,10 +13713,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTOthCharges2() As Double
+        Public Property GSTOthCharges2() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges2Column),Double)
+                    Return CType(Me(Me.tablesp_GenerateUPFee.GSTOthCharges2Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTOthCharges2' in table 'sp_GenerateUPFee' is DBNull.", e)
                 End Try
@@ -14382,13 +14382,13 @@ Partial Public Class DsProGenUp
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnPerfFee = New Global.System.Data.DataColumn("PerfFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPerfFee = New Global.System.Data.DataColumn("PerfFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPerfFee)
-            Me.columnGSTPerfFee = New Global.System.Data.DataColumn("GSTPerfFee", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTPerfFee = New Global.System.Data.DataColumn("GSTPerfFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTPerfFee)
-            Me.columnPerfFeeC = New Global.System.Data.DataColumn("PerfFeeC", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPerfFeeC = New Global.System.Data.DataColumn("PerfFeeC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPerfFeeC)
-            Me.columnGSTPerfFeeC = New Global.System.Data.DataColumn("GSTPerfFeeC", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGSTPerfFeeC = New Global.System.Data.DataColumn("GSTPerfFeeC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGSTPerfFeeC)
         End Sub
         
@@ -14423,10 +14423,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PerfFee() As Double
+        Public Property PerfFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablespCalcUPPerfFee.PerfFeeColumn),Double)
+                    Return CType(Me(Me.tablespCalcUPPerfFee.PerfFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PerfFee' in table 'spCalcUPPerfFee' is DBNull.", e)
                 End Try
@@ -14438,10 +14438,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTPerfFee() As Double
+        Public Property GSTPerfFee() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablespCalcUPPerfFee.GSTPerfFeeColumn),Double)
+                    Return CType(Me(Me.tablespCalcUPPerfFee.GSTPerfFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTPerfFee' in table 'spCalcUPPerfFee' is DBNull.", e)
                 End Try
@@ -14453,10 +14453,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PerfFeeC() As Double
+        Public Property PerfFeeC() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablespCalcUPPerfFee.PerfFeeCColumn),Double)
+                    Return CType(Me(Me.tablespCalcUPPerfFee.PerfFeeCColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PerfFeeC' in table 'spCalcUPPerfFee' is DBNull.", e)
                 End Try
@@ -14468,10 +14468,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GSTPerfFeeC() As Double
+        Public Property GSTPerfFeeC() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablespCalcUPPerfFee.GSTPerfFeeCColumn),Double)
+                    Return CType(Me(Me.tablespCalcUPPerfFee.GSTPerfFeeCColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GSTPerfFeeC' in table 'spCalcUPPerfFee' is DBNull.", e)
                 End Try
@@ -15250,45 +15250,45 @@ Partial Public Class DsProGenUp
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnqValDate = New Global.System.Data.DataColumn("qValDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqValDate = New Global.System.Data.DataColumn("qValDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqValDate)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
-            Me.columnUnitsCreated = New Global.System.Data.DataColumn("UnitsCreated", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsCreated = New Global.System.Data.DataColumn("UnitsCreated", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsCreated)
             Me.columnUnitsReinvest = New Global.System.Data.DataColumn("UnitsReinvest", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsReinvest)
-            Me.columnUnitsRedeem = New Global.System.Data.DataColumn("UnitsRedeem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsRedeem = New Global.System.Data.DataColumn("UnitsRedeem", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsRedeem)
-            Me.columnUnitsBonus = New Global.System.Data.DataColumn("UnitsBonus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsBonus = New Global.System.Data.DataColumn("UnitsBonus", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsBonus)
-            Me.columnFlagUnitBonus = New Global.System.Data.DataColumn("FlagUnitBonus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFlagUnitBonus = New Global.System.Data.DataColumn("FlagUnitBonus", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFlagUnitBonus)
-            Me.columnFlagUnitOnly = New Global.System.Data.DataColumn("FlagUnitOnly", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFlagUnitOnly = New Global.System.Data.DataColumn("FlagUnitOnly", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFlagUnitOnly)
-            Me.columnFlagRedeemUnitOnly = New Global.System.Data.DataColumn("FlagRedeemUnitOnly", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFlagRedeemUnitOnly = New Global.System.Data.DataColumn("FlagRedeemUnitOnly", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFlagRedeemUnitOnly)
-            Me.columnDollarCreated = New Global.System.Data.DataColumn("DollarCreated", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDollarCreated = New Global.System.Data.DataColumn("DollarCreated", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarCreated)
-            Me.columnDollarReinvest = New Global.System.Data.DataColumn("DollarReinvest", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDollarReinvest = New Global.System.Data.DataColumn("DollarReinvest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarReinvest)
-            Me.columnDollarRedeem = New Global.System.Data.DataColumn("DollarRedeem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDollarRedeem = New Global.System.Data.DataColumn("DollarRedeem", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarRedeem)
-            Me.columnDollarBonus = New Global.System.Data.DataColumn("DollarBonus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDollarBonus = New Global.System.Data.DataColumn("DollarBonus", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDollarBonus)
-            Me.columnSettleDate = New Global.System.Data.DataColumn("SettleDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSettleDate = New Global.System.Data.DataColumn("SettleDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSettleDate)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
-            Me.columnEqualCreditAmt = New Global.System.Data.DataColumn("EqualCreditAmt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEqualCreditAmt = New Global.System.Data.DataColumn("EqualCreditAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEqualCreditAmt)
-            Me.columnEqualCreditUnit = New Global.System.Data.DataColumn("EqualCreditUnit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEqualCreditUnit = New Global.System.Data.DataColumn("EqualCreditUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEqualCreditUnit)
-            Me.columnContRedeemAmt = New Global.System.Data.DataColumn("ContRedeemAmt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContRedeemAmt = New Global.System.Data.DataColumn("ContRedeemAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContRedeemAmt)
-            Me.columnContRedeemUnit = New Global.System.Data.DataColumn("ContRedeemUnit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContRedeemUnit = New Global.System.Data.DataColumn("ContRedeemUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContRedeemUnit)
         End Sub
         
@@ -15329,10 +15329,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qValDate() As String
+        Public Property qValDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.qValDateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.qValDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'qValDate' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15359,10 +15359,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsCreated() As String
+        Public Property UnitsCreated() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.UnitsCreatedColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.UnitsCreatedColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsCreated' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15389,10 +15389,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsRedeem() As String
+        Public Property UnitsRedeem() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.UnitsRedeemColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.UnitsRedeemColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsRedeem' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15404,10 +15404,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsBonus() As String
+        Public Property UnitsBonus() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.UnitsBonusColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.UnitsBonusColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsBonus' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15419,10 +15419,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FlagUnitBonus() As String
+        Public Property FlagUnitBonus() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.FlagUnitBonusColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.FlagUnitBonusColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'FlagUnitBonus' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15434,10 +15434,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FlagUnitOnly() As String
+        Public Property FlagUnitOnly() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.FlagUnitOnlyColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.FlagUnitOnlyColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'FlagUnitOnly' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15449,10 +15449,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FlagRedeemUnitOnly() As String
+        Public Property FlagRedeemUnitOnly() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.FlagRedeemUnitOnlyColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.FlagRedeemUnitOnlyColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'FlagRedeemUnitOnly' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15464,10 +15464,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DollarCreated() As String
+        Public Property DollarCreated() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarCreatedColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarCreatedColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DollarCreated' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15479,10 +15479,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DollarReinvest() As String
+        Public Property DollarReinvest() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarReinvestColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarReinvestColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DollarReinvest' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15494,10 +15494,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DollarRedeem() As String
+        Public Property DollarRedeem() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarRedeemColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarRedeemColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DollarRedeem' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15509,10 +15509,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DollarBonus() As String
+        Public Property DollarBonus() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarBonusColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.DollarBonusColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DollarBonus' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15524,10 +15524,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SettleDate() As String
+        Public Property SettleDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.SettleDateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.SettleDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SettleDate' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15539,10 +15539,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.KeyInDateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.KeyInDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15569,10 +15569,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property EqualCreditAmt() As String
+        Public Property EqualCreditAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.EqualCreditAmtColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.EqualCreditAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'EqualCreditAmt' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15584,10 +15584,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property EqualCreditUnit() As String
+        Public Property EqualCreditUnit() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.EqualCreditUnitColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.EqualCreditUnitColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'EqualCreditUnit' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15599,10 +15599,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ContRedeemAmt() As String
+        Public Property ContRedeemAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.ContRedeemAmtColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.ContRedeemAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ContRedeemAmt' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -15614,10 +15614,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ContRedeemUnit() As String
+        Public Property ContRedeemUnit() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.ContRedeemUnitColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingInputTrnLimit.ContRedeemUnitColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ContRedeemUnit' in table 'BoAAAUPricingInputTrnLimit' is DBNull.", e)
                 End Try
@@ -20687,7 +20687,7 @@ Partial Public Class DsProGenUp
         Private Sub InitClass()
             Me.columnExRate = New Global.System.Data.DataColumn("ExRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExRate)
-            Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRebateFeeRate)
             Me.columnSCMV = New Global.System.Data.DataColumn("SCMV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSCMV)
@@ -20741,10 +20741,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property RebateFeeRate() As String
+        Public Property RebateFeeRate() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablespSpecialRebateFeeCalculator.RebateFeeRateColumn),String)
+                    Return CType(Me(Me.tablespSpecialRebateFeeCalculator.RebateFeeRateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'RebateFeeRate' in table 'spSpecialRebateFeeCalculator' is DBNull.", e)
                 End Try

@@ -716,7 +716,7 @@ Partial Public Class DsProRskMo
             MyBase.Columns.Add(Me.columnApprovedTime)
             Me.columnApprovedBy = New Global.System.Data.DataColumn("ApprovedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnApprovedBy)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -1007,10 +1007,10 @@ Partial Public Class DsProRskMo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.table_FoDORDAVIOBreachAprTrn.KeyInDateColumn),String)
+                    Return CType(Me(Me.table_FoDORDAVIOBreachAprTrn.KeyInDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table '_FoDORDAVIOBreachAprTrn' is DBNull.", e)
                 End Try
@@ -1682,9 +1682,9 @@ Partial Public Class DsProRskMo
             MyBase.Columns.Add(Me.columnAvailable_Limit)
             Me.columnmnDeno = New Global.System.Data.DataColumn("mnDeno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnDeno)
-            Me.columnfMandate = New Global.System.Data.DataColumn("fMandate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfMandate = New Global.System.Data.DataColumn("fMandate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfMandate)
-            Me.columnmnTestValue = New Global.System.Data.DataColumn("mnTestValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnmnTestValue = New Global.System.Data.DataColumn("mnTestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnTestValue)
             Me.columnnvType = New Global.System.Data.DataColumn("nvType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnvType)
@@ -1864,10 +1864,10 @@ Partial Public Class DsProRskMo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property fMandate() As String
+        Public Property fMandate() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_LimitEngine.fMandateColumn),String)
+                    Return CType(Me(Me.tablesp_LimitEngine.fMandateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'fMandate' in table 'sp_LimitEngine' is DBNull.", e)
                 End Try
@@ -1879,10 +1879,10 @@ Partial Public Class DsProRskMo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property mnTestValue() As String
+        Public Property mnTestValue() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_LimitEngine.mnTestValueColumn),String)
+                    Return CType(Me(Me.tablesp_LimitEngine.mnTestValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'mnTestValue' in table 'sp_LimitEngine' is DBNull.", e)
                 End Try
@@ -3775,7 +3775,7 @@ Partial Public Class DsProRskMo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnAvailableLimit = New Global.System.Data.DataColumn("AvailableLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAvailableLimit = New Global.System.Data.DataColumn("AvailableLimit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAvailableLimit)
         End Sub
         
@@ -3810,10 +3810,10 @@ Partial Public Class DsProRskMo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AvailableLimit() As Double
+        Public Property AvailableLimit() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_LimitEngine_DealerLimit.AvailableLimitColumn),Double)
+                    Return CType(Me(Me.tablesp_LimitEngine_DealerLimit.AvailableLimitColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AvailableLimit' in table 'sp_LimitEngine_DealerLimit' is DBNull.", e)
                 End Try

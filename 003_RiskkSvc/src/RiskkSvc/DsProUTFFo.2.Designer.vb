@@ -597,7 +597,7 @@ Partial Public Class DsProUTFFo
             MyBase.Columns.Add(Me.columnqStockCode)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
-            Me.columnValueDate = New Global.System.Data.DataColumn("ValueDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnValueDate = New Global.System.Data.DataColumn("ValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValueDate)
             Me.columnErrDesc = New Global.System.Data.DataColumn("ErrDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnErrDesc)
@@ -631,13 +631,13 @@ Partial Public Class DsProUTFFo
             MyBase.Columns.Add(Me.columnKeyInBy)
             Me.columnReconKey = New Global.System.Data.DataColumn("ReconKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReconKey)
-            Me.columnUpfrontRate = New Global.System.Data.DataColumn("UpfrontRate", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUpfrontRate = New Global.System.Data.DataColumn("UpfrontRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUpfrontRate)
-            Me.columnGrossProceed = New Global.System.Data.DataColumn("GrossProceed", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGrossProceed = New Global.System.Data.DataColumn("GrossProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGrossProceed)
-            Me.columnTranCost = New Global.System.Data.DataColumn("TranCost", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTranCost = New Global.System.Data.DataColumn("TranCost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTranCost)
-            Me.columnUpfrontCharge = New Global.System.Data.DataColumn("UpfrontCharge", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUpfrontCharge = New Global.System.Data.DataColumn("UpfrontCharge", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUpfrontCharge)
             Me.columnqBreachID = New Global.System.Data.DataColumn("qBreachID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBreachID)
@@ -653,7 +653,7 @@ Partial Public Class DsProUTFFo
             MyBase.Columns.Add(Me.columnqUTFOrderID)
             Me.columnOrderUnit = New Global.System.Data.DataColumn("OrderUnit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOrderUnit)
-            Me.columnOrderProceed = New Global.System.Data.DataColumn("OrderProceed", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOrderProceed = New Global.System.Data.DataColumn("OrderProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOrderProceed)
             Me.columnBankCharges = New Global.System.Data.DataColumn("BankCharges", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBankCharges)
@@ -807,10 +807,10 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ValueDate() As String
+        Public Property ValueDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableFoUTFPositionTrn.ValueDateColumn),String)
+                    Return CType(Me(Me.tableFoUTFPositionTrn.ValueDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ValueDate' in table 'FoUTFPositionTrn' is DBNull.", e)
                 End Try
@@ -1062,10 +1062,10 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UpfrontRate() As Integer
+        Public Property UpfrontRate() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableFoUTFPositionTrn.UpfrontRateColumn),Integer)
+                    Return CType(Me(Me.tableFoUTFPositionTrn.UpfrontRateColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UpfrontRate' in table 'FoUTFPositionTrn' is DBNull.", e)
                 End Try
@@ -1077,10 +1077,10 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property GrossProceed() As Integer
+        Public Property GrossProceed() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableFoUTFPositionTrn.GrossProceedColumn),Integer)
+                    Return CType(Me(Me.tableFoUTFPositionTrn.GrossProceedColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'GrossProceed' in table 'FoUTFPositionTrn' is DBNull.", e)
                 End Try
@@ -1092,10 +1092,10 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TranCost() As Integer
+        Public Property TranCost() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableFoUTFPositionTrn.TranCostColumn),Integer)
+                    Return CType(Me(Me.tableFoUTFPositionTrn.TranCostColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TranCost' in table 'FoUTFPositionTrn' is DBNull.", e)
                 End Try
@@ -1107,10 +1107,10 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UpfrontCharge() As Integer
+        Public Property UpfrontCharge() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableFoUTFPositionTrn.UpfrontChargeColumn),Integer)
+                    Return CType(Me(Me.tableFoUTFPositionTrn.UpfrontChargeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UpfrontCharge' in table 'FoUTFPositionTrn' is DBNull.", e)
                 End Try
@@ -1227,10 +1227,10 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OrderProceed() As Integer
+        Public Property OrderProceed() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableFoUTFPositionTrn.OrderProceedColumn),Integer)
+                    Return CType(Me(Me.tableFoUTFPositionTrn.OrderProceedColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OrderProceed' in table 'FoUTFPositionTrn' is DBNull.", e)
                 End Try

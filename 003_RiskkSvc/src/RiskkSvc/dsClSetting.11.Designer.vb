@@ -1331,7 +1331,7 @@ Partial Public Class dsClSetting
             MyBase.Columns.Add(Me.columnOptSeq)
             Me.columnEODLock = New Global.System.Data.DataColumn("EODLock", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEODLock)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -1528,9 +1528,9 @@ Partial Public Class dsClSetting
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
-                Return CType(Me(Me.table_aaDORDAVIOCycleSdf.KeyInDateColumn),String)
+                Return CType(Me(Me.table_aaDORDAVIOCycleSdf.KeyInDateColumn),Date)
             End Get
             Set
                 Me(Me.table_aaDORDAVIOCycleSdf.KeyInDateColumn) = value

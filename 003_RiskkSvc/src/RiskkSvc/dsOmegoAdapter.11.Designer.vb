@@ -637,11 +637,11 @@ Partial Public Class dsOmegoAdapter
             MyBase.Columns.Add(Me.columnTradeDateTime)
             Me.columnBuySellIndicator = New Global.System.Data.DataColumn("BuySellIndicator", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBuySellIndicator)
-            Me.columnDealPrice = New Global.System.Data.DataColumn("DealPrice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDealPrice = New Global.System.Data.DataColumn("DealPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDealPrice)
             Me.columnSecurityIdentifier = New Global.System.Data.DataColumn("SecurityIdentifier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSecurityIdentifier)
-            Me.columnSettlementDate = New Global.System.Data.DataColumn("SettlementDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSettlementDate = New Global.System.Data.DataColumn("SettlementDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSettlementDate)
             Me.columnTradeCurrencyCode = New Global.System.Data.DataColumn("TradeCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTradeCurrencyCode)
@@ -659,7 +659,7 @@ Partial Public Class dsOmegoAdapter
             MyBase.Columns.Add(Me.columnAlertSecurityType)
             Me.columnAlertClearingMethod = New Global.System.Data.DataColumn("AlertClearingMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAlertClearingMethod)
-            Me.columnAllocationQuantity = New Global.System.Data.DataColumn("AllocationQuantity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAllocationQuantity = New Global.System.Data.DataColumn("AllocationQuantity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAllocationQuantity)
             Me.columnAllocationNetAmount = New Global.System.Data.DataColumn("AllocationNetAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAllocationNetAmount)
@@ -878,9 +878,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DealPrice() As String
+        Public Property DealPrice() As Double
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.DealPriceColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.DealPriceColumn),Double)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.DealPriceColumn) = value
@@ -900,9 +900,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SettlementDate() As String
+        Public Property SettlementDate() As Date
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.SettlementDateColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.SettlementDateColumn),Date)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.SettlementDateColumn) = value
@@ -999,9 +999,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AllocationQuantity() As String
+        Public Property AllocationQuantity() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AllocationQuantityColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AllocationQuantityColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.AllocationQuantityColumn) = value

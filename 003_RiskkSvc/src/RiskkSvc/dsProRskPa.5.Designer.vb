@@ -941,7 +941,7 @@ Partial Public Class dsProRskPa
             MyBase.Columns.Add(Me.columnqIndexBenchmark)
             Me.columnqAssetClass = New Global.System.Data.DataColumn("qAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqAssetClass)
-            Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqKLSESector)
             Me.columnBaseMV = New Global.System.Data.DataColumn("BaseMV", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBaseMV)
@@ -951,29 +951,29 @@ Partial Public Class dsProRskPa
             MyBase.Columns.Add(Me.columnRealisedGains)
             Me.columnRealisedGainsFX = New Global.System.Data.DataColumn("RealisedGainsFX", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRealisedGainsFX)
-            Me.columnUnrealisedGains = New Global.System.Data.DataColumn("UnrealisedGains", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnrealisedGains = New Global.System.Data.DataColumn("UnrealisedGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnrealisedGains)
             Me.columnUnrealisedGainsFX = New Global.System.Data.DataColumn("UnrealisedGainsFX", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnrealisedGainsFX)
-            Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValGains)
-            Me.columnIndexExcess = New Global.System.Data.DataColumn("IndexExcess", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIndexExcess = New Global.System.Data.DataColumn("IndexExcess", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIndexExcess)
-            Me.columnAssetClsExcess = New Global.System.Data.DataColumn("AssetClsExcess", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAssetClsExcess = New Global.System.Data.DataColumn("AssetClsExcess", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAssetClsExcess)
-            Me.columnSectorExcess = New Global.System.Data.DataColumn("SectorExcess", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSectorExcess = New Global.System.Data.DataColumn("SectorExcess", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSectorExcess)
-            Me.columnStockExcess = New Global.System.Data.DataColumn("StockExcess", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnStockExcess = New Global.System.Data.DataColumn("StockExcess", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStockExcess)
             Me.columnModelBV = New Global.System.Data.DataColumn("ModelBV", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnModelBV)
-            Me.columnIndexGain = New Global.System.Data.DataColumn("IndexGain", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIndexGain = New Global.System.Data.DataColumn("IndexGain", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIndexGain)
-            Me.columnAssetClsGain = New Global.System.Data.DataColumn("AssetClsGain", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAssetClsGain = New Global.System.Data.DataColumn("AssetClsGain", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAssetClsGain)
-            Me.columnSectorGain = New Global.System.Data.DataColumn("SectorGain", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSectorGain = New Global.System.Data.DataColumn("SectorGain", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSectorGain)
-            Me.columnLowIndexBV = New Global.System.Data.DataColumn("LowIndexBV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLowIndexBV = New Global.System.Data.DataColumn("LowIndexBV", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLowIndexBV)
             Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHistoryDate)
@@ -1078,10 +1078,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qKLSESector() As Integer
+        Public Property qKLSESector() As Short
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.qKLSESectorColumn),Integer)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.qKLSESectorColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'qKLSESector' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1153,10 +1153,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnrealisedGains() As Double
+        Public Property UnrealisedGains() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.UnrealisedGainsColumn),Double)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.UnrealisedGainsColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnrealisedGains' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1183,10 +1183,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ValGains() As Double
+        Public Property ValGains() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.ValGainsColumn),Double)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.ValGainsColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ValGains' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1198,10 +1198,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IndexExcess() As String
+        Public Property IndexExcess() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.IndexExcessColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.IndexExcessColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IndexExcess' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1213,10 +1213,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AssetClsExcess() As String
+        Public Property AssetClsExcess() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.AssetClsExcessColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.AssetClsExcessColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AssetClsExcess' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1228,10 +1228,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SectorExcess() As String
+        Public Property SectorExcess() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.SectorExcessColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.SectorExcessColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SectorExcess' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1243,10 +1243,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property StockExcess() As String
+        Public Property StockExcess() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.StockExcessColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.StockExcessColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'StockExcess' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1273,10 +1273,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IndexGain() As String
+        Public Property IndexGain() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.IndexGainColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.IndexGainColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IndexGain' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1288,10 +1288,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AssetClsGain() As String
+        Public Property AssetClsGain() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.AssetClsGainColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.AssetClsGainColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AssetClsGain' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1303,10 +1303,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SectorGain() As String
+        Public Property SectorGain() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.SectorGainColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.SectorGainColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SectorGain' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1318,10 +1318,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property LowIndexBV() As String
+        Public Property LowIndexBV() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.LowIndexBVColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.LowIndexBVColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'LowIndexBV' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try
@@ -1468,7 +1468,7 @@ Partial Public Class dsProRskPa
         Private Sub InitClass()
             Me.columnqIndexBenchmark = New Global.System.Data.DataColumn("qIndexBenchmark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqIndexBenchmark)
-            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWeight)
         End Sub
         
@@ -1518,10 +1518,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Weight() As String
+        Public Property Weight() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablepaaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAsset.WeightColumn),String)
+                    Return CType(Me(Me.tablepaaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAsset.WeightColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'paaDORDAVIOModelPortfolioSdfSelectByIndexGrpNAsset' is DBNull.", e)
                 End Try
@@ -1751,7 +1751,7 @@ Partial Public Class dsProRskPa
             MyBase.Columns.Add(Me.columnqBenchmarkCode)
             Me.columnTenorYr = New Global.System.Data.DataColumn("TenorYr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTenorYr)
-            Me.columnYield = New Global.System.Data.DataColumn("Yield", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnYield = New Global.System.Data.DataColumn("Yield", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYield)
         End Sub
         
@@ -2289,7 +2289,7 @@ Partial Public Class dsProRskPa
         Private Sub InitClass()
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
-            Me.columnUTFlag = New Global.System.Data.DataColumn("UTFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUTFlag = New Global.System.Data.DataColumn("UTFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUTFlag)
             Me.columnqManagerCode = New Global.System.Data.DataColumn("qManagerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqManagerCode)

@@ -3504,9 +3504,9 @@ Partial Public Class dsSDFAccounting
         Private Sub InitClass()
             MyBase.Columns.Add(New Global.System.Data.DataColumn("EOMDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnMngFee = New Global.System.Data.DataColumn("MngFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMngFee = New Global.System.Data.DataColumn("MngFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMngFee)
-            Me.columnPerfFee = New Global.System.Data.DataColumn("PerfFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPerfFee = New Global.System.Data.DataColumn("PerfFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPerfFee)
         End Sub
         
@@ -3546,10 +3546,10 @@ Partial Public Class dsSDFAccounting
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MngFee() As String
+        Public Property MngFee() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableBoDORDAVIOFeeAccrualEOMHst.MngFeeColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOFeeAccrualEOMHst.MngFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MngFee' in table 'BoDORDAVIOFeeAccrualEOMHst' is DBNull.", e)
                 End Try
@@ -3561,10 +3561,10 @@ Partial Public Class dsSDFAccounting
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PerfFee() As String
+        Public Property PerfFee() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableBoDORDAVIOFeeAccrualEOMHst.PerfFeeColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOFeeAccrualEOMHst.PerfFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PerfFee' in table 'BoDORDAVIOFeeAccrualEOMHst' is DBNull.", e)
                 End Try
@@ -7350,7 +7350,7 @@ Partial Public Class dsSDFAccounting
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount)
             Me.columnJouDesc = New Global.System.Data.DataColumn("JouDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJouDesc)
@@ -7412,10 +7412,10 @@ Partial Public Class dsSDFAccounting
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount() As String
+        Public Property Amount() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablespCreateFeeAccrualJournal.AmountColumn),String)
+                    Return CType(Me(Me.tablespCreateFeeAccrualJournal.AmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount' in table 'spCreateFeeAccrualJournal' is DBNull.", e)
                 End Try
@@ -8013,11 +8013,11 @@ Partial Public Class dsSDFAccounting
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnUnitsBonus = New Global.System.Data.DataColumn("UnitsBonus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsBonus = New Global.System.Data.DataColumn("UnitsBonus", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsBonus)
-            Me.columnUnitsCreated = New Global.System.Data.DataColumn("UnitsCreated", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsCreated = New Global.System.Data.DataColumn("UnitsCreated", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsCreated)
-            Me.columnUnitsRedeem = New Global.System.Data.DataColumn("UnitsRedeem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnitsRedeem = New Global.System.Data.DataColumn("UnitsRedeem", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsRedeem)
             Me.columnUnitsReinvest = New Global.System.Data.DataColumn("UnitsReinvest", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitsReinvest)
@@ -8065,10 +8065,10 @@ Partial Public Class dsSDFAccounting
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsBonus() As String
+        Public Property UnitsBonus() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablespRptDEWithDist.UnitsBonusColumn),String)
+                    Return CType(Me(Me.tablespRptDEWithDist.UnitsBonusColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsBonus' in table 'spRptDEWithDist' is DBNull.", e)
                 End Try
@@ -8080,10 +8080,10 @@ Partial Public Class dsSDFAccounting
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsCreated() As String
+        Public Property UnitsCreated() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablespRptDEWithDist.UnitsCreatedColumn),String)
+                    Return CType(Me(Me.tablespRptDEWithDist.UnitsCreatedColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsCreated' in table 'spRptDEWithDist' is DBNull.", e)
                 End Try
@@ -8095,10 +8095,10 @@ Partial Public Class dsSDFAccounting
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property UnitsRedeem() As String
+        Public Property UnitsRedeem() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablespRptDEWithDist.UnitsRedeemColumn),String)
+                    Return CType(Me(Me.tablespRptDEWithDist.UnitsRedeemColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'UnitsRedeem' in table 'spRptDEWithDist' is DBNull.", e)
                 End Try

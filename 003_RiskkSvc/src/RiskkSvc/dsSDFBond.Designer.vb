@@ -1540,7 +1540,7 @@ Partial Public Class dsSDFBond
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnCoupon = New Global.System.Data.DataColumn("Coupon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCoupon = New Global.System.Data.DataColumn("Coupon", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCoupon)
             Me.columnqBndLink = New Global.System.Data.DataColumn("qBndLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBndLink)
@@ -1552,35 +1552,35 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnSingleIssue)
             Me.columnFrequency = New Global.System.Data.DataColumn("Frequency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFrequency)
-            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMaturityDate)
             Me.columnExcelBasis = New Global.System.Data.DataColumn("ExcelBasis", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExcelBasis)
-            Me.columnHolBasis = New Global.System.Data.DataColumn("HolBasis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHolBasis = New Global.System.Data.DataColumn("HolBasis", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHolBasis)
-            Me.columnSpread = New Global.System.Data.DataColumn("Spread", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSpread = New Global.System.Data.DataColumn("Spread", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSpread)
-            Me.columnLCDAdj = New Global.System.Data.DataColumn("LCDAdj", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLCDAdj = New Global.System.Data.DataColumn("LCDAdj", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLCDAdj)
-            Me.columnNCDAdj = New Global.System.Data.DataColumn("NCDAdj", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNCDAdj = New Global.System.Data.DataColumn("NCDAdj", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNCDAdj)
             Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLCD)
             Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNCD)
-            Me.columnMaturityDate4NCD = New Global.System.Data.DataColumn("MaturityDate4NCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMaturityDate4NCD = New Global.System.Data.DataColumn("MaturityDate4NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMaturityDate4NCD)
             Me.columnqBondType = New Global.System.Data.DataColumn("qBondType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBondType)
             Me.columnSpecialValuation = New Global.System.Data.DataColumn("SpecialValuation", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSpecialValuation)
-            Me.columnCreditScore = New Global.System.Data.DataColumn("CreditScore", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCreditScore = New Global.System.Data.DataColumn("CreditScore", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCreditScore)
             Me.columnBndCustodian = New Global.System.Data.DataColumn("BndCustodian", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBndCustodian)
             Me.columnForeignStock = New Global.System.Data.DataColumn("ForeignStock", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnForeignStock)
-            Me.columnSecuredFlag = New Global.System.Data.DataColumn("SecuredFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSecuredFlag = New Global.System.Data.DataColumn("SecuredFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSecuredFlag)
             Me.columnBndCustAdd1 = New Global.System.Data.DataColumn("BndCustAdd1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBndCustAdd1)
@@ -1590,7 +1590,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnBndCustAdd3)
             Me.columnTrusteeOrArranger = New Global.System.Data.DataColumn("TrusteeOrArranger", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTrusteeOrArranger)
-            Me.columnCallableDate = New Global.System.Data.DataColumn("CallableDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCallableDate = New Global.System.Data.DataColumn("CallableDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCallableDate)
             Me.columnIndexType = New Global.System.Data.DataColumn("IndexType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIndexType)
@@ -1598,9 +1598,9 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnqIndexCode)
             Me.columnIndexCalcCode = New Global.System.Data.DataColumn("IndexCalcCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIndexCalcCode)
-            Me.columnBaseIndexValue = New Global.System.Data.DataColumn("BaseIndexValue", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBaseIndexValue = New Global.System.Data.DataColumn("BaseIndexValue", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBaseIndexValue)
-            Me.columnIssueDate = New Global.System.Data.DataColumn("IssueDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIssueDate = New Global.System.Data.DataColumn("IssueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIssueDate)
             Me.columnCouponVariationType = New Global.System.Data.DataColumn("CouponVariationType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCouponVariationType)
@@ -1713,10 +1713,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Coupon() As String
+        Public Property Coupon() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.CouponColumn),String)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.CouponColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Coupon' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -1803,10 +1803,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MaturityDate() As String
+        Public Property MaturityDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.MaturityDateColumn),String)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.MaturityDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MaturityDate' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -1833,10 +1833,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property HolBasis() As Integer
+        Public Property HolBasis() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.HolBasisColumn),Integer)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.HolBasisColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'HolBasis' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -1848,10 +1848,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Spread() As Integer
+        Public Property Spread() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.SpreadColumn),Integer)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.SpreadColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Spread' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -1863,10 +1863,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property LCDAdj() As Integer
+        Public Property LCDAdj() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.LCDAdjColumn),Integer)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.LCDAdjColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'LCDAdj' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -1878,10 +1878,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NCDAdj() As Integer
+        Public Property NCDAdj() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.NCDAdjColumn),Integer)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.NCDAdjColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NCDAdj' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -1923,10 +1923,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MaturityDate4NCD() As String
+        Public Property MaturityDate4NCD() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.MaturityDate4NCDColumn),String)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.MaturityDate4NCDColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MaturityDate4NCD' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -1968,10 +1968,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CreditScore() As Integer
+        Public Property CreditScore() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.CreditScoreColumn),Integer)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.CreditScoreColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CreditScore' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -2013,10 +2013,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SecuredFlag() As Integer
+        Public Property SecuredFlag() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.SecuredFlagColumn),Integer)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.SecuredFlagColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SecuredFlag' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -2088,10 +2088,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CallableDate() As String
+        Public Property CallableDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.CallableDateColumn),String)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.CallableDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CallableDate' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -2148,10 +2148,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property BaseIndexValue() As Integer
+        Public Property BaseIndexValue() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.BaseIndexValueColumn),Integer)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.BaseIndexValueColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'BaseIndexValue' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -2163,10 +2163,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IssueDate() As String
+        Public Property IssueDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.IssueDateColumn),String)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.IssueDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IssueDate' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -3422,16 +3422,16 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qKLSESector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Inactive", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCycle", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qBndLink1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qRank", GetType(String), Nothing, Global.System.Data.MappingType.Element))
@@ -3441,40 +3441,40 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnFrequency)
             Me.columnCoupon = New Global.System.Data.DataColumn("Coupon", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCoupon)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             Me.columnExcelBasis = New Global.System.Data.DataColumn("ExcelBasis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExcelBasis)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("HolBasis", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Spread", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("LCDAdj", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("NCDAdj", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("LCD", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("NCD", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate4NCD", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnqBondType = New Global.System.Data.DataColumn("qBondType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("HolBasis", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Spread", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("LCDAdj", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("NCDAdj", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate4NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
+            Me.columnqBondType = New Global.System.Data.DataColumn("qBondType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBondType)
             Me.columnSpecialValuation = New Global.System.Data.DataColumn("SpecialValuation", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSpecialValuation)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("CreditScore", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("CreditScore", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustodian", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("ForeignStock", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("SecuredFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ForeignStock", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("SecuredFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustAdd1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustAdd2", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustAdd3", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("TrusteeOrArranger", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("CallableDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("CallableDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IndexType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIndexCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IndexCalcCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BaseIndexValue", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssueDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("CouponVariationType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qBenchmarkCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("StECLRating", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("EffectiveMaturity", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("ECLStage", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnTerm = New Global.System.Data.DataColumn("Term", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTerm = New Global.System.Data.DataColumn("Term", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerm)
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndClass", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BNDTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element))
@@ -3631,10 +3631,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qBondType() As Integer
+        Public Property qBondType() As String
             Get
                 Try
-                    Return CType(Me(Me.tablepvaaBndSecurityWithBndTypePdf.qBondTypeColumn),Integer)
+                    Return CType(Me(Me.tablepvaaBndSecurityWithBndTypePdf.qBondTypeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'qBondType' in table 'pvaaBndSecurityWithBndTypePdf' is DBNull.", e)
                 End Try
@@ -3661,10 +3661,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Term() As Integer
+        Public Property Term() As Short
             Get
                 Try
-                    Return CType(Me(Me.tablepvaaBndSecurityWithBndTypePdf.TermColumn),Integer)
+                    Return CType(Me(Me.tablepvaaBndSecurityWithBndTypePdf.TermColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Term' in table 'pvaaBndSecurityWithBndTypePdf' is DBNull.", e)
                 End Try
@@ -4769,58 +4769,58 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qKLSESector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStockCurrency)
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Inactive", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCycle", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("LowCostMV", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("ListedFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IslamicFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("LowCostMV", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ListedFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IslamicFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebatableFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebateFeeRate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IDSource", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebatableFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qBndLink1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qRank", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("RatingAgency", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("SingleIssue", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.columnFrequency = New Global.System.Data.DataColumn("Frequency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFrequency)
-            Me.columnCoupon = New Global.System.Data.DataColumn("Coupon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCoupon = New Global.System.Data.DataColumn("Coupon", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCoupon)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnExcelBasis = New Global.System.Data.DataColumn("ExcelBasis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
+            Me.columnExcelBasis = New Global.System.Data.DataColumn("ExcelBasis", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExcelBasis)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("HolBasis", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnSpread = New Global.System.Data.DataColumn("Spread", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("HolBasis", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            Me.columnSpread = New Global.System.Data.DataColumn("Spread", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSpread)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("LCDAdj", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("NCDAdj", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("LCDAdj", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("NCDAdj", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLCD)
-            Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNCD)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate4NCD", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("MaturityDate4NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             Me.columnqBondType = New Global.System.Data.DataColumn("qBondType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBondType)
-            Me.columnSpecialValuation = New Global.System.Data.DataColumn("SpecialValuation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSpecialValuation = New Global.System.Data.DataColumn("SpecialValuation", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSpecialValuation)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("CreditScore", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("CreditScore", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustodian", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("ForeignStock", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("SecuredFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ForeignStock", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("SecuredFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustAdd1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustAdd2", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("BndCustAdd3", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("TrusteeOrArranger", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("CallableDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("CallableDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IndexType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.columnqIndexCode = New Global.System.Data.DataColumn("qIndexCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqIndexCode)
@@ -4828,7 +4828,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnIndexCalcCode)
             Me.columnBaseIndexValue = New Global.System.Data.DataColumn("BaseIndexValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBaseIndexValue)
-            Me.columnIssueDate = New Global.System.Data.DataColumn("IssueDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIssueDate = New Global.System.Data.DataColumn("IssueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIssueDate)
             Me.columnCouponVariationType = New Global.System.Data.DataColumn("CouponVariationType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCouponVariationType)
@@ -4840,11 +4840,11 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("ECLStage", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qBondType1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Description1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnTerm = New Global.System.Data.DataColumn("Term", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTerm = New Global.System.Data.DataColumn("Term", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerm)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Class", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("PayCoupon", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Class", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("PayCoupon", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate1", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInBy1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("CollateralTypeID", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("FacilityCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
@@ -4985,10 +4985,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Coupon() As String
+        Public Property Coupon() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.CouponColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.CouponColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Coupon' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try
@@ -5000,10 +5000,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ExcelBasis() As String
+        Public Property ExcelBasis() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.ExcelBasisColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.ExcelBasisColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ExcelBasis' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try
@@ -5015,10 +5015,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Spread() As String
+        Public Property Spread() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.SpreadColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.SpreadColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Spread' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try
@@ -5030,10 +5030,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property LCD() As String
+        Public Property LCD() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.LCDColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.LCDColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'LCD' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try
@@ -5045,10 +5045,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NCD() As String
+        Public Property NCD() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.NCDColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.NCDColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NCD' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try
@@ -5075,10 +5075,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SpecialValuation() As String
+        Public Property SpecialValuation() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.SpecialValuationColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.SpecialValuationColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SpecialValuation' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try
@@ -5135,10 +5135,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IssueDate() As String
+        Public Property IssueDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.IssueDateColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.IssueDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'IssueDate' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try
@@ -5195,10 +5195,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Term() As Integer
+        Public Property Term() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.TermColumn),Integer)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.TermColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Term' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try

@@ -517,7 +517,7 @@ Partial Public Class dsSDFCP
             MyBase.Columns.Add(Me.columnqCPGroup)
             Me.columnGroupDesc = New Global.System.Data.DataColumn("GroupDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGroupDesc)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -1945,11 +1945,11 @@ Partial Public Class dsSDFCP
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnqCPType = New Global.System.Data.DataColumn("qCPType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqCPType = New Global.System.Data.DataColumn("qCPType", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCPType)
             Me.columnCPTypeDesc = New Global.System.Data.DataColumn("CPTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCPTypeDesc)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -3052,7 +3052,7 @@ Partial Public Class dsSDFCP
             MyBase.Columns.Add(Me.columnqNomineeCode)
             Me.columnNomineeDesc = New Global.System.Data.DataColumn("NomineeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNomineeDesc)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -3615,7 +3615,7 @@ Partial Public Class dsSDFCP
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnCustodianFeeCC = New Global.System.Data.DataColumn("CustodianFeeCC", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCustodianFeeCC = New Global.System.Data.DataColumn("CustodianFeeCC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustodianFeeCC)
             Me.columnCustodianFeeSC = New Global.System.Data.DataColumn("CustodianFeeSC", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustodianFeeSC)
@@ -3657,10 +3657,10 @@ Partial Public Class dsSDFCP
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CustodianFeeCC() As Double
+        Public Property CustodianFeeCC() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablepaaDORDAVIOCustodianSdfSelectCustodianFeeSC.CustodianFeeCCColumn),Double)
+                    Return CType(Me(Me.tablepaaDORDAVIOCustodianSdfSelectCustodianFeeSC.CustodianFeeCCColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CustodianFeeCC' in table 'paaDORDAVIOCustodianSdfSelectCustodianFeeSC' is DBNull.", e)
                 End Try
@@ -3828,7 +3828,7 @@ Partial Public Class dsSDFCP
             MyBase.Columns.Add(Me.columnIssuerGrpName)
             Me.columnRating = New Global.System.Data.DataColumn("Rating", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRating)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)

@@ -807,7 +807,7 @@ Partial Public Class dsSDFCommon
             MyBase.Columns.Add(Me.columnComHolidayDate)
             Me.columnqCountryID = New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCountryID)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -976,10 +976,10 @@ Partial Public Class dsSDFCommon
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaDORDAVIOCommonHolidaySdf.KeyInDateColumn),String)
+                    Return CType(Me(Me.tableaaDORDAVIOCommonHolidaySdf.KeyInDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table 'aaDORDAVIOCommonHolidaySdf' is DBNull.", e)
                 End Try
@@ -2548,7 +2548,7 @@ Partial Public Class dsSDFCommon
             MyBase.Columns.Add(Me.columnHolidayDate)
             Me.columnqCountryID = New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCountryID)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -2732,10 +2732,10 @@ Partial Public Class dsSDFCommon
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaDORDAVIOHolidaySdf.KeyInDateColumn),String)
+                    Return CType(Me(Me.tableaaDORDAVIOHolidaySdf.KeyInDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table 'aaDORDAVIOHolidaySdf' is DBNull.", e)
                 End Try

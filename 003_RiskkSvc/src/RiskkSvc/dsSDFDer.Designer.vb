@@ -626,19 +626,19 @@ Partial Public Class dsSDFDer
             MyBase.Columns.Add(Me.columnqCPCode)
             Me.columnExchange = New Global.System.Data.DataColumn("Exchange", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExchange)
-            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMaturityDate)
-            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfPriceMultiple)
             Me.columniContractMultiple = New Global.System.Data.DataColumn("iContractMultiple", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniContractMultiple)
-            Me.columnmnSpotMthDep = New Global.System.Data.DataColumn("mnSpotMthDep", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnmnSpotMthDep = New Global.System.Data.DataColumn("mnSpotMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnSpotMthDep)
-            Me.columnmnBackMthDep = New Global.System.Data.DataColumn("mnBackMthDep", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnmnBackMthDep = New Global.System.Data.DataColumn("mnBackMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnBackMthDep)
-            Me.columnmnSpreadDep = New Global.System.Data.DataColumn("mnSpreadDep", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnmnSpreadDep = New Global.System.Data.DataColumn("mnSpreadDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnSpreadDep)
-            Me.columnmnClearingFee = New Global.System.Data.DataColumn("mnClearingFee", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnmnClearingFee = New Global.System.Data.DataColumn("mnClearingFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnClearingFee)
             Me.columniMaxContractLimit = New Global.System.Data.DataColumn("iMaxContractLimit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniMaxContractLimit)
@@ -646,15 +646,15 @@ Partial Public Class dsSDFDer
             MyBase.Columns.Add(Me.columnvaOptType_PutCall)
             Me.columnvaOptType_AE = New Global.System.Data.DataColumn("vaOptType_AE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvaOptType_AE)
-            Me.columnfStrikePrice = New Global.System.Data.DataColumn("fStrikePrice", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfStrikePrice = New Global.System.Data.DataColumn("fStrikePrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfStrikePrice)
             Me.columnvaLinkedAsset = New Global.System.Data.DataColumn("vaLinkedAsset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvaLinkedAsset)
             Me.columnfIntRate = New Global.System.Data.DataColumn("fIntRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfIntRate)
-            Me.columndtLCD = New Global.System.Data.DataColumn("dtLCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndtLCD = New Global.System.Data.DataColumn("dtLCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndtLCD)
-            Me.columndtNCD = New Global.System.Data.DataColumn("dtNCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columndtNCD = New Global.System.Data.DataColumn("dtNCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndtNCD)
             Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCurrencyCode)
@@ -662,11 +662,11 @@ Partial Public Class dsSDFDer
             MyBase.Columns.Add(Me.columnqFloatCurrency)
             Me.columniFrecuency = New Global.System.Data.DataColumn("iFrecuency", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniFrecuency)
-            Me.columnBasis = New Global.System.Data.DataColumn("Basis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBasis = New Global.System.Data.DataColumn("Basis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBasis)
             Me.columnvaFloatIndex = New Global.System.Data.DataColumn("vaFloatIndex", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvaFloatIndex)
-            Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniCalcMethod)
         End Sub
         
@@ -863,10 +863,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MaturityDate() As String
+        Public Property MaturityDate() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.MaturityDateColumn),String)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.MaturityDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MaturityDate' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -878,10 +878,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property fPriceMultiple() As Integer
+        Public Property fPriceMultiple() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.fPriceMultipleColumn),Integer)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.fPriceMultipleColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'fPriceMultiple' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -908,10 +908,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property mnSpotMthDep() As Integer
+        Public Property mnSpotMthDep() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.mnSpotMthDepColumn),Integer)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.mnSpotMthDepColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'mnSpotMthDep' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -923,10 +923,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property mnBackMthDep() As Integer
+        Public Property mnBackMthDep() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.mnBackMthDepColumn),Integer)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.mnBackMthDepColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'mnBackMthDep' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -938,10 +938,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property mnSpreadDep() As Integer
+        Public Property mnSpreadDep() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.mnSpreadDepColumn),Integer)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.mnSpreadDepColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'mnSpreadDep' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -953,10 +953,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property mnClearingFee() As Integer
+        Public Property mnClearingFee() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.mnClearingFeeColumn),Integer)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.mnClearingFeeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'mnClearingFee' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -1013,10 +1013,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property fStrikePrice() As Integer
+        Public Property fStrikePrice() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.fStrikePriceColumn),Integer)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.fStrikePriceColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'fStrikePrice' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -1058,10 +1058,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property dtLCD() As String
+        Public Property dtLCD() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.dtLCDColumn),String)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.dtLCDColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'dtLCD' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -1073,10 +1073,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property dtNCD() As String
+        Public Property dtNCD() As Date
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.dtNCDColumn),String)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.dtNCDColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'dtNCD' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -1133,10 +1133,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Basis() As String
+        Public Property Basis() As Integer
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.BasisColumn),String)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.BasisColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Basis' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -1163,10 +1163,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property iCalcMethod() As Integer
+        Public Property iCalcMethod() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableaaDerSecurityPdf.iCalcMethodColumn),Integer)
+                    Return CType(Me(Me.tableaaDerSecurityPdf.iCalcMethodColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'iCalcMethod' in table 'aaDerSecurityPdf' is DBNull.", e)
                 End Try
@@ -1577,23 +1577,23 @@ Partial Public Class dsSDFDer
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("ValMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qKLSESector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Inactive", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCycle", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("LowCostMV", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("ListedFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IslamicFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("LowCostMV", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ListedFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IslamicFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebatableFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebateFeeRate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("IDSource", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebatableFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
             Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqDerType)
             Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -1602,19 +1602,19 @@ Partial Public Class dsSDFDer
             MyBase.Columns.Add(Me.columnExchange)
             Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMaturityDate)
-            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfPriceMultiple)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("iContractMultiple", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnSpotMthDep", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnBackMthDep", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnSpreadDep", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnClearingFee", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("iMaxContractLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("iContractMultiple", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnSpotMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnBackMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnSpreadDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("mnClearingFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("iMaxContractLimit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("vaOptType_PutCall", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("vaOptType_AE", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("fStrikePrice", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("fStrikePrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("vaLinkedAsset", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("fIntRate", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("fIntRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             Me.columndtLCD = New Global.System.Data.DataColumn("dtLCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndtLCD)
             Me.columndtNCD = New Global.System.Data.DataColumn("dtNCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
@@ -1626,10 +1626,10 @@ Partial Public Class dsSDFDer
             Me.columniFrecuency = New Global.System.Data.DataColumn("iFrecuency", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniFrecuency)
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qFloatCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            Me.columnBasis = New Global.System.Data.DataColumn("Basis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBasis = New Global.System.Data.DataColumn("Basis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBasis)
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("iCalcMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1795,10 +1795,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property fPriceMultiple() As String
+        Public Property fPriceMultiple() As Double
             Get
                 Try
-                    Return CType(Me(Me.tablepvaaDerSecurityPDFSelect.fPriceMultipleColumn),String)
+                    Return CType(Me(Me.tablepvaaDerSecurityPDFSelect.fPriceMultipleColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'fPriceMultiple' in table 'pvaaDerSecurityPDFSelect' is DBNull.", e)
                 End Try
@@ -1870,10 +1870,10 @@ Partial Public Class dsSDFDer
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Basis() As String
+        Public Property Basis() As Integer
             Get
                 Try
-                    Return CType(Me(Me.tablepvaaDerSecurityPDFSelect.BasisColumn),String)
+                    Return CType(Me(Me.tablepvaaDerSecurityPDFSelect.BasisColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Basis' in table 'pvaaDerSecurityPDFSelect' is DBNull.", e)
                 End Try

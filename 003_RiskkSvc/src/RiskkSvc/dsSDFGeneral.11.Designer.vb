@@ -5854,7 +5854,7 @@ Partial Public Class dsSDFGeneral
             MyBase.Columns.Add(Me.columnABFCorpEvent)
             Me.columnLimitPercentage = New Global.System.Data.DataColumn("LimitPercentage", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLimitPercentage)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -5924,9 +5924,9 @@ Partial Public Class dsSDFGeneral
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
-                Return CType(Me(Me.tableaaDORDAVIOPriceChangeLimitSdf.KeyInDateColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIOPriceChangeLimitSdf.KeyInDateColumn),Date)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOPriceChangeLimitSdf.KeyInDateColumn) = value

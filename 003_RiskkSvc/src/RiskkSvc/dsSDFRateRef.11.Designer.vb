@@ -511,7 +511,7 @@ Partial Public Class dsSDFRateRef
             MyBase.Columns.Add(Me.columnDescription)
             Me.columnIndexFlag = New Global.System.Data.DataColumn("IndexFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIndexFlag)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -623,9 +623,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As String
+        Public Property KeyInDate() As Date
             Get
-                Return CType(Me(Me.tableBoDORDAVIOIndexSdf.KeyInDateColumn),String)
+                Return CType(Me(Me.tableBoDORDAVIOIndexSdf.KeyInDateColumn),Date)
             End Get
             Set
                 Me(Me.tableBoDORDAVIOIndexSdf.KeyInDateColumn) = value
@@ -5051,13 +5051,13 @@ Partial Public Class dsSDFRateRef
             MyBase.Columns.Add(Me.columnUnrealizedPL)
             Me.columnTradingPL = New Global.System.Data.DataColumn("TradingPL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTradingPL)
-            Me.columnQuantity = New Global.System.Data.DataColumn("Quantity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnQuantity = New Global.System.Data.DataColumn("Quantity", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnQuantity)
-            Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBookValue)
-            Me.columnCost = New Global.System.Data.DataColumn("Cost", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCost = New Global.System.Data.DataColumn("Cost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCost)
-            Me.columnMarketValue = New Global.System.Data.DataColumn("MarketValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMarketValue = New Global.System.Data.DataColumn("MarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMarketValue)
             Me.columnMarketPrice = New Global.System.Data.DataColumn("MarketPrice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMarketPrice)
@@ -5229,9 +5229,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Quantity() As String
+        Public Property Quantity() As Double
             Get
-                Return CType(Me(Me.tableTmpNorrotorXenosCore.QuantityColumn),String)
+                Return CType(Me(Me.tableTmpNorrotorXenosCore.QuantityColumn),Double)
             End Get
             Set
                 Me(Me.tableTmpNorrotorXenosCore.QuantityColumn) = value
@@ -5240,9 +5240,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property BookValue() As String
+        Public Property BookValue() As Decimal
             Get
-                Return CType(Me(Me.tableTmpNorrotorXenosCore.BookValueColumn),String)
+                Return CType(Me(Me.tableTmpNorrotorXenosCore.BookValueColumn),Decimal)
             End Get
             Set
                 Me(Me.tableTmpNorrotorXenosCore.BookValueColumn) = value
@@ -5251,9 +5251,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Cost() As String
+        Public Property Cost() As Decimal
             Get
-                Return CType(Me(Me.tableTmpNorrotorXenosCore.CostColumn),String)
+                Return CType(Me(Me.tableTmpNorrotorXenosCore.CostColumn),Decimal)
             End Get
             Set
                 Me(Me.tableTmpNorrotorXenosCore.CostColumn) = value
@@ -5262,9 +5262,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MarketValue() As String
+        Public Property MarketValue() As Decimal
             Get
-                Return CType(Me(Me.tableTmpNorrotorXenosCore.MarketValueColumn),String)
+                Return CType(Me(Me.tableTmpNorrotorXenosCore.MarketValueColumn),Decimal)
             End Get
             Set
                 Me(Me.tableTmpNorrotorXenosCore.MarketValueColumn) = value
@@ -6134,7 +6134,7 @@ Partial Public Class dsSDFRateRef
             MyBase.Columns.Add(Me.columnDescription)
             Me.columnRemarks = New Global.System.Data.DataColumn("Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRemarks)
-            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount)
             Me.columnBalance = New Global.System.Data.DataColumn("Balance", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalance)
@@ -6311,9 +6311,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount() As String
+        Public Property Amount() As Decimal
             Get
-                Return CType(Me(Me.tableTmpNorrotorNcmMovement.AmountColumn),String)
+                Return CType(Me(Me.tableTmpNorrotorNcmMovement.AmountColumn),Decimal)
             End Get
             Set
                 Me(Me.tableTmpNorrotorNcmMovement.AmountColumn) = value

@@ -1173,7 +1173,7 @@ Partial Public Class dsSDFSystem
             MyBase.Columns.Add(Me.columnMethod)
             Me.columnFixAmount = New Global.System.Data.DataColumn("FixAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFixAmount)
-            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRate)
         End Sub
 
@@ -1307,9 +1307,9 @@ Partial Public Class dsSDFSystem
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Rate() As String
+        Public Property Rate() As Double
             Get
-                Return CType(Me(Me.tableBoDORDAVIOChargesCode.RateColumn),String)
+                Return CType(Me(Me.tableBoDORDAVIOChargesCode.RateColumn),Double)
             End Get
             Set
                 Me(Me.tableBoDORDAVIOChargesCode.RateColumn) = value
@@ -2691,7 +2691,7 @@ Partial Public Class dsSDFSystem
             MyBase.Columns.Add(Me.columnqProductType)
             Me.columnProductTypeDesc = New Global.System.Data.DataColumn("ProductTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnProductTypeDesc)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)

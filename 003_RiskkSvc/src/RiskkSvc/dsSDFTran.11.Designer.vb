@@ -5690,7 +5690,7 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnqFundCode)
             Me.columnqFundGrpCode = New Global.System.Data.DataColumn("qFundGrpCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundGrpCode)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
@@ -7520,7 +7520,7 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnMaxPriceFall)
             Me.columnEndInitOffPeriod = New Global.System.Data.DataColumn("EndInitOffPeriod", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEndInitOffPeriod)
-            Me.columnInitOffPrice = New Global.System.Data.DataColumn("InitOffPrice", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnInitOffPrice = New Global.System.Data.DataColumn("InitOffPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInitOffPrice)
             Me.columnqStrategyCode = New Global.System.Data.DataColumn("qStrategyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqStrategyCode)
@@ -7572,9 +7572,9 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnBndAccIntCalc)
             Me.columnCPAccIntCalc = New Global.System.Data.DataColumn("CPAccIntCalc", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCPAccIntCalc)
-            Me.column_7DLimit = New Global.System.Data.DataColumn("_7DLimit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.column_7DLimit = New Global.System.Data.DataColumn("_7DLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column_7DLimit)
-            Me.column_31DLimit = New Global.System.Data.DataColumn("_31DLimit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.column_31DLimit = New Global.System.Data.DataColumn("_31DLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column_31DLimit)
         End Sub
 
@@ -8671,9 +8671,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property InitOffPrice() As Integer
+        Public Property InitOffPrice() As Decimal
             Get
-                Return CType(Me(Me.tableaaDORDAVIOFundSdf.InitOffPriceColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOFundSdf.InitOffPriceColumn),Decimal)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOFundSdf.InitOffPriceColumn) = value
@@ -9768,27 +9768,27 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnDescription)
             Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqProductType)
-            Me.columnIssuedSize = New Global.System.Data.DataColumn("IssuedSize", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIssuedSize = New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIssuedSize)
             Me.columnqIssuerCode = New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqIssuerCode)
-            Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqKLSESector)
-            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqIntSector)
             Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStockCurrency)
             Me.columnqCountryID = New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCountryID)
-            Me.columnInactive = New Global.System.Data.DataColumn("Inactive", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnInactive = New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInactive)
             Me.columnStockCycle = New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStockCycle)
             Me.columnLowCostMV = New Global.System.Data.DataColumn("LowCostMV", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLowCostMV)
-            Me.columnListedFlag = New Global.System.Data.DataColumn("ListedFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnListedFlag = New Global.System.Data.DataColumn("ListedFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnListedFlag)
-            Me.columnIslamicFlag = New Global.System.Data.DataColumn("IslamicFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIslamicFlag = New Global.System.Data.DataColumn("IslamicFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIslamicFlag)
             Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
@@ -9796,7 +9796,7 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnKeyInBy)
             Me.columnRebatableFlag = New Global.System.Data.DataColumn("RebatableFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRebatableFlag)
-            Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRebateFeeRate)
             Me.columnIDSource = New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIDSource)
@@ -10030,9 +10030,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IssuedSize() As Integer
+        Public Property IssuedSize() As Double
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.IssuedSizeColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.IssuedSizeColumn),Double)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.IssuedSizeColumn) = value
@@ -10052,9 +10052,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qKLSESector() As Integer
+        Public Property qKLSESector() As Short
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.qKLSESectorColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.qKLSESectorColumn),Short)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.qKLSESectorColumn) = value
@@ -10063,9 +10063,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qIntSector() As Integer
+        Public Property qIntSector() As Short
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.qIntSectorColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.qIntSectorColumn),Short)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.qIntSectorColumn) = value
@@ -10096,9 +10096,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Inactive() As Integer
+        Public Property Inactive() As Short
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.InactiveColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.InactiveColumn),Short)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.InactiveColumn) = value
@@ -10129,9 +10129,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ListedFlag() As Integer
+        Public Property ListedFlag() As Short
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.ListedFlagColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.ListedFlagColumn),Short)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.ListedFlagColumn) = value
@@ -10140,9 +10140,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IslamicFlag() As Integer
+        Public Property IslamicFlag() As Short
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.IslamicFlagColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.IslamicFlagColumn),Short)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.IslamicFlagColumn) = value
@@ -10184,9 +10184,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property RebateFeeRate() As Integer
+        Public Property RebateFeeRate() As Decimal
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.RebateFeeRateColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.RebateFeeRateColumn),Decimal)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.RebateFeeRateColumn) = value
@@ -11941,11 +11941,11 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnFundName)
             Me.columnFundDesc = New Global.System.Data.DataColumn("FundDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundDesc)
-            Me.columnBNDSource = New Global.System.Data.DataColumn("BNDSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBNDSource = New Global.System.Data.DataColumn("BNDSource", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBNDSource)
-            Me.columnEQTSource = New Global.System.Data.DataColumn("EQTSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEQTSource = New Global.System.Data.DataColumn("EQTSource", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEQTSource)
-            Me.columnFXSource = New Global.System.Data.DataColumn("FXSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFXSource = New Global.System.Data.DataColumn("FXSource", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFXSource)
             Me.columnFundCurrency = New Global.System.Data.DataColumn("FundCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundCurrency)
@@ -11963,59 +11963,59 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnADI)
             Me.columnADINo = New Global.System.Data.DataColumn("ADINo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnADINo)
-            Me.columnEqtMonitorFlag = New Global.System.Data.DataColumn("EqtMonitorFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEqtMonitorFlag = New Global.System.Data.DataColumn("EqtMonitorFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEqtMonitorFlag)
-            Me.columnBndMonitorFlag = New Global.System.Data.DataColumn("BndMonitorFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBndMonitorFlag = New Global.System.Data.DataColumn("BndMonitorFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBndMonitorFlag)
-            Me.columnFundPaidUpCapital = New Global.System.Data.DataColumn("FundPaidUpCapital", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFundPaidUpCapital = New Global.System.Data.DataColumn("FundPaidUpCapital", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundPaidUpCapital)
-            Me.columnMgsFlag = New Global.System.Data.DataColumn("MgsFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMgsFlag = New Global.System.Data.DataColumn("MgsFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMgsFlag)
             Me.columnqCDSAcc = New Global.System.Data.DataColumn("qCDSAcc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCDSAcc)
-            Me.columnFinanceYrStart = New Global.System.Data.DataColumn("FinanceYrStart", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFinanceYrStart = New Global.System.Data.DataColumn("FinanceYrStart", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFinanceYrStart)
-            Me.columnFinanceYrEnd = New Global.System.Data.DataColumn("FinanceYrEnd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFinanceYrEnd = New Global.System.Data.DataColumn("FinanceYrEnd", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFinanceYrEnd)
-            Me.columnNomFinanceYrEnd = New Global.System.Data.DataColumn("NomFinanceYrEnd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNomFinanceYrEnd = New Global.System.Data.DataColumn("NomFinanceYrEnd", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNomFinanceYrEnd)
-            Me.columnPlaceFlag = New Global.System.Data.DataColumn("PlaceFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPlaceFlag = New Global.System.Data.DataColumn("PlaceFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPlaceFlag)
             Me.columnqCshCPGroup = New Global.System.Data.DataColumn("qCshCPGroup", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCshCPGroup)
-            Me.columnMaxTenor = New Global.System.Data.DataColumn("MaxTenor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMaxTenor = New Global.System.Data.DataColumn("MaxTenor", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMaxTenor)
-            Me.columnSMFIslamic = New Global.System.Data.DataColumn("SMFIslamic", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSMFIslamic = New Global.System.Data.DataColumn("SMFIslamic", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSMFIslamic)
-            Me.columnLimitGrp = New Global.System.Data.DataColumn("LimitGrp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLimitGrp = New Global.System.Data.DataColumn("LimitGrp", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLimitGrp)
-            Me.columnPrintPageFlag = New Global.System.Data.DataColumn("PrintPageFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPrintPageFlag = New Global.System.Data.DataColumn("PrintPageFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrintPageFlag)
-            Me.column7DLimit = New Global.System.Data.DataColumn("7DLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.column7DLimit = New Global.System.Data.DataColumn("7DLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column7DLimit)
-            Me.column31DLimit = New Global.System.Data.DataColumn("31DLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.column31DLimit = New Global.System.Data.DataColumn("31DLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column31DLimit)
-            Me.columnCreditLimit = New Global.System.Data.DataColumn("CreditLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCreditLimit = New Global.System.Data.DataColumn("CreditLimit", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCreditLimit)
-            Me.columnqFundType = New Global.System.Data.DataColumn("qFundType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqFundType = New Global.System.Data.DataColumn("qFundType", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundType)
-            Me.columnBndInLimit = New Global.System.Data.DataColumn("BndInLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBndInLimit = New Global.System.Data.DataColumn("BndInLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBndInLimit)
-            Me.columnInactive = New Global.System.Data.DataColumn("Inactive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnInactive = New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInactive)
             Me.columnqCompanyID = New Global.System.Data.DataColumn("qCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCompanyID)
-            Me.columnFundSortIndex = New Global.System.Data.DataColumn("FundSortIndex", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFundSortIndex = New Global.System.Data.DataColumn("FundSortIndex", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundSortIndex)
-            Me.columnSpecialValuation = New Global.System.Data.DataColumn("SpecialValuation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSpecialValuation = New Global.System.Data.DataColumn("SpecialValuation", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSpecialValuation)
             Me.columnManagementFee = New Global.System.Data.DataColumn("ManagementFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnManagementFee)
             Me.columnTrusteeFee = New Global.System.Data.DataColumn("TrusteeFee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTrusteeFee)
-            Me.columnForeignFlag = New Global.System.Data.DataColumn("ForeignFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnForeignFlag = New Global.System.Data.DataColumn("ForeignFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnForeignFlag)
-            Me.columnUTFlag = New Global.System.Data.DataColumn("UTFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUTFlag = New Global.System.Data.DataColumn("UTFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUTFlag)
             Me.columnFG1 = New Global.System.Data.DataColumn("FG1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFG1)
@@ -12047,25 +12047,25 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnKWSPCode)
             Me.columnqIndexBenchmark = New Global.System.Data.DataColumn("qIndexBenchmark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqIndexBenchmark)
-            Me.columnqIndexBenchmarkPlus = New Global.System.Data.DataColumn("qIndexBenchmarkPlus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqIndexBenchmarkPlus = New Global.System.Data.DataColumn("qIndexBenchmarkPlus", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqIndexBenchmarkPlus)
-            Me.columnStampDutyFlag = New Global.System.Data.DataColumn("StampDutyFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnStampDutyFlag = New Global.System.Data.DataColumn("StampDutyFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStampDutyFlag)
-            Me.columnIslamic = New Global.System.Data.DataColumn("Islamic", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIslamic = New Global.System.Data.DataColumn("Islamic", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIslamic)
-            Me.columnValuationMethod = New Global.System.Data.DataColumn("ValuationMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnValuationMethod = New Global.System.Data.DataColumn("ValuationMethod", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValuationMethod)
-            Me.columnFundCycle = New Global.System.Data.DataColumn("FundCycle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFundCycle = New Global.System.Data.DataColumn("FundCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundCycle)
             Me.columnqModalCode = New Global.System.Data.DataColumn("qModalCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqModalCode)
-            Me.columnBondProcess = New Global.System.Data.DataColumn("BondProcess", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBondProcess = New Global.System.Data.DataColumn("BondProcess", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBondProcess)
             Me.columnExtBnkAcc = New Global.System.Data.DataColumn("ExtBnkAcc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExtBnkAcc)
-            Me.columnPayMgtFeeFlag = New Global.System.Data.DataColumn("PayMgtFeeFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPayMgtFeeFlag = New Global.System.Data.DataColumn("PayMgtFeeFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPayMgtFeeFlag)
-            Me.columnPayOthFeeFlag = New Global.System.Data.DataColumn("PayOthFeeFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPayOthFeeFlag = New Global.System.Data.DataColumn("PayOthFeeFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPayOthFeeFlag)
             Me.columnHiddenName1 = New Global.System.Data.DataColumn("HiddenName1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHiddenName1)
@@ -12077,17 +12077,17 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnHiddenAdd2)
             Me.columnHiddenAdd3 = New Global.System.Data.DataColumn("HiddenAdd3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHiddenAdd3)
-            Me.columnUPCapSettLeg = New Global.System.Data.DataColumn("UPCapSettLeg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUPCapSettLeg = New Global.System.Data.DataColumn("UPCapSettLeg", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUPCapSettLeg)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
-            Me.columnExpFlag = New Global.System.Data.DataColumn("ExpFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnExpFlag = New Global.System.Data.DataColumn("ExpFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExpFlag)
-            Me.columnMonitorFlag = New Global.System.Data.DataColumn("MonitorFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMonitorFlag = New Global.System.Data.DataColumn("MonitorFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMonitorFlag)
-            Me.columnRollEOYFlag = New Global.System.Data.DataColumn("RollEOYFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRollEOYFlag = New Global.System.Data.DataColumn("RollEOYFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRollEOYFlag)
             Me.columnSkipLimitCheck = New Global.System.Data.DataColumn("SkipLimitCheck", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSkipLimitCheck)
@@ -12103,7 +12103,7 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnInitOffPrice)
             Me.columnqStrategyCode = New Global.System.Data.DataColumn("qStrategyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqStrategyCode)
-            Me.columnSkipAmortAccre = New Global.System.Data.DataColumn("SkipAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSkipAmortAccre = New Global.System.Data.DataColumn("SkipAmortAccre", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSkipAmortAccre)
             Me.columnIncPurificationFlag = New Global.System.Data.DataColumn("IncPurificationFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIncPurificationFlag)
@@ -12125,7 +12125,7 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnClientType)
             Me.columnClientRegion = New Global.System.Data.DataColumn("ClientRegion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnClientRegion)
-            Me.columnUPMultiClassType = New Global.System.Data.DataColumn("UPMultiClassType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUPMultiClassType = New Global.System.Data.DataColumn("UPMultiClassType", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUPMultiClassType)
         End Sub
 
