@@ -578,6 +578,10 @@ Partial Public Class DsProAgyBo
 
         Private columnqAgentComCategory As Global.System.Data.DataColumn
 
+        Private columnEffectiveDate As Global.System.Data.DataColumn
+
+        Private columnRank As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -623,6 +627,22 @@ Partial Public Class DsProAgyBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EffectiveDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEffectiveDate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RankColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRank
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As _AgentTrailerCommSdfDataTable = CType(MyBase.Clone,_AgentTrailerCommSdfDataTable)
             cln.InitVars
@@ -639,6 +659,8 @@ Partial Public Class DsProAgyBo
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnqAgentComCategory = MyBase.Columns("qAgentComCategory")
+            Me.columnEffectiveDate = MyBase.Columns("EffectiveDate")
+            Me.columnRank = MyBase.Columns("Rank")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -646,6 +668,10 @@ Partial Public Class DsProAgyBo
         Private Sub InitClass()
             Me.columnqAgentComCategory = New Global.System.Data.DataColumn("qAgentComCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqAgentComCategory)
+            Me.columnEffectiveDate = New Global.System.Data.DataColumn("EffectiveDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEffectiveDate)
+            Me.columnRank = New Global.System.Data.DataColumn("Rank", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRank)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

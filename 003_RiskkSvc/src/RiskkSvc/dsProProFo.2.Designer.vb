@@ -687,6 +687,10 @@ Partial Public Class dsProProFo
         Private columnKeyInDate As Global.System.Data.DataColumn
         
         Private columnKeyInBy As Global.System.Data.DataColumn
+
+        Private columnqStockCode As Global.System.Data.DataColumn
+
+        Private columnParcelCode As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -850,6 +854,22 @@ Partial Public Class dsProProFo
                 Return Me.columnKeyInBy
             End Get
         End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqStockCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ParcelCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParcelCode
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
@@ -901,6 +921,8 @@ Partial Public Class dsProProFo
             Me.columnNumberOfMonthOutstanding = MyBase.Columns("NumberOfMonthOutstanding")
             Me.columnKeyInDate = MyBase.Columns("KeyInDate")
             Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnParcelCode = MyBase.Columns("ParcelCode")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -938,6 +960,10 @@ Partial Public Class dsProProFo
             MyBase.Columns.Add(Me.columnKeyInDate)
             Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInBy)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnParcelCode = New Global.System.Data.DataColumn("ParcelCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParcelCode)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -2275,6 +2275,8 @@ Partial Public Class dsSDFGeneral
 
         Private columnEmailPort As Global.System.Data.DataColumn
 
+        Private columnsettleID As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -2408,6 +2410,14 @@ Partial Public Class dsSDFGeneral
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property settleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsettleID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Default ReadOnly Property Item(ByVal index As Integer) As _EmailSettingRow
             Get
                 Return CType(Me.Rows(index),_EmailSettingRow)
@@ -2443,6 +2453,7 @@ Partial Public Class dsSDFGeneral
             Me.columnEmailUser = MyBase.Columns("EmailUser")
             Me.columnEmailPassword = MyBase.Columns("EmailPassword")
             Me.columnEmailPort = MyBase.Columns("EmailPort")
+            Me.columnsettleID = MyBase.Columns("settleID")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2472,6 +2483,8 @@ Partial Public Class dsSDFGeneral
             MyBase.Columns.Add(Me.columnEmailPassword)
             Me.columnEmailPort = New Global.System.Data.DataColumn("EmailPort", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmailPort)
+            Me.columnsettleID = New Global.System.Data.DataColumn("settleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsettleID)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -3227,6 +3227,8 @@ Partial Public Class dsSDFRateRef
 
         Private columnqBenchmarkCode As Global.System.Data.DataColumn
 
+        Private columnqDate As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -3272,6 +3274,14 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqDate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As aaDORDAVIORateBenchmarkSdfDataTable = CType(MyBase.Clone,aaDORDAVIORateBenchmarkSdfDataTable)
             cln.InitVars
@@ -3288,6 +3298,7 @@ Partial Public Class dsSDFRateRef
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnqBenchmarkCode = MyBase.Columns("qBenchmarkCode")
+            Me.columnqDate = MyBase.Columns("qDate")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3295,6 +3306,8 @@ Partial Public Class dsSDFRateRef
         Private Sub InitClass()
             Me.columnqBenchmarkCode = New Global.System.Data.DataColumn("qBenchmarkCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBenchmarkCode)
+            Me.columnqDate = New Global.System.Data.DataColumn("qDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqDate)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

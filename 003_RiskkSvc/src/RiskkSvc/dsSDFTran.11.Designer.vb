@@ -10402,6 +10402,10 @@ Partial Public Class dsSDFTran
 
         Private columnStrategyPercentage As Global.System.Data.DataColumn
 
+        Private columnStrategyCode As Global.System.Data.DataColumn
+
+        Private columnStockCode As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -10447,6 +10451,22 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StrategyCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStrategyCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StockCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIOStrategyStockSdfRow
             Get
                 Return CType(Me.Rows(index),aaDORDAVIOStrategyStockSdfRow)
@@ -10471,6 +10491,8 @@ Partial Public Class dsSDFTran
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnStrategyPercentage = MyBase.Columns("StrategyPercentage")
+            Me.columnStrategyCode = MyBase.Columns("StrategyCode")
+            Me.columnStockCode = MyBase.Columns("StockCode")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -10478,6 +10500,10 @@ Partial Public Class dsSDFTran
         Private Sub InitClass()
             Me.columnStrategyPercentage = New Global.System.Data.DataColumn("StrategyPercentage", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStrategyPercentage)
+            Me.columnStrategyCode = New Global.System.Data.DataColumn("StrategyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStrategyCode)
+            Me.columnStockCode = New Global.System.Data.DataColumn("StockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockCode)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -113,9 +113,9 @@ Namespace RiskkSvc.dsClSettingTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_aaDORDAVIOCycleSdf] WHERE ([BoBizDate] = @Original_BoBizDate)"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_aaDORDAVIOCycleSdf] WHERE ([qCycle] = @Original_qCycle)"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BoBizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BoBizDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qCycle", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCycle", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [_aaDORDAVIOCycleSdf] ([BoBizDate], [BoLstLstBizDate], [BoLstBizDate], [CurSeq], [qCycle], [Description], [OptSeq], [EODLock], [KeyInDate], [KeyInBy]) VALUES (@BoBizDate, @BoLstLstBizDate, @BoLstBizDate, @CurSeq, @qCycle, @Description, @OptSeq, @EODLock, @KeyInDate, @KeyInBy)"
@@ -132,7 +132,7 @@ Namespace RiskkSvc.dsClSettingTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [_aaDORDAVIOCycleSdf] SET [BoBizDate] = @BoBizDate, [BoLstLstBizDate] = @BoLstLstBizDate, [BoLstBizDate] = @BoLstBizDate, [CurSeq] = @CurSeq, [qCycle] = @qCycle, [Description] = @Description, [OptSeq] = @OptSeq, [EODLock] = @EODLock, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy WHERE ([BoBizDate] = @Original_BoBizDate)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [_aaDORDAVIOCycleSdf] SET [BoBizDate] = @BoBizDate, [BoLstLstBizDate] = @BoLstLstBizDate, [BoLstBizDate] = @BoLstBizDate, [CurSeq] = @CurSeq, [qCycle] = @qCycle, [Description] = @Description, [OptSeq] = @OptSeq, [EODLock] = @EODLock, [KeyInDate] = @KeyInDate, [KeyInBy] = @KeyInBy WHERE ([qCycle] = @Original_qCycle)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BoBizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BoBizDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BoLstLstBizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BoLstLstBizDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -144,7 +144,7 @@ Namespace RiskkSvc.dsClSettingTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EODLock", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EODLock", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInDate", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KeyInBy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KeyInBy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BoBizDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BoBizDate", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_qCycle", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qCycle", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -112,15 +112,16 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
             tableMapping.ColumnMappings.Add("EmailUser", "EmailUser")
             tableMapping.ColumnMappings.Add("EmailPassword", "EmailPassword")
             tableMapping.ColumnMappings.Add("EmailPort", "EmailPort")
+            tableMapping.ColumnMappings.Add("settleID", "settleID")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_EmailSetting] WHERE ([EmailSubject] = @Original_EmailSubject)"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [_EmailSetting] WHERE ([settleID] = @Original_settleID)"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_EmailSubject", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailSubject", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_settleID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "settleID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [_EmailSetting] ([EmailSubject], [EmailAddress], [EmailCc], [EmailLine1], [EmailLine2], [EmailLine3], [EmailLine4], [EmailLine5], [EmailHost], [EmailUser], [EmailPassword], [EmailPort]) VALUES (@EmailSubject, @EmailAddress, @EmailCc, @EmailLine1, @EmailLine2, @EmailLine3, @EmailLine4, @EmailLine5, @EmailHost, @EmailUser, @EmailPassword, @EmailPort)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [_EmailSetting] ([EmailSubject], [EmailAddress], [EmailCc], [EmailLine1], [EmailLine2], [EmailLine3], [EmailLine4], [EmailLine5], [EmailHost], [EmailUser], [EmailPassword], [EmailPort], [settleID]) VALUES (@EmailSubject, @EmailAddress, @EmailCc, @EmailLine1, @EmailLine2, @EmailLine3, @EmailLine4, @EmailLine5, @EmailHost, @EmailUser, @EmailPassword, @EmailPort, @settleID)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailSubject", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailSubject", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailAddress", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailAddress", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -134,9 +135,10 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailUser", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailUser", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailPassword", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailPassword", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailPort", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailPort", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@settleID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "settleID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [_EmailSetting] SET [EmailSubject] = @EmailSubject, [EmailAddress] = @EmailAddress, [EmailCc] = @EmailCc, [EmailLine1] = @EmailLine1, [EmailLine2] = @EmailLine2, [EmailLine3] = @EmailLine3, [EmailLine4] = @EmailLine4, [EmailLine5] = @EmailLine5, [EmailHost] = @EmailHost, [EmailUser] = @EmailUser, [EmailPassword] = @EmailPassword, [EmailPort] = @EmailPort WHERE ([EmailSubject] = @Original_EmailSubject)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [_EmailSetting] SET [EmailSubject] = @EmailSubject, [EmailAddress] = @EmailAddress, [EmailCc] = @EmailCc, [EmailLine1] = @EmailLine1, [EmailLine2] = @EmailLine2, [EmailLine3] = @EmailLine3, [EmailLine4] = @EmailLine4, [EmailLine5] = @EmailLine5, [EmailHost] = @EmailHost, [EmailUser] = @EmailUser, [EmailPassword] = @EmailPassword, [EmailPort] = @EmailPort, [settleID] = @settleID WHERE ([settleID] = @Original_settleID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailSubject", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailSubject", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailAddress", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailAddress", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -150,7 +152,8 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailUser", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailUser", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailPassword", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailPassword", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EmailPort", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailPort", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_EmailSubject", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "EmailSubject", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@settleID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "settleID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_settleID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "settleID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -119,9 +119,9 @@ Namespace RiskkSvc.dsSDFRateRefTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [TmpNorrotorNcmMovement] WHERE ([BankCode] = @Original_BankCode)"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [TmpNorrotorNcmMovement] WHERE ([ReferenceNo] = @Original_ReferenceNo)"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BankCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BankCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ReferenceNo", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ReferenceNo", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [TmpNorrotorNcmMovement] ([BankCode], [BankName], [BankAccountNo], [BankAccountName], [FundCode], [FundName], [SecurityCurrencyCode], [SecurityName], [AlternateSecurity], [ReferenceNo], [Date], [Description], [Remarks], [Amount], [Balance], [_Date]) VALUES (@BankCode, @BankName, @BankAccountNo, @BankAccountName, @FundCode, @FundName, @SecurityCurrencyCode, @SecurityName, @AlternateSecurity, @ReferenceNo, @Date, @Description, @Remarks, @Amount, @Balance, @_Date)"
@@ -144,7 +144,7 @@ Namespace RiskkSvc.dsSDFRateRefTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@_Date", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "_Date", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [TmpNorrotorNcmMovement] SET [BankCode] = @BankCode, [BankName] = @BankName, [BankAccountNo] = @BankAccountNo, [BankAccountName] = @BankAccountName, [FundCode] = @FundCode, [FundName] = @FundName, [SecurityCurrencyCode] = @SecurityCurrencyCode, [SecurityName] = @SecurityName, [AlternateSecurity] = @AlternateSecurity, [ReferenceNo] = @ReferenceNo, [Date] = @Date, [Description] = @Description, [Remarks] = @Remarks, [Amount] = @Amount, [Balance] = @Balance, [_Date] = @_Date WHERE ([BankCode] = @Original_BankCode)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [TmpNorrotorNcmMovement] SET [BankCode] = @BankCode, [BankName] = @BankName, [BankAccountNo] = @BankAccountNo, [BankAccountName] = @BankAccountName, [FundCode] = @FundCode, [FundName] = @FundName, [SecurityCurrencyCode] = @SecurityCurrencyCode, [SecurityName] = @SecurityName, [AlternateSecurity] = @AlternateSecurity, [ReferenceNo] = @ReferenceNo, [Date] = @Date, [Description] = @Description, [Remarks] = @Remarks, [Amount] = @Amount, [Balance] = @Balance, [_Date] = @_Date WHERE ([ReferenceNo] = @Original_ReferenceNo)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BankCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BankCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BankName", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BankName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -162,7 +162,7 @@ Namespace RiskkSvc.dsSDFRateRefTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Amount", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Amount", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Balance", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Balance", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@_Date", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "_Date", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BankCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BankCode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ReferenceNo", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ReferenceNo", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
