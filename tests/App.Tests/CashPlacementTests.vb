@@ -17,7 +17,6 @@ Public Class CashPlacementTests
     <Fact>
     Public Sub Processing_NorrotorCashPlacementProcessing_BooksAnNPlacementEachValueInItsColumn()
         r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|qCPCode|FundCurrency|FXSource", "F1|F1|MYR|1")
-        r_Host.Give("aaDORDAVIOSecuritySdf", "qStockCode|StockCurrency", "RPF*USD*CPX|USD")
         r_Host.Give("fn_GetAExchgRate", "Expr1", "4.7")
         r_Host.Give("sp_GetWeekDays", "BeginDate|NoOfDay|WeekDays", "2024-06-28|0|2024-06-28")
         r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-06-28|2024-06-27|2024-06-26")
@@ -37,7 +36,12 @@ Public Class CashPlacementTests
         r_DT.Rows.Add("N", "CPX", "USD", "F1", "R1", "N/A", "", 3.25, 504000, 500000, 4000, #6/28/2024#, #6/28/2024#, #9/26/2024#, 90, True)
         Dim v_sErr As String = ""
         Dim v_iPlaced, v_iSettled, v_iForeign As Integer
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"),
+        Dim r_Channel = r_Host.Channel(Of IProcessingService)("ProcessingService")
+        ' A security the counterparty's placements don't have yet is created first, with its ID source.
+        r_Host.AssertSends(r_Channel, Sub(c) c.NorrotorCashPlacementProcessing(r_DT, Nothing, Nothing, v_sErr, v_iPlaced, v_iSettled, v_iForeign),
+            "^INSERT INTO aaDORDAVIOSecuritySdf .* @qStockCode='RPF\*USD\*CPX', .*@IDSource='C01', ")
+        r_Host.Give("aaDORDAVIOSecuritySdf", "qStockCode|StockCurrency", "RPF*USD*CPX|USD")
+        Assert.Null(r_Host.AssertSends(r_Channel,
             Sub(c) c.NorrotorCashPlacementProcessing(r_DT, Nothing, Nothing, v_sErr, v_iPlaced, v_iSettled, v_iForeign),
             "^INSERT INTO \[FoCshPositionTrn\] .* @qCshTrnID='CSH-2400007', @SettleGroup='', @qStockCode='RPF\*USD\*CPX', @qTrnCode='RP', @qTranMethod=1, @qFundCode='F1', @Rate=3\.25, @MaturityPrinciple=504000, @FaceValue=500000, "))
         Assert.Equal(1, v_iPlaced)

@@ -6254,10 +6254,6 @@ Partial Public Class dsSDFTran
 
         Private columnCPAccIntCalc As Global.System.Data.DataColumn
 
-        Private column_7DLimit As Global.System.Data.DataColumn
-
-        Private column_31DLimit As Global.System.Data.DataColumn
-
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -7338,8 +7334,6 @@ Partial Public Class dsSDFTran
             Me.columnBaseFundCode = MyBase.Columns("BaseFundCode")
             Me.columnBndAccIntCalc = MyBase.Columns("BndAccIntCalc")
             Me.columnCPAccIntCalc = MyBase.Columns("CPAccIntCalc")
-            Me.column_7DLimit = MyBase.Columns("_7DLimit")
-            Me.column_31DLimit = MyBase.Columns("_31DLimit")
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -7577,10 +7571,6 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnBndAccIntCalc)
             Me.columnCPAccIntCalc = New Global.System.Data.DataColumn("CPAccIntCalc", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCPAccIntCalc)
-            Me.column_7DLimit = New Global.System.Data.DataColumn("_7DLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.column_7DLimit)
-            Me.column_31DLimit = New Global.System.Data.DataColumn("_31DLimit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.column_31DLimit)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -9803,7 +9793,7 @@ Partial Public Class dsSDFTran
             MyBase.Columns.Add(Me.columnRebatableFlag)
             Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRebateFeeRate)
-            Me.columnIDSource = New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIDSource = New Global.System.Data.DataColumn("IDSource", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIDSource)
             Me.columnComplianceAssetClass = New Global.System.Data.DataColumn("ComplianceAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnComplianceAssetClass)
@@ -10200,9 +10190,9 @@ Partial Public Class dsSDFTran
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IDSource() As Integer
+        Public Property IDSource() As String
             Get
-                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.IDSourceColumn),Integer)
+                Return CType(Me(Me.tableaaDORDAVIOSecuritySdf.IDSourceColumn),String)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOSecuritySdf.IDSourceColumn) = value
