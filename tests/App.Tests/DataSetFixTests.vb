@@ -1,9 +1,11 @@
 Imports System.IO
 
 ''' <summary>
-''' The typed DataSets mended for issue 32, one job for each: the pool prices of every pool, a check
-''' procedure called with the parameters it takes, the e-mail log of each mail sent, and a year's
-''' holidays up to its last day. Each checks the statement the SQL Server stand-in received.
+''' The typed DataSets written for the program, one job for each kind of mend: a save that finds its one row
+''' by the columns that pick it (those the adapter's own queries read it by), not by a column many rows share;
+''' the prices of every pool; a money column that carries its fraction to the client; a check procedure called
+''' with the parameters it takes; the e-mail log of each mail sent; and a year's holidays up to its last day.
+''' Each checks the statement the SQL Server stand-in received.
 ''' </summary>
 <Collection("Service")>
 Public Class DataSetFixTests
@@ -12,6 +14,37 @@ Public Class DataSetFixTests
     Public Sub New(ByVal r_Fixture As ServiceHostFixture)
         r_Host = r_Fixture
         r_Host.Sql.ClearRows()
+    End Sub
+
+    <Fact>
+    Public Sub SDFTran_UpdateStrategyStockSdf_SendsTheStrategyAndStockAndKeysTheUpdateOnThem()
+        Dim r_DT As New dsSDFTran.aaDORDAVIOStrategyStockSdfDataTable
+        r_DT.Rows.Add(25, "STRA", "STK1")
+        r_DT.AcceptChanges()
+        r_DT.Rows(0)("StrategyPercentage") = 30
+        r_DT.Rows.Add(10, "STRA", "STK2")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) c.UpdateStrategyStockSdf(r_DT),
+            "^UPDATE \[aaDORDAVIOStrategyStockSdf\] SET \[StrategyPercentage\] = @StrategyPercentage, \[StrategyCode\] = @StrategyCode, \[StockCode\] = @StockCode WHERE \(\[StrategyCode\] = @Original_StrategyCode\) AND \(\[StockCode\] = @Original_StockCode\) @StrategyPercentage=30, @StrategyCode='STRA', @StockCode='STK1', @Original_StrategyCode='STRA', @Original_StockCode='STK1'$",
+            "^INSERT INTO \[aaDORDAVIOStrategyStockSdf\] \(\[StrategyPercentage\], \[StrategyCode\], \[StockCode\]\) VALUES \(@StrategyPercentage, @StrategyCode, @StockCode\) @StrategyPercentage=10, @StrategyCode='STRA', @StockCode='STK2'$"))
+    End Sub
+
+    <Fact>
+    Public Sub UnitPricing_UpdateUnitPricingInputTrnLimit_UpdatesTheStoredRowOfTheFundAndDate()
+        Dim r_DT As New DsProGenUp.BoAAAUPricingInputTrnLimitDataTable
+        Dim r_Row = r_DT.NewRow()
+        For Each r_Column As DataColumn In r_DT.Columns
+            r_Row(r_Column) = If(r_Column.DataType Is GetType(Date), CObj(#6/28/2024#), 0)
+        Next
+        r_Row("qValDate") = #6/28/2024#
+        r_Row("qFundCode") = "FUNDA"
+        r_Row("UnitsCreated") = 1500
+        r_DT.Rows.Add(r_Row)
+        r_Host.Give("_Setting", "S_Name|S_Value", "UPSplitFeeCheckDate|01-Jan-2020")
+        r_Host.Give("BoAAAUPricingInputTrnLimit", r_DT, "qValDate|qFundCode|UnitsCreated", "2024-06-28|FUNDA|900")
+        Dim v_sMesg As String = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) v_sMesg = c.UpdateUnitPricingInputTrnLimit(r_DT),
+            "^UPDATE \[BoAAAUPricingInputTrnLimit\] SET .* WHERE \(\[qValDate\] = @Original_qValDate\) AND \(\[qFundCode\] = @Original_qFundCode\) .*@UnitsCreated='?1500\b.* @Original_qValDate='2024-06-28(?: 00:00:00)?', @Original_qFundCode='FUNDA'$"))
+        Assert.Equal("1 Unit Prcing Input Record Added/Updated", v_sMesg)
     End Sub
 
     ' Pool P1 of two pools prices CashPool 1.0234 and Pool2 0.9876; the unused Pool3..Pool10 get 1.
@@ -28,6 +61,15 @@ Public Class DataSetFixTests
             "^INSERT INTO \[BoAAAACPoolPriceSdf\] \(\[ValueDate\], \[qPoolID\], \[CashPool\], \[Pool2\], .*\[Pool10\], \[ExtraPool\]\) VALUES \(.*\) @ValueDate='2026-12-17 00:00:00', @qPoolID='P1', @CashPool=1\.0234, @Pool2=0\.9876, @Pool3=1, .*@Pool10=1, @ExtraPool=''$"))
         Assert.True(bOK)
         Assert.Contains("UF1 - No record found!", v_sMesg)
+    End Sub
+
+    <Fact>
+    Public Sub SDFTran_GetFundByCode_ReadsTheInitialOfferPriceWithItsFraction()
+        r_Host.Give("aaDORDAVIOFundSdf", New dsSDFTran.aaDORDAVIOFundSdfDataTable, "qFundCode|FundName|InitOffPrice", "F1|Fund One|0.5")
+        Dim r_DT As dsSDFTran.aaDORDAVIOFundSdfDataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) r_DT = c.GetFundByCode("F1"),
+                                       "FROM aaDORDAVIOFundSdf WHERE \(qFundCode = @FundCode\) @FundCode='F1'$"))
+        Assert.Equal(0.5D, r_DT(0).InitOffPrice)
     End Sub
 
     <Fact>

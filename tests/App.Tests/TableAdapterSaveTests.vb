@@ -1,7 +1,8 @@
 ''' <summary>
-''' Saves through the TableAdapters that had no insert, update or delete: each now writes its typed
-''' table's columns, keyed on the columns its own queries pick one row by. Each checks the statement
-''' the SQL Server stand-in received.
+''' Saves through the TableAdapters that had no insert, update or delete: each typed table now has the
+''' columns its queries and the code name, and its adapter writes a new row with them and a changed or
+''' removed one keyed on the columns its own queries pick one row by. Each checks the statement the SQL
+''' Server stand-in received.
 ''' </summary>
 <Collection("Service")>
 Public Class TableAdapterSaveTests
@@ -19,5 +20,29 @@ Public Class TableAdapterSaveTests
         r_DT.Rows.Add("Q1", "STK1", "EQ", "CP1", #6/28/2024#)
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFGeneralService)("SDFGeneralService"), Sub(c) c.UpdateFoDORDAVIOQuotationTrn(r_DT),
             "^INSERT INTO \[FoDORDAVIOQuotationTrn\] \(\[qQuotationID\], \[qStockCode\], \[qProductType\], \[qCPCode\], \[TradeDate\]\) VALUES \(@qQuotationID, @qStockCode, @qProductType, @qCPCode, @TradeDate\) @qQuotationID='Q1', @qStockCode='STK1', @qProductType='EQ', @qCPCode='CP1', @TradeDate='2024-06-28 00:00:00'$"))
+    End Sub
+
+    ' A2
+    <Fact>
+    Public Sub Setting_Update_User_RolePermission_UpdatesTheChangedPermissionKeyedOnRoleAndItem()
+        Dim r_DT As New dsClSecurity._User_RolePermissionDataTable
+        r_DT.Rows.Add("R1", "frmFund")
+        r_DT.Rows.Add("R1", "frmStock")
+        r_DT.AcceptChanges()
+        r_DT.Rows(1)("ItemID") = "frmBond"
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISettingService)("SettingService"), Sub(c) c.Update_User_RolePermission(r_DT),
+            "^UPDATE \[_User_RolePermission\] SET \[RoleID\] = @RoleID, \[ItemID\] = @ItemID WHERE \(\[RoleID\] = @Original_RoleID\) AND \(\[ItemID\] = @Original_ItemID\) @RoleID='R1', @ItemID='frmBond', @Original_RoleID='R1', @Original_ItemID='frmStock'$"))
+    End Sub
+
+    ' I5
+    <Fact>
+    Public Sub RadarLoan_UpdateBorrowerCode_DeletesOnlyTheRemovedBorrowerByItsCode()
+        Dim r_DT As New DSProLonBo.BoLonBorrowerSdfDataTable
+        r_DT.Rows.Add("BRW001")
+        r_DT.Rows.Add("BRW002")
+        r_DT.AcceptChanges()
+        r_DT.Rows(0).Delete()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarLoanService)("RadarLoanService"), Sub(c) c.UpdateBorrowerCode(r_DT),
+            "^DELETE FROM \[BoLonBorrowerSdf\] WHERE \(\[qBorrowerCode\] = @Original_qBorrowerCode\) @Original_qBorrowerCode='BRW001'$"))
     End Sub
 End Class
