@@ -733,7 +733,7 @@ Partial Public Class DSProLonBo
             MyBase.Columns.Add(Me.columnOpenBal)
             Me.columnAccruedInt = New Global.System.Data.DataColumn("AccruedInt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccruedInt)
-            Me.columnPrincipalPaid = New Global.System.Data.DataColumn("PrincipalPaid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPrincipalPaid = New Global.System.Data.DataColumn("PrincipalPaid", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrincipalPaid)
             Me.columnIntPaid = New Global.System.Data.DataColumn("IntPaid", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIntPaid)

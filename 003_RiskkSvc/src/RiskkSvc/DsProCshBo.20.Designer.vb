@@ -704,7 +704,7 @@ Partial Public Class DsProCshBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnqCshID = New Global.System.Data.DataColumn("qCshID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqCshID = New Global.System.Data.DataColumn("qCshID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCshID)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)

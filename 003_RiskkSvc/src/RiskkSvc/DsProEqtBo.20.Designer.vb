@@ -1889,7 +1889,7 @@ Partial Public Class DsProEqtBo
             MyBase.Columns.Add(Me.columnRightsCode)
             Me.columnqTranMethod = New Global.System.Data.DataColumn("qTranMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqTranMethod)
-            Me.columnTaxRate = New Global.System.Data.DataColumn("TaxRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTaxRate = New Global.System.Data.DataColumn("TaxRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxRate)
             Me.columnExecuteDate = New Global.System.Data.DataColumn("ExecuteDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExecuteDate)
@@ -2395,10 +2395,10 @@ Partial Public Class DsProEqtBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TaxRate() As Double
+        Public Property TaxRate() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.TaxRateColumn),Double)
+                    Return CType(Me(Me.tableBoEqtEvtDeclareTrn.TaxRateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TaxRate' in table 'BoEqtEvtDeclareTrn' is DBNull.", e)
                 End Try

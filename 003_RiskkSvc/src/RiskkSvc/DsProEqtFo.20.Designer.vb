@@ -5528,7 +5528,7 @@ Partial Public Class DsProEqtFo
             MyBase.Columns.Add(Me.columnMarketValueFC)
             Me.columnAvgCost = New Global.System.Data.DataColumn("AvgCost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAvgCost)
-            Me.columnAveragePriceSC = New Global.System.Data.DataColumn("AveragePriceSC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAveragePriceSC = New Global.System.Data.DataColumn("AveragePriceSC", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAveragePriceSC)
             Me.columnUnGnL = New Global.System.Data.DataColumn("UnGnL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnGnL)

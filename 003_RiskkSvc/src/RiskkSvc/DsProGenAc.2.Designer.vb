@@ -3855,11 +3855,11 @@ Partial Public Class DsProGenAc
             MyBase.Columns.Add(Me.columnPools)
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
-            Me.columnPoolValue = New Global.System.Data.DataColumn("PoolValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPoolValue = New Global.System.Data.DataColumn("PoolValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPoolValue)
             Me.columnMarketValue = New Global.System.Data.DataColumn("MarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMarketValue)
-            Me.columnCashValue = New Global.System.Data.DataColumn("CashValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCashValue = New Global.System.Data.DataColumn("CashValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCashValue)
             Me.columnCapital = New Global.System.Data.DataColumn("Capital", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCapital)
@@ -3932,10 +3932,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PoolValue() As String
+        Public Property PoolValue() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GetACPoolDetails.PoolValueColumn),String)
+                    Return CType(Me(Me.tablesp_GetACPoolDetails.PoolValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PoolValue' in table 'sp_GetACPoolDetails' is DBNull.", e)
                 End Try
@@ -3962,10 +3962,10 @@ Partial Public Class DsProGenAc
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CashValue() As String
+        Public Property CashValue() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_GetACPoolDetails.CashValueColumn),String)
+                    Return CType(Me(Me.tablesp_GetACPoolDetails.CashValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CashValue' in table 'sp_GetACPoolDetails' is DBNull.", e)
                 End Try

@@ -1529,9 +1529,9 @@ Partial Public Class DsProGenBo
             MyBase.Columns.Add(Me.columnShortGL)
             Me.columnqAssetAccType = New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqAssetAccType)
-            Me.columnDebitAmt = New Global.System.Data.DataColumn("DebitAmt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDebitAmt = New Global.System.Data.DataColumn("DebitAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDebitAmt)
-            Me.columnCreditAmt = New Global.System.Data.DataColumn("CreditAmt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCreditAmt = New Global.System.Data.DataColumn("CreditAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCreditAmt)
         End Sub
 
@@ -1719,10 +1719,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DebitAmt() As String
+        Public Property DebitAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIODailyTrialBalanceMst.DebitAmtColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIODailyTrialBalanceMst.DebitAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DebitAmt' in table 'BoDORDAVIODailyTrialBalanceMst' is DBNull.", e)
                 End Try
@@ -1734,10 +1734,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CreditAmt() As String
+        Public Property CreditAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIODailyTrialBalanceMst.CreditAmtColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIODailyTrialBalanceMst.CreditAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CreditAmt' in table 'BoDORDAVIODailyTrialBalanceMst' is DBNull.", e)
                 End Try
@@ -2741,7 +2741,7 @@ Partial Public Class DsProGenBo
             MyBase.Columns.Add(Me.columnSwapExRate)
             Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfPriceMultiple)
-            Me.columnMstRefPrice = New Global.System.Data.DataColumn("MstRefPrice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMstRefPrice = New Global.System.Data.DataColumn("MstRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMstRefPrice)
         End Sub
 
@@ -3180,10 +3180,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MstRefPrice() As String
+        Public Property MstRefPrice() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOMasterExt.MstRefPriceColumn),String)
+                    Return CType(Me(Me.tableBoDORDAVIOMasterExt.MstRefPriceColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MstRefPrice' in table 'BoDORDAVIOMasterExt' is DBNull.", e)
                 End Try

@@ -6967,7 +6967,7 @@ Partial Public Class DsProGenBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnCummAmount = New Global.System.Data.DataColumn("CummAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCummAmount = New Global.System.Data.DataColumn("CummAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCummAmount)
             Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCPCode)
@@ -7067,10 +7067,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CummAmount() As String
+        Public Property CummAmount() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnComBrokerExp.CummAmountColumn),String)
+                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnComBrokerExp.CummAmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CummAmount' in table 'pBoDORDAVIOPositionTrnComBrokerExp' is DBNull.", e)
                 End Try

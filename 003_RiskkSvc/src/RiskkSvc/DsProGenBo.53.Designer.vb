@@ -97,7 +97,7 @@ Partial Public Class DsProGenBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnCummAmount = New Global.System.Data.DataColumn("CummAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCummAmount = New Global.System.Data.DataColumn("CummAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCummAmount)
             Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCPCode)
@@ -197,10 +197,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CummAmount() As String
+        Public Property CummAmount() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnFundBrokerExp.CummAmountColumn),String)
+                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnFundBrokerExp.CummAmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CummAmount' in table 'pBoDORDAVIOPositionTrnFundBrokerExp' is DBNull.", e)
                 End Try
@@ -607,15 +607,15 @@ Partial Public Class DsProGenBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnTotTranIncome = New Global.System.Data.DataColumn("TotTranIncome", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotTranIncome = New Global.System.Data.DataColumn("TotTranIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotTranIncome)
-            Me.columnTotExpenses = New Global.System.Data.DataColumn("TotExpenses", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotExpenses = New Global.System.Data.DataColumn("TotExpenses", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotExpenses)
-            Me.columnTotTranGains = New Global.System.Data.DataColumn("TotTranGains", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotTranGains = New Global.System.Data.DataColumn("TotTranGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotTranGains)
             Me.columnTotTranAmortAccre = New Global.System.Data.DataColumn("TotTranAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotTranAmortAccre)
-            Me.columnTotTranFxGnL = New Global.System.Data.DataColumn("TotTranFxGnL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotTranFxGnL = New Global.System.Data.DataColumn("TotTranFxGnL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotTranFxGnL)
             Me.columnTotTranProceed = New Global.System.Data.DataColumn("TotTranProceed", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotTranProceed)
@@ -648,10 +648,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotTranIncome() As String
+        Public Property TotTranIncome() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotTranIncomeColumn),String)
+                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotTranIncomeColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotTranIncome' in table 'pBoDORDAVIOPositionTrnSelectSumGains' is DBNull.", e)
                 End Try
@@ -663,10 +663,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotExpenses() As String
+        Public Property TotExpenses() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotExpensesColumn),String)
+                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotExpensesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotExpenses' in table 'pBoDORDAVIOPositionTrnSelectSumGains' is DBNull.", e)
                 End Try
@@ -678,10 +678,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotTranGains() As String
+        Public Property TotTranGains() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotTranGainsColumn),String)
+                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotTranGainsColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotTranGains' in table 'pBoDORDAVIOPositionTrnSelectSumGains' is DBNull.", e)
                 End Try
@@ -708,10 +708,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotTranFxGnL() As String
+        Public Property TotTranFxGnL() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotTranFxGnLColumn),String)
+                    Return CType(Me(Me.tablepBoDORDAVIOPositionTrnSelectSumGains.TotTranFxGnLColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotTranFxGnL' in table 'pBoDORDAVIOPositionTrnSelectSumGains' is DBNull.", e)
                 End Try
@@ -974,7 +974,7 @@ Partial Public Class DsProGenBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnTotFXGainsAmt = New Global.System.Data.DataColumn("TotFXGainsAmt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotFXGainsAmt = New Global.System.Data.DataColumn("TotFXGainsAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotFXGainsAmt)
         End Sub
 
@@ -1005,10 +1005,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotFXGainsAmt() As String
+        Public Property TotFXGainsAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepBoDORDAVIOSettlementTrnSelectSumGains.TotFXGainsAmtColumn),String)
+                    Return CType(Me(Me.tablepBoDORDAVIOSettlementTrnSelectSumGains.TotFXGainsAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotFXGainsAmt' in table 'pBoDORDAVIOSettlementTrnSelectSumGains' is DBNull.", e)
                 End Try
@@ -1956,9 +1956,9 @@ Partial Public Class DsProGenBo
         Private Sub InitClass()
             Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqFundCode)
-            Me.columnTotFaceValue = New Global.System.Data.DataColumn("TotFaceValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotFaceValue = New Global.System.Data.DataColumn("TotFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotFaceValue)
-            Me.columnTotCostFC = New Global.System.Data.DataColumn("TotCostFC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotCostFC = New Global.System.Data.DataColumn("TotCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotCostFC)
         End Sub
 
@@ -2216,7 +2216,7 @@ Partial Public Class DsProGenBo
         Private Sub InitClass()
             Me.columnTotCostFC = New Global.System.Data.DataColumn("TotCostFC", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotCostFC)
-            Me.columnTotFaceValue = New Global.System.Data.DataColumn("TotFaceValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotFaceValue = New Global.System.Data.DataColumn("TotFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotFaceValue)
         End Sub
 
@@ -2262,10 +2262,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotFaceValue() As String
+        Public Property TotFaceValue() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepGetTotFVByFundByDate.TotFaceValueColumn),String)
+                    Return CType(Me(Me.tablepGetTotFVByFundByDate.TotFaceValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotFaceValue' in table 'pGetTotFVByFundByDate' is DBNull.", e)
                 End Try
@@ -2367,9 +2367,9 @@ Partial Public Class DsProGenBo
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnTotFaceValue = New Global.System.Data.DataColumn("TotFaceValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotFaceValue = New Global.System.Data.DataColumn("TotFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotFaceValue)
-            Me.columnTotCostFC = New Global.System.Data.DataColumn("TotCostFC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotCostFC = New Global.System.Data.DataColumn("TotCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotCostFC)
         End Sub
 
@@ -2400,10 +2400,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotFaceValue() As String
+        Public Property TotFaceValue() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepGetTrnTotFVCostByFundByDate.TotFaceValueColumn),String)
+                    Return CType(Me(Me.tablepGetTrnTotFVCostByFundByDate.TotFaceValueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotFaceValue' in table 'pGetTrnTotFVCostByFundByDate' is DBNull.", e)
                 End Try
@@ -2415,10 +2415,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotCostFC() As String
+        Public Property TotCostFC() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablepGetTrnTotFVCostByFundByDate.TotCostFCColumn),String)
+                    Return CType(Me(Me.tablepGetTrnTotFVCostByFundByDate.TotCostFCColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TotCostFC' in table 'pGetTrnTotFVCostByFundByDate' is DBNull.", e)
                 End Try

@@ -3941,7 +3941,7 @@ Partial Public Class DsProGenBo
             MyBase.Columns.Add(Me.columnPassFlag)
             Me.columnMessage = New Global.System.Data.DataColumn("Message", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMessage)
-            Me.columnFXSource = New Global.System.Data.DataColumn("FXSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFXSource = New Global.System.Data.DataColumn("FXSource", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFXSource)
         End Sub
 
@@ -4017,10 +4017,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FXSource() As Integer
+        Public Property FXSource() As Short
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_EodExchangeCheck.FXSourceColumn),Integer)
+                    Return CType(Me(Me.tablesp_EodExchangeCheck.FXSourceColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'FXSource' in table 'sp_EodExchangeCheck' is DBNull.", e)
                 End Try
@@ -4176,7 +4176,7 @@ Partial Public Class DsProGenBo
             MyBase.Columns.Add(Me.columnStockCurrency)
             Me.columnCurrencyPair = New Global.System.Data.DataColumn("CurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCurrencyPair)
-            Me.columnFXSource = New Global.System.Data.DataColumn("FXSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFXSource = New Global.System.Data.DataColumn("FXSource", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFXSource)
             Me.columnMessage = New Global.System.Data.DataColumn("Message", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMessage)
@@ -4254,10 +4254,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FXSource() As Integer
+        Public Property FXSource() As Short
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_EodExchangeCheckDCI.FXSourceColumn),Integer)
+                    Return CType(Me(Me.tablesp_EodExchangeCheckDCI.FXSourceColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'FXSource' in table 'sp_EodExchangeCheckDCI' is DBNull.", e)
                 End Try

@@ -2167,7 +2167,7 @@ Partial Public Class DsProGenBo
             MyBase.Columns.Add(Me.columnDebitGL)
             Me.columnCreditGL = New Global.System.Data.DataColumn("CreditGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCreditGL)
-            Me.columnTransferAmt = New Global.System.Data.DataColumn("TransferAmt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTransferAmt = New Global.System.Data.DataColumn("TransferAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTransferAmt)
             Me.columnDebitGLAssetAcc = New Global.System.Data.DataColumn("DebitGLAssetAcc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDebitGLAssetAcc)
@@ -2253,10 +2253,10 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TransferAmt() As String
+        Public Property TransferAmt() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablespTransferFXGains.TransferAmtColumn),String)
+                    Return CType(Me(Me.tablespTransferFXGains.TransferAmtColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TransferAmt' in table 'spTransferFXGains' is DBNull.", e)
                 End Try

@@ -2646,7 +2646,7 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnRefFundCode)
             Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCurrencyPair)
-            Me.columnSwitchExRate = New Global.System.Data.DataColumn("SwitchExRate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSwitchExRate = New Global.System.Data.DataColumn("SwitchExRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSwitchExRate)
             Me.columnUnitFrom = New Global.System.Data.DataColumn("UnitFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnitFrom)
@@ -2840,10 +2840,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SwitchExRate() As String
+        Public Property SwitchExRate() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.SwitchExRateColumn),String)
+                    Return CType(Me(Me.tableBoAAAUPricingSwitchTrn.SwitchExRateColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SwitchExRate' in table 'BoAAAUPricingSwitchTrn' is DBNull.", e)
                 End Try
@@ -13895,27 +13895,27 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnUnRealInc)
             Me.columnPermittedExpA = New Global.System.Data.DataColumn("PermittedExpA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPermittedExpA)
-            Me.columnTExp = New Global.System.Data.DataColumn("TExp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTExp = New Global.System.Data.DataColumn("TExp", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTExp)
             Me.columnTInc = New Global.System.Data.DataColumn("TInc", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTInc)
-            Me.columnDivGain = New Global.System.Data.DataColumn("DivGain", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDivGain = New Global.System.Data.DataColumn("DivGain", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDivGain)
             Me.columnTExit = New Global.System.Data.DataColumn("TExit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTExit)
-            Me.columnAllGainExcDiv = New Global.System.Data.DataColumn("AllGainExcDiv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAllGainExcDiv = New Global.System.Data.DataColumn("AllGainExcDiv", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAllGainExcDiv)
             Me.columnAggreGrossInc = New Global.System.Data.DataColumn("AggreGrossInc", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAggreGrossInc)
-            Me.columnPermittedExp1 = New Global.System.Data.DataColumn("PermittedExp1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPermittedExp1 = New Global.System.Data.DataColumn("PermittedExp1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPermittedExp1)
-            Me.columnPermittedExp2 = New Global.System.Data.DataColumn("PermittedExp2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPermittedExp2 = New Global.System.Data.DataColumn("PermittedExp2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPermittedExp2)
             Me.columnTaxableIncome = New Global.System.Data.DataColumn("TaxableIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxableIncome)
-            Me.columnTCumTaxTdy = New Global.System.Data.DataColumn("TCumTaxTdy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTCumTaxTdy = New Global.System.Data.DataColumn("TCumTaxTdy", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTCumTaxTdy)
-            Me.columnTCumTaxYtdy = New Global.System.Data.DataColumn("TCumTaxYtdy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTCumTaxYtdy = New Global.System.Data.DataColumn("TCumTaxYtdy", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTCumTaxYtdy)
             Me.columnTaxIncToday = New Global.System.Data.DataColumn("TaxIncToday", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaxIncToday)
@@ -14207,7 +14207,7 @@ Partial Public Class DsProGenUp
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnProfitMovPerUnit = New Global.System.Data.DataColumn("ProfitMovPerUnit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnProfitMovPerUnit = New Global.System.Data.DataColumn("ProfitMovPerUnit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnProfitMovPerUnit)
         End Sub
         
@@ -14242,10 +14242,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ProfitMovPerUnit() As String
+        Public Property ProfitMovPerUnit() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_UPProfitMovementCheck.ProfitMovPerUnitColumn),String)
+                    Return CType(Me(Me.tablesp_UPProfitMovementCheck.ProfitMovPerUnitColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ProfitMovPerUnit' in table 'sp_UPProfitMovementCheck' is DBNull.", e)
                 End Try
@@ -20689,7 +20689,7 @@ Partial Public Class DsProGenUp
             MyBase.Columns.Add(Me.columnExRate)
             Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRebateFeeRate)
-            Me.columnSCMV = New Global.System.Data.DataColumn("SCMV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSCMV = New Global.System.Data.DataColumn("SCMV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSCMV)
             Me.columnLstExRate = New Global.System.Data.DataColumn("LstExRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLstExRate)
@@ -20756,10 +20756,10 @@ Partial Public Class DsProGenUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SCMV() As String
+        Public Property SCMV() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablespSpecialRebateFeeCalculator.SCMVColumn),String)
+                    Return CType(Me(Me.tablespSpecialRebateFeeCalculator.SCMVColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SCMV' in table 'spSpecialRebateFeeCalculator' is DBNull.", e)
                 End Try

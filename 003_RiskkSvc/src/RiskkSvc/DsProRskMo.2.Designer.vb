@@ -1680,9 +1680,9 @@ Partial Public Class DsProRskMo
             MyBase.Columns.Add(Me.columnAttribute)
             Me.columnAvailable_Limit = New Global.System.Data.DataColumn("Available_Limit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAvailable_Limit)
-            Me.columnmnDeno = New Global.System.Data.DataColumn("mnDeno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnmnDeno = New Global.System.Data.DataColumn("mnDeno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnDeno)
-            Me.columnfMandate = New Global.System.Data.DataColumn("fMandate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnfMandate = New Global.System.Data.DataColumn("fMandate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfMandate)
             Me.columnmnTestValue = New Global.System.Data.DataColumn("mnTestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnTestValue)
@@ -1849,10 +1849,10 @@ Partial Public Class DsProRskMo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property mnDeno() As String
+        Public Property mnDeno() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_LimitEngine.mnDenoColumn),String)
+                    Return CType(Me(Me.tablesp_LimitEngine.mnDenoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'mnDeno' in table 'sp_LimitEngine' is DBNull.", e)
                 End Try
@@ -1864,10 +1864,10 @@ Partial Public Class DsProRskMo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property fMandate() As Decimal
+        Public Property fMandate() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tablesp_LimitEngine.fMandateColumn),Decimal)
+                    Return CType(Me(Me.tablesp_LimitEngine.fMandateColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'fMandate' in table 'sp_LimitEngine' is DBNull.", e)
                 End Try

@@ -605,7 +605,7 @@ Partial Public Class DsProUTFFo
             MyBase.Columns.Add(Me.columnUploaded)
             Me.columnTranPrice = New Global.System.Data.DataColumn("TranPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTranPrice)
-            Me.columnNetProceed = New Global.System.Data.DataColumn("NetProceed", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNetProceed = New Global.System.Data.DataColumn("NetProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNetProceed)
             Me.columnTranUnit = New Global.System.Data.DataColumn("TranUnit", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTranUnit)
@@ -867,10 +867,10 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NetProceed() As Double
+        Public Property NetProceed() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableFoUTFPositionTrn.NetProceedColumn),Double)
+                    Return CType(Me(Me.tableFoUTFPositionTrn.NetProceedColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NetProceed' in table 'FoUTFPositionTrn' is DBNull.", e)
                 End Try

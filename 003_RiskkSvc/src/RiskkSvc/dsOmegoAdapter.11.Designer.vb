@@ -645,9 +645,9 @@ Partial Public Class dsOmegoAdapter
             MyBase.Columns.Add(Me.columnSettlementDate)
             Me.columnTradeCurrencyCode = New Global.System.Data.DataColumn("TradeCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTradeCurrencyCode)
-            Me.columnTotalTradeAmount = New Global.System.Data.DataColumn("TotalTradeAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotalTradeAmount = New Global.System.Data.DataColumn("TotalTradeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotalTradeAmount)
-            Me.columnTotalBlockCommission = New Global.System.Data.DataColumn("TotalBlockCommission", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotalBlockCommission = New Global.System.Data.DataColumn("TotalBlockCommission", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotalBlockCommission)
             Me.columnPartyFundName = New Global.System.Data.DataColumn("PartyFundName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPartyFundName)
@@ -661,21 +661,21 @@ Partial Public Class dsOmegoAdapter
             MyBase.Columns.Add(Me.columnAlertClearingMethod)
             Me.columnAllocationQuantity = New Global.System.Data.DataColumn("AllocationQuantity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAllocationQuantity)
-            Me.columnAllocationNetAmount = New Global.System.Data.DataColumn("AllocationNetAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAllocationNetAmount = New Global.System.Data.DataColumn("AllocationNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAllocationNetAmount)
-            Me.columnAllocationGrossAmount = New Global.System.Data.DataColumn("AllocationGrossAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAllocationGrossAmount = New Global.System.Data.DataColumn("AllocationGrossAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAllocationGrossAmount)
-            Me.columnTotalAllocationCommission = New Global.System.Data.DataColumn("TotalAllocationCommission", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotalAllocationCommission = New Global.System.Data.DataColumn("TotalAllocationCommission", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotalAllocationCommission)
-            Me.columnTransactionTaxes = New Global.System.Data.DataColumn("TransactionTaxes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTransactionTaxes = New Global.System.Data.DataColumn("TransactionTaxes", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTransactionTaxes)
-            Me.columnLocalTaxes = New Global.System.Data.DataColumn("LocalTaxes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLocalTaxes = New Global.System.Data.DataColumn("LocalTaxes", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLocalTaxes)
-            Me.columnAccrInt = New Global.System.Data.DataColumn("AccrInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAccrInt = New Global.System.Data.DataColumn("AccrInt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccrInt)
             Me.columnsecurityTypeIndicator = New Global.System.Data.DataColumn("securityTypeIndicator", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsecurityTypeIndicator)
-            Me.columnChargeTaxAmount2 = New Global.System.Data.DataColumn("ChargeTaxAmount2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnChargeTaxAmount2 = New Global.System.Data.DataColumn("ChargeTaxAmount2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChargeTaxAmount2)
             Me.columnMasterReference = New Global.System.Data.DataColumn("MasterReference", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMasterReference)
@@ -922,9 +922,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotalTradeAmount() As String
+        Public Property TotalTradeAmount() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TotalTradeAmountColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TotalTradeAmountColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.TotalTradeAmountColumn) = value
@@ -933,9 +933,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotalBlockCommission() As String
+        Public Property TotalBlockCommission() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TotalBlockCommissionColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TotalBlockCommissionColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.TotalBlockCommissionColumn) = value
@@ -1010,9 +1010,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AllocationNetAmount() As String
+        Public Property AllocationNetAmount() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AllocationNetAmountColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AllocationNetAmountColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.AllocationNetAmountColumn) = value
@@ -1021,9 +1021,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AllocationGrossAmount() As String
+        Public Property AllocationGrossAmount() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AllocationGrossAmountColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AllocationGrossAmountColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.AllocationGrossAmountColumn) = value
@@ -1032,9 +1032,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TotalAllocationCommission() As String
+        Public Property TotalAllocationCommission() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TotalAllocationCommissionColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TotalAllocationCommissionColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.TotalAllocationCommissionColumn) = value
@@ -1043,9 +1043,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TransactionTaxes() As String
+        Public Property TransactionTaxes() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TransactionTaxesColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.TransactionTaxesColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.TransactionTaxesColumn) = value
@@ -1054,9 +1054,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property LocalTaxes() As String
+        Public Property LocalTaxes() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.LocalTaxesColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.LocalTaxesColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.LocalTaxesColumn) = value
@@ -1065,9 +1065,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AccrInt() As String
+        Public Property AccrInt() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AccrIntColumn),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.AccrIntColumn),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.AccrIntColumn) = value
@@ -1087,9 +1087,9 @@ Partial Public Class dsOmegoAdapter
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ChargeTaxAmount2() As String
+        Public Property ChargeTaxAmount2() As Decimal
             Get
-                Return CType(Me(Me.tableFoDORDAVIOOmgeo.ChargeTaxAmount2Column),String)
+                Return CType(Me(Me.tableFoDORDAVIOOmgeo.ChargeTaxAmount2Column),Decimal)
             End Get
             Set
                 Me(Me.tableFoDORDAVIOOmgeo.ChargeTaxAmount2Column) = value

@@ -943,7 +943,7 @@ Partial Public Class dsProRskPa
             MyBase.Columns.Add(Me.columnqAssetClass)
             Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqKLSESector)
-            Me.columnBaseMV = New Global.System.Data.DataColumn("BaseMV", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBaseMV = New Global.System.Data.DataColumn("BaseMV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBaseMV)
             Me.columnIncome = New Global.System.Data.DataColumn("Income", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIncome)
@@ -1093,10 +1093,10 @@ Partial Public Class dsProRskPa
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property BaseMV() As Double
+        Public Property BaseMV() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.BaseMVColumn),Double)
+                    Return CType(Me(Me.tableBoDORDAVIOPortAttribution.BaseMVColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'BaseMV' in table 'BoDORDAVIOPortAttribution' is DBNull.", e)
                 End Try

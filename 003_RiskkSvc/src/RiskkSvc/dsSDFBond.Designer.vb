@@ -1544,7 +1544,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnCoupon)
             Me.columnqBndLink = New Global.System.Data.DataColumn("qBndLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqBndLink)
-            Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqRank)
             Me.columnRatingAgency = New Global.System.Data.DataColumn("RatingAgency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRatingAgency)
@@ -1743,10 +1743,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qRank() As String
+        Public Property qRank() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaBndSecurityPdf.qRankColumn),String)
+                    Return CType(Me(Me.tableaaBndSecurityPdf.qRankColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'qRank' in table 'aaBndSecurityPdf' is DBNull.", e)
                 End Try
@@ -2743,7 +2743,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnHistoryDate)
             Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqStockCode)
-            Me.columnSource = New Global.System.Data.DataColumn("Source", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSource = New Global.System.Data.DataColumn("Source", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSource)
             Me.columnBalanceMaturityValue = New Global.System.Data.DataColumn("BalanceMaturityValue", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalanceMaturityValue)
@@ -2887,10 +2887,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Source() As String
+        Public Property Source() As Short
             Get
                 Try
-                    Return CType(Me(Me.tableaaBNDVariableRateSdf.SourceColumn),String)
+                    Return CType(Me(Me.tableaaBNDVariableRateSdf.SourceColumn),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Source' in table 'aaBNDVariableRateSdf' is DBNull.", e)
                 End Try
@@ -3424,7 +3424,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("qKLSESector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element))
@@ -3434,7 +3434,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qBndLink1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("qRank", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("RatingAgency", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("SingleIssue", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.columnFrequency = New Global.System.Data.DataColumn("Frequency", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -3467,7 +3467,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IndexType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIndexCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IndexCalcCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("BaseIndexValue", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("BaseIndexValue", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IssueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("CouponVariationType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qBenchmarkCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
@@ -3767,7 +3767,7 @@ Partial Public Class dsSDFBond
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccruedInterest)
         End Sub
         
@@ -3807,10 +3807,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property AccruedInterest() As Double
+        Public Property AccruedInterest() As Decimal
             Get
                 Try
-                    Return CType(Me(Me.tablesp_AccIntT.AccruedInterestColumn),Double)
+                    Return CType(Me(Me.tablesp_AccIntT.AccruedInterestColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'AccruedInterest' in table 'sp_AccIntT' is DBNull.", e)
                 End Try
@@ -4771,7 +4771,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("qKLSESector", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -4788,7 +4788,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("qBndLink1", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("qRank", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("RatingAgency", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("SingleIssue", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.columnFrequency = New Global.System.Data.DataColumn("Frequency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -4826,7 +4826,7 @@ Partial Public Class dsSDFBond
             MyBase.Columns.Add(Me.columnqIndexCode)
             Me.columnIndexCalcCode = New Global.System.Data.DataColumn("IndexCalcCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIndexCalcCode)
-            Me.columnBaseIndexValue = New Global.System.Data.DataColumn("BaseIndexValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBaseIndexValue = New Global.System.Data.DataColumn("BaseIndexValue", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBaseIndexValue)
             Me.columnIssueDate = New Global.System.Data.DataColumn("IssueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIssueDate)
@@ -5120,10 +5120,10 @@ Partial Public Class dsSDFBond
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property BaseIndexValue() As String
+        Public Property BaseIndexValue() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.BaseIndexValueColumn),String)
+                    Return CType(Me(Me.tableviewaaBNDSecuritySDF.BaseIndexValueColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'BaseIndexValue' in table 'viewaaBNDSecuritySDF' is DBNull.", e)
                 End Try

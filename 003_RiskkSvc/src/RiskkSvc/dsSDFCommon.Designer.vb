@@ -1715,7 +1715,7 @@ Partial Public Class dsSDFCommon
             MyBase.Columns.Add(Me.columnRoundOption)
             Me.columnRoundDecPoint = New Global.System.Data.DataColumn("RoundDecPoint", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRoundDecPoint)
-            Me.columnSettTolerance = New Global.System.Data.DataColumn("SettTolerance", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSettTolerance = New Global.System.Data.DataColumn("SettTolerance", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSettTolerance)
             Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
@@ -1902,10 +1902,10 @@ Partial Public Class dsSDFCommon
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SettTolerance() As Integer
+        Public Property SettTolerance() As Double
             Get
                 Try
-                    Return CType(Me(Me.tableaaDORDAVIOCurrencySdf.SettToleranceColumn),Integer)
+                    Return CType(Me(Me.tableaaDORDAVIOCurrencySdf.SettToleranceColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SettTolerance' in table 'aaDORDAVIOCurrencySdf' is DBNull.", e)
                 End Try

@@ -1086,7 +1086,7 @@ Partial Public Class dsSDFCompliance
             MyBase.Columns.Add(Me.columnType)
             Me.columnAdditionalLimit = New Global.System.Data.DataColumn("AdditionalLimit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAdditionalLimit)
-            Me.columnActiveFlag = New Global.System.Data.DataColumn("ActiveFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnActiveFlag = New Global.System.Data.DataColumn("ActiveFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnActiveFlag)
         End Sub
         
@@ -1223,10 +1223,10 @@ Partial Public Class dsSDFCompliance
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ActiveFlag() As String
+        Public Property ActiveFlag() As Boolean
             Get
                 Try
-                    Return CType(Me(Me.table_Limit_TransactionLimitSdf.ActiveFlagColumn),String)
+                    Return CType(Me(Me.table_Limit_TransactionLimitSdf.ActiveFlagColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ActiveFlag' in table '_Limit_TransactionLimitSdf' is DBNull.", e)
                 End Try

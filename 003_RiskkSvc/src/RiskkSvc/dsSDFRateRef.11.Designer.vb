@@ -4172,9 +4172,9 @@ Partial Public Class dsSDFRateRef
             MyBase.Columns.Add(Me.columnqCommodityCurrID)
             Me.columnqPriceCurrID = New Global.System.Data.DataColumn("qPriceCurrID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqPriceCurrID)
-            Me.columnBuyRate = New Global.System.Data.DataColumn("BuyRate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBuyRate = New Global.System.Data.DataColumn("BuyRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBuyRate)
-            Me.columnSellRate = New Global.System.Data.DataColumn("SellRate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSellRate = New Global.System.Data.DataColumn("SellRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSellRate)
             Me.columnFXSource = New Global.System.Data.DataColumn("FXSource", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFXSource)
@@ -4322,9 +4322,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property BuyRate() As String
+        Public Property BuyRate() As Double
             Get
-                Return CType(Me(Me.tableaaDORDAVIOCurrencyRateSdf.BuyRateColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIOCurrencyRateSdf.BuyRateColumn),Double)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOCurrencyRateSdf.BuyRateColumn) = value
@@ -4333,9 +4333,9 @@ Partial Public Class dsSDFRateRef
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SellRate() As String
+        Public Property SellRate() As Double
             Get
-                Return CType(Me(Me.tableaaDORDAVIOCurrencyRateSdf.SellRateColumn),String)
+                Return CType(Me(Me.tableaaDORDAVIOCurrencyRateSdf.SellRateColumn),Double)
             End Get
             Set
                 Me(Me.tableaaDORDAVIOCurrencyRateSdf.SellRateColumn) = value

@@ -1739,7 +1739,7 @@ Partial Public Class dsSDFSODEOD
             MyBase.Columns.Add(Me.columnqProcessTypeID)
             Me.columnqScriptID = New Global.System.Data.DataColumn("qScriptID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqScriptID)
-            Me.columnSequence = New Global.System.Data.DataColumn("Sequence", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSequence = New Global.System.Data.DataColumn("Sequence", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSequence)
             Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeyInDate)
@@ -1806,9 +1806,9 @@ Partial Public Class dsSDFSODEOD
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Sequence() As String
+        Public Property Sequence() As Short
             Get
-                Return CType(Me(Me.tableBoAAASODEODAdHocSdf.SequenceColumn),String)
+                Return CType(Me(Me.tableBoAAASODEODAdHocSdf.SequenceColumn),Short)
             End Get
             Set
                 Me(Me.tableBoAAASODEODAdHocSdf.SequenceColumn) = value

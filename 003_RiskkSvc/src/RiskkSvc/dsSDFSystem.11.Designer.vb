@@ -1172,11 +1172,11 @@ Partial Public Class dsSDFSystem
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnminValue = New Global.System.Data.DataColumn("minValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnminValue = New Global.System.Data.DataColumn("minValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnminValue)
             Me.columnMethod = New Global.System.Data.DataColumn("Method", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMethod)
-            Me.columnFixAmount = New Global.System.Data.DataColumn("FixAmount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFixAmount = New Global.System.Data.DataColumn("FixAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFixAmount)
             Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRate)
@@ -1279,9 +1279,9 @@ Partial Public Class dsSDFSystem
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property minValue() As String
+        Public Property minValue() As Decimal
             Get
-                Return CType(Me(Me.tableBoDORDAVIOChargesCode.minValueColumn),String)
+                Return CType(Me(Me.tableBoDORDAVIOChargesCode.minValueColumn),Decimal)
             End Get
             Set
                 Me(Me.tableBoDORDAVIOChargesCode.minValueColumn) = value
@@ -1301,9 +1301,9 @@ Partial Public Class dsSDFSystem
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FixAmount() As String
+        Public Property FixAmount() As Decimal
             Get
-                Return CType(Me(Me.tableBoDORDAVIOChargesCode.FixAmountColumn),String)
+                Return CType(Me(Me.tableBoDORDAVIOChargesCode.FixAmountColumn),Decimal)
             End Get
             Set
                 Me(Me.tableBoDORDAVIOChargesCode.FixAmountColumn) = value
