@@ -7,7 +7,8 @@
 // statement that reads answers the rows named after the procedure it calls, else after the first table,
 // view or function it reads FROM, else after the function a SELECT without FROM calls (schema and
 // brackets aside), all columns as nvarchar, only the rows that match its plain equality conditions after
-// WHERE (col = @param, 'text' or number); a procedure's parameters filter on the columns of their name.
+// WHERE (col = @param, 'text' or number); a procedure's parameters filter on the columns of their name, a
+// text holding '%' as LIKE does ('%' any run of characters).
 // No joins, ordering or other conditions are evaluated. A SELECT that lists plain column names answers those
 // columns, NULL where the rows have none of that name; any other list answers every column of the rows.
 // Without rows the answer is one nvarchar column and no rows; a SELECT of COUNT(...) alone answers the
@@ -273,7 +274,7 @@ namespace SqlServer
                 }
                 conditions.Add(new KeyValuePair<string, object>(m.Groups["col"].Value, v));
             }
-            List<string[]> matching = rows == null ? new List<string[]>() : Matching(rows, conditions);
+            List<string[]> matching = rows == null ? new List<string[]>() : Matching(rows, conditions, false);
             Match count = CountOnly.Match(text);
             if (count.Success)
             {
@@ -409,8 +410,9 @@ namespace SqlServer
             return rows.Columns == null ? null : rows;
         }
 
-        // The rows equal to every condition on a column they have; a NULL on either side is equal to nothing.
-        private static List<string[]> Matching(Rows rows, List<KeyValuePair<string, object>> conditions)
+        // The rows equal to every condition on a column they have; a NULL on either side is equal to nothing. With
+        // like (a procedure's parameters), a text holding '%' matches as LIKE does: '%' any run of characters.
+        private static List<string[]> Matching(Rows rows, List<KeyValuePair<string, object>> conditions, bool like)
         {
             var matching = new List<string[]>();
             foreach (string[] row in rows.Data)
@@ -419,7 +421,14 @@ namespace SqlServer
                 foreach (KeyValuePair<string, object> condition in conditions)
                 {
                     int i = rows.IndexOf(condition.Key);
-                    if (i >= 0 && !Same(condition.Value, row[i])) match = false;
+                    string text = condition.Value as string;
+                    if (i < 0) continue;
+                    if (like && text != null && text.Contains("%"))
+                    {
+                        string pattern = "^" + string.Join(".*", text.TrimEnd(' ').Split('%').Select(Regex.Escape)) + "$";
+                        if (row[i] == null || !Regex.IsMatch(row[i].TrimEnd(' '), pattern, RegexOptions.IgnoreCase | RegexOptions.Singleline)) match = false;
+                    }
+                    else if (!Same(condition.Value, row[i])) match = false;
                 }
                 if (match) matching.Add(row);
             }
@@ -530,7 +539,7 @@ namespace SqlServer
                 {
                     if ((p.Status & 1) == 0 && p.Value != null) conditions.Add(new KeyValuePair<string, object>(p.Name.TrimStart('@'), p.Value));
                 }
-                matching = rows == null ? new List<string[]>() : Matching(rows, conditions);
+                matching = rows == null ? new List<string[]>() : Matching(rows, conditions, true);
                 Result(reply, rows == null ? new[] { "" } : rows.Columns, matching, 0xFF, 0);
             }
             reply.WriteByte(0x79);

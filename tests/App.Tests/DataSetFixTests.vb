@@ -47,20 +47,23 @@ Public Class DataSetFixTests
         Assert.Equal("1 Unit Prcing Input Record Added/Updated", v_sMesg)
     End Sub
 
-    ' Pool P1 of two pools prices CashPool 1.0234 and Pool2 0.9876; the unused Pool3..Pool10 get 1.
-    ' Fund UF1 has no pricing row for the day. The pool data rows carry no Pools column: the stand-in
-    ' would take the job's '%%' for a plain value and match none.
+    ' Pool P1 of two pools prices CashPool 1.0234 and Pool2 0.9876; the unused Pool3..Pool10 get 1. Fund
+    ' UF01 (GAV 1,000,000, 30 % in pool 2, ratio 1) holds 300,000 / 0.9876 units of pool 2 and the rest,
+    ' 700,000 / 1.0234, of the cash pool. It has no pricing row for the day.
     <Fact>
-    Public Sub AssetClassPricing_ProcessMACPricing_WritesThePriceOfEachPool()
+    Public Sub AssetClassPricing_ProcessMACPricing_WritesThePoolPricesAndTheUnitHoldings()
         r_Host.Give("sp_GetWorkDay", "WorkDay", "2026-12-16")
         r_Host.Give("sp_CalcACPoolPrice", "Pools|PoolPrice", "CashPool|1.0234", "Pool2|0.9876")
-        r_Host.Give("pBoAAAACPoolDataTrnSelectByDateNPools", "qPoolID|qFundCode|PoolRatio", "P1|UF1|1")
+        r_Host.Give("BoAAAACPoolPriceSdf", "ValueDate|qPoolID|CashPool|Pool2", "2026-12-17|P1|1.0234|0.9876")
+        r_Host.Give("pBoAAAACPoolDataTrnSelectByDateNPools", "qPoolID|qFundCode|Pools|PoolRatio", "P1|UF01|CashPool|1", "P1|UF01|Pool2|1")
+        r_Host.Give("pBoAAAACUnitPricingTrnSelectNAVNStrategy", "uFundCode|GAV|Pool2", "UF01|1000000|30")
         Dim bOK As Boolean
         Dim v_sMesg As String = ""
-        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAssetClassPricingService)("AssetClassPricingService"), Sub(c) bOK = c.ProcessMACPricing("UF1", #12/17/2026#, 2, v_sMesg, "P1"),
-            "^INSERT INTO \[BoAAAACPoolPriceSdf\] \(\[ValueDate\], \[qPoolID\], \[CashPool\], \[Pool2\], .*\[Pool10\], \[ExtraPool\]\) VALUES \(.*\) @ValueDate='2026-12-17 00:00:00', @qPoolID='P1', @CashPool=1\.0234, @Pool2=0\.9876, @Pool3=1, .*@Pool10=1, @ExtraPool=''$"))
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAssetClassPricingService)("AssetClassPricingService"), Sub(c) bOK = c.ProcessMACPricing("UF01", #12/17/2026#, 2, v_sMesg, "P1"),
+            "^INSERT INTO \[BoAAAACPoolPriceSdf\] \(\[ValueDate\], \[qPoolID\], \[CashPool\], \[Pool2\], .*\[Pool10\], \[ExtraPool\]\) VALUES \(.*\) @ValueDate='2026-12-17 00:00:00', @qPoolID='P1', @CashPool=1\.0234, @Pool2=0\.9876, @Pool3=1, .*@Pool10=1, @ExtraPool=''$",
+            "^dbo\.pBoAAAACAssetUnitHoldingHstInsert .*@uFundCode='UF01', @CashPool=683994\.53, @Pool2=303766\.71\b"))
         Assert.True(bOK)
-        Assert.Contains("UF1 - No record found!", v_sMesg)
+        Assert.Contains("UF01 - No record found!", v_sMesg)
     End Sub
 
     <Fact>
