@@ -54,9 +54,10 @@ Public Class CapitalService
                 If result = False Then
                     dtCapital(i)("Upload") = "Failed"
                     canContinue = False
+                Else
+                    dtCapital(i)("Upload") = "Done"
+                    doneNum = doneNum + 1
                 End If
-                dtCapital(i)("Upload") = "Done"
-                doneNum = doneNum + 1
             End If
         Next
 
