@@ -533,6 +533,7 @@ Public Class ClassAccounting
         oDR = New dsSDFAccounting.paaDORDAVIOBankAccountSdfSelectBankGLDataTable
         oAdp.Connection = GetConnection()
         oDR = oAdp.GetData(v_sBankAccNo)
+        If oDR.Count = 0 Then Throw New Exception("Unable to Get Bank GL Code with Bank AccountNo = " & v_sBankAccNo)
         Return oDR(0).BankGL
     End Function
 
@@ -971,7 +972,7 @@ Public Class ClassAccounting
                 drManJou.Amount = odtManJou(ii).Amount * -1
                 ' An empty override keeps each row's own reference.
                 drManJou.TrialBalanceRef = IIf(v_sOvrTrialBalanceRef = "", odtManJou(ii).TrialBalanceRef, v_sOvrTrialBalanceRef)
-                drManJou.UnitPricingFlag = -odtManJou(ii).UnitPricingFlag
+                drManJou.UnitPricingFlag = odtManJou(ii).UnitPricingFlag
                 drManJou.ApprovalStatus = odtManJou(ii).ApprovalStatus
                 drManJou.AppDtTime = odtManJou(ii).AppDtTime
                 drManJou.AppOrRejBy = odtManJou(ii).AppOrRejBy
@@ -1516,7 +1517,7 @@ Public Class ClassAccounting
                     dfund = dtRunInsTyp(ii)("qFundCode")
                     dflag = dtRunInsTyp(ii)("JouFlag")
                     Dim lRec As Long = 0
-                    RevManualJournal(dfund, v_dtStartDate, v_dtEndDate, dflag, lRec)
+                    RevManualJournal(dfund, v_dtStartDate, v_dtEndDate, Math.Abs(dflag), lRec)
                 Next
 
                 For ii As Integer = 0 To dtSPFee.Rows.Count - 1
