@@ -336,10 +336,10 @@ Public Class ClassAgency
             drowRev.KeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
             drowRev.KeyInDate = FendarenUtility.G_dtSysNow()
             dtAgyPmtTrn.Rows.Add(drowRev)
+            taAgyPmtTrn.Update(dtAgyPmtTrn)
+            '//Payroll roll
+            RollAgentPayment(v_dtRevDate, FendarenUtility.GetAgencyLstCLoseDate(v_dtRevDate), dtAgyPmtTrn(0).qAgentCode)
         End If
-        taAgyPmtTrn.Update(dtAgyPmtTrn)
-        '//Payroll roll
-        RollAgentPayment(v_dtRevDate, FendarenUtility.GetAgencyLstCLoseDate(v_dtRevDate), dtAgyPmtTrn(0).qAgentCode)
     End Sub
 
     ''' <summary>
