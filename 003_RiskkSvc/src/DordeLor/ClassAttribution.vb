@@ -96,7 +96,7 @@ Public Class ClassAttribution
                     End If
                 Else  'no attribution master record
                     Dim l_DR As DsProRskPa.BoDORDAVIOPortAttributionRow = DTPrfA.NewBoDORDAVIOPortAttributionRow
-                    Dim blnSave As Boolean = SavePerfAttr(DTPrfA, l_DR, l_dtHstDate, l_sMSTRID, l_sStockCode, l_sFundCode, l_WL, l_sAC, l_iSector,
+                    Dim blnSave As Boolean = SavePerfAttr(DTPrfA, l_DR, l_dtHstDate, l_sMSTRID, l_sStockCode, l_sFundCode, l_si, l_sAC, l_iSector,
                                                                l_dBaseMV, l_dIncome, l_dRG, l_dRGFX, l_dUG, l_dUGFX,
                                                                l_dValGains, l_dMVStar, l_DRCalc)
                     If blnSave Then
