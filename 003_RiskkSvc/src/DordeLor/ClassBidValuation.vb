@@ -206,6 +206,8 @@ Partial Friend Class ClassBidValuation
             End While
         End If
 
+        BidRevaluation = (v_strErrMesg = "")
+
     End Function
 
 End Class
