@@ -558,7 +558,7 @@ Public Class ClassCapital
                 l_sTrxIDCmt = Left(l_sTrxIDCmt, Len(l_sTrxIDCmt) - 1)
                 ExecuteCapModule(False, l_sTrxIDCmt & "W", v_iCycle, True, v_dtSettleDate, "CW", v_sFundCode, v_sCurrencyCodeFor, v_dtTradeDate, "CAPT", Math.Abs(v_dbAmountFor), v_dtSettleDate, v_sBankAccNoFor, _
                                             FendarenUtility.G_dtSysNow, v_sRemarks, ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, l_dbExchangeRateFor, l_dbCostFor, v_dbWSSettleValueFor, 0, 1, 0, v_sFIFor, "CSH", l_sTrxIDFor, "", "", 0, 0, "", False)
-                If v_bAutoSettle = True Then
+                If v_bAutoSettleFor = True Then
                     l_clsSettlement.AutoSettle(l_sTrxIDFor, -1 * Math.Abs(v_dbAmountFor), 0, True, v_dtSettleDate, "DDT", "", "AUTO SETTLEMENT ", True)
                 End If
             Else
@@ -568,10 +568,11 @@ Public Class ClassCapital
                     l_clsSettlement.AutoSettle(l_sTrxIDCmt, -Math.Abs(v_dbAmount), 0, True, v_dtSettleDate, "DDT", "", "AUTO SETTLEMENT ", True)
                 End If
 
+                l_sTrxIDCmt = Left(l_sTrxIDCmt, Len(l_sTrxIDCmt) - 1)
                 ExecuteCapModule(False, l_sTrxIDCmt & "I", v_iCycle, True, v_dtSettleDate, "CI", v_sFundCode, v_sCurrencyCodeFor, v_dtTradeDate, "CAPT", Math.Abs(v_dbAmountFor), v_dtSettleDate, v_sBankAccNoFor, _
                             FendarenUtility.G_dtSysNow, v_sRemarks, ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, l_dbExchangeRateFor, l_dbCostFor, v_dbWSSettleValueFor, 0, 1, 0, v_sFIFor, "CSH", l_sTrxIDFor, "", "", 0, 0, "", False)
 
-                If v_bAutoSettle = True Then
+                If v_bAutoSettleFor = True Then
                     l_clsSettlement.AutoSettle(l_sTrxIDFor, Math.Abs(v_dbAmountFor), 0, True, v_dtSettleDate, "DDT", "", "AUTO SETTLEMENT ", True)
                 End If
             End If
