@@ -226,13 +226,13 @@ Partial Public Class ClassCash
                         Else
                             '---------------------------------------------------------------------------------------
                             'Skip the maturity if a matching placement was found in the placement file
+                            Dim bMatched As Boolean = False
                             If Not v_sDT Is Nothing AndAlso v_sDT.Rows.Count > 0 Then
                                 ' Matching scans every placement row, selected or not. Fund and
                                 ' counterparty compare case-insensitively; currency is not
                                 ' compared. Amounts compare at 2 decimals: maturity UnitFaceValue
                                 ' against MaturityPrinciple, and InterestAmount against
                                 ' MaturityProfit.
-                                Dim bMatched As Boolean = False
                                 For Each rowTemp As Object In v_sDT.Rows
                                     Select Case rowTemp.Item("Flag")
                                         Case "M"
@@ -283,9 +283,10 @@ Partial Public Class ClassCash
                                             '--------------------------------do nothing
                                     End Select
                                 Next
+                            End If
 
-                                ' This is reached only when v_sDT has rows. With no placement
-                                ' table, non-CXL maturities insert nothing in this loop.
+                                ' With no placement table, nothing is matched and the non-CXL
+                                ' maturity is written.
                                 If Not bMatched Then
                                     Dim qrFoCshPositionTrnMature As New DsProCshFoTableAdapters.FoCshPositionTrnTableAdapter
                                     qrFoCshPositionTrnMature.Connection = FendarenCommon.GetConnection()
@@ -302,7 +303,6 @@ Partial Public Class ClassCash
                                     ' percent.
                                     qrFoCshPositionTrnMature.Insert(FendarenUtility.RiskkRunNo(g_CompanyID, "CSH"), "", "RPF*" & row.Item("qCurrencyCode") & "*" & row.Item("qCPCode"), "RM", 1, row.Item("qFundCode"), Math.Round(CDbl(row.Item("InterestRate").ToString), 6), Math.Round(row.Item("UnitFaceValue"), 2), 0, 0, row.Item("qCurrencyCode"), 0, 0, row.Item("TradeDate"), row.Item("ValueDate"), dtTradeDateMature, row.Item("MaturityDate"), "RPF", row.Item("qCPCode"), "DF", exchgRateMature, exchgSourceCodeMature, 0, "F", "MF", "", "N/A", 0, dinterestdays, "", Math.Round(row.Item("InterestAmount"), 2), row.Item("Remarks"), 1, FendarenUtility.G_dtSysNow, ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, FendarenUtility.G_dtSysNow, ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name)
                                 End If
-                            End If
                         End If
                     Next
                 End If
@@ -319,7 +319,7 @@ Partial Public Class ClassCash
                     Dim startChangeDate As Date = "1-1-3000"
                     For Each row As Object In v_sDTForeign.Rows
                         ' Quotes are doubled because Remarks is placed inside a SQL LIKE literal.
-                        Dim strRemarksFilter As String = Replace(row.Item("Remarks").ToString, "'", "''")
+                        Dim strRemarksFilter As String = Replace(Replace(Replace(Replace(row.Item("Remarks").ToString, "'", "''"), "[", "[[]"), "%", "[%]"), "_", "[_]")
                         ' The existing event is found by Remarks alone. Remarks is the only link
                         ' between a foreign row and the system event.
                         Dim strEventID As String = FendarenUtility.GetDesc("qMasterID", "BoDORDAVIOPositionTrn", "1", "1", " and Remarks like '" & strRemarksFilter & "'")
@@ -344,7 +344,7 @@ Partial Public Class ClassCash
                                     cClsBoM.ReverseCashMultipleEvent(dtBoDORDAVIOPositionTrnRev.Item(0).qEventTrxID, True, True)
                                     ' The fund and the earliest trade date are recorded so the
                                     ' trial balance and NAV are rolled after the loop.
-                                    If strList_affectFund.Contains(dtBoDORDAVIOPositionTrnRev.Item(0).qFundCode) = False Then
+                                    If (strList_affectFund & ",").Contains("," & dtBoDORDAVIOPositionTrnRev.Item(0).qFundCode & ",") = False Then
                                         strList_affectFund += "," & dtBoDORDAVIOPositionTrnRev.Item(0).qFundCode
                                     End If
                                     If Date.Compare(startChangeDate, dtBoDORDAVIOPositionTrnRev.Item(0).TradeDate) > 0 Then
@@ -420,7 +420,7 @@ Partial Public Class ClassCash
                                     ' strFundCode holds the fund's qCPCode. The row's TradeDate
                                     ' and MaturityDate are each passed twice.
                                     RecreateCashEvent(qTrnCode, qFundCode, qStockCode, dTradeDate, dMaturityDate, qCP, qCurrencyCode, dblRate, dblPrice, strFundCode, strPositionCode, strRemarks, ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, FendarenUtility.G_dtSysNow, Nothing, True, dTradeDate, True, dMaturityDate, bPurchased, dblInterestReceivable, "", bManual)
-                                    If strList_affectFund.Contains(qFundCode) = False Then
+                                    If (strList_affectFund & ",").Contains("," & qFundCode & ",") = False Then
                                         strList_affectFund += "," & qFundCode
                                     End If
                                     If Date.Compare(startChangeDate, dTradeDate) > 0 Then
