@@ -77,10 +77,11 @@ Partial Public Class ClassCash : Inherits ClassCshCalValue
                 frmDtTable.Rows.Add(dr)
             Next
         End If
-        ' The caller's table is saved according to its own row states. After Update its changes
-        ' are accepted, so it comes back with nothing pending.
+        ' The copied rows are saved as new rows. The caller's table then has its changes
+        ' accepted, so it comes back with nothing pending.
         If r_DTFundBankTrn.Rows.Count > 0 Then
-            r.Update(r_DTFundBankTrn)
+            r.Update(frmDtTable)
+            r_DTFundBankTrn.AcceptChanges()
         End If
         Return True
     End Function
@@ -213,8 +214,6 @@ Partial Public Class ClassCash : Inherits ClassCshCalValue
         Dim dr_MstHst As DsProGenBo.BoDORDAVIOPositionMstHstRow
         Dim dtTrn As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
 
-        ' Nothing becomes cycle 0 here, and the date is read once for all rows.
-        Dim dtCurrentBDate As Date = FendarenUtility.GetBoBizDate(Nothing, 0)
         dtTrn = ClsTran.GetTranByEventID(v_TranID)
         If dtTrn.Rows.Count > 0 Then
             For Each dtTrnRow As DsProGenBo.BoDORDAVIOPositionTrnRow In dtTrn
@@ -298,9 +297,9 @@ Partial Public Class ClassCash : Inherits ClassCshCalValue
                 ClsMsc.UpdateCurrentMaster(dsMstHst)
 
                 ' Valuation runs after the master row is written and once per transaction row. A
-                ' fund with several rows is therefore valued several times, all at the business
-                ' date read before the loop.
-                ClsCshValuation.EodCshValuation(a_iCycle, 1, dtCurrentBDate, "", "", "", dtTrnRow.qFundCode, -1)
+                ' fund with several rows is therefore valued several times, each at the business
+                ' date of the row's cycle.
+                ClsCshValuation.EodCshValuation(a_iCycle, 1, FendarenUtility.GetBoBizDate(a_iCycle, 0), "", "", "", dtTrnRow.qFundCode, -1)
             Next
         End If
 
