@@ -101,9 +101,10 @@ Public Class ClassCshValuation
                     Exit Function
                 Else
                     r_sErrMesg = "Process Aborted! Exchange Rate Not Found on " & v_dtmHstDate.ToShortDateString
-                    ' This replaces rather than appends, so warnings gathered earlier are dropped,
-                    ' including those from previous days passed in by CSHRevaluation.
-                    r_strWarningMsg = r_sErrMesg
+                    ' This is appended to warnings gathered earlier, including those from
+                    ' previous days passed in by CSHRevaluation.
+                    If r_strWarningMsg.Length > 0 Then r_strWarningMsg = r_strWarningMsg & vbNewLine
+                    r_strWarningMsg = r_strWarningMsg & r_sErrMesg
                     EodCshValuation = False
                     Exit Function
                 End If
@@ -133,7 +134,7 @@ Public Class ClassCshValuation
                         iCorpEventCount += 1
                     End If
                 Next
-                If iCorpEventCount >= 10 Then
+                If iCorpEventCount > 10 Then
                     sCorpEventStr = iCorpEventCount & sCorpEventStr
                 End If
             End If
@@ -271,6 +272,7 @@ DoValuation:
                 Throw New Exception(ErrMsg)
             End If
         End Using
+        CSHRevaluation = True
     End Function
 
     ''' ====================================================================
@@ -324,6 +326,7 @@ DoValuation:
                 Throw New Exception(ErrMsg)
             End If
         End Using
+        CSHReDiminution = True
     End Function
 
 End Class
