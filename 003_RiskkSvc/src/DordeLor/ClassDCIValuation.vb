@@ -90,7 +90,7 @@ Friend Class ClassDCIValuation
 
                 If v_bPriceNotFound Then
                     ' no strict price, alway error
-                    If v_iErrPriceNotFoundCount >= 10 Then
+                    If v_iErrPriceNotFoundCount > 10 Then
                         v_sErrMessage = v_iErrPriceNotFoundCount & " DCI Securities" & v_sErrMessage
                         If r_sWarningMsg.Length > 0 Then r_sWarningMsg = r_sWarningMsg & vbCrLf
                         r_sWarningMsg = r_sWarningMsg & v_sErrMessage
@@ -100,9 +100,10 @@ Friend Class ClassDCIValuation
                         Exit Function
                     Else
                         r_strErrMesg = "Process Aborted! Unable to Get Price on " & v_dtmCurrDate.ToShortDateString
-                        ' With fewer than ten failures, the listed rows replace any earlier
-                        ' warning text rather than being appended to it.
-                        r_sWarningMsg = v_sErrMessage
+                        ' With ten or fewer failures, the listed rows are appended to any
+                        ' earlier warning text.
+                        If r_sWarningMsg.Length > 0 Then r_sWarningMsg = r_sWarningMsg & vbCrLf
+                        r_sWarningMsg = r_sWarningMsg & v_sErrMessage
                         EodDCIValuation = False
                         Exit Function
                     End If
