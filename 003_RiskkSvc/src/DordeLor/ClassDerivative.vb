@@ -251,10 +251,10 @@ Public Class ClassDerivative
                 DR_Mst.ItemArray = DT_MstTemp(0).ItemArray
 
                 With DR_Mst
-                    .qMasterFlag = IIf(ov_dtDate = g_dtDefaultDate, 1, 0)
-                    .HistoryDate = ov_dtDate
+                    .qMasterFlag = IIf(ov_dtDate = dtBizDt, 1, 0)
+                    .HistoryDate = IIf(ov_dtDate = dtBizDt, g_dtDefaultDate, ov_dtDate)
 
-                    If .HistoryDate >= .NCD Then
+                    If ov_dtDate >= .NCD Then
                         .LCD = .NCD
                         .NCD = GetLCDNCD(.PurchaseDate, "NCD", .LCD)
                     End If
@@ -373,7 +373,7 @@ Public Class ClassDerivative
                 ' The ratio's sign tells adding from offsetting: zero or positive (including a
                 ' zero holding) extends the position, negative offsets it. Trade units must be
                 ' non-zero here.
-                If CInt(DT_Mst(0).UnitFaceValue / dUnitFaceValue) >= 0 Then
+                If DT_Mst(0).UnitFaceValue / dUnitFaceValue >= 0 Then
                     dNominalUnit = DT_Mst(0).UnitFaceValue + dUnitFaceValue
                     ' Weighted average reference price. Example: held 100 at 2.0 plus 50 at 2.3
                     ' gives (200 + 115) / 150 = 2.1.
@@ -818,7 +818,7 @@ Public Class ClassDerivative
             Dim da As New DsProDevBoTableAdapters.BoAAAIRSCashFlowTrnTableAdapter
             ' First period anchor: day and month of maturity with the two-digit year of the
             ' accounting date.
-            Dim dtLCDFix As Date = Format(dtMaturityDate, "dd-MM") & "-" & Format(dtAccDate, "yy")
+            Dim dtLCDFix As Date = New Date(dtAccDate.Year, dtMaturityDate.Month, Math.Min(dtMaturityDate.Day, Date.DaysInMonth(dtAccDate.Year, dtMaturityDate.Month)))
             Dim clsValn As New ClassValuation
             Dim iNoOfDay As Integer
             iNoOfDay = clsValn.GetDayCount(DR_Trn("MaturityDate"), DT_DevDetail(0).Basis)
@@ -1056,7 +1056,11 @@ Public Class ClassDerivative
                     sTemp = Right(DT(iCnt).t, 1).ToUpper
                 End If
 
-                iTenorUOM = DT(iCnt).t.Substring(1)
+                If Left(DT(iCnt).t, 1).ToUpper = sTemp Then
+                    iTenorUOM = DT(iCnt).t.Substring(1)
+                Else
+                    iTenorUOM = DT(iCnt).t.Substring(0, DT(iCnt).t.Length - 1)
+                End If
 
                 Select Case sTemp
                     Case "D"
@@ -1071,6 +1075,8 @@ Public Class ClassDerivative
 
                 ArrTenor(iCnt) = DateDiff(DateInterval.Day, v_dtPurchaseDate, dtNewDate)
             Next
+
+            .Rows.Clear()
 
             ' Deltas are the per-day slope to the next tenor, so GetDiscountFactor needs the curve
             ' rows in ascending tenor order. The last row gets a zero delta.
