@@ -127,17 +127,17 @@ Public Class ClassEqtValuation
                 Next
 
                 If bCorpEventsOnThisDate Then
-                    ' Price failures use 10 or more as the cut-off, while rate failures below use
-                    ' 11 or more. For example, 12 price failures give "12 Equity Securities -
+                    ' Price and rate failures both use 11 or more as the cut-off. For example,
+                    ' 12 price failures give "12 Equity Securities -
                     ' <message of the 11th> <date>".
-                    If iCorpEventCount >= 10 Then
+                    If iCorpEventCount > 10 Then
                         sCorpEventStr = iCorpEventCount & " Equity Securities" & sCorpEventStr
                         If r_strWarningMsg.Length > 0 Then r_strWarningMsg = r_strWarningMsg + vbNewLine
                         r_strWarningMsg = r_strWarningMsg & sCorpEventStr
                         strTDRMesg = "Process Aborted!" & sCorpEventStr
                         Return strTDRMesg
                     Else
-                        ' Fewer than 10 failures return only the generic text and leave
+                        ' Ten or fewer failures return only the generic text and leave
                         ' r_strWarningMsg untouched.
                         strTDRMesg = "Process Aborted! Unable to Get Price on " & dtmHstDate.ToShortDateString
                         Return strTDRMesg
@@ -205,7 +205,7 @@ Public Class ClassEqtValuation
                         Return strTDRMesg
                     End If
                 Next
-                If iCorpEventCount >= 10 Then
+                If iCorpEventCount > 10 Then
                     sCorpEventStr = iCorpEventCount & sCorpEventStr
                 End If
             Else
@@ -236,7 +236,7 @@ Public Class ClassEqtValuation
                     End If
                 Next
 
-                If iExchangeRateNotFoundCount >= 10 Then
+                If iExchangeRateNotFoundCount > 10 Then
                     sCorpEventStr = iExchangeRateNotFoundCount & sCorpEventStr
                 End If
             End If
@@ -379,7 +379,7 @@ ProcessExErChk:
                 End Select
             End Using
         End If
-
+        Return True
     End Function
 
 End Class
