@@ -97,7 +97,7 @@ Friend Class ClassFWDValuation
                 Next v_intCnt
 
                 If v_blnPricePass Then
-                    If v_intPriceCnt >= 10 Then
+                    If v_intPriceCnt > 10 Then
                         v_stMessage = v_intPriceCnt & " Equity Securities" & v_stMessage
                         If r_strWarningMsg.Length > 0 Then
                             r_strWarningMsg = r_strWarningMsg & vbCrLf
@@ -107,9 +107,12 @@ Friend Class ClassFWDValuation
                         EodFWDValuation = False
                     Else
                         r_strErrMesg = "Process Aborted! Unable to Get Price on " & v_dtmValuationDate.ToShortDateString
-                        ' With fewer than 10 failures the listed lines replace any earlier warning
-                        ' text instead of being appended.
-                        r_strWarningMsg = v_stMessage
+                        ' With 10 or fewer failures the listed lines are appended to any earlier
+                        ' warning text.
+                        If r_strWarningMsg.Length > 0 Then
+                            r_strWarningMsg = r_strWarningMsg & vbCrLf
+                        End If
+                        r_strWarningMsg = r_strWarningMsg & v_stMessage
                         EodFWDValuation = False
                     End If
                     Exit Function
@@ -227,9 +230,9 @@ Friend Class ClassFWDValuation
                     End If
                 Next v_intCnt
 
-                ' At 10 or more the count is prefixed, so 14 rows give "14 Currency Forward
+                ' Above 10 the count is prefixed, so 14 rows give "14 Currency Forward
                 ' Securities has No Price on ...".
-                If v_intPriceCnt >= 10 Then
+                If v_intPriceCnt > 10 Then
                     v_stMessage = v_intPriceCnt & v_stMessage
                 End If
             Else
@@ -246,6 +249,7 @@ Friend Class ClassFWDValuation
                 r_strWarningMsg = r_strWarningMsg & v_stMessage
             End If
 
+            v_stMessage = ""
             If v_dtExchCheck.Rows.Count > 0 Then
                 v_stMessage = ""
 
@@ -265,8 +269,8 @@ Friend Class ClassFWDValuation
                     End If
                 Next v_intCnt
 
-                ' At 10 or more the count is prefixed onto the summary line.
-                If v_intExchCnt >= 10 Then
+                ' Above 10 the count is prefixed onto the summary line.
+                If v_intExchCnt > 10 Then
                     v_stMessage = v_intExchCnt & v_stMessage
                 End If
             End If
@@ -281,6 +285,7 @@ Friend Class ClassFWDValuation
             ' In this mode the curve check aborts only for rows whose message starts with the
             ' fixed 52-character text. Other messaged rows are warnings.
             v_dtCurveCheck = v_taCurveCheck.GetData(v_intCycle, v_dtmValuationDate, v_intValDate, EnuSecurityValuationDecision.UseLastAvailablePriceGiveWarning, "FWD", o_strFundCode, o_strStockCode)
+            v_stMessage = ""
             If v_dtCurveCheck.Rows.Count > 0 Then
                 v_stMessage = ""
                 v_intCurveCnt = 0
@@ -306,9 +311,9 @@ Friend Class ClassFWDValuation
                 Next v_intCnt
 
                 If v_blnCurvePass Then
-                    ' At 10 or more rows the text becomes, for 11, "11 Price Curve Not Found -
+                    ' Above 10 rows the text becomes, for 11, "11 Price Curve Not Found -
                     ' Price Curve Not Found on <date>".
-                    If v_intCurveCnt >= 10 Then
+                    If v_intCurveCnt > 10 Then
                         v_stMessage = v_intCurveCnt & " Price Curve Not Found" & v_stMessage
                         If r_strWarningMsg.Length > 0 Then
                             r_strWarningMsg = r_strWarningMsg & vbCrLf
@@ -318,9 +323,12 @@ Friend Class ClassFWDValuation
                         EodFWDValuation = False
                     Else
                         r_strErrMesg = "Process Aborted! Unable to Get Curve on " & v_dtmValuationDate.ToShortDateString
-                        ' With fewer than 10 rows the curve lines replace any earlier warning
-                        ' text.
-                        r_strWarningMsg = v_stMessage
+                        ' With 10 or fewer rows the curve lines are appended to any earlier
+                        ' warning text.
+                        If r_strWarningMsg.Length > 0 Then
+                            r_strWarningMsg = r_strWarningMsg & vbCrLf
+                        End If
+                        r_strWarningMsg = r_strWarningMsg & v_stMessage
                         EodFWDValuation = False
                     End If
                     Exit Function
@@ -344,6 +352,7 @@ Friend Class ClassFWDValuation
         Dim v_dtZeroPriceCheckPDT As New DsProGenBo.sp_EodZeroPriceCheckPDTDataTable
         v_taZeroPriceCheckPDT.Connection = GetConnection()
         v_dtZeroPriceCheckPDT = v_taZeroPriceCheckPDT.GetData(v_intCycle, v_dtmValuationDate, v_intValDate, v_intValuationPriceERateMethodTemp, "FWD", o_strFundCode, o_strStockCode)
+        v_stMessage = ""
         If v_dtZeroPriceCheckPDT.Rows.Count > 0 Then
             v_stMessage = ""
             ' Every row is listed; there is no cap of 10 here.
