@@ -159,7 +159,7 @@ Public Class ClassGenProduct
             'for GC, take the master passed in
             r_DRTran.qMasterID = v_sCloseMstID
             r_DRTran.MasterBuyID = r_DRTran.qMasterID
-            r_DRTran.qInvType = GetTranInvType(r_DRTran.qFundCode, r_DRTran.qStockCode, r_DRTran.qProductType, r_DRTran.AccDate, r_DRTran.qMasterID, False)
+            r_DRTran.qInvType = GetTranInvType(r_DRTran.qFundCode, r_DRTran.qStockCode, "GEN", r_DRTran.AccDate, r_DRTran.qMasterID, False)
             ' The parcel/average flag is inferred from the shape of the master ID. Only the
             ' fund*stock form counts as averaged.
             r_DRTran.ParcelAveFlag = IIf(r_DRTran.qMasterID = r_DRTran.qFundCode & "*" & r_DRTran.qStockCode, "Ave", "Parcel")
@@ -317,7 +317,7 @@ Public Class ClassGenProduct
 
                 'apply FX L/G for GC
                 'FX Difference = (Market Value * 2 order rate) – (Market Value * current order rate), where Market Value = Last price*no of units
-                r_DRTran.TranFXGnL = -((r_DRTran.CostSC / r_DRTran.ExchgRateSF) - r_DRTran.CostFC)
+                r_DRTran.TranFXGnL = -((r_DRTran.CostSC / r_DRTran.ExchgRateSF) + r_DRTran.CostFC)
                 ' Gains is the balancing figure that makes the booked parts net to zero. With a
                 ' settle currency set, SCNetProceed and TranSCControl cancel, so this reduces to
                 ' -(proceed + expenses + buy capital + FX G/L).
