@@ -230,13 +230,13 @@ Public Class ClassIRS
                 End If
             End If
 
-            If (v_sIRSType = "3" And v_sIRSType = "4" And v_sIRSType = "5" And v_sIRSType = "6") Then v_dExchgRate = v_dFXExchgRate
+            If (v_sIRSType = "3" Or v_sIRSType = "4" Or v_sIRSType = "5" Or v_sIRSType = "6") Then v_dExchgRate = v_dFXExchgRate
 
             ' And binds tighter than Or. Every "FS" event takes the swap rate, "LFS" takes it only
-            ' for "XC", and everything else uses 1, replacing any rate set above.
+            ' for "XC", and everything else keeps the rate set above, or 1 when that rate is 0.
             If v_sIRSType = "FS" Or v_sIRSType = "LFS" And v_sTrnCode = "XC" Then
                 v_dExchgRate = v_dCLCDSwapRate
-            Else
+            ElseIf v_dExchgRate = 0 Then
                 v_dExchgRate = 1
             End If
 
@@ -899,7 +899,7 @@ Public Class ClassIRS
 
                     For x = 0 To DTTran.Rows.Count - 1
 
-                        clsRev.TranReverse(DTTran(x)!qEventTrxID, v_dtAccDate, v_dtRevDate)
+                        clsRev.TranReverse(DTTran.DefaultView(x)!qEventTrxID, v_dtAccDate, v_dtRevDate)
 
                     Next
 
