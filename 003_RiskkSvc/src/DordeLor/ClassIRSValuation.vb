@@ -93,7 +93,7 @@ Friend Class ClassIRSValuation
 
                 ' A failed price aborts before the exchange check and the valuation call.
                 If v_blnPricePass Then
-                    If v_intPriceCnt >= 10 Then
+                    If v_intPriceCnt > 10 Then
                         v_stMessage = v_intPriceCnt & " Equity Securities" & v_stMessage
                         If r_strWarningMsg.Length > 0 Then
                             r_strWarningMsg = r_strWarningMsg & vbCrLf
@@ -103,9 +103,12 @@ Friend Class ClassIRSValuation
                         EodIRSValuation = False
                     Else
                         r_strErrMesg = "Process Aborted! Unable to Get Price on " & v_dtmValuationDate.ToShortDateString
-                        ' With fewer than 10 failures the listed lines replace any earlier warning
-                        ' text instead of being appended.
-                        r_strWarningMsg = v_stMessage
+                        ' With 10 or fewer failures the listed lines are appended to any earlier
+                        ' warning text.
+                        If r_strWarningMsg.Length > 0 Then
+                            r_strWarningMsg = r_strWarningMsg & vbCrLf
+                        End If
+                        r_strWarningMsg = r_strWarningMsg & v_stMessage
                         EodIRSValuation = False
                     End If
                     Exit Function
@@ -177,9 +180,9 @@ Friend Class ClassIRSValuation
                     End If
                 Next v_intCnt
 
-                ' At 10 or more the count is prefixed, so 14 rows give "14 IRS Securities has No
+                ' Above 10 the count is prefixed, so 14 rows give "14 IRS Securities has No
                 ' Price on ...".
-                If v_intPriceCnt >= 10 Then
+                If v_intPriceCnt > 10 Then
                     v_stMessage = v_intPriceCnt & v_stMessage
                 End If
             Else
@@ -196,6 +199,7 @@ Friend Class ClassIRSValuation
                 r_strWarningMsg = r_strWarningMsg & v_stMessage
             End If
 
+            v_stMessage = ""
             If v_dtExchCheck.Rows.Count > 0 Then
                 v_stMessage = ""
 
@@ -215,7 +219,7 @@ Friend Class ClassIRSValuation
                     End If
                 Next v_intCnt
 
-                If v_intExchCnt >= 10 Then
+                If v_intExchCnt > 10 Then
                     v_stMessage = v_intExchCnt & v_stMessage
                 End If
             End If
