@@ -23,10 +23,10 @@ Public Class ClassInstruction
 
             ' Each row makes three GetDesc lookups, two of them keyed on qStockCode.
             For i As Integer = 0 To oDt.Rows.Count - 1
-                oDt(i)("Currency") = FendarenUtility.GetDesc("StockCurrency", "aaDORDAVIOSecuritySdf", "qStockCode", oDt(i)("qStockCode").ToString, "")
+                oDt.Rows(i)("Currency") = FendarenUtility.GetDesc("StockCurrency", "aaDORDAVIOSecuritySdf", "qStockCode", oDt.Rows(i)("qStockCode").ToString, "")
                 ' Code "F01" with name "Growth" gives "F01 - Growth".
-                oDt(i)("Fund") = oDt(i)("qFundCode").ToString + " - " + FendarenUtility.GetDesc("FundName", "aaDORDAVIOFundSdf", "qFundCode", oDt(i)("qFundCode").ToString, "")
-                oDt(i)("Stock") = oDt(i)("qStockCode").ToString + " - " + FendarenUtility.GetDesc("StockName", "aaDORDAVIOSecuritySdf", "qStockCode", oDt(i)("qStockCode").ToString, "")
+                oDt.Rows(i)("Fund") = oDt.Rows(i)("qFundCode").ToString + " - " + FendarenUtility.GetDesc("FundName", "aaDORDAVIOFundSdf", "qFundCode", oDt.Rows(i)("qFundCode").ToString, "")
+                oDt.Rows(i)("Stock") = oDt.Rows(i)("qStockCode").ToString + " - " + FendarenUtility.GetDesc("StockName", "aaDORDAVIOSecuritySdf", "qStockCode", oDt.Rows(i)("qStockCode").ToString, "")
             Next
         End If
 
