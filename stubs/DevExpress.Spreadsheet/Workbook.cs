@@ -30,7 +30,7 @@ namespace DevExpress.Spreadsheet
         public CultureInfo Culture { get; set; } = CultureInfo.CurrentCulture;
     }
 
-    public class Workbook
+    public class Workbook : IDisposable
     {
         internal IWorkbook Book;
         internal IFormulaEvaluator Evaluator;
@@ -45,6 +45,11 @@ namespace DevExpress.Spreadsheet
         }
 
         public WorkbookOptions Options { get; } = new WorkbookOptions();
+
+        public void Dispose()
+        {
+            Book.Close();
+        }
 
         public WorksheetCollection Worksheets
         {

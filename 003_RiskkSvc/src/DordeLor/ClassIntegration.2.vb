@@ -12,7 +12,7 @@ Partial Public Class ClassIntegration
         ' directory separator.
         v_sXenosPath = FendarenUtility.GetSetting(g_CompanyID, "XenosPath")
 
-        Dim workbook As New Workbook()
+        Using workbook As New Workbook()
         ' The file is read as legacy .xls regardless of its extension, and only the active sheet
         ' is used.
         workbook.LoadDocument(v_sXenosPath + v_sFileName, DevExpress.Spreadsheet.DocumentFormat.Xls)
@@ -66,9 +66,9 @@ Partial Public Class ClassIntegration
                         'Buy currency gross profit
                         'Sell currency gross loss
 
-                        Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.AccDate)
-                        Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.TradeDate)
-                        Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("R").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.SettleDate)
+                        dr.AccDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
+                        dr.TradeDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
+                        dr.SettleDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("R").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
 
                         'Consolidate from 2 sides now to form a currency pair
                         Dim sCurrencyPair As String = ""
@@ -124,10 +124,10 @@ Partial Public Class ClassIntegration
 
                         dr.qUniqueRef = arrRefNo(0)
 
-                        Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.AccDate)
-                        Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.TradeDate)
-                        Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("R").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.SettleDate)
-                        Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("R").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.MaturityDate)
+                        dr.AccDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
+                        dr.TradeDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
+                        dr.SettleDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("R").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
+                        dr.MaturityDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("R").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
 
                         ' Settlement within two working days (holidays excluded) in either
                         ' direction gives WC. Anything longer gives WO.
@@ -241,13 +241,14 @@ Partial Public Class ClassIntegration
 
 
         Return True
+        End Using
     End Function
 
     Public Shared Function ImportXenosCashInOut(ByVal v_sFileName As String, ByVal v_sFileCategory As String, ByVal v_sBatchID As String, ByRef v_DTFoTrn As DsProGenFo.FoDORDAVIOTransactionTrnDataTable) As Boolean
         Dim v_sXenosPath As String
         v_sXenosPath = FendarenUtility.GetSetting(g_CompanyID, "XenosPath")
 
-        Dim workbook As New Workbook()
+        Using workbook As New Workbook()
         workbook.LoadDocument(v_sXenosPath + v_sFileName, DevExpress.Spreadsheet.DocumentFormat.Xls)
 
         Dim usedRows As Integer = workbook.Worksheets.ActiveWorksheet.GetUsedRange.RowCount
@@ -280,7 +281,7 @@ Partial Public Class ClassIntegration
                     dr.qUniqueRef = workbook.Worksheets.ActiveWorksheet.Columns.Item("A").Item(i).DisplayText.Trim().ToString()
                     dr.OtherRef = workbook.Worksheets.ActiveWorksheet.Columns.Item("H").Item(i).DisplayText.Trim().ToString()
                     dr.SettCurrency = workbook.Worksheets.ActiveWorksheet.Columns.Item("I").Item(i).DisplayText.Trim().ToString()
-                    Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("J").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dr.AccDate)
+                    dr.AccDate = Date.ParseExact(workbook.Worksheets.ActiveWorksheet.Columns.Item("J").Item(i).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
                     dr.NetProceed = CDbl(workbook.Worksheets.ActiveWorksheet.Columns.Item("L").Item(i).DisplayText.Trim().ToString())
 
                     ' Both spellings are matched case-insensitively, and only those turn the
@@ -312,6 +313,7 @@ Partial Public Class ClassIntegration
 
 
         Return True
+        End Using
     End Function
 
     Public Shared Sub ValidateXenosImportData(ByRef v_DTFoTrn As DsProGenFo.FoDORDAVIOTransactionTrnDataTable, ByVal v_bFix As Boolean)
