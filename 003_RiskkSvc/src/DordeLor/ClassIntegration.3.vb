@@ -26,7 +26,7 @@ Partial Public Class ClassIntegration
     Public Shared Function ImportXenosNcmMovement(ByVal v_sFileName As String) As Boolean
 
         Dim sXenosPath As String = FendarenUtility.GetSetting(g_CompanyID, "XenosPath")
-        Dim oBook As New Workbook
+        Using oBook As New Workbook
         ' The XenosPath setting is joined directly to the file name, so it must end with a path
         ' separator.
         oBook.LoadDocument(sXenosPath & v_sFileName, DocumentFormat.Xls)
@@ -90,6 +90,7 @@ Partial Public Class ClassIntegration
         End If
 
         Return True
+        End Using
 
     End Function
 
@@ -101,7 +102,7 @@ Partial Public Class ClassIntegration
 
         Dim sErrMsg, sMsg As Object
         Dim sXenosPath As String = FendarenUtility.GetSetting(g_CompanyID, "XenosPath")
-        Dim oBook As New Workbook
+        Using oBook As New Workbook
         oBook.LoadDocument(sXenosPath & v_sFileName, DocumentFormat.Xls)
 
         Dim iMaxRow As Integer = oBook.Worksheets.ActiveWorksheet.GetUsedRange.RowCount
@@ -171,6 +172,7 @@ Partial Public Class ClassIntegration
 
 
         Return True
+        End Using
 
     End Function
 
@@ -181,7 +183,7 @@ Partial Public Class ClassIntegration
     Public Shared Function ImportXenosPriceFAM(ByVal v_sFileName As String, ByRef r_sProcessedDate As ArrayList) As Boolean
 
         Dim sXenosPath As String = FendarenUtility.GetSetting(g_CompanyID, "XenosPath")
-        Dim oBook As New Workbook
+        Using oBook As New Workbook
         oBook.LoadDocument(sXenosPath & v_sFileName, DocumentFormat.Xls)
 
         Dim iMaxRow As Integer = oBook.Worksheets.ActiveWorksheet.GetUsedRange.RowCount
@@ -257,6 +259,7 @@ Partial Public Class ClassIntegration
         End If
 
         Return True
+        End Using
 
     End Function
 
@@ -266,7 +269,7 @@ Partial Public Class ClassIntegration
     ''' </summary>
     Public Shared Function ImportXenosVCA(ByVal v_sFileName As String, ByVal v_sFileCategory As String, ByVal v_sBatchID As String, ByRef v_DTFoTrn As DsProGenFo.FoDORDAVIOTransactionTrnDataTable, ByVal v_iCycle As Integer) As Boolean
         Dim sXenosPath As String = FendarenUtility.GetSetting(g_CompanyID, "XenosPath")
-        Dim oBook As New Workbook
+        Using oBook As New Workbook
         Dim dtBizDate As Date = FendarenUtility.GetBoBizDate(v_iCycle, 0)
 
         oBook.LoadDocument(sXenosPath & v_sFileName, DocumentFormat.Xls)
@@ -302,7 +305,7 @@ Partial Public Class ClassIntegration
                 ' counterparty code, and a value without ';' throws.
                 Dim sCPInfo() As String = oBook.Worksheets.ActiveWorksheet.Columns("D").Cells(ctr).DisplayText.Trim.ToString.Split(";"c)
                 drTrn.qCPCode = sCPInfo(1).ToString
-                DateTime.TryParseExact(oBook.Worksheets.ActiveWorksheet.Columns("E").Cells(ctr).DisplayText, "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None, drTrn.TradeDate)
+                drTrn.TradeDate = DateTime.ParseExact(oBook.Worksheets.ActiveWorksheet.Columns("E").Cells(ctr).DisplayText, "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None)
                 drTrn.qStockCode = oBook.Worksheets.ActiveWorksheet.Columns("F").Cells(ctr).DisplayText.Trim.ToString
 
                 ' A buy gives positive units and negative proceeds, since cash goes out. Any other
@@ -329,8 +332,8 @@ Partial Public Class ClassIntegration
                 drTrn.qProductType = "EQT"
                 ' Trade, accounting and settlement dates all come from column E. The accounting
                 ' date is moved to the business date below when a reversal is created.
-                DateTime.TryParseExact(oBook.Worksheets.ActiveWorksheet.Columns("E").Cells(ctr).DisplayText, "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None, drTrn.AccDate)
-                DateTime.TryParseExact(oBook.Worksheets.ActiveWorksheet.Columns("E").Cells(ctr).DisplayText, "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None, drTrn.SettleDate)
+                drTrn.AccDate = DateTime.ParseExact(oBook.Worksheets.ActiveWorksheet.Columns("E").Cells(ctr).DisplayText, "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None)
+                drTrn.SettleDate = DateTime.ParseExact(oBook.Worksheets.ActiveWorksheet.Columns("E").Cells(ctr).DisplayText, "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None)
                 drTrn.FileCategory = v_sFileCategory
                 drTrn.RecordSeq = 1
 
@@ -364,6 +367,7 @@ Partial Public Class ClassIntegration
         Next
 
         Return True
+        End Using
 
     End Function
 
