@@ -229,9 +229,11 @@ Partial Public Class ClassIntegration
     Private Shared Function ParseDate(ByVal dateInString As String) As Date
         Try
             Dim retrievedDate As Date
-            ' TryParseExact does not throw on a mismatch, so text not in dd/MM/yyyy comes back as
-            ' Date.MinValue rather than reaching the Catch.
-            Date.TryParseExact(dateInString, "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, retrievedDate)
+            ' TryParseExact does not throw on a mismatch, so text not in dd/MM/yyyy falls back to
+            ' Date.Parse.
+            If Not Date.TryParseExact(dateInString, "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, retrievedDate) Then
+                Return Date.Parse(dateInString)
+            End If
             Return retrievedDate
         Catch ex As System.Exception
             Return Date.Parse(dateInString)
@@ -344,7 +346,7 @@ Partial Public Class ClassIntegration
                     sw.WriteLine(row.ToString)
                 Next
             End Using
-            Return m
+            Return New IO.MemoryStream(m.ToArray())
         End Using
     End Function
 
