@@ -91,20 +91,21 @@ Partial Public Class ClassIntegration
             If FendarenUtility.GetSetting(g_CompanyID, "SFTPEnable") = True Then
 
                 Dim PKFilePath = FendarenUtility.GetSetting(g_CompanyID, "SFTPPrivateKey")
-                Dim pk = New PrivateKeyFile(File.OpenRead(PKFilePath))
+                Dim pk = New PrivateKeyFile(CStr(PKFilePath))
                 Dim host = FendarenUtility.GetSetting(g_CompanyID, "SFTPHost")
                 Dim username = FendarenUtility.GetSetting(g_CompanyID, "SFTPUsername")
 
-                Dim sftp = New SftpClient(host, username, New PrivateKeyFile() {pk})
+                Using sftp = New SftpClient(host, username, New PrivateKeyFile() {pk})
 
-                sftp.Connect()
+                    sftp.Connect()
 
-                If sftp.IsConnected Then
-                    Using uploadStream As Stream = File.OpenRead(v_sFilePath)
-                        ' Only the local file name is kept; the remote folder is fixed.
-                        sftp.UploadFile(uploadStream, "/BloombergAIM/outbound/" & Path.GetFileName(v_sFilePath))
-                    End Using
-                End If
+                    If sftp.IsConnected Then
+                        Using uploadStream As Stream = File.OpenRead(v_sFilePath)
+                            ' Only the local file name is kept; the remote folder is fixed.
+                            sftp.UploadFile(uploadStream, "/BloombergAIM/outbound/" & Path.GetFileName(v_sFilePath))
+                        End Using
+                    End If
+                End Using
 
                 blnResult = True
             Else
@@ -131,19 +132,20 @@ Partial Public Class ClassIntegration
             If FendarenUtility.GetSetting(g_CompanyID, "SFTPEnableAladdin") = True Then
 
                 Dim PKFilePath = FendarenUtility.GetSetting(g_CompanyID, "SFTPPrivateKeyAladdin")
-                Dim pk = New PrivateKeyFile(File.OpenRead(PKFilePath))
+                Dim pk = New PrivateKeyFile(CStr(PKFilePath))
                 Dim host = FendarenUtility.GetSetting(g_CompanyID, "SFTPHostAladdin")
                 Dim username = FendarenUtility.GetSetting(g_CompanyID, "SFTPUsernameAladdin")
 
-                Dim sftp = New SftpClient(host, username, New PrivateKeyFile() {pk})
+                Using sftp = New SftpClient(host, username, New PrivateKeyFile() {pk})
 
-                sftp.Connect()
+                    sftp.Connect()
 
-                If sftp.IsConnected Then
-                    Using uploadStream As Stream = File.OpenRead(v_sFilePath)
-                        sftp.UploadFile(uploadStream, "/IMS_Pos_Outbound/" & Path.GetFileName(v_sFilePath))
-                    End Using
-                End If
+                    If sftp.IsConnected Then
+                        Using uploadStream As Stream = File.OpenRead(v_sFilePath)
+                            sftp.UploadFile(uploadStream, "/IMS_Pos_Outbound/" & Path.GetFileName(v_sFilePath))
+                        End Using
+                    End If
+                End Using
 
             Else
                 r_sErrMsg = "SFTP_OFF"
@@ -267,7 +269,7 @@ Partial Public Class ClassIntegration
                         For Col = 0 To iColumnCount - 1
                             ' Values are written cell by cell in the result set's column order;
                             ' one table row becomes one sheet row.
-                            oXLAppToKill.Cells(iRecord + Row, iColumn + Col) = dtHolding.Rows(Row).Item(Col)
+                            oXLSheet.Cells(iRecord + Row, iColumn + Col) = dtHolding.Rows(Row).Item(Col)
                         Next
                     Next
 
@@ -280,6 +282,7 @@ Partial Public Class ClassIntegration
                     GetWindowThreadProcessId(p, pID)
                     Dim myProcess As Process = Process.GetProcessById(pID)
                     myProcess.Kill()
+                    p = IntPtr.Zero
 
                     ' Success also sets r_sErrMsg, so only the Boolean result tells success from
                     ' failure.
@@ -298,6 +301,12 @@ Partial Public Class ClassIntegration
             GetWindowThreadProcessId(p, pID)
             Dim myProcess As Process = Process.GetProcessById(pID)
             myProcess.Kill()
+            p = IntPtr.Zero
+        Finally
+            If p <> IntPtr.Zero Then
+                GetWindowThreadProcessId(p, pID)
+                Process.GetProcessById(pID).Kill()
+            End If
         End Try
 
     End Function
