@@ -129,8 +129,8 @@ Public Class ClassLNK
             .ExchgRateSF = v_dExchgRate
 
             ' "O" fills only the Order* fields and "F" only the dealer fields, including principal
-            ' and AltCurUFV. Any other code leaves sStatus empty, and that empty text is what gets
-            ' written to the instruction below.
+            ' and AltCurUFV. Any other code takes its status text from GetLNKStatusDesc, and that
+            ' text is what gets written to the instruction below.
             Select Case v_sUploaded
                 Case "O"
                     .OrderPrincipalAmt = CDec(v_dPrincipalAmt)
@@ -149,6 +149,8 @@ Public Class ClassLNK
                     .DealerKeyInDate = G_dtSysNow
                     .DealerKeyInBy = CStr(System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name)
                     sStatus = "DONE"
+                Case Else
+                    sStatus = GetLNKStatusDesc(v_sUploaded)
             End Select
             .KeyInDate = G_dtSysNow
             .KeyInBy = CStr(System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name)
@@ -310,6 +312,7 @@ Public Class ClassLNK
                 ' WSProfit, AltCurUFV, ExchgRateSF and IntReceived. CStr or CDbl on a DBNull value
                 ' throws.
                 Dim sFund As String = CStr(v_DT(i)("qFundCode"))
+                sMatEventID = ""
                 Dim iCloseCycle As Integer = GetCloseCycle(sFund, v_sStockCode)
                 Dim dtBizDate As Date = GetBoBizDate(iCloseCycle)
 
@@ -347,9 +350,9 @@ Public Class ClassLNK
                         Dim TaExpiryRate As New dsSDFRateRefTableAdapters.aaDORDAVIOPriceSdfTableAdapter
                         Dim DrExpiryRate As dsSDFRateRef.aaDORDAVIOPriceSdfRow
                         TaExpiryRate.Connection = GetConnection()
-                        ' Upsert of the expiry price: one row for this date, stock and source 1 is
-                        ' updated, otherwise a new row is added.
-                        DtExpiryRate = TaExpiryRate.GetDataByDateCodeSource(v_dtExpiryDate, v_sStockCode, 1)
+                        ' Upsert of the expiry price: one row for this date, stock and the fund's
+                        ' equity source is updated, otherwise a new row is added.
+                        DtExpiryRate = TaExpiryRate.GetDataByDateCodeSource(v_dtExpiryDate, v_sStockCode, CShort(GetDesc("EQTSource", "aaDORDAVIOFundSdf", "qFundCode", sFund)))
                         If DtExpiryRate.Rows.Count = 1 Then
                             DrExpiryRate = DtExpiryRate(0)
                             DrExpiryRate.Price = ov_dExpRate
