@@ -158,7 +158,7 @@ Public Class ClassRadarCash
                         DACshPropose.Connection = FendarenCommon.GetConnection
                         DTCshPropose = DACshPropose.GetDataByFundAndValueDate(dr("qFundCode"), MdlGlobalVariable.g_CompanyID, FendarenUtility.GetBoBizDate(0, 0))
                         If DTCshPropose.Rows.Count > 0 Then
-                            For Each drv As DsProCshFo.FoCshPositionTrnRow In DTCshPosition.Rows
+                            For Each drv As DsProCshFo.FoCshProposeTrnRow In DTCshPropose.Rows
                                 If drv.qStockCode = dr("qStockCode") Then
                                     dr("AvailableLimit") += drv.FaceValue
                                 End If
@@ -363,17 +363,19 @@ Public Class ClassRadarCash
 
                 If v_sMode = "PDF" Then
                     v_sCRExportFileName1 = "Placement Slip.pdf"
-                    Dim s1 As Stream = myReportDocument.ExportToStream(ExportFormatType.PortableDocFormat)
+                    Using s1 As Stream = myReportDocument.ExportToStream(ExportFormatType.PortableDocFormat)
                     Dim ms1 As New MemoryStream
                     s1.CopyTo(ms1)
                     v_bytePDFData = ms1.ToArray()
+                    End Using
                 Else
 
                     v_sCRExportFileName1 = "Placement Slip.xls"
-                    Dim s1 As Stream = myReportDocument.ExportToStream(ExportFormatType.Excel)
+                    Using s1 As Stream = myReportDocument.ExportToStream(ExportFormatType.Excel)
                     Dim ms1 As New MemoryStream
                     s1.CopyTo(ms1)
                     v_bytePDFData = ms1.ToArray()
+                    End Using
                 End If
 
             Catch ex As Exception
@@ -439,8 +441,8 @@ Label1:
 
             Dim _AlternateViewHTML = AlternateView.CreateAlternateViewFromString(strHTML, Nothing, "text/html")
             Dim _AlternateView = AlternateView.CreateAlternateViewFromString(body, Nothing, "text/plain")
-            Dim smtp1 As New SmtpClient
-            Dim mail1 As New MailMessage
+            Using smtp1 As New SmtpClient
+            Using mail1 As New MailMessage
 
             smtp1.UseDefaultCredentials = False
             smtp1.Credentials = New NetworkCredential(Username, Password)
@@ -455,7 +457,7 @@ Label1:
             End If
             smtp1.DeliveryMethod = SmtpDeliveryMethod.Network
 
-            Dim m1 As New MailMessage
+            Using m1 As New MailMessage
             m1.From = New MailAddress(MailFrom)
 
             ' Recipients are separated by semicolons. Empty entries are dropped and each address
@@ -513,6 +515,9 @@ Label1:
             Else
                 smtp1.Send(m1)
             End If
+            End Using
+            End Using
+            End Using
         Catch ex As Exception
             Using EventLog1 As New System.Diagnostics.EventLog("Application")
                 EventLog1.Source = "OnePortFolioService"
