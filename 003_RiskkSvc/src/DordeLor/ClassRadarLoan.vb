@@ -543,10 +543,10 @@ Public Class ClassRadarLoan
                             If dUnitFV = 0 And iTrn = dtTrn.Rows.Count - 1 Then
                                 daMst.DeleteForRollAsset(dtRoll, g_CompanyID, dtPos(iBO).qFundCode, dtPos(iBO).qStockCode, "LON", dtPos(iBO).qMasterID)
                             Else
-                                ' Exit Sub ends the whole roll, including every position not yet
-                                ' processed, not just this date loop.
+                                ' Exit For ends only the transaction loop for this date; positions
+                                ' not yet processed are still rolled.
                                 If dtRoll > dtBizDate Then
-                                    Exit Sub
+                                    Exit For
                                 ElseIf dtRoll = dtBizDate Then
 
                                     clsMst.UpdateCurrentMaster(dtMst)
@@ -570,7 +570,7 @@ Public Class ClassRadarLoan
                         'Update the latest roll by history
                         If dUnitFV <> 0 Then
                             If dtRoll > dtBizDate Then
-                                Exit Sub
+                                Exit For
                             ElseIf dtRoll = dtBizDate Then
 
                                 clsMst.UpdateCurrentMaster(dtMst)
@@ -628,8 +628,8 @@ Public Class ClassRadarLoan
                 For i As Integer = 0 To ov_DT.Rows.Count - 1
                     ' Each supplied row is reversed and rolled under its own fund, stock and
                     ' master ID.
-                    clsRev.TranReverse(ov_DT(i)("qEventTrxID"), v_dtAccDate, v_dtRevDate)
-                    RollLoan(v_dtAccDate, ov_DT(i)("qFundCode"), ov_DT(i)("qStockCode"), ov_DT(i)("qMasterID"), ov_bSkipVal)
+                    clsRev.TranReverse(ov_DT.Rows(i)("qEventTrxID"), v_dtAccDate, v_dtRevDate)
+                    RollLoan(v_dtAccDate, ov_DT.Rows(i)("qFundCode"), ov_DT.Rows(i)("qStockCode"), ov_DT.Rows(i)("qMasterID"), ov_bSkipVal)
                 Next
             Else
                 clsRev.TranReverse(v_sEventID, v_dtAccDate, v_dtRevDate)
