@@ -51,12 +51,14 @@ Partial Public Class ClassRadarStock
 
             Dim Parser As New FileIO.TextFieldParser(sFilePath)
             Dim iCharCount As Integer = Parser.ReadToEnd.Count
+            Parser.Close()
             ' ReadToEnd leaves the first parser at end of data, so a new parser is opened before
             ' fields are read.
             Parser = New FileIO.TextFieldParser(sFilePath)
             Parser.TextFieldType = FileIO.FieldType.Delimited
             Parser.SetDelimiters(",")
 
+            Try
             While Not Parser.EndOfData
                 sFields = Parser.ReadFields()
                 ' Any row whose first field is "SYMBOL", in any case, is treated as a header and
@@ -130,6 +132,9 @@ Partial Public Class ClassRadarStock
                     End If
                 End If
             End While
+            Finally
+                Parser.Close()
+            End Try
 
             ErrMsg = iCount & " data captured."
             ImportManualEvent = True
@@ -269,7 +274,7 @@ Partial Public Class ClassRadarStock
             ' 5000 with allocations of 4998 adds 2. A surplus from the single-fund case is not
             ' reduced.
             Dim dQty As Double = v_dOrderQty - (If(IsDBNull(DTPos.Compute("SUM(OrderQty)", "")), 0, CDbl(DTPos.Compute("SUM(OrderQty)", ""))))
-            If dQty > 0 Then
+            If dQty > 0 AndAlso DTPos.Rows.Count > 0 Then
                 DTPos(0).OrderQty = DTPos(0).OrderQty + dQty
                 ' Market value and gross proceeds are recomputed so they match the adjusted
                 ' quantity.
