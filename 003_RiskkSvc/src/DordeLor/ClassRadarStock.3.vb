@@ -32,7 +32,6 @@ Partial Public Class ClassRadarStock
                     DT_Withdrawal(0).AlloMv = CurrencyRound(v_DT(iCnt)("Allocated Qty") * v_DT(iCnt)("Deal Price"), GetStockCurrency(v_sStockCode))
                     DT_Withdrawal(0).AlloCost = CurrencyRound(v_DT(iCnt)("Allocated Qty") * v_DT(iCnt)("Deal Price"), GetStockCurrency(v_sStockCode))
                     DT_Withdrawal(0).AlloPrice = v_DT(iCnt)("Deal Price")
-                    DT_Withdrawal(0).AlloPrice = v_dExchangeRate
                     ' A buy (SP) stores its proceeds negative and a sell (SS) stores them
                     ' positive, following the same sign rule as new rows.
                     DT_Withdrawal(0).GrossProceed = IIf(DT_Withdrawal(0).qTrnCode = "SP", CurrencyRound(v_DT(iCnt)("Allocated Qty") * v_DT(iCnt)("Deal Price"), GetStockCurrency(v_sStockCode)) * (-1), CurrencyRound(v_DT(iCnt)("Allocated Qty") * v_DT(iCnt)("Deal Price"), GetStockCurrency(v_sStockCode)))
