@@ -316,9 +316,8 @@ Public Class ClassSBL
             clsSBLMt.ExecuteSBLTran(v_sParcelID, "ZM", DTTran(0).qFundCode, DTTran(0).qStockCode, v_dtRecallDate, v_dRecallQty, DTTran(0).qCPCode, DTTran(0).TranYTM, v_dtSettleDate, dSBLInt, DTTran(0).PurchaseDate, "", v_dtSettleDate, v_iRecallReturn)
         End If
 
-        ' This returns True whenever it returns normally, even if no transaction matches the
-        ' parcel ID and nothing is booked.
-        Return True
+        ' This returns False when no transaction matches the parcel ID and nothing is booked.
+        Return DTTran.Rows.Count > 0
     End Function
     Public Sub RollSBLInterest()
         Dim DTTran As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
