@@ -70,7 +70,7 @@ Partial Public Class ClassSODEOD
 
                     Case "SODCHNGBIZDAY"
                         blnSODOK = SodChangeBizDay(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = UpdateFinYr(r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And UpdateFinYr(r_sRtnMesg, r_sRtnErr)
 
                     Case "SODCLEANUPGENCSH"
                         SodCleanUpFoPosTrn(v_iCycle)
@@ -100,12 +100,12 @@ Partial Public Class ClassSODEOD
                     Case "SODARCHFOEQTPOSTRN"
                         'IF NO DATA, TREAT AS OK
                         blnSODOK = SodArchFoEqtPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodArchFoBndPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodArchFoCshPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodArchFoUTFPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodArchFoCurOrderTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodArchFoLnkPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodArchFoDORDAVIOTransactionTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodArchFoBndPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodArchFoCshPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodArchFoUTFPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodArchFoCurOrderTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodArchFoLnkPosTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodArchFoDORDAVIOTransactionTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
 
                     Case "SODARCHFOINSTRUCTIONTRN"
                         blnSODOK = SodArchFoInstructionTrn(v_iCycle, r_sRtnMesg, r_sRtnErr)
@@ -125,9 +125,9 @@ Partial Public Class ClassSODEOD
 
                     Case "SODCSHMATURITY"
                         blnSODOK = SodCshMaturity(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodLNKMaturity(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodIRSFixing(v_iCycle, r_sRtnMesg, r_sRtnErr)
-                        blnSODOK = SodFWDMaturity(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodLNKMaturity(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodIRSFixing(v_iCycle, r_sRtnMesg, r_sRtnErr)
+                        blnSODOK = blnSODOK And SodFWDMaturity(v_iCycle, r_sRtnMesg, r_sRtnErr)
 
                     Case "PDCCORPEVTEX"
                         blnSODOK = ExecuteDecPost(v_iCycle, r_sRtnMesg, r_sRtnErr, Nothing)
@@ -188,6 +188,8 @@ Partial Public Class ClassSODEOD
                         If v_iCycle = 0 Then
                             Dim ClassCapital As New ClassCapital
                             blnSODOK = ClassCapital.EodAutoCapitalBetweenFund(v_iCycle, GetBoBizDate(v_iCycle, 0), r_sRtnMesg, r_sRtnErr)
+                        Else
+                            blnSODOK = True
                         End If
                         r_sRtnMesg = "100% Completed"
 
