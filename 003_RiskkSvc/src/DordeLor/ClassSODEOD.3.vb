@@ -412,7 +412,7 @@ Partial Public Class ClassSODEOD
         ' instructions twice.
         taIns.DeleteFoInstructionTrnForArch(dtBizDate, v_iCycle)
 
-        dtIns = New DsProGenFo.FoDORDAVIOInstructionTrnDataTable
+        dtIns = taInsOld.GetData()
         dtInsHst = New DsProGenFo.FoDORDAVIOInstructionTrnHstDataTable
 
         For iIns As Integer = 0 To dtIns.Rows.Count - 1
