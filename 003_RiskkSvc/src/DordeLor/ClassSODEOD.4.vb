@@ -652,8 +652,8 @@ Partial Public Class ClassSODEOD
                           ByRef r_bCycle2 As Boolean, ByRef r_iCycleSeq2 As Integer, ByRef r_sCycleDesc2 As String, ByRef r_bEODFlagCycle2 As Boolean, ByRef r_dtBizDate2 As Date, ByRef r_iMaxCycle2 As Integer, _
                           ByRef r_iInAppPending As Integer, ByRef r_iOutAppPending As Integer, ByRef r_iOutApp As Integer)
 
-        ' An error ends the filling of outputs without being reported; outputs not yet reached
-        ' keep the values passed in.
+        ' An error ends the filling of outputs and is passed on to the caller; outputs not yet
+        ' reached keep the values passed in.
         Try
 
             GetMaxCycleSeq(r_iMaxCycle1, r_iMaxCycle2)
@@ -680,6 +680,7 @@ Partial Public Class ClassSODEOD
             '''''''''''''''''''''
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
