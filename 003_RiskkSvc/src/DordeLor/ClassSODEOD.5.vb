@@ -376,11 +376,11 @@ Partial Public Class ClassSODEOD
 
 
                     Case 4
-                        ' Counts position deals only. With 3 position and 2 propose deals the
-                        ' total reads 3, while done + failed + pending added by this call is 5.
-                        .Description = "Cash Front Office Total       - " & dt_Pb.Rows.Count
+                        ' Counts position and propose deals. With counters starting at zero it
+                        ' equals done + failed + pending.
+                        .Description = "Cash Front Office Total       - " & (dt_Pb.Rows.Count + dt_Po.Rows.Count)
 
-                        If dt_Pb.Rows.Count > 0 Then bWrite = True
+                        If dt_Pb.Rows.Count + dt_Po.Rows.Count > 0 Then bWrite = True
 
                 End Select
 
