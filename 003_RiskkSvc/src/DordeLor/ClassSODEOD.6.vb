@@ -30,9 +30,9 @@ Partial Public Class ClassSODEOD
 
 
         r_sMesg = ""
-        ' Any re-upload date other than 1 Jan 1900 replaces the business date, both in the file
+        ' Any re-upload date given, other than 1 Jan 1900, replaces the business date, both in the file
         ' name and in every row written.
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1/Jan/1900") Then
+        If ov_dtReUploadPriceDate <> Nothing AndAlso ov_dtReUploadPriceDate <> CDate("1/Jan/1900") Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -158,7 +158,7 @@ Partial Public Class ClassSODEOD
 
 
         r_sMesg = ""
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1/Jan/1900") Then
+        If ov_dtReUploadPriceDate <> Nothing AndAlso ov_dtReUploadPriceDate <> CDate("1/Jan/1900") Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -203,7 +203,7 @@ Partial Public Class ClassSODEOD
                 If dtPriceDate <> ov_dtReUploadPriceDate Then
                     r1 = taA.NewaaDORDAVIOPriceSdfRow
                 Else
-                    taA = ta1.GetDataByDateCodeSource(dtPriceDate, ss_QzStock, 2)
+                    taA = ta1.GetDataByDateCodeSource(dtPriceDate, ss_QzStock, 9)
                     If taA.Rows.Count = 0 Then
                         r1 = taA.NewaaDORDAVIOPriceSdfRow
                     Else
@@ -387,7 +387,7 @@ Partial Public Class ClassSODEOD
         Dim sAskPrice, sBidPrice, sMidPrice, dLocalIssSize As Double
         Dim bOnetime As Boolean = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing AndAlso ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
