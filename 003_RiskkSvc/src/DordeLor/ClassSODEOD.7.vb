@@ -240,9 +240,9 @@ Partial Public Class ClassSODEOD
         Dim bUpdateProv As Boolean = False
 
 
-        ' A re-upload date other than the 1-Jan-1900 default replaces the business date. It also
+        ' A re-upload date other than the default or 1-Jan-1900 replaces the business date. It also
         ' switches to update mode below, which applies when dtOD equals that date.
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
             dtOD = ov_dtReUploadPriceDate
         End If
         ' v_sLocaNFile is a folder. The file name is "Price as of " plus the date as ddMMyyyy plus
@@ -253,7 +253,7 @@ Partial Public Class ClassSODEOD
 
         ' Rows are stored one at a time as they are read. An abort or exception partway through
         ' leaves the earlier prices saved.
-        If FileLen(sFilePath) > -1 Then
+        If File.Exists(sFilePath) Then
             workbook.LoadDocument(sFilePath, DocumentFormat.Xlsx)
             workbook.Options.Culture = System.Globalization.CultureInfo.CurrentCulture
             workbook1.Options.Culture = System.Globalization.CultureInfo.CurrentCulture
@@ -415,7 +415,7 @@ Partial Public Class ClassSODEOD
         Dim bUpdateProv As Boolean = False
 
 
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
             dtOD = ov_dtReUploadPriceDate
         End If
         ' Here v_sLocaNFile is a path prefix, not a folder. The file name is that prefix, a space,
@@ -424,7 +424,7 @@ Partial Public Class ClassSODEOD
 
         r_sMesg = ""
 
-        If FileLen(sFilePath) > -1 Then
+        If File.Exists(sFilePath) Then
             workbook.LoadDocument(sFilePath, DocumentFormat.Xlsx)
             workbook.Options.Culture = System.Globalization.CultureInfo.CurrentCulture
             workbook1.Options.Culture = System.Globalization.CultureInfo.CurrentCulture
