@@ -86,7 +86,7 @@ Namespace RiskkSvc
 
 
                     If blnNoPrice = True Then
-                        If intNoPriceCounter >= 10 Then
+                        If intNoPriceCounter > 10 Then
                             strTempMsg = CStr(intNoPriceCounter) + " Equity Securities" & strTempMsg
                             If r_strWarningMsg.Length > 0 Then r_strWarningMsg = r_strWarningMsg + vbCrLf
                             r_strWarningMsg = r_strWarningMsg & strTempMsg
@@ -151,7 +151,7 @@ Namespace RiskkSvc
                         End If
                     Next
 
-                    If intNoPriceCounter >= 10 Then strTempMsg = intNoPriceCounter & strTempMsg
+                    If intNoPriceCounter > 10 Then strTempMsg = intNoPriceCounter & strTempMsg
                 Else
                     r_strMesg = "100% Completed"
                     strMsg = "Process OK"
@@ -180,7 +180,7 @@ Namespace RiskkSvc
                         End If
                     Next
 
-                    If intNoExchRateCounter >= 10 Then strTempMsg = intNoExchRateCounter & strTempMsg
+                    If intNoExchRateCounter > 10 Then strTempMsg = intNoExchRateCounter & strTempMsg
                 End If
 
                 If strTempMsg.Length > 0 Then
@@ -308,6 +308,7 @@ NonPost:
                 End Using
             End If
 
+            Return True
         End Function
 
     End Class
