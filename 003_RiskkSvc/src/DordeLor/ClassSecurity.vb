@@ -47,8 +47,9 @@ Public Class ClassSecurity
                 newUserSessionInfo.U_ID = v_UserID
                 newUserSessionInfo.clientIPAddress = v_IPAddress
                 newUserSessionInfo.RequestTime = Date.Now()
-                If FendarenServer.userSessionList.ContainsKey(v_UserID) Then
-                    If Not FendarenServer.userSessionList(v_UserID).clientIPAddress.Equals(v_IPAddress) Then
+                Dim existingSessionInfo As UserSecurityInfo = Nothing
+                If FendarenServer.userSessionList.TryGetValue(v_UserID, existingSessionInfo) Then
+                    If Not existingSessionInfo.clientIPAddress.Equals(v_IPAddress) Then
                         Dim garbage As New UserSecurityInfo
                         If FendarenServer.userSessionList.TryRemove(v_UserID, garbage) Then
                             FendarenServer.userSessionKicked.TryAdd(garbage.U_ID, garbage.clientIPAddress)
@@ -76,8 +77,9 @@ Public Class ClassSecurity
                 newUserSessionInfo.U_ID = v_UserID
                 newUserSessionInfo.clientIPAddress = v_IPAddress
                 newUserSessionInfo.RequestTime = Date.Now()
-                If FendarenServer.userSessionList.ContainsKey(v_UserID) Then
-                    If Not FendarenServer.userSessionList(v_UserID).clientIPAddress.Equals(v_IPAddress) Then
+                Dim existingSessionInfo As UserSecurityInfo = Nothing
+                If FendarenServer.userSessionList.TryGetValue(v_UserID, existingSessionInfo) Then
+                    If Not existingSessionInfo.clientIPAddress.Equals(v_IPAddress) Then
                         Dim garbage As New UserSecurityInfo
                         If FendarenServer.userSessionList.TryRemove(v_UserID, garbage) Then
                             FendarenServer.userSessionKicked.TryAdd(garbage.U_ID, garbage.clientIPAddress)
