@@ -183,7 +183,7 @@ Namespace RiskkSvc
                                                                            r_DRTran.qTrnCode = "FJ" Or r_DRTran.qTrnCode = "FK") Then
 
                     r_DRTran.AccSCControl = SplitGLCode(ClsAccounting.AccTranSCControl, 0) & "-" & SettCur & Right(SplitGLCode(ClsAccounting.AccTranSCControl, 1), Len(SplitGLCode(ClsAccounting.AccTranSCControl, 1)) - 3) & "-" & SplitGLCode(ClsAccounting.AccTranSCControl, 2)
-                    r_DRTran.AccSCNetProceed = SplitGLCode(ClsAccounting.AccTranSCNetProceed, 0) & "-" & SettCur & Right(SplitGLCode(ClsAccounting.AccTranSCNetProceed, 1), Len(SplitGLCode(ClsAccounting.AccTranSCControl, 1)) - 3) & "-" & SplitGLCode(ClsAccounting.AccTranSCNetProceed, 2)
+                    r_DRTran.AccSCNetProceed = SplitGLCode(ClsAccounting.AccTranSCNetProceed, 0) & "-" & SettCur & Right(SplitGLCode(ClsAccounting.AccTranSCNetProceed, 1), Len(SplitGLCode(ClsAccounting.AccTranSCNetProceed, 1)) - 3) & "-" & SplitGLCode(ClsAccounting.AccTranSCNetProceed, 2)
                     r_DRTran.AccProceed = ClsAccounting.AccTranProceed
                 Else
                     r_DRTran.AccSCControl = ClsAccounting.AccTranSCControl
@@ -753,6 +753,8 @@ Namespace RiskkSvc
 
                     If v_dtHstDate = dteBizDate Then
                         bCheckBackHstRec = 1
+                    Else
+                        bCheckBackHstRec = 0
                     End If
 
                     dt_MstHst = tct_TrnMstHst.GetDataByHistoryDateNMasterID(IIf(dteBizDate = v_dtHstDate, g_dtDefaultDate, v_dtHstDate), v_DT(i)("qMasterID"), bCheckBackHstRec)
@@ -817,11 +819,11 @@ Namespace RiskkSvc
 
                         .ExchgRateSF = IIf(v_dExchgRate = 0, GetExchgRate(v_dtAccDate, GetFundCurrency(.qFundCode), .SettCurrency, 1, "T", 3, "", "", GetFundFxSource(.qFundCode)), v_dExchgRate)
 
-                        If sWarningMsg <> "" And vEditType = "V" Then
+                        If v_sEditType = "V" Then
                             If Trim(sWarningMsg) <> "" Then
                                 Throw New Exception(sWarningMsg)
                             End If
-                        Else
+                        ElseIf Trim(sWarningMsg) <> "" Then
                             .ExchgRateSF = 1
                         End If
 
@@ -1195,7 +1197,7 @@ Namespace RiskkSvc
                 Next
 
                 'Calculate Portion of Forex in Reversal Tran before assigning values to new tran
-                Dim dblSplitPct As Double = Math.Abs(v_SCGrossProceed) / dtTrn(0).SCGrossProceed
+                Dim dblSplitPct As Double = If(dtTrn(0).SCGrossProceed = 0, 0.0, v_SCGrossProceed / dtTrn(0).SCGrossProceed)
                 Dim dblSplitFX As Double = Math.Round(dtTrn(0).TranFXGnL * dblSplitPct, 2)
 
                 'Insert first two trn with SplitFX        
@@ -1263,7 +1265,7 @@ Namespace RiskkSvc
                     .TranExpenses = dtTrn(0).TranExpenses - v_TranExpenses
                     .TranBuyCapital = dtTrn(0).TranBuyCapital - v_TranBuyCapital
                     .CummFV = dtTrn(0).CummFV - v_CummFV
-                    .TranPreAcq = v_TranPreAcq
+                    .TranPreAcq = dtTrn(0).TranPreAcq - v_TranPreAcq
                     .CummCost = dtTrn(0).CummCost - v_CummCost
                     .TranFXGnL = dtTrn(0).TranFXGnL - dblSplitFX
                     .SettleID = ""
