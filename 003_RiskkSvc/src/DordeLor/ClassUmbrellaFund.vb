@@ -1122,7 +1122,8 @@ Public Class ClassUmbrellaFund
                         dCalcUnit = Math.Round(dNPV / CDbl(DTPPricePvt(0).Item("Pool" & CStr(iX))), 2, MidpointRounding.AwayFromZero)
                     End If
                     dPoolVal = dPoolVal + dNPV
-                    sTemp = CStr(dNPV)
+                    sTemp = CStr(dCalcUnit)
+                    dCalcUnit = 0
                     sPTemp = sPTemp + sTemp & "|"
                     sPTemp = LTrim(RTrim(sPTemp))
                 Next
