@@ -109,25 +109,25 @@ Namespace RiskkSvc
             End If
 
             ' Up to the end of the initial offer period, the price is the fund's initial offer
-            ' price times the unit ratio. No exchange rate is applied. For example, 1.00 × 10 at 4
-            ' places gives 10.0000.
+            ' price divided by the unit ratio. No exchange rate is applied. For example, 1.00 / 10
+            ' at 4 places gives 0.1000.
             If v_dtValDate <= GetDesc("EndInitOffPeriod", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") Then
 
                 Select Case VarSetPublishRnd
                     Case "RoundUp"
-                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Ceiling(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") * v_dUnitRatio * (10 ^ v_DR.PubPriceRnding)) / (10 ^ v_DR.PubPriceRnding)
+                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Ceiling(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") / v_dUnitRatio * (10 ^ v_DR.PubPriceRnding)) / (10 ^ v_DR.PubPriceRnding)
 
                     Case "RoundDown"
-                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Floor(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") * v_dUnitRatio * (10 ^ v_DR.PubPriceRnding)) / (10 ^ v_DR.PubPriceRnding)
+                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Floor(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") / v_dUnitRatio * (10 ^ v_DR.PubPriceRnding)) / (10 ^ v_DR.PubPriceRnding)
 
                     Case "Nearest"
-                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Round(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") * v_dUnitRatio, v_DR.PubPriceRnding, MidpointRounding.AwayFromZero)
+                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Round(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") / v_dUnitRatio, v_DR.PubPriceRnding, MidpointRounding.AwayFromZero)
 
                     Case "Truncate"
-                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Truncate(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") * v_dUnitRatio * (10 ^ v_DR.PubPriceRnding)) / (10 ^ v_DR.PubPriceRnding)
+                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Truncate(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") / v_dUnitRatio * (10 ^ v_DR.PubPriceRnding)) / (10 ^ v_DR.PubPriceRnding)
 
                     Case Else
-                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Round(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") * v_dUnitRatio, v_DR.PubPriceRnding, MidpointRounding.AwayFromZero)
+                        aBoAAAUPricingTrnNewDR.BuyPrice = Math.Round(GetDesc("InitOffPrice", "aaDORDAVIOFundSdf", "qFundCode", v_sRefFundCode, "") / v_dUnitRatio, v_DR.PubPriceRnding, MidpointRounding.AwayFromZero)
 
                 End Select
 
@@ -381,8 +381,8 @@ Namespace RiskkSvc
             aBoAAAUPricingTrnNewDR.CustodianFeeRate = v_DR.CustodianFeeRate
             aBoAAAUPricingTrnNewDR.CustodianFeeAmt = Math.Round(Math.Round(v_DR.CustodianFeeAmt * dShare, 2, MidpointRounding.AwayFromZero) * VarExchgRate, 2, MidpointRounding.AwayFromZero)
             aBoAAAUPricingTrnNewDR.BrokerageFeeRate = v_DR.BrokerageFeeRate
-            aBoAAAUPricingTrnNewDR.OthCharges1Rate = CDec(Math.Round(Math.Round(v_DR.OthCharges1Rate * dShare, 2, MidpointRounding.AwayFromZero) * VarExchgRate, 2, MidpointRounding.AwayFromZero))
-            aBoAAAUPricingTrnNewDR.OthCharges2Rate = Math.Round(Math.Round(v_DR.OthCharges2Rate * dShare, 2, MidpointRounding.AwayFromZero) * VarExchgRate, 2, MidpointRounding.AwayFromZero)
+            aBoAAAUPricingTrnNewDR.OthCharges1Rate = v_DR.OthCharges1Rate
+            aBoAAAUPricingTrnNewDR.OthCharges2Rate = v_DR.OthCharges2Rate
             aBoAAAUPricingTrnNewDR.LicenseFeeRate = v_DR.LicenseFeeRate
             aBoAAAUPricingTrnNewDR.GSTFeeRate = v_DR.GSTFeeRate
             aBoAAAUPricingTrnNewDR.PerfFeeRate = v_DR.PerfFeeRate
