@@ -195,7 +195,7 @@ Partial Public Class ClassUnitPricing
                     ' 1,000.00. When both sides are non-zero or both are zero, the row is kept as
                     ' entered.
                     If r_dUnitsCreated = 0 And r_dDollarCreated <> 0 Then
-                        r_dUnitsCreated = Math.Round(r_dDollarCreated / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dValPriceBF <> 0 Then r_dUnitsCreated = Math.Round(r_dDollarCreated / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsCreated) Then
                             r_dUnitsCreated = 0
                         End If
@@ -205,7 +205,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsBonus = 0 And r_dDollarBonus <> 0 Then
-                        r_dUnitsBonus = Math.Round(r_dDollarBonus / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dValPriceBF <> 0 Then r_dUnitsBonus = Math.Round(r_dDollarBonus / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsBonus) Then
                             r_dUnitsBonus = 0
                         End If
@@ -214,7 +214,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsRedeem = 0 And r_dDollarRedeem <> 0 Then
-                        r_dUnitsRedeem = Math.Round(r_dDollarRedeem / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dValPriceBF <> 0 Then r_dUnitsRedeem = Math.Round(r_dDollarRedeem / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsRedeem) Then
                             r_dUnitsRedeem = 0
                         End If
@@ -223,7 +223,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsReInvest = 0 And r_dDollarReInvest <> 0 Then
-                        r_dUnitsReInvest = Math.Round(r_dDollarReInvest / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dValPriceBF <> 0 Then r_dUnitsReInvest = Math.Round(r_dDollarReInvest / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsReInvest) Then
                             r_dUnitsReInvest = 0
                         End If
@@ -234,7 +234,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsEqualCredit = 0 And r_dDollarEqualCredit <> 0 Then
-                        r_dUnitsEqualCredit = Math.Round(r_dDollarEqualCredit / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dValPriceBF <> 0 Then r_dUnitsEqualCredit = Math.Round(r_dDollarEqualCredit / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsEqualCredit) Then
                             r_dUnitsEqualCredit = 0
                         End If
@@ -243,7 +243,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsContRedeem = 0 And r_dDollarContRedeem <> 0 Then
-                        r_dUnitsContRedeem = Math.Round(r_dDollarContRedeem / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dValPriceBF <> 0 Then r_dUnitsContRedeem = Math.Round(r_dDollarContRedeem / v_dValPriceBF, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsContRedeem) Then
                             r_dUnitsContRedeem = 0
                         End If
@@ -254,7 +254,7 @@ Partial Public Class ClassUnitPricing
                 Case Else
 
                     If r_dUnitsCreated = 0 And r_dDollarCreated <> 0 Then
-                        r_dUnitsCreated = Math.Round(r_dDollarCreated / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dBuyPrice <> 0 Then r_dUnitsCreated = Math.Round(r_dDollarCreated / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsCreated) Then
                             r_dUnitsCreated = 0
                         End If
@@ -263,7 +263,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsBonus = 0 And r_dDollarBonus <> 0 Then
-                        r_dUnitsBonus = Math.Round(r_dDollarBonus / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dBuyPrice <> 0 Then r_dUnitsBonus = Math.Round(r_dDollarBonus / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsBonus) Then
                             r_dUnitsBonus = 0
                         End If
@@ -272,7 +272,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsRedeem = 0 And r_dDollarRedeem <> 0 Then
-                        r_dUnitsRedeem = Math.Round(r_dDollarRedeem / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dBuyPrice <> 0 Then r_dUnitsRedeem = Math.Round(r_dDollarRedeem / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsRedeem) Then
                             r_dUnitsRedeem = 0
                         End If
@@ -281,7 +281,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsReInvest = 0 And r_dDollarReInvest <> 0 Then
-                        r_dUnitsReInvest = Math.Round(r_dDollarReInvest / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dBuyPrice <> 0 Then r_dUnitsReInvest = Math.Round(r_dDollarReInvest / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsReInvest) Then
                             r_dUnitsReInvest = 0
                         End If
@@ -290,7 +290,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsEqualCredit = 0 And r_dDollarEqualCredit <> 0 Then
-                        r_dUnitsEqualCredit = Math.Round(r_dDollarEqualCredit / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dBuyPrice <> 0 Then r_dUnitsEqualCredit = Math.Round(r_dDollarEqualCredit / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsEqualCredit) Then
                             r_dUnitsEqualCredit = 0
                         End If
@@ -299,7 +299,7 @@ Partial Public Class ClassUnitPricing
                     End If
 
                     If r_dUnitsContRedeem = 0 And r_dDollarContRedeem <> 0 Then
-                        r_dUnitsContRedeem = Math.Round(r_dDollarContRedeem / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
+                        If v_dBuyPrice <> 0 Then r_dUnitsContRedeem = Math.Round(r_dDollarContRedeem / v_dBuyPrice, VarUPUICRndDecimal, MidpointRounding.AwayFromZero)
                         If Double.IsNaN(r_dUnitsContRedeem) Then
                             r_dUnitsContRedeem = 0
                         End If
