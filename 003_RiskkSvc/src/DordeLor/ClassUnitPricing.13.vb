@@ -256,7 +256,7 @@ Partial Public Class ClassUnitPricing
                 Else
                     Dim decPrice As Decimal
                     Dim dtPriceDate As Date
-                    If VarSetPerFeeCalcMethod <> "A" Then
+                    If VarSetPerFeeCalcMethod <> "A" And VarSetPerFeeCalcMethod <> "G" Then
                         GetLstFinYrPrice(v_sMCFundCode, v_dtValDate, decPrice, dtPriceDate, False)
                         ' This takes the greater of yesterday's HWM and the reference price. For
                         ' example, 1.05 against 1.10 gives 1.10 with the reference date.
@@ -787,12 +787,14 @@ Partial Public Class ClassUnitPricing
                                                , VarGAV, drNewAAAUPri.HWMDate)
                 End If
 
-                drNewAAAUPri.PerfFee = VarPerfFee
-                drNewAAAUPri.GSTPerfFee = VarGSTPerfFee
                 drNewAAAUPri.PerfFeeC = VarPerfFeeC
                 drNewAAAUPri.GSTPerfFeeC = VarGSTPerfFeeC
-                VarPerfFee = CDec(Math.Round(VarPerfFee / drNewAAAUPri.ExchgRate, 2, MidpointRounding.AwayFromZero))
-                VarGSTPerfFee = CDec(Math.Round(VarGSTPerfFee / drNewAAAUPri.ExchgRate, 2, MidpointRounding.AwayFromZero))
+                If Left(drNewAAAUPri.PerfFeeCalcMethod, 1) <> "E" Or (drNewAAAUPri.UnitCreationMethod <> "B" And drNewAAAUPri.UnitCreationMethod <> "D") Then
+                    drNewAAAUPri.PerfFee = VarPerfFee
+                    drNewAAAUPri.GSTPerfFee = VarGSTPerfFee
+                    VarPerfFee = CDec(Math.Round(VarPerfFee / drNewAAAUPri.ExchgRate, 2, MidpointRounding.AwayFromZero))
+                    VarGSTPerfFee = CDec(Math.Round(VarGSTPerfFee / drNewAAAUPri.ExchgRate, 2, MidpointRounding.AwayFromZero))
+                End If
 
                 VarPerfFeeC = CDec(Math.Round(VarPerfFeeC / drNewAAAUPri.ExchgRate, 2, MidpointRounding.AwayFromZero))
                 VarGSTPerfFeeC = CDec(Math.Round(VarGSTPerfFeeC / drNewAAAUPri.ExchgRate, 2, MidpointRounding.AwayFromZero))
