@@ -311,7 +311,8 @@ Partial Public Class ClassUnitPricing
         Dim options As New System.Transactions.TransactionOptions
         options.IsolationLevel = System.Transactions.IsolationLevel.Serializable
 
-        Dim tsc As New System.Transactions.TransactionScope()
+        options.Timeout = timeout
+        Dim tsc As New System.Transactions.TransactionScope(System.Transactions.TransactionScopeOption.Required, options)
 
         VarCnt = GetParamCnt(v_sFundList, ",")
 
@@ -347,7 +348,7 @@ Partial Public Class ClassUnitPricing
                         r_sMesg = r_sMesg & vbNewLine & varparam & " (" & varparam2 & ") " & VarMesg
                     End If
                     '****** Continue Re-Open Reference Fund *********
-                    If dt(0).UPMethod = UnitPricingMethodType.UPMCT3 Then
+                    If dt(0).UPMethod = UnitPricingMethodType.UPMCT3 AndAlso dt(0).CloseFlag <> "T" Then
                         Dim dtMain As DsProGenUp.BoAAAUPricingTrnDataTable
                         ' Rows whose flag is not CT are reported as already open and left
                         ' unchanged.
