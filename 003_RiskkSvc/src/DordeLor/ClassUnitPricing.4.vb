@@ -434,7 +434,7 @@ Partial Class ClassUnitPricing
 
         VarSetUnitCreationMethod = GetSetting(g_CompanyID, "UnitCreationMethod")
         VarSetUnitCreationSettLag = GetSetting(g_CompanyID, "UnitCreationSettLag")
-        VarSetUnitCancellationSettLag = GetSetting(g_CompanyID, "UnitCreationSettLag")
+        VarSetUnitCancellationSettLag = GetSetting(g_CompanyID, "UnitCancellationSettLag")
 
         VarSetPublishRnd = GetSetting(g_CompanyID, "PublishPriceRoundOption")
 
