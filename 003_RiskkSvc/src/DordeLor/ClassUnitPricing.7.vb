@@ -86,7 +86,7 @@ Partial Public Class ClassUnitPricing
 
     End Function
 
-    Private Function CalcReturn(ByVal r_sErrMeg As String) As Boolean
+    Private Function CalcReturn(ByRef r_sErrMeg As String) As Boolean
         CalcReturn = False
 
         ' A zero brought-forward price gives a return of 0 instead of dividing by zero.
