@@ -95,10 +95,11 @@ Partial Public Class ClassUnitPricing
         Dim l_tsScopeTimeout As New TimeSpan(0, 3, 0)
         Dim l_tsTransactionOptions As New TransactionOptions
         l_tsTransactionOptions.IsolationLevel = System.Transactions.IsolationLevel.Serializable
+        l_tsTransactionOptions.Timeout = l_tsScopeTimeout
         ' Any Throw below leaves the Using block without Complete, so work enlisted in this
         ' ambient transaction is rolled back. The Exit Function paths also leave without Complete,
         ' but this method has written nothing by then.
-        Dim l_tsScomScope As New TransactionScope()
+        Dim l_tsScomScope As New TransactionScope(TransactionScopeOption.Required, l_tsTransactionOptions)
 
         Using l_tsScomScope
             If tdbCommom.Rows.Count > 0 Then
@@ -765,7 +766,8 @@ Partial Public Class ClassUnitPricing
                         ' Methods "A" and "C" take the rate on LastValDate from the reference fund
                         ' currency to the stock currency. Other methods use the row's ExchgRate.
                         l_dExchgRate = FendarenUtility.GetExchgRate(l_row.LastValDate, l_sFundCcy, l_sStockCurr, 1, "V", EnumExchgRateSourceIDFX.UnitPricing, _
-                                                        "", "", FendarenUtility.GetFundFxSource(l_row.RefFundCode))
+                                                        l_sSourceCode, l_sMessage, FendarenUtility.GetFundFxSource(l_row.RefFundCode))
+                        If Trim(l_sMessage) <> "" Then Throw New Exception(l_sMessage)
                     Else
                         l_dExchgRate = l_row.ExchgRate
                     End If
@@ -904,7 +906,7 @@ Partial Public Class ClassUnitPricing
                                                             , "CAPT", l_dReinvest, l_row.qValDate _
                                                             , l_sDefaultBankAccNo, FendarenUtility.G_dtSysNow _
                                                             , l_sReinvestTransactionDescription & " to " & l_row.RefFundCode, System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name _
-                                                            , l_dExchgRate, Math.Round(l_dReinvest / l_row.ExchgRate, 2, MidpointRounding.AwayFromZero), l_dReinvest, l_dUnitPrice, l_dUnitPrice, 0 _
+                                                            , l_dExchgRate, Math.Round(l_dReinvest / l_dExchgRate, 2, MidpointRounding.AwayFromZero), l_dReinvest, l_dUnitPrice, l_dUnitPrice, 0 _
                                                             , l_sDefaultedBankCode, "CSH", l_sTranNumber, "", "", CDbl(l_PopulateRow.UnitsReInvest), 0, "", False) = True Then
                                 Dim l_ClassSettlement As New ClassSettlement
                                 If l_iCreationSettlementLag <> 99 And VarUPAutoSettleCap = True And VarUPReInvASCreation = "True" Then l_ClassSettlement.AutoSettle(l_sTranNumber, l_dReinvest, 0, True, l_row.qValDate, "DDT", "", "Unit Pricing Reinvestment Auto settlement", True)
