@@ -590,19 +590,19 @@ Partial Public Class ClassUnitPricing
                 For i As Integer = 0 To v_DT.Rows.Count - 1
 
                     'Change PayDateByEventTRXID
-                    If v_DT(i)("Select") Then
+                    If v_DT.Rows(i)("Select") Then
                         ' Only rows flagged in the Select column change. A bulk change applies one
                         ' date to every selected row; otherwise each row uses its own PayDate. The
                         ' user name comes from ServiceSecurityContext.Current, which is set only
                         ' inside a WCF operation, so this must run within a service call.
-                        PositionTrn.UpdatePayDateByEventTRXID(IIf(v_bBulkChange, v_dtBulkSettleDate, v_DT(i)("PayDate")), ServiceSecurityContext.Current.PrimaryIdentity.Name, G_dtSysNow, v_DT(i)("qEventTrxID"))
+                        PositionTrn.UpdatePayDateByEventTRXID(IIf(v_bBulkChange, v_dtBulkSettleDate, v_DT.Rows(i)("PayDate")), ServiceSecurityContext.Current.PrimaryIdentity.Name, G_dtSysNow, v_DT.Rows(i)("qEventTrxID"))
 
                         'Change SettleDate
                         If v_bSettled Then
                             ' The settlement update runs only when v_bSettled is set, and it
                             ' receives the same date in both date arguments.
-                            SettlementTrn.UpdateSettleDateByEventID(IIf(v_bBulkChange, v_dtBulkSettleDate, v_DT(i)("PayDate")), IIf(v_bBulkChange, v_dtBulkSettleDate, v_DT(i)("PayDate")), _
-                                                                       G_dtSysNow, ServiceSecurityContext.Current.PrimaryIdentity.Name, v_DT(i)("SettleID"))
+                            SettlementTrn.UpdateSettleDateByEventID(IIf(v_bBulkChange, v_dtBulkSettleDate, v_DT.Rows(i)("PayDate")), IIf(v_bBulkChange, v_dtBulkSettleDate, v_DT.Rows(i)("PayDate")), _
+                                                                       G_dtSysNow, ServiceSecurityContext.Current.PrimaryIdentity.Name, v_DT.Rows(i)("SettleID"))
                         End If
                     End If
                 Next
