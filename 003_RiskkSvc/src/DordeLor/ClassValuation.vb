@@ -38,9 +38,9 @@ Public Class ClassValuation
             iFreq = dtPvaaBndSecurityWithBndTypePdf(0).Frequency
             dCoupon = dtPvaaBndSecurityWithBndTypePdf(0).Coupon
         Else
-            ' A missing security shows a message box and returns 0, which callers cannot tell
-            ' apart from a real zero book value.
-            MsgBox(v_sStockCode + " does not exists in SDF")
+            ' A missing security raises an exception, so callers never mistake it for a real
+            ' zero book value.
+            Throw New InvalidOperationException(v_sStockCode + " does not exists in SDF")
             Exit Function
         End If
 
@@ -569,7 +569,7 @@ Public Class ClassValuation
             Case 4, 6, 9, 11
                 If a > 30 Then a = 30
             Case 2
-                If a >= 28 Then
+                If a > 28 Then
                     a = 28
                     b = True
                 End If
@@ -591,7 +591,7 @@ Public Class ClassValuation
             End If
         End If
 
-        If Month(k1) = 2 Then
+        If a <> K Then
             LeapDateA = True
         End If
 
@@ -599,7 +599,7 @@ Public Class ClassValuation
             If Month(k1) = 11 And K = 31 Then
                 k1 = DateSerial(Year(k1), Month(k1), 30)
             Else
-                k1 = DateSerial(Year(k1), Month(k1), K)
+                k1 = DateSerial(Year(k1), Month(k1), Math.Min(CInt(K), Date.DaysInMonth(Year(k1), Month(k1))))
             End If
         Else
             k1 = DateSerial(Year(k1), Month(k1), Day(k1))
