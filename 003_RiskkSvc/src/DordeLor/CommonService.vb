@@ -16,13 +16,14 @@ Public Class CommonService
     Public Sub RunAction(ByVal SQL As String, ByRef r_ErrMsg As String) Implements ICommonService.RunAction
         Try
             ClassAudit.AuditLog(SQL)
-            Dim Conn As SqlClient.SqlConnection = FendarenCommon.GetConnection()
+            Using Conn As SqlClient.SqlConnection = FendarenCommon.GetConnection()
             Dim cmd As SqlClient.SqlCommand = Conn.CreateCommand
             cmd.CommandType = CommandType.Text
             cmd.CommandText = SQL
             Conn.Open()
             cmd.ExecuteNonQuery()
             Conn.Close()
+            End Using
         Catch ex As Exception
             r_ErrMsg = ex.Message
         End Try
@@ -104,7 +105,7 @@ Public Class CommonService
     End Function
 
     Public Sub AddProcessLog(ByVal v_sSource As String, ByVal v_iType As Integer, ByVal v_sDescription As String, ByVal v_sProcessID As String) Implements ICommonService.AddProcessLog
-        ClassAudit.AddProcessLog(v_sSource, 0, v_sDescription, v_sProcessID)
+        ClassAudit.AddProcessLog(v_sSource, v_iType, v_sDescription, v_sProcessID)
     End Sub
     Public Function GenerateBPAM_IncFile(ByRef r_sErrMsg As String) As Boolean Implements ICommonService.GenerateBPAM_IncFile
         Return ClassIntegration.GenerateBPAM_Inc(r_sErrMsg)
