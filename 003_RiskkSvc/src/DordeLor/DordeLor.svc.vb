@@ -94,9 +94,9 @@ Partial Public Class ClassUnitPricing
             VarUPInputTm1CrMthdA = "False"
         End If
         ' Input rows come from VarLstValDate only when VarUPInputTm1CrMthdA is exactly "True" and
-        ' the creation method is exactly "A". Every other combination reads VarValDate. The
+        ' the trimmed creation method is "A". Every other combination reads VarValDate. The
         ' converted rows are always filed under VarValDate.
-        dtInput = taInput.GetDataByFundByDate(CDate(IIf(VarUPInputTm1CrMthdA = "True" And VarSetUnitCreationMethod = "A", VarLstValDate, VarValDate)), VarFundCode)
+        dtInput = taInput.GetDataByFundByDate(CDate(IIf(VarUPInputTm1CrMthdA = "True" And Trim(VarSetUnitCreationMethod) = "A", VarLstValDate, VarValDate)), VarFundCode)
         Dim iLastRow As Integer = dtInput.Rows.Count - 1
         Dim i As Integer
         Dim taFinal As New DsProGenUpTableAdapters.BoAAAUPricingInputTrnFinalTableAdapter
@@ -136,8 +136,8 @@ Partial Public Class ClassUnitPricing
         Dim dTotDollarBonus As Double = 0
         Dim dTotDollarEqualCredit As Double = 0
         Dim dTotDollarContRedeem As Double = 0
-        ' The method code is trimmed only here, after the input date was chosen above. That choice
-        ' sees the untrimmed value, while the Select below sees the trimmed one.
+        ' The stored method code is trimmed here for the Select below. The input date choice above
+        ' compares the trimmed value too.
         VarSetUnitCreationMethod = Trim(VarSetUnitCreationMethod)
         For i = 0 To iLastRow
             Dim dtSettleDate As Date
