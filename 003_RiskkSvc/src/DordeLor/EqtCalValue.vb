@@ -249,8 +249,10 @@ Public Class EqtCalValue
                 ' The cost removed is pro rata to the units given up. Example: selling 400 of
                 ' 1,000 units held at a cost of 5,000 removes -2,000. A holding of zero units
                 ' makes the ratio non-finite.
-                dSCAmortAccre = CDec(dUnitFaceValue / EntMstDT(0).UnitFaceValue * EntMstDT(0).CostSC)
-                dAmortAccre = CDec(dUnitFaceValue / EntMstDT(0).UnitFaceValue * EntMstDT(0).CostFC)
+                If EntMstDT.Rows.Count > 0 Then
+                    dSCAmortAccre = CDec(dUnitFaceValue / EntMstDT(0).UnitFaceValue * EntMstDT(0).CostSC)
+                    dAmortAccre = CDec(dUnitFaceValue / EntMstDT(0).UnitFaceValue * EntMstDT(0).CostFC)
+                End If
                 dIncome = dSCNetProceed + Math.Abs(r_DRTran.BrokerageFee + r_DRTran.ClearingFee + _
                                                     r_DRTran.StampDuty + r_DRTran.OtherFee + r_DRTran.VAT + r_DRTran.VATF + _
                                                     r_DRTran.SalesTax + r_DRTran.TransactionLevy)
@@ -1047,7 +1049,7 @@ Public Class EqtCalValue
 
     ''' <summary>
     ''' In date mode, every event not yet uploaded for that date and cycle is run. In list mode,
-    ''' only the listed events are run, and each one is marked as uploaded.
+    ''' only the listed events are run, and each one generated without error is marked as uploaded.
     ''' </summary>
     Public Sub GenerateCorpEvt(ByVal v_bExeDate As Boolean, ByVal v_dtExeDate As Date, ByVal v_sEvtDecList As String, _
                                 ByVal v_iCycle As Integer, ByRef r_sMesg As String, ByVal v_sSettleCurr As String)
@@ -1101,13 +1103,14 @@ Public Class EqtCalValue
                     iResult = transactionService.TransferGridViewTable(dtNew, dtSelNewEvtStatus(0).qTrnCode, dtSelNewEvtStatus(0).qStockCode, dtSelNewEvtStatus(0).ExecuteDate, dtSelNewEvtStatus(0).SettleDate, (dtSelNewEvtStatus(0).DivRate / 100) + (dtSelNewEvtStatus(0).TEDivRate / 100), dtSelNewEvtStatus(0).Remarks, ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, dBoBitDate, _
                                                                       dtSelNewEvtStatus(0).RIGHTSCODE, dtSelNewEvtStatus(0).RIGHTSNAME, dtSelNewEvtStatus(0).RIGHTSDESC, dtSelNewEvtStatus(0).ExercisePrice, dtSelNewEvtStatus(0).MaturityDate, dtSelNewEvtStatus(0).TBasis, dtSelNewEvtStatus(0).ReinvestmentPrice, dtSelNewEvtStatus(0).MaturityDate, dtSelNewEvtStatus(0).SettleCurr, sEvtID, iTotalConsider, sTranErrMsg)
                     iResultSum = iResultSum + iResult
+                    If sTranErrMsg <> "" Then sErrMsg = sTranErrMsg
 
                     Dim classdtBoEqtEvtDeclareTrn As New BoEqtEvtDeclareTrnTableAdapter
                     classdtBoEqtEvtDeclareTrn.Connection = GetConnection()
                     Dim dtBoEqtEvtDeclareTrn As BoEqtEvtDeclareTrnDataTable = classdtBoEqtEvtDeclareTrn.GetDataByID(sEvtID)
                     ' Setting Uploaded to "T" keeps date mode, which selects "F", from generating
                     ' this event again.
-                    If dtBoEqtEvtDeclareTrn.Count > 0 Then
+                    If dtBoEqtEvtDeclareTrn.Count > 0 And sTranErrMsg = "" Then
                         dtBoEqtEvtDeclareTrn(0).Uploaded = "T"
                         classdtBoEqtEvtDeclareTrn.Update(dtBoEqtEvtDeclareTrn)
                     End If
