@@ -54,7 +54,7 @@ Public Class FendarenServer
     Private svClientOnBoardingService As ServiceHost
 
     ''' <summary>
-    ''' Created on first read and shared across the process. The key type is String; which value it
+    ''' Created once and shared across the process. The key type is String; which value it
     ''' holds is decided by callers not shown here.
     ''' </summary>
     Public Shared ReadOnly Property userSessionList() As ConcurrentDictionary(Of String, UserSecurityInfo)
@@ -73,9 +73,9 @@ Public Class FendarenServer
             userSessionKicked = _userSessionKicked
         End Get
     End Property
-    Private Shared _userSessionList As ConcurrentDictionary(Of String, UserSecurityInfo) = Nothing
-    Private Shared _userSessionKicked As ConcurrentDictionary(Of String, String) = Nothing
-    Private Shared _userSessionConcurrentLogin As List(Of UserSecurityInfo) = Nothing
+    Private Shared _userSessionList As ConcurrentDictionary(Of String, UserSecurityInfo) = New ConcurrentDictionary(Of String, UserSecurityInfo)
+    Private Shared _userSessionKicked As ConcurrentDictionary(Of String, String) = New ConcurrentDictionary(Of String, String)
+    Private Shared _userSessionConcurrentLogin As List(Of UserSecurityInfo) = New List(Of UserSecurityInfo)
     ''' <summary>
     ''' A plain List, unlike the two concurrent dictionaries above. Callers touching it from several
     ''' service threads share one instance.
@@ -624,10 +624,11 @@ Public Class FendarenServer
 
 
         Catch ex As Exception
-            Dim eventLog As New EventLog("Application") With {.Source = "FendarenOnePortFolioService"}
-            ' The message is logged with the prefix "ex", and Throw rethrows the original
-            ' exception with its stack trace intact.
-            eventLog.WriteEntry("ex" + ex.Message)
+            Using eventLog As New EventLog("Application") With {.Source = "FendarenOnePortFolioService"}
+                ' The message is logged with the prefix "ex", and Throw rethrows the original
+                ' exception with its stack trace intact.
+                eventLog.WriteEntry("ex" + ex.Message)
+            End Using
             Throw
         End Try
     End Sub
@@ -656,6 +657,7 @@ Public Class FendarenServer
         Me.svAutoWizardService.Close()
         Me.svLimitEngineService.Close()
         Me.svRadarPortFolioService.Close()
+        Me.svRadarStockService.Close()
         Me.svSecurityService.Close()
         Me.svSettingService.Close()
         Me.svTransactionService.Close()
