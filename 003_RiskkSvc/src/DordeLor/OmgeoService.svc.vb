@@ -174,13 +174,15 @@ Namespace RiskkSvc
                         OMGEOFlag = "RA"
                     End If
 
-                    ' This overrides the flag chosen just above. The flag written to the trade
-                    ' ends up as M for NEWM and REPC, and C for CAND. The RN/RC/RA choice only
-                    ' decides FunctionOfMessage on the log row.
-                    If trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.NEWM Or trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.REPC Then
-                        OMGEOFlag = OmgeoMatchFlag
+                    ' This sets the sent flag written to the trade: RN for NEWM, RA for REPC,
+                    ' and RC for CAND. The responses then move it on to its final or failed
+                    ' state.
+                    If trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.NEWM Then
+                        OMGEOFlag = "RN"
+                    ElseIf trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.REPC Then
+                        OMGEOFlag = "RA"
                     ElseIf trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.CAND Then
-                        OMGEOFlag = "C"
+                        OMGEOFlag = "RC"
                     End If
                     ' New messages from GetBlockReferences always arrive with version 1.
                     r.Version = trans.Version
@@ -212,12 +214,14 @@ Namespace RiskkSvc
                         OMGEOFlag = "RC"
                     End If
 
-                    ' As in the NEWM branch, this decides the flag: M for NEWM and REPC, C for
-                    ' CAND. RA stays only for any other FunctionOfMessage value.
-                    If trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.NEWM Or trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.REPC Then
-                        OMGEOFlag = OmgeoMatchFlag
+                    ' As in the NEWM branch, this decides the sent flag: RN for NEWM, RA for
+                    ' REPC, RC for CAND. RA stays for any other FunctionOfMessage value.
+                    If trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.NEWM Then
+                        OMGEOFlag = "RN"
+                    ElseIf trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.REPC Then
+                        OMGEOFlag = "RA"
                     ElseIf trans.FunctionOfMessage = OmgeoAdapter.FunctionOfMessage.CAND Then
-                        OMGEOFlag = "C"
+                        OMGEOFlag = "RC"
                     End If
 
                     If trans.SecurityTypeIndicator = OmgeoAdapter.TradeType.FIXED_INCOME Then
@@ -612,6 +616,7 @@ Namespace RiskkSvc
             ' This returns before ReadOmgeoSetting, so an empty request never throws on disabled
             ' or missing settings.
             If lstBlockRefNo.Count <= 0 Then
+                r_bOrderSent = False
                 Return False
             End If
 
@@ -713,7 +718,8 @@ Namespace RiskkSvc
                 Directory.CreateDirectory(v_sFolder)
             End If
 
-            Return ComposeOutbandFile(tbOmgeoInBand, v_sFolder, oSetting.BIC, oSetting.OmgeoUserID, v_function)
+            r_bOrderSent = ComposeOutbandFile(tbOmgeoInBand, v_sFolder, oSetting.BIC, oSetting.OmgeoUserID, v_function)
+            Return r_bOrderSent
 
         End Function
 
