@@ -13,9 +13,16 @@ Namespace RiskkSvc
         Protected Overrides Function CheckAccessCore(operationContext As OperationContext) As Boolean
             Dim authHeader As String = WebOperationContext.Current.IncomingRequest.Headers("Authorization")
             If (authHeader IsNot Nothing AndAlso authHeader <> String.Empty) Then
+                If Not authHeader.StartsWith("Basic ", StringComparison.OrdinalIgnoreCase) Then Return False
+                Dim decoded As Byte()
+                Try
+                    decoded = Convert.FromBase64String(authHeader.Substring(6))
+                Catch ex As FormatException
+                    Return False
+                End Try
                 Dim svcCredentials As String() =
-                    System.Text.ASCIIEncoding.ASCII.GetString(
-                        Convert.FromBase64String(authHeader.Substring(6))).Split(":"c)
+                    System.Text.ASCIIEncoding.ASCII.GetString(decoded).Split(":"c)
+                If svcCredentials.Length < 2 Then Return False
                 Dim user = New With {
                     Key .Name = svcCredentials(0),
                     Key .Password = svcCredentials(1)
