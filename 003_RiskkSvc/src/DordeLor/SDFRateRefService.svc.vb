@@ -112,8 +112,10 @@ Public Class SDFRateRefService
         Dim dtPrice As New dsSDFRateRef.aaDORDAVIOPriceSdfDataTable
         Dim taPrice As New dsSDFRateRefTableAdapters.aaDORDAVIOPriceSdfTableAdapter
         taPrice.Connection = GetConnection()
-        ' dtMaster(0) requires the code to exist in the security master; an unknown code throws
-        ' instead of returning 0.
+        ' dtMaster(0) requires the code to exist in the security master; an unknown code returns 0.
+        If dtMaster.Rows.Count = 0 Then
+            Return 0.0
+        End If
         dtPrice = taPrice.GetDataByDateCodeTopSource(GetBoBizDate(dtMaster(0).StockCycle, -1), v_sStockCode)
         If dtPrice.Rows.Count > 0 Then
             Return dtPrice(0).Price
@@ -243,8 +245,7 @@ Public Class SDFRateRefService
                         Dim serialized = JsonConvert.SerializeObject(listdata)
                         Dim subUrlByisin = "StockPrice/StockPrice_GetStockPriceByIsinList/" & stkpricedate.ToString("yyyy-MM-dd")
                         Dim responseByIsin As HttpResponseMessage = client.PostAsync(subUrlByisin, New StringContent(serialized, Encoding.UTF8, "application/json")).Result
-                        ' A failed fallback request raises nothing, and the method still returns
-                        ' True.
+                        ' A failed fallback request throws, as a failed first request does.
                         If responseByIsin.IsSuccessStatusCode Then
                             Dim stockPricesByisin As List(Of FendarenAPI_StockPriceData) = JsonConvert.DeserializeObject(Of List(Of FendarenAPI_StockPriceData))(responseByIsin.Content.ReadAsStringAsync().Result)
                             Dim source As String = "Fendaren"
@@ -290,6 +291,9 @@ Public Class SDFRateRefService
                                 End If
                             Next
                             UploadPrice(DTPriceSDF)
+                        Else
+                            Dim contentStringByIsin = responseByIsin.Content.ReadAsStringAsync().Result
+                            Throw New Exception("Failed when download Price by ISIN : " & contentStringByIsin)
                         End If
                     End If
                 End If
@@ -330,16 +334,18 @@ Public Class SDFRateRefService
         ' fails or the timeout passes before Complete, the deleted rates are restored.
         Using ts As New TransactionScope(TransactionScopeOption.Required, New TimeSpan(0, 1, 0))
             ta.Connection = GetConnection()
-            ' This is a full replace for the date and benchmark. Every row in v_DT is inserted
-            ' whatever its RowState, and an empty table leaves no rates for that date.
+            ' This is a full replace for the date and benchmark. Every row in v_DT that is not
+            ' Deleted is inserted, and an empty table leaves no rates for that date.
             ta.DeleteByDateIndex(v_dtDate, v_sBenchMark)
             For i = 0 To v_DT.Rows.Count - 1
+                If v_DT(i).RowState <> DataRowState.Deleted Then
                 strTenor = v_DT(i).t
                 dBIDpercent = v_DT(i).Bid
                 dOffer = v_DT(i).Offer
                 ' ServiceSecurityContext.Current is not checked here, so a call with no security
                 ' context throws and rolls the scope back.
                 ta.InsertRate(v_dtDate, v_sBenchMark, strTenor, dBIDpercent, dOffer, ServiceSecurityContext.Current.PrimaryIdentity.Name)
+                End If
             Next
             ts.Complete()
         End Using
