@@ -651,15 +651,14 @@ Public Class SDFTranService
                     ' row of DTRating is compared as if it belonged to that one stock.
                     DTSecRatingBase = qTaBaseRating.GetLatestDateRatingByStockCodeNAgency(v_qStockCode, DTRating.Rows(I).Item("Agency"))
 
-                    ' This agency has no earlier rating. Update then saves every pending row in
-                    ' DTRating, not only row I, so rows for other agencies can be written by the
-                    ' same call.
+                    ' This agency has no earlier rating. Update then saves only row I, so rows for
+                    ' other agencies are still checked on their own turn.
                     If DTSecRatingBase.Rows.Count = 0 Then
                         DTRating.Rows(I).Item("KeyInDate") = FendarenUtility.G_dtSysNow
                         Dim qTaRating As New dsSDFBondTableAdapters.aaBNDSecurityRatingPDFTableAdapter
                         qTaRating.Connection = GetConnection()
                         AuditLog(Category.Setting, qTaRating, , DTRating)
-                        qTaRating.Update(DTRating)
+                        qTaRating.Update(DTRating.Rows(I))
                     Else
                         ' The ranks are compared as the untyped column values, so a rank equal to
                         ' the stored latest rank skips both the overwrite and the insert below.
