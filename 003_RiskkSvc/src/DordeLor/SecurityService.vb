@@ -128,7 +128,7 @@ Public Class SecurityService
         Dim ads As New dsClSecurityTableAdapters._User_Role_ReportPermission_GetDataTableAdapter
         ads.Connection = FendarenCommon.GetConnection()
         For Each dr As DataRow In data.Rows
-            ads._User_Role_ReportPermission_Update(CStr(dr("qRoleId")), CStr(dr("ReportType")), CStr(dr("qRepID")), CType(dr("IsAllowed"), Boolean?))
+            ads._User_Role_ReportPermission_Update(CStr(dr("qRoleId")), CStr(dr("ReportType")), CStr(dr("qRepID")), If(dr.IsNull("IsAllowed"), Nothing, CStr(CType(dr("IsAllowed"), Boolean?))))
         Next
     End Sub
 
