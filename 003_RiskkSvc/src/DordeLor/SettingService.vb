@@ -32,7 +32,9 @@ Public Class SettingService
     End Sub
     Public Function Get_UserSessions() As List(Of UserSecurityInfo) Implements ISettingService.Get_UserSessions
         If FendarenServer.ConcurrentSessionAllowed Then
-            Return FendarenServer.userSessionConcurrentLogin
+            SyncLock FendarenServer.userSessionConcurrentLogin
+                Return New List(Of UserSecurityInfo)(FendarenServer.userSessionConcurrentLogin)
+            End SyncLock
         Else
             Dim lstUserSession As New List(Of UserSecurityInfo)
             For Each kvp As KeyValuePair(Of String, UserSecurityInfo) In FendarenServer.userSessionList
@@ -47,11 +49,13 @@ Public Class SettingService
         Dim aUser As UserSecurityInfo = Nothing
         FendarenServer.userSessionList.TryRemove(UserId, aUser)
 
-        If FendarenServer.userSessionConcurrentLogin.RemoveAll(Function(x) x.U_ID = UserId AndAlso x.clientIPAddress = clientIpAddress) > 0 Then
-            Return True
-        Else
-            Return False
-        End If
+        SyncLock FendarenServer.userSessionConcurrentLogin
+            If FendarenServer.userSessionConcurrentLogin.RemoveAll(Function(x) x.U_ID = UserId AndAlso x.clientIPAddress = clientIpAddress) > 0 Then
+                Return True
+            Else
+                Return False
+            End If
+        End SyncLock
     End Function
 
     Public Function Get_UserRoleList() As dsClSecurity._UserRoleDataTable Implements ISettingService.Get_UserRoleList
@@ -251,7 +255,9 @@ Public Class SettingService
                 FendarenServer.userSessionList.TryRemove(v_DT(0).U_ID, aUser)
             End If
 
-            FendarenServer.userSessionConcurrentLogin.RemoveAll(Function(x) x.U_ID = v_DT(0).U_ID AndAlso x.clientIPAddress = v_DT(0).IP_Address)
+            SyncLock FendarenServer.userSessionConcurrentLogin
+                FendarenServer.userSessionConcurrentLogin.RemoveAll(Function(x) x.U_ID = v_DT(0).U_ID AndAlso x.clientIPAddress = v_DT(0).IP_Address)
+            End SyncLock
         End If
     End Sub
     Public Function Get_User_AuthenticationLogByU_ID_Event_Type(ByVal v_sUser As String, ByVal v_sEventType As String) As dsClSecurity._UserAuthenticationLogDataTable Implements ISettingService.Get_User_AuthenticationLogByU_ID_Event_Type
@@ -259,7 +265,7 @@ Public Class SettingService
         Dim DT As New dsClSecurity._UserAuthenticationLogDataTable()
 
         tadp_UserAuthenticationLog.Connection = FendarenCommon.GetConnection()
-        DT = tadp_UserAuthenticationLog.GetDataByU_ID_Event_Type(ServiceSecurityContext.Current.PrimaryIdentity.Name, "Login")
+        DT = tadp_UserAuthenticationLog.GetDataByU_ID_Event_Type(v_sUser, v_sEventType)
         Return DT
     End Function
 

@@ -38,6 +38,7 @@ Public Class MessageInspector
                 Dim tmpUsersecurityInfo As UserSecurityInfo = Nothing
                 Dim ipAddress As String = ""
 
+                SyncLock FendarenServer.userSessionConcurrentLogin
                 ' If user can concurrent login and session expiry setting is disabled
                 If FendarenServer.ConcurrentSessionAllowed AndAlso FendarenServer.sessiontTimeoutPeriod <= 0 Then
 
@@ -119,6 +120,7 @@ Public Class MessageInspector
                     End If
 
                 End If
+                End SyncLock
 
 
             End If
