@@ -188,8 +188,8 @@ Namespace RiskkSvc.dsSDFDerTableAdapters
                 "Offer) AND ([BidCPDelta] = @Original_BidCPDelta) AND ([BidSLDelta] = @Original_Bi"& _ 
                 "dSLDelta) AND ([OfferCPDelta] = @Original_OfferCPDelta) AND ([OfferSLDelta] = @Or"& _ 
                 "iginal_OfferSLDelta));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ValueDate, qCurrencyPair, Day"& _ 
-                ", Source, Bid, Offer, BidCPDelta, BidSLDelta, OfferCPDelta, OfferSLDelta FROM dordaVio"& _ 
-                "AAFwdCurveHst WHERE (Day = @Day) AND (Source = @Source) AND (ValueDate = @ValueD"& _ 
+                ", Source, Bid, Offer, BidCPDelta, BidSLDelta, OfferCPDelta, OfferSLDelta FROM aaDORDAVIO"& _ 
+                "FwdCurveHst WHERE (Day = @Day) AND (Source = @Source) AND (ValueDate = @ValueD"& _ 
                 "ate) AND (qCurrencyPair = @qCurrencyPair)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ValueDate", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ValueDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
