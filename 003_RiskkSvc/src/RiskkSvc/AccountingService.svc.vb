@@ -25,11 +25,13 @@ Public Class AccountingService
             Dim c As New ClassAccounting
             d.Connection = RiskkCommon.GetConnection()
 
-            ' BCC is recomputed by ClassAccounting.MJWeKnowUDont for every row, so any BCC sent by
+            ' BCC is recomputed by ClassAccounting.MJWeKnowUDont for every row not deleted, so any BCC sent by
             ' the client is overwritten. This must stay ahead of Update, or rows are stored with
             ' the old value.
             For i As Integer = 0 To v_DTMJTrn.Rows.Count - 1
-                v_DTMJTrn.Item(i).BCC = c.MJWeKnowUDont(v_DTMJTrn.Item(i))
+                If v_DTMJTrn.Item(i).RowState <> System.Data.DataRowState.Deleted Then
+                    v_DTMJTrn.Item(i).BCC = c.MJWeKnowUDont(v_DTMJTrn.Item(i))
+                End If
             Next
 
             d.Update(v_DTMJTrn)
