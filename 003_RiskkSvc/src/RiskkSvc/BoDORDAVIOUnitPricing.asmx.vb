@@ -412,6 +412,7 @@ Public Class UnitPricingService
         For i = 0 To v_DTUPricingInput.Rows.Count - 1 Step 1
 
             ta.Connection = Global.RiskkSvc.RiskkCommon.GetConnection()
+            DT = New DsProGenUp.BoAAAUPricingInputTrnDataTable
             Dim row = DT.NewBoAAAUPricingInputTrnRow
             row.qValDate = v_DTUPricingInput(i).qValDate
             row.qFundCode = v_DTUPricingInput(i).qFundCode
