@@ -53,7 +53,7 @@ Public Class CashService
         Dim oDt As New DsProCshBo.aaDORDAVIOCashFlowTrnDataTable
         Dim ta As New DsProCshBoTableAdapters.aaDORDAVIOCashFlowTrnTableAdapter
         ta.Connection = RiskkCommon.GetConnection
-        oDt = ta.GetCashFlowTrnByBizDateNStockCurr(v_sStockCurr, v_dtBizDate, iCycle, sFundCode, g_CompanyID)
+        oDt = ta.GetCashFlowTrnByBizDateNStockCurr(v_sStockCurr, v_dtBizDate, iCycle, sFundCode, v_sCurrentCompanyID)
         Return oDt
     End Function
     Public Function UpdateCashFlowTrn(v_sCshID As String, v_iSettlementLeg As Integer) As Boolean Implements ICashService.UpdateCashFlowTrn
