@@ -148,6 +148,7 @@ Public Class ClassBndValuation
         ' The handler must be attached before the checking procedure runs, or its messages are
         ' lost.
         AddHandler instance.Connection.InfoMessage, AddressOf con_InfoMessage
+        Val_sErrMsg = Nothing
         instance.BndValuationChecking(v_intCycle, l_dtmValDate, l_intHstFlag, o_strFundCode, o_strStockCode, l_iValMethod, v_iOvrValExchCheck)
         If Not IsNothing(Val_sErrMsg) Then
 
@@ -348,6 +349,7 @@ Public Class ClassBndValuation
                 tranRevaluation.Complete()
             End Using
         End If
+        Return True
     End Function
 #End Region
 
@@ -426,6 +428,7 @@ Public Class ClassBndValuation
                 trandimin.Complete()
             End Using
         End If
+        Return True
     End Function
 #End Region
 
