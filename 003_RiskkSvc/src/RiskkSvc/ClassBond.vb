@@ -295,7 +295,7 @@ Public Class ClassBond
 
                 ' Net proceed is rebuilt as the negated sum of the component amounts, replacing
                 ' the value derived earlier.
-                rowAAApostrn.SCNetProceed = -(rowAAApostrn.TranBuyCapital + rowAAApostrn.TranIncome + rowAAApostrn.TranGains + rowAAApostrn.TranAmortAccre + rowAAApostrn.TranPreAcq + rowAAApostrn.TranFXGnL + rowAAApostrn.TranFXGnL)
+                rowAAApostrn.SCNetProceed = -(rowAAApostrn.TranBuyCapital + rowAAApostrn.TranIncome + rowAAApostrn.TranGains + rowAAApostrn.TranAmortAccre + rowAAApostrn.TranPreAcq + rowAAApostrn.TranFXGnL)
 
             ElseIf rowAAApostrn.qTrnCode = "BB" Then
                 Dim datrn As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
@@ -1433,8 +1433,8 @@ FORMEXIT:
                 .qVoucherID = ""
                 .LCD = IIf(dtLCD = g_dtDefaultDate, dsBNDSDF(0).LCD, dtLCD)
                 .NCD = IIf(dtNCD = g_dtDefaultDate, dsBNDSDF(0).NCD, dtNCD)
-                If dtClosureLCD <> Nothing Then .LCD = dtClosureLCD
-                If dtClosureNCD <> Nothing Then .LCD = dtClosureNCD
+                If ov_dtLCD <> Nothing Then .LCD = ov_dtLCD
+                If ov_dtNCD <> Nothing Then .NCD = ov_dtNCD
 
                 .CummFV = 0
                 .CummCost = 0
