@@ -54,8 +54,8 @@ Public Class ClassCapitalCalValue
             VarsMesg = ""
             VarsErrMesg = ""
             r_DRTran.ExchgRateSF = GetExchgRate(r_DRTran.AccDate, VarsFundCurr, VarsStockCurr, 1, "T", 3, VarsMesg, VarsErrMesg, GetFundFxSource(r_DRTran.qFundCode))
-            If Trim(VarsErrMesg) = "" Then
-                Throw New Exception(VarsMesg)
+            If Trim(VarsErrMesg) <> "" Then
+                Throw New Exception(VarsErrMesg)
             End If
         End If
 
