@@ -164,7 +164,7 @@ Partial Public Class ClassCash
 
         For i As Integer = 0 To DTMargin.Rows.Count - 1
             ' Source rows whose GLKey is not found are skipped without error.
-            DTM = myAdapterM.GetDataByGLKey(DTMargin(i)("GLKey"))
+            DTM = myAdapterM.GetDataByGLKey(DTMargin.Rows(i)("GLKey"))
 
             If DTM.Rows.Count > 0 Then
 
