@@ -89,9 +89,9 @@ Friend Class ClassDevValuation
                 Next
 
                 If l_bNoPrice Then
-                    ' With 1 to 9 misses, only a short error is returned.
+                    ' With 1 to 9 misses, the error is short and the misses go to the warnings.
                     If l_iPriceCount >= 10 Then
-                        l_sWarnMsg = l_iPriceCount & " Equity Securities" & l_sWarnMsg
+                        l_sWarnMsg = l_iPriceCount & " Derivative Securities" & l_sWarnMsg
 
                         If r_strWarningMsg.Length > 0 Then r_strWarningMsg = r_strWarningMsg & vbCrLf
                         r_strWarningMsg = r_strWarningMsg & l_sWarnMsg
@@ -99,7 +99,8 @@ Friend Class ClassDevValuation
                         Return False
                     Else
                         r_strErrMesg = "Process Aborted! Unable to Get Price on " & l_dtValDate.ToShortDateString
-                        r_strWarningMsg = pv_rcom22
+                        If r_strWarningMsg.Length > 0 Then r_strWarningMsg = r_strWarningMsg & vbCrLf
+                        r_strWarningMsg = r_strWarningMsg & l_sWarnMsg
                         Return False
                     End If
                 End If
@@ -182,6 +183,7 @@ Friend Class ClassDevValuation
             End If
 
             ''''start exchange rate check
+            l_sWarnMsg = ""
             If pv_rcom11Data.Rows.Count > 0 Then
                 l_sWarnMsg = ""
                 l_iXRateCount = 0
@@ -220,6 +222,7 @@ Friend Class ClassDevValuation
 
         ' Every row returned is added as a warning. This check never aborts.
         pv_rcom2Data = pv_rcom2.GetData(v_intCycle, l_dtValDate, l_intHstFlag, l_iValMethod, "DEV", o_strFundCode, o_strStockCode)
+        l_sWarnMsg = ""
         If pv_rcom2Data.Rows.Count > 0 Then
             l_sWarnMsg = ""
             For iCtr As Integer = 0 To pv_rcom2Data.Rows.Count - 1
