@@ -45,7 +45,6 @@ Public Class ClassECL
 
         '--------------------------------------------------------------------------------------------
         'Convert Excel To CSV
-        Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
         Dim strXlsSPPI_Path As Object = RiskkUtility.GetDesc("S_Value", "_Setting", "S_Name", "ECL_SPPI_Path", "")
         Dim xlReportFile As String = strXlsSPPI_Path & ".xls"
         Dim csvReportFile As String = strXlsSPPI_Path & ".csv"
@@ -53,6 +52,7 @@ Public Class ClassECL
             r_sMesg = Trim(strXlsSPPI_Path) & " Process Skip! File Not Found."
             Return blnIsUpdated
         End If
+        Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
         Try
             Dim xlWBk As Microsoft.Office.Interop.Excel.Workbook
             xlApp.DisplayAlerts = False
@@ -127,7 +127,6 @@ Public Class ClassECL
 
         '--------------------------------------------------------------------------------------------
         'Convert Excel To CSV
-        Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
         Dim strXlsPSECL_Path As Object = RiskkUtility.GetDesc("S_Value", "_Setting", "S_Name", "ECL_RAM_PSECL_Path", "")
         Dim xlReportFile As String = strXlsPSECL_Path & ".xlsx"
         Dim csvReportFile As String = strXlsPSECL_Path & ".csv"
@@ -135,11 +134,13 @@ Public Class ClassECL
             r_sMesg = xlReportFile & " Process Fail! File Not Found."
             Return blnIsUpdated
         End If
+        Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
 
         Try
             Dim xlWBk As Microsoft.Office.Interop.Excel.Workbook
             Dim intTotalRow As Integer = 0
             Dim iTotalRowSeq As Integer = 0
+            Dim sPrevRowKey As String = ""
 
             Dim taHist As New DsProBndBoTableAdapters.BoDORDAVIODiminutionPriceHstTableAdapter() With {.Connection = RiskkCommon.GetConnection()}
             Dim dtHist As New DsProBndBo.BoDORDAVIODiminutionPriceHstDataTable()
@@ -172,7 +173,7 @@ Public Class ClassECL
             xlApp.Range("N2:P2").Copy()
             xlApp.Range("N3:P" & intTotalRow).PasteSpecial()
             xlApp.Calculate()
-            Dim TotalUnitQty As Integer = xlApp.WorksheetFunction.Sum(xlApp.Range("N:N"))
+            Dim TotalUnitQty As Double = xlApp.WorksheetFunction.Sum(xlApp.Range("N:N"))
 
             For r = 2 To intTotalRow
                 Dim TotalCarryingAmt As Double
@@ -210,6 +211,9 @@ Public Class ClassECL
                 ElseIf dtPstHst.Rows.Count > 1 Then
                     ' Several holdings share this stock and book value, so consecutive sheet rows
                     ' take successive masters in the order the query returns them.
+                    Dim sRowKey As String = drHist.qStockCode & "|" & CInt(xlApp.Range("N" & r).Value).ToString()
+                    If sRowKey <> sPrevRowKey Then iTotalRowSeq = 0
+                    sPrevRowKey = sRowKey
                     drHist.qMasterID = dtPstHst.Item(iTotalRowSeq).qMasterID
                     iTotalRowSeq = iTotalRowSeq + 1
                 Else
@@ -251,6 +255,7 @@ Public Class ClassECL
 
             System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
             System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
+            xlApp = Nothing
 
             'Update MST store procedure 
             Dim tsPstMstHst As DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter = New DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter() With {.Connection = RiskkCommon.GetConnection()}
@@ -262,12 +267,14 @@ Public Class ClassECL
             blnIsUpdated = True
 
         Catch ex As Exception
-            xlApp.DisplayAlerts = False
-            xlApp.Quit()
-            GC.Collect()
-            GC.WaitForPendingFinalizers()
-            System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
-            System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
+            If xlApp IsNot Nothing Then
+                xlApp.DisplayAlerts = False
+                xlApp.Quit()
+                GC.Collect()
+                GC.WaitForPendingFinalizers()
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
+            End If
             Throw ex
         End Try
 
