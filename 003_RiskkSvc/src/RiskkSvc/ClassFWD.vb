@@ -113,6 +113,7 @@ Public Class ClassFWD
 
                 ' AutoSettle reads only row 0, so the new deal must be the first row of DTTran.
                 AutoSettle(v_bAutoSettleMaturity, DTTran)
+                ClsTrn.CommitTran(DTTran)
 
                 ' The master is flagged current only when the deal is booked on the business date
                 ' of its close cycle. Back-dated deals are flagged not current.
