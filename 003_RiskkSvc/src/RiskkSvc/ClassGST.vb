@@ -182,6 +182,7 @@ Public Class ClassGST
             Dim r As Integer = 0
             While r < qspSplitServNGSTFeeDataTable.Rows.Count
                 bGLDiff = True
+                bNeedToUpdateTB = False
                 Dim nTranScope As New Transactions.TransactionScope(New Transactions.TransactionScopeOption, New System.TimeSpan(0, 20, 0))
                 Using nTranScope
                     While bGLDiff
@@ -283,14 +284,14 @@ Public Class ClassGST
 
                         If r = qspSplitServNGSTFeeDataTable.Rows.Count - 1 Then
                             bGLDiff = False
-                            bNeedToUpdateTB = IIf(qspSplitServNGSTFeeDataTable(r).JournalFlag = 1, True, False)
+                            bNeedToUpdateTB = IIf(bNeedToUpdateTB Or qspSplitServNGSTFeeDataTable(r).JournalFlag = 1, True, False)
                         Else
                             If qspSplitServNGSTFeeDataTable(r).qFundCode = qspSplitServNGSTFeeDataTable(r + 1).qFundCode Then
-                                bNeedToUpdateTB = IIf(qspSplitServNGSTFeeDataTable(r).JournalFlag = 1 Or qspSplitServNGSTFeeDataTable(r + 1).JournalFlag = 1, True, False)
+                                bNeedToUpdateTB = IIf(bNeedToUpdateTB Or qspSplitServNGSTFeeDataTable(r).JournalFlag = 1 Or qspSplitServNGSTFeeDataTable(r + 1).JournalFlag = 1, True, False)
                                 r = r + 1
                                 bGLDiff = True
                             Else
-                                bNeedToUpdateTB = IIf(qspSplitServNGSTFeeDataTable(r).JournalFlag = 1, True, False)
+                                bNeedToUpdateTB = IIf(bNeedToUpdateTB Or qspSplitServNGSTFeeDataTable(r).JournalFlag = 1, True, False)
                                 bGLDiff = False
                             End If
                         End If
