@@ -140,9 +140,9 @@ Public Class ClassIndex
 
                         'delete older data base on the extraction range
                         If sIndexType = "R" Or sIndexType = "A" Then
-                            ' With a single row, no existing index rows are deleted before it is
-                            ' rewritten.
-                            If iRowCount > 1 Then
+                            ' With a single row, the existing index rows for its date are deleted
+                            ' before it is rewritten.
+                            If iRowCount > 0 Then
                                 dtEndDate = CDate(dtExtTable.Compute("MAX(Dates)", ""))
                                 dtStartDate = CDate(dtExtTable.Compute("MIN(Dates)", ""))
                                 taIndexTrn.DeleteByBenchmarkNDate(sIndexBenchmark, dtStartDate, dtEndDate)
@@ -782,7 +782,7 @@ Public Class ClassIndex
 
                     Loop
 
-                    If v_dtEndDate = dtmonth Then Return DT
+                    If v_dtEndDate = GetMonthEnd(dtmonth, -1) Then Return DT
                     'last month end
                     DTSource = TA.GetDataByDate(v_dtEndDate, v_sIndex)
                     If DTSource.Rows.Count > 0 Then
