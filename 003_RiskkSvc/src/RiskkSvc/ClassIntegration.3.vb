@@ -160,7 +160,7 @@ Partial Public Class ClassIntegration
                      dsFoBndTrnRow.WSYield = dsFoBndTrnRow.Yield
 
 
-                     If dsBBAIM(icount).BuySellCoverShortFlag = "S" Then
+                     If dsBBAIM(icount).BuySellCoverShortFlag.ToString <> "B" Then
                         Dim sOrderParentID As String = ""
                         ' The parent buy ID comes from the Field row for this trade whose calcrt
                         ' is "TX659". If several match, the last one wins, and if none match the
