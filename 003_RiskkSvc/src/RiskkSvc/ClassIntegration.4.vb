@@ -159,8 +159,11 @@ Partial Public Class ClassIntegration
             ClassAudit.AuditLog_Manual("EXPORT", "Bloomberg AIM EFM Consolidated File", "EFM Consolidated File exported.", "EFM")
             bResult = True
         Catch ex As Exception
-            GetWindowThreadProcessId(lastRunExcelHwnd, val)
-            Diagnostics.Process.GetProcessById(val).Kill()
+            Try
+                GetWindowThreadProcessId(lastRunExcelHwnd, val)
+                Diagnostics.Process.GetProcessById(val).Kill()
+            Catch
+            End Try
             If r_sErrMsg = "" Then
                 r_sErrMsg = ex.Message
             End If
@@ -254,7 +257,7 @@ Partial Public Class ClassIntegration
     End Function
 
     Private Shared Sub ExportMaybankClientOnBoardingDataToExcel(data As DataTable, filePath As String)
-        Dim includeHeader As Object
+        Dim includeHeader As Object = True
         Try
             Dim workbook As New Workbook()
             Dim worksheet As Worksheet = workbook.Worksheets(0)
