@@ -16,7 +16,7 @@ Partial Public Class ClassIntegration
         svrpath = RiskkUtility.GetSetting(g_CompanyID, "XenosPath")
 
         ' Create an instance of the workbook
-        Dim workbook As New Workbook()
+        Using workbook As New Workbook()
 
         ' Load the document from the file.
         workbook.LoadDocument(svrpath & v_sFileName, DocumentFormat.Xls)
@@ -73,10 +73,9 @@ Partial Public Class ClassIntegration
                     Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns("O")(iRow).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, newRow.AccDate)
                     Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns("O")(iRow).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, newRow.TradeDate)
                     Date.TryParseExact(workbook.Worksheets.ActiveWorksheet.Columns("R")(iRow).DisplayText, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, newRow.SettleDate)
-                    ' This line writes to newRowDetl, not newRow, so newRow keeps the unshifted
-                    ' date from column R while newRowDetl is shifted again, using the calendar for
+                    ' The settle date of newRow is shifted by -1, using the calendar for
                     ' the stock in column I.
-                    newRowDetl.SettleDate = RiskkUtility.WorkDay(newRowDetl.SettleDate, -1, RiskkUtility.GetCountryIDByStockCode(newRowDetl.NewStockCode))
+                    newRow.SettleDate = RiskkUtility.WorkDay(newRow.SettleDate, -1, RiskkUtility.GetCountryIDByStockCode(newRow.NewStockCode))
                     newRow.qTrnCode = "SM"
                     newRow.UnitFaceValue = CType(workbook.Worksheets.ActiveWorksheet.Columns("M")(iRow).Value.ToString, Double)
                     newRow.InterestToMaturity = CDbl(workbook.Worksheets.ActiveWorksheet.Columns("L")(iRow).DisplayText)
@@ -106,6 +105,7 @@ Partial Public Class ClassIntegration
 
             End If
         Next
+        End Using
 
         Return True
     End Function
@@ -122,7 +122,7 @@ Partial Public Class ClassIntegration
         dBizDate = RiskkUtility.GetBoBizDate(v_iCycle, 0)
         Dim sFundCode As String = ""
         ' Create an instance of the workbook
-        Dim workbook As New Workbook()
+        Using workbook As New Workbook()
 
         ' The fund code is the text between the first "_" and the next "." in the second segment,
         ' e.g. "Trades_F001.xls" gives "F001". "A_F001_x.xls" gives "" because "F001" has no dot,
@@ -274,6 +274,7 @@ Partial Public Class ClassIntegration
                 v_DTFoTrn.Rows.Add(newRowDetl)
             End If
         Next
+        End Using
 
         Return True
     End Function
@@ -314,7 +315,7 @@ Partial Public Class ClassIntegration
         dBizDate = RiskkUtility.GetBoBizDate(v_iCycle, 0)
 
         ' Create an instance of the workbook
-        Dim workbook As New Workbook()
+        Using workbook As New Workbook()
 
         ' Load the document from the file.
         workbook.LoadDocument(svrpath & v_sFileName, DocumentFormat.Xls)
@@ -469,9 +470,9 @@ Partial Public Class ClassIntegration
                         End If
                     End If
 
-                    ' AF of zero gives a rate of 1; otherwise the rate is AF / AH rounded to 12
+                    ' AF or AH of zero gives a rate of 1; otherwise the rate is AF / AH rounded to 12
                     ' places.
-                    If CType(workbook.Worksheets.ActiveWorksheet.Columns("AF")(iRow).Value.ToString, Double) = 0 Then
+                    If CType(workbook.Worksheets.ActiveWorksheet.Columns("AF")(iRow).Value.ToString, Double) = 0 OrElse CType(workbook.Worksheets.ActiveWorksheet.Columns("AH")(iRow).Value.ToString, Double) = 0 Then
                         newRowDetl.ExchgRateSF = 1
                     Else
                         newRowDetl.ExchgRateSF = Math.Round(CType(workbook.Worksheets.ActiveWorksheet.Columns("AF")(iRow).Value.ToString, Double) / CType(workbook.Worksheets.ActiveWorksheet.Columns("AH")(iRow).Value.ToString, Double), 12)
@@ -492,6 +493,7 @@ Partial Public Class ClassIntegration
                 End If
             End If
         Next 'Find RD0012 Security In/Out
+        End Using
         ' This always returns True; bad input surfaces as an exception.
         Return True
 
