@@ -21,7 +21,7 @@ Partial Public Class ClassIntegration
     ''' </summary>
     Public Shared Function ImportXenosSubscriptionRedemption(v_sFileName As String, v_sFileCategory As String, v_sBatchID As String, ByRef v_DTFoTrn As DsProGenFo.FoDORDAVIOTransactionTrnDataTable, v_iCycle As Integer) As Boolean
         Dim sImportPath = RiskkUtility.GetSetting(g_CompanyID, "XenosPath")
-        Dim workbook As New Workbook()
+        Using workbook As New Workbook()
         Dim dRFBizDate As Date = RiskkUtility.GetBoBizDate(v_iCycle, 0)
 
         workbook.LoadDocument(sImportPath + v_sFileName, DevExpress.Spreadsheet.DocumentFormat.Xls)
@@ -113,6 +113,7 @@ Partial Public Class ClassIntegration
                 End If
             End If
         Next
+        End Using
 
         Return True
     End Function
