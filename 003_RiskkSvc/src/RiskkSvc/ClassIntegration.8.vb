@@ -28,7 +28,7 @@ Partial Public Class ClassIntegration
         ' re-issued bonus and rights rows, are booked on this date.
         Dim dtCurrentDate As Date = RiskkUtility.GetBoBizDate(v_iCycle, 0)
 
-        Dim oSheetBook As New Workbook()
+        Using oSheetBook As New Workbook()
 
         oSheetBook.LoadDocument(sPath & v_sFileName, DevExpress.Spreadsheet.DocumentFormat.Xls)
         Dim iRowCount As Integer = 0
@@ -351,6 +351,7 @@ Partial Public Class ClassIntegration
         ' The method always returns True and failures surface as exceptions. Rows added before an
         ' exception stay in v_DTFoTrn.
         Return True
+        End Using
     End Function
 End Class
 End Namespace
