@@ -59,8 +59,8 @@ Partial Public Class ClassIntegration
             ' CLOSE closes v_ObjBook without saving, and this branch always returns Nothing.
             v_ObjBook.Close(False)
             Try
-                If ObjBook IsNot Nothing Then
-                    Marshal.ReleaseComObject(ObjBook)
+                If v_ObjBook IsNot Nothing Then
+                    Marshal.ReleaseComObject(v_ObjBook)
                     ObjBook = Nothing
                 End If
             Catch ex As Exception
@@ -121,7 +121,7 @@ Partial Public Class ClassIntegration
                 ' Only the file named with today's date is read. If it is missing, this section is
                 ' skipped and adds 0 to the count.
                 If System.IO.File.Exists(sPriceStgPath & "\BPAMERP" & Date.Now.ToString("yyyyMMdd") & ".csv") Then
-                    Dim sr As New System.IO.StreamReader(sPriceStgPath & "\BPAMERP" & Date.Now.ToString("yyyyMMdd") & ".csv")
+                    Using sr As New System.IO.StreamReader(sPriceStgPath & "\BPAMERP" & Date.Now.ToString("yyyyMMdd") & ".csv")
                     While sr.Peek() <> -1
                         fileReader = sr.ReadLine()
                         ' The first line of the CSV is a header and is skipped. The counter still
@@ -144,7 +144,7 @@ Partial Public Class ClassIntegration
                         End If
                         nPriceCount += 1
                     End While
-                    sr.Close()
+                    End Using
 
                     If nPriceCount <> 0 Then
                         ' The trailer count must equal the number of B records written. With an
@@ -164,7 +164,7 @@ Partial Public Class ClassIntegration
                 Dim arrs() As String
 
                 If System.IO.File.Exists(sPriceStgPath & "\BPAMSTP" & Date.Now.ToString("yyyyMMdd") & ".csv") Then
-                    Dim sr2 As New System.IO.StreamReader(sPriceStgPath & "\BPAMSTP" & Date.Now.ToString("yyyyMMdd") & ".csv")
+                    Using sr2 As New System.IO.StreamReader(sPriceStgPath & "\BPAMSTP" & Date.Now.ToString("yyyyMMdd") & ".csv")
 
                     While sr2.Peek() <> -1
                         fileReader = sr2.ReadLine()
@@ -183,7 +183,7 @@ Partial Public Class ClassIntegration
                         End If
                         nBNDACount += 1
                     End While
-                    sr2.Close()
+                    End Using
 
                     If nBNDACount <> 0 Then
                         nBNDACount -= 1 'deduct the header line
