@@ -366,8 +366,8 @@ Public Class ClassMaster
 
             r_DTMstHst(iCtr).TRealisedGain = Math.Round(DRDtl.TRealisedGain, 2, MidpointRounding.AwayFromZero)
             r_DTMstHst(iCtr).TRealisedGainFX = Math.Round(DRDtl.TRealisedGainFX, 2, MidpointRounding.AwayFromZero)
-            r_DTMstHst(iCtr).TUnrealisedGainsStock = Math.Round(DRDtl.UnrealisedGainsStock, 2, MidpointRounding.AwayFromZero)
-            r_DTMstHst(iCtr).TUnrealisedGainsExchg = Math.Round(DRDtl.UnrealisedGainsExchg, 2, MidpointRounding.AwayFromZero)
+            r_DTMstHst(iCtr).TUnrealisedGainsStock = Math.Round(DRDtl.TUnrealisedGainsStock, 2, MidpointRounding.AwayFromZero)
+            r_DTMstHst(iCtr).TUnrealisedGainsExchg = Math.Round(DRDtl.TUnrealisedGainsExchg, 2, MidpointRounding.AwayFromZero)
             r_DTMstHst(iCtr).ValGains = Math.Round(DRDtl.ValGains, 2, MidpointRounding.AwayFromZero)
             r_DTMstHst(iCtr).CheckValReturn = Math.Round(DRDtl.CheckValReturn, 2, MidpointRounding.AwayFromZero)
             r_DTMstHst(iCtr).Ratio = Math.Round(DRDtl.Ratio, 4, MidpointRounding.AwayFromZero)
@@ -470,8 +470,8 @@ Public Class ClassMaster
         r_rowDRMst.TIncome = Math.Round(r_rowDRMst.TIncome, 2, MidpointRounding.AwayFromZero)
         r_rowDRMst.TRealisedGain = Math.Round(r_rowDRMst.TRealisedGain, 2, MidpointRounding.AwayFromZero)
         r_rowDRMst.TRealisedGainFX = Math.Round(r_rowDRMst.TRealisedGainFX, 2, MidpointRounding.AwayFromZero)
-        r_rowDRMst.TUnrealisedGainsStock = Math.Round(r_rowDRMst.UnrealisedGainsStock, 2, MidpointRounding.AwayFromZero)
-        r_rowDRMst.TUnrealisedGainsExchg = Math.Round(r_rowDRMst.UnrealisedGainsExchg, 2, MidpointRounding.AwayFromZero)
+        r_rowDRMst.TUnrealisedGainsStock = Math.Round(r_rowDRMst.TUnrealisedGainsStock, 2, MidpointRounding.AwayFromZero)
+        r_rowDRMst.TUnrealisedGainsExchg = Math.Round(r_rowDRMst.TUnrealisedGainsExchg, 2, MidpointRounding.AwayFromZero)
         r_rowDRMst.ValGains = Math.Round(r_rowDRMst.ValGains, 2, MidpointRounding.AwayFromZero)
         r_rowDRMst.CheckValReturn = Math.Round(r_rowDRMst.CheckValReturn, 2, MidpointRounding.AwayFromZero)
         r_rowDRMst.Ratio = Math.Round(r_rowDRMst.Ratio, 4, MidpointRounding.AwayFromZero)
@@ -1056,7 +1056,7 @@ Public Class ClassMaster
     ''' Deletes the underlying rows for v_dtHistoryDate, then inserts one history row per input row,
     ''' all inside one TransactionScope. The delete and the inserts commit together or not at all.
     ''' If anything throws, the scope is disposed without Complete, so nothing is kept. The
-    ''' exception is caught here and does not reach the caller.
+    ''' exception is passed on to the caller.
     ''' </summary>
     Public Shared Sub MstHst_UnderlyingUpload(ByVal v_dtHistoryDate As Date, _
                                   ByVal v_iType As Integer, _
@@ -1299,7 +1299,7 @@ Public Class ClassMaster
 
                 TS.Complete()
             Catch ex As Exception
-                TS.Dispose()
+                Throw
             End Try
         End Using
 
