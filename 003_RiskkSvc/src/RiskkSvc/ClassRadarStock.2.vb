@@ -26,6 +26,8 @@ Partial Public Class ClassRadarStock
         ' At least one settlement row is required, because the dtSettlement(0) reads below throw
         ' on an empty table.
         dtSettlement = adtSettlement.GetDataBySettleCode(sSettCodeId)
+        dMax = dtSettlement(0).Maximum
+        dMin = dtSettlement(0).Minimum
 
         ' Method matching ignores case and surrounding spaces. Any other method returns zero.
         Select Case Trim(v_sMethod.ToUpper())
@@ -327,16 +329,17 @@ Partial Public Class ClassRadarStock
             Else
                 ' Brokerage tiers are tried from the highest threshold down. Amt2 to Amt4 count
                 ' only when they are positive, so an unused tier stored as zero is never chosen.
-                If v_dTranAmt > dtSettlement(0).Amt4 And dtSettlement(0).Amt4 > 0 Then
+                Dim dTierAmt As Double = If(Trim(v_sMethod.ToUpper()) = "BLOCK", v_dTotTranAmt, v_dTranAmt)
+                If dTierAmt > dtSettlement(0).Amt4 And dtSettlement(0).Amt4 > 0 Then
                     dRate = dtSettlement(0).Rate4
                     dFix = dtSettlement(0).Fix4
-                ElseIf v_dTranAmt > dtSettlement(0).Amt3 And dtSettlement(0).Amt3 > 0 Then
+                ElseIf dTierAmt > dtSettlement(0).Amt3 And dtSettlement(0).Amt3 > 0 Then
                     dRate = dtSettlement(0).Rate3
                     dFix = dtSettlement(0).Fix3
-                ElseIf v_dTranAmt > dtSettlement(0).Amt2 And dtSettlement(0).Amt2 > 0 Then
+                ElseIf dTierAmt > dtSettlement(0).Amt2 And dtSettlement(0).Amt2 > 0 Then
                     dRate = dtSettlement(0).Rate2
                     dFix = dtSettlement(0).Fix2
-                ElseIf v_dTranAmt > dtSettlement(0).Amt1 Then
+                ElseIf dTierAmt > dtSettlement(0).Amt1 Then
                     dRate = dtSettlement(0).Rate1
                     dFix = dtSettlement(0).Fix1
                 End If
@@ -353,7 +356,7 @@ Partial Public Class ClassRadarStock
 
             End If
 
-            If v_sMethod = "BLOCK" Then
+            If Trim(v_sMethod.ToUpper()) = "BLOCK" Then
                 If IsNothing(v_sSettCur) Or v_sSettCur = "" Then
                     If CDec(v_dTotTranAmt) = 0 Then
                         dBrokerage = ClassCommonLib.RndMoney(dBrokerage)

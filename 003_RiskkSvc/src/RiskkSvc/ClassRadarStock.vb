@@ -385,6 +385,8 @@ Partial Public Class ClassRadarStock
             ' The code path assumes the settlement code row exists, because dt(0) is read without
             ' a count check.
             dt = da.GetDataBySettleCode(sVATF)
+            dMaxVATF = dt(0).Maximum
+            dMinVATF = dt(0).Minimum
             Select Case Trim(v_sMethod.ToUpper)
                 Case "BLOCK"
                     ' If Amt1 is 0, Rate1 is a flat rate. Otherwise the tiers are tested from Amt2
@@ -513,6 +515,8 @@ Partial Public Class ClassRadarStock
                     daStleCd.Connection = GetConnection()
                     dtStleCd = New dsSDFAccounting.aaDORDAVIOSettlementCodeSdfDataTable()
                     dtStleCd = daStleCd.GetDataBySettleCode(sCode)
+                    dMaxTL = dtStleCd(0).Maximum
+                    dMinTL = dtStleCd(0).Minimum
 
                     ' dtStleCd(0) assumes the settlement code row exists.
                     If dtStleCd(0).BrokerageBasis = "T" Then
