@@ -137,9 +137,10 @@ Partial Public Class ClassRadarStock
                 End If
 
             Else
-                ' Only RuleMax is reset here, so Threshold keeps its previous value. This branch
+                ' Both limits are reset here. This branch
                 ' also keeps a zero price out of the divisions above.
                 v_DR("RuleMax") = 0
+                v_DR("Threshold") = 0
                 Exit Sub
             End If
         Else
