@@ -115,8 +115,8 @@ Namespace RiskkSvc
             Dim loTaAtt As New dsClReportWizardTableAdapters.aaDORDAVIORptAttributeSdfTableAdapter
             loTaAtt.Connection = RiskkCommon.GetConnection
             Dim loDsAtt As New dsClReportWizard.aaDORDAVIORptAttributeSdfDataTable
-            ' The FundWithdrawal attribute is only inserted when the fund has none. Its value is
-            ' always "True" whatever v_bWithdrawal is, and an existing row is left unchanged.
+            ' The FundWithdrawal attribute is inserted when the fund has none. Its value follows
+            ' v_bWithdrawal, and an existing row is set to match the order.
             loDsAtt = loTaAtt.GetDataByFundCode_Attribute(v_sFundCode, "FundWithdrawal")
             If loDsAtt.Rows.Count = 0 Then
                 'add a record
@@ -125,10 +125,15 @@ Namespace RiskkSvc
                 loDrAtt.qStockCode = "N/A"
                 loDrAtt.qFundCode = v_sFundCode
                 loDrAtt.Attribute = "FundWithdrawal"
-                loDrAtt.Value = "True"
+                loDrAtt.Value = v_bWithdrawal.ToString
                 loDrAtt.KeyInDate = RiskkUtility.G_dtSysNow
                 loDrAtt.KeyInBy = RiskkUtility.GetPrimaryIdentity
                 loDsAtt.Rows.Add(loDrAtt)
+                loTaAtt.Update(loDsAtt)
+            Else
+                loDsAtt(0).Value = v_bWithdrawal.ToString
+                loDsAtt(0).KeyInDate = RiskkUtility.G_dtSysNow
+                loDsAtt(0).KeyInBy = RiskkUtility.GetPrimaryIdentity
                 loTaAtt.Update(loDsAtt)
             End If
             loDs.Rows.Add(loDr)

@@ -306,8 +306,8 @@ Partial Public Class ClassRadarStock
         da.Connection = GetConnection()
         Dim dt As New dsClReportWizard.aaDORDAVIORptAttributeSdfDataTable
         dt = da.GetDataByFundCode_Attribute(v_sFundCode, "FundWithdrawal")
-        ' Count = Nothing means Count = 0. The attribute is inserted only when absent, and an
-        ' existing row is left as it is.
+        ' Count = Nothing means Count = 0. The attribute is inserted when absent, and an existing
+        ' row is set to True.
         If dt.Rows.Count = Nothing Then
             Dim dr As dsClReportWizard.aaDORDAVIORptAttributeSdfRow
             dr = dt.NewaaDORDAVIORptAttributeSdfRow
@@ -319,6 +319,11 @@ Partial Public Class ClassRadarStock
             dr.KeyInDate = G_dtSysNow()
             dr.KeyInBy = GetPrimaryIdentity()
             dt.Rows.Add(dr)
+            da.Update(dt)
+        Else
+            dt(0).Value = True
+            dt(0).KeyInDate = G_dtSysNow()
+            dt(0).KeyInBy = GetPrimaryIdentity()
             da.Update(dt)
         End If
 
