@@ -59,33 +59,33 @@ Partial Public Class ClassRadarStock
 
             For i As Integer = 0 To dt1.Rows.Count - 1
                 ' The amendment quantity starts at the quantity already ordered.
-                dt1(i).Item("Quantity") = dt1(i).Item("OrderQty")
-                dt1(i).Item("FundValue") = GetNAVByFundByStock(dt1(i).Item("qFundCode").ToString(), dt1(i).Item("qStockCode").ToString())
-                dt1(i).Item("ERate") = CDbl(dt1(i).Item("ExchgRateSF"))
+                dt1.Rows(i).Item("Quantity") = dt1.Rows(i).Item("OrderQty")
+                dt1.Rows(i).Item("FundValue") = GetNAVByFundByStock(dt1.Rows(i).Item("qFundCode").ToString(), dt1.Rows(i).Item("qStockCode").ToString())
+                dt1.Rows(i).Item("ERate") = CDbl(dt1.Rows(i).Item("ExchgRateSF"))
                 ' Order value is converted with ERate before being taken as a percentage of
                 ' FundValue, e.g. 1000 shares at 5.00 with ERate 2 over FundValue 250000 gives
                 ' 1000*5/2*100/250000 = 1%.
-                dt1(i).Item("TPercent") = (dt1(i).Item("Quantity").ToString() * dt1(i).Item("OrderPrice").ToString() / dt1(i).Item("ERate").ToString() * 100) / dt1(i).Item("FundValue").ToString()
-                dt1(i).Item("CPercent") = 0
-                dt1(i).Item("RuleMax") = 0
-                dt1(i).Item("Threshold") = 0
+                dt1.Rows(i).Item("TPercent") = (dt1.Rows(i).Item("Quantity").ToString() * dt1.Rows(i).Item("OrderPrice").ToString() / dt1.Rows(i).Item("ERate").ToString() * 100) / dt1.Rows(i).Item("FundValue").ToString()
+                dt1.Rows(i).Item("CPercent") = 0
+                dt1.Rows(i).Item("RuleMax") = 0
+                dt1.Rows(i).Item("Threshold") = 0
                 ' Cleared for each row so one fund's veto details never reach the next row.
                 Dim strDetails As String = ""
-                dt1(i).Item("Veto") = RiskkLimitEngine.VetoChecking(dt1(i).Item("qFundCode").ToString(), dt1(i).Item("qStockCode").ToString(), strDetails, "EQT", False, False)
+                dt1.Rows(i).Item("Veto") = RiskkLimitEngine.VetoChecking(dt1.Rows(i).Item("qFundCode").ToString(), dt1.Rows(i).Item("qStockCode").ToString(), strDetails, "EQT", False, False)
                 If strDetails <> "" Then
-                    dt1(i).Item("Veto") = String.Format("{0} - {1}", dt1(i).Item("Veto"), strDetails)
+                    dt1.Rows(i).Item("Veto") = String.Format("{0} - {1}", dt1.Rows(i).Item("Veto"), strDetails)
                 End If
 
-                dt1(i).Item("CurrentHolding") = 0
-                dt1(i).Item("FreezeHolding") = 0
-                dt1(i).Item("FundName") = RiskkUtility.GetDesc("FundName", "aaDORDAVIOFundSdf", "qFundCode", dt1(i).Item("qFundCode").ToString(), "")
-                dt1(i).Item("FundCurrency") = RiskkUtility.GetDesc("FundCurrency", "aaDORDAVIOFundSdf", "qFundCode", dt1(i).Item("qFundCode").ToString(), "")
+                dt1.Rows(i).Item("CurrentHolding") = 0
+                dt1.Rows(i).Item("FreezeHolding") = 0
+                dt1.Rows(i).Item("FundName") = RiskkUtility.GetDesc("FundName", "aaDORDAVIOFundSdf", "qFundCode", dt1.Rows(i).Item("qFundCode").ToString(), "")
+                dt1.Rows(i).Item("FundCurrency") = RiskkUtility.GetDesc("FundCurrency", "aaDORDAVIOFundSdf", "qFundCode", dt1.Rows(i).Item("qFundCode").ToString(), "")
             Next
 
             Dim strBuySell As String = ""
             ' Only the first row sets the side: "SP" gives buy, any other code gives sell, so
             ' every row in the group must share it.
-            If dt1(0).Item("qTrnCode").ToString() = "SP" Then
+            If dt1.Rows(0).Item("qTrnCode").ToString() = "SP" Then
                 strBuySell = "B"
             Else
                 strBuySell = "S"
@@ -93,7 +93,7 @@ Partial Public Class ClassRadarStock
 
             ' The first row's price and stock stand for the whole group, and the returned table
             ' replaces dt1.
-            dt1 = GetLatestLimitEngine(strBuySell, "O", CDbl(dt1(0).Item("OrderPrice").ToString()), dt1(0).Item("qStockCode").ToString(), dt1, False, True)
+            dt1 = GetLatestLimitEngine(strBuySell, "O", CDbl(dt1.Rows(0).Item("OrderPrice").ToString()), dt1.Rows(0).Item("qStockCode").ToString(), dt1, False, True)
 
         End If
         Return dt1
