@@ -57,7 +57,7 @@ Public Class ClassReport
                     End Select
                 Next
             End If
-            .Parameters.AddRange(ov_sSQLParam)
+            If Not ov_sSQLParam Is Nothing Then .Parameters.AddRange(ov_sSQLParam)
         End With
         daData.SelectCommand = sqlCmd
         daData.Fill(dsData)
@@ -199,7 +199,7 @@ Public Class ClassReport
             .CommandText = "sp_Columns"
             .CommandType = CommandType.StoredProcedure
             .Connection = RiskkCommon.GetConnection()
-            .Parameters.AddWithValue("@ObjName", v_sName)
+            .Parameters.AddWithValue("@table_name", v_sName)
             daData.SelectCommand = cmd
             daData.Fill(dsData)
         End With
@@ -485,8 +485,10 @@ Public Class ClassReport
             Select Case v_sFunction
                 Case "UPDATE"
                     If Not IsNothing(sCommand) Then v_sSQL &= Join(sCommand, ",")
+                    If IsNothing(sCondition) Then Throw New Exception("No key column found for table " & v_sTableName & ".")
                     If Not IsNothing(sCondition) Then v_sSQL &= " Where 0=0 And " & Join(sCondition, " And ")
                 Case "DELETE"
+                    If IsNothing(sCondition) Then Throw New Exception("No key column found for table " & v_sTableName & ".")
                     If Not IsNothing(sCondition) Then v_sSQL &= " Where 0=0 And " & Join(sCondition, " And ")
                 Case "INSERT"
                     If Not IsNothing(sCommand) Then v_sSQL &= "(" & Join(sCommand, ",") & ") "
@@ -503,6 +505,13 @@ Public Class ClassReport
             sName = sName.Substring(1, sName.Length - 2).Replace("]]", "]")
         End If
         Return "[" & sName.Replace("]", "]]") & "]"
+    End Function
+
+    Private Shared Function CsvField(ByVal v_sValue As String) As String
+        If v_sValue.IndexOfAny(New Char() {","c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & v_sValue.Replace("""", """""") & """"
+        End If
+        Return v_sValue
     End Function
 
     'remark : function to track report whether it is used by other report
@@ -628,6 +637,7 @@ Public Class ClassReport
                 iCount = -1
             End If
             ReDim vaParam(iCount)
+            If vaPath.Length > 2 Then vaParam = Split(vaPath(2), "|")
             Dim sData As String
 
             If vaParam.Length > 0 Then
@@ -662,7 +672,7 @@ Public Class ClassReport
                 Dim outputfile As StreamWriter = File.CreateText(sFullPath)
                 For j = 0 To dtqData.DefaultView.Table.Rows.Count - 1
                     For i = 0 To dtqData.DefaultView.Table.Columns.Count - 1
-                        outputfile.Write(dtqData.DefaultView().Item(j)(i).ToString())
+                        outputfile.Write(If(Trim(sFormat) Like "CSV", CsvField(dtqData.DefaultView().Item(j)(i).ToString()), dtqData.DefaultView().Item(j)(i).ToString()))
                         If Trim(sFormat) Like "CSV" Then
 
                             If i < dtqData.DefaultView.Table.Columns.Count - 1 Then
@@ -747,6 +757,7 @@ Public Class ClassReport
 
                     dtTmpBloombergHst = daTmpBloombergHst.GetDataByCatNDate(dtHistorical, sStockCode, sCategory)
 
+                    Using tScope As New Transactions.TransactionScope
                     If dtTmpBloombergHst.Rows.Count > 0 Then
                         daTmpBloombergHst.DeleteByCatNDate(dtHistorical, sStockCode, sCategory)
                     End If
@@ -763,7 +774,6 @@ Public Class ClassReport
 
                     dtTmpBloombergHst.Rows.Add(rowTmpBloombergHst)
 
-                    Using tScope As New Transactions.TransactionScope
                         daTmpBloombergHst.Update(dtTmpBloombergHst)
                         dtTmpBloombergHst = New dsClReportWizard.tmpBloombergDataHstDataTable
                         iSuccessCount += 1
