@@ -343,7 +343,7 @@ Public Class ClassReverse
 
                         DRTranRev.TranYTM = CDec(l_dTranYTM)
                         DRTranRev.UnitFaceValue = l_dUnitFv
-                        DRTranRev.CummFV = l_dCumFV
+                        l_dCumFV = DRTranRev.CummFV
                         DRTranRev.CostSC = l_dSCCost
                         DRTranRev.CostFC = l_dFCCost
                         DRTranRev.SCGrossProceed = l_dSCGProceed
@@ -420,8 +420,8 @@ Public Class ClassReverse
                 ' and this relies on DRTran holding the row loaded above. Only EQT and DEV
                 ' holdings are adjusted; BND, CSH and every other type leave the master as it is.
                 ' This runs after the rows are committed but still inside the scope.
-                l_sPrdType = RiskkUtility.GetDesc("qProductType", "aaDORDAVIOTransactionSdf", "qTrnCode", DRTran.qTrnCode, "")
                 If Trim(l_sMasterID) <> "" Then
+                    l_sPrdType = RiskkUtility.GetDesc("qProductType", "aaDORDAVIOTransactionSdf", "qTrnCode", DRTran.qTrnCode, "")
                     Select Case l_sPrdType
                         Case "EQT"
                             MasterReverse(l_sMasterID, "EQT", l_dUnitFv, l_dSCCost, l_dFCCost)
@@ -706,6 +706,7 @@ Public Class ClassReverse
                 UpdateTranReverse2(l_sTranID, l_dtAccDate, v_dtRevDate)
 
             End With
+            UpdateTranReverse = True
         End If
 
     End Function
@@ -763,6 +764,7 @@ Public Class ClassReverse
                 UpdateSettReverse2(l_sTranID, l_dtAccDate, v_dtRevDate)
 
             End With
+            UpdateSettReverse = True
         End If
 
     End Function
