@@ -43,7 +43,7 @@ Public Class ClassRollCash
 
         wRangeProcess = False
 
-        ' wCloseCycle is still 0 here, so wCurDate is the cycle-0 business date for every trade.
+        ' wCurDate starts as the cycle-0 business date and is reset for each trade's own cycle.
         ' The checks inside the date loop use each trade's own cycle.
         wCurDate = GetBoBizDate(wCloseCycle, 0)
 
@@ -79,6 +79,7 @@ Public Class ClassRollCash
                 End If
 
                 wCloseCycle = GetCloseCycle(cashTrnRow.qFundCode, cashTrnRow.qStockCode) 'FundParam.CloseCycle
+                wCurDate = GetBoBizDate(wCloseCycle, 0)
 
                 ' A range end already reached stops at the weekday before it; otherwise the
                 ' history runs up to the business date.
@@ -112,9 +113,9 @@ Public Class ClassRollCash
                     'Purchase Date = Maturity Date = The Day The Replay Transaction was created
                     If wHstMaturityDate = wHistoryDateRange Then
                         wRangeProcess = True 'RangeProcess = True
-                        ' Exit For leaves the loop over all trades, not just this one, so any
-                        ' later rows in wCashTrnDT are not rebuilt and the result is True.
-                        Exit For 'Don't need to process as the trande has been reserve/withdraw on the same day
+                        ' Continue For moves on to the next trade, so later rows in
+                        ' wCashTrnDT are still rebuilt.
+                        Continue For 'Don't need to process as the trande has been reserve/withdraw on the same day
                     Else
                         'Loop Through Each Date From Purchase Date to Date of Txn Date
                         For Each d In wDateArr
@@ -316,7 +317,7 @@ Public Class ClassRollCash
                           ByVal v_sMasterID As String, ByRef r_DTMst As BoDORDAVIOPositionMstHstDataTable,
                           Optional ByVal v_dtHistoryDate As Date = #12:00:00 AM#)
 
-        If IsNothing(v_dtHistoryDate) = True Then
+        If v_dtHistoryDate = #12:00:00 AM# Then
             v_dtHistoryDate = g_dtDefaultDate
         Else
             v_dtHistoryDate = GetWeekDay(v_dtHistoryDate, 0)
