@@ -30,7 +30,7 @@ Public Class ClassSDF
         'Security table is excluded because GlobalVariable is all fixed value whichever date is 1-1-1900
         For j As Integer = 0 To v_DT.Rows.Count - 1
             With v_DT
-                If (v_DT(j).RowState = DataRowState.Deleted) Then
+                If (v_DT.Rows(j).RowState = DataRowState.Deleted) Then
                     Continue For
                 End If
 
