@@ -24,6 +24,7 @@ Partial Public Class ClassSODEOD
         Dim l_asLine() As String
         Dim l_dtBizDate As Date = RiskkUtility.GetBoBizDate(v_iCycle, 0)
         Dim l_iRecCnt As Integer = 0
+        Dim l_iCaptured As Integer = 0
         Dim l_dtExDate As Date
         Dim l_dtDecDate As Date
         Dim l_dtFileDate As Date
@@ -52,6 +53,7 @@ Partial Public Class ClassSODEOD
 
         l_sAllText = l_oParser.ReadToEnd()
         l_iNoOfChar = l_sAllText.Count
+        l_oParser.Close()
         ' ReadToEnd leaves the first parser at end of data, so a second parser is opened to read
         ' fields from the start.
         l_oParser = New FileIO.TextFieldParser(v_sPath)
@@ -60,6 +62,7 @@ Partial Public Class ClassSODEOD
         ' The system time is taken once, so every row staged in one run shares the same KeyInDate.
         Dim l_dtsysNow As Date = RiskkUtility.G_dtSysNow
 
+        Try
         While Not l_oParser.EndOfData
             l_asLine = l_oParser.ReadFields
             ' A header row whose first field is SYMBOL, in any case, is skipped wherever it
@@ -123,11 +126,15 @@ Partial Public Class ClassSODEOD
                         dr_BoEqtEvtDecTmp.Table.Rows.Add(dr_BoEqtEvtDecTmp)
                         ta_BoEqtEvtDecTmp.Update(dr_BoEqtEvtDecTmp)
                         l_iRecCnt += 1
+                        l_iCaptured += 1
                     End If
                 End If
             End If
         End While
-        r_sMsg = l_iRecCnt & " data captured from Bernama"
+        Finally
+            l_oParser.Close()
+        End Try
+        r_sMsg = l_iCaptured & " data captured from Bernama"
         Return True
     End Function
 
@@ -223,12 +230,13 @@ Partial Public Class ClassSODEOD
                             dr_BoEqtEvtDecTmp.Table.Rows.Add(dr_BoEqtEvtDecTmp)
                             ta_BoEqtEvtDecTmp.Update(dr_BoEqtEvtDecTmp)
                             l_iCount += 1
+                            l_iRecCnt += 1
                         End If
                     End If
                 End If
                 ta_BoEqtEvtDecTmp.Update(da_BoEqtEvtDecTmp)
             Next
-            r_sMsg = l_iCount & " data captured from Bernama"
+            r_sMsg = l_iRecCnt & " data captured from Bernama"
             l_bFlag = True
         Catch ex As Exception
             r_sErrMsg = ex.Message
@@ -249,10 +257,9 @@ Partial Public Class ClassSODEOD
         Dim l_sFilePath As String, l_sFileFormat As String
         Dim l_bError As Boolean = False
 
-        ' IsNothing on a Date is always False, because Nothing for a Date is 1 Jan 0001. Callers
-        ' must pass 1 Jan 1900 to keep the business date; any other value, including an omitted
-        ' argument, becomes the price date.
-        If Not (IsNothing(ov_dtReUploadPriceDate)) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        ' An omitted argument (1 Jan 0001) or 1 Jan 1900 keeps the business date; any other
+        ' value becomes the price date.
+        If ov_dtReUploadPriceDate <> Date.MinValue And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             l_dtBizDate = ov_dtReUploadPriceDate
         End If
 
@@ -403,7 +410,7 @@ Partial Public Class ClassSODEOD
         Dim l_bError As Boolean = False
         Dim l_oWorkBook As New Workbook
 
-        If Not (IsNothing(ov_dtReUploadPriceDate)) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Date.MinValue And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             l_dtBizDate = ov_dtReUploadPriceDate
         End If
 
@@ -485,7 +492,7 @@ Partial Public Class ClassSODEOD
         Dim l_bError As Boolean = False
         Dim l_oWorkBook As New Workbook
 
-        If Not (IsNothing(ov_dtReUploadPriceDate)) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Date.MinValue And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             l_dtBizDate = ov_dtReUploadPriceDate
         End If
 
@@ -564,7 +571,7 @@ Partial Public Class ClassSODEOD
         Dim l_sFilePath As String
         Dim l_bError As Boolean = False
 
-        If Not (IsNothing(ov_dtReUploadPriceDate)) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Date.MinValue And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             l_dtBizDate = ov_dtReUploadPriceDate
         End If
 

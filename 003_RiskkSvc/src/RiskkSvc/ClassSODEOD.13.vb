@@ -25,8 +25,9 @@ Partial Public Class ClassSODEOD
         Dim l_iLoop As Integer
         Dim l_iRecCount As Integer = 0
         Dim l_bReturn As Boolean = False
-        ' Passing 1 Jan 1900 keeps the business date from the cycle; any other date replaces it.
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
+        ' Passing 1 Jan 1900 or omitting the date keeps the business date from the cycle; any other
+        ' date replaces it.
+        If ov_dtReUploadPriceDate <> Date.MinValue And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
             l_dtBoBizDate = ov_dtReUploadPriceDate
         End If
 
