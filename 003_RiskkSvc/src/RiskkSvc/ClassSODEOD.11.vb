@@ -22,8 +22,8 @@ Partial Public Class ClassSODEOD
 
         l_bIsUploaded = False
 
-        ' Passing 1-Jan-1900 keeps the business date; any other value becomes the price date.
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        ' Passing 1-Jan-1900 or omitting the date keeps the business date; any other value becomes the price date.
+        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             l_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -99,7 +99,7 @@ Partial Public Class ClassSODEOD
 
         l_bIsUploaded = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             l_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -283,6 +283,7 @@ Partial Public Class ClassSODEOD
         Dim cls As New ClassMaster
 
         cls.CopyMstRec(v_iCycle, v_dtDateFr, v_dtDateTo)
+        Return True
 
     End Function
 
@@ -478,7 +479,7 @@ Partial Public Class ClassSODEOD
 
         l_bIsUploaded = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             l_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -570,7 +571,7 @@ Partial Public Class ClassSODEOD
 
         l_bIsUploaded = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             l_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
