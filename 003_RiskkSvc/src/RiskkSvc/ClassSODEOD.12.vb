@@ -11,7 +11,7 @@ Partial Public Class ClassSODEOD
 
         '0. Extract Stock Code 
 
-        Dim wb As New DevExpress.Spreadsheet.Workbook
+        Using wb As New DevExpress.Spreadsheet.Workbook
 
         Dim iCnt As Integer
         Dim iUpRec As Integer
@@ -96,8 +96,10 @@ Partial Public Class ClassSODEOD
             ' iCnt matches the sheet row number. It is 0 if the failure happens before the first
             ' row is read. The file load above is outside this Try, so a missing or unreadable
             ' file raises without this message.
-            Throw New Exception("Error : " & vs_FilePath & " Please investigate row " & iCnt)
+            Throw New Exception("Error : " & vs_FilePath & " Please investigate row " & iCnt, ex)
         End Try
+
+        End Using
 
     End Function
 
