@@ -37,7 +37,7 @@ Partial Public Class ClassSODEOD
                 ' the business date passed in.
                 l_sFilePath = l_dtBoAAAUTPriceUploadSdf(il_int).FilePath & "\" & l_dtBoAAAUTPriceUploadSdf(il_int).FileName & "_" & Format(l_dtBoBizDate, "yyyyMMdd") & ".csv"
                 If Not File.Exists(l_sFilePath) Then
-                    l_sMesg = "File Missing. " + l_sFilePath + " Not Processed" & Chr(13) + Chr(10)
+                    l_sMesg = l_sMesg + "File Missing. " + l_sFilePath + " Not Processed" & Chr(13) + Chr(10)
                 Else
                     Dim obj As New DataTable
                     obj = RiskkUtility.CreateEmptyDataTableByTableName("tmpNorrotorDeut")
@@ -134,7 +134,7 @@ Partial Public Class ClassSODEOD
                     ext = "xlsx"
                 End If
                 If Not File.Exists(l_sFilePath) Then
-                    l_sMesg = "File Missing. " + l_sFilePath + " Not Processed" & Chr(13) + Chr(10)
+                    l_sMesg = l_sMesg + "File Missing. " + l_sFilePath + " Not Processed" & Chr(13) + Chr(10)
                 Else
                     Dim wb As New DevExpress.Spreadsheet.Workbook
                     Dim wbEqtEmail As New DevExpress.Spreadsheet.Workbook
