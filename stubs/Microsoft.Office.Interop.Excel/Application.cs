@@ -337,7 +337,12 @@ namespace Microsoft.Office.Interop.Excel
         }
     }
 
-    public class Worksheet
+    public interface _Worksheet
+    {
+        void Activate();
+    }
+
+    public class Worksheet : _Worksheet
     {
         internal readonly Workbook Workbook;
         internal readonly ISheet Sheet;
@@ -346,6 +351,11 @@ namespace Microsoft.Office.Interop.Excel
         {
             Workbook = workbook;
             Sheet = sheet;
+        }
+
+        public void Activate()
+        {
+            Workbook.Book.SetActiveSheet(Workbook.Book.GetSheetIndex(Sheet));
         }
 
         public string Name

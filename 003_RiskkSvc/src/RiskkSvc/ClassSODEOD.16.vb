@@ -38,6 +38,8 @@ Partial Public Class ClassSODEOD
                 If IO.File.Exists(sSourceFilePath) = False Then
                     r_sMesg = "Source File is missing. Please check on " & sSourceFilePath
                     MsgBox(r_sMesg, MsgBoxStyle.Critical, "Source File Missing")
+                    xlApp.Quit()
+                    System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
                     Return False
                 End If
 
@@ -52,6 +54,7 @@ Partial Public Class ClassSODEOD
                 For Each sh In xlWkBk.Sheets
                     If sh.Name = SC_NAME Then
                         bSheetExist = True
+                        CType(sh, Microsoft.Office.Interop.Excel._Worksheet).Activate()
                         Exit For
                     Else
                         bSheetExist = False
@@ -62,6 +65,9 @@ Partial Public Class ClassSODEOD
                 If bSheetExist = False Then
                     r_sMesg = "Norrotor_NAV Sheet does not exist in " & sSourceFilePath
                     MsgBox(r_sMesg, MsgBoxStyle.Critical, "Norrotor_NAV Sheet Missing")
+                    xlWkBk.Close(False)
+                    xlApp.Quit()
+                    System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
                     Return bReturn
                 End If
 
@@ -108,14 +114,14 @@ Partial Public Class ClassSODEOD
                 Next
                 xlWkBk.Close(False)
 
-                xlApp.DisplayAlerts = False
-                xlApp.Quit()
-                GC.Collect()
-                GC.WaitForPendingFinalizers()
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
-                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
-
             Next
+
+            xlApp.DisplayAlerts = False
+            xlApp.Quit()
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+            System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
 
             r_sMesg = "Uploaded"
             bReturn = True
