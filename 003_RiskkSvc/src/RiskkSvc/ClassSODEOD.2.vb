@@ -262,6 +262,11 @@ Partial Public Class ClassSODEOD
 
             Next
             FoCshBankDetailTA.Update(FoCshBankDetailDataTable)
+            If BoDORDAVIOProcessLogDataTable.Rows.Count > 0 Then
+                Dim taBoDORDAVIOProcessLog As New dsClSecurityTableAdapters.BoDORDAVIOProcessLogTableAdapter
+                taBoDORDAVIOProcessLog.Connection = GetConnection()
+                taBoDORDAVIOProcessLog.Update(BoDORDAVIOProcessLogDataTable)
+            End If
             'complete
             BatchCapTrnTS.Complete()
         End Using
@@ -372,11 +377,16 @@ Partial Public Class ClassSODEOD
                         sLog = drTrn.qStkTrnID & " - OK"
 
                         ' r_iDone is already counted at this point, so an exception from
-                        ' FOEQTAutoFRXTrn sends the row to the catch below, which marks it "X" and
-                        ' also counts it as failed even though ExecuteEqtTran has run.
+                        ' FOEQTAutoFRXTrn is recorded on the row, which stays "T" because
+                        ' ExecuteEqtTran has run.
                         If drTrn.FXRate <> 1 Then
-                            cl.FOEQTAutoFRXTrn(drTrn.qFundCode, drTrn.TradeDate, drTrn.SettCurrency, drTrn.FXCurrency, drTrn.FXNetProceed, drTrn.NetProceed, drTrn.FXRate, drTrn.qTrnCode)
-                            sLog = sLog & Environment.NewLine & "FX Tran created - " & drTrn.FXCurrency
+                            Try
+                                cl.FOEQTAutoFRXTrn(drTrn.qFundCode, drTrn.TradeDate, drTrn.SettCurrency, drTrn.FXCurrency, drTrn.FXNetProceed, drTrn.NetProceed, drTrn.FXRate, drTrn.qTrnCode)
+                                sLog = sLog & Environment.NewLine & "FX Tran created - " & drTrn.FXCurrency
+                            Catch fxEx As Exception
+                                reqDataTable(0).ErrDesc = fxEx.Message
+                                sLog = drTrn.qStkTrnID & " - OK" & Environment.NewLine & "FX Tran failed - " & drTrn.FXCurrency & " - " & fxEx.Message
+                            End Try
                         End If
 
                     Catch ex As Exception
