@@ -397,7 +397,6 @@ Partial Public Class ClassSODEOD
                 ' import.
                 v_bResult = ImportDecFrmBursaPdf(v_sUploadPath, v_iCycle, r_sErrMsg, r_sMsg)
         End Select
-        v_bResult = True
 
         GetEventDeclaration = v_bResult
 
