@@ -65,9 +65,9 @@ Partial Public Class ClassSODEOD
         Dim sPath As String
         Dim bRtn As Boolean = False
 
-        ' Only 1-Jan-1900 keeps the business date from GetBoBizDate. Any other value passed here
-        ' replaces it, and the file name follows that date.
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        ' Only 1-Jan-1900 or the omitted default keeps the business date from GetBoBizDate. Any
+        ' other value passed here replaces it, and the file name follows that date.
+        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -177,7 +177,7 @@ Partial Public Class ClassSODEOD
         Dim sPath As String
         Dim bRtn As Boolean = False
 
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -271,7 +271,7 @@ Partial Public Class ClassSODEOD
         Dim sPath As String
         Dim bRtn As Boolean = False
 
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -372,7 +372,7 @@ Partial Public Class ClassSODEOD
         Dim sFileNameConv As String
         Dim bRtn As Boolean = False
 
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -446,7 +446,7 @@ Partial Public Class ClassSODEOD
         Dim sFileNameConv As String
         Dim bRtn As Boolean = False
 
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -515,7 +515,7 @@ Partial Public Class ClassSODEOD
         Dim sFileNameConv As String
         Dim bRtn As Boolean = False
 
-        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If IsNothing(ov_dtReUploadPriceDate) = False And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") And ov_dtReUploadPriceDate <> Date.MinValue Then
             dtPriceDate = ov_dtReUploadPriceDate
         End If
 
