@@ -49,7 +49,7 @@ Partial Public Class ClassSODEOD
 
         ' A re-upload date replaces the business date as the price date unless it equals
         ' 1-Jan-1900.
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             o_dtPriceDate = ov_dtReUploadPriceDate
         End If
         ' Unlike the other bond imports, the file name uses the business day before the cycle
@@ -133,7 +133,7 @@ Partial Public Class ClassSODEOD
         Dim v_sFileSpec As String
         Dim v_bResult As Boolean = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             o_dtPriceDate = ov_dtReUploadPriceDate
         End If
         v_sFile = v_sLocaNFile & "\BPAMURP" & Format(o_dtPriceDate, "yyyyMMdd") & ".csv"
@@ -226,7 +226,7 @@ Partial Public Class ClassSODEOD
         Dim v_sFileSpec As String
         Dim v_bResult As Boolean = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             o_dtPriceDate = ov_dtReUploadPriceDate
         End If
         v_sFile = v_sLocaNFile & "\BPAMSTP" & Format(o_dtPriceDate, "yyyyMMdd") & ".csv"
@@ -305,7 +305,7 @@ Partial Public Class ClassSODEOD
 
         r_sMesg = ""
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             o_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -344,7 +344,7 @@ Partial Public Class ClassSODEOD
                     v_sPrice = Mid(v_sLine, 92, 7)
 
                     Dim S_Price = Mid(v_sLine, 63, 7)
-                    ' Rows are looked up and saved only when the price date equals
+                    ' Rows are looked up only when the price date equals
                     ' ov_dtReUploadPriceDate.
                     If o_dtPriceDate <> ov_dtReUploadPriceDate Then
                         drPrice = dtPrice.NewaaDORDAVIOPriceSdfRow
@@ -357,6 +357,7 @@ Partial Public Class ClassSODEOD
                         Else
                             drPrice = dtPrice.Item(0)
                         End If
+                    End If
 
                         drPrice.PriceDate = o_dtPriceDate
                         drPrice.qStockCode = Trim(v_sCode)
@@ -374,7 +375,6 @@ Partial Public Class ClassSODEOD
                         End If
                         daPrice.Update(drPrice)
                         v_iLine = v_iLine + 1
-                    End If
                 End If
             End While
             ' The count covers only rows passed to Update, not every line read.
@@ -402,7 +402,7 @@ Partial Public Class ClassSODEOD
         Dim v_sFile As String
         Dim v_bResult As Boolean = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             o_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -477,7 +477,7 @@ Partial Public Class ClassSODEOD
         Dim v_sFile_ As String
         Dim v_bResult_ As Boolean = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate_) And ov_dtReUploadPriceDate_ <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate_ <> Nothing And ov_dtReUploadPriceDate_ <> CDate("1-Jan-1900") Then
             o_dtPriceDate_ = ov_dtReUploadPriceDate_
         End If
 
@@ -547,7 +547,7 @@ Partial Public Class ClassSODEOD
         Dim v_sFileSpec As String
         Dim v_bResult As Boolean = False
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             o_dtPriceDate = ov_dtReUploadPriceDate
         End If
         v_sFile = v_sLocaNFile & "\ta" & Format(o_dtPriceDate, "MMddyy") & ".txt"
@@ -623,7 +623,7 @@ Partial Public Class ClassSODEOD
         Dim drPrice As dsSDFRateRef.aaDORDAVIOPriceSdfRow
         Dim r_dtSysNow As Date
 
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
             o_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
@@ -687,6 +687,7 @@ Partial Public Class ClassSODEOD
                             Else
                                 drPrice = dtPrice.Item(0)
                             End If
+                        End If
 
                             drPrice.PriceDate = o_dtPriceDate
 
@@ -705,7 +706,6 @@ Partial Public Class ClassSODEOD
                             End If
                             daPrice.Update(drPrice)
                             v_iLine = v_iLine + 1
-                        End If
                     End If
                 End If
             End While
