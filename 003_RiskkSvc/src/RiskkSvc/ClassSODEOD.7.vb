@@ -31,7 +31,7 @@ Partial Public Class ClassSODEOD
 
         ' A re-upload date other than 1-Jan-1900 replaces the business date for the file name and
         ' the stored PriceDate.
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> "1/Jan/1900" Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> "1/Jan/1900" Then
             v_dtBizDate = ov_dtReUploadPriceDate
         End If
         ' MMddyy gives month, day and two-digit year, so the file is "ta" plus those six digits
@@ -93,7 +93,7 @@ Partial Public Class ClassSODEOD
                         If v_dtBizDate <> ov_dtReUploadPriceDate Then
                             v_newPriceRow = v_dsRate.NewaaDORDAVIOPriceSdfRow
                         Else
-                            v_dsRate = v_ta.GetDataByDateCodeSource(v_dtBizDate, v_sStockcode, 2)
+                            v_dsRate = v_ta.GetDataByDateCodeSource(v_dtBizDate, v_sStockcode, 9)
                             If v_dsRate.Rows.Count = 0 Then
                                 v_newPriceRow = v_dsRate.NewaaDORDAVIOPriceSdfRow
                             Else
@@ -188,7 +188,7 @@ Partial Public Class ClassSODEOD
         Dim v_blResult As Boolean = False
 
         r_sMesg = ""
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
             v_dtBizDate = ov_dtReUploadPriceDate
         End If
 
@@ -336,7 +336,7 @@ Partial Public Class ClassSODEOD
         Dim v_iPriceSource As Short
         Dim v_blResult As Boolean = False
         r_sMesg = ""
-        If Not IsNothing(v_dtReUploadPriceDate) And v_dtReUploadPriceDate <> "1-Jan-1900" Then
+        If v_dtReUploadPriceDate <> Nothing And v_dtReUploadPriceDate <> "1-Jan-1900" Then
             v_dtBizDate = v_dtReUploadPriceDate
         End If
 
@@ -428,7 +428,7 @@ Partial Public Class ClassSODEOD
         Dim v_iPriceSource As Short
         Dim v_blResult As Boolean = False
         r_sMesg = ""
-        If Not IsNothing(ov_dtReUploadPriceDate) And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> "1-Jan-1900" Then
             v_dtBizDate = ov_dtReUploadPriceDate
         End If
 
@@ -493,13 +493,13 @@ Partial Public Class ClassSODEOD
                     .KeyInDate = v_dtSysDateTime
                     .KeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
                     ' On cycle 1 only rows that were not found are added. On the other cycles the
-                    ' row is added unconditionally.
+                    ' row is added unless it is already attached to its table.
                     If v_iCycle = 1 Then
                         If v_dsSDF.Rows.Count = 0 Then
                             .Table.Rows.Add(v_newPriceRow)
                         End If
                     Else
-                        .Table.Rows.Add(v_newPriceRow)
+                        If .RowState = DataRowState.Detached Then .Table.Rows.Add(v_newPriceRow)
                     End If
                 End With
                 v_taSDF.Update(v_newPriceRow)
