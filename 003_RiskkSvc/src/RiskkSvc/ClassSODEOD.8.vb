@@ -24,7 +24,7 @@ Partial Public Class ClassSODEOD
         ImportBnXlsBulkTORVATOR = False
 
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
-        If Not IsNothing(ov_dtReUploadPriceDate) Then
+        If ov_dtReUploadPriceDate <> Nothing Then
             ' 1-Jan-1900 keeps the business date of the cycle. Any other re-upload date replaces
             ' it, and that date drives both the file name and the stored price date.
             If ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
@@ -55,7 +55,13 @@ Partial Public Class ClassSODEOD
         ' Both files are opened before the Try, so a failure to open either one goes straight to
         ' the caller instead of into r_sErrMesg.
         Dim srStockRow As StreamReader = File.OpenText(sBNFile)
-        Dim swWriteRow As StreamWriter = New StreamWriter(CStr(sBNFileEdited))
+        Dim swWriteRow As StreamWriter = Nothing
+        Try
+            swWriteRow = New StreamWriter(CStr(sBNFileEdited))
+        Catch
+            srStockRow.Close()
+            Throw
+        End Try
         Try
             Dim sCurrentRow As String
             Dim sStockRowTemp As String
@@ -185,7 +191,7 @@ Partial Public Class ClassSODEOD
         ImportBnXlsBulkTORVATOR2 = False
 
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
-        If Not IsNothing(ov_dtReUploadPriceDate) Then
+        If ov_dtReUploadPriceDate <> Nothing Then
             If ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
                 dtPriceDate = CDate(ov_dtReUploadPriceDate)
             End If
@@ -251,7 +257,7 @@ Partial Public Class ClassSODEOD
         ImportBnXlsBulkIVCAP = False
 
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
-        If Not IsNothing(ov_dtReUploadPriceDate) Then
+        If ov_dtReUploadPriceDate <> Nothing Then
             If ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
                 dtPriceDate = CDate(ov_dtReUploadPriceDate)
             End If
@@ -322,7 +328,7 @@ Partial Public Class ClassSODEOD
         Dim iRecordCount As Integer
         Dim iFileCounterCYMEREN As Integer
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
-        If Not IsNothing(ov_dtReUploadPriceDate) Then
+        If ov_dtReUploadPriceDate <> Nothing Then
             If ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
                 dtPriceDate = CDate(ov_dtReUploadPriceDate)
             End If
@@ -336,14 +342,15 @@ Partial Public Class ClassSODEOD
         'If File Empty
         If Not File.Exists(sCurrFile) OrElse FileLen(sCurrFile) <= -1 Then
             r_sMesg = "Eqt Price File does not exist. " + sCurrFile
+            xlBook.Dispose()
             Return bIsSuccess
         End If
 
-        ' Load the CSV document
-        xlBook.LoadDocument(sCurrFile, DocumentFormat.Csv)
-        ' Specify the culture.
-        xlBook.Options.Culture = CultureInfo.CurrentCulture
         Try
+            ' Load the CSV document
+            xlBook.LoadDocument(sCurrFile, DocumentFormat.Csv)
+            ' Specify the culture.
+            xlBook.Options.Culture = CultureInfo.CurrentCulture
             ' COUNTA includes the header and stops counting nothing at gaps. So with a blank cell
             ' in column A, the loop ends before the last rows.
             xlBook.Worksheets(0).Range.Item("Z1").Formula = "=COUNTA(RANGE(A:A))"
@@ -407,7 +414,7 @@ Partial Public Class ClassSODEOD
 
                 Else
                     dtPriceSdf = dtPriceSdfTA.GetDataByDateCodeSource(dtPriceDate, sStock(0), 1)
-                    dtPriceBid = dtPriceSdfTA.GetDataByDateCodeSource(dtPriceDate, sStock(0), 2)
+                    dtPriceBid = dtPriceSdfTA.GetDataByDateCodeSource(dtPriceDate, sStock(0), 9)
                     If dtPriceSdf.Rows.Count = 0 Then
                         SdfRow = dtPriceSdf.NewaaDORDAVIOPriceSdfRow
                     Else
@@ -453,8 +460,8 @@ Partial Public Class ClassSODEOD
                     BidRow.Table.Rows.Add(BidRow)
                 End If
                 dtPriceSdfTA.Update(BidRow)
-Continue_For:
                 iFileCounterCYMEREN = iFileCounterCYMEREN + 1
+Continue_For:
             Next
 
             r_sMesg = iFileCounterCYMEREN & " Record Uploaded"
@@ -463,6 +470,8 @@ Continue_For:
             r_sErrMesg = ex.Message
             r_sMesg = "Error : " + sCurrFile & " The error is normally due to the data in the file. " & _
                 "Please check on the data of the file or redownload the file and try again."
+        Finally
+            xlBook.Dispose()
         End Try
 
         Return bIsSuccess
@@ -489,7 +498,7 @@ Continue_For:
 
         Dim iFileCounterCYMEREN As Integer
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
-        If Not IsNothing(ov_dtReUploadPriceDate) Then
+        If ov_dtReUploadPriceDate <> Nothing Then
             If ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
                 dtPriceDate = CDate(ov_dtReUploadPriceDate)
             End If
@@ -503,14 +512,15 @@ Continue_For:
         'If File Empty
         If Not File.Exists(sCurrFile) OrElse FileLen(sCurrFile) <= -1 Then
             r_sMesg = "Indices Price File does not exist. " + sCurrFile
+            xlBook.Dispose()
             Return bIsSuccess
         End If
 
-        ' Load the CSV document
-        xlBook.LoadDocument(sCurrFile, DocumentFormat.Csv)
-        ' Specify the culture.
-        xlBook.Options.Culture = CultureInfo.CurrentCulture
         Try
+            ' Load the CSV document
+            xlBook.LoadDocument(sCurrFile, DocumentFormat.Csv)
+            ' Specify the culture.
+            xlBook.Options.Culture = CultureInfo.CurrentCulture
             xlBook.Worksheets(0).Range.Item("Z1").Formula = "=COUNTA(RANGE(A:A))"
             xlBook.Worksheets(0).Calculate()
             iRecordCount = xlBook.Worksheets(0).Range.Item("Z1").Value.ToString
@@ -556,6 +566,8 @@ Continue_For:
             r_sErrMesg = ex.Message
             r_sMesg = "Error : " + sCurrFile & " The error is normally due to the data in the file. " & _
                 "Please check on the data of the file or redownload the file and try again."
+        Finally
+            xlBook.Dispose()
         End Try
 
         Return bIsSuccess
@@ -593,6 +605,7 @@ Continue_For:
 
         Dim parser As New FileIO.TextFieldParser(sCurrFile)
         Dim c As Integer = parser.ReadToEnd.Count()
+        parser.Close()
         parser = New FileIO.TextFieldParser(sCurrFile)
         parser.TextFieldType = FileIO.FieldType.Delimited
         parser.SetDelimiters(",")
@@ -632,6 +645,7 @@ Continue_For:
                 iCount += 1
             End If
         End While
+        parser.Close()
 
         r_sMsg = iCount & " Indecies data captured from Bernama"
         bSuccess = True
@@ -653,7 +667,7 @@ Continue_For:
 
         Dim xlBook As Workbook = New Workbook
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
-        If Not IsNothing(ov_dtReUploadPriceDate) Then
+        If ov_dtReUploadPriceDate <> Nothing Then
             If ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
                 dtPriceDate = CDate(ov_dtReUploadPriceDate)
             End If
@@ -666,6 +680,7 @@ Continue_For:
         'If File Empty
         If Not File.Exists(sCurrFile) OrElse FileLen(sCurrFile) <= -1 Then
             r_sMesg = "MBI_Constituents Index File does not exist. " + sCurrFile
+            xlBook.Dispose()
             Return bIsSuccess
         End If
         Try
@@ -702,6 +717,8 @@ Continue_For:
             r_sErrMesg = ex.Message
             r_sMesg = "Error : " + sCurrFile & " The error is normally due to the data in the file. " & _
                 "Please check on the data of the file or redownload the file and try again."
+        Finally
+            xlBook.Dispose()
         End Try
 
 
