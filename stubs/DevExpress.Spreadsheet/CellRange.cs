@@ -46,6 +46,11 @@ namespace DevExpress.Spreadsheet
                 r2.Length == 0 ? sheet.MaxRow : int.Parse(r2) - 1, c2.Length == 0 ? sheet.MaxColumn : CellReference.ConvertColStringToIndex(c2));
         }
 
+        public int BottomRowIndex
+        {
+            get { return LastRow; }
+        }
+
         public int RowCount
         {
             get { return LastRow - FirstRow + 1; }

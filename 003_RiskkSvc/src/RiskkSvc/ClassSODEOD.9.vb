@@ -132,6 +132,8 @@ Partial Public Class ClassSODEOD
                         Continue Do
                     Case "Code "
                         Continue Do
+                    Case ""
+                        Continue Do
                 End Select
 
                 ' Rebuilds the records that the PDF extraction wrapped over several lines. Text is
@@ -161,12 +163,13 @@ Partial Public Class ClassSODEOD
                 Else
                     v_sInstr = v_sInstr & " " & v_sStock
                 End If
-            Loop Until v_sReadLine = Nothing
+            Loop Until v_sReadLine Is Nothing
             re.Close()
             v_sWrite.Close()
         End With
 
         v_sFinalWrite = New System.IO.StreamWriter(v_sDir & "format\bursa.txt")
+        Try
         With re
             re = My.Computer.FileSystem.OpenTextFileReader(v_sDir & "format\working.txt")
             Do
@@ -238,8 +241,10 @@ Partial Public Class ClassSODEOD
             Loop Until v_sReadLine = Nothing
             re.Close()
         End With
-
-        v_sFinalWrite.Close()
+        Finally
+            re.Close()
+            v_sFinalWrite.Close()
+        End Try
         ' Double quotes become single quotes so that TextFieldParser does not treat them as
         ' quoted-field markers when it splits on "|".
         FileIO.FileSystem.WriteAllText(v_sDir & "format\bursa.txt", FileIO.FileSystem.ReadAllText(v_sDir & "format\bursa.txt").Replace("""", "'"), False)
@@ -321,7 +326,7 @@ Partial Public Class ClassSODEOD
                 v_sfile = sr.ReadLine
                 ' Fixed-width record: code in columns 0-5, event text in 20-60, ex-date as
                 ' dd.mm.yyyy in 61-70. A shorter line cannot hold the date and is skipped.
-                If Len(v_sfile) < 72 Then
+                If Len(v_sfile) < 71 Then
                     Continue While
                 End If
                 Dim splDate() As String
@@ -438,6 +443,7 @@ Partial Public Class ClassSODEOD
         v_dtDeclareDate = WorkDay(v_dtBursaDate, 1, v_sCountryID)
 
         M_WB.LoadDocument(v_sPath, DevExpress.Spreadsheet.DocumentFormat.Xls)
+        iNos = M_WB.Worksheets(0).GetUsedRange().BottomRowIndex + 1
         M_WB.Options.Culture = System.Globalization.CultureInfo.CurrentCulture
 
         Try
@@ -448,7 +454,7 @@ Partial Public Class ClassSODEOD
             For iCount = 2 To iNos
                 v_dRate = (iCount / iNos) * 100
 
-                If M_WB.Worksheets(0).Range("F" & CStr(iCount)).Value.ToString Is Nothing Then
+                If String.IsNullOrEmpty(M_WB.Worksheets(0).Range("F" & CStr(iCount)).Value.ToString) Then
                     v_dtExDate = New DateTime(1900, 1, 1)
                 Else
 
@@ -488,7 +494,7 @@ Partial Public Class ClassSODEOD
                 v_sEvtID = v_sStockCode & "-" & i
                 While CheckRecExist("qEvtID", v_sEvtID, "BoEqtEvtDecTmp")
                     i = i + 1
-                    v_sEvtID = v_sStockCode & i
+                    v_sEvtID = v_sStockCode & "-" & i
                 End While
                 v_drEvtDecTmp.qEvtID = v_sEvtID
                 v_drEvtDecTmp.qStockCode = v_sStockCode
@@ -507,9 +513,9 @@ Partial Public Class ClassSODEOD
             Next
             v_taEvtDec.Update(v_dttEvtDecTmp)
 
-            r_sMsg = i & " data captured from Bernama"
-
             r_sMsg = ""
+
+            r_sMsg = i & " data captured from Bernama"
 
             v_bStatus = True
         Catch ex As Exception
