@@ -143,8 +143,8 @@ Partial Public Class ClassSODEOD
             taChkTrn.Connection = RiskkCommon.GetConnection
             Dim tbChkTrn As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
 
-            ' The duplicate check matches the codes "BM" and "TM".
-            If taChkTrn.GetDataByFundStockAccDateTrnCode(ov_sFund, ov_sStock, dtGenDt, "BM|TM").Rows.Count > 0 Then
+            ' The duplicate check matches the codes "BM", "TM" and "QM".
+            If taChkTrn.GetDataByFundStockAccDateTrnCode(ov_sFund, ov_sStock, dtGenDt, "BM|TM").Rows.Count > 0 Or taChkTrn.GetDataByFundStockAccDateTrnCode(ov_sFund, ov_sStock, dtGenDt, "QM").Rows.Count > 0 Then
                 Throw New Exception("Maturity Exist for Stock " & ov_sStock & " Maturity Date between (+-30) of " & CStr(ov_dtMaturityDt) & "Please reverse the Maturity transactions if you wish to regenerate a new one")
             End If
 
