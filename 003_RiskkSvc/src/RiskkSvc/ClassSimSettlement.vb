@@ -136,8 +136,8 @@ Public Class ClassSimSettlement
             ' are not thrown.
             If DTTran(0).SettFlag = 0 And DTTran(0).ReversalFlag = 0 Then
 
-                ' The > 0 test leaves out XI at index 0, so only XO, XC, XP and XS set bFX.
-                If Array.IndexOf(arrTrnCode, DTTran(0).qTrnCode) > 0 Then
+                ' Any code in the list, XI at index 0 included, sets bFX.
+                If Array.IndexOf(arrTrnCode, DTTran(0).qTrnCode) >= 0 Then
                     bFX = True
                 Else
                     bFX = False
@@ -661,7 +661,7 @@ Public Class ClassSimSettlement
             .FXGainsGL = ""
 
             .FCSettGL = FXSCSettleGL.ToString
-            .FCSettCostGL = FXSCSettleGL.ToString
+            .FCSettCostGL = FXFCSettleGL.ToString
             ' The currency is the first three characters of the second GL part of the leg's GL.
             .qCurrencyCode = IIf(v_sFCSC = "SC", Left(sSCGL(1), 3), Left(sFCGL(1), 3))
             ' BCC reads qCurrencyCode, AccDate and SettleAmt, so it must follow the currency
