@@ -111,7 +111,7 @@ Public Class ClassUTF
                     v_sUTFOrderID = RiskkUtility.RiskkRunNo(g_CompanyID, "UOR")
                 End If
                 For iCnt As Integer = 0 To v_DT.Rows.Count - 1
-                    vl_sUTFTrnID = v_DT(iCnt).Item("qUTFTrnID")
+                    vl_sUTFTrnID = v_DT.Rows(iCnt).Item("qUTFTrnID")
                     ' A blank qUTFTrnID means a new record; otherwise the stored row is loaded and
                     ' overwritten.
                     If vl_sUTFTrnID = "" Then
@@ -127,11 +127,11 @@ Public Class ClassUTF
                     Else
                         DR = DT(0)
                     End If
-                    UpdateUTFFoTrn(DR, vl_sUTFTrnID, v_sUTFOrderID, v_DT(iCnt).Item("qFundCode"), _
+                    UpdateUTFFoTrn(DR, vl_sUTFTrnID, v_sUTFOrderID, v_DT.Rows(iCnt).Item("qFundCode"), _
                                    v_sStockCode, v_sTrnCode, v_dtTradeDate, v_dtValueDate, v_dtSettleDate, v_dPrice, _
-                                   v_DT(iCnt).Item("OrderUnit"), v_DT(iCnt).Item("OrderProceed"), _
-                                   v_DT(iCnt).Item("TranUnit"), v_DT(iCnt).Item("NetProceed"), _
-                                   v_DT(iCnt).Item("ExchgRateSF"), v_sUploaded, v_sRemarks, v_sCPCode)
+                                   v_DT.Rows(iCnt).Item("OrderUnit"), v_DT.Rows(iCnt).Item("OrderProceed"), _
+                                   v_DT.Rows(iCnt).Item("TranUnit"), v_DT.Rows(iCnt).Item("NetProceed"), _
+                                   v_DT.Rows(iCnt).Item("ExchgRateSF"), v_sUploaded, v_sRemarks, v_sCPCode)
                     ' DR has not been added yet, so this check still tells a new row from a loaded
                     ' one. It must come after the update and before Da.Update.
                     If DT.Rows.Count = 0 Then
@@ -256,6 +256,7 @@ Public Class ClassUTF
         If v_AccDate <> vl_sBOSystemDate Then
             ClassEQ.RollEQT(v_AccDate, v_qFundCode, v_qStockCode, "", True, False, 0)
         End If
+        Return True
     End Function
 
 End Class
