@@ -127,7 +127,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(14).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.VarChar, 20, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(15) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(15).Connection = Me.Connection
-            Me._commandCollection(15).CommandText = "SELECT        ISNULL(SUM(Mst.CostFC), 1) / ISNULL(SUM(Mst.UnitFaceValue), 1) AS "& _ 
+            Me._commandCollection(15).CommandText = "SELECT        ISNULL(SUM(Mst.CostFC) / ISNULL(SUM(Mst.UnitFaceValue), 1), 0) AS "& _ 
                 "AvgCostFC"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOPositionMstHst AS Mst LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"      "& _ 
                 "                   aaDORDAVIOFundGrpAssignSdf AS FG ON Mst.qFundCode = FG.qFundC"& _ 
                 "ode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Mst.HistoryDate = @HistoryDate) AND (FG.qFundGrpCode = @FundGrpCod"& _ 
