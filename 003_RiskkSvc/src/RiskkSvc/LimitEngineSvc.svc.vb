@@ -196,6 +196,7 @@ Public Class LimitEngineService
     Function GenRadarAuditAttributes(ByVal intProceess As Integer) As Boolean Implements ILimitEngineService.GenRadarAuditAttributes
         Dim dt As DsProRskMo.sp_RadarAuditGenAttributesDataTable
         dt = New DsProRskMoTableAdapters.sp_RadarAuditGenAttributesTableAdapter With {.Connection = RiskkCommon.GetConnection()}.GetDataAttributes(intProceess)
+        Return True
     End Function
 #End Region
 
