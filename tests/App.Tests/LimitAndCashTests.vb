@@ -128,6 +128,26 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
+    ' G1: the fund's bank details as the client read and then edited them are written again once the stored
+    ' rows are deleted, with the edited values.
+    <Fact>
+    Public Sub Cash_SaveFundBankDetail_WritesTheEditedRowsAgain()
+        Dim r_DT As New DsProCshFo._FoCshBankDetailDataTable
+        Dim r_Row = r_DT.NewRow()
+        For Each r_Col As DataColumn In r_DT.Columns
+            r_Row(r_Col) = If(r_Col.DataType Is GetType(String), "", If(r_Col.DataType Is GetType(Date), CObj(#6/28/2024#), Convert.ChangeType(0, r_Col.DataType)))
+        Next
+        r_Row("qFundCode") = "F1"
+        r_Row("qCurrencyCode") = "MYR"
+        r_DT.Rows.Add(r_Row)
+        r_DT.AcceptChanges()
+        r_DT(0).CapitalInOut = 5000
+        Dim v_bDone As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) v_bDone = c.SaveFundBankDetail(r_DT, "F1", "MYR"),
+            "^INSERT INTO \[_FoCshBankDetail\] .*@qFundCode='F1', .*@CapitalInOut=5000, @qCurrencyCode='MYR', "))
+        Assert.True(v_bDone)
+    End Sub
+
     ' G6: every row books under the one PCL group number, each under an FRX number (the stand-in keeps no
     ' running number, so both draw FRX-2400041). XP books the first currency against the settle currency;
     ' XS the reverse, its net less the wholesale profit.
