@@ -180,6 +180,19 @@ Public Class LimitAndCashTests
         Assert.Equal(New String() {"PENDING", "IN_QUEUE", "DONE", "CANCELLED", "NOT_DONE", "OVER_NIGHT", "", ""}, v_sDescs)
     End Sub
 
+    ' G8: a new order saved with code I sets its instruction to PENDING.
+    <Fact>
+    Public Sub RadarDerivative_SaveLNKFoTrn_NewOrderWithCodeI_SetsItsInstructionPending()
+        r_Host.Give("FoDORDAVIOInstructionTrn", New DsProGenFo.FoDORDAVIOInstructionTrnDataTable, "qInstructionID|Status", "INS1|NEW")
+        Dim v_bSaved As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarDerivativeService)("RadarDerivativeService"),
+            Sub(c) v_bSaved = c.SaveLNKFoTrn("LNK1", "ORD1", "F1", "MYR", "USD", "S1", #1/2/2024#, #1/2/2024#, #2/2/2024#, #2/5/2024#, #2/5/2024#, 30,
+                                           100000, 3.5, 3.5, 4.7, 4.8, 100000, 0, 0, "R1", "CP1", "", "I", 0, "B1", "INS1", "D1", "USD/MYR",
+                                           "MYR", 1, "USD", 0, "V1", "DCI", "LP", 0, 0, 1),
+            "^UPDATE \[FoDORDAVIOInstructionTrn\] .*@Status='PENDING'"))
+        Assert.True(v_bSaved)
+    End Sub
+
     ' G6: ClassFX.FRXBatchUpload (no service calls it) takes Amt as the buy amount of an XP row and
     ' SettleAmt for any other code, both without their signs, and books with no group number.
     <Fact>
