@@ -187,6 +187,26 @@ Public Class SecurityAndSettingTests
         Assert.Contains("IndexOutOfRangeException", ServerError(r_Fault))
     End Sub
 
+    <Fact>
+    Public Sub CommonService_AddProcessLog_StoresTheGivenType()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICommonService)("CommonService"), Sub(c) c.AddProcessLog("EOD", 2, "Step done", "P1"),
+                                       "^INSERT INTO \[BoDORDAVIOProcessLog\] .*@Type=2\b"))
+    End Sub
+
+    <Fact>
+    Public Sub SecurityService_User_Role_ReportPermission_Update_SavesARowWithoutAllowedFlagAndTheRest()
+        Dim r_DT As New DataTable("Permission")
+        r_DT.Columns.Add("qRoleId", GetType(String))
+        r_DT.Columns.Add("ReportType", GetType(String))
+        r_DT.Columns.Add("qRepID", GetType(String))
+        r_DT.Columns.Add("IsAllowed", GetType(Boolean))
+        r_DT.Rows.Add("ROLE1", "RPT", "R1", DBNull.Value)
+        r_DT.Rows.Add("ROLE1", "RPT", "R2", True)
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISecurityService)("SecurityService"), Sub(c) c.User_Role_ReportPermission_Update(r_DT),
+                                       "_User_Role_ReportPermission_Update @qRoleID='ROLE1', @ReportType='RPT', @qRepID='R1', @IsAllowed=NULL",
+                                       "_User_Role_ReportPermission_Update @qRoleID='ROLE1', @ReportType='RPT', @qRepID='R2', @IsAllowed='True'"))
+    End Sub
+
     ' A6
     <Fact>
     Public Sub UtilityService_GetBoBizDate_GetWeekDay_AnswerTheCyclesAndTheCalendarsDates()
