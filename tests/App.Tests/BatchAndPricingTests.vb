@@ -201,6 +201,21 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub Accounting_UpdateManualJournalTrn_DeletesARemovedJournalRow()
+        Dim r_DT As New DsProGenBo.BoDORDAVIOManualJournalTrnDataTable
+        Dim r_Row = r_DT.NewRow()
+        For Each r_Column As DataColumn In r_DT.Columns
+            r_Row(r_Column) = If(r_Column.DataType Is GetType(Date), CObj(#3/29/2024#), 0)
+        Next
+        r_Row("GLKey") = "GL1"
+        r_DT.Rows.Add(r_Row)
+        r_DT.AcceptChanges()
+        r_DT.Rows(0).Delete()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) c.UpdateBoDORDAVIOManualJournalTrn(r_DT),
+            "^DELETE FROM \[BoDORDAVIOManualJournalTrn\] WHERE \(\(\[GLKey\] = @Original_GLKey\) .*@Original_GLKey='GL1'"))
+    End Sub
+
     ' D6
     <Fact>
     Public Sub RadarPortFolio_PerfAttrProcess_SplitsTheDaysGainOverIndexAssetClassAndStock()
