@@ -109,6 +109,17 @@ Public Class BatchAndPricingTests
         Assert.Contains("No available data for Start Date selected", sStopped)
     End Sub
 
+    <Fact>
+    Public Sub SDFRateRef_GenSpeicalIndexByBatch_ReplacesTheStoredIndexOfASingleRateDate()
+        r_Host.Give("BoDORDAVIOSpecialIndexSdf", New dsSDFRateRef.BoDORDAVIOSpecialIndexSdfDataTable, "qIndexBenchmark|qIndexType|InceptionDate|SubIndexA|BenchmarkPlus|RoundDec", "BM1|R365|2024-01-02|SUB1|0|4")
+        Dim r_DT As New DataTable("Rates")
+        r_DT.Columns.Add("Dates", GetType(Date))
+        r_DT.Columns.Add("BM1", GetType(Double))
+        r_DT.Rows.Add(#2024-03-29#, 3.5)
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GenSpeicalIndexByBatch(r_DT),
+            "^DELETE FROM BoDORDAVIOIndexTrn\s+WHERE .*@IndexBenchmark='BM1', @StartDate='2024-03-29 00:00:00', @EndDate='2024-03-29 00:00:00'"))
+    End Sub
+
     ' C8
     <Fact>
     Public Sub SDFRateRef_GetGSTGAFByDate_RunsspGenerateGSTGAFForTheCompany()
