@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs F1-F3 (limit engine, vetoes, breach approvals, temp drafts) and G1-G8 (cash, FX, IRS, LNK):
+''' Jobs F1-F4 (limit engine, vetoes, breach approvals, temp drafts, audit attributes) and G1-G8 (cash, FX, IRS, LNK):
 ''' one call per job over the wire, then the DB-free rules they rest on.
 ''' </summary>
 <Collection("Service")>
@@ -46,6 +46,15 @@ Public Class LimitAndCashTests
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) r_DT = c.GetFoTempWorkingTrnByTempTrnID("T1"),
             "FROM\s+FoTempWorkingTrn\s+WHERE qTempTrnID = @TempTrnID @TempTrnID='T1'"))
         Assert.Empty(r_DT.Rows)
+    End Sub
+
+    ' F4: generating the audit attributes runs the procedure for the process and tells the caller it succeeded.
+    <Fact>
+    Public Sub LimitEngine_GenRadarAuditAttributes_RunsTheProcedureAndAnswersTrue()
+        Dim v_bDone As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) v_bDone = c.GenRadarAuditAttributes(3),
+            "^dbo\.sp_RadarAuditGenAttributes @Process=3"))
+        Assert.True(v_bDone)
     End Sub
 
     ' G1: the table and the values sent, whatever columns its conditions name.
