@@ -109,6 +109,17 @@ Public Class BatchAndPricingTests
         Assert.Contains("No available data for Start Date selected", sStopped)
     End Sub
 
+    <Fact>
+    Public Sub SDFRateRef_GenSpeicalIndexByBatch_ReplacesTheStoredIndexOfASingleRateDate()
+        r_Host.Give("BoDORDAVIOSpecialIndexSdf", New dsSDFRateRef.BoDORDAVIOSpecialIndexSdfDataTable, "qIndexBenchmark|qIndexType|InceptionDate|SubIndexA|BenchmarkPlus|RoundDec", "BM1|R365|2024-01-02|SUB1|0|4")
+        Dim r_DT As New DataTable("Rates")
+        r_DT.Columns.Add("Dates", GetType(Date))
+        r_DT.Columns.Add("BM1", GetType(Double))
+        r_DT.Rows.Add(#2024-03-29#, 3.5)
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) c.GenSpeicalIndexByBatch(r_DT),
+            "^DELETE FROM BoDORDAVIOIndexTrn\s+WHERE .*@IndexBenchmark='BM1', @StartDate='2024-03-29 00:00:00', @EndDate='2024-03-29 00:00:00'"))
+    End Sub
+
     ' C8
     <Fact>
     Public Sub SDFRateRef_GetGSTGAFByDate_RunsspGenerateGSTGAFForTheCompany()
@@ -199,6 +210,21 @@ Public Class BatchAndPricingTests
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) DT = c.GetBoDORDAVIOManualJournalTrnByJournalID("MJ1"),
             "FROM BoDORDAVIOManualJournalTrn WHERE \(JournalID = @JournalID\) @JournalID='MJ1'"))
         Assert.Equal(0, DT.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Accounting_UpdateManualJournalTrn_DeletesARemovedJournalRow()
+        Dim r_DT As New DsProGenBo.BoDORDAVIOManualJournalTrnDataTable
+        Dim r_Row = r_DT.NewRow()
+        For Each r_Column As DataColumn In r_DT.Columns
+            r_Row(r_Column) = If(r_Column.DataType Is GetType(Date), CObj(#3/29/2024#), 0)
+        Next
+        r_Row("GLKey") = "GL1"
+        r_DT.Rows.Add(r_Row)
+        r_DT.AcceptChanges()
+        r_DT.Rows(0).Delete()
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAccountingService)("AccountingService"), Sub(c) c.UpdateBoDORDAVIOManualJournalTrn(r_DT),
+            "^DELETE FROM \[BoDORDAVIOManualJournalTrn\] WHERE \(\(\[GLKey\] = @Original_GLKey\) .*@Original_GLKey='GL1'"))
     End Sub
 
     ' D6

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs F1-F3 (limit engine, vetoes, breach approvals, temp drafts) and G1-G8 (cash, FX, IRS, LNK):
+''' Jobs F1-F4 (limit engine, vetoes, breach approvals, temp drafts, audit attributes) and G1-G8 (cash, FX, IRS, LNK):
 ''' one call per job over the wire, then the DB-free rules they rest on.
 ''' </summary>
 <Collection("Service")>
@@ -46,6 +46,15 @@ Public Class LimitAndCashTests
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) r_DT = c.GetFoTempWorkingTrnByTempTrnID("T1"),
             "FROM\s+FoTempWorkingTrn\s+WHERE qTempTrnID = @TempTrnID @TempTrnID='T1'"))
         Assert.Empty(r_DT.Rows)
+    End Sub
+
+    ' F4: generating the audit attributes runs the procedure for the process and tells the caller it succeeded.
+    <Fact>
+    Public Sub LimitEngine_GenRadarAuditAttributes_RunsTheProcedureAndAnswersTrue()
+        Dim v_bDone As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ILimitEngineService)("LimitEngineService"), Sub(c) v_bDone = c.GenRadarAuditAttributes(3),
+            "^dbo\.sp_RadarAuditGenAttributes @Process=3"))
+        Assert.True(v_bDone)
     End Sub
 
     ' G1: the table and the values sent, whatever columns its conditions name.
@@ -128,6 +137,26 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
+    ' G1: the fund's bank details as the client read and then edited them are written again once the stored
+    ' rows are deleted, with the edited values.
+    <Fact>
+    Public Sub Cash_SaveFundBankDetail_WritesTheEditedRowsAgain()
+        Dim r_DT As New DsProCshFo._FoCshBankDetailDataTable
+        Dim r_Row = r_DT.NewRow()
+        For Each r_Col As DataColumn In r_DT.Columns
+            r_Row(r_Col) = If(r_Col.DataType Is GetType(String), "", If(r_Col.DataType Is GetType(Date), CObj(#6/28/2024#), Convert.ChangeType(0, r_Col.DataType)))
+        Next
+        r_Row("qFundCode") = "F1"
+        r_Row("qCurrencyCode") = "MYR"
+        r_DT.Rows.Add(r_Row)
+        r_DT.AcceptChanges()
+        r_DT(0).CapitalInOut = 5000
+        Dim v_bDone As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) v_bDone = c.SaveFundBankDetail(r_DT, "F1", "MYR"),
+            "^INSERT INTO \[_FoCshBankDetail\] .*@qFundCode='F1', .*@CapitalInOut=5000, @qCurrencyCode='MYR', "))
+        Assert.True(v_bDone)
+    End Sub
+
     ' G6: every row books under the one PCL group number, each under an FRX number (the stand-in keeps no
     ' running number, so both draw FRX-2400041). XP books the first currency against the settle currency;
     ' XS the reverse, its net less the wholesale profit.
@@ -158,6 +187,19 @@ Public Class LimitAndCashTests
         Dim v_sCodes() As String = {"I", "O", "F", "C", "ND", "OV", "f", "X"}
         Dim v_sDescs = v_sCodes.Select(Function(s) r_Host.Call(r_Channel, Function(c) c.GetLNKStatusDesc(s))).ToArray()
         Assert.Equal(New String() {"PENDING", "IN_QUEUE", "DONE", "CANCELLED", "NOT_DONE", "OVER_NIGHT", "", ""}, v_sDescs)
+    End Sub
+
+    ' G8: a new order saved with code I sets its instruction to PENDING.
+    <Fact>
+    Public Sub RadarDerivative_SaveLNKFoTrn_NewOrderWithCodeI_SetsItsInstructionPending()
+        r_Host.Give("FoDORDAVIOInstructionTrn", New DsProGenFo.FoDORDAVIOInstructionTrnDataTable, "qInstructionID|Status", "INS1|NEW")
+        Dim v_bSaved As Boolean = False
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarDerivativeService)("RadarDerivativeService"),
+            Sub(c) v_bSaved = c.SaveLNKFoTrn("LNK1", "ORD1", "F1", "MYR", "USD", "S1", #1/2/2024#, #1/2/2024#, #2/2/2024#, #2/5/2024#, #2/5/2024#, 30,
+                                           100000, 3.5, 3.5, 4.7, 4.8, 100000, 0, 0, "R1", "CP1", "", "I", 0, "B1", "INS1", "D1", "USD/MYR",
+                                           "MYR", 1, "USD", 0, "V1", "DCI", "LP", 0, 0, 1),
+            "^UPDATE \[FoDORDAVIOInstructionTrn\] .*@Status='PENDING'"))
+        Assert.True(v_bSaved)
     End Sub
 
     ' G6: ClassFX.FRXBatchUpload (no service calls it) takes Amt as the buy amount of an XP row and

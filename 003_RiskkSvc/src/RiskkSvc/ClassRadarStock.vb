@@ -306,8 +306,8 @@ Partial Public Class ClassRadarStock
         da.Connection = GetConnection()
         Dim dt As New dsClReportWizard.aaDORDAVIORptAttributeSdfDataTable
         dt = da.GetDataByFundCode_Attribute(v_sFundCode, "FundWithdrawal")
-        ' Count = Nothing means Count = 0. The attribute is inserted only when absent, and an
-        ' existing row is left as it is.
+        ' Count = Nothing means Count = 0. The attribute is inserted when absent, and an existing
+        ' row is set to True.
         If dt.Rows.Count = Nothing Then
             Dim dr As dsClReportWizard.aaDORDAVIORptAttributeSdfRow
             dr = dt.NewaaDORDAVIORptAttributeSdfRow
@@ -319,6 +319,11 @@ Partial Public Class ClassRadarStock
             dr.KeyInDate = G_dtSysNow()
             dr.KeyInBy = GetPrimaryIdentity()
             dt.Rows.Add(dr)
+            da.Update(dt)
+        Else
+            dt(0).Value = True
+            dt(0).KeyInDate = G_dtSysNow()
+            dt(0).KeyInBy = GetPrimaryIdentity()
             da.Update(dt)
         End If
 
@@ -385,6 +390,8 @@ Partial Public Class ClassRadarStock
             ' The code path assumes the settlement code row exists, because dt(0) is read without
             ' a count check.
             dt = da.GetDataBySettleCode(sVATF)
+            dMaxVATF = dt(0).Maximum
+            dMinVATF = dt(0).Minimum
             Select Case Trim(v_sMethod.ToUpper)
                 Case "BLOCK"
                     ' If Amt1 is 0, Rate1 is a flat rate. Otherwise the tiers are tested from Amt2
@@ -513,6 +520,8 @@ Partial Public Class ClassRadarStock
                     daStleCd.Connection = GetConnection()
                     dtStleCd = New dsSDFAccounting.aaDORDAVIOSettlementCodeSdfDataTable()
                     dtStleCd = daStleCd.GetDataBySettleCode(sCode)
+                    dMaxTL = dtStleCd(0).Maximum
+                    dMinTL = dtStleCd(0).Minimum
 
                     ' dtStleCd(0) assumes the settlement code row exists.
                     If dtStleCd(0).BrokerageBasis = "T" Then
