@@ -59,17 +59,11 @@ Public Class FendarenServer
     ''' </summary>
     Public Shared ReadOnly Property userSessionList() As ConcurrentDictionary(Of String, UserSecurityInfo)
         Get
-            If _userSessionList Is Nothing Then
-                _userSessionList = New ConcurrentDictionary(Of String, UserSecurityInfo)
-            End If
             userSessionList = _userSessionList
         End Get
     End Property
     Public Shared ReadOnly Property userSessionKicked() As ConcurrentDictionary(Of String, String)
         Get
-            If _userSessionKicked Is Nothing Then
-                _userSessionKicked = New ConcurrentDictionary(Of String, String)
-            End If
             userSessionKicked = _userSessionKicked
         End Get
     End Property
@@ -82,9 +76,6 @@ Public Class FendarenServer
     ''' </summary>
     Public Shared ReadOnly Property userSessionConcurrentLogin() As List(Of UserSecurityInfo)
         Get
-            If _userSessionConcurrentLogin Is Nothing Then
-                _userSessionConcurrentLogin = New List(Of UserSecurityInfo)
-            End If
             userSessionConcurrentLogin = _userSessionConcurrentLogin
         End Get
     End Property
