@@ -45,4 +45,18 @@ Public Class TableAdapterSaveTests
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarLoanService)("RadarLoanService"), Sub(c) c.UpdateBorrowerCode(r_DT),
             "^DELETE FROM \[BoLonBorrowerSdf\] WHERE \(\[qBorrowerCode\] = @Original_qBorrowerCode\) @Original_qBorrowerCode='BRW001'$"))
     End Sub
+
+    ' I5: saving a loan's collateral replaces all of it by the rows given, those read before and kept as
+    ' they were as well as the new one.
+    <Fact>
+    Public Sub RadarLoan_UpdateLonApp_ReplacesTheLoansCollateralByEveryRowGiven()
+        Dim r_DT As New DSProLonBo.BoLonCollateralMstDataTable
+        r_DT.Rows.Add("L1", "EQT", 1000, 0.5, #2024-03-01#, "")
+        r_DT.AcceptChanges()
+        r_DT.Rows.Add("L1", "BND", 2000, 0.8, #2024-03-01#, "")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IRadarLoanService)("RadarLoanService"), Sub(c) c.UpdateLonApp(New DSProLonBo.BoLonApplicationSdfDataTable, True, "L1", r_DT),
+            "^DELETE FROM BoLonCollateralMst WHERE qLoanAccCode = @qLoanAccCode @qLoanAccCode='L1'$",
+            "^INSERT INTO \[BoLonCollateralMst\] .* @qLoanAccCode='L1', @qAssetClass='EQT'",
+            "^INSERT INTO \[BoLonCollateralMst\] .* @qLoanAccCode='L1', @qAssetClass='BND'"))
+    End Sub
 End Class

@@ -74,15 +74,22 @@ Public Class RadarLoanService : Implements IRadarLoanService
         If v_bUpdCollateral Then
             daCollateral = New DSProLonBoTableAdapters.BoLonCollateralMstTableAdapter
             daCollateral.Connection = RiskkCommon.GetConnection()
-            ' The delete runs before the update. Rows in ov_DTCollateral should be in the Added
-            ' state so the update inserts them rather than updating rows that were just removed.
-            daCollateral.DeleteDataByLoanAccCode(ov_sLoanAccCode)
+            ' The delete runs before the update, both in one transaction. Rows in ov_DTCollateral are
+            ' set to the Added state so the update inserts them rather than updating rows that were just removed.
+            Using scope As New System.Transactions.TransactionScope()
+                daCollateral.DeleteDataByLoanAccCode(ov_sLoanAccCode)
 
-            ' With v_bUpdCollateral True and no table passed, the loan ends up with no collateral
-            ' rows.
-            If Not ov_DTCollateral Is Nothing Then
-                daCollateral.Update(ov_DTCollateral)
-            End If
+                ' With v_bUpdCollateral True and no table passed, the loan ends up with no collateral
+                ' rows.
+                If Not ov_DTCollateral Is Nothing Then
+                    ov_DTCollateral.AcceptChanges()
+                    For Each row As System.Data.DataRow In ov_DTCollateral.Rows
+                        row.SetAdded()
+                    Next
+                    daCollateral.Update(ov_DTCollateral)
+                End If
+                scope.Complete()
+            End Using
         End If
     End Sub
     Function GetLoanAppByLoanAccCodeNAppDate(ByVal v_sLoanAccCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, _
