@@ -871,7 +871,7 @@ Public Class RadarPortFolioService
         ' and C become "A|B|C". TMLHFT is left out only when the product type is CSH.
         For i = 0 To tbMap.Rows.Count - 1
             If Not (tbMap(i).qLocalCode = "TMLHFT" And v_sProdType = "CSH") Then
-                If i = 0 Then
+                If v_sFund = "" Then
                     v_sFund = tbMap(i).qLocalCode
                 Else
                     v_sFund = v_sFund & "|" & tbMap(i).qLocalCode
