@@ -754,7 +754,7 @@ Public Class RadarStockService
     Public Function ImportManualEventDec(ByRef v_ErrMsg As String) As Boolean Implements IRadarStockService.ImportManualEventDec
         Dim objRadarStock As New ClassRadarStock
 
-        objRadarStock.ImportManualEvent(v_ErrMsg)
+        Return objRadarStock.ImportManualEvent(v_ErrMsg)
     End Function
 
     Public Function GetFoEqtPositionTrnForTranApproval(ByVal v_sCAClass As String, ByVal v_dtTradeDate As Date) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnForTranApproval
