@@ -30,6 +30,32 @@ Public Class LimitAndCashTests
         Assert.Equal("Shariah", v_sVeto)
     End Sub
 
+    ' F1: a grid of cash deals is checked against the limits of each row's own close cycle, so a fund on
+    ' cycle 1 is checked as at that cycle's last business day whatever the first row's fund; an empty grid
+    ' has no breaches.
+    <Fact>
+    Public Sub LimitEngine_GetBreachDetails_DataTable_ChecksEachRowAtItsOwnCycle_AnEmptyGridHasNoBreaches()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate", "0|2024-03-05|2024-03-04", "1|2024-03-04|2024-03-01")
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|FundCycle", "F1|1", "F0|0")
+        r_Host.Give("aaDORDAVIOSecuritySdf", "qStockCode|StockCycle", "C1|0")
+        Dim r_Grid As New DataTable("Grid")
+        r_Grid.Columns.Add("Selection", GetType(Boolean))
+        For Each v_sCol In {"qFundCode", "qStockCode", "Total", "LimitRuleMax", "LimitThreshold", "ExchgRateSF", "Tenure", "LimitTenor", "TempTranID"}
+            r_Grid.Columns.Add(v_sCol, GetType(String))
+        Next
+        r_Grid.Rows.Add(True, "F1", "C1", 100, 50, 50, 1, 0, 0, "T1")
+        r_Grid.Rows.Add(True, "F0", "C1", 100, 50, 50, 1, 0, 0, "T2")
+        Dim r_Channel = r_Host.Channel(Of ILimitEngineService)("LimitEngineService")
+        Dim r_DT As DataTable = Nothing
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) r_DT = c.GetBreachDetails_DataTable(r_Grid, "", "B", "A", 0, "CSH"),
+            "^dbo\.sp_LimitEngine @[A-Za-z]+='2024-03-01 00:00:00', @[A-Za-z]+='F1'",
+            "^dbo\.sp_LimitEngine @[A-Za-z]+='2024-03-04 00:00:00', @[A-Za-z]+='F0'"))
+        Assert.Empty(r_DT.Rows)
+        r_Grid.Clear()
+        Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) r_DT = c.GetBreachDetails_DataTable(r_Grid, "", "B", "A", 0, "CSH")))
+        Assert.Empty(r_DT.Rows)
+    End Sub
+
     ' F2
     <Fact>
     Public Sub LimitEngine_GetBreachAprTrnByBreachID_SelectsTheBreachAndAnswersNoRows()

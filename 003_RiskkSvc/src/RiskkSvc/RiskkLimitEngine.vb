@@ -580,19 +580,19 @@ MoreLessChecking:
 
         Dim iCloseCycle As Integer = 0
 
-        If g_CompanyID <> "NM" Then
-            If v_strStockCode = "" Then
-                iCloseCycle = RiskkUtility.GetCloseCycle(v_DT(i)("qFundCode").ToString, v_DT(i)("qStockCode").ToString)
-            Else
-                iCloseCycle = RiskkUtility.GetCloseCycle(v_DT(i)("qFundCode").ToString, v_strStockCode)
-            End If
-        End If
-
         If v_sProductType = "CSH" Then
 
             If Not IsNothing(v_DT) Then
                 For i = 0 To v_DT.Rows.Count - 1
                     If v_DT(i).Item("Selection") Then
+
+                        If g_CompanyID <> "NM" Then
+                            If v_strStockCode = "" Then
+                                iCloseCycle = RiskkUtility.GetCloseCycle(v_DT(i)("qFundCode").ToString, v_DT(i)("qStockCode").ToString)
+                            Else
+                                iCloseCycle = RiskkUtility.GetCloseCycle(v_DT(i)("qFundCode").ToString, v_strStockCode)
+                            End If
+                        End If
 
                         Dim dbPrice As Double = 0
 
@@ -683,6 +683,14 @@ MoreLessChecking:
         Else
 
             For i = 0 To v_DT.Rows.Count - 1
+
+                If g_CompanyID <> "NM" Then
+                    If v_strStockCode = "" Then
+                        iCloseCycle = RiskkUtility.GetCloseCycle(v_DT(i)("qFundCode").ToString, v_DT(i)("qStockCode").ToString)
+                    Else
+                        iCloseCycle = RiskkUtility.GetCloseCycle(v_DT(i)("qFundCode").ToString, v_strStockCode)
+                    End If
+                End If
 
                 Dim dcGTSettleTime As Double = 0 'OrderPrice 
                 ' Maturity comes from the parameter stock for every row. It only affects the
@@ -1013,6 +1021,7 @@ MoreLessChecking:
                     Dim Result() As String
                     Dim iX As Integer
 
+                    sVeto = ""
                     Result = VetoCheckingDet(dtPositionHstrDT(i).qFundCode, dtPositionHstrDT(i).qStockCode, sVeto, bShortSell, dtPositionHstrDT(i).qProductType).ToString.Split(";")
 
                     'value veto exception account 
