@@ -67,10 +67,11 @@ Public Class RestClientOnBoardingService
 
             Return fundCode
         Catch ex As Exception
-            Dim eventLog As New EventLog("Application")
-            eventLog.Source = "RiskkOnePortFolioService"
-            Dim msg As String = GenerateStringFromException(ex, "RiskkClientOnBoarding:SubmitNewClientOnBoard")
-            eventLog.WriteEntry(msg, EventLogEntryType.Error)
+            Using eventLog As New EventLog("Application")
+                eventLog.Source = "RiskkOnePortFolioService"
+                Dim msg As String = GenerateStringFromException(ex, "RiskkClientOnBoarding:SubmitNewClientOnBoard")
+                eventLog.WriteEntry(msg, EventLogEntryType.Error)
+            End Using
             ClassSystem.WriteExceptionLogToLocalDB(ex, "SubmitNewClientOnBoard")
             Throw New WebFaultException(Of String)(ex.Message, Net.HttpStatusCode.BadRequest)
         End Try
@@ -184,10 +185,11 @@ Public Class RestClientOnBoardingService
 
             Return FoDORDAVIOTransactionTrnDR.qTempTrnID
         Catch ex As Exception
-            Dim eventLog As New EventLog("Application")
-            eventLog.Source = "RiskkOnePortFolioService"
-            Dim msg As String = GenerateStringFromException(ex, "RiskkClientOnBoarding:SubmitNewTransaction: fundCode=" & fundCode)
-            eventLog.WriteEntry(msg, EventLogEntryType.Error)
+            Using eventLog As New EventLog("Application")
+                eventLog.Source = "RiskkOnePortFolioService"
+                Dim msg As String = GenerateStringFromException(ex, "RiskkClientOnBoarding:SubmitNewTransaction: fundCode=" & fundCode)
+                eventLog.WriteEntry(msg, EventLogEntryType.Error)
+            End Using
             ClassSystem.WriteExceptionLogToLocalDB(ex, "SubmitNewTransaction:" & fundCode)
             Throw New WebFaultException(Of String)(ex.Message, Net.HttpStatusCode.BadRequest)
         End Try
@@ -765,7 +767,7 @@ Public Class RestClientOnBoardingService
         If DT.Select("Rank=1").Count > 0 Then
             PrincipalExisting = True
             principalDT = DT
-            principalDR = DT.Item(0)
+            principalDR = CType(DT.Select("Rank=1")(0), dsSDFTran.aaDORDAVIOAmlaPrincipalSdfRow)
         Else
             principalDT = New dsSDFTran.aaDORDAVIOAmlaPrincipalSdfDataTable
             principalDR = principalDT.NewaaDORDAVIOAmlaPrincipalSdfRow
@@ -1103,10 +1105,11 @@ Public Class RestClientOnBoardingService
 
             Return result
         Catch ex As Exception
-            Dim eventLog As New EventLog("Application")
-            eventLog.Source = "RiskkOnePortFolioService"
-            Dim msg As String = GenerateStringFromException(ex, "RiskkClientOnBoarding:GetAllFunds")
-            eventLog.WriteEntry(msg, EventLogEntryType.Error)
+            Using eventLog As New EventLog("Application")
+                eventLog.Source = "RiskkOnePortFolioService"
+                Dim msg As String = GenerateStringFromException(ex, "RiskkClientOnBoarding:GetAllFunds")
+                eventLog.WriteEntry(msg, EventLogEntryType.Error)
+            End Using
             Throw New WebFaultException(Of String)(ex.Message, Net.HttpStatusCode.BadRequest)
         End Try
     End Function
