@@ -20,6 +20,7 @@ Public Class SendGridStatus
     ''' <summary>
     ''' The underscore keeps the name clear of the Visual Basic Event keyword.
     ''' </summary>
+    <JsonProperty("event")>
     Public Property _event As String
     Public Property reason As String
 End Class
