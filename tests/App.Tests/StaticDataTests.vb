@@ -94,6 +94,7 @@ Public Class StaticDataTests
         Dim r_System = r_Host.Channel(Of ISDFSystemService)("SDFSystemService")
         Assert.Null(r_Host.AssertSends(r_System, Sub(c) c.AddFundCharge("FUNDA", "MGT"),
                                        "FROM\s+BoDORDAVIOChargesChart\s+WHERE\s+\(\[qFundCode\] = @FundCode\) AND \(\[qChargesType\] = @ChargeType\) @FundCode='FUNDA', @ChargeType='MGT'$",
+                                       "^INSERT INTO \[aaDORDAVIOAuditLog\] .*@ActionType='INSERT', @StatementQuery='INSERT BoDORDAVIOChargesChart', @StatementValues='FUNDA, MGT', @Category='Wizard'",
                                        "^INSERT INTO BoDORDAVIOChargesChart .* @FundCode='FUNDA', @ChargeType='MGT', @KeyInDate='[^']+', @KeyInBy='tester'$"))
         ' the charge the fund has already is not added again
         Dim iFrom As Integer = r_Host.Sql.Statements.Length

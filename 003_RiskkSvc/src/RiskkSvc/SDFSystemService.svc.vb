@@ -83,9 +83,8 @@ Namespace RiskkSvc
       If dt.Count = 0 Then
         Dim ds As New dsSDFSystemTableAdapters.BoDORDAVIOChargesChartTableAdapter
         ds.Connection = GetConnection()
-        ' The audit call comes before the insert. dt here is the empty lookup result, because this
-        ' branch runs only when Count is 0.
-        ClassAudit.AuditLog(ClassAudit.Category.Wizard, ds, "", dt, Nothing)
+        ' The audit call comes before the insert and names the fund and charge type added.
+        ClassAudit.AuditLog(ClassAudit.Category.Wizard, ds, "INSERT", Nothing, New String() {FundCode, ChargeType})
         ' The row is stamped with the server's local time and the caller's WCF identity name.
         ' ServiceSecurityContext.Current is Nothing when the binding has no security context, and
         ' then this line throws.
