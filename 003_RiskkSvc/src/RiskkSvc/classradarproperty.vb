@@ -162,6 +162,9 @@ Public Class ClassRadarProperty
         r_DRTran.TranPrice = v_dTranPrice
         r_DRTran.qStockCode = v_sStockCode
         r_DRTran.SettCurrency = "MYR"
+        If v_dTrnExchangeRate = 0 Then
+            v_dTrnExchangeRate = 1
+        End If
         r_DRTran.ExchgRateSF = v_dTrnExchangeRate
         r_DRTran.UnitFaceValue = 1
 
@@ -189,10 +192,6 @@ Public Class ClassRadarProperty
         ' Injected on 29 Jan 2009
         r_DRTran.qMasterID = r_DRTran.qFundCode & "*" & r_DRTran.qStockCode
         r_DRTran.qBankAccNo = "DF"
-
-        If v_dTrnExchangeRate = 0 Then
-            v_dTrnExchangeRate = 1
-        End If
 
         r_DRTran.DealerKeyInDate = v_dtDealerKeyInDate
         r_DRTran.DealerKeyInBy = v_sDealerKeyInBy
