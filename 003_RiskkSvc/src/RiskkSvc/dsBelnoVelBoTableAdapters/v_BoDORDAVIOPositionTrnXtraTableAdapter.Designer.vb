@@ -276,7 +276,7 @@ Namespace RiskkSvc.dsBelnoVelBoTableAdapters
                 "lBalanceRef], [qMasterID], [qEvtDeclareID], [PurchaseDate], [CapProcDate], [Proc"& _ 
                 "essDate], [CrossTrade], [ContraTrade], [LCD], [NCD], [ParcelID], [CshRollOverFla"& _ 
                 "g], [ShortSellStatus], [qInvType], [BCC], [DealerKeyInDate], [DealerKeyInBy], [K"& _ 
-                "eyInDate], [KeyInBy], [AccDate]) VALUES (@qEventTrxID, @qTrnCode, @qProductType,"& _ 
+                "eyInDate], [KeyInBy]) VALUES (@qEventTrxID, @qTrnCode, @qProductType,"& _ 
                 " @Remarks, @SettleID, @SettleGroup, @qVoucherID, @MasterBuyID, @qTranMethod, @qF"& _ 
                 "undCode, @qCDSAcc, @TradeDate, @ValueDate, @PayDate, @MaturityDate, @AccDate, @R"& _ 
                 "evDate, @qAssetAccType, @qCPCode, @TranPrice, @fTranRefPrice, @WSPrice, @WSYTM, "& _ 
@@ -292,7 +292,7 @@ Namespace RiskkSvc.dsBelnoVelBoTableAdapters
                 "lFlag, @TrialBalanceRef, @qMasterID, @qEvtDeclareID, @PurchaseDate, @CapProcDate"& _ 
                 ", @ProcessDate, @CrossTrade, @ContraTrade, @LCD, @NCD, @ParcelID, @CshRollOverFl"& _ 
                 "ag, @ShortSellStatus, @qInvType, @BCC, @DealerKeyInDate, @DealerKeyInBy, @KeyInD"& _ 
-                "ate, @KeyInBy, @MonthEndDate);"&Global.Microsoft.VisualBasic.ChrW(13)&""&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT qEventTrxID, qTrnCo"& _ 
+                "ate, @KeyInBy);"&Global.Microsoft.VisualBasic.ChrW(13)&""&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT qEventTrxID, qTrnCo"& _ 
                 "de, qProductType, Remarks, SettleID, SettleGroup, qVoucherID, MasterBuyID, qTran"& _ 
                 "Method, qFundCode, qCDSAcc, TradeDate, ValueDate, PayDate, MaturityDate, AccDate"& _ 
                 ", RevDate, qAssetAccType, qCPCode, TranPrice, fTranRefPrice, WSPrice, WSYTM, WSP"& _ 
@@ -443,7 +443,7 @@ Namespace RiskkSvc.dsBelnoVelBoTableAdapters
                 "= @ParcelID, [CshRollOverFlag] = @CshRollOverFlag, [ShortSellStatus] = @ShortSel"& _ 
                 "lStatus, [qInvType] = @qInvType, [BCC] = @BCC, [DealerKeyInDate] = @DealerKeyInD"& _ 
                 "ate, [DealerKeyInBy] = @DealerKeyInBy, [KeyInDate] = @KeyInDate, [KeyInBy] = @Ke"& _ 
-                "yInBy, [AccDate] = @MonthEndDate WHERE (([qEventTrxID] = @Original_qEventTrxID) "& _ 
+                "yInBy WHERE (([qEventTrxID] = @Original_qEventTrxID) "& _ 
                 "AND ([qTrnCode] = @Original_qTrnCode) AND ([qProductType] = @Original_qProductTy"& _ 
                 "pe) AND ([SettleID] = @Original_SettleID) AND ([SettleGroup] = @Original_SettleG"& _ 
                 "roup) AND ([qVoucherID] = @Original_qVoucherID) AND ([MasterBuyID] = @Original_M"& _ 
