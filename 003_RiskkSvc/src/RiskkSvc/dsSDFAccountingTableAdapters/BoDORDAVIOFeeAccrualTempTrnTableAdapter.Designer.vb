@@ -235,7 +235,7 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT  BoDORDAVIOFeeAccrualTempTrn.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   dbo.fn_FundList(@va"& _ 
-                "COID,@FundGrpCode)  A INNER JOIN  BoDORDAVIOFeeAccrualTempTrn ON A.qFundCode = BoAAAF"& _ 
+                "COID,@FundGrpCode)  A INNER JOIN  BoDORDAVIOFeeAccrualTempTrn ON A.qFundCode = BoDORDAVIOF"& _ 
                 "eeAccrualTempTrn.qFundCode AND  BoDORDAVIOFeeAccrualTempTrn.qFeeType LIKE @FeeType AN"& _ 
                 "D  BoDORDAVIOFeeAccrualTempTrn.AccDate BETWEEN @StartDate AND @EndDate"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
