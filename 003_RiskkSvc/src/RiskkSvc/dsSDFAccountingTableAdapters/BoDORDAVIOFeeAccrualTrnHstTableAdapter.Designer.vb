@@ -157,8 +157,8 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [BoDORDAVIOFeeAccrualTrnHst] ([qFundCode], [AccDate], [qFeeType], [JouDesc"& _ 
                 "], [qCurrencyCode], [Amount], [KeyInDate], [KeyInBy]) VALUES (@qFundCode, @AccDa"& _ 
                 "te, @qFeeType, @JouDesc, @qCurrencyCode, @Amount, @KeyInDate, @KeyInBy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT qFundCode,"& _ 
-                " AccDate, qFeeType, JouDesc, qCurrencyCode, Amount, KeyInDate, KeyInBy FROM BoAA"& _ 
-                "AFeeAccrualTrnHst WHERE (AccDate = @AccDate) AND (qFeeType = @qFeeType) AND (qFu"& _ 
+                " AccDate, qFeeType, JouDesc, qCurrencyCode, Amount, KeyInDate, KeyInBy FROM BoDO"& _ 
+                "RDAVIOFeeAccrualTrnHst WHERE (AccDate = @AccDate) AND (qFeeType = @qFeeType) AND (qFu"& _ 
                 "ndCode = @qFundCode)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qFundCode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qFundCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
