@@ -174,8 +174,8 @@ Namespace RiskkSvc.dsSDFAccountingTableAdapters
                 "cName, @qCPCode, @PaymentEntity, @BankGL, @qCurrencyCode, @DedicatedBank, @Defau"& _ 
                 "ltedBankLoc, @DefaultedBankFor, @BankFlag, @KeyInDate, @KeyInBy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT "& _ 
                 "qBankAccNo, BankAccName, qCPCode, PaymentEntity, BankGL, qCurrencyCode, Dedicate"& _ 
-                "dBank, DefaultedBankLoc, DefaultedBankFor, BankFlag, KeyInDate, KeyInBy FROM dordaVio"& _ 
-                "AABankAccountSdf WHERE (qBankAccNo = @qBankAccNo)"
+                "dBank, DefaultedBankLoc, DefaultedBankFor, BankFlag, KeyInDate, KeyInBy FROM aaDORDAVIO"& _ 
+                "BankAccountSdf WHERE (qBankAccNo = @qBankAccNo)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@qBankAccNo", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "qBankAccNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BankAccName", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BankAccName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
