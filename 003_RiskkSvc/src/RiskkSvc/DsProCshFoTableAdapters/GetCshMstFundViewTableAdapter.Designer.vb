@@ -172,14 +172,14 @@ Namespace RiskkSvc.DsProCshFoTableAdapters
                 ", S.qIntSector, P.Price, SUM(M.MarketValueFC) - SUM(M.CostFC) AS UnGnL, 0 AS TTr"& _ 
                 "ade, SUM(M.AccruedInterest) AS AccruedInterest, S.qAssetClass, M.PurchaseDate, M"& _ 
                 ".PurchaseYTM, M.MaturityDate, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         M.qMasterID, S.StockCurrency,"& _ 
-                " ST.SectorName"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOPositionMstHst AS M LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         dordaVio"& _ 
-                "AASecuritySdf AS S ON M.qStockCode = S.qStockCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         dordaVio"& _ 
-                "AAFundSdf AS F ON M.qFundCode = F.qFundCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         dordaVio"& _ 
-                "AAPriceSdf AS P ON P.PriceDate = M.HistoryDate AND P.Source = F.EQTSource AND P."& _ 
+                " ST.SectorName"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOPositionMstHst AS M LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         aaDORDAVIO"& _ 
+                "SecuritySdf AS S ON M.qStockCode = S.qStockCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         aaDORDAVIO"& _ 
+                "FundSdf AS F ON M.qFundCode = F.qFundCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         aaDORDAVIO"& _ 
+                "PriceSdf AS P ON P.PriceDate = M.HistoryDate AND P.Source = F.EQTSource AND P."& _ 
                 "qStockCode = M.qStockCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         aaEqtBonusF"& _ 
-                "reezeUnitTrn AS Q ON Q.qMasterID = M.qMasterID LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         dordaVio"& _ 
-                "AAFundGrpAssignSdf AS FGA ON M.qFundCode = FGA.qFundCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         dordaVio"& _ 
-                "AASectorKLSESdf AS ST ON S.qKLSESector = ST.qKLSESector"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (M.HistoryDate ="& _ 
+                "reezeUnitTrn AS Q ON Q.qMasterID = M.qMasterID LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         aaDORDAVIO"& _ 
+                "FundGrpAssignSdf AS FGA ON M.qFundCode = FGA.qFundCode LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         aaDORDAVIO"& _ 
+                "SectorKLSESdf AS ST ON S.qKLSESector = ST.qKLSESector"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (M.HistoryDate ="& _ 
                 " @HistoryDate) AND (M.UnitFaceValue <> 0) AND (M.qProductType = 'CSH') AND (FGA.q"& _ 
                 "FundGrpCode = @FundGrpCode)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"GROUP BY M.qMasterID, M.qStockCode, S.StockName, S.qKLSESector, S.qIntSe"& _ 
                 "ctor, P.Price, S.qAssetClass, M.PurchaseDate, M.PurchaseYTM, M.MaturityDate, S.St"& _ 

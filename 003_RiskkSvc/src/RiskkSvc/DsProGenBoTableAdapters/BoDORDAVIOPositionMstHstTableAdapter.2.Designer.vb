@@ -206,7 +206,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                 "itionMstHst.qMasterID, BoDORDAVIOPositionMstHst.qProductType, BoDORDAVIOPositionMstHst.Pu"& _ 
                 "rchaseDate, BoDORDAVIOPositionMstHst.MarketValueDate, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""& _ 
                 "                  BoDORDAVIOPositionMstHst.MaturityDate, BoDORDAVIOPositionMstHst."& _ 
-                "qFundCode, BoDORDAVIOPositionMstHst.qStockCode, BoDORDAVIOPositionMstHst.ParcelID, BoAAAP"& _ 
+                "qFundCode, BoDORDAVIOPositionMstHst.qStockCode, BoDORDAVIOPositionMstHst.ParcelID, BoDORDAVIOP"& _ 
                 "ositionMstHst.UnitFaceValue, BoDORDAVIOPositionMstHst.CostSC, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""& _ 
                 "                  BoDORDAVIOPositionMstHst.CostFC, BoDORDAVIOPositionMstHst.DevCostF"& _ 
                 "C, BoDORDAVIOPositionMstHst.Status, BoDORDAVIOPositionMstHst.BookValue, BoDORDAVIOPositionMstH"& _ 
@@ -242,7 +242,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                 "reAcq, BoDORDAVIOPositionMstHst.ExPreAcqSC, BoDORDAVIOPositionMstHst.PreAcqSC, BoDORDAVIOPosit"& _ 
                 "ionMstHst.TestValue, BoDORDAVIOPositionMstHst.vaHedgeTagKey, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""& _ 
                 "                  BoDORDAVIOPositionMstHst.iMultiEvtFlag, BoDORDAVIOPositionMstHst.f"& _ 
-                "PriceMultiple, BoDORDAVIOPositionMstHst.fRefPrice, BoDORDAVIOPositionMstHst.iDelta, BoAAAP"& _ 
+                "PriceMultiple, BoDORDAVIOPositionMstHst.fRefPrice, BoDORDAVIOPositionMstHst.iDelta, BoDORDAVIOP"& _ 
                 "ositionMstHst.ValFlag, BoDORDAVIOPositionMstHst.Duration, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""& _ 
                 "                  BoDORDAVIOPositionMstHst.MaturityProfit, BoDORDAVIOPositionMstHst."& _ 
                 "qInvType, BoDORDAVIOPositionMstHst.BCC, BoDORDAVIOPositionMstHst.CshMstAccruedValuation, B"& _ 
@@ -263,7 +263,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(24).CommandText = "SELECT        BoDORDAVIOPositionMstHst.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOPositionMst"& _ 
                 "Hst LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         aaDORDAVIOSecuritySdf AS B ON BoDORDAVIOPo"& _ 
                 "sitionMstHst.qStockCode = B.qStockCode INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       "& _ 
-                "                  aaDORDAVIOFundSdf ON BoDORDAVIOPositionMstHst.qFundCode = aaAAAF"& _ 
+                "                  aaDORDAVIOFundSdf ON BoDORDAVIOPositionMstHst.qFundCode = aaDORDAVIOF"& _ 
                 "undSdf.qFundCode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (BoDORDAVIOPositionMstHst.MaturityDate = @bizDate) A"& _ 
                 "ND (BoDORDAVIOPositionMstHst.Ratio = 9) AND (BoDORDAVIOPositionMstHst.qProductType = 'CSH'"& _ 
                 ") AND (BoDORDAVIOPositionMstHst.HistoryDate = @dtHistoryDate) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
@@ -370,7 +370,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                 " qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceVa"& _ 
                 "lue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fP"& _ 
                 "riceMultiple, fRefPrice, iDelta, ValFlag, Duration, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MaturityProf"& _ 
-                "it, qInvType, BCC, CshMstAccruedValuation, KeyInDate, KeyInBy"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoAAAP"& _ 
+                "it, qInvType, BCC, CshMstAccruedValuation, KeyInDate, KeyInBy"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOP"& _ 
                 "ositionMstHst"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (qMasterFlag = @iMasterFlag) AND (qMasterID = @sMaste"& _ 
                 "rID)"
             Me._commandCollection(33).CommandType = Global.System.Data.CommandType.Text

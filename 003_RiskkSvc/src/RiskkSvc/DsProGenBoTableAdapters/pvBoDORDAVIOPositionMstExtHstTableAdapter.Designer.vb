@@ -226,7 +226,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(0).CommandText = "SELECT        BoDORDAVIOPositionMstHst.*, BoDORDAVIOMasterExtHst.qLoanAccCode, BoDORDAVIOMaster"& _ 
                 "ExtHst.IntEarned, BoDORDAVIOMasterExtHst.IntPaid, BoDORDAVIOMasterExtHst.IntCapitalise, Bo"& _ 
                 "DORDAVIOMasterExtHst.PenaltyIntPaid, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoDORDAVIOMasterExtHst.ExpensePaid"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOPositionMstHst INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoDORDAVIOMasterExt"& _ 
-                "Hst ON BoDORDAVIOPositionMstHst.qMasterFlag = BoDORDAVIOMasterExtHst.qMasterFlag AND BoAAAP"& _ 
+                "Hst ON BoDORDAVIOPositionMstHst.qMasterFlag = BoDORDAVIOMasterExtHst.qMasterFlag AND BoDORDAVIOP"& _ 
                 "ositionMstHst.qMasterID = BoDORDAVIOMasterExtHst.qMasterID "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"AND BoDORDAVIOPositionMstHst.HistoryDate = BoDORDAVIOMasterExtHst.HistoryDate"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
@@ -234,7 +234,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(1).CommandText = "SELECT        BoDORDAVIOPositionMstHst.*, BoDORDAVIOMasterExtHst.qLoanAccCode, BoDORDAVIOMaster"& _ 
                 "ExtHst.IntEarned, BoDORDAVIOMasterExtHst.IntPaid, BoDORDAVIOMasterExtHst.IntCapitalise, Bo"& _ 
                 "DORDAVIOMasterExtHst.PenaltyIntPaid, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoDORDAVIOMasterExtHst.ExpensePaid"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOPositionMstHst INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoDORDAVIOMasterExt"& _ 
-                "Hst ON BoDORDAVIOPositionMstHst.qMasterFlag = BoDORDAVIOMasterExtHst.qMasterFlag AND BoAAAP"& _ 
+                "Hst ON BoDORDAVIOPositionMstHst.qMasterFlag = BoDORDAVIOMasterExtHst.qMasterFlag AND BoDORDAVIOP"& _ 
                 "ositionMstHst.qMasterID = BoDORDAVIOMasterExtHst.qMasterID "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"AND BoDORDAVIOPositionMstHst.HistoryDate = BoDORDAVIOMasterExtHst.HistoryDate"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE qLoanAcc"& _ 
                 "Code LIKE @LoanAccCode AND qFundCode LIKE @FundCode AND BoDORDAVIOPositionMstHst.qMas"& _ 
                 "terFlag = 1 AND qProductType = 'LON' AND Status = 'A'"
@@ -246,7 +246,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
             Me._commandCollection(2).CommandText = "SELECT        BoDORDAVIOPositionMstHst.*, BoDORDAVIOMasterExtHst.qLoanAccCode, BoDORDAVIOMaster"& _ 
                 "ExtHst.IntEarned, BoDORDAVIOMasterExtHst.IntPaid, BoDORDAVIOMasterExtHst.IntCapitalise, Bo"& _ 
                 "DORDAVIOMasterExtHst.PenaltyIntPaid, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoDORDAVIOMasterExtHst.ExpensePaid"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            BoDORDAVIOPositionMstHst INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BoDORDAVIOMasterExt"& _ 
-                "Hst ON BoDORDAVIOPositionMstHst.qMasterFlag = BoDORDAVIOMasterExtHst.qMasterFlag AND BoAAAP"& _ 
+                "Hst ON BoDORDAVIOPositionMstHst.qMasterFlag = BoDORDAVIOMasterExtHst.qMasterFlag AND BoDORDAVIOP"& _ 
                 "ositionMstHst.qMasterID = BoDORDAVIOMasterExtHst.qMasterID "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"AND BoDORDAVIOPositionMstHst.HistoryDate = BoDORDAVIOMasterExtHst.HistoryDate"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE qLoanAcc"& _ 
                 "Code LIKE @LoanAccCode AND qFundCode LIKE @FundCode AND MaturityDate = @dtMaturi"& _ 
                 "tyDate AND BoDORDAVIOPositionMstHst.qMasterFlag = 1 AND qProductType = 'LON' AND Stat"& _ 

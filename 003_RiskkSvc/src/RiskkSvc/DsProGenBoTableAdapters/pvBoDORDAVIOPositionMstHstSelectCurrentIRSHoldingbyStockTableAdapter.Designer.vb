@@ -192,7 +192,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                 "NCD, Fund.UTFlag,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Mst.PurchaseYTM, Mst.ValueYTM, Mst.PriceCurr, MstExt.Freq"& _ 
                 "uency , MstExt.DayCountBasis, MstExt.FixedRate, MstExt.SecFixedRate, Mst.fRefPri"& _ 
                 "ce, MstExt.WSPrice, MstExt.ValCode, MstExt.FloatIndex, MstExt.SecFloatIndex, Mst"& _ 
-                "Ext.SecondPrincipal, MstExt.DerType, MstExt.SwapExRate, SecSdf.StockCurrency"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM BoAAAP"& _ 
+                "Ext.SecondPrincipal, MstExt.DerType, MstExt.SwapExRate, SecSdf.StockCurrency"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM BoDORDAVIOP"& _ 
                 "ositionMstHst AS Mst INNER JOIN dbo.fn_GetFundListByCompany(@CompanyID)as Fund O"& _ 
                 "N Mst.qFundCode = Fund.qFundCode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"INNER JOIN aaDORDAVIOSecuritySdf SecSdf ON Mst.q"& _ 
                 "StockCode = SecSdf.qStockCode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"LEFT OUTER JOIN BoDORDAVIOMasterExt MstExt ON Mst.qM"& _ 
@@ -209,7 +209,7 @@ Namespace RiskkSvc.DsProGenBoTableAdapters
                 "Fund.UTFlag,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Mst.PurchaseYTM, Mst.ValueYTM, Mst.PriceCurr, MstExt.Frequency "& _ 
                 ", MstExt.DayCountBasis, MstExt.FixedRate, MstExt.SecFixedRate, Mst.fRefPrice, Ms"& _ 
                 "tExt.WSPrice, MstExt.ValCode, MstExt.FloatIndex, MstExt.SecFloatIndex,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"MstExt.Seco"& _ 
-                "ndPrincipal, MstExt.DerType, MstExt.SwapExRate, SecSdf.StockCurrency"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM BoAAAP"& _ 
+                "ndPrincipal, MstExt.DerType, MstExt.SwapExRate, SecSdf.StockCurrency"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM BoDORDAVIOP"& _ 
                 "ositionMstHst AS Mst INNER JOIN dbo.fn_GetFundListByCompany(@CompanyID) as Fund "& _ 
                 "ON Mst.qFundCode = Fund.qFundCode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"INNER JOIN aaDORDAVIOSecuritySdf SecSdf ON Mst."& _ 
                 "qStockCode = SecSdf.qStockCode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"LEFT OUTER JOIN BoDORDAVIOMasterExt MstExt ON Mst"& _ 

@@ -181,10 +181,10 @@ Namespace RiskkSvc.dsSDFCPTableAdapters
                 "                aaDORDAVIOCounterPartySdf.CPBankName, aaDORDAVIOCounterPartySdf.CPBankAcc,"& _ 
                 " aaDORDAVIOCounterPartySdf.CPBankAdd, aaDORDAVIOCounterPartySdf.Dealer, aaDORDAVIOCounterPartyS"& _ 
                 "df.CPContactPerson, aaDORDAVIOCounterPartySdf.CPAddress, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                aaDORDAVIOCounterPartySdf.qCity, aaDORDAVIOCounterPartySdf.CPPostCode, dordaVio"& _ 
-                "AACounterPartySdf.qState, aaDORDAVIOCounterPartySdf.qCountry, aaDORDAVIOCounterPartySdf.CP"& _ 
+                "                aaDORDAVIOCounterPartySdf.qCity, aaDORDAVIOCounterPartySdf.CPPostCode, aaDORDAVIO"& _ 
+                "CounterPartySdf.qState, aaDORDAVIOCounterPartySdf.qCountry, aaDORDAVIOCounterPartySdf.CP"& _ 
                 "Email, aaDORDAVIOCounterPartySdf.CPWebsite, aaDORDAVIOCounterPartySdf.CPTel, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                aaDORDAVIOCounterPartySdf.CPFax, aaDORDAVIOCounterPartySdf.BICCode, aaAAAC"& _ 
+                "                aaDORDAVIOCounterPartySdf.CPFax, aaDORDAVIOCounterPartySdf.BICCode, aaDORDAVIOC"& _ 
                 "ounterPartySdf.qRank, aaDORDAVIOCounterPartySdf.Agency, aaDORDAVIOCounterPartySdf.Communic"& _ 
                 "ationMethod, aaDORDAVIOCounterPartySdf.TradeAccount, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                aaDORDAVIOCounterPartySdf.SwiftCode, aaDORDAVIOCounterPartySdf.SwiftBankAcc"& _ 

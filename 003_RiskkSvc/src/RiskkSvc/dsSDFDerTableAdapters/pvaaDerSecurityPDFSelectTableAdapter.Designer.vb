@@ -207,8 +207,8 @@ Namespace RiskkSvc.dsSDFDerTableAdapters
                 "t, A.vaOptType_PutCall, A.vaOptType_AE, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
                 "                     A.fStrikePrice, A.vaLinkedAsset, A.fIntRate, A.dtLCD, A.dtNCD, A"& _ 
                 ".qCurrencyCode, A.DerTypeDesc, A.vaFloatIndex, A.iFrecuency, A.qFloatCurrency, A"& _ 
-                ".Basis, A.qCurrencyPair, A.iCalcMethod"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            dordaVio"& _ 
-                "AASecuritySdf AS B INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
+                ".Basis, A.qCurrencyPair, A.iCalcMethod"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            aaDORDAVIO"& _ 
+                "SecuritySdf AS B INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
                 "     v_aaDerSecPdf AS A ON A.qDerLink = B.qDerLink AND A.qStockCode <> 'N/A' AND B.qD"& _ 
                 "erLink = @DerLink"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
