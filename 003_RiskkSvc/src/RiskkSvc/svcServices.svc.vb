@@ -353,7 +353,7 @@ Public Class UtilityService
             If Directory.Exists(sUploadPath) = False Then
                 Directory.CreateDirectory(sUploadPath)
             End If
-            Dim filePath As String = Path.Combine(sUploadPath, fileInfo.FileName)
+            Dim filePath As String = Path.Combine(sUploadPath, Path.GetFileName(fileInfo.FileName))
             If File.Exists(filePath) Then
                 File.SetAttributes(filePath, FileAttributes.Normal)
                 File.Delete(filePath)
@@ -386,6 +386,10 @@ Public Class UtilityService
     Public Function DownloadFile(DownloadType As String, fileName As String) As IO.Stream Implements IUtilityService.DownloadFile
         Dim oSettingSvc As New SettingService
         Dim v_strExportPath As String = GetCompanySetting("CrystalReportPath")
+        Dim sExportRoot As String = Path.GetFullPath(v_strExportPath).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
+        If Not Path.GetFullPath(Path.Combine(v_strExportPath, fileName)).StartsWith(sExportRoot, StringComparison.OrdinalIgnoreCase) Then
+            Return Stream.Null
+        End If
         If DownloadType.Contains(".zip") Then
             If File.Exists(Path.Combine(v_strExportPath, fileName + ".zip")) Then
                 File.SetAttributes(Path.Combine(v_strExportPath, fileName + ".zip"), FileAttributes.Normal)
