@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Jobs C1-C8 and D1-D6: SOD/EOD, roll-forward, revaluation, prices, FX, indices, GST, unit pricing, umbrella funds, fees, journals, performance.</summary>
+''' <summary>SOD/EOD, roll-forward, revaluation, prices, FX, indices, GST, unit pricing, umbrella funds, fees, journals, performance.</summary>
 <Collection("Service")>
 Public Class BatchAndPricingTests
     Private ReadOnly r_Host As ServiceHostFixture
@@ -10,7 +10,6 @@ Public Class BatchAndPricingTests
         r_Host.Sql.ClearRows()
     End Sub
 
-    ' C1
     <Fact>
     Public Sub SDFSODEOD_GetMaxCycleSeq_AnswersTheLastStepOfEachCycle()
         Dim iCycle1, iCycle2 As Integer
@@ -20,7 +19,6 @@ Public Class BatchAndPricingTests
         Assert.Equal(9, iCycle2)
     End Sub
 
-    ' C2
     <Fact>
     Public Sub SDFSODEOD_CheckNAV_RunsspBoNAVCheckForTheCaller()
         Dim DT As DataTable = Nothing
@@ -29,7 +27,6 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
-    ' C3
     <Fact>
     Public Sub Processing_RollTrialBalance_RunsspRollTBOnAllFundsForTheCaller()
         ' "ALL" rolls every fund: the pattern %% in fund group 0.
@@ -37,7 +34,6 @@ Public Class BatchAndPricingTests
             "^dbo\.spRollTB @StartDate='2024-03-29 00:00:00', @FundCode='%%', @FundGrp=0,.*@UserID='tester'"))
     End Sub
 
-    ' C4
     <Fact>
     Public Sub Processing_EQTRevaluation_ValuesTheBusinessDate_WarnsOfAMissingPrice_AbortsOnAFailedOne()
         Dim sWarning As String = ""
@@ -68,7 +64,6 @@ Public Class BatchAndPricingTests
             String.Format(sDim, "2024-03-27", 0), String.Format(sDim, "2024-03-28", 0), String.Format(sDim, "2024-03-29", 0), String.Format(sDim, "2024-04-02", 1)))
     End Sub
 
-    ' C5
     <Fact>
     Public Sub SDFRateRef_GetPriceByStockCode_RunsThePriceProcedureForTheStock()
         Dim DT As DataTable = Nothing
@@ -77,7 +72,6 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
-    ' C6
     <Fact>
     Public Sub SDFRateRef_GetCurrencyRateByDateRange_ReadsTheRatesBetweenTheDates()
         Dim DT As DataTable = Nothing
@@ -94,7 +88,6 @@ Public Class BatchAndPricingTests
         Assert.Equal("", sErr)
     End Sub
 
-    ' C7
     <Fact>
     Public Sub SDFRateRef_GetIndexReturn_MonthlyReturnsFromTheBaseToTheEndDate()
         Dim DT As DataTable = Nothing
@@ -120,7 +113,6 @@ Public Class BatchAndPricingTests
             "^DELETE FROM BoDORDAVIOIndexTrn\s+WHERE .*@IndexBenchmark='BM1', @StartDate='2024-03-29 00:00:00', @EndDate='2024-03-29 00:00:00'"))
     End Sub
 
-    ' C8
     <Fact>
     Public Sub SDFRateRef_GetGSTGAFByDate_RunsspGenerateGSTGAFForTheCompany()
         Dim DT As DataTable = Nothing
@@ -129,7 +121,6 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
-    ' D1
     <Fact>
     Public Sub UnitPricing_ProcessUnitPricing_WritesTheDaysNAVAndUnitPrice_LeavesADormantFundUnpriced()
         Dim sMesg As String = "", sErr As String = ""
@@ -177,7 +168,6 @@ Public Class BatchAndPricingTests
         Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.Contains("BoAAAUPricingTrn"))
     End Sub
 
-    ' D2
     <Fact>
     Public Sub UnitPricing_GetUnitPricingTrnByDateByFund_ReadsTheFundsPricingOnTheDate()
         Dim DT As DataTable = Nothing
@@ -186,7 +176,6 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
-    ' D3
     <Fact>
     Public Sub AssetClassPricing_GetUFundList_RunsTheUmbrellaFundProcedure()
         Dim DT As DataTable = Nothing
@@ -194,7 +183,6 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
-    ' D4
     <Fact>
     Public Sub SDFAccounting_GetFeeAccrualListByFund_ReadsTheFundsFeeAccruals()
         Dim DT As DataTable = Nothing
@@ -203,7 +191,6 @@ Public Class BatchAndPricingTests
         Assert.Equal(0, DT.Rows.Count)
     End Sub
 
-    ' D5
     <Fact>
     Public Sub Accounting_GetManualJournalTrnByJournalID_ReadsTheJournal()
         Dim DT As DataTable = Nothing
@@ -227,7 +214,6 @@ Public Class BatchAndPricingTests
             "^DELETE FROM \[BoDORDAVIOManualJournalTrn\] WHERE \(\(\[GLKey\] = @Original_GLKey\) .*@Original_GLKey='GL1'"))
     End Sub
 
-    ' D6
     <Fact>
     Public Sub RadarPortFolio_PerfAttrProcess_SplitsTheDaysGainOverIndexAssetClassAndStock()
         ' One holding on 29 Mar, worth 500,000 the weekday before, gained 12,000; its benchmark KLCI (return 1%) is a main
@@ -253,7 +239,7 @@ Public Class BatchAndPricingTests
         Assert.Null(r_Host.AssertSends(r_Channel, Sub(c) c.PerfAttrProcess(#2024-01-02#, #2024-03-29#, "F1", "%%"), "^UPDATE \[BoDORDAVIOPortAttribution\] .*" & sAttr))
     End Sub
 
-    ''' <summary>C4: year length per day basis; basis 1 counts actual days to the same date a year on (Feb 28/29 to the next Feb end).</summary>
+    ''' <summary>Year length per day basis; basis 1 counts actual days to the same date a year on (Feb 28/29 to the next Feb end).</summary>
     <Fact>
     Public Sub Valuation_GetDayCount_FollowsTheBasis()
         Dim r_Val As New ClassValuation
@@ -267,7 +253,7 @@ Public Class BatchAndPricingTests
         Assert.Equal(365.0, r_Val.GetDayCount(#2024-02-29#, 1))
     End Sub
 
-    ''' <summary>C4: discount price and discount rate are inverses; NIDC is simple-interest discounting to 2 dp; premium adds the interest.</summary>
+    ''' <summary>Discount price and discount rate are inverses; NIDC is simple-interest discounting to 2 dp; premium adds the interest.</summary>
     <Fact>
     Public Sub Valuation_DiscountPricesAndRates()
         Dim r_Val As New ClassValuation
@@ -279,7 +265,7 @@ Public Class BatchAndPricingTests
         Assert.Equal(100 + 5 * 90 / 365.0, r_Val.GetPricePrm(#2024-01-01#, #2024-03-31#, 3, 0.05), 9)
     End Sub
 
-    ''' <summary>C4: the smooth-yield constant puts book value at cost on the purchase date and par at maturity;
+    ''' <summary>The smooth-yield constant puts book value at cost on the purchase date and par at maturity;
     ''' a premium holding is never carried below par.</summary>
     <Fact>
     Public Sub Valuation_SmoothYTMBookValue_RunsFromCostToPar()
@@ -293,7 +279,7 @@ Public Class BatchAndPricingTests
         Assert.Equal(0.0, r_Val.GetC_SmoothYTM(100, 95, 0, #2024-01-01#, #2025-01-01#, 0))
     End Sub
 
-    ''' <summary>C5: price files are re-delimited on commas outside quotes only; quoted commas and quotes stay.</summary>
+    ''' <summary>Price files are re-delimited on commas outside quotes only; quoted commas and quotes stay.</summary>
     <Fact>
     Public Sub ConvertExcelFileDelimiter_SplitsOnlyOutsideQuotes()
         Dim sSrc As String = IO.Path.GetTempFileName(), sDst As String = IO.Path.GetTempFileName()
@@ -308,7 +294,7 @@ Public Class BatchAndPricingTests
         End Try
     End Sub
 
-    ''' <summary>C7: the index year end follows the value date; the absolute-return divisor runs from inception to a year end,
+    ''' <summary>The index year end follows the value date; the absolute-return divisor runs from inception to a year end,
     ''' on to the next one for a short first period over one year, else across the last full year.</summary>
     <Fact>
     Public Sub Index_AbsReturnDaysAndYearEnds()
@@ -328,7 +314,7 @@ Public Class BatchAndPricingTests
         Assert.Equal(#2023-12-31#, v_Args(4))
     End Sub
 
-    ''' <summary>D3: a fund's actual cash is its NAV less its pool values, and the "Current Sector Asset" total row
+    ''' <summary>A fund's actual cash is its NAV less its pool values, and the "Current Sector Asset" total row
     ''' sums exactly those per-fund figures (NetAssetTran is target less this total).</summary>
     <Fact>
     Public Sub UmbrellaFund_GetFundActualValue_TotalsMatchFundRows()

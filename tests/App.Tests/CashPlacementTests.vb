@@ -47,7 +47,7 @@ Public Class CashPlacementTests
         Assert.Equal(1, v_iPlaced)
     End Sub
 
-    ' G1: a proposed deal uploaded from the client is inserted with each of its values in its own column.
+    ' A proposed deal uploaded from the client is inserted with each of its values in its own column.
     <Fact>
     Public Sub RadarCash_UploadProposeTrn_InsertsEachValueInItsColumn()
         Dim r_DT As New DsProCshFo.FoCshProposeTrnDataTable

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs F1-F4 (limit engine, vetoes, breach approvals, temp drafts, audit attributes) and G1-G8 (cash, FX, IRS, LNK):
+''' Limits (limit engine, vetoes, breach approvals, temp drafts, audit attributes) and cash, FX, IRS and LNK:
 ''' one call per job over the wire, then the DB-free rules they rest on.
 ''' </summary>
 <Collection("Service")>
@@ -13,7 +13,7 @@ Public Class LimitAndCashTests
         r_Host.Sql.ClearRows()
     End Sub
 
-    ' F1: with no veto rows the stock passes with an empty veto; an "equal" veto whose stock value differs
+    ' With no veto rows the stock passes with an empty veto; an "equal" veto whose stock value differs
     ' from the fund's fails it, named in the veto, while an equal one passes.
     <Fact>
     Public Sub LimitEngine_GetVetoByFundStock_PassesWithNoVeto_FailsOnAnEqualVetoTheStockMisses()
@@ -30,7 +30,7 @@ Public Class LimitAndCashTests
         Assert.Equal("Shariah", v_sVeto)
     End Sub
 
-    ' F1: a grid of cash deals is checked against the limits of each row's own close cycle, so a fund on
+    ' A grid of cash deals is checked against the limits of each row's own close cycle, so a fund on
     ' cycle 1 is checked as at that cycle's last business day whatever the first row's fund; an empty grid
     ' has no breaches.
     <Fact>
@@ -56,7 +56,6 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' F2
     <Fact>
     Public Sub LimitEngine_GetBreachAprTrnByBreachID_SelectsTheBreachAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
@@ -65,7 +64,6 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' F3
     <Fact>
     Public Sub LimitEngine_GetFoTempWorkingTrnByTempTrnID_SelectsTheDraftAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
@@ -74,7 +72,7 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' F4: generating the audit attributes runs the procedure for the process and tells the caller it succeeded.
+    ' Generating the audit attributes runs the procedure for the process and tells the caller it succeeded.
     <Fact>
     Public Sub LimitEngine_GenRadarAuditAttributes_RunsTheProcedureAndAnswersTrue()
         Dim v_bDone As Boolean = False
@@ -83,7 +81,7 @@ Public Class LimitAndCashTests
         Assert.True(v_bDone)
     End Sub
 
-    ' G1: the table and the values sent, whatever columns its conditions name.
+    ' The table and the values sent, whatever columns its conditions name.
     <Fact>
     Public Sub Cash_DownloadPlacement_SelectsTheCallersPlacementsAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
@@ -92,7 +90,6 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G2
     <Fact>
     Public Sub RadarCash_GetCashProjection_RunsspGenCashProjectionAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
@@ -101,7 +98,7 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G3: the transfer fund F2 places the stock (RP, settled at once) on the business date of the stock's own
+    ' The transfer fund F2 places the stock (RP, settled at once) on the business date of the stock's own
     ' cycle (1) at the rate fn_GetAExchgRate answers, books the interest as a two-line journal and credits the
     ' capital (face value plus interest) to F2, then draws the same from F1. A zero rate is passed: the
     ' withdrawal negates the caller's rate, and a rate below 0 is refused. Each leg runs; still the call
@@ -145,7 +142,6 @@ Public Class LimitAndCashTests
         Assert.False(v_bDone)
     End Sub
 
-    ' G4
     <Fact>
     Public Sub Cash_ListCashReservationTrn_SelectsTheFundsDayAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
@@ -154,7 +150,6 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G5
     <Fact>
     Public Sub Cash_GetCshMaturityForNorrotor_SelectsTheMaturityAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
@@ -163,7 +158,7 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G1: the fund's bank details as the client read and then edited them are written again once the stored
+    ' The fund's bank details as the client read and then edited them are written again once the stored
     ' rows are deleted, with the edited values.
     <Fact>
     Public Sub Cash_SaveFundBankDetail_WritesTheEditedRowsAgain()
@@ -183,7 +178,7 @@ Public Class LimitAndCashTests
         Assert.True(v_bDone)
     End Sub
 
-    ' G6: every row books under the one PCL group number, each under an FRX number (the stand-in keeps no
+    ' Every row books under the one PCL group number, each under an FRX number (the stand-in keeps no
     ' running number, so both draw FRX-2400041). XP books the first currency against the settle currency;
     ' XS the reverse, its net less the wholesale profit.
     <Fact>
@@ -197,7 +192,6 @@ Public Class LimitAndCashTests
             "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XS'.*@WSProfit=10, @WSSettledValue=4690, .*@UnitFaceValue=-1000, .*@CostSC=-1000, @CostFC=-4700, .*@SCNetProceed=-1000, .*@TranBuyCapital=4700, .*@ParcelID='PCL-2400007'"))
     End Sub
 
-    ' G7
     <Fact>
     Public Sub RadarPortFolio_LoadIRSHoldingbyStock_SelectsTheStocksHoldingsAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing
@@ -206,7 +200,7 @@ Public Class LimitAndCashTests
         Assert.Empty(r_DT.Rows)
     End Sub
 
-    ' G8: status codes map to instruction states; anything else, lower case included, gives "".
+    ' Status codes map to instruction states; anything else, lower case included, gives "".
     <Fact>
     Public Sub RadarDerivative_GetLNKStatusDesc_MapsEveryUploadCode()
         Dim r_Channel = r_Host.Channel(Of IRadarDerivativeService)("RadarDerivativeService")
@@ -215,7 +209,7 @@ Public Class LimitAndCashTests
         Assert.Equal(New String() {"PENDING", "IN_QUEUE", "DONE", "CANCELLED", "NOT_DONE", "OVER_NIGHT", "", ""}, v_sDescs)
     End Sub
 
-    ' G8: a new order saved with code I sets its instruction to PENDING.
+    ' A new order saved with code I sets its instruction to PENDING.
     <Fact>
     Public Sub RadarDerivative_SaveLNKFoTrn_NewOrderWithCodeI_SetsItsInstructionPending()
         r_Host.Give("FoDORDAVIOInstructionTrn", New DsProGenFo.FoDORDAVIOInstructionTrnDataTable, "qInstructionID|Status", "INS1|NEW")
@@ -228,7 +222,7 @@ Public Class LimitAndCashTests
         Assert.True(v_bSaved)
     End Sub
 
-    ' G6: ClassFX.FRXBatchUpload (no service calls it) takes Amt as the buy amount of an XP row and
+    ' ClassFX.FRXBatchUpload (no service calls it) takes Amt as the buy amount of an XP row and
     ' SettleAmt for any other code, both without their signs, and books with no group number.
     <Fact>
     Public Sub ClassFX_FRXBatchUpload_SwapsTheAmountsOfAnXSRowAndIgnoresTheirSigns()
@@ -249,7 +243,7 @@ Public Class LimitAndCashTests
             "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='FRX-2400041', @qTrnCode='XS'.*@UnitFaceValue=-1000, .*@SCNetProceed=-1000, .*@TranBuyCapital=4700, .*@ParcelID=''"))
     End Sub
 
-    ' G7: a purchase ("I...") rolls the trade into the master, then derives expenses, gross, gains and FX
+    ' A purchase ("I...") rolls the trade into the master, then derives expenses, gross, gains and FX
     ' rounding from the fees and rate.
     <Fact>
     Public Sub ClassIRS_CalcValue_PurchaseDerivesExpensesGrossGainsAndFX()
@@ -268,7 +262,7 @@ Public Class LimitAndCashTests
         Assert.Equal(-0.01D, CDec(r_Trn.TranFXGnL))        ' -1000 / 2 + 499.99
     End Sub
 
-    ' G7: an "X..." code only carries the face value; without ov_bCalcTrn only the master moves.
+    ' An "X..." code only carries the face value; without ov_bCalcTrn only the master moves.
     <Fact>
     Public Sub ClassIRS_CalcValue_XCodeCarriesFaceOnly_AndNoCalcMovesOnlyTheMaster()
         Dim r_Trn = NewTrn("XS", -300, -1000, -1000, -500)
@@ -286,7 +280,7 @@ Public Class LimitAndCashTests
         Assert.Equal(7D, CDec(r_Trn.CummFV))
     End Sub
 
-    ' G7: the zero rate is interpolated on days purchase->NCD and discounts over days valuation->NCD;
+    ' The zero rate is interpolated on days purchase->NCD and discounts over days valuation->NCD;
     ' basis 1 compounds by frequency, other bases are simple.
     <Fact>
     Public Sub ClassDerivative_GetDiscountFactor_InterpolatesAndDiscounts()
@@ -298,7 +292,7 @@ Public Class LimitAndCashTests
         Assert.Equal(0.991686, DiscountFactor("0", dtBuy, dtBuy.AddDays(30), dtNCD, 4, "offer"), 6)
     End Sub
 
-    ' G7: no discounting beyond the last tenor, before the first, or for a side that is neither BID nor OFFER.
+    ' No discounting beyond the last tenor, before the first, or for a side that is neither BID nor OFFER.
     <Fact>
     Public Sub ClassDerivative_GetDiscountFactor_IsOneOutsideTheCurveOrForAnUnknownSide()
         Dim dtBuy As Date = #1/1/2024#

@@ -2,7 +2,7 @@ Imports System.Security.Cryptography
 Imports System.Text
 Imports ValmeLor
 
-''' <summary>Jobs A1-A7, B10 and K2: sign-in and sessions, users and logs, settings and encryption, generic SQL, calendar and FX helpers, auto-wizard, notifications.</summary>
+''' <summary>Sign-in and sessions, users and logs, settings and encryption, generic SQL, calendar and FX helpers, auto-wizard, notifications.</summary>
 <Collection("Service")>
 Public Class SecurityAndSettingTests
     Private ReadOnly r_Host As ServiceHostFixture
@@ -12,7 +12,6 @@ Public Class SecurityAndSettingTests
         r_Host.Sql.ClearRows()
     End Sub
 
-    ' A1
     <Fact>
     Public Sub SecurityService_AnswersAuthenticationPeriodServerNameAndDatePattern()
         Dim r_Security = r_Host.Channel(Of ISecurityService)("SecurityService")
@@ -126,7 +125,6 @@ Public Class SecurityAndSettingTests
         End Using
     End Function
 
-    ' A2
     <Fact>
     Public Sub SettingService_Update_UserPasswordHst_InsertsTheNewPasswordOfTheUser()
         Dim r_Hst As New dsClSecurity._UserPasswordHstDataTable
@@ -135,7 +133,6 @@ Public Class SecurityAndSettingTests
                                        "^INSERT INTO \[_UserPasswordHst\] \(\[UserID\], \[Password\]\) VALUES \(@UserID, @Password\) @UserID='tester', @Password='hst-cipher'$"))
     End Sub
 
-    ' A3
     <Fact>
     Public Sub SettingService_Get_User_AuthenticationLogByU_ID_Event_Type_ReadsTheUsersEvents()
         Dim r_Log As dsClSecurity._UserAuthenticationLogDataTable = Nothing
@@ -144,7 +141,6 @@ Public Class SecurityAndSettingTests
         Assert.Empty(r_Log)
     End Sub
 
-    ' A4
     <Fact>
     Public Sub SettingService_EncryptString_DecryptString_RoundTrip()
         Dim r_Setting = r_Host.Channel(Of ISettingService)("SettingService")
@@ -169,7 +165,6 @@ Public Class SecurityAndSettingTests
         Assert.Equal("", r_Host.Call(r_Setting, Function(c) c.DecryptString("not base64!", "Fendaren")))
     End Sub
 
-    ' A5
     <Fact>
     Public Sub CommonService_ExecuteSP_CallsTheProcedureWithItsParsedParameters()
         Dim r_Result As DataSet = Nothing
@@ -207,7 +202,6 @@ Public Class SecurityAndSettingTests
                                        "_User_Role_ReportPermission_Update @qRoleID='ROLE1', @ReportType='RPT', @qRepID='R2', @IsAllowed='True'"))
     End Sub
 
-    ' A6
     <Fact>
     Public Sub UtilityService_GetBoBizDate_GetWeekDay_AnswerTheCyclesAndTheCalendarsDates()
         r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-03-05|2024-03-04|2024-03-01", "1|2024-03-06|2024-03-05|2024-03-04")
@@ -246,7 +240,6 @@ Public Class SecurityAndSettingTests
         Assert.Equal(#3/9/2024#, RiskkUtility.GetMaxDate("09-Mar-2024"))
     End Sub
 
-    ' A7
     <Fact>
     Public Sub UtilityService_CalcCcyPairExchgRate_QuotesThePairTo2Decimals_GetAmountByCcyPairExchg_ConvertsByIt()
         Dim r_Utility = r_Host.Channel(Of IUtilityService)("UtilityService")
@@ -283,7 +276,6 @@ Public Class SecurityAndSettingTests
         Assert.Equal("2.35", r_Host.Call(r_Utility, Function(c) c.CustomRound(2.341, 99, 2)))
     End Sub
 
-    ' B10
     <Fact>
     Public Sub AutoWizardService_GetAutoWizardTree_ReadsTheWholeTree()
         Dim r_Tree As dsClAutoWizard._AutoWizardTreeDataTable = Nothing
@@ -292,7 +284,6 @@ Public Class SecurityAndSettingTests
         Assert.Empty(r_Tree)
     End Sub
 
-    ' K2
     <Fact>
     Public Sub SDFSystemService_GetNotificationByU_ID_ReadsTheUsersNotifications()
         Dim r_Notes As dsSDFSystem.aaDORDAVIONotificationDataTable = Nothing

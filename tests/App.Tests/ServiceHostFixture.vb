@@ -47,8 +47,7 @@ Public Class ServiceHostFixture
             r_Binding = New CustomBinding(New Microsoft.ServiceModel.Samples.GZipMessageEncodingBindingElement(New BinaryMessageEncodingBindingElement()), New HttpTransportBindingElement() With {.MaxReceivedMessageSize = Integer.MaxValue})
         End If
         r_Binding.SendTimeout = TimeSpan.FromMinutes(5)
-        Dim r_Channel As T = New ChannelFactory(Of T)(r_Binding, New EndpointAddress(Address & "/" & v_sSvcName & ".svc")).CreateChannel()
-        Return r_Channel
+        Return New ChannelFactory(Of T)(r_Binding, New EndpointAddress(Address & "/" & v_sSvcName & ".svc")).CreateChannel()
     End Function
 
     ''' <summary>Calls v_Call on the channel with the sessionHeader of User.</summary>

@@ -20,7 +20,7 @@ Public Class StartTests
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFTranService)("SDFTranService"), Sub(c) r_DT = c.GetStrategySdf(), "^SELECT aaDORDAVIOStrategySdf\.\*\s+FROM\s+aaDORDAVIOStrategySdf$"))
         Assert.Empty(r_DT.Rows)
     End Sub
-    ' I3: the client onboarding host answers REST (JSON over HTTP), and only to the credentials
+    ' The client onboarding host answers REST (JSON over HTTP), and only to the credentials
     ' RestAuthorizationManager names: none gives 401 asking for Basic, a wrong password is refused.
     <Fact>
     Public Sub RestClientOnBoardingService_TestConnection_AnswersJsonToItsCredentialsOnly()
@@ -37,7 +37,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ' I3: a wrapped JSON body reaches SubmitNewClientOnBoard's own code: it looks up the fund the body
+    ' A wrapped JSON body reaches SubmitNewClientOnBoard's own code: it looks up the fund the body
     ' names, then the currency of its model, and answers its 400 with the message where there is none.
     <Fact>
     Public Sub RestClientOnBoardingService_SubmitNewClientOnBoard_TakesTheWrappedJsonBody()
@@ -51,7 +51,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ' I3: a wrapped JSON body of two members reaches SubmitNewTransaction's own code: it takes its two run
+    ' A wrapped JSON body of two members reaches SubmitNewTransaction's own code: it takes its two run
     ' numbers, inserts the transaction of the fund the body names and answers its ID; a transaction that is
     ' not JSON gets its 400 with the message.
     <Fact>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Static data (jobs B1-B9): funds, securities, bond reference data, counterparties, common
+''' Static data: funds, securities, bond reference data, counterparties, common
 ''' reference, chart of accounts, transaction codes, compliance limits and general static data.
 ''' Each job is reached over the wire up to its database; then what the code decides before it.
 ''' </summary>
@@ -12,7 +12,6 @@ Public Class StaticDataTests
         r_Host.Sql.ClearRows()
     End Sub
 
-    ' B1
     <Fact>
     Public Sub SDFTranService_DupFund_CopiesTheSourceFundItsLimitsAndReportAttributes_IntoANewFund()
         r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|FundPrefix|FundName|FundDesc|FundCurrency", "FUNDA|FA|Fund A|Fund A desc|MYR")
@@ -31,7 +30,6 @@ Public Class StaticDataTests
         Assert.Contains("Source Fund FUNDC Not Exist", r_Host.AssertSends(r_Tran, Sub(c) c.DupFund("FUNDC", "FUNDB", "FB", "Fund B", "")))
     End Sub
 
-    ' B2
     <Fact>
     Public Sub SDFTranService_AddGeneralSecurity_AuditsAndSavesTheRowInTheDatabase()
         Dim r_Table As New dsSDFTran.aaDORDAVIOSecuritySdfDataTable
@@ -41,14 +39,12 @@ Public Class StaticDataTests
                                        "^INSERT INTO \[aaDORDAVIOSecuritySdf\] .* @qAssetAccType='T', @qStockCode='T', "))
     End Sub
 
-    ' B3
     <Fact>
     Public Sub SDFBondService_InsertSecurityRating_InsertsTheRatingStampedWithTheCaller()
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFBondService)("SDFBondService"), Sub(c) c.InsertaaBNDSecurityRatingPDF(Today, "BND1", "RAM", 1, "AAA", Now, "someone"),
                                        "^INSERT INTO \[aaBNDSecurityRatingPDF\] .* @qStockCode='BND1', @Agency='RAM', @qRank=1, @Rating='AAA', @KeyInDate='[^']+', @KeyInBy='tester'$"))
     End Sub
 
-    ' B4
     <Fact>
     Public Sub SDFCPService_GetCustodianFee_LooksUpTheExchangeCountryThenTheSellOrBuyFee()
         r_Host.Give("aaDORDAVIOExchangeSdf", "qCountryID|qExchgCode", "MY|KLSE")
@@ -64,7 +60,6 @@ Public Class StaticDataTests
         Assert.Equal(0.0, r_Host.Call(r_CP, Function(c) c.GetCustodianFee("FUNDA", "US", "CUST1", Nothing, "BS")))
     End Sub
 
-    ' B5
     <Fact>
     Public Sub SDFCommonService_UpdateCompany_AuditsAndSavesTheRowInTheDatabase()
         Dim r_Table As New dsSDFCommon.aaDORDAVIOCompanySdfDataTable
@@ -74,7 +69,6 @@ Public Class StaticDataTests
                                        "^INSERT INTO \[aaDORDAVIOCompanySdf\] .* @qCompanyID='T', @CompanyCode='T', "))
     End Sub
 
-    ' B6
     <Fact>
     Public Sub AccountingService_AddNewGLChart_InsertsTheChartDescribedByItsGLMapping()
         r_Host.Give("BoAAAGLMapLibrarySdf", "GLMapLib|GLMapLibDesc|CashFlag|GLType", "601|Dividend income|0|PL ")
@@ -87,7 +81,6 @@ Public Class StaticDataTests
         Assert.True(v_bDone)
     End Sub
 
-    ' B7
     <Fact>
     Public Sub SDFSystemService_AddFundCharge_ChecksForAnExistingChargeThenInsertsItForTheCaller()
         r_Host.Give("BoDORDAVIOChargesChart", "qFundCode|qChargesType", "FUNDA|TRU")
@@ -105,7 +98,6 @@ Public Class StaticDataTests
         Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("INSERT INTO BoDORDAVIOChargesChart"))
     End Sub
 
-    ' B8
     <Fact>
     Public Sub SDFComplianceService_CheckDealerLimitByUser_NeedsAnActiveLimitOtherThanNAV()
         r_Host.Give("_Limit_TransactionLimitSdf", "UserID|Type|ActiveFlag", "tester|NAV|True", "tester|EQT|False", "dealer|NAV|True", "dealer|EQT|True")
@@ -117,7 +109,6 @@ Public Class StaticDataTests
         Assert.True(r_Host.Call(r_Compliance, Function(c) c.CheckDealerLimitByUser("dealer")))
     End Sub
 
-    ' B9
     <Fact>
     Public Sub SDFGeneralService_UpdatePriceChangeLimit_UpdatesTheStoredLimitForTheCaller()
         r_Host.Give("aaDORDAVIOPriceChangeLimitSdf", "LimitType|ABFCorpEvent|LimitPercentage", "PCT|BONUS|5")

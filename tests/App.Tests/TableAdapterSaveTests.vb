@@ -13,7 +13,6 @@ Public Class TableAdapterSaveTests
         r_Host.Sql.ClearRows()
     End Sub
 
-    ' K5
     <Fact>
     Public Sub SDFGeneral_UpdateFoDORDAVIOQuotationTrn_InsertsTheNewQuotationWithItsFiveColumns()
         Dim r_DT As New dsSDFGeneral.FoDORDAVIOQuotationTrnDataTable
@@ -22,7 +21,6 @@ Public Class TableAdapterSaveTests
             "^INSERT INTO \[FoDORDAVIOQuotationTrn\] \(\[qQuotationID\], \[qStockCode\], \[qProductType\], \[qCPCode\], \[TradeDate\]\) VALUES \(@qQuotationID, @qStockCode, @qProductType, @qCPCode, @TradeDate\) @qQuotationID='Q1', @qStockCode='STK1', @qProductType='EQ', @qCPCode='CP1', @TradeDate='2024-06-28 00:00:00'$"))
     End Sub
 
-    ' A2
     <Fact>
     Public Sub Setting_Update_User_RolePermission_UpdatesTheChangedPermissionKeyedOnRoleAndItem()
         Dim r_DT As New dsClSecurity._User_RolePermissionDataTable
@@ -34,7 +32,6 @@ Public Class TableAdapterSaveTests
             "^UPDATE \[_User_RolePermission\] SET \[RoleID\] = @RoleID, \[ItemID\] = @ItemID WHERE \(\[RoleID\] = @Original_RoleID\) AND \(\[ItemID\] = @Original_ItemID\) @RoleID='R1', @ItemID='frmBond', @Original_RoleID='R1', @Original_ItemID='frmStock'$"))
     End Sub
 
-    ' I5
     <Fact>
     Public Sub RadarLoan_UpdateBorrowerCode_DeletesOnlyTheRemovedBorrowerByItsCode()
         Dim r_DT As New DSProLonBo.BoLonBorrowerSdfDataTable
@@ -46,7 +43,7 @@ Public Class TableAdapterSaveTests
             "^DELETE FROM \[BoLonBorrowerSdf\] WHERE \(\[qBorrowerCode\] = @Original_qBorrowerCode\) @Original_qBorrowerCode='BRW001'$"))
     End Sub
 
-    ' I5: saving a loan's collateral replaces all of it by the rows given, those read before and kept as
+    ' Saving a loan's collateral replaces all of it by the rows given, those read before and kept as
     ' they were as well as the new one.
     <Fact>
     Public Sub RadarLoan_UpdateLonApp_ReplacesTheLoansCollateralByEveryRowGiven()
