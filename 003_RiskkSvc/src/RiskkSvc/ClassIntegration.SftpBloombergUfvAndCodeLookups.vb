@@ -91,7 +91,7 @@ Partial Public Class ClassIntegration
             If FendarenUtility.GetSetting(g_CompanyID, "SFTPEnable") = True Then
 
                 Dim PKFilePath = FendarenUtility.GetSetting(g_CompanyID, "SFTPPrivateKey")
-                Dim pk = New PrivateKeyFile(CStr(PKFilePath))
+                Dim pk = New PrivateKeyFile(PKFilePath)
                 Dim host = FendarenUtility.GetSetting(g_CompanyID, "SFTPHost")
                 Dim username = FendarenUtility.GetSetting(g_CompanyID, "SFTPUsername")
 
@@ -132,7 +132,7 @@ Partial Public Class ClassIntegration
             If FendarenUtility.GetSetting(g_CompanyID, "SFTPEnableAladdin") = True Then
 
                 Dim PKFilePath = FendarenUtility.GetSetting(g_CompanyID, "SFTPPrivateKeyAladdin")
-                Dim pk = New PrivateKeyFile(CStr(PKFilePath))
+                Dim pk = New PrivateKeyFile(PKFilePath)
                 Dim host = FendarenUtility.GetSetting(g_CompanyID, "SFTPHostAladdin")
                 Dim username = FendarenUtility.GetSetting(g_CompanyID, "SFTPUsernameAladdin")
 

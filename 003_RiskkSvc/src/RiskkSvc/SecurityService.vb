@@ -5,7 +5,7 @@ Public Class SecurityService
     Implements ISecurityService
 
     Public Function GetAuthenticationPeriod() As Integer Implements ISecurityService.GetAuthenticationPeriod
-        Return 1400
+        Return ClassSecurity.AuthenticationPeriod
     End Function
 
     Public Function GetServerTime() As Date Implements ISecurityService.GetServerTime

@@ -501,7 +501,7 @@ Public Class TransactionService
         ta.Connection = FendarenCommon.GetConnection
         Dim dTotal As Double = 0
         For Each dr As DsProGenBo.BoDORDAVIOPositionTrnRow In ta.GetDataByTrnCodeMasterID("ZM", v_sMasterID)
-            If dr.ReversalFlag = 0 Then
+            If dr.ReversalFlag = ReversalStatus.Normal Then
                 dTotal = dTotal + Math.Abs(CDbl(dr.UnitFaceValue))
             End If
         Next
