@@ -26,7 +26,7 @@ Public Class ClassAttribution
                 Dim l_dtHstDate As Date = DTPerfAttr(l_i).HistoryDate
                 ' This date starts the index-return window and also supplies the base market
                 ' value.
-                Dim l_dtFrpfDate As Date = GetWeekDay(l_dtHstDate, -1)
+                Dim l_dtLastDate As Date = GetWeekDay(l_dtHstDate, -1)
                 Dim l_sMSTRID As String = DTPerfAttr(l_i).qMasterID
                 Dim l_sStockCode As String = DTPerfAttr(l_i).qStockCode
                 Dim l_sFundCode As String = DTPerfAttr(l_i).qFundCode
@@ -35,7 +35,7 @@ Public Class ClassAttribution
                 Dim l_iSector As Integer = DTPerfAttr(l_i).qKLSESector
                 ' A base of 0 zeroes every index term, so IndexExcess and StockExcess both equal
                 ' ValGains.
-                Dim l_dBaseMV As Double = GetMstBaseMV(DTPerfAttr(l_i).qMasterFlag, DTPerfAttr(l_i).qMasterID, l_dtFrpfDate)
+                Dim l_dBaseMV As Double = GetMstBaseMV(DTPerfAttr(l_i).qMasterFlag, DTPerfAttr(l_i).qMasterID, l_dtLastDate)
                 Dim l_dIncome As Double = DTPerfAttr(l_i).TIncome
                 Dim l_dRG As Double = DTPerfAttr(l_i).TRealisedGain
                 Dim l_dRGFX As Double = DTPerfAttr(l_i).TRealisedGainFX
@@ -80,7 +80,7 @@ Public Class ClassAttribution
 
                 ' Fixed model book value. Model gains scale linearly with it.
                 Dim l_dMVStar As Double = 1000000
-                Dim l_DRCalc As DataRow = CalcIndexExcess(l_dtHstDate, l_dtFrpfDate, l_sStockCode, l_WL, l_Ast, l_WS, l_dBaseMV, l_dValGains, l_dMVStar, l_dAC)
+                Dim l_DRCalc As DataRow = CalcIndexExcess(l_dtHstDate, l_dtLastDate, l_sStockCode, l_WL, l_Ast, l_WS, l_dBaseMV, l_dValGains, l_dMVStar, l_dAC)
                 Dim TAPrfA As New dsProRskPaTableAdapters.BoDORDAVIOPortAttributionTableAdapter
                 Dim DTPrfA As New DsProRskPa.BoDORDAVIOPortAttributionDataTable
                 TAPrfA.Connection = GetConnection

@@ -781,9 +781,9 @@ Public Class ClassIRS
         Dim bUpFlagLimit As Boolean
         Dim sCurr As String
         Dim sFundCurr As String
-        Dim r_dtCov As New DsProGenBo.BoDORDAVIONavTwrrHstDataTable
-        Dim r_clsCovTableAdap As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIONavTwrrHstTableAdapter
-        r_clsCovTableAdap.Connection = FendarenCommon.GetConnection()
+        Dim DtTwrr As New DsProGenBo.BoDORDAVIONavTwrrHstDataTable
+        Dim taTwrr As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIONavTwrrHstTableAdapter
+        taTwrr.Connection = FendarenCommon.GetConnection()
 
         sCurr = FendarenUtility.GetStockCurrency(v_sStockCode) 'as settle curr
 
@@ -810,9 +810,9 @@ Public Class ClassIRS
             DR("MaxLimitAdj") = CDbl(DR.Item("MaxLimit")) / CDbl(DR.Item("ExchgRateSF"))
 
             ' NAV comes from the previous business day and is 0 when that fund has no row.
-            r_dtCov = r_clsCovTableAdap.GetDataByFundDate(DR!qFundCode.ToString, FendarenUtility.GetBoBizDate(0, -1))
+            DtTwrr = taTwrr.GetDataByFundDate(DR!qFundCode.ToString, FendarenUtility.GetBoBizDate(0, -1))
 
-            If r_dtCov.Rows.Count > 0 Then DR("NAV") = r_dtCov(0).NAV Else DR("NAV") = 0
+            If DtTwrr.Rows.Count > 0 Then DR("NAV") = DtTwrr(0).NAV Else DR("NAV") = 0
 
         Next
 

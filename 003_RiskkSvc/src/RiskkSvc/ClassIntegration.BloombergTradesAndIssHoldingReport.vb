@@ -97,7 +97,7 @@ Partial Public Class ClassIntegration
                         qFundCode = GetFundLocalCodeByExtCode(qFundCode)
                         ' First throws if the mapped fund has no row in the fund table, which
                         ' aborts the import with a generic message instead of a row-numbered one.
-                        Dim IISStockdr1stock As dsSDFTran.aaDORDAVIOFundSdfRow = CType(dtSdfTable.Select("qFundCode = '" & qFundCode & "'").First, dsSDFTran.aaDORDAVIOFundSdfRow)
+                        Dim drFund As dsSDFTran.aaDORDAVIOFundSdfRow = CType(dtSdfTable.Select("qFundCode = '" & qFundCode & "'").First, dsSDFTran.aaDORDAVIOFundSdfRow)
 
 
                         Dim dr As DsProEqtFo.FoEqtPositionTrnRow = dt.NewFoEqtPositionTrnRow
@@ -111,7 +111,7 @@ Partial Public Class ClassIntegration
                         dr.qInstructionID = "N/A"
                         ' Type "100" books as SS, and every other code books as SP.
                         dr.qTrnCode = IIf(BSTYPE = "100", "SS", "SP")
-                        dr.qManagerCode = IISStockdr1stock.qManagerCode
+                        dr.qManagerCode = drFund.qManagerCode
 
                         dr.qStockCode = qStockCode
 
@@ -119,7 +119,7 @@ Partial Public Class ClassIntegration
                         If CInt(FendarenUtility.GetSetting(g_CompanyID, "SettlementMode")) = 0 Then 'local currency
                             dr.SettCurrency = FendarenUtility.GetStockCurrency(qStockCode)
                         Else 'use fund base currency
-                            dr.SettCurrency = IISStockdr1stock.FundCurrency
+                            dr.SettCurrency = drFund.FundCurrency
                         End If
 
                         dr.OrderQty = quantity
@@ -163,7 +163,7 @@ Partial Public Class ClassIntegration
                         dr.CDOrder = 0
                         dr.GTC = 0
 
-                        dr.CustodianCode = IISStockdr1stock.qCPCode
+                        dr.CustodianCode = drFund.qCPCode
 
                         dr.qCPCode = qCPCode
                         dr.MarriedDeal = "NO"
@@ -187,7 +187,7 @@ Partial Public Class ClassIntegration
                         dr.OrderChannel = "Manual"
                         dr.qOrderBreachID = "N/A"
                         dr.qAlloBreachID = "N/A"
-                        dr.FXCurrency = IISStockdr1stock.FundCurrency
+                        dr.FXCurrency = drFund.FundCurrency
                         dr.FXRate = 1
 
                         dr.FXNetProceed = 0

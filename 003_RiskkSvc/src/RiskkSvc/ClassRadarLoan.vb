@@ -90,7 +90,7 @@ Public Class ClassRadarLoan
         Dim daMstExtHst As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtHstTableAdapter
         Dim dtMstExtHst As New DsProGenBo.BoDORDAVIOMasterExtHstDataTable
         Dim drMstExtHst As DsProGenBo.BoDORDAVIOMasterExtHstRow
-        Dim daLson As New Global.RiskkSvc.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter
+        Dim daLoan As New Global.RiskkSvc.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter
         Dim dtLoan As New DSProLonBo.pvBoLonApplicationMstSdfDataTable
         Dim daMstExt As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtTableAdapter
         Dim drLoan As DSProLonBo.pvBoLonApplicationMstSdfRow
@@ -98,13 +98,13 @@ Public Class ClassRadarLoan
 
         'SET ALL OBJECT
         daMstExtHst.Connection = FendarenCommon.GetConnection
-        daLson.Connection = FendarenCommon.GetConnection
+        daLoan.Connection = FendarenCommon.GetConnection
         daMstExt.Connection = FendarenCommon.GetConnection
 
         If v_sTrnID = "" Then v_sTrnID = FendarenUtility.RiskkRunNo(g_CompanyID, "LON")
 
         'LOAD LOAN ACC'S DETAILS
-        dtLoan = daLson.GetDataByLoanAccCode(v_sLoanAccCode)
+        dtLoan = daLoan.GetDataByLoanAccCode(v_sLoanAccCode)
         ' Exactly one account row is required. Zero rows or duplicate rows both throw.
         If dtLoan.Rows.Count = 1 Then
             drLoan = dtLoan(0)
@@ -472,7 +472,7 @@ Public Class ClassRadarLoan
         Dim dtLoanAcc As New DSProLonBo.pvBoLonApplicationMstSdfDataTable
         Dim drMstExtHst As DsProGenBo.BoDORDAVIOMasterExtHstRow
         Dim dtMstExtHst As New DsProGenBo.BoDORDAVIOMasterExtHstDataTable
-        Dim daLson As New Global.RiskkSvc.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter With {
+        Dim daLoan As New Global.RiskkSvc.DSProLonBoTableAdapters.pvBoLonApplicationMstSdfTableAdapter With {
             .Connection = FendarenCommon.GetConnection
         }
         Dim daMstExtHst As New Global.RiskkSvc.DsProGenBoTableAdapters.BoDORDAVIOMasterExtHstTableAdapter
@@ -518,7 +518,7 @@ Public Class ClassRadarLoan
                     sLoanAccCode = GetLoanAccCodeFromMasterID(dtPos(iBO).qMasterID)
 
                     'LOAD LOAN ACC'S DETAILS
-                    dtLoanAcc = daLson.GetDataByLoanAccCode(sLoanAccCode)
+                    dtLoanAcc = daLoan.GetDataByLoanAccCode(sLoanAccCode)
                     If dtLoanAcc.Rows.Count = 1 Then
                         drLoanAcc = dtLoanAcc(0)
                     Else

@@ -22,7 +22,7 @@ Partial Public Class ClassSODEOD
         Dim sRowTextData As String
         Dim FileReader As System.IO.StreamReader
         Dim bExec As Boolean = False
-        Dim ss_QzStock As String
+        Dim sStockCode As String
         Dim sBidPrice, sAskPrice, sMidPrice As String
 
         Dim taA As New dsSDFRateRef.aaDORDAVIOPriceSdfDataTable
@@ -76,7 +76,7 @@ Partial Public Class ClassSODEOD
 
                 ' Fixed columns, 1-based: code in 1-8, bid from 63, ask from 71, mid from 92, each
                 ' 7 wide. A change in the file layout needs these offsets changed.
-                ss_QzStock = Trim(Microsoft.VisualBasic.Left(sRowTextData, 8))
+                sStockCode = Trim(Microsoft.VisualBasic.Left(sRowTextData, 8))
                 sBidPrice = Mid(sRowTextData, 63, 7)
                 sAskPrice = Mid(sRowTextData, 71, 7)
                 sMidPrice = Mid(sRowTextData, 92, 7)
@@ -87,7 +87,7 @@ Partial Public Class ClassSODEOD
                 If dtPriceDate <> ov_dtReUploadPriceDate Then
                     r1 = taA.NewaaDORDAVIOPriceSdfRow
                 Else
-                    taA = ta1.GetDataByDateCodeSource(dtPriceDate, ss_QzStock, 2)
+                    taA = ta1.GetDataByDateCodeSource(dtPriceDate, sStockCode, 2)
                     If taA.Rows.Count = 0 Then
                         r1 = taA.NewaaDORDAVIOPriceSdfRow
                     Else
@@ -97,7 +97,7 @@ Partial Public Class ClassSODEOD
 
                 With r1
                     .PriceDate = dtPriceDate
-                    .qStockCode = ss_QzStock
+                    .qStockCode = sStockCode
                     .Source = 2
                     .YTM = 1
                     .Del = 0
@@ -150,7 +150,7 @@ Partial Public Class ClassSODEOD
         Dim sRowTextData As String
         Dim FileReader As System.IO.StreamReader
         Dim bExec As Boolean = False
-        Dim ss_QzStock As String
+        Dim sStockCode As String
         Dim sPrice As String
 
         Dim taA As New dsSDFRateRef.aaDORDAVIOPriceSdfDataTable
@@ -195,7 +195,7 @@ Partial Public Class ClassSODEOD
                     Continue Do
                 End If
 
-                ss_QzStock = Trim(Microsoft.VisualBasic.Left(sRowTextData, 8))
+                sStockCode = Trim(Microsoft.VisualBasic.Left(sRowTextData, 8))
                 ' Only the bid field, columns 63-69, is read.
                 sPrice = Mid(sRowTextData, 63, 7)
 
@@ -203,7 +203,7 @@ Partial Public Class ClassSODEOD
                 If dtPriceDate <> ov_dtReUploadPriceDate Then
                     r1 = taA.NewaaDORDAVIOPriceSdfRow
                 Else
-                    taA = ta1.GetDataByDateCodeSource(dtPriceDate, ss_QzStock, 9)
+                    taA = ta1.GetDataByDateCodeSource(dtPriceDate, sStockCode, 9)
                     If taA.Rows.Count = 0 Then
                         r1 = taA.NewaaDORDAVIOPriceSdfRow
                     Else
@@ -213,7 +213,7 @@ Partial Public Class ClassSODEOD
 
                 With r1
                     .PriceDate = dtPriceDate
-                    .qStockCode = ss_QzStock
+                    .qStockCode = sStockCode
                     .Source = 9
                     .YTM = 1
                     .Del = 0
@@ -251,7 +251,7 @@ Partial Public Class ClassSODEOD
         Dim i, iRecordCount As Integer
         Dim iCnt As Integer
         Dim wbSCB As New DevExpress.Spreadsheet.Workbook() 'require DocsDll
-        Dim ss_QzStock As String
+        Dim sIndexCode As String
 
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
         Dim bExec As Boolean = False
@@ -331,11 +331,11 @@ Partial Public Class ClassSODEOD
             'Insert The record
             For i = 1 To iRecordCount
                 ' Row 1 is a data row too. Column B holds the index code and column C its value.
-                ss_QzStock = wbSCB.Worksheets(0).Range("B" & i).Value.ToString
+                sIndexCode = wbSCB.Worksheets(0).Range("B" & i).Value.ToString
 
                 ' Unlike the price imports, an existing row is always looked up, so a rerun for
                 ' the same date updates rather than adds.
-                ds1 = ta1.GetDataByCommonCriteria(dtPriceDate, dtPriceDate, ss_QzStock)
+                ds1 = ta1.GetDataByCommonCriteria(dtPriceDate, dtPriceDate, sIndexCode)
 
                 If ds1.Rows.Count = 0 Then
                     r1 = ds1.NewBoDORDAVIOIndexTrnRow
@@ -345,7 +345,7 @@ Partial Public Class ClassSODEOD
 
                 With r1
                     .ValueDate = dtPriceDate
-                    .qIndexBenchmark = ss_QzStock
+                    .qIndexBenchmark = sIndexCode
                     ' Rounded to 9 places. Weight is always reset to 0.
                     .Indices = Math.Round(CDbl(wbSCB.Worksheets(0).Range("C" & i).Value.ToString), 9)
                     .Weight = 0.0
@@ -382,7 +382,7 @@ Partial Public Class ClassSODEOD
         Dim i, iRecordCount As Integer
         Dim iCnt As Integer
         Dim dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
-        Dim sPriceFile, ss_QzStock As String
+        Dim sPriceFile, sStockCode As String
         Dim bExec As Boolean = False
         Dim sAskPrice, sBidPrice, sMidPrice, dLocalIssSize As Double
         Dim bOnetime As Boolean = False
@@ -429,7 +429,7 @@ Partial Public Class ClassSODEOD
             Dim dtSysNow As Date = G_dtSysNow()
             'Insert The record
             For i = 2 To iRecordCount
-                ss_QzStock = ReadStockCode(wbSCB.Worksheets(0).Range("B" & i).Value.ToString)
+                sStockCode = ReadStockCode(wbSCB.Worksheets(0).Range("B" & i).Value.ToString)
                 ' These Double variables take cell text. A blank or non-numeric cell throws and
                 ' ends the import.
                 sMidPrice = (wbSCB.Worksheets(0).Range("C" & i).Value.ToString)
@@ -450,7 +450,7 @@ Partial Public Class ClassSODEOD
                     Else
                         ' On re-upload, an existing issue size for the code and date is
                         ' overwritten.
-                        ds4 = ta2.GetIssueSizeByStockCodeNHistDate(ss_QzStock, dtPriceDate, dtPriceDate)
+                        ds4 = ta2.GetIssueSizeByStockCodeNHistDate(sStockCode, dtPriceDate, dtPriceDate)
                         If ds4.Rows.Count = 0 Then
                             r2 = ds4.NewaaDORDAVIOIssueSizeSdfRow
                         Else
@@ -460,7 +460,7 @@ Partial Public Class ClassSODEOD
                     With r2
                         .HistoryDate = dtPriceDate
 
-                        .qStockCode = ss_QzStock
+                        .qStockCode = sStockCode
                         .IssueSize = dLocalIssSize
                         .KeyInDate = dtSysNow
                         .KeyInBy = System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -477,7 +477,7 @@ Partial Public Class ClassSODEOD
                 If dtPriceDate <> ov_dtReUploadPriceDate Then
                     r1 = ds1.NewaaDORDAVIOPriceSdfRow
                 Else
-                    ds1 = ta1.GetDataByDateCodeSource(dtPriceDate, ss_QzStock, 1)
+                    ds1 = ta1.GetDataByDateCodeSource(dtPriceDate, sStockCode, 1)
                     If ds1.Rows.Count = 0 Then
                         r1 = ds1.NewaaDORDAVIOPriceSdfRow
                     Else
@@ -486,7 +486,7 @@ Partial Public Class ClassSODEOD
                 End If
                 With r1
                     .PriceDate = dtPriceDate
-                    .qStockCode = ss_QzStock
+                    .qStockCode = sStockCode
                     .Source = 1
                     .Del = 0
                     .YTM = 1
@@ -509,7 +509,7 @@ Partial Public Class ClassSODEOD
                     If dtPriceDate <> ov_dtReUploadPriceDate Then
                         r2 = ds2.NewaaDORDAVIOPriceSdfRow
                     Else
-                        ds2 = ta1.GetDataByDateCodeSource(dtPriceDate, ss_QzStock, 2)
+                        ds2 = ta1.GetDataByDateCodeSource(dtPriceDate, sStockCode, 2)
                         If ds2.Rows.Count = 0 Then
                             r2 = ds2.NewaaDORDAVIOPriceSdfRow
                         Else
@@ -518,7 +518,7 @@ Partial Public Class ClassSODEOD
                     End If
                     With r2
                         .PriceDate = dtPriceDate
-                        .qStockCode = ss_QzStock
+                        .qStockCode = sStockCode
                         .Source = 2
                         .Del = 0
                         .YTM = 1
@@ -544,7 +544,7 @@ Partial Public Class ClassSODEOD
                     If dtPriceDate <> ov_dtReUploadPriceDate Then
                         r3 = ds3.NewaaDORDAVIOPriceSdfRow
                     Else
-                        ds3 = ta1.GetDataByDateCodeSource(dtPriceDate, ss_QzStock, 9)
+                        ds3 = ta1.GetDataByDateCodeSource(dtPriceDate, sStockCode, 9)
                         If ds3.Rows.Count = 0 Then
                             r3 = ds3.NewaaDORDAVIOPriceSdfRow
                         Else
@@ -553,7 +553,7 @@ Partial Public Class ClassSODEOD
                     End If
                     With r3
                         .PriceDate = dtPriceDate
-                        .qStockCode = ss_QzStock
+                        .qStockCode = sStockCode
                         .Source = 9
                         .Del = 0
                         .YTM = 1

@@ -28,25 +28,25 @@ Partial Public Class ClassUnitPricing
         ' This read runs before the TransactionScope below is created, so it is not part of that
         ' transaction.
         tdbCommom = tada.GetDataByDateByFund(v_dtValDate, v_sFundCode)
-        ' The eight VarL_ulman lists are parallel: entry i of each describes one journal line.
+        ' The eight VarL_ManJou lists are parallel: entry i of each describes one journal line.
         ' Every Add must happen on all eight together, or the lines shift against each other. The
         ' eight R lists follow the same rule for the reversal journal.
-        Dim VarL_ulman_GLCode As New ArrayList
-        Dim VarL_ulman_AssetLinkID As New ArrayList
-        Dim VarL_ulman_DBase As New ArrayList
-        Dim VarL_ulman_CBase As New ArrayList
-        Dim VarL_ulman_DFCYDesc As New ArrayList
-        Dim VarL_ulman_CFCYDesc As New ArrayList
-        Dim VarL_ulman_DFCY As New ArrayList
-        Dim VarL_ulman_CFCY As New ArrayList
-        Dim VarL_ulman_RCLinkID As New ArrayList
-        Dim VarL_ulman_RCGLCode As New ArrayList
-        Dim VarL_ulman_RDBase As New ArrayList
-        Dim VarL_ulman_RCBase As New ArrayList
-        Dim VarL_ulman_RDFCYDesc As New ArrayList
-        Dim VarL_ulman_RCFCYDesc As New ArrayList
-        Dim VarL_ulman_RDFCY As New ArrayList
-        Dim VarL_ulman_RCFCY As New ArrayList
+        Dim VarL_ManJou_GLCode As New ArrayList
+        Dim VarL_ManJou_AssetLinkID As New ArrayList
+        Dim VarL_ManJou_DBase As New ArrayList
+        Dim VarL_ManJou_CBase As New ArrayList
+        Dim VarL_ManJou_DFCYDesc As New ArrayList
+        Dim VarL_ManJou_CFCYDesc As New ArrayList
+        Dim VarL_ManJou_DFCY As New ArrayList
+        Dim VarL_ManJou_CFCY As New ArrayList
+        Dim VarL_ManJou_RCLinkID As New ArrayList
+        Dim VarL_ManJou_RCGLCode As New ArrayList
+        Dim VarL_ManJou_RDBase As New ArrayList
+        Dim VarL_ManJou_RCBase As New ArrayList
+        Dim VarL_ManJou_RDFCYDesc As New ArrayList
+        Dim VarL_ManJou_RCFCYDesc As New ArrayList
+        Dim VarL_ManJou_RDFCY As New ArrayList
+        Dim VarL_ManJou_RCFCY As New ArrayList
         Dim l_sTranNo As String = ""
         Dim l_sCurrencyCode As String = ""
         Dim l_sTransactionDesc As String = ""
@@ -155,30 +155,30 @@ Partial Public Class ClassUnitPricing
                             ' throw. Zero amounts produce no journal line.
                             If CDbl(l_row(l_rowSdf.UPricingColName)) <> 0 Then
                                 Call GenJouGLCode(l_rowSdf, l_row, False, l_sGLCode, l_slinkIDCode)
-                                VarL_ulman_GLCode.Add(l_sGLCode)
-                                VarL_ulman_AssetLinkID.Add(l_slinkIDCode)
-                                VarL_ulman_DBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
-                                VarL_ulman_CBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
+                                VarL_ManJou_GLCode.Add(l_sGLCode)
+                                VarL_ManJou_AssetLinkID.Add(l_slinkIDCode)
+                                VarL_ManJou_DBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
+                                VarL_ManJou_CBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
                                 l_sTransactionDesc = GenJouDesc(v_sFundCode, l_rowSdf.Description, l_row.LastValDate, v_dtValDate)
-                                VarL_ulman_DFCYDesc.Add(l_sTransactionDesc)
-                                VarL_ulman_CFCYDesc.Add(l_sTransactionDesc)
-                                VarL_ulman_DFCY.Add("000")
-                                VarL_ulman_CFCY.Add("000")
+                                VarL_ManJou_DFCYDesc.Add(l_sTransactionDesc)
+                                VarL_ManJou_CFCYDesc.Add(l_sTransactionDesc)
+                                VarL_ManJou_DFCY.Add("000")
+                                VarL_ManJou_CFCY.Add("000")
                             End If
                             ' A performance fee with a calculation method starting with "E" is
                             ' also queued into the reversal lists. These are posted as a separate
                             ' reversing journal further down.
                             If CDbl(l_row(l_rowSdf.UPricingColName)) <> 0 And l_rowSdf.UPricingColName = "PerfFee" And Left(l_row.PerfFeeCalcMethod, 1) = "E" Then
                                 Call GenJouGLCode(l_rowSdf, l_row, False, l_sGLCode, l_slinkIDCode)
-                                VarL_ulman_RCLinkID.Add(l_slinkIDCode)
-                                VarL_ulman_RCGLCode.Add(l_sGLCode)
-                                VarL_ulman_RDBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
-                                VarL_ulman_RCBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
+                                VarL_ManJou_RCLinkID.Add(l_slinkIDCode)
+                                VarL_ManJou_RCGLCode.Add(l_sGLCode)
+                                VarL_ManJou_RDBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
+                                VarL_ManJou_RCBase.Add(CDbl(l_row(l_rowSdf.UPricingColName)))
                                 l_sTransactionDesc = GenJouDesc(v_sFundCode, l_rowSdf.Description, l_row.LastValDate, v_dtValDate)
-                                VarL_ulman_RDFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
-                                VarL_ulman_RCFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
-                                VarL_ulman_RDFCY.Add("000")
-                                VarL_ulman_RCFCY.Add("000")
+                                VarL_ManJou_RDFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
+                                VarL_ManJou_RCFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
+                                VarL_ManJou_RDFCY.Add("000")
+                                VarL_ManJou_RCFCY.Add("000")
                             End If
                         End If
 
@@ -188,15 +188,15 @@ Partial Public Class ClassUnitPricing
                             If CDbl(l_row(l_rowSdf.UPricingGSTColName)) <> 0 Then
                                 '1 row of input is equal to 1 transaction of general JV
                                 Call GenJouGLCode(l_rowSdf, l_row, True, l_sGLCode, l_slinkIDCode)
-                                VarL_ulman_GLCode.Add(l_sGLCode)
-                                VarL_ulman_AssetLinkID.Add(l_slinkIDCode)
-                                VarL_ulman_DBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
-                                VarL_ulman_CBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
+                                VarL_ManJou_GLCode.Add(l_sGLCode)
+                                VarL_ManJou_AssetLinkID.Add(l_slinkIDCode)
+                                VarL_ManJou_DBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
+                                VarL_ManJou_CBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
                                 l_sTransactionDesc = GenJouDesc(v_sFundCode, l_rowSdf.Description & " GST", l_row.LastValDate, v_dtValDate)
-                                VarL_ulman_DFCYDesc.Add(l_sTransactionDesc)
-                                VarL_ulman_CFCYDesc.Add(l_sTransactionDesc)
-                                VarL_ulman_DFCY.Add("000")
-                                VarL_ulman_CFCY.Add("000")
+                                VarL_ManJou_DFCYDesc.Add(l_sTransactionDesc)
+                                VarL_ManJou_CFCYDesc.Add(l_sTransactionDesc)
+                                VarL_ManJou_DFCY.Add("000")
+                                VarL_ManJou_CFCY.Add("000")
                             End If
 
                             ' Same reversal rule for the GST part of an "E"-method performance
@@ -204,24 +204,24 @@ Partial Public Class ClassUnitPricing
                             ' flag False.
                             If CDbl(l_row(l_rowSdf.UPricingGSTColName)) <> 0 And l_rowSdf.UPricingColName = "PerfFee" And Left(l_row.PerfFeeCalcMethod, 1) = "E" Then
                                 Call GenJouGLCode(l_rowSdf, l_row, False, l_sGLCode, l_slinkIDCode)
-                                VarL_ulman_RCLinkID.Add(l_slinkIDCode)
-                                VarL_ulman_RCGLCode.Add(l_sGLCode)
-                                VarL_ulman_RDBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
-                                VarL_ulman_RCBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
+                                VarL_ManJou_RCLinkID.Add(l_slinkIDCode)
+                                VarL_ManJou_RCGLCode.Add(l_sGLCode)
+                                VarL_ManJou_RDBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
+                                VarL_ManJou_RCBase.Add(CDbl(l_row(l_rowSdf.UPricingGSTColName)))
                                 l_sTransactionDesc = GenJouDesc(v_sFundCode, l_rowSdf.Description & " GST", l_row.LastValDate, v_dtValDate)
-                                VarL_ulman_RDFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
-                                VarL_ulman_RCFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
-                                VarL_ulman_RDFCY.Add("000")
-                                VarL_ulman_RCFCY.Add("000")
+                                VarL_ManJou_RDFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
+                                VarL_ManJou_RCFCYDesc.Add("[REVERSAL]" & l_sTransactionDesc)
+                                VarL_ManJou_RDFCY.Add("000")
+                                VarL_ManJou_RCFCY.Add("000")
                             End If
                         End If
 
                     Next
 
                     ' Failure throws, which rolls back the whole close.
-                    If o_ClassAccounting.CreateManualJournal(v_sFundCode, v_dtValDate, l_sCurrencyCode, EnumJournalType.Journal_Voucher, "A", VarL_ulman_DFCYDesc _
-                     , VarL_ulman_CFCYDesc, VarL_ulman_GLCode, VarL_ulman_AssetLinkID, VarL_ulman_DBase, VarL_ulman_CBase, VarL_ulman_DFCY _
-                     , VarL_ulman_CFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
+                    If o_ClassAccounting.CreateManualJournal(v_sFundCode, v_dtValDate, l_sCurrencyCode, EnumJournalType.Journal_Voucher, "A", VarL_ManJou_DFCYDesc _
+                     , VarL_ManJou_CFCYDesc, VarL_ManJou_GLCode, VarL_ManJou_AssetLinkID, VarL_ManJou_DBase, VarL_ManJou_CBase, VarL_ManJou_DFCY _
+                     , VarL_ManJou_CFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
 
                         Throw New Exception("Unable to Create Manual Journal for " & v_sFundCode)
 
@@ -262,8 +262,8 @@ Partial Public Class ClassUnitPricing
                             ' the matching day line. The journal is dated l_dtPerformReversal, not
                             ' the valuation date.
                             If o_ClassAccounting.CreateManualJournal(v_sFundCode, l_dtPerformReversal, l_sCurrencyCode, EnumJournalType.Reversal_Of_Prev_JV, "A" _
-                                                                    , VarL_ulman_RDFCYDesc, VarL_ulman_RCFCYDesc, VarL_ulman_RCLinkID, VarL_ulman_RCGLCode, VarL_ulman_RDBase _
-                                                                             , VarL_ulman_RCBase, VarL_ulman_RDFCY, VarL_ulman_RCFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
+                                                                    , VarL_ManJou_RDFCYDesc, VarL_ManJou_RCFCYDesc, VarL_ManJou_RCLinkID, VarL_ManJou_RCGLCode, VarL_ManJou_RDBase _
+                                                                             , VarL_ManJou_RCBase, VarL_ManJou_RDFCY, VarL_ManJou_RCFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
 
                                 Throw New Exception("Unable to Create Performance Fee Reversal Manual Journal for " & v_sFundCode)
 
@@ -284,23 +284,23 @@ Partial Public Class ClassUnitPricing
                     ' fund.
                     Select Case CDbl(l_row.Distribution)
                         Case Is <> 0
-                            VarL_ulman_GLCode.Add("320102")
+                            VarL_ManJou_GLCode.Add("320102")
                             ' When the reference fund currency differs from the class currency,
                             ' the second code is 999999. The follow-up journal below then carries
                             ' 999999 against 840000 in the reference fund currency, so 999999
                             ' appears in both journals. When the currencies match, one journal
                             ' against 840000 is booked.
-                            VarL_ulman_AssetLinkID.Add(IIf(l_sCurrencyPair <> l_row.qCurrencyCode, "999999", "840000"))
-                            VarL_ulman_DBase.Add(CDbl(l_row.Distribution))
-                            VarL_ulman_CBase.Add(CDbl(l_row.Distribution))
-                            VarL_ulman_DFCY.Add("000")
-                            VarL_ulman_CFCY.Add("000")
+                            VarL_ManJou_AssetLinkID.Add(IIf(l_sCurrencyPair <> l_row.qCurrencyCode, "999999", "840000"))
+                            VarL_ManJou_DBase.Add(CDbl(l_row.Distribution))
+                            VarL_ManJou_CBase.Add(CDbl(l_row.Distribution))
+                            VarL_ManJou_DFCY.Add("000")
+                            VarL_ManJou_CFCY.Add("000")
                             l_sTransactionDesc = GenJouDesc(v_sFundCode, "Distribution", l_row.LastValDate, v_dtValDate)
-                            VarL_ulman_DFCYDesc.Add(l_sTransactionDesc)
-                            VarL_ulman_CFCYDesc.Add(l_sTransactionDesc)
-                            If o_ClassAccounting.CreateManualJournal(l_row.RefFundCode, v_dtValDate, l_row.qCurrencyCode, EnumJournalType.Journal_Voucher, "A", VarL_ulman_DFCYDesc _
-                             , VarL_ulman_CFCYDesc, VarL_ulman_GLCode, VarL_ulman_AssetLinkID, VarL_ulman_DBase, VarL_ulman_CBase, VarL_ulman_DFCY _
-                             , VarL_ulman_CFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
+                            VarL_ManJou_DFCYDesc.Add(l_sTransactionDesc)
+                            VarL_ManJou_CFCYDesc.Add(l_sTransactionDesc)
+                            If o_ClassAccounting.CreateManualJournal(l_row.RefFundCode, v_dtValDate, l_row.qCurrencyCode, EnumJournalType.Journal_Voucher, "A", VarL_ManJou_DFCYDesc _
+                             , VarL_ManJou_CFCYDesc, VarL_ManJou_GLCode, VarL_ManJou_AssetLinkID, VarL_ManJou_DBase, VarL_ManJou_CBase, VarL_ManJou_DFCY _
+                             , VarL_ManJou_CFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
 
                                 Throw New Exception("Unable to Create Manual Journal for " & l_row.RefFundCode)
                             End If
@@ -308,29 +308,29 @@ Partial Public Class ClassUnitPricing
                                 ' The lists still hold the journal just posted. They are cleared
                                 ' before the reference-currency journal is built, otherwise the
                                 ' second journal would repeat the first line.
-                                VarL_ulman_GLCode.Clear()
-                                VarL_ulman_AssetLinkID.Clear()
-                                VarL_ulman_CBase.Clear()
-                                VarL_ulman_DBase.Clear()
-                                VarL_ulman_CFCYDesc.Clear()
-                                VarL_ulman_DFCYDesc.Clear()
-                                VarL_ulman_DFCY.Clear()
-                                VarL_ulman_CFCY.Clear()
-                                VarL_ulman_GLCode.Add("999999")
-                                VarL_ulman_AssetLinkID.Add("840000")
-                                VarL_ulman_DFCY.Add("000")
-                                VarL_ulman_CFCY.Add("000")
+                                VarL_ManJou_GLCode.Clear()
+                                VarL_ManJou_AssetLinkID.Clear()
+                                VarL_ManJou_CBase.Clear()
+                                VarL_ManJou_DBase.Clear()
+                                VarL_ManJou_CFCYDesc.Clear()
+                                VarL_ManJou_DFCYDesc.Clear()
+                                VarL_ManJou_DFCY.Clear()
+                                VarL_ManJou_CFCY.Clear()
+                                VarL_ManJou_GLCode.Add("999999")
+                                VarL_ManJou_AssetLinkID.Add("840000")
+                                VarL_ManJou_DFCY.Add("000")
+                                VarL_ManJou_CFCY.Add("000")
                                 ' Example: Distribution 1000 with ExchgRate 1.25 gives 800.00 in
                                 ' the reference fund currency. Rounding is to 2 decimals, with
                                 ' halves going away from zero.
-                                VarL_ulman_DBase.Add(Math.Round(CDbl(l_row.Distribution) / l_row.ExchgRate, 2, MidpointRounding.AwayFromZero))
-                                VarL_ulman_CBase.Add(Math.Round(CDbl(l_row.Distribution) / l_row.ExchgRate, 2, MidpointRounding.AwayFromZero))
+                                VarL_ManJou_DBase.Add(Math.Round(CDbl(l_row.Distribution) / l_row.ExchgRate, 2, MidpointRounding.AwayFromZero))
+                                VarL_ManJou_CBase.Add(Math.Round(CDbl(l_row.Distribution) / l_row.ExchgRate, 2, MidpointRounding.AwayFromZero))
                                 l_sTransactionDesc = GenJouDesc(v_sFundCode, "Distribution", l_row.LastValDate, v_dtValDate)
-                                VarL_ulman_DFCYDesc.Add(l_sTransactionDesc)
-                                VarL_ulman_CFCYDesc.Add(l_sTransactionDesc)
-                                If o_ClassAccounting.CreateManualJournal(l_row.RefFundCode, v_dtValDate, l_sCurrencyPair, EnumJournalType.Journal_Voucher, "A", VarL_ulman_DFCYDesc _
-                             , VarL_ulman_CFCYDesc, VarL_ulman_GLCode, VarL_ulman_AssetLinkID, VarL_ulman_DBase, VarL_ulman_CBase, VarL_ulman_DFCY _
-                             , VarL_ulman_CFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
+                                VarL_ManJou_DFCYDesc.Add(l_sTransactionDesc)
+                                VarL_ManJou_CFCYDesc.Add(l_sTransactionDesc)
+                                If o_ClassAccounting.CreateManualJournal(l_row.RefFundCode, v_dtValDate, l_sCurrencyPair, EnumJournalType.Journal_Voucher, "A", VarL_ManJou_DFCYDesc _
+                             , VarL_ManJou_CFCYDesc, VarL_ManJou_GLCode, VarL_ManJou_AssetLinkID, VarL_ManJou_DBase, VarL_ManJou_CBase, VarL_ManJou_DFCY _
+                             , VarL_ManJou_CFCY, l_sTranNo, False, Nothing, Nothing, True, "") = False Then
                                     Throw New Exception("Unable to Create Manual Journal for " & l_row.RefFundCode)
                                 End If
                             End If
