@@ -19,7 +19,7 @@ Partial Public Class ClassCash
         ' description.
         dt = taManualJournal.GetDataByGLKey(v_sqEventID)
         If dt.Rows.Count > 0 Then
-            Dim v_sqpackage As Object = GetFundCycle(dt(0).qFundCode)
+            Dim iFundCycle As Object = GetFundCycle(dt(0).qFundCode)
             ' One voucher number is shared by both rows so they post as a single journal voucher.
             Dim sRunNoJV As String = RiskkRunNo(g_CompanyID, "JV")
             Dim v_qFundPrefix As String = GetDesc("FundPrefix", "aaDORDAVIOFundSdf", "qFundCode", dt(0).qFundCode, "")

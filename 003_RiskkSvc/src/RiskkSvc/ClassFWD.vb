@@ -582,17 +582,17 @@ Public Class ClassFWD
     Public Function SaveFOFWDTrn(ByVal v_DT As DataTable, ByVal v_bAllocate As Boolean, Optional ByVal v_bRollOver As Boolean = False) As Boolean
         Dim bReturn As Boolean = False
 
-        Dim Cross As String = "", HsCurr As String, Fx As String, HsSide As Integer, SttlCcy As String, Et As String = "O", Ms As String
+        Dim Cross As String = "", HsCurr As String, Fx As String, HsSide As Integer, CPCode As String, Et As String = "O", Ms As String
         ' The upload marker is "O" normally and "F" when allocating.
         If v_bAllocate = True Then Et = "F"
-        Dim itini As Integer = BooleanType.IsFalse
+        Dim iCycle As Integer = BooleanType.IsFalse
 
         If RiskkUtility.GetSetting(g_CompanyID, "Cycle2nd") = True Then
-            itini = BooleanType.IsTrue
+            iCycle = BooleanType.IsTrue
         End If
         Dim SF() As String, SttlCcy2nd As String = "", GroupID As String = "", MsDate As DateTime, ValCode As String
         'Get existing Data ID in FoCurOrderTrn 
-        Dim CurOrderID As String = "", qp As String = "", Remarks As String = "", MstID As String = ""
+        Dim CurOrderID As String = "", StockCode As String = "", Remarks As String = "", MstID As String = ""
         Dim DTFoCurOrdTrn As New DsProDevFo.FoCurOrderTrnDataTable, TadFoCurOrdTrn As New DsProDevFoTableAdapters.FoCurOrderTrnTableAdapter, r_DRFoCurOrderTrn As DsProDevFo.FoCurOrderTrnRow
         TadFoCurOrdTrn.Connection = RiskkCommon.GetConnection()
 
@@ -603,7 +603,7 @@ Public Class ClassFWD
                     ' Resetting GroupID here gives each input row one group ID. UpdateFoFWDTrn
                     ' fills it on the first leg, and the cross leg reuses it.
                     GroupID = ""
-                    SttlCcy = ""
+                    CPCode = ""
                     HsCurr = ""
                     SttlCcy2nd = ""
                     Fx = ""
@@ -624,9 +624,8 @@ Public Class ClassFWD
                         HsCurr = v_DT(i)("HedgeCurrency")
                         Fx = v_DT(i)("qCurrencyPair")
                         SF = Fx.Split("/")
-                        ' SttlCcy holds the qCPCode value, and it ends up as the last part of the
-                        ' stock code.
-                        SttlCcy = v_DT(i)("qCPCode")
+                        ' The qCPCode value ends up as the last part of the stock code.
+                        CPCode = v_DT(i)("qCPCode")
 
                         ' HsSide is 1 when the hedge currency is the first currency of the pair,
                         ' and -1 otherwise. For "DORDAVIO/BBB" hedged in DORDAVIO, the side is 1 and the
@@ -641,23 +640,23 @@ Public Class ClassFWD
 
                         ' The stock code is "DCF*", then hedge currency, other currency and
                         ' qCPCode, each joined by "*".
-                        qp = "DCF" + "*" + HsCurr + "*" + SttlCcy2nd + "*" + SttlCcy
+                        StockCode = "DCF" + "*" + HsCurr + "*" + SttlCcy2nd + "*" + CPCode
                     Else
                         HsCurr = v_DT(i)("HedgeCurrency")
                         Fx = v_DT(i)("qCurrencyPair")
                         SttlCcy2nd = v_DT(i)("SettleCurrency")
-                        SttlCcy = v_DT(i)("qCPCode")
-                        qp = v_DT(i)("qStockCode")
+                        CPCode = v_DT(i)("qCPCode")
+                        StockCode = v_DT(i)("qStockCode")
                     End If
 
 
                     ' A missing forward security is created inside the same transaction, so a
                     ' later failure also undoes the creation.
-                    If CheckSecExist(qp) = False Then
-                        If AutoCreateSecurity(qp, qp, "Currency Forward " + HsCurr + SttlCcy2nd + " With Bank " + SttlCcy, "FWD", "DEV", SttlCcy, SttlCcy2nd, "310", "DEV", "DCF",
-                                              itini, True, SttlCcy2nd, HsCurr, HsSide, Fx, 0, -1) Then
+                    If CheckSecExist(StockCode) = False Then
+                        If AutoCreateSecurity(StockCode, StockCode, "Currency Forward " + HsCurr + SttlCcy2nd + " With Bank " + CPCode, "FWD", "DEV", CPCode, SttlCcy2nd, "310", "DEV", "DCF",
+                                              iCycle, True, SttlCcy2nd, HsCurr, HsSide, Fx, 0, -1) Then
                         Else
-                            Throw New Exception("Fail to create currency forward security - " & qp)
+                            Throw New Exception("Fail to create currency forward security - " & StockCode)
                         End If
                     End If
 
@@ -688,7 +687,7 @@ Public Class ClassFWD
                     End If
 
                     UpdateFoFWDTrn(r_DRFoCurOrderTrn, v_DT(i)("qFundCode"), "WO", v_DT(i)("TradeDate"), v_DT(i)("MaturityDate"), MsDate, v_DT(i)("qCurrencyPair"),
-                                       v_DT(i)("OrderAmt"), HsCurr, SttlCcy2nd, v_DT(i)("FwdRefPrice"), SttlCcy, qp, Et, Cross, v_bRollOver, Remarks, MstID, v_DT(i)("ValCode"),
+                                       v_DT(i)("OrderAmt"), HsCurr, SttlCcy2nd, v_DT(i)("FwdRefPrice"), CPCode, StockCode, Et, Cross, v_bRollOver, Remarks, MstID, v_DT(i)("ValCode"),
                                        v_DT(i)("ReferenceNo"), GroupID, CurOrderID, v_DT(i)("CloseRefPrice"))
 
                     ' Add the row only when it is not already in the table. A found rollover row
@@ -704,7 +703,7 @@ Public Class ClassFWD
                             HsCurr = SttlCcy2nd
                             Fx = v_DT(i)("CrossCurrencyPair")
                             SF = Fx.Split("/")
-                            SttlCcy = v_DT(i)("qCPCode")
+                            CPCode = v_DT(i)("qCPCode")
 
                             If HsCurr = SF(0) Then
                                 HsSide = 1
@@ -714,14 +713,14 @@ Public Class ClassFWD
                                 SttlCcy2nd = SF(0)
                             End If
 
-                            qp = "DCF" + "*" + HsCurr + "*" + SttlCcy2nd + "*" + SttlCcy
+                            StockCode = "DCF" + "*" + HsCurr + "*" + SttlCcy2nd + "*" + CPCode
 
-                            If CheckSecExist(qp) = False Then
-                                If AutoCreateSecurity(qp, qp, "Currency Forward " + HsCurr + SttlCcy2nd + " With Bank " + SttlCcy,
-                                                       "FWD", "DEV", SttlCcy, SttlCcy2nd, "310", "DEV", "DCF",
-                                                      itini, True, SttlCcy2nd, HsCurr, HsSide, Fx, 0, -1) Then
+                            If CheckSecExist(StockCode) = False Then
+                                If AutoCreateSecurity(StockCode, StockCode, "Currency Forward " + HsCurr + SttlCcy2nd + " With Bank " + CPCode,
+                                                       "FWD", "DEV", CPCode, SttlCcy2nd, "310", "DEV", "DCF",
+                                                      iCycle, True, SttlCcy2nd, HsCurr, HsSide, Fx, 0, -1) Then
                                 Else
-                                    Throw New Exception("Fail to create currency forward security - " & qp)
+                                    Throw New Exception("Fail to create currency forward security - " & StockCode)
                                 End If
                             End If
 
@@ -731,7 +730,7 @@ Public Class ClassFWD
                             CurOrderID = ""
                             MstID = ""
                             UpdateFoFWDTrn(r_DRFoCurOrderTrn, v_DT(i)("qFundCode"), "WO", v_DT(i)("TradeDate"), v_DT(i)("MaturityDate"), v_DT(i)("MaturityDate"), v_DT(i)("CrossCurrencyPair"),
-                                               -CDec(v_DT(i)("OrderAmt")), HsCurr, SttlCcy2nd, v_DT(i)("CrossFwdRefPrice"), SttlCcy, qp, Et, Cross, v_bRollOver, "", MstID, v_DT(i)("ValCode"), v_DT(i)("ReferenceNo"), GroupID, CurOrderID, v_DT(i)("CloseRefPrice"))
+                                               -CDec(v_DT(i)("OrderAmt")), HsCurr, SttlCcy2nd, v_DT(i)("CrossFwdRefPrice"), CPCode, StockCode, Et, Cross, v_bRollOver, "", MstID, v_DT(i)("ValCode"), v_DT(i)("ReferenceNo"), GroupID, CurOrderID, v_DT(i)("CloseRefPrice"))
                             DTFoCurOrdTrn.AddFoCurOrderTrnRow(r_DRFoCurOrderTrn)
                         End If
                     End If

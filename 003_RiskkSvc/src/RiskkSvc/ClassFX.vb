@@ -203,7 +203,7 @@ Partial Public Class ClassFX
             v_sTrnID = RiskkRunNo(g_CompanyID, "FRX")
         End If
 
-        Dim sFI As String
+        Dim sRoundCurrCode As String
         Dim iCost As Double
         Dim dbCashProceed As Double
         Dim dbNetProceed As Double
@@ -253,20 +253,19 @@ Partial Public Class ClassFX
         ' example, buy 1000 in the settle currency, sell 1100, profit 5: cost -1100, cash 1000,
         ' net 995. Otherwise cost is +buy, cash is -sell and net is -sell + profit.
         If v_sBuyCurrCode = v_sSettleCurr Then
-            ' sFI here holds the non-settle currency code, not the counterparty; v_sFI keeps the
-            ' counterparty.
-            sFI = v_sSellCurrCode
+            ' sRoundCurrCode is the non-settle currency code; v_sFI keeps the counterparty.
+            sRoundCurrCode = v_sSellCurrCode
             iCost = -v_dSellRetailAmount
             dbCashProceed = v_dBuyRetailAmount
             dbNetProceed = v_dBuyRetailAmount - v_dWSProfit
-            Else : sFI = v_sBuyCurrCode
+            Else : sRoundCurrCode = v_sBuyCurrCode
             iCost = v_dBuyRetailAmount
             dbCashProceed = -v_dSellRetailAmount
             dbNetProceed = -v_dSellRetailAmount + v_dWSProfit
         End If
 
         UpdateFRXTrn(drTran, v_sTrnID, v_sParcelID, v_sTrnCode, v_sFundCode,
-                                            v_dtTradeDate, v_dtSettleDate, sFI, v_sSettleCurr, v_sFI, sBankCode, iCost, dbCashProceed, dbNetProceed, v_dWSExchangeRate,
+                                            v_dtTradeDate, v_dtSettleDate, sRoundCurrCode, v_sSettleCurr, v_sFI, sBankCode, iCost, dbCashProceed, dbNetProceed, v_dWSExchangeRate,
                                             v_dRetailExchangeRate, v_sRemarks, v_sStockCode, v_dWSProfit, v_sCurrencyPair, v_iUPSwitch, v_qMasterID)
 
 

@@ -167,8 +167,8 @@ Partial Public Class ClassIntegration
                         ' reference is "EXTERNAL".
                         For icount2 As Integer = 0 To dtField.Rows.Count - 1
                            If dtField(icount2)("ExtendedFields_Id") = dsBBAIM(icount).TradeFeed_ID Then
-                              Dim sCaprt As String = dtField(icount2)("calcrt").ToString
-                              If sCaprt = "TX659" Then
+                              Dim sCalcRt As String = dtField(icount2)("calcrt").ToString
+                              If sCalcRt = "TX659" Then
                                  sOrderParentID = dtField(icount2)("Field_Text").ToString.Trim
                               End If
                            End If

@@ -471,67 +471,67 @@ Partial Public Class ClassSODEOD
     ''' ImportPriceTxtBulk, so these files must share that layout.
     ''' </summary>
     Public Function ImportPriceTxtBulkCYDATRA(ByVal v_iCycle As Integer, ByVal v_sLocaNFile As String,
-                                  ByRef r_sMesg As String, ByRef r_sErrMesg As String, Optional ByVal ov_dtReUploadPriceDate_ As Date = Nothing, Optional ByVal ov_sChoice As String = "") As Boolean
+                                  ByRef r_sMesg As String, ByRef r_sErrMesg As String, Optional ByVal ov_dtReUploadPriceDate As Date = Nothing, Optional ByVal ov_sChoice As String = "") As Boolean
         Dim v_iUserResponseCYDATRA As Object
-        Dim o_dtPriceDate_ As Date = GetBoBizDate(v_iCycle, 0)
-        Dim v_sFile_ As String
-        Dim v_bResult_ As Boolean = False
+        Dim o_dtPriceDate As Date = GetBoBizDate(v_iCycle, 0)
+        Dim v_sFile As String
+        Dim v_bResult As Boolean = False
 
-        If ov_dtReUploadPriceDate_ <> Nothing And ov_dtReUploadPriceDate_ <> CDate("1-Jan-1900") Then
-            o_dtPriceDate_ = ov_dtReUploadPriceDate_
+        If ov_dtReUploadPriceDate <> Nothing And ov_dtReUploadPriceDate <> CDate("1-Jan-1900") Then
+            o_dtPriceDate = ov_dtReUploadPriceDate
         End If
 
         If Right(v_sLocaNFile, 4) = ".asc" Then
-            v_sFile_ = v_sLocaNFile
+            v_sFile = v_sLocaNFile
         Else
             ' The file name is Price plus day, month and two-digit year, an order that differs
             ' from the hg and ta files.
-            v_sFile_ = v_sLocaNFile & "\Price" & Format(o_dtPriceDate_, "ddMMyy") & ".asc"
+            v_sFile = v_sLocaNFile & "\Price" & Format(o_dtPriceDate, "ddMMyy") & ".asc"
         End If
 
-        If Not File.Exists(v_sFile_) Then
-            r_sMesg = "Eqt Price File does not exist. " & v_sFile_
-            Return v_bResult_
+        If Not File.Exists(v_sFile) Then
+            r_sMesg = "Eqt Price File does not exist. " & v_sFile
+            Return v_bResult
         End If
 
         Try
             Dim FW = ConfigurationManager.AppSettings("FileSpec-BULKKLSEHL")
 
             ' Read source file and write rows into dataTable.
-            Dim o_dtTemp__ As DataTable
-            o_dtTemp__ = CreateEmptyDataTableByTableName("BoDORDAVIOTempPriceBursaHL")
-            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(v_sFile_)
+            Dim o_dtTemp As DataTable
+            o_dtTemp = CreateEmptyDataTableByTableName("BoDORDAVIOTempPriceBursaHL")
+            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(v_sFile)
                 MyReader.TextFieldType = FileIO.FieldType.FixedWidth
                 MyReader.SetFieldWidths(Array.ConvertAll(FW.Split(CChar(",")), Function(str) Integer.Parse(str)))
 
-                Dim arrCurrentRow_ As String()
+                Dim arrCurrentRow As String()
 
                 While Not MyReader.EndOfData
-                    arrCurrentRow_ = MyReader.ReadFields
+                    arrCurrentRow = MyReader.ReadFields
 
-                    Dim dr_ As DataRow = o_dtTemp__.NewRow
-                    For i As Integer = 0 To arrCurrentRow_.Length - 1
+                    Dim dr As DataRow = o_dtTemp.NewRow
+                    For i As Integer = 0 To arrCurrentRow.Length - 1
 
-                        dr_.Item(i) = arrCurrentRow_(i)
+                        dr.Item(i) = arrCurrentRow(i)
                     Next
-                    o_dtTemp__.Rows.Add(dr_)
+                    o_dtTemp.Rows.Add(dr)
                 End While
             End Using
             ' Bulk copy records from dataTable to database table
-            BcpIntoDBTable(o_dtTemp__, "BoDORDAVIOTempPriceBursaHL", True, False)
-            Dim daTrade_ As New dsSDFSODEODTableAdapters.sp_BulkInsertHLEquitiesPriceTableAdapter
-            daTrade_.Connection = GetConnection()
-            daTrade_.CommandTimeout = 5 * 60
+            BcpIntoDBTable(o_dtTemp, "BoDORDAVIOTempPriceBursaHL", True, False)
+            Dim daTrade As New dsSDFSODEODTableAdapters.sp_BulkInsertHLEquitiesPriceTableAdapter
+            daTrade.Connection = GetConnection()
+            daTrade.CommandTimeout = 5 * 60
 
-            daTrade_.GetDataPriceBursaHL(o_dtPriceDate_, v_sFile_, v_iUserResponseCYDATRA, ServiceSecurityContext.Current.PrimaryIdentity.Name, ov_sChoice)
-            r_sMesg = v_sFile_ & " Uploaded"
-            v_bResult_ = True
+            daTrade.GetDataPriceBursaHL(o_dtPriceDate, v_sFile, v_iUserResponseCYDATRA, ServiceSecurityContext.Current.PrimaryIdentity.Name, ov_sChoice)
+            r_sMesg = v_sFile & " Uploaded"
+            v_bResult = True
 
         Catch ex As Exception
             r_sErrMesg = ex.Message
-            r_sMesg = "Error : " & v_sFile_ & " The error is normally due to the data in the file. Please check on the data of the file or redownload the file and try again."
+            r_sMesg = "Error : " & v_sFile & " The error is normally due to the data in the file. Please check on the data of the file or redownload the file and try again."
         End Try
-        Return v_bResult_
+        Return v_bResult
 
     End Function
 

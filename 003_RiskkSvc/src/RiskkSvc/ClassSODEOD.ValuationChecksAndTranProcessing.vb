@@ -127,9 +127,9 @@ Partial Public Class ClassSODEOD
             Case "DORDAVIO"
                 ' The DORDAVIO conversion on the equity adapter runs before DORDAVIOTrnProcess for the same
                 ' cycle.
-                Dim FoEqtPosCryAT As New DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
-                FoEqtPosCryAT.Connection = GetConnection()
-                FoEqtPosCryAT.FoEqtToFoDORDAVIOTransactionTrn(v_iCycle)
+                Dim DsEqtTA As New DsProEqtFoTableAdapters.FoEqtPositionTrnTableAdapter
+                DsEqtTA.Connection = GetConnection()
+                DsEqtTA.FoEqtToFoDORDAVIOTransactionTrn(v_iCycle)
                 DORDAVIOTrnProcess(v_iCycle, r_iPend, r_iDone, r_iFailed, r_sMsg)
         End Select
 

@@ -384,13 +384,13 @@ Partial Public Class ClassSODEOD
     ''' ahead, and 3 if it matches.
     ''' </summary>
     Public Function ChkUpdCycleSeq(ByVal v_iCycle As Integer, ByVal v_sScriptID As String, ByVal v_bUpd As Boolean, ByRef r_sMesg As String, Optional ByVal opt_bReval As Boolean = False) As Integer
-        Dim iRnt, iChkSeq, iCurSeq As Integer
+        Dim iRtn, iChkSeq, iCurSeq As Integer
 
         Dim taCycle As New dsClSettingTableAdapters._aaDORDAVIOCycleSdfTableAdapter
         taCycle.Connection = RiskkCommon.GetConnection
         Dim tbCycle As New dsClSetting._aaDORDAVIOCycleSdfDataTable
 
-        iRnt = 0
+        iRtn = 0
 
         GetSODEODCycle(v_sScriptID, v_iCycle, iChkSeq, r_sMesg)
         tbCycle = taCycle.GetDataByqCycle(v_iCycle)
@@ -412,20 +412,20 @@ Partial Public Class ClassSODEOD
                 ' above is replaced.
                 iCurSeq = GetCurSeq(v_iCycle)
                 If iChkSeq < iCurSeq Then
-                    iRnt = 1
+                    iRtn = 1
                     r_sMesg = "100% Completed"
                     r_sMesg = ""
-                    Return iRnt
+                    Return iRtn
                 ElseIf iChkSeq > iCurSeq Then
-                    iRnt = 2
+                    iRtn = 2
                     r_sMesg = "Sequence Jump Queue, Current Is " & iCurSeq
 
-                    Return iRnt
+                    Return iRtn
                 End If
             End If
-            iRnt = 3
+            iRtn = 3
         End If
-        Return iRnt
+        Return iRtn
     End Function
 #End Region
 End Class

@@ -408,15 +408,15 @@ Partial Public Class ClassUnitPricing
     ''' </summary>
     Public Function GetUnitCreationMultipler(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_iPricingMode As Integer, ByVal v_iPricingType As Integer) As Double
 
-        Dim dMTripDet = 0.0#
+        Dim dMultiplier = 0.0#
         Dim AdptBoAAAUPricingTrn As New DsProGenUpTableAdapters.BoAAAUPricingTrnTableAdapter()
         Dim DTBoAAAUPricingTrn As DsProGenUp.BoAAAUPricingTrnDataTable
         Dim dPrice As Double = 0.0#
         AdptBoAAAUPricingTrn.Connection = RiskkCommon.GetConnection()
         DTBoAAAUPricingTrn = AdptBoAAAUPricingTrn.GetDataByDateByFund(v_dtValDate, v_sFundCode)
         If DTBoAAAUPricingTrn.Rows.Count = 0 Then
-            dMTripDet = 0.0#
-            Return dMTripDet
+            dMultiplier = 0.0#
+            Return dMultiplier
         End If
         ' Mode 0 prices from the row on the valuation date. Any other mode prices from the row
         ' dated at that row's LastValDate. For example, with a valuation row whose LastValDate is
@@ -432,8 +432,8 @@ Partial Public Class ClassUnitPricing
         Else
             Dim DrUP2Row As DsProGenUp.BoAAAUPricingTrnDataTable = AdptBoAAAUPricingTrn.GetDataByDateByFund(DTBoAAAUPricingTrn(0).LastValDate, v_sFundCode)
             If DrUP2Row.Rows.Count = 0 Then
-                dMTripDet = 0.0#
-                Return dMTripDet
+                dMultiplier = 0.0#
+                Return dMultiplier
             End If
             If v_iPricingType = 0 Then
                 dPrice = DrUP2Row(0).BuyPrice
@@ -443,8 +443,8 @@ Partial Public Class ClassUnitPricing
 
 
         End If
-        dMTripDet = dPrice
-        Return dMTripDet
+        dMultiplier = dPrice
+        Return dMultiplier
     End Function
 
 

@@ -517,15 +517,15 @@ Public Class RadarStockService
     Public Function GetPriceClosed(v_sStockCode As String) As Double Implements IRadarStockService.GetPriceClosed
         Dim daDORDAVIOPriceSdf As New dsSDFRateRefTableAdapters.aaDORDAVIOPriceSdfTableAdapter
         Dim dtDORDAVIOPriceSdf As New dsSDFRateRef.aaDORDAVIOPriceSdfDataTable
-        Dim dZ As Double
+        Dim dPrice As Double
         daDORDAVIOPriceSdf.Connection = RiskkCommon.GetConnection()
         dtDORDAVIOPriceSdf = daDORDAVIOPriceSdf.GetDataByDateCodeSource(RiskkUtility.GetBoBizDate(RiskkUtility.GetDesc("StockCycle", "aaDORDAVIOSecuritySdf", "qStockCode", v_sStockCode, ""), -1), v_sStockCode, 1)
         If dtDORDAVIOPriceSdf.Rows.Count > 0 Then
-            dZ = dtDORDAVIOPriceSdf(0).Price
+            dPrice = dtDORDAVIOPriceSdf(0).Price
         Else
-            dZ = 0
+            dPrice = 0
         End If
-        Return dZ
+        Return dPrice
     End Function
 
     Public Function GetERate(ByVal v_sStockCode As String, ByVal v_TranMode As String, ByVal v_sFundCode As String) As Double Implements IRadarStockService.GetERate

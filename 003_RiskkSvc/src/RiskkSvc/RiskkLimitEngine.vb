@@ -692,7 +692,7 @@ MoreLessChecking:
                     End If
                 End If
 
-                Dim dcGTSettleTime As Double = 0 'OrderPrice 
+                Dim dTranPrice As Double = 0 'OrderPrice 
                 ' Maturity comes from the parameter stock for every row. It only affects the
                 ' rating-group doubling below.
                 Dim dtMaturity As Date = GetDesc("EffectiveMaturity", "aaBndSecurityPdf", "qBndLink", v_strStockCode)
@@ -706,12 +706,12 @@ MoreLessChecking:
                     staLimit.Connection = RiskkCommon.GetConnection
 
                     If v_DT.Columns.Contains("OrderPrice") Then
-                        dcGTSettleTime = v_DT(i).Item("OrderPrice")
+                        dTranPrice = v_DT(i).Item("OrderPrice")
                     End If
 
                     ' The caller name is passed in both the temp-transaction slot and the user
                     ' slot, with cash flag 1.
-                    dtLimit = staLimit.GetData(GetBoBizDate(iCloseCycle, -1), v_DT(i)("qFundCode").ToString, v_strStockCode, v_strTranMode, v_strOrderAllo, iSettleLeg, g_CompanyID, ServiceSecurityContext.Current.PrimaryIdentity.Name, ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, 1, dcGTSettleTime) 'GTSettlement'
+                    dtLimit = staLimit.GetData(GetBoBizDate(iCloseCycle, -1), v_DT(i)("qFundCode").ToString, v_strStockCode, v_strTranMode, v_strOrderAllo, iSettleLeg, g_CompanyID, ServiceSecurityContext.Current.PrimaryIdentity.Name, ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, 1, dTranPrice) 'GTSettlement'
 
                     For j As Integer = 0 To dtLimit.Rows.Count - 1
                         ' Rating-group limits are doubled for maturities under 366 days, with no
@@ -748,10 +748,10 @@ MoreLessChecking:
                         staLimit.Connection = RiskkCommon.GetConnection
 
                         If v_DT.Columns.Contains("OrderPrice") Then
-                            dcGTSettleTime = v_DT(i).Item("OrderPrice")
+                            dTranPrice = v_DT(i).Item("OrderPrice")
                         End If
 
-                        dtLimit = staLimit.GetData(GetBoBizDate(iCloseCycle, -1), v_DT(i)("qFundCode").ToString, v_strStockCode, v_strTranMode, v_strOrderAllo, iSettleLeg, g_CompanyID, ServiceSecurityContext.Current.PrimaryIdentity.Name, ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, 1, dcGTSettleTime) 'GTSettlement'
+                        dtLimit = staLimit.GetData(GetBoBizDate(iCloseCycle, -1), v_DT(i)("qFundCode").ToString, v_strStockCode, v_strTranMode, v_strOrderAllo, iSettleLeg, g_CompanyID, ServiceSecurityContext.Current.PrimaryIdentity.Name, ServiceSecurityContext.Current.PrimaryIdentity.Name, 1, 1, dTranPrice) 'GTSettlement'
 
                         For j As Integer = 0 To dtLimit.Rows.Count - 1
                             If dtLimit(j).LimitType = "RateGPAA" Or dtLimit(j).LimitType = "RateGPA" Or dtLimit(j).LimitType = "RateGPBBB" Then

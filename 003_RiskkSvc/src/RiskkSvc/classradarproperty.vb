@@ -93,8 +93,8 @@ Public Class ClassRadarProperty
         Dim txnOption As New System.Transactions.TransactionOptions
         txnOption.IsolationLevel = System.Transactions.IsolationLevel.Serializable
 
-        Dim travoodoo As DsProGenBo.BoDORDAVIOPositionTrnDataTable
-        travoodoo = New DsProGenBo.BoDORDAVIOPositionTrnDataTable
+        Dim dtTran As DsProGenBo.BoDORDAVIOPositionTrnDataTable
+        dtTran = New DsProGenBo.BoDORDAVIOPositionTrnDataTable
         ' Any other code posts nothing and raises no error.
         If v_sTrnCode = "PR" Or v_sTrnCode = "PB" Or v_sTrnCode = "PS" Then
             ' With the default Required option this scope joins the caller's ambient transaction.
@@ -103,7 +103,7 @@ Public Class ClassRadarProperty
                 Dim drTran As DsProGenBo.BoDORDAVIOPositionTrnRow
                 Dim clsTransaction As Global.RiskkSvc.ClassTransaction
                 clsTransaction = New Global.RiskkSvc.ClassTransaction
-                drTran = clsTransaction.InitTranDR(travoodoo)
+                drTran = clsTransaction.InitTranDR(dtTran)
 
                 '-------------------------------------------------------------------------------
                 ' Prepare Transaction
@@ -118,12 +118,12 @@ Public Class ClassRadarProperty
                 '-------------------------------------------------------------------------------
                 ' Add Transaction
                 '-------------------------------------------------------------------------------
-                clsTransaction.AddTran(travoodoo, drTran, True, "", "")
+                clsTransaction.AddTran(dtTran, drTran, True, "", "")
 
                 '-------------------------------------------------------------------------------
                 ' Commit Transaction
                 '-------------------------------------------------------------------------------
-                clsTransaction.CommitTran(travoodoo)
+                clsTransaction.CommitTran(dtTran)
 
                 txnscope.Complete()
             End Using
