@@ -286,7 +286,7 @@ Partial Public Class ClassIntegration
         End Using
     End Sub
 
-    Public Shared Sub LoopExnosDirToImport(ByVal v_iCycle As Integer)
+    Public Shared Sub LoopXenosDirToImport(ByVal v_iCycle As Integer)
         ' The missing-file audit is written only when there is no WCF security context. Inside a
         ' secured call, an empty folder falls through and the rest of the method still runs.
         If My.Computer.FileSystem.GetFiles(RiskkUtility.GetSetting(g_CompanyID, "XenosPath")).Count = 0 _

@@ -384,8 +384,8 @@ Public Class ClassSBL
     ''' </summary>
     Public Sub SBLBillingEvent(ByVal v_sStockcode As String, ByVal v_sCPCode As String, ByVal v_dtAccDate As Date, ByVal v_dtSettDate As Date, ByVal v_dtBillDate As Date, ByVal v_sRemarks As String)
         Dim clstrx As New ClassTransaction
-        Dim fILE As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.pSBLBillingandArchiveMasterTableAdapter
-        fILE.Connection = FendarenCommon.GetConnection
+        Dim taBilling As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.pSBLBillingandArchiveMasterTableAdapter
+        taBilling.Connection = FendarenCommon.GetConnection
         Dim dtaSBLBilling As New Global.RiskkSvc.dsBelnoVelBoTableAdapters.fn_GetSBLBillingAmtTrnTableAdapter
         Dim dtSBLBilling As New dsBelnoVelBo.fn_GetSBLBillingAmtTrnDataTable
         Dim dPreAcq As Double
@@ -444,7 +444,7 @@ Public Class ClassSBL
         ' updates, so the billing and its flags succeed or roll back as one unit.
         Using ts As New TransactionScope
             clstrx.CommitTran(Tran)
-            fILE.GenerateBillingandArciveMaster(CType(v_dtBillDate, Date?), v_sStockcode, v_sCPCode, System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name)
+            taBilling.GenerateBillingandArciveMaster(CType(v_dtBillDate, Date?), v_sStockcode, v_sCPCode, System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name)
             UpdateTransMstBillingStatus(1, v_dtBillDate, v_sStockcode, v_sCPCode, "%%")
             ts.Complete()
         End Using

@@ -189,7 +189,7 @@ Public Class CommonService
             taaudit.DeleteXENOSRelatedByTableName("XENOS_CYCLE_1")
 
             ' import Xenos file 
-            ClassIntegration.LoopExnosDirToImport(0)
+            ClassIntegration.LoopXenosDirToImport(0)
 
             ' XENOS Cycle 1 Process
             Dim cDordavioCycleNo As Integer = 0
@@ -218,7 +218,7 @@ Public Class CommonService
             taaudit.DeleteXENOSRelatedByTableName("XENOS_CYCLE_2")
 
             ' import Xenos file 
-            ClassIntegration.LoopExnosDirToImport(1)
+            ClassIntegration.LoopXenosDirToImport(1)
 
             ' XENOS Cycle 2 Process
             Dim cDordavioCycleNo As Integer = 1

@@ -163,13 +163,13 @@ Public Class SecurityService
 
                             ClassSODEOD.UpdFrmTmpSecSdf(P_sErrMesg, P_oUpdateResult)
                             ClassSODEOD.UpdFrmBPAMERS(P_sErrMesg, P_oUpdateResult)
-                            ClassIntegration.LoopExnosDirToImport(0)
+                            ClassIntegration.LoopXenosDirToImport(0)
                             ClassSODEOD.DORDAVIOTrnProcess(0, P_oProcessCount1, P_oProcessCount2, P_oProcessCount3, "")
                             ClassGenRoll.RollPendingList("", "%%", "%%")
                         Case "XENOS_CYCLE_2"
                             ClassIntegration.ImportSecuritiesStaticFile()
                             ClassSODEOD.UpdFrmTmpSecSdf(P_sErrMesg, P_oUpdateResult)
-                            ClassIntegration.LoopExnosDirToImport(1)
+                            ClassIntegration.LoopXenosDirToImport(1)
                             ClassSODEOD.DORDAVIOTrnProcess(1, P_oProcessCount1, P_oProcessCount2, P_oProcessCount3, "")
                             ClassGenRoll.RollPendingList("", "%%", "%%")
                         Case "XENOS_DELETEOLDFILE"
