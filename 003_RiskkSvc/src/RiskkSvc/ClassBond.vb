@@ -550,8 +550,8 @@ Public Class ClassBond
 
             .CustCurrency = sCustCurr
             .CustSettleID = ""
-            .SettFlag = 0
-            .ReversalFlag = 0
+            .SettFlag = SettlementStatus.Unsettle
+            .ReversalFlag = ReversalStatus.Normal
             .TrialBalanceRef = ""
             .qEvtDeclareID = ""
             .CapProcDate = ValmeLor.ClassCommonLib.ConvertStrToDate("1-Jan-3000")
@@ -1040,7 +1040,7 @@ FORMEXIT:
                 .CustCurrency = doApTrn1(0).CustCurrency
                 .CustSettleID = ""
                 .SettFlag = -1
-                .ReversalFlag = 0
+                .ReversalFlag = ReversalStatus.Normal
                 .TrialBalanceRef = ""
                 .qEvtDeclareID = ""
                 .CapProcDate = ValmeLor.ClassCommonLib.ConvertStrToDate("1-Jan-3000")
@@ -1147,7 +1147,7 @@ FORMEXIT:
                 '20/06/2008 Payment entity
                 .PaymentEntity = clsTran.GetPaymentEnt(RowMst.qFundCode, .SettCurrency)
                 .ContractNote = ""
-                .CrossTrade = 0
+                .CrossTrade = CrossTrade.No
                 .Remarks = "Changing Investment Type from " & RowMst.qInvType & " to " & v_sInvType
                 .qVoucherID = ""
                 .LCD = RowMst.LCD
@@ -1189,7 +1189,7 @@ FORMEXIT:
                 .CustCurrency = " "
                 .CustSettleID = ""
                 .SettFlag = -1
-                .ReversalFlag = 0
+                .ReversalFlag = ReversalStatus.Normal
                 .TrialBalanceRef = ""
                 .qEvtDeclareID = ""
                 .CapProcDate = ValmeLor.ClassCommonLib.ConvertStrToDate("1-Jan-3000")
@@ -1428,7 +1428,7 @@ FORMEXIT:
                 '20/06/2008 Payment entity
                 .PaymentEntity = clsTran.GetPaymentEnt(v_sFund, .SettCurrency)
                 .ContractNote = ""
-                .CrossTrade = 0
+                .CrossTrade = CrossTrade.No
                 .Remarks = v_sRemark
                 .qVoucherID = ""
                 .LCD = IIf(dtLCD = g_dtDefaultDate, dsBNDSDF(0).LCD, dtLCD)
@@ -1643,7 +1643,7 @@ FORMEXIT:
                 '20/06/2008 Payment entity
                 .PaymentEntity = clsTran.GetPaymentEnt(v_sFund, .SettCurrency)
                 .ContractNote = ""
-                .CrossTrade = 0
+                .CrossTrade = CrossTrade.No
                 .Remarks = v_sRemark
                 .qVoucherID = ""
                 .LCD = IIf(dtLCD = g_dtDefaultDate, dsBNDSDF(0).LCD, dtLCD)

@@ -22,10 +22,10 @@ Public Class ClassCapitalTransaction
             .StampDuty = 0
             .CustodianFeeCC = 0
             .CustodianFeeFC = 0
-            .SettFlag = 0
-            .ReversalFlag = 0
+            .SettFlag = SettlementStatus.Unsettle
+            .ReversalFlag = ReversalStatus.Normal
             .qEvtDeclareID = " "
-            .CrossTrade = 0
+            .CrossTrade = CrossTrade.No
             .ParcelID = " "
         End With
 
@@ -53,10 +53,10 @@ Public Class ClassCapitalTransaction
             .StampDuty = 0
             .CustodianFeeCC = 0
             .CustodianFeeFC = 0
-            .SettFlag = 0
-            .ReversalFlag = 0
+            .SettFlag = SettlementStatus.Unsettle
+            .ReversalFlag = ReversalStatus.Normal
             .qEvtDeclareID = " "
-            .CrossTrade = 0
+            .CrossTrade = CrossTrade.No
             .ParcelID = " "
         End With
 

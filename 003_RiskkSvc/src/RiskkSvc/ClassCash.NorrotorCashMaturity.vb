@@ -35,7 +35,7 @@ Partial Public Class ClassCash
                 If dr("Flag") = "CXL" Then
                     ' A reversal flag of 0 means not yet reversed. Any other value makes the row
                     ' Failed without counting it.
-                    If v_dtCshMaturity(0).ReversalFlag = 0 Then
+                    If v_dtCshMaturity(0).ReversalFlag = ReversalStatus.Normal Then
 
                         Dim da1 As New DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
                         da1.Connection = RiskkCommon.GetConnection()
@@ -68,7 +68,7 @@ Partial Public Class ClassCash
                         End If
                     End If
                 Else
-                    If v_dtCshMaturity(0).SettFlag = 0 Then
+                    If v_dtCshMaturity(0).SettFlag = SettlementStatus.Unsettle Then
 
                         Dim sUpdMaster(1) As String
 

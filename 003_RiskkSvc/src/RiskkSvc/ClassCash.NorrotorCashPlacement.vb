@@ -333,7 +333,7 @@ Partial Public Class ClassCash
                             If dtBoCshTrn.Rows.Count > 0 Then
                                 ' A ReversalFlag other than 0 is reported as already reversed. The
                                 ' row is marked Failed and not counted.
-                                If dtBoCshTrn.Item(0).ReversalFlag = 0 Then
+                                If dtBoCshTrn.Item(0).ReversalFlag = ReversalStatus.Normal Then
                                     Dim qrBoDORDAVIOPositionTrnRev As New DsProGenBoTableAdapters.BoDORDAVIOPositionTrnTableAdapter
                                     qrBoDORDAVIOPositionTrnRev.Connection = FendarenCommon.GetConnection()
                                     Dim dtBoDORDAVIOPositionTrnRev As New DsProGenBo.BoDORDAVIOPositionTrnDataTable
@@ -374,7 +374,7 @@ Partial Public Class ClassCash
                             If dtBoCshTrn.Rows.Count > 0 Then
                                 ' A SettFlag other than 0 is reported as already settled. The row
                                 ' is marked Failed and not counted.
-                                If dtBoCshTrn.Item(0).SettFlag = 0 Then
+                                If dtBoCshTrn.Item(0).SettFlag = SettlementStatus.Unsettle Then
                                     Dim strCancelSettle(1) As String
                                     ' The format is "eventID,amount,0,DF,CSH". Amount is
                                     ' UnitFaceValue + InterestAmount at 2 decimals, e.g. 1000000 +

@@ -26,10 +26,10 @@ Public Class ClassCshTransaction
             .StampDuty = 0
             .CustodianFeeCC = 0
             .CustodianFeeFC = 0
-            .SettFlag = 0
-            .ReversalFlag = 0
+            .SettFlag = SettlementStatus.Unsettle
+            .ReversalFlag = ReversalStatus.Normal
             .qEvtDeclareID = " "
-            .CrossTrade = 0
+            .CrossTrade = CrossTrade.No
         End With
         AddTran(r_DTTran, r_DRTran, True, "", "")
     End Sub

@@ -741,7 +741,7 @@ Public Class ClassDerivative
                         'this to resolve commit rate issue, when control account  update and we the rate same as current
                         'control account upate with latest rate
                         If .SettleID = "" Then
-                            .SettFlag = 0
+                            .SettFlag = SettlementStatus.Unsettle
 
                             If .SCNetProceed = 0 Then
                                 .SettFlag = -1

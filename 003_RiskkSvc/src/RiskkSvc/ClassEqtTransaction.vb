@@ -145,10 +145,10 @@ Public Class ClassEqtTransaction
             .SettleGroup = " "
             .MasterBuyID = " "
             .ContractNote = " "
-            .ReversalFlag = 0
+            .ReversalFlag = ReversalStatus.Normal
             .qTranMethod = 0
             .TranYTM = 0
-            .CrossTrade = 0
+            .CrossTrade = CrossTrade.No
             .ContraTrade = 0
             .RevDate = g_dtDefaultDate
 

@@ -1439,8 +1439,8 @@ CommitTran:
                      drCalled.TranSCControl = -(drCalled.SCNetProceed)
                      drCalled.TranProceed = -(drCalled.TranGains + drCalled.TranIncome + drCalled.TranExpenses + drCalled.TranAmortAccre + drCalled.TranPreAcq + drCalled.TranBuyCapital)
                   End If
-                  drCalled.ReversalFlag = 0
-                  drCalled.SettFlag = 0
+                  drCalled.ReversalFlag = ReversalStatus.Normal
+                  drCalled.SettFlag = SettlementStatus.Unsettle
                   drCalled.ProcessDate = G_dtSysNow
                   drCalled.DealerKeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
                   drCalled.DealerKeyInDate = G_dtSysNow

@@ -295,7 +295,7 @@ Partial Public Class ClassFX
         oTran.CommitTran(oDT)
 
         'AutoFund Internal UP & Investment class need settle import transaction
-        If drTran.SettFlag = 0 Then
+        If drTran.SettFlag = SettlementStatus.Unsettle Then
             AutoSettle(v_bAutoSettle, oDT)
 
         End If

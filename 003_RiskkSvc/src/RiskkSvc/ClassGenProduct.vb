@@ -195,10 +195,10 @@ Public Class ClassGenProduct
             .CustodianFeeCC = 0
             .CustodianFeeFC = 0
             .CustodianCode = ""
-            .SettFlag = 0
-            .ReversalFlag = 0
+            .SettFlag = SettlementStatus.Unsettle
+            .ReversalFlag = ReversalStatus.Normal
             .qEvtDeclareID = " "
-            .CrossTrade = 0
+            .CrossTrade = CrossTrade.No
         End With
 
         ClsTransaction.AddTran(r_DTTran, r_DRTran, True, "", "")

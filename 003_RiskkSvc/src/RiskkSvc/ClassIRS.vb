@@ -302,7 +302,7 @@ Public Class ClassIRS
 
             ' Events flagged -1 (zero proceeds, no settle ID) are never auto-settled. AutoSettle
             ' itself does nothing unless ov_bAutoSettle is True.
-            If DrTrn.SettFlag = 0 Then Call AutoSettle(ov_bAutoSettle, DTTrn)
+            If DrTrn.SettFlag = SettlementStatus.Unsettle Then Call AutoSettle(ov_bAutoSettle, DTTrn)
 
             DTAdpMstExt.Update(DTMstExt)
 
@@ -504,7 +504,7 @@ Public Class ClassIRS
             .CloseCycle = FendarenUtility.GetCloseCycle(r_DRTran.qFundCode, r_DRTran.qStockCode)
             .fPriceMultiple = CDbl(FendarenUtility.GetDesc("fPriceMultiple", "aaDerSecurityPdf", "qStockCode", r_DRTran.qStockCode, ""))
             ' Reversal rows (ReversalFlag not 0) leave coupon dates, prices and parcel untouched.
-            If r_DRTran.ReversalFlag = 0 Then
+            If r_DRTran.ReversalFlag = ReversalStatus.Normal Then
                 .LCD = r_DRTran.LCD
                 .NCD = r_DRTran.NCD
                 If r_DRMstExt.DerType = "FS" Or r_DRMstExt.DerType = "LFS" Then

@@ -495,8 +495,8 @@ Public Class ClassLNK
         DrTran.SettleGroup = ""
         DrTran.RevDate = "1-1-3000"
 
-        DrTran.SettFlag = 0
-        DrTran.ReversalFlag = 0
+        DrTran.SettFlag = SettlementStatus.Unsettle
+        DrTran.ReversalFlag = ReversalStatus.Normal
 
 
         DrTran.TranPrice = v_dLNPrice

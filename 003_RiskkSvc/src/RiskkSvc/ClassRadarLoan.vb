@@ -151,7 +151,7 @@ Public Class ClassRadarLoan
 
         daMstExt.Update(dtMstExt)
         'AutoSettlement
-        If drTrn.SettFlag = 0 Then
+        If drTrn.SettFlag = SettlementStatus.Unsettle Then
             AutoSettle(v_bAutoSettle, dtTrn)
         End If
 
@@ -326,7 +326,7 @@ Public Class ClassRadarLoan
             .ParcelID = r_DRTran.ParcelID
             ' Reversal rows leave the master's coupon, purchase, value and maturity dates as they
             ' were.
-            If r_DRTran.ReversalFlag = 0 Then
+            If r_DRTran.ReversalFlag = ReversalStatus.Normal Then
                 .LCD = r_DRTran.LCD
                 .NCD = r_DRTran.NCD
                 .PurchaseDate = r_DRTran.PurchaseDate

@@ -57,7 +57,7 @@ Public Class ClassReverse
                     Dim DRTranRev As DsProGenBo.BoDORDAVIOPositionTrnRow = DTTran.NewBoDORDAVIOPositionTrnRow
                     With DRTran
 
-                        If .SettFlag = 1 Then
+                        If .SettFlag = SettlementStatus.Settle Then
                             ' Passing True stops SettReverse from updating this same position row
                             ' through its own adapter. The row is changed only through DTTran,
                             ' which marks it -1 rather than the 0 that SettReverse would write.
@@ -491,7 +491,7 @@ Public Class ClassReverse
                         If DTTranUpd.Rows.Count > 0 Then
                             With DTTranUpd(0)
                                 .SettleID = " "
-                                .SettFlag = 0
+                                .SettFlag = SettlementStatus.Unsettle
                             End With
                             TATranUpd.Update(DTTranUpd)
                         End If

@@ -92,7 +92,7 @@ Public Class ClassSBL
                     .SCNetProceed = 0
                     .Remarks = v_sRemarks
                     .ParcelID = v_sTrnID
-                    .SettFlag = 0
+                    .SettFlag = SettlementStatus.Unsettle
                     .ExchgRateSF = 1
                     ' This needs a WCF call with a security context, because
                     ' ServiceSecurityContext.Current is Nothing otherwise.
@@ -129,7 +129,7 @@ Public Class ClassSBL
                     .qMasterID = .qFundCode & "*" & .qEventTrxID
                     .PurchaseDate = v_dtTradeDate
                     .ParcelID = .qEventTrxID
-                    .SettFlag = 0
+                    .SettFlag = SettlementStatus.Unsettle
                     .ExchgRateSF = 1
                     .DealerKeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
                     .DealerKeyInDate = G_dtSysNow()

@@ -134,7 +134,7 @@ Public Class ClassSimSettlement
             End If
             ' Only unsettled, unreversed trades are processed. All others count in FailTotal and
             ' are not thrown.
-            If DTTran(0).SettFlag = 0 And DTTran(0).ReversalFlag = 0 Then
+            If DTTran(0).SettFlag = SettlementStatus.Unsettle And DTTran(0).ReversalFlag = ReversalStatus.Normal Then
 
                 ' Any code in the list, XI at index 0 included, sets bFX.
                 If Array.IndexOf(arrTrnCode, DTTran(0).qTrnCode) >= 0 Then
@@ -250,7 +250,7 @@ Public Class ClassSimSettlement
                 ' computed accounting date. These changes are written at 337.
                 DTTran(0).PayDate = dtAccDate
                 DTTran(0).SettleID = sSettleID
-                DTTran(0).SettFlag = 1
+                DTTran(0).SettFlag = SettlementStatus.Settle
                 DTTran(0).KeyInDate = RiskkUtility.G_dtSysNow
                 ' This needs a WCF call with a security context, because
                 ' ServiceSecurityContext.Current is Nothing otherwise.

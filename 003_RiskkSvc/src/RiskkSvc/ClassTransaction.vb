@@ -86,14 +86,14 @@ Namespace RiskkSvc
             dr.CustCreditGL = ""
             dr.CustSettleID = ""
             dr.CustCurrency = ""
-            dr.SettFlag = 0
-            dr.ReversalFlag = 0
+            dr.SettFlag = SettlementStatus.Unsettle
+            dr.ReversalFlag = ReversalStatus.Normal
             dr.TrialBalanceRef = ""
             dr.qMasterID = "N/A"
             dr.qEvtDeclareID = ""
             dr.PurchaseDate = g_dtDefaultDate
             dr.CapProcDate = g_dtDefaultDate
-            dr.CrossTrade = 0
+            dr.CrossTrade = CrossTrade.No
             dr.ContraTrade = 0
             dr.ParcelID = ""
             dr.SellParcelID = ""
@@ -215,9 +215,9 @@ Namespace RiskkSvc
                 r_DRTran.SettFlag = -1
             Else
                 If r_DRTran.SCNetProceed <> 0 Then
-                    r_DRTran.SettFlag = 0
+                    r_DRTran.SettFlag = SettlementStatus.Unsettle
                 ElseIf r_DRTran.qTrnCode = "ZM" Or r_DRTran.qTrnCode = "ZO" Then
-                    r_DRTran.SettFlag = 0
+                    r_DRTran.SettFlag = SettlementStatus.Unsettle
                 Else
                     r_DRTran.SettFlag = -1
                 End If
@@ -234,7 +234,7 @@ Namespace RiskkSvc
             End If
 
             '-- To Get Val Method for Cash-- frm trn which created by system
-            If r_DRTran.ReversalFlag = 0 And v_ovrValMethod = "" Then
+            If r_DRTran.ReversalFlag = ReversalStatus.Normal And v_ovrValMethod = "" Then
                 r_DRTran.ValMethod = GetTranValMethod(r_DRTran)
             Else
                 r_DRTran.ValMethod = v_ovrValMethod
@@ -355,11 +355,11 @@ Namespace RiskkSvc
 
                 'backdated -- when day has rollover 
                 If (r_DTTran(i).ReversalFlag = 1 And Right(r_DTTran(i).qEventTrxID, 1) = "R" _
-                Or (r_DTTran(i).SettFlag <> 1 And r_DTTran(i).ReversalFlag <> 1)) And r_DTTran(i).AccDate < GetBoBizDate(GetCloseCycle(r_DTTran(i).qFundCode, r_DTTran(i).qStockCode), 0) Then
+                Or (r_DTTran(i).SettFlag <> SettlementStatus.Settle And r_DTTran(i).ReversalFlag <> 1)) And r_DTTran(i).AccDate < GetBoBizDate(GetCloseCycle(r_DTTran(i).qFundCode, r_DTTran(i).qStockCode), 0) Then
                     ClassSystem.AddBoDORDAVIORollPendingList(0, r_DTTran(i).qFundCode, r_DTTran(i).qStockCode, r_DTTran(i).AccDate, "Back-dated Transaction", r_DTTran(i).qProductType)
                 End If
                 r_DTTran(i).BCC = "N/A"
-                If r_DTTran(i).ReversalFlag = 0 Then
+                If r_DTTran(i).ReversalFlag = ReversalStatus.Normal Then
                     r_DTTran(i).KeyInDate = G_dtSysNow()
                     r_DTTran(i).KeyInBy = System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
                 End If
@@ -881,7 +881,7 @@ Namespace RiskkSvc
                         .NCD = dt_MstHst(0).NCD
 
                         .SettFlag = IIf(.SCNetProceed = 0, -1, 0)
-                        .ReversalFlag = 0
+                        .ReversalFlag = ReversalStatus.Normal
                         .TrialBalanceRef = ""
                         .qEvtDeclareID = ""
                         .CustCurrency = " "
@@ -1025,8 +1025,8 @@ Namespace RiskkSvc
                     .AccDate = v_AccDate
 
                     .SettleID = ""
-                    .SettFlag = 0
-                    .ReversalFlag = 0
+                    .SettFlag = SettlementStatus.Unsettle
+                    .ReversalFlag = ReversalStatus.Normal
                     .KeyInDate = G_dtSysNow()
                     .KeyInBy = System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
 
@@ -1226,8 +1226,8 @@ Namespace RiskkSvc
 
                     .SettleID = ""
                     .qTranMethod = 1
-                    .SettFlag = 0
-                    .ReversalFlag = 0
+                    .SettFlag = SettlementStatus.Unsettle
+                    .ReversalFlag = ReversalStatus.Normal
                     .KeyInDate = G_dtSysNow()
                     .KeyInBy = System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
 
@@ -1270,8 +1270,8 @@ Namespace RiskkSvc
                     .TranFXGnL = dtTrn(0).TranFXGnL - dblSplitFX
                     .SettleID = ""
                     .qTranMethod = 1
-                    .SettFlag = 0
-                    .ReversalFlag = 0
+                    .SettFlag = SettlementStatus.Unsettle
+                    .ReversalFlag = ReversalStatus.Normal
                     .KeyInDate = G_dtSysNow()
                     .KeyInBy = System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
 

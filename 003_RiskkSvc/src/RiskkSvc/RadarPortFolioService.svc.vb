@@ -745,7 +745,7 @@ Public Class RadarPortFolioService
 
         dt = da.GetDataByEventID(v_sOriEventID)
         ' A reset SettFlag marks the original event as unsettled again.
-        dt(0).SettFlag = 0
+        dt(0).SettFlag = SettlementStatus.Unsettle
         da.Update(dt)
 
     End Sub

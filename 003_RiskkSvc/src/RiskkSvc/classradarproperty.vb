@@ -202,7 +202,7 @@ Public Class ClassRadarProperty
         ' of two separate clock reads.
         r_DRTran.ProcessDate = r_DRTran.CapProcDate
         ' New rows always start unsettled.
-        r_DRTran.SettFlag = 0 'UnSettled
+        r_DRTran.SettFlag = SettlementStatus.Unsettle 'UnSettled
     End Sub
 End Class
 End Namespace
