@@ -623,7 +623,7 @@ Public Class ClassCapital
 
 
                 '====================================
-                CapitalInjectionDriver(BankAmountDataTable(i).qFundCode, "CAP" & "*" & BankAmountDataTable(i).qCurrencyCode, l_strBankCode, l_strBankAccNo, -1 * BankAmountDataTable(i).BankTotal, v_TBDate, v_TBDate, v_TBDate, "CAPT", l_strTrnCode, "", "AUTO CAPITAL TRANSFER (FG1)", 0, "", IIf(BankAmountDataTable(i).UPMultiClassType = 5, True, False))
+                CapitalInjectionDriver(BankAmountDataTable(i).qFundCode, "CAP" & "*" & BankAmountDataTable(i).qCurrencyCode, l_strBankCode, l_strBankAccNo, -1 * BankAmountDataTable(i).BankTotal, v_TBDate, v_TBDate, v_TBDate, "CAPT", l_strTrnCode, "", "AUTO CAPITAL TRANSFER (FG1)", 0, "", IIf(BankAmountDataTable(i).UPMultiClassType = UPMultiClassType.UPMCT5, True, False))
                 l_dBankamount = CDbl(BankAmountDataTable(i).BankTotal)
                 If l_dBankamount > 0 Then
                     l_strTrnCode = "CR"
@@ -637,7 +637,7 @@ Public Class ClassCapital
                 Dim l_strFG1BankAccNo As String = GetDesc("qBankAccNo", "aaDORDAVIOBankAccountSdf", "PaymentEntity", l_strFG1PaymentEntity, " and DefaultedBankLoc =1 and qCurrencyCode ='" & Replace(l_strFundCurrency, "'", "''") & "'")
                 ' When UPMultiClassType is 5, the capital account is rewritten to the FX control
                 ' account in ExecuteCapModule.
-                CapitalInjectionDriver(BankAmountDataTable(i).FG1, "CAP" & "*" & BankAmountDataTable(i).qCurrencyCode, l_strFG1BankCode, l_strFG1BankAccNo, l_dBankamount, v_TBDate, v_TBDate, v_TBDate, "CAPT", l_strTrnCode, "", "AUTO CAPITAL TRANSFER (FG1)", 0, "", IIf(BankAmountDataTable(i).UPMultiClassType = 5, True, False))
+                CapitalInjectionDriver(BankAmountDataTable(i).FG1, "CAP" & "*" & BankAmountDataTable(i).qCurrencyCode, l_strFG1BankCode, l_strFG1BankAccNo, l_dBankamount, v_TBDate, v_TBDate, v_TBDate, "CAPT", l_strTrnCode, "", "AUTO CAPITAL TRANSFER (FG1)", 0, "", IIf(BankAmountDataTable(i).UPMultiClassType = UPMultiClassType.UPMCT5, True, False))
                 Dim l_sremark As String = "Auto Capital Between Funds : (" & BankAmountDataTable(i).qFundCode & " & " & BankAmountDataTable(i).FG1 & " )"
             Next
         End If

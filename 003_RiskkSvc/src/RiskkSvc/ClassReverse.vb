@@ -657,7 +657,7 @@ Public Class ClassReverse
                     End If
 
                     'Transfer Settled to Banked Amt for Trust - if setting is true and fund UP = 5 (Trust), reverse MJ by trial balance ref
-                    If l_sTransferSettAmt_MultiClass = "True" And RiskkUtility.GetFundUPMultiClassType(DRSettRev.qFundCode) = 5 Then
+                    If l_sTransferSettAmt_MultiClass = "True" And RiskkUtility.GetFundUPMultiClassType(DRSettRev.qFundCode) = UPMultiClassType.UPMCT5 Then
                         ' The setting must be exactly the string "True". The reversal's settle ID
                         ' is passed as the new reference.
                         l_ClsAcc.RevMJByTrialBalRef(DRSett.qSettleID, DRSettRev.AccDate, 0, DRSettRev.qSettleID)

@@ -423,7 +423,7 @@ Public Class ClassSimSettlement
                     For iTBSJVLoop = 0 To DTSett.Rows.Count - 1
                         ' The setting must be exactly the string "True", and only multi-class type
                         ' 5 funds transfer. "N/A" means the fund has no base fund.
-                        If sDefTBRef = "True" And RiskkUtility.GetFundUPMultiClassType(DTSett(iTBSJVLoop).qFundCode) = 5 Then 'based on MutliClass setting only
+                        If sDefTBRef = "True" And RiskkUtility.GetFundUPMultiClassType(DTSett(iTBSJVLoop).qFundCode) = UPMultiClassType.UPMCT5 Then 'based on MutliClass setting only
                             Dim sSC_BaseFund As String = RiskkUtility.GetFundBaseFundCode(DTSett(iTBSJVLoop).qFundCode)
                             If sSC_BaseFund <> "N/A" Then
                                 Dim strJVNo As String = ""

@@ -127,12 +127,12 @@ Partial Public Class ClassUnitPricing
                 l_sCurrencyCode = FendarenUtility.GetFundCurrency(v_sFundCode)
                 ' Class type 5 books in the pricing currency rather than the fund currency. This
                 ' also sets the capital key "CAP*" plus currency used below.
-                If l_sClassType = 5 Then
+                If l_sClassType = UPMultiClassType.UPMCT5 Then
                     l_sCurrencyCode = FendarenUtility.GetPricingCurrency(v_sFundCode)
                 End If
 
                 '----- Generating General Journal
-                If l_sClassType <> 5 Then
+                If l_sClassType <> UPMultiClassType.UPMCT5 Then
                     ' General journal for class types other than 5. Each journal setup row of
                     ' source "ACR" gives at most one line for its amount column and one for its
                     ' GST column. Debit and credit carry the same amount, with currency code
@@ -278,7 +278,7 @@ Partial Public Class ClassUnitPricing
                 ' The general-journal lists are still empty here. That block runs only for class
                 ' types other than 5, and this one only for type 5, so the distribution lines make
                 ' up the whole journal booked in the reference fund.
-                If l_sClassType = 5 And l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT Then
+                If l_sClassType = UPMultiClassType.UPMCT5 And l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT Then
                     l_sCurrencyPair = FendarenUtility.GetFundCurrency(l_row.RefFundCode)
                     ' A zero distribution matches no case, so nothing is posted to the reference
                     ' fund.
@@ -396,7 +396,7 @@ Partial Public Class ClassUnitPricing
                 ' Bank account, payment entity and defaulted bank are set here only for non-SPV
                 ' funds of class type other than 5. The master-feeder and IFRS branches set their
                 ' own before booking.
-                If Not (l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT) And l_sClassType <> 5 Then
+                If Not (l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT) And l_sClassType <> UPMultiClassType.UPMCT5 Then
                     l_sDefaultBankAccNo = l_Tadapter.GetFundDefaultBankAccNo(v_sFundCode)
                     l_sSettlementEntity = FendarenUtility.GetPaymetEntity(v_sFundCode, l_sFundCcy)
                     l_sDefaultedBankCode = FendarenUtility.GetDefaultedBank(l_sSettlementEntity, l_sFundCcy)
@@ -757,7 +757,7 @@ Partial Public Class ClassUnitPricing
                     End If
                 End If
                 'IFRS UP
-                If l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT And l_sClassType = 5 Then
+                If l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT And l_sClassType = UPMultiClassType.UPMCT5 Then
                     ' IFRS class (SPV contract, class type 5): the capital goes into the reference
                     ' fund. l_sExchgRate still holds the pricing-currency key set above.
                     l_sFundCcy = FendarenUtility.GetFundCurrency(l_row.RefFundCode)
@@ -976,7 +976,7 @@ Partial Public Class ClassUnitPricing
                 'IFRS9 CLASS END
 
                 'Customer Switch FX Booking for customer and feeder class
-                If l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT And l_sClassType = 4 Then
+                If l_row.UPMethod = EnumUPMethod.UP_SPV_CONTRACT And l_sClassType = UPMultiClassType.UPMCT4 Then
                     Dim l_sFromFundCcy As String
                     Dim l_sToFundCcy As String
                     Dim l_daClassFX As New ClassFX
@@ -1024,7 +1024,7 @@ Partial Public Class ClassUnitPricing
                 ' identity. The returned table is not used.
                 l_daClass.GetData(v_dtValDate, v_sFundCode, System.ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name, g_CompanyID)
                 tada.DeleteByValDateByFund(l_dtHistNav, v_sFundCode)
-                If l_sClassType <> 5 Then
+                If l_sClassType <> UPMultiClassType.UPMCT5 Then
                     Call UpdUnitPricing(l_dtHistNav, v_sFundCode, True, "", "")
                 End If
                 Try

@@ -497,14 +497,14 @@ Partial Class ClassUnitPricing
         ' The unit pricing method is derived from VarMCType. Values outside 0 to 5 leave
         ' VarUPMethod at whatever it held before.
         Select Case VarMCType
-            Case Is = 0
-                VarUPMethod = 1
-            Case Is = 1, 2
-                VarUPMethod = 3
-            Case Is = 3
-                VarUPMethod = 2
-            Case Is = 4, 5
-                VarUPMethod = 4
+            Case Is = UPMultiClassType.None
+                VarUPMethod = UnitPricingMethodType.Normal
+            Case Is = UPMultiClassType.UPMCT1, UPMultiClassType.UPMCT2
+                VarUPMethod = UnitPricingMethodType.UPMCT1
+            Case Is = UPMultiClassType.UPMCT3
+                VarUPMethod = UnitPricingMethodType.UPMCT3
+            Case Is = UPMultiClassType.UPMCT4, UPMultiClassType.UPMCT5
+                VarUPMethod = UnitPricingMethodType.UPMCT4
         End Select
     End Sub
 

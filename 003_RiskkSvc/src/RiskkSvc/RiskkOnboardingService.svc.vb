@@ -701,7 +701,7 @@ Public Class RestClientOnBoardingService
             DR.qStrategyCode = "DF"
             DR.SkipAmortAccre = 0
             DR.IncPurificationFlag = False
-            DR.UPMultiClassType = 0
+            DR.UPMultiClassType = UPMultiClassType.None
             DR.RiskFactor = 1
             DR.ShadowFlag = 0
             DR.MirrorMstFund = "N/A"
