@@ -342,7 +342,7 @@ Public Class ClassBond
 
                 'Run once on today transaction
                 If v_dtAccDate >= RiskkUtility.GetBoBizDate(iBondCycle, 0) Then
-                    clsMst.UpdateMstByEventID(rowAAApostrn.qEventTrxID, 1)
+                    clsMst.UpdateMstByEventID(rowAAApostrn.qEventTrxID, BooleanType.IsTrue)
                 End If
 
                 thisTransaction.Complete()

@@ -1051,7 +1051,7 @@ Public Class ClassCapital
             l_aRow.Description = desc
             l_aRow.Amount = amount
             l_aRow.TrialBalanceRef = ""
-            l_aRow.UnitPricingFlag = 0
+            l_aRow.UnitPricingFlag = CommonFunctionOption.No
             l_aRow.ApprovalStatus = "P"
             l_aRow.AppDtTime = "1900-01-01"
             l_aRow.AppOrRejBy = "N/A"

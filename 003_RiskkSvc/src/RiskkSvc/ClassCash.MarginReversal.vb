@@ -42,7 +42,7 @@ Partial Public Class ClassCash
                 ' For example, an original 1,000 posts -1,000 to 200900 and +1,000 to 500000.
                 .Amount = dt(0).Amount * -1
                 .TrialBalanceRef = dt(0).TrialBalanceRef
-                .UnitPricingFlag = 0
+                .UnitPricingFlag = CommonFunctionOption.No
                 .ApprovalStatus = "P"
                 .AppDtTime = "1-1-1900"
                 .AppOrRejBy = "N/A"
@@ -67,7 +67,7 @@ Partial Public Class ClassCash
                 .Description = "REVERSE " & dt(0).Description
                 .Amount = dt(0).Amount
                 .TrialBalanceRef = dt(0).TrialBalanceRef
-                .UnitPricingFlag = 0
+                .UnitPricingFlag = CommonFunctionOption.No
                 .ApprovalStatus = "P"
                 .AppDtTime = "1-1-1900"
                 .AppOrRejBy = "N/A"

@@ -187,7 +187,7 @@ Partial Public Class ClassCash
                     .Amount = DTM(0).Amount
                     ' The copies point at the new transaction, not the source journal's reference.
                     .TrialBalanceRef = r_sTrnIDNew
-                    .UnitPricingFlag = 0
+                    .UnitPricingFlag = CommonFunctionOption.No
                     .ApprovalStatus = "P"
                     .AppDtTime = "1-1-1900"
                     .AppOrRejBy = "N/A"
@@ -216,7 +216,7 @@ Partial Public Class ClassCash
                     ' 1234.565 becomes -1234.57.
                     .Amount = Math.Round(DTM(0).Amount * (-1), 2, MidpointRounding.AwayFromZero)
                     .TrialBalanceRef = r_sTrnIDNew
-                    .UnitPricingFlag = 0
+                    .UnitPricingFlag = CommonFunctionOption.No
                     .ApprovalStatus = "P"
                     .AppDtTime = "1-1-1900"
                     .AppOrRejBy = "N/A"
@@ -287,7 +287,7 @@ Partial Public Class ClassCash
                 .Description = "MARGIN CALL TOP UP - " & v_sRemarks
                 .Amount = v_dbUnitFaceValue
                 .TrialBalanceRef = v_sFacilityID
-                .UnitPricingFlag = 0
+                .UnitPricingFlag = CommonFunctionOption.No
                 .ApprovalStatus = "P"
                 .AppDtTime = "1-1-1900"
                 .AppOrRejBy = "N/A"
@@ -313,7 +313,7 @@ Partial Public Class ClassCash
                 ' For example, 1500.505 becomes -1500.51, since the rounding goes away from zero.
                 .Amount = Math.Round(CDec(v_dbUnitFaceValue) * (-1), 2, MidpointRounding.AwayFromZero)
                 .TrialBalanceRef = v_sFacilityID
-                .UnitPricingFlag = 0
+                .UnitPricingFlag = CommonFunctionOption.No
                 .ApprovalStatus = "P"
                 .AppDtTime = "1-1-1900"
                 .AppOrRejBy = "N/A"
@@ -394,7 +394,7 @@ Partial Public Class ClassCash
                         ' 5000 posts -5000 and +5000.
                         .Amount = CDec(dAmt) * (-1)
                         .TrialBalanceRef = v_sFacilityID
-                        .UnitPricingFlag = 0
+                        .UnitPricingFlag = CommonFunctionOption.No
                         .ApprovalStatus = "P"
                         .AppDtTime = "1-1-1900"
                         .AppOrRejBy = "N/A"
@@ -418,7 +418,7 @@ Partial Public Class ClassCash
                         .Description = sDesc
                         .Amount = dAmt
                         .TrialBalanceRef = v_sFacilityID
-                        .UnitPricingFlag = 0
+                        .UnitPricingFlag = CommonFunctionOption.No
                         .ApprovalStatus = "P"
                         .AppDtTime = "1-1-1900"
                         .AppOrRejBy = "N/A"
@@ -588,7 +588,7 @@ Partial Public Class ClassCash
                     .Description = sDesc
                     .Amount = CDec(dAmt) * (-1)
                     .TrialBalanceRef = v_sFacilityID
-                    .UnitPricingFlag = 0
+                    .UnitPricingFlag = CommonFunctionOption.No
                     .ApprovalStatus = "P"
                     .AppDtTime = "1-1-1900"
                     .AppOrRejBy = "N/A"
@@ -612,7 +612,7 @@ Partial Public Class ClassCash
                     .Description = sDesc
                     .Amount = dAmt
                     .TrialBalanceRef = v_sFacilityID
-                    .UnitPricingFlag = 0
+                    .UnitPricingFlag = CommonFunctionOption.No
                     .ApprovalStatus = "P"
                     .AppDtTime = "1-1-1900"
                     .AppOrRejBy = "N/A"

@@ -541,7 +541,7 @@ Partial Public Class ClassCash
             .Description = "Transfer ownership of RP/FD"
             .Amount = CDec(v_dbIntRec)
             .TrialBalanceRef = ""
-            .UnitPricingFlag = 0
+            .UnitPricingFlag = CommonFunctionOption.No
             .ApprovalStatus = "A"
             .AppDtTime = G_dtSysNow()
             .AppOrRejBy = "N/A"
@@ -564,7 +564,7 @@ Partial Public Class ClassCash
             .Description = "Transfer ownership of RP/FD"
             .Amount = Math.Round(Math.Abs(CDec(v_dbIntRec)) * Decimal.MinusOne, 2, MidpointRounding.AwayFromZero)
             .TrialBalanceRef = ""
-            .UnitPricingFlag = 0
+            .UnitPricingFlag = CommonFunctionOption.No
             .ApprovalStatus = "A"
             .AppDtTime = G_dtSysNow()
             .AppOrRejBy = "N/A"

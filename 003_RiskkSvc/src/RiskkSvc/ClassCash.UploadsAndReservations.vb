@@ -323,7 +323,7 @@ Partial Public Class ClassCash
                                 End If
                                 .Amount = v_AmountMJ
                                 .TrialBalanceRef = ""
-                                .UnitPricingFlag = 0
+                                .UnitPricingFlag = CommonFunctionOption.No
                                 .ApprovalStatus = "A"
                                 .AppDtTime = "1900-01-01"
                                 .AppOrRejBy = "N/A"

@@ -88,7 +88,7 @@ Partial Public Class ClassCash
                     Call autoSettle(v_bAutoSettleMaturity, DTCshTranHst)
 
                     If v_sBatchProcess = True Then
-                        Call CshMst.UpdateMstByEventID(v_sTrnID, 1)
+                        Call CshMst.UpdateMstByEventID(v_sTrnID, BooleanType.IsTrue)
                     Else
                         ' For these codes qMasterID equals the new event ID, so the roll uses the
                         ' holding this deal has just opened.

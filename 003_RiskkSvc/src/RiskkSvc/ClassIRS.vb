@@ -310,9 +310,9 @@ Public Class ClassIRS
             ' An event dated on the business date marks its master rows current (1). A back-dated
             ' event marks them historical (0).
             If v_dtAccDate = dtBizDate Then
-                clsMst.UpdateMstByEventID(_sTrnID, 1)
+                clsMst.UpdateMstByEventID(_sTrnID, BooleanType.IsTrue)
             Else
-                clsMst.UpdateMstByEventID(_sTrnID, 0)
+                clsMst.UpdateMstByEventID(_sTrnID, BooleanType.IsFalse)
             End If
 
             ' Hands the resolved master ID back through the ByRef parameter.

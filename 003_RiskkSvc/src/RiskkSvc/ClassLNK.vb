@@ -600,9 +600,9 @@ Public Class ClassLNK
         If v_dtAccDate = dtClosingBizDate Then
             ' 1 writes the current master when the accounting date is the closing business date; 0
             ' writes history for back-dated or forward-dated deals.
-            ClsMaster.UpdateMstByEventID(v_sTrnID, 1)
+            ClsMaster.UpdateMstByEventID(v_sTrnID, BooleanType.IsTrue)
         Else
-            ClsMaster.UpdateMstByEventID(v_sTrnID, 0)
+            ClsMaster.UpdateMstByEventID(v_sTrnID, BooleanType.IsFalse)
         End If
 
     End Sub

@@ -173,7 +173,7 @@ Partial Public Class ClassSODEOD
                 dr_Ap = dt_Ap.NewBoDORDAVIOProcessLogRow
                 dr_Ap.ProcessDate = _dtNow
                 dr_Ap.Source = "UCRPTRANPROCESS"
-                dr_Ap.Type = 0
+                dr_Ap.Type = e_LogType.Information
                 dr_Ap.Description = _sMsg
                 dr_Ap.ProcessID = "ExecuteCshProcess"
                 dr_Ap.ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -312,7 +312,7 @@ Partial Public Class ClassSODEOD
                 dr_Ap = dt_Ap.NewBoDORDAVIOProcessLogRow
                 dr_Ap.ProcessDate = _dtNow
                 dr_Ap.Source = "UCRPTRANPROCESS"
-                dr_Ap.Type = 0
+                dr_Ap.Type = e_LogType.Information
                 dr_Ap.Description = _sMsg
                 dr_Ap.ProcessID = "ExecuteCshProcess"
                 dr_Ap.ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -352,7 +352,7 @@ Partial Public Class ClassSODEOD
             With dr_Ap0
                 .ProcessDate = _dtNow
                 .Source = "UCRPTRANPROCESS"
-                .Type = 0
+                .Type = e_LogType.Information
                 .ProcessID = "ExecuteCshProcess"
                 .ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
 
@@ -495,7 +495,7 @@ Partial Public Class ClassSODEOD
                 dr_Ap = dt_Ap.NewBoDORDAVIOProcessLogRow
                 dr_Ap.ProcessDate = _dtNow
                 dr_Ap.Source = "UCRPTRANPROCESS"
-                dr_Ap.Type = 0
+                dr_Ap.Type = e_LogType.Information
                 dr_Ap.Description = _sMsg
                 dr_Ap.ProcessID = "ExecuteFrxProcess"
                 dr_Ap.ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -532,7 +532,7 @@ Partial Public Class ClassSODEOD
             With dr_Ap0
                 .ProcessDate = _dtNow
                 .Source = "UCRPTRANPROCESS"
-                .Type = 0
+                .Type = e_LogType.Information
                 .ProcessID = "ExecuteFrxProcess"
                 .ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
 
@@ -720,7 +720,7 @@ Partial Public Class ClassSODEOD
                 dr_Ap = dt_Ap.NewBoDORDAVIOProcessLogRow
                 dr_Ap.ProcessDate = _dtNow
                 dr_Ap.Source = "UCRPTRANPROCESS"
-                dr_Ap.Type = 0
+                dr_Ap.Type = e_LogType.Information
                 dr_Ap.Description = _sMsg
                 dr_Ap.ProcessID = "ExecuteFWDProcess"
                 dr_Ap.ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -756,7 +756,7 @@ Partial Public Class ClassSODEOD
             With dr_Ap0
                 .ProcessDate = _dtNow
                 .Source = "UCRPTRANPROCESS"
-                .Type = 0
+                .Type = e_LogType.Information
                 .ProcessID = "ExecuteFWDProcess"
                 .ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
 

@@ -139,7 +139,7 @@ Partial Public Class ClassSODEOD
                 With drFoProLog
                     .ProcessDate = dtNow
                     .Source = "UCRPTRANPROCESS"
-                    .Type = 0
+                    .Type = e_LogType.Information
                     .Description = sMsg
                     .ProcessID = "ExecuteLnkProcess"
                     .ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -182,7 +182,7 @@ Partial Public Class ClassSODEOD
             With drProcessLog
                 .ProcessDate = dtNow
                 .Source = "UCRPTRANPROCESS"
-                .Type = 0
+                .Type = e_LogType.Information
                 .ProcessID = "ExecuteLnkProcess"
                 .ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
 

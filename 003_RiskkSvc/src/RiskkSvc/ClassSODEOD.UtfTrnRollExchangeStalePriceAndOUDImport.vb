@@ -150,7 +150,7 @@ Partial Public Class ClassSODEOD
                 Dim rowNew As dsClSecurity.BoDORDAVIOProcessLogRow = tbBoDORDAVIOProcessLog.NewBoDORDAVIOProcessLogRow
                 rowNew.ProcessDate = dtSysNow
                 rowNew.Source = "UCRPTRANPROCESS"
-                rowNew.Type = 0
+                rowNew.Type = e_LogType.Information
                 rowNew.Description = sReturnMsg
                 rowNew.ProcessID = "ExecuteUTFProcess"
                 rowNew.ProcessBy = ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -184,7 +184,7 @@ Partial Public Class ClassSODEOD
             With rowNew
                 .ProcessDate = dtSysNow
                 .Source = "UCRPTRANPROCESS"
-                .Type = 0
+                .Type = e_LogType.Information
                 .ProcessID = "ExecuteUTFProcess"
                 .ProcessBy = ServiceModel.ServiceSecurityContext.Current.PrimaryIdentity.Name
                 Select Case i

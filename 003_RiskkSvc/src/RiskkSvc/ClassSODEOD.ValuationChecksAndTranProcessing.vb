@@ -246,7 +246,7 @@ Partial Public Class ClassSODEOD
                         drBoDORDAVIOProcessLog = BoDORDAVIOProcessLogDataTable.NewBoDORDAVIOProcessLogRow
                         drBoDORDAVIOProcessLog.ProcessDate = dtSystemDate
                         drBoDORDAVIOProcessLog.Source = "UCRPTRANPROCESS"
-                        drBoDORDAVIOProcessLog.Type = 0
+                        drBoDORDAVIOProcessLog.Type = e_LogType.Information
                         drBoDORDAVIOProcessLog.Description = sProcessDescription
                         drBoDORDAVIOProcessLog.ProcessID = "ExecuteCshProcess"
                         drBoDORDAVIOProcessLog.ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -425,7 +425,7 @@ Partial Public Class ClassSODEOD
                 newProcessRow = dtProcessLogger.NewBoDORDAVIOProcessLogRow
                 newProcessRow.ProcessDate = dtSystemDateTime
                 newProcessRow.Source = "UCRPTRANPROCESS"
-                newProcessRow.Type = 0
+                newProcessRow.Type = e_LogType.Information
                 newProcessRow.Description = sLog
                 newProcessRow.ProcessID = "ExecuteEqtProcess"
                 newProcessRow.ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
@@ -469,7 +469,7 @@ Partial Public Class ClassSODEOD
             With newProcessRow
                 .ProcessDate = dtProcessDateTime
                 .Source = "UCRPTRANPROCESS"
-                .Type = 0
+                .Type = e_LogType.Information
                 .ProcessID = "ExecuteEqtProcess"
                 .ProcessBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
 
