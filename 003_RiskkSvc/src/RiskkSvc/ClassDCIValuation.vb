@@ -42,7 +42,7 @@ Friend Class ClassDCIValuation
         If o_strStockCode = "" Then o_strStockCode = "%%"
 
         ' A non-zero override takes precedence over the company setting; 0 keeps the setting.
-        If v_iOvrValExchCheck <> 0 Then v_iPriceERateMethod = v_iOvrValExchCheck
+        If v_iOvrValExchCheck <> EnuOverrideValuationExchangeMethod.NoOverride Then v_iPriceERateMethod = v_iOvrValExchCheck
 
         If v_iPriceERateMethod = enmOvrValuationPriceERateMethod.VP_Strict Then v_intPriceERateMethod = enmPriceERateMethod.PEM_Strict
         If v_iPriceERateMethod = enmOvrValuationPriceERateMethod.VP_Lastest_Date_Available Then v_intPriceERateMethod = enmPriceERateMethod.PEM_Latest_Date_Available

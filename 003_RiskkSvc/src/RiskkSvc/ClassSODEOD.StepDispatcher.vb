@@ -155,15 +155,15 @@ Partial Public Class ClassSODEOD
 
                     Case "EODDCIVALUATION"
                         Dim ClassDCIValuation As New ClassDCIValuation
-                        blnSODOK = ClassDCIValuation.EodDCIValuation(v_iCycle, 1, g_dtDefaultDate, r_sRtnMesg, r_sRtnErr, r_sRtnWarning, "%%", "%%", v_iAdHocSODEODFlag) 'run on cycle 1 only
+                        blnSODOK = ClassDCIValuation.EodDCIValuation(v_iCycle, enmValuationType.VT_Daily, g_dtDefaultDate, r_sRtnMesg, r_sRtnErr, r_sRtnWarning, "%%", "%%", v_iAdHocSODEODFlag) 'run on cycle 1 only
 
                     Case "EODFWDVALUATION"
                         Dim ClassFwdValuation As New ClassFWDValuation
-                        blnSODOK = ClassFwdValuation.EodFWDValuation(v_iCycle, 1, g_dtDefaultDate, r_sRtnMesg, r_sRtnErr, r_sRtnWarning, "%%", "%%", 0, v_iAdHocSODEODFlag) 'run on cycle 1 only
+                        blnSODOK = ClassFwdValuation.EodFWDValuation(v_iCycle, EnuValuationType.CurrentValuation, g_dtDefaultDate, r_sRtnMesg, r_sRtnErr, r_sRtnWarning, "%%", "%%", 0, v_iAdHocSODEODFlag) 'run on cycle 1 only
 
                     Case "EODIRSVALUATION"
                         Dim ClassIRSValuation As New ClassIRSValuation
-                        blnSODOK = ClassIRSValuation.EodIRSValuation(v_iCycle, 1, g_dtDefaultDate, r_sRtnMesg, r_sRtnErr, r_sRtnWarning, "%%", "%%", v_iAdHocSODEODFlag) 'run on cycle 1 only
+                        blnSODOK = ClassIRSValuation.EodIRSValuation(v_iCycle, EnuValuationType.CurrentValuation, g_dtDefaultDate, r_sRtnMesg, r_sRtnErr, r_sRtnWarning, "%%", "%%", v_iAdHocSODEODFlag) 'run on cycle 1 only
 
                     Case "EODSBLVALUATION"
                         Dim ClassSblValuation As New ClassSblValuation

@@ -564,7 +564,7 @@ Public Class SettingService
             End If
 
             If DT_Set.Item(iObj).S_Name = "AgencyCurrCloseDate" Then
-                DT_Set.Item(iObj).S_Value = v_dtCloseDate.ToString("dd-MMM-yyyy")
+                DT_Set.Item(iObj).S_Value = v_dtCloseDate.ToString(g_DefaultDateFormatString)
             End If
 
             If v_sUpType <> "EOM" Then
