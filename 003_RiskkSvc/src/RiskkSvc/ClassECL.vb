@@ -261,7 +261,7 @@ Public Class ClassECL
             Dim tsPstMstHst As DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter = New DsProGenBoTableAdapters.BoDORDAVIOPositionMstHstTableAdapter() With {.Connection = RiskkCommon.GetConnection()}
             ' Runs only after the history is saved, because the master update reads from that
             ' history table.
-            tsPstMstHst.ECLUpdateMstfromBoDORDAVIODiminutionPriceHst(dtProcessDate, CInt(0), "%%", "%%")
+            tsPstMstHst.ECLUpdateMstfromBoDORDAVIODiminutionPriceHst(dtProcessDate, 0, "%%", "%%")
 
             r_sMesg = xlReportFile & "  Updated" & vbLf & vbLf & "Please do a Bond Valuation, RollTB, " & vbLf & "RollGains, RollNAV for All Fund " & vbLf & "and All Stock from " & dtProcessDate
             blnIsUpdated = True

@@ -373,7 +373,7 @@ Partial Public Class ClassRadarStock
     ''' that is "N/A" or empty also gives 0.
     ''' </summary>
     Public Shared Function CalcVATF(v_sMethod As String, v_sCPCode As String, v_sStockCode As String, v_dTranAmt As Double, v_dTotTranAmt As Double, Optional v_sSettCur As String = Nothing) As Double
-        Dim dVATF As Decimal = CDec(0)
+        Dim dVATF As Decimal = 0
         Dim dVATFRate As Decimal
         Dim dMaxVATF As Decimal
         Dim dMinVATF As Decimal
@@ -474,7 +474,7 @@ Partial Public Class ClassRadarStock
         Dim sCode As String
         Dim sBuySell As String
         Dim sExchange As String
-        Dim dResult As Decimal = CDec(0)
+        Dim dResult As Decimal = 0
         Dim dTranRate As Decimal
         Dim dMaxTL As Decimal
         Dim dMinTL As Decimal
