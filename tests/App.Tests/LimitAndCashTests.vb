@@ -101,13 +101,12 @@ Public Class LimitAndCashTests
     ' The transfer fund F2 places the stock (RP, settled at once) on the business date of the stock's own
     ' cycle (1) at the rate fn_GetAExchgRate answers, books the interest as a two-line journal and credits the
     ' capital (face value plus interest) to F2, then draws the same from F1. A zero rate is passed: the
-    ' withdrawal negates the caller's rate, and a rate below 0 is refused. Each leg runs; still the call
-    ' answers False, for executeUpliftProcess never sets its result (nor completes its scope). The capital
-    ' legs both book CR under the credit's ID. F2 keeps USD, so the placement's cost is 100,000 MYR / 4.2 in
-    ' its currency; nothing is stored, so the settlement reads the placement from the row given here, and both
-    ' journal lines draw the same GLKey.
+    ' withdrawal negates the caller's rate, and a rate below 0 is refused. Each leg runs, and the call
+    ' answers True. The capital legs both book CR under the credit's ID. F2 keeps USD, so the placement's
+    ' cost is 100,000 MYR / 4.2 in its currency; nothing is stored, so the settlement reads the placement
+    ' from the row given here, and both journal lines draw the same GLKey.
     <Fact>
-    Public Sub Cash_ExecuteUpliftProcess_PlacesInTheTransferFund_BooksTheInterestAndBothCapitalLegs_AndAnswersFalse()
+    Public Sub Cash_ExecuteUpliftProcess_PlacesInTheTransferFund_BooksTheInterestAndBothCapitalLegs_AndAnswersTrue()
         r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|qCPCode|FundCurrency|FXSource|FundCycle|ExchangeGnLFlag|PaymentEntityLoc|PaymentEntityFor", "F2|F2|USD|1|1|0|PE1|PE2", "F1|F1|MYR|1|1|0|PE1|PE2")
         r_Host.Give("aaDORDAVIOSecuritySdf", "StockCycle|qStockCode|StockCurrency", "1|S1|MYR")
         r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28", "1|2024-01-03|2024-01-02|2023-12-29")
@@ -139,7 +138,7 @@ Public Class LimitAndCashTests
             "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F2-MYR-632101', .*@AccDate='2024-01-02 00:00:00', .*@Amount=-2500, ",
             "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='CSH-2400012I', @qTrnCode='CR'.*@qFundCode='F2', .*@qBankAccNo='B2', .*@UnitFaceValue=102500, .*@CostFC=-102500, .*@qMasterID='F2\*S1'",
             "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='CSH-2400012I', @qTrnCode='CR'.*@qFundCode='F1', .*@qBankAccNo='B1', .*@UnitFaceValue=102500, .*@CostFC=-102500, .*@qMasterID='F1\*S1'"))
-        Assert.False(v_bDone)
+        Assert.True(v_bDone)
     End Sub
 
     <Fact>

@@ -85,8 +85,10 @@ Partial Public Class ClassCash
                                      "CAPT", dbNetCapPayable, v_dtAccDate, v_sSourceBankAccNo, v_dtDealerKeyInDate, v_sRemarks, v_sKeyInBy,
                                      -1 * v_dbExchRateSF, dbNetCapPayable, dbNetCapPayable, 1, 1, 0, v_sCPCode, "CSH", curTranID, "", "", 0, 0, "")
 
+            scope.Complete()
         End Using
 
+        Return True
     End Function
 
     ''' <summary>
