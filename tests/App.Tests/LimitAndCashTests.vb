@@ -141,6 +141,22 @@ Public Class LimitAndCashTests
         Assert.True(v_bDone)
     End Sub
 
+    ' A charge posts its two legs, 710102 and 500000, under one JV number, drawn once for both.
+    <Fact>
+    Public Sub Cash_UploadBankChargestoMJ_PostsBothLegsOfAChargeUnderOneJournal()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|FinYear|NoOfYear|ResetByMth|FinMth|RunNoLength|CurRunNo", "MAN|-|1|2024|2|0|1|5|30", "JV|-|1|2024|2|0|1|5|40")
+        Dim r_DT As New DsProCshBo.sp_CalcBankChargesDataTable
+        CType(r_DT, DataTable).Rows.Add("N/A", "CP1", "F1", "F01", 25.5)
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        Dim v_bDone As Boolean
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) v_bDone = c.UploadBankChargestoMJ(r_DT, #1/3/2024#, "C1", "MYR", "RP"),
+            "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F01-MYR-710102', .*@Amount=25\.5, ",
+            "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F01-MYR-500000', .*@Amount=-25\.5, "))
+        Assert.True(v_bDone)
+        Assert.Single(r_Host.Sql.Statements.Skip(iFrom).Where(Function(s) s.StartsWith("UPDATE [aaDORDAVIORunningNoPrefSdf]") AndAlso s.Contains("@qPrefix='JV'")))
+    End Sub
+
     <Fact>
     Public Sub Cash_ListCashReservationTrn_SelectsTheFundsDayAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing

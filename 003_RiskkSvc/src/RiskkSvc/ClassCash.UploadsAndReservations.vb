@@ -291,10 +291,10 @@ Partial Public Class ClassCash
                     If v_DT(intRow).BankCharges = 0 Then
                     Else
                         ' Each charge posts two legs that sum to zero: the charge on 710102 and
-                        ' its negative on 500000. A new journal ID is drawn for each leg.
+                        ' its negative on 500000. Both legs share one journal ID.
+                        v_JournalID = FendarenUtility.RiskkRunNo(v_sCompanyID, "JV")
                         For x As Integer = 1 To 2
                             v_drowMJ = v_dtblMJ.NewBoDORDAVIOManualJournalTrnRow
-                            v_JournalID = FendarenUtility.RiskkRunNo(v_sCompanyID, "JV")
 
                             If x = 1 Then
                                 v_AmountMJ = v_DT(intRow).BankCharges
