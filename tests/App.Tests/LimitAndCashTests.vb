@@ -157,6 +157,23 @@ Public Class LimitAndCashTests
         Assert.Single(r_Host.Sql.Statements.Skip(iFrom).Where(Function(s) s.StartsWith("UPDATE [aaDORDAVIORunningNoPrefSdf]") AndAlso s.Contains("@qPrefix='JV'")))
     End Sub
 
+    ' The day's US rows of another pool fund (P2) keep their transaction and settlement: only those of
+    ' the pool fund uploaded (P1) are cleared before its rows are posted again (the roll of its fund after
+    ' that needs rows this test doesn't give).
+    <Fact>
+    Public Sub RadarCash_UploadCashPoolFund_ClearsOnlyThePoolFundsRowsOfTheDay()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28")
+        r_Host.Give("BoDORDAVIOPositionTrn", New DsProGenBo.BoDORDAVIOPositionTrnDataTable, "qEventTrxID|qTrnCode|TradeDate|qFundCode|qStockCode|SettleID", "UT-1|US|2024-01-02|F1|P1|STL-1", "UT-2|US|2024-01-02|F2|P2|STL-2")
+        r_Host.Give("BoDORDAVIOSettlementTrn", New DsProGenBo.BoDORDAVIOSettlementTrnDataTable, "qSettleID|qEventTrxID", "STL-1|UT-1", "STL-2|UT-2")
+        Dim r_DT As New DataTable("Pool")
+        r_DT.Columns.Add("Select", GetType(Boolean))
+        r_DT.Rows.Add(False)
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        r_Host.AssertSends(r_Host.Channel(Of IRadarCashService)("RadarCashService"), Sub(c) c.UploadCashPoolFund(0, 0, "P1", 1, "MYR", r_DT),
+            "^DELETE FROM \[BoDORDAVIOSettlementTrn\] .*@Original_qSettleID='STL-1'", "^DELETE FROM BoDORDAVIOPositionTrn .*@Original_qEventTrxID='UT-1'")
+        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("DELETE") AndAlso (s.Contains("'STL-2'") OrElse s.Contains("'UT-2'")))
+    End Sub
+
     <Fact>
     Public Sub Cash_ListCashReservationTrn_SelectsTheFundsDayAndAnswersNoRows()
         Dim r_DT As DataTable = Nothing

@@ -85,15 +85,15 @@ Partial Public Class ClassCash
                     Dim c_Classequity As New ClassEquity
 
                     ' The call passes only a transaction code and the business date, with no fund
-                    ' code. It returns the day's "US" rows for every fund, not only
-                    ' v_poolFundCode, and all of them are cleared and re-rolled.
+                    ' code. It returns the day's "US" rows for every stock, and only those of
+                    ' v_poolFundCode are cleared and re-rolled.
                     cBoDORDAVIOPosTrn = c_BoDORDAVIOPosTrnTableAdapt.GetDataByTrnCodeNTradeDate("US", g_dtBizDate)
                     If cBoDORDAVIOPosTrn.Rows.Count > 0 Then
                         For i = 0 To cBoDORDAVIOPosTrn.Rows.Count - 1
                             ' Settlement rows must go before the position rows are marked deleted.
                             ' Reading SettleID from a deleted row throws, so this loop cannot be
                             ' merged into the one below.
-                            If cBoDORDAVIOPosTrn.Item(i).SettleID <> "" Then
+                            If cBoDORDAVIOPosTrn.Item(i).SettleID <> "" AndAlso cBoDORDAVIOPosTrn.Item(i).qStockCode = v_poolFundCode Then
                                 Dim c_BoDORDAVIOSettlementTrnDataTable As New DsProGenBo.BoDORDAVIOSettlementTrnDataTable
                                 c_BoDORDAVIOSettlementTrnDataTable = c_BoDORDAVIOSettlementTrnTableAdapt.GetDataBySettID(cBoDORDAVIOPosTrn.Item(i).SettleID)
                                 ' Only the first settlement row returned for a SettleID is
@@ -101,7 +101,7 @@ Partial Public Class ClassCash
                                 If c_BoDORDAVIOSettlementTrnDataTable.Rows.Count > 0 Then c_BoDORDAVIOSettlementTrnDataTable.Item(0).Delete() : c_BoDORDAVIOSettlementTrnTableAdapt.Update(c_BoDORDAVIOSettlementTrnDataTable)
                             End If
                         Next
-                        For Each MyDataRow As DsProGenBo.BoDORDAVIOPositionTrnRow In cBoDORDAVIOPosTrn
+                        For Each MyDataRow As DsProGenBo.BoDORDAVIOPositionTrnRow In cBoDORDAVIOPosTrn.Where(Function(r) r.qStockCode = v_poolFundCode)
                             Dim inv As DataRow = dtPoolFundList.NewRow
                             inv.Item("qFundCode") = MyDataRow.qFundCode
                             dtPoolFundList.Rows.Add(inv)
@@ -113,13 +113,13 @@ Partial Public Class ClassCash
                     c_BoDORDAVIOPosTrnDT = c_BoDORDAVIOPosTrnTableAdapt.GetDataByTrnCodeNTradeDate("UP", g_dtBizDate)
                     If c_BoDORDAVIOPosTrnDT.Rows.Count > 0 Then
                         For i = 0 To c_BoDORDAVIOPosTrnDT.Rows.Count - 1
-                            If c_BoDORDAVIOPosTrnDT.Item(i).SettleID <> "" Then
+                            If c_BoDORDAVIOPosTrnDT.Item(i).SettleID <> "" AndAlso c_BoDORDAVIOPosTrnDT.Item(i).qStockCode = v_poolFundCode Then
                                 Dim c_BoDORDAVIOSettlementTrnDataTable As New DsProGenBo.BoDORDAVIOSettlementTrnDataTable
                                 c_BoDORDAVIOSettlementTrnDataTable = c_BoDORDAVIOSettlementTrnTableAdapt.GetDataBySettID(c_BoDORDAVIOPosTrnDT.Item(i).SettleID)
                                 If c_BoDORDAVIOSettlementTrnDataTable.Rows.Count > 0 Then c_BoDORDAVIOSettlementTrnDataTable.Item(0).Delete() : c_BoDORDAVIOSettlementTrnTableAdapt.Update(c_BoDORDAVIOSettlementTrnDataTable)
                             End If
                         Next
-                        For Each MyDataRow As DsProGenBo.BoDORDAVIOPositionTrnRow In c_BoDORDAVIOPosTrnDT
+                        For Each MyDataRow As DsProGenBo.BoDORDAVIOPositionTrnRow In c_BoDORDAVIOPosTrnDT.Where(Function(r) r.qStockCode = v_poolFundCode)
                             Dim inv As DataRow = dtPoolFundList.NewRow
                             inv.Item("qFundCode") = MyDataRow.qFundCode
                             dtPoolFundList.Rows.Add(inv)
@@ -169,7 +169,7 @@ Partial Public Class ClassCash
 
                     If cBoDORDAVIOPosTrn11.Rows.Count > 0 Then
                         For i = 0 To cBoDORDAVIOPosTrn11.Rows.Count - 1
-                            c_CshSettlement.AutoSettle(cBoDORDAVIOPosTrn11.Item(i).qEventTrxID, Convert.ToDouble(cBoDORDAVIOPosTrn11.Item(i).SCNetProceed), 0, True, cBoDORDAVIOPosTrn11.Item(i).AccDate, "DDT")
+                            If cBoDORDAVIOPosTrn11.Item(i).qStockCode = v_poolFundCode Then c_CshSettlement.AutoSettle(cBoDORDAVIOPosTrn11.Item(i).qEventTrxID, Convert.ToDouble(cBoDORDAVIOPosTrn11.Item(i).SCNetProceed), 0, True, cBoDORDAVIOPosTrn11.Item(i).AccDate, "DDT")
 
                         Next
 
@@ -180,7 +180,7 @@ Partial Public Class ClassCash
 
                     If c_BoDORDAVIOPosTrnDT11.Rows.Count > 0 Then
                         For i = 0 To c_BoDORDAVIOPosTrnDT11.Rows.Count - 1
-                            c_CshSettlement.AutoSettle(c_BoDORDAVIOPosTrnDT11.Item(i).qEventTrxID, Convert.ToDouble(c_BoDORDAVIOPosTrnDT11.Item(i).SCNetProceed), 0, True, c_BoDORDAVIOPosTrnDT11.Item(i).AccDate, "DDT")
+                            If c_BoDORDAVIOPosTrnDT11.Item(i).qStockCode = v_poolFundCode Then c_CshSettlement.AutoSettle(c_BoDORDAVIOPosTrnDT11.Item(i).qEventTrxID, Convert.ToDouble(c_BoDORDAVIOPosTrnDT11.Item(i).SCNetProceed), 0, True, c_BoDORDAVIOPosTrnDT11.Item(i).AccDate, "DDT")
 
                         Next
 
