@@ -1166,7 +1166,7 @@ CommitTran:
       Dim drBoDORDAVIOInvEventTrn As DsProEqtBo.BoDORDAVIOInvEventTrnRow
       Dim RowCount As Integer = 0
       Dim varJ As Integer = 0
-      Dim vrgroupID As String = ""
+      Dim vrgroupID As String = v_sGroupID
       Dim vSD As DsProEqtBo.BoDORDAVIOInvEventTrnDataTable
 
       '***************************
