@@ -202,7 +202,7 @@ Public Class ClassEquity
 
                ' SR creates the entitlement security before EqtAssignTrnValue checks it exists to
                ' choose the settlement currency.
-               CreateEqtSecurity(VarsEntStockCode, VarsEntStockCode, VarsEntStockName, VarsEntStockDesc, drTran.qEvtDeclareID, drTran.MaturityDate)
+               CreateEqtSecurity(VarsEntStockCode, VarsEntStockCode, VarsEntStockName, VarsEntStockDesc, v_sEvtDecID, v_dtMaturityDate)
 
             End If
             ' Passes True for the manual accounting date flag, so on this path AccDate always
