@@ -1087,9 +1087,8 @@ Public Class RadarPortFolioService
         Dim clsRev As New ClassReverse
         Dim bIsValid As Boolean = clsRev.SettReverse(v_sSettleID, v_dtRevDate, v_dtNewAccDate, False, v_sTrnCode)
 
-        ' Array.IndexOf returns 0 for "XI", so the "> 0" test takes the companion branch only for
-        ' XO, XC, XP and XS.
-        If Array.IndexOf("XI,XO,XC,XP,XS".Split(","c), v_sTrnCode) > 0 Then
+        ' XI, XO, XC, XP and XS also reverse their companion settlement.
+        If Array.IndexOf("XI,XO,XC,XP,XS".Split(","c), v_sTrnCode) >= 0 Then
             ' The companion settlement carries the same ID with "X" appended. Its result replaces
             ' the first call's result, so only the second outcome is returned.
             bIsValid = clsRev.SettReverse(v_sSettleID & "X", v_dtRevDate, v_dtNewAccDate, False, "")
