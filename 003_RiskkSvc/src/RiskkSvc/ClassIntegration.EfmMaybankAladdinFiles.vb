@@ -213,11 +213,11 @@ Partial Public Class ClassIntegration
 
             ' Generate Resident file
             Dim resDT As DataTable = Load_sp_MBB_ClientOnBoarding(startDate, endDate, True)
-            ExportMaybankClientOnBoardingDataToExcel(resDT, Path.Combine("D:\Test", "CYDATRA Custodian Account Opening (Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
+            ExportMaybankClientOnBoardingDataToExcel(resDT, Path.Combine(RiskkUtility.GetSetting(g_CompanyID, "MBBCustTradeFileOutputPath"), "CYDATRA Custodian Account Opening (Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
 
             ' Generate Non Resident file
             Dim nonResDT As DataTable = Load_sp_MBB_ClientOnBoarding(startDate, endDate, False)
-            ExportMaybankClientOnBoardingDataToExcel(nonResDT, Path.Combine("D:\Test", "CYDATRA Custodian Account Opening (Non Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
+            ExportMaybankClientOnBoardingDataToExcel(nonResDT, Path.Combine(RiskkUtility.GetSetting(g_CompanyID, "MBBCustTradeFileOutputPath"), "CYDATRA Custodian Account Opening (Non Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
 
             Return True
         Catch ex As Exception
