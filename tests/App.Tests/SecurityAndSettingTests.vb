@@ -216,6 +216,13 @@ Public Class SecurityAndSettingTests
         Assert.Equal(#3/12/2024#, dtDate)
     End Sub
 
+    ' A holiday of the country is "Hol"; any other day the first three letters of its weekday.
+    <Fact>
+    Public Sub DayOfWeek_IsHolOnTheCountrysHoliday_ElseTheWeekday()
+        r_Host.Give("aaDORDAVIOHolidaySdf", New dsSDFCommon.aaDORDAVIOHolidaySdfDataTable, "qCountryID|HolidayDate", "MY|2024-03-11")
+        Assert.Equal({"Hol", "Tue"}, {RiskkUtility.DayOfWeek(#3/11/2024#, "MY"), RiskkUtility.DayOfWeek(#3/12/2024#, "MY")})
+    End Sub
+
     <Fact>
     Public Sub UtilityService_GetCounterPartyCode_ReadsTheBankAccountsCounterparty()
         r_Host.Give("aaDORDAVIOBankAccountSdf", "qCPCode|qBankAccNo", "MBB|5140-1234-5678", "CIMB|5140-0000-0000")

@@ -197,8 +197,9 @@ Public Class RiskkUtility
         DayOfWeek = ""
         If Holiday(v_dtDate, v_sHolCountry) = True Then
             DayOfWeek = "Hol"
+        Else
+            DayOfWeek = Left(WeekdayName(Weekday(v_dtDate, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday), 3)
         End If
-        DayOfWeek = Left(WeekdayName(Weekday(v_dtDate, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday), 3)
     End Function
     ' #######################
     ' Include with progen
