@@ -1005,6 +1005,8 @@ Public Class ClassRadarBond
                     iBasis = 2
                 ElseIf XLObj.Range("N" & li_X).Value.ToString = "ACT365" Then
                     iBasis = 3
+                Else
+                    Throw New Exception("Unknown day count " & XLObj.Range("N" & li_X).Value.ToString)
                 End If
 
                 ' Column M equal to "1" selects bond type 5 here and accrual method BDCO below.
