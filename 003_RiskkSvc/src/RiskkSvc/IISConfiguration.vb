@@ -80,7 +80,7 @@ Public Class IISConfiguration
         wsDual.CreateBindingElements().Add(elzip) '------Seem to cause some problem
         '----Transport
         elTran.MaxReceivedMessageSize = 67108864
-        wsDual.CreateBindingElements().Add(elTran)
+        wsDual.MaxReceivedMessageSize = elTran.MaxReceivedMessageSize
 
         wsDual.CloseTimeout = TimeSpan.FromMinutes(ServiceTimeout)
         wsDual.SendTimeout = TimeSpan.FromMinutes(ServiceTimeout)
