@@ -209,7 +209,7 @@ Namespace RiskkSvc.dsSDFGeneralTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection
-            Me._connection.ConnectionString = "Data Source=(local);Initial Catalog=RiskDb;User ID=<db-user>;Password=<db-password>"
+            Me._connection.ConnectionString = My.MySettings.Default.NEWRISKKNETConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
