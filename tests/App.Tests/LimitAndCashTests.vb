@@ -101,13 +101,12 @@ Public Class LimitAndCashTests
     ' The transfer fund F2 places the stock (RP, settled at once) on the business date of the stock's own
     ' cycle (1) at the rate fn_GetAExchgRate answers, books the interest as a two-line journal and credits the
     ' capital (face value plus interest) to F2, then draws the same from F1. A zero rate is passed: the
-    ' withdrawal negates the caller's rate, and a rate below 0 is refused. Each leg runs; still the call
-    ' answers False, for executeUpliftProcess never sets its result (nor completes its scope). The capital
-    ' legs both book CR under the credit's ID. F2 keeps USD, so the placement's cost is 100,000 MYR / 4.2 in
-    ' its currency; nothing is stored, so the settlement reads the placement from the row given here, and both
-    ' journal lines draw the same GLKey.
+    ' withdrawal negates the caller's rate, and a rate below 0 is refused. Each leg runs, and the call
+    ' answers True. The capital legs both book CR under the credit's ID. F2 keeps USD, so the placement's
+    ' cost is 100,000 MYR / 4.2 in its currency; nothing is stored, so the settlement reads the placement
+    ' from the row given here, and both journal lines draw the same GLKey.
     <Fact>
-    Public Sub Cash_ExecuteUpliftProcess_PlacesInTheTransferFund_BooksTheInterestAndBothCapitalLegs_AndAnswersFalse()
+    Public Sub Cash_ExecuteUpliftProcess_PlacesInTheTransferFund_BooksTheInterestAndBothCapitalLegs_AndAnswersTrue()
         r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|qCPCode|FundCurrency|FXSource|FundCycle|ExchangeGnLFlag|PaymentEntityLoc|PaymentEntityFor", "F2|F2|USD|1|1|0|PE1|PE2", "F1|F1|MYR|1|1|0|PE1|PE2")
         r_Host.Give("aaDORDAVIOSecuritySdf", "StockCycle|qStockCode|StockCurrency", "1|S1|MYR")
         r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28", "1|2024-01-03|2024-01-02|2023-12-29")
@@ -139,7 +138,40 @@ Public Class LimitAndCashTests
             "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F2-MYR-632101', .*@AccDate='2024-01-02 00:00:00', .*@Amount=-2500, ",
             "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='CSH-2400012I', @qTrnCode='CR'.*@qFundCode='F2', .*@qBankAccNo='B2', .*@UnitFaceValue=102500, .*@CostFC=-102500, .*@qMasterID='F2\*S1'",
             "^INSERT INTO \[BoDORDAVIOPositionTrn\] .*@qEventTrxID='CSH-2400012I', @qTrnCode='CR'.*@qFundCode='F1', .*@qBankAccNo='B1', .*@UnitFaceValue=102500, .*@CostFC=-102500, .*@qMasterID='F1\*S1'"))
-        Assert.False(v_bDone)
+        Assert.True(v_bDone)
+    End Sub
+
+    ' A charge posts its two legs, 710102 and 500000, under one JV number, drawn once for both.
+    <Fact>
+    Public Sub Cash_UploadBankChargestoMJ_PostsBothLegsOfAChargeUnderOneJournal()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28")
+        r_Host.Give("aaDORDAVIORunningNoPrefSdf", "qPrefix|PrefixSep|ResetByYear|FinYear|NoOfYear|ResetByMth|FinMth|RunNoLength|CurRunNo", "MAN|-|1|2024|2|0|1|5|30", "JV|-|1|2024|2|0|1|5|40")
+        Dim r_DT As New DsProCshBo.sp_CalcBankChargesDataTable
+        CType(r_DT, DataTable).Rows.Add("N/A", "CP1", "F1", "F01", 25.5)
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        Dim v_bDone As Boolean
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ICashService)("CashService"), Sub(c) v_bDone = c.UploadBankChargestoMJ(r_DT, #1/3/2024#, "C1", "MYR", "RP"),
+            "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F01-MYR-710102', .*@Amount=25\.5, ",
+            "^INSERT INTO \[BoDORDAVIOManualJournalTrn\] .*@JournalID='JV-2400040', @GLCode='0-F01-MYR-500000', .*@Amount=-25\.5, "))
+        Assert.True(v_bDone)
+        Assert.Single(r_Host.Sql.Statements.Skip(iFrom).Where(Function(s) s.StartsWith("UPDATE [aaDORDAVIORunningNoPrefSdf]") AndAlso s.Contains("@qPrefix='JV'")))
+    End Sub
+
+    ' The day's US rows of another pool fund (P2) keep their transaction and settlement: only those of
+    ' the pool fund uploaded (P1) are cleared before its rows are posted again (the roll of its fund after
+    ' that needs rows this test doesn't give).
+    <Fact>
+    Public Sub RadarCash_UploadCashPoolFund_ClearsOnlyThePoolFundsRowsOfTheDay()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "0|2024-01-02|2023-12-29|2023-12-28")
+        r_Host.Give("BoDORDAVIOPositionTrn", New DsProGenBo.BoDORDAVIOPositionTrnDataTable, "qEventTrxID|qTrnCode|TradeDate|qFundCode|qStockCode|SettleID", "UT-1|US|2024-01-02|F1|P1|STL-1", "UT-2|US|2024-01-02|F2|P2|STL-2")
+        r_Host.Give("BoDORDAVIOSettlementTrn", New DsProGenBo.BoDORDAVIOSettlementTrnDataTable, "qSettleID|qEventTrxID", "STL-1|UT-1", "STL-2|UT-2")
+        Dim r_DT As New DataTable("Pool")
+        r_DT.Columns.Add("Select", GetType(Boolean))
+        r_DT.Rows.Add(False)
+        Dim iFrom As Integer = r_Host.Sql.Statements.Length
+        r_Host.AssertSends(r_Host.Channel(Of IRadarCashService)("RadarCashService"), Sub(c) c.UploadCashPoolFund(0, 0, "P1", 1, "MYR", r_DT),
+            "^DELETE FROM \[BoDORDAVIOSettlementTrn\] .*@Original_qSettleID='STL-1'", "^DELETE FROM BoDORDAVIOPositionTrn .*@Original_qEventTrxID='UT-1'")
+        Assert.DoesNotContain(r_Host.Sql.Statements.Skip(iFrom), Function(s) s.StartsWith("DELETE") AndAlso (s.Contains("'STL-2'") OrElse s.Contains("'UT-2'")))
     End Sub
 
     <Fact>

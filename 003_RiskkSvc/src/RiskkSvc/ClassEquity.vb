@@ -202,7 +202,7 @@ Public Class ClassEquity
 
                ' SR creates the entitlement security before EqtAssignTrnValue checks it exists to
                ' choose the settlement currency.
-               CreateEqtSecurity(VarsEntStockCode, VarsEntStockCode, VarsEntStockName, VarsEntStockDesc, drTran.qEvtDeclareID, drTran.MaturityDate)
+               CreateEqtSecurity(VarsEntStockCode, VarsEntStockCode, VarsEntStockName, VarsEntStockDesc, v_sEvtDecID, v_dtMaturityDate)
 
             End If
             ' Passes True for the manual accounting date flag, so on this path AccDate always
@@ -1166,7 +1166,7 @@ CommitTran:
       Dim drBoDORDAVIOInvEventTrn As DsProEqtBo.BoDORDAVIOInvEventTrnRow
       Dim RowCount As Integer = 0
       Dim varJ As Integer = 0
-      Dim vrgroupID As String = ""
+      Dim vrgroupID As String = v_sGroupID
       Dim vSD As DsProEqtBo.BoDORDAVIOInvEventTrnDataTable
 
       '***************************
