@@ -211,13 +211,14 @@ Partial Public Class ClassIntegration
             startDate = New Date(startDate.Year, startDate.Month, startDate.Day, 0, 0, 0)
             endDate = New Date(endDate.Year, endDate.Month, endDate.Day, 23, 59, 59)
 
+            Dim sOutputPath As String = RiskkUtility.GetSetting(g_CompanyID, "MBBCustTradeFileOutputPath")
             ' Generate Resident file
             Dim resDT As DataTable = Load_sp_MBB_ClientOnBoarding(startDate, endDate, True)
-            ExportMaybankClientOnBoardingDataToExcel(resDT, Path.Combine(RiskkUtility.GetSetting(g_CompanyID, "MBBCustTradeFileOutputPath"), "CYDATRA Custodian Account Opening (Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
+            ExportMaybankClientOnBoardingDataToExcel(resDT, Path.Combine(sOutputPath, "CYDATRA Custodian Account Opening (Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
 
             ' Generate Non Resident file
             Dim nonResDT As DataTable = Load_sp_MBB_ClientOnBoarding(startDate, endDate, False)
-            ExportMaybankClientOnBoardingDataToExcel(nonResDT, Path.Combine(RiskkUtility.GetSetting(g_CompanyID, "MBBCustTradeFileOutputPath"), "CYDATRA Custodian Account Opening (Non Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
+            ExportMaybankClientOnBoardingDataToExcel(nonResDT, Path.Combine(sOutputPath, "CYDATRA Custodian Account Opening (Non Resident) " & Date.Now.ToString("yyyyMMdd") & ".xlsx"))
 
             Return True
         Catch ex As Exception
