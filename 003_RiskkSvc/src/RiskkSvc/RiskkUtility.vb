@@ -821,6 +821,8 @@ Public Class RiskkUtility
             lngNoPt = 10
         ElseIf v_iDecPt = 2 Then
             lngNoPt = 100
+        ElseIf v_iDecPt = 3 Then
+            lngNoPt = 1000
         End If
         If v_iRound = 0 Then
             CurrencyRound = Math.Round(v_dAmount, v_iDecPt, MidpointRounding.AwayFromZero)
