@@ -1199,7 +1199,7 @@ Public Class RiskkUtility
         Dim arAlpha() As String
         arAlpha = {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
         Dim i2, i1 As Integer
-        i1 = v_iNo Mod 26
+        i1 = (v_iNo - 1) Mod 26 + 1
         i2 = (v_iNo - i1) / 26
         GetCharByNo = arAlpha(i2) & arAlpha(i1)
     End Function
