@@ -1415,7 +1415,7 @@ Public Class RiskkUtility
                 tbInsert.ImportRow(tb_Stock.Item(0))
                 tbInsert.Rows(0).SetAdded()
                 tbInsert(0).Item("qStockCode") = v_sTargetStockCode
-                tbInsert(0).Item("qEqtLink") = v_sTargetStockCode
+                tbInsert(0).Item(If(UCase(v_strProductType) = "DEV", "qDerLink", "q" & StrConv(v_strProductType, VbStrConv.ProperCase) & "Link")) = v_sTargetStockCode
                 tbInsert(0).Item("StockName") = v_sTargetStockName
                 tbInsert(0).Item("Description") = v_sTargetStockDesc
                 tbInsert(0).Item("KeyInDate") = G_dtSysNow()
