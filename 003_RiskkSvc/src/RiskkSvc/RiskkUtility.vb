@@ -2265,7 +2265,9 @@ Public Class RiskkUtility
             Dim line As String = ""
 
             For Each col As DataColumn In dt.Columns ' loops thru each col per row
-                line = line & delim & row(col.ColumnName).ToString
+                Dim sValue As String = row(col.ColumnName).ToString
+                If sValue.Contains(delim) Or sValue.Contains("""") Or sValue.Contains(vbCr) Or sValue.Contains(vbLf) Then sValue = """" & sValue.Replace("""", """""") & """"
+                line = line & delim & sValue
             Next
             If dt.Rows.Count - 1 = iCol Then
                 sbCSV = sbCSV & line.Substring(1)
