@@ -1391,7 +1391,7 @@ CommitTran:
                   drCalled.AccDate = v_dtAccDate
                   drCalled.RevDate = g_dtDefaultDate
                   ' Batch saves take remarks per row; single saves take the common remarks.
-                  drCalled.Remarks = IIf(Not v_bBatch, v_sRemarks, CStr(v_DT(varJ)("Remarks")))
+                  drCalled.Remarks = If(Not v_bBatch, v_sRemarks, v_DT(varJ)("Remarks").ToString)
                   drCalled.qCPCode = v_DT(varJ)("qCPCode")
                   drCalled.ContractNote = IIf(IsDBNull(v_DT(varJ)("ContractNote")), "", v_DT(varJ)("ContractNote"))
                   drCalled.qTranMethod = 1 'Manual
@@ -1456,7 +1456,7 @@ CommitTran:
             dtBoDORDAVIOPositionTrn = tdaBoDORDAVIOPositionTrn.GetDataByEventID(v_DT(0)("EventID").ToString)
             If dtBoDORDAVIOPositionTrn.Rows.Count = 1 Then
                dtBoDORDAVIOPositionTrn(0).qCPCode = v_DT(0)("qCPCode")
-               dtBoDORDAVIOPositionTrn(0).ContractNote = v_DT(0)("ContractNote")
+               dtBoDORDAVIOPositionTrn(0).ContractNote = IIf(IsDBNull(v_DT(0)("ContractNote")), "", v_DT(0)("ContractNote"))
                dtBoDORDAVIOPositionTrn(0).Remarks = v_sRemarks
                dtBoDORDAVIOPositionTrn(0).KeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
                dtBoDORDAVIOPositionTrn(0).KeyInDate = G_dtSysNow
