@@ -229,6 +229,7 @@ Partial Public Class ClassIntegration
                 isDoubleExtension = False
             Else
                 sFileDestination = sFileOriginal
+                sFExtension = sFileOriginal
                 isDoubleExtension = True
             End If
 
