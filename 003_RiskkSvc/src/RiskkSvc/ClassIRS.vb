@@ -32,9 +32,8 @@ Public Class ClassIRS
         Dim dExRate As Double
 
         If ov_sEventTrxID = "" Then
-            ' Codes ending in "I" or "C" leave sMasterID empty, so the loop takes it from
-            ' ParcelID. Once set, it keeps that value, so every row uses the first row's ParcelID
-            ' as parcel ID.
+            ' Codes ending in "I" or "C" leave sMasterID empty, so the loop takes each row's own
+            ' ParcelID as parcel ID.
             If Right(v_sTrnCode, 1) = "I" Or Right(v_sTrnCode, 1) = "C" Then
                 sMasterID = "" 'cause dordavioPostionTrn masterid = eventid, aaacontract will be expired once the transaction done.
             Else
@@ -81,7 +80,7 @@ Public Class ClassIRS
                         _dFaceValue = v_DT(i)!UnitFaceValue
                     End If
 
-                    If sMasterID = "" Then
+                    If Right(v_sTrnCode, 1) = "I" Or Right(v_sTrnCode, 1) = "C" Then
                         sMasterID = v_DT(i)!ParcelID
                     End If
 
