@@ -100,9 +100,10 @@ Partial Friend Class ClassBidValuation
                     End If
                 End If
 
-                ' A missing rate falls back to 1, which values the holding as if no conversion
-                ' applied and avoids dividing by zero below.
+                ' A missing rate falls back to 1, which avoids dividing by zero below, and marks
+                ' the run as failed once every holding is done.
                 If v_dblExchgRate = 0 Then
+                    v_bHasErr = True
                     If v_bFirstDetail Then
                         v_strMesg = v_eodHoldingTable(v_intRecNo).qStockCode & " has No Current Exchange Rate " & GetFundCurrency(v_eodHoldingTable(v_intRecNo).qFundCode) & " - " & GetStockCurrency(v_eodHoldingTable(v_intRecNo).qStockCode)
                     End If
