@@ -340,6 +340,8 @@ Partial Public Class ClassSODEOD
 
                 If ttsecurity.Rows.Count = 0 Then
                     trsecurity = ttsecurity.NewaaDORDAVIOSecuritySdfRow
+                    trsecurity.qStockCode = l_sStockCode
+                    ttsecurity.Rows.Add(trsecurity)
                 Else
                     trsecurity = ttsecurity.Item(0)
                 End If
