@@ -444,18 +444,9 @@ Namespace RiskkSvc
             ' ServiceSecurityContext.Current is null outside a WCF call that has a security
             ' context. This method must therefore run inside such a service operation.
             aBoAAAUPricingTrnNewDR.KeyInBy = ServiceSecurityContext.Current.PrimaryIdentity.Name
-            ' This receives the row before the zeroing and the GAV, NAV and CalcFlag assignments
-            ' below, so it sees those fields as they stand here.
+            ' This receives the row before the GAV, NAV and CalcFlag assignments below, so it
+            ' sees those fields as they stand here.
             aBoAAAUPricingTrnNewDR.BCC = callWeKnowUDont(aBoAAAUPricingTrnNewDR)
-            ' These four fields are zeroed after TotalUnits and Cash have already used the values
-            ' CalcMCCurUnitInput put in them. Those totals keep the values, while the saved fields
-            ' and the GAV and NAV sums below see zero. Moving these lines changes the saved
-            ' totals.
-            aBoAAAUPricingTrnNewDR.EqualCreditAmt = 0
-            aBoAAAUPricingTrnNewDR.EqualCreditUnit = 0
-            aBoAAAUPricingTrnNewDR.ContRedeemAmt = 0
-            aBoAAAUPricingTrnNewDR.ContRedeemUnit = 0
-
             ' TaxIncToday and TaxDefToday are multiplied by 1 here and by 0 in the NAV lines when
             ' VarUPAUMFeeAfterTax is set, and the reverse when it is not. Each tax amount is
             ' therefore counted exactly once, either in gross or in net value.
