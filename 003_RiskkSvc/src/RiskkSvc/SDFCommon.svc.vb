@@ -91,14 +91,14 @@ Public Class SDFCommonService
         ClassAudit.AuditLog(ClassAudit.Category.Setting, tasv, , ds)
         tasv.Update(ds)
     End Sub
-    Public Sub DeleteCommonHoliday(HolidayDate As Date) _
+    Public Sub DeleteCommonHoliday(CountryID As String, HolidayDate As Date) _
                                 Implements ISDFCommonService.DeleteCommonHoliday
         Dim str As String
         str = Format(HolidayDate.Day, "00") & Format(HolidayDate.Month, "00")
         Dim tasv As New dsSDFCommonTableAdapters.aaDORDAVIOCommonHolidaySdfTableAdapter
         tasv.Connection = FendarenCommon.GetConnection
         Dim ds As New dsSDFCommon.aaDORDAVIOCommonHolidaySdfDataTable
-        ds = tasv.GetDataByCountryHol("MY", str)
+        ds = tasv.GetDataByCountryHol(CountryID, str)
         Dim intCtr As Integer
         For intCtr = 0 To ds.Rows.Count - 1
             ds(intCtr).Delete()

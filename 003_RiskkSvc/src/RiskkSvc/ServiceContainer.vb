@@ -132,7 +132,7 @@ Namespace RiskkSvc
 
         <OperationContract()> _
         <FaultContract(GetType(ServiceFault))> _
-        Sub DeleteCommonHoliday(ByVal HolidayDate As Date)
+        Sub DeleteCommonHoliday(ByVal CountryID As String, ByVal HolidayDate As Date)
 
         <OperationContract()> _
         <FaultContract(GetType(ServiceFault))> _
