@@ -149,7 +149,7 @@ Public Interface IProcessingService
     Sub GenerateRadarAudit(ByVal ValueDate As Date, ByVal bClearFlag As Boolean)
 
     <OperationContract(), FaultContract(GetType(ServiceFault))>
-    Sub GenerateBndCoupon(ByVal v_iCycle As Integer, ByVal r_sMsg As String, ByVal r_sErrMsg As String, ByVal v_dtNCDDate As Date, ByVal v_sStock As String, Optional ByVal ov_sFund As String = Nothing)
+    Sub GenerateBndCoupon(ByVal v_iCycle As Integer, ByRef r_sMsg As String, ByRef r_sErrMsg As String, ByVal v_dtNCDDate As Date, ByVal v_sStock As String, Optional ByVal ov_sFund As String = Nothing)
 
     <OperationContract(), FaultContract(GetType(ServiceFault))>
     Sub FRXEvent(ByVal v_DT As DataTable, ByVal v_sTrnCode As String, ByVal v_dtTradeDate As Date, ByVal v_dtSettleDate As Date, ByVal v_sCurrencyPair As String, ByVal v_sBuyCurrCode As String, ByVal v_sSellCurrCode As String, ByVal v_sSettleCurr As String, ByVal v_sFI As String, ByVal v_dWSExchangeRate As Double, ByVal v_sStockCode As String, ByVal v_bAutoSettle As Boolean, ByVal v_bEdit As Boolean)

@@ -258,7 +258,7 @@ Public Class ProcessingService
         FendarenLimitEngine.GenerateRadarAudit(ValueDate, bClearFlag)
     End Sub
 
-    Public Sub GenerateBndCoupon(ByVal v_iCycle As Integer, ByVal r_sMsg As String, ByVal r_sErrMsg As String, ByVal v_dtNCDDate As Date, ByVal v_sStock As String, Optional ByVal ov_sFund As String = Nothing) Implements IProcessingService.GenerateBndCoupon
+    Public Sub GenerateBndCoupon(ByVal v_iCycle As Integer, ByRef r_sMsg As String, ByRef r_sErrMsg As String, ByVal v_dtNCDDate As Date, ByVal v_sStock As String, Optional ByVal ov_sFund As String = Nothing) Implements IProcessingService.GenerateBndCoupon
         Dim objSODEOD As New ClassSODEOD
         objSODEOD.SodBndCoupon(v_iCycle, r_sMsg, r_sErrMsg, False, v_dtNCDDate, v_sStock, ov_sFund, "")
     End Sub
