@@ -181,7 +181,7 @@ Public Class ProcessingService
 #Region "ADHOC SERVICE"
     Public Function GenerateBloombergIntegrationUnits(ByVal v_dtHistDate As Date, ByRef r_sRemark As String) As Boolean Implements IProcessingService.GenerateBloombergIntegrationUnits
         Try
-            ClassIntegration.GenerateBloombergIntegrationUFV(v_dtHistDate, r_sRemark)
+            Return ClassIntegration.GenerateBloombergIntegrationUFV(v_dtHistDate, r_sRemark)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "GenerateBloombergIntegrationUnits")
         End Try
