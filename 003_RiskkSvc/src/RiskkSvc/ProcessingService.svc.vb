@@ -60,6 +60,7 @@ Public Class ProcessingService
             objSODEOD.UpdSod(strFunction, iCycle)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "UpdateSODEOD")
+            Throw
         End Try
     End Sub
 
@@ -129,6 +130,7 @@ Public Class ProcessingService
             objCash.CreateMargin(v_sTrnCode, v_sFundCode, v_sStockCode, v_dtTradeDate, v_dtMaturityDate, v_sCPCode, v_sSettCur, v_dbIntRate, v_dbUnitFaceValue, v_sFacilityID, v_sSourceBankAcc, v_sRemarks, v_sKeyInBy, v_dtKeyInDate, v_bBackAccDatePlace, v_bBackAccDateMature, v_bAutoSettleMaturity, LastColValue)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "CreateMargin")
+            Throw
         End Try
     End Sub
 
@@ -153,6 +155,7 @@ Public Class ProcessingService
             objGST.SaveGSTPmt(v_DT, v_bNew, v_iUPFlag, v_sAppStat)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "SaveGSTPmt")
+            Throw
         End Try
     End Sub
 
@@ -163,6 +166,7 @@ Public Class ProcessingService
             objGST.SplitServNGSTFee(v_sFundCode, v_dtAccDate, v_sPmtType, v_dtPayDate, v_bPayment, v_iUTFlag, iRec)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "SplitServNGSTFee")
+            Throw
         End Try
     End Sub
 
@@ -172,6 +176,7 @@ Public Class ProcessingService
             objGST.GenerateGAFTrn(v_SQL, v_dtEnd, v_GSTSQL)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "GenerateGAFTrn")
+            Throw
         End Try
     End Sub
 
