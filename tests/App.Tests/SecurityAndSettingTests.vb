@@ -284,6 +284,24 @@ Public Class SecurityAndSettingTests
     End Sub
 
     <Fact>
+    Public Sub CurrencyRound_RoundsDownToTheCurrencysThreeDecimalPlaces()
+        r_Host.Give("aaDORDAVIOCurrencySdf", "qCurrencyCode|RoundDecPoint|RoundOption", "KWD|3|1")
+        Assert.Equal(1.234, RiskkUtility.CurrencyRound(1.2347, "KWD"))
+    End Sub
+
+    <Fact>
+    Public Sub GetCharByNo_NamesColumnsAsSpreadsheetsDo()
+        Assert.Equal({"A", "Z", "AA", "AZ", "ZZ"}, {RiskkUtility.GetCharByNo(1), RiskkUtility.GetCharByNo(26), RiskkUtility.GetCharByNo(27), RiskkUtility.GetCharByNo(52), RiskkUtility.GetCharByNo(702)})
+    End Sub
+
+    <Fact>
+    Public Sub SDFCommonService_DeleteCommonHoliday_DeletesTheGivenCountrysHoliday()
+        r_Host.Give("aaDORDAVIOCommonHolidaySdf", New dsSDFCommon.aaDORDAVIOCommonHolidaySdfDataTable, "qComHolidayID|qCountryID|ComHolidayDate|ComHolidayDesc", "CH1|SG|0908|National Day", "CH2|MY|0908|Other")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFCommonService)("SDFCommonService"), Sub(c) c.DeleteCommonHoliday("SG", #8/9/2024#),
+                                       "^DELETE FROM \[aaDORDAVIOCommonHolidaySdf\] .*@Original_qComHolidayID='CH1'"))
+    End Sub
+
+    <Fact>
     Public Sub AutoWizardService_GetAutoWizardTree_ReadsTheWholeTree()
         Dim r_Tree As dsClAutoWizard._AutoWizardTreeDataTable = Nothing
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IAutoWizardService)("AutoWizardService"), Sub(c) r_Tree = c.GetAutoWizardTree(),
