@@ -400,7 +400,7 @@ Namespace RiskkSvc
             aBoAAAUPricingTrnNewDR.CloseFlag = v_sCloseFlag
             aBoAAAUPricingTrnNewDR.PubPriceRnding = v_DR.PubPriceRnding
             aBoAAAUPricingTrnNewDR.PublishPriceRoundOption = VarSetPublishRnd
-            aBoAAAUPricingTrnNewDR.CrCnFXGainInClass = VarSetCrCnFXGainInClass
+            aBoAAAUPricingTrnNewDR.CrCnFXGainInClass = If(VarSetCrCnFXGainInClass, v_DR.CrCnFXGainInClass)
             aBoAAAUPricingTrnNewDR.OvrMngFee = Math.Round(Math.Round(v_DR.OvrMngFee * dShare, 2, MidpointRounding.AwayFromZero) * VarExchgRate, 2, MidpointRounding.AwayFromZero)
             aBoAAAUPricingTrnNewDR.OvrMngRebate = Math.Round(Math.Round(v_DR.OvrMngRebate * dShare, 2, MidpointRounding.AwayFromZero) * VarExchgRate, 2, MidpointRounding.AwayFromZero)
             aBoAAAUPricingTrnNewDR.OvrTrusteeFee = Math.Round(Math.Round(v_DR.OvrTrusteeFee * dShare, 2, MidpointRounding.AwayFromZero) * VarExchgRate, 2, MidpointRounding.AwayFromZero)
