@@ -169,6 +169,22 @@ Public Class BatchAndPricingTests
     End Sub
 
     <Fact>
+    Public Sub UnitPricing_CreateMCCurUPTrn_PublishesTheReferenceRecordAsTheClass_WithTheClasssEqualisation()
+        r_Host.Give("_Setting", "S_Name|S_Value", "UPSplitFeeCheckDate|01-Jan-2020")
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|Inactive|FundCurrency|FXSource|EndInitOffPeriod", "F1|False|MYR|1|2024-01-31", "C1|False|MYR|1|2024-01-31")
+        r_Host.Give("fn_GetAExchgRate", "Expr1", "1")
+        r_Host.Give("BoAAAUPricingTrn", New DsProGenUp.BoAAAUPricingTrnDataTable, "qValDate|qFundCode|TotalUnits|Cash|BuyPrice|ValPrice|CloseFlag|UnitRatio|Frequency|UnitCreationMethod|CrCnFXGainInClass|PubPriceRnding|PublishPriceRoundOption",
+                    "2024-03-29|F1|1000|1000|1|1|N|1|1|B|No|4|Nearest")
+        r_Host.Give("BoAAAUPricingInputTrn", New DsProGenUp.BoAAAUPricingInputTrnDataTable, "qValDate|qFundCode|EqualCreditAmt|SettleDate", "2024-03-29|C1|500|2024-03-29")
+        Dim sMesg As String = "", sErr As String = ""
+        Dim bDone As Boolean
+        ' The class's 500 of equalisation is 500 units at 1, half of F1's 1,000: its cash is half of F1's less its own 500, which its GAV adds back.
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) bDone = c.CreateMCCurUPTrn("F1", #2024-03-29#, "C1", 1, sMesg, sErr),
+            "^INSERT INTO \[BoAAAUPricingTrn\] .*@qFundCode='C1', .*@TotalUnits=500, .*@GAV=500, .*@Cash=0, .*@EqualCreditAmt=500, @EqualCreditUnit=500, "))
+        Assert.True(bDone)
+    End Sub
+
+    <Fact>
     Public Sub UnitPricing_GetUnitPricingTrnByDateByFund_ReadsTheFundsPricingOnTheDate()
         Dim DT As DataTable = Nothing
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IUnitPricingService)("UnitPricingService"), Sub(c) DT = c.GetUnitPricingTrnByDateByFund("F1", #2024-03-29#),
