@@ -65,6 +65,48 @@ Public Class BatchAndPricingTests
     End Sub
 
     <Fact>
+    Public Sub Processing_GenerateBndCoupon_RollsAZeroCouponHoldingsDates_AndAnswersTheResult()
+        Dim sMsg As String = "", sErr As String = ""
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "1|2024-04-01|2024-03-29|2024-03-28")
+        r_Host.Give("sp_GetWeekDays", "BeginDate|NoOfDay|WeekDays", "2024-03-29|-1|2024-03-28")
+        ' Holding and master are read on the weekday before the NCD date; a zero coupon only rolls LCD and NCD.
+        r_Host.Give("pvBoDORDAVIOPositionMstHstGetBNDHoldingforCoupon", New DsProGenBo.pvBoDORDAVIOPositionMstHstGetBNDHoldingDataTable,
+            "HistoryDate|qMasterID|qFundCode|Coupon|BndSecNCD", "2024-03-28|M1|F1|0|2024-09-30")
+        r_Host.Give("pBoDORDAVIOPositionMstHstSelectbyMstFlagStatusHistoryDtProductType", New DsProGenBo.BoDORDAVIOPositionMstHstDataTable,
+            "HistoryDate|qMasterID|qMasterFlag|Status|LCD|NCD", "2024-03-28|M1|0|A|2023-09-29|2024-03-29")
+        Assert.Null(r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.GenerateBndCoupon(1, sMsg, sErr, #2024-03-29#, "STK1", "F1"),
+            "^dbo\.pvBoDORDAVIOPositionMstHstGetBNDHoldingforCoupon @qMasterFlag=0, @dtBizDate='2024-03-29 00:00:00', @iCloseCycle=1, @qFundCode='F1', @StockCode='STK1', @HistoryDate='2024-03-28 00:00:00'",
+            "^UPDATE\s+BoDORDAVIOPositionMstHst\s+SET .*@LCD='2024-03-29 00:00:00', @NCD='2024-09-30 00:00:00', .*@Original_qMasterID='M1'"))
+        Assert.Equal("100% Completed - Total of 1 Coupon generated", sMsg)
+    End Sub
+
+    <Fact>
+    Public Sub Processing_BidRevaluation_AbortsWhenAHoldingHasNoExchangeRateOnTheValuationDate()
+        r_Host.Give("_aaDORDAVIOCycleSdf", "qCycle|BoBizDate|BoLstBizDate|BoLstLstBizDate", "1|2024-03-29|2024-03-28|2024-03-27")
+        r_Host.Give("pvBoDORDAVIOPositionMstHstGetBidHoldingSelect", New DsProGenBo.pvBoDORDAVIOPositionMstHstGetBidHoldingSelectDataTable,
+            "HistoryDate|qMasterID|qFundCode|qStockCode|qProductType|UnitFaceValue", "2024-03-29|M1|F1|STK1|EQT|1000")
+        r_Host.Give("BoDORDAVIOPositionMstHst", New DsProGenBo.BoDORDAVIOPositionMstHstDataTable, "HistoryDate|qMasterID|qMasterFlag|qFundCode|qStockCode", "3000-01-01|M1|1|F1|STK1")
+        r_Host.Give("aaDORDAVIOFundSdf", "qFundCode|FundCurrency|FXSource", "F1|MYR|1")
+        r_Host.Give("aaDORDAVIOSecuritySdf", New dsSDFTran.aaDORDAVIOSecuritySdfDataTable, "qStockCode|StockCurrency|qAssetAccType", "STK1|USD|EQ")
+        Dim sGLCols = New dsSDFAccounting.fn_GetMstAccGLCodeDataTable().Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)
+        r_Host.Give("fn_GetMstAccGLCode", String.Join("|", sGLCols), String.Join("|", sGLCols.Select(Function(c) "GL1")))
+        r_Host.Give("paaDORDAVIOPriceSdfSelectByPriceDateStockCodeSourceTop1", New dsSDFRateRef.aaDORDAVIOPriceSdfDataTable, "PriceDate|qStockCode|Source|Price", "2024-03-29|STK1|9|2.5")
+        ' The rate function answers 0: no MYR - USD rate on either business date.
+        r_Host.Give("fn_GetAExchgRate", "Expr1", "0")
+        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.BidRevaluation(1, 1, #2024-03-29#, #2024-03-29#, "F1", "STK1"),
+            "dbo\.fn_GetAExchgRate\(.*@ExRateDate='2024-03-29 00:00:00', @CommoCurr='MYR', @PriceCurr='USD'", "^UPDATE\s+BoDORDAVIOPositionMstHst\s+SET .*@ExchgRate=1, ")
+        Assert.Contains("Error Detected. Process Aborted!", sStopped)
+    End Sub
+
+    <Fact>
+    Public Sub Processing_UpdateSODEOD_PassesOnAFailureToTheCaller()
+        ' No step sodUpdSOD in BoAAASODEODSdf: the start of day cannot be moved on.
+        Dim sStopped As String = r_Host.AssertSends(r_Host.Channel(Of IProcessingService)("ProcessingService"), Sub(c) c.UpdateSODEOD("SOD", 1),
+            "FROM\s+BoAAASODEODSdf WITH \(NOLOCK\)\s+WHERE\s+\(qScriptID = @vaScriptID\) @vaScriptID='sodUpdSOD'")
+        Assert.Contains("Unable to Read from BoAAASODEODSdf", sStopped)
+    End Sub
+
+    <Fact>
     Public Sub SDFRateRef_GetPriceByStockCode_RunsThePriceProcedureForTheStock()
         Dim DT As DataTable = Nothing
         Assert.Null(r_Host.AssertSends(r_Host.Channel(Of ISDFRateRefService)("SDFRateRefService"), Sub(c) DT = c.GetPriceByStockCode("1155"),
