@@ -60,6 +60,7 @@ Public Class ProcessingService
             objSODEOD.UpdSod(strFunction, iCycle)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "UpdateSODEOD")
+            Throw
         End Try
     End Sub
 
@@ -129,6 +130,7 @@ Public Class ProcessingService
             objCash.CreateMargin(v_sTrnCode, v_sFundCode, v_sStockCode, v_dtTradeDate, v_dtMaturityDate, v_sCPCode, v_sSettCur, v_dbIntRate, v_dbUnitFaceValue, v_sFacilityID, v_sSourceBankAcc, v_sRemarks, v_sKeyInBy, v_dtKeyInDate, v_bBackAccDatePlace, v_bBackAccDateMature, v_bAutoSettleMaturity, LastColValue)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "CreateMargin")
+            Throw
         End Try
     End Sub
 
@@ -153,6 +155,7 @@ Public Class ProcessingService
             objGST.SaveGSTPmt(v_DT, v_bNew, v_iUPFlag, v_sAppStat)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "SaveGSTPmt")
+            Throw
         End Try
     End Sub
 
@@ -163,6 +166,7 @@ Public Class ProcessingService
             objGST.SplitServNGSTFee(v_sFundCode, v_dtAccDate, v_sPmtType, v_dtPayDate, v_bPayment, v_iUTFlag, iRec)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "SplitServNGSTFee")
+            Throw
         End Try
     End Sub
 
@@ -172,6 +176,7 @@ Public Class ProcessingService
             objGST.GenerateGAFTrn(v_SQL, v_dtEnd, v_GSTSQL)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "GenerateGAFTrn")
+            Throw
         End Try
     End Sub
 
@@ -181,7 +186,7 @@ Public Class ProcessingService
 #Region "ADHOC SERVICE"
     Public Function GenerateBloombergIntegrationUnits(ByVal v_dtHistDate As Date, ByRef r_sRemark As String) As Boolean Implements IProcessingService.GenerateBloombergIntegrationUnits
         Try
-            ClassIntegration.GenerateBloombergIntegrationUFV(v_dtHistDate, r_sRemark)
+            Return ClassIntegration.GenerateBloombergIntegrationUFV(v_dtHistDate, r_sRemark)
         Catch ex As Exception
             ClassSystem.WriteExceptionLogToLocalDB(ex, "GenerateBloombergIntegrationUnits")
         End Try
@@ -258,7 +263,7 @@ Public Class ProcessingService
         FendarenLimitEngine.GenerateRadarAudit(ValueDate, bClearFlag)
     End Sub
 
-    Public Sub GenerateBndCoupon(ByVal v_iCycle As Integer, ByVal r_sMsg As String, ByVal r_sErrMsg As String, ByVal v_dtNCDDate As Date, ByVal v_sStock As String, Optional ByVal ov_sFund As String = Nothing) Implements IProcessingService.GenerateBndCoupon
+    Public Sub GenerateBndCoupon(ByVal v_iCycle As Integer, ByRef r_sMsg As String, ByRef r_sErrMsg As String, ByVal v_dtNCDDate As Date, ByVal v_sStock As String, Optional ByVal ov_sFund As String = Nothing) Implements IProcessingService.GenerateBndCoupon
         Dim objSODEOD As New ClassSODEOD
         objSODEOD.SodBndCoupon(v_iCycle, r_sMsg, r_sErrMsg, False, v_dtNCDDate, v_sStock, ov_sFund, "")
     End Sub

@@ -821,6 +821,8 @@ Public Class RiskkUtility
             lngNoPt = 10
         ElseIf v_iDecPt = 2 Then
             lngNoPt = 100
+        ElseIf v_iDecPt = 3 Then
+            lngNoPt = 1000
         End If
         If v_iRound = 0 Then
             CurrencyRound = Math.Round(v_dAmount, v_iDecPt, MidpointRounding.AwayFromZero)
@@ -1197,7 +1199,7 @@ Public Class RiskkUtility
         Dim arAlpha() As String
         arAlpha = {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
         Dim i2, i1 As Integer
-        i1 = v_iNo Mod 26
+        i1 = (v_iNo - 1) Mod 26 + 1
         i2 = (v_iNo - i1) / 26
         GetCharByNo = arAlpha(i2) & arAlpha(i1)
     End Function
@@ -1413,7 +1415,7 @@ Public Class RiskkUtility
                 tbInsert.ImportRow(tb_Stock.Item(0))
                 tbInsert.Rows(0).SetAdded()
                 tbInsert(0).Item("qStockCode") = v_sTargetStockCode
-                tbInsert(0).Item("qEqtLink") = v_sTargetStockCode
+                tbInsert(0).Item(If(UCase(v_strProductType) = "DEV", "qDerLink", "q" & StrConv(v_strProductType, VbStrConv.ProperCase) & "Link")) = v_sTargetStockCode
                 tbInsert(0).Item("StockName") = v_sTargetStockName
                 tbInsert(0).Item("Description") = v_sTargetStockDesc
                 tbInsert(0).Item("KeyInDate") = G_dtSysNow()
@@ -2263,7 +2265,9 @@ Public Class RiskkUtility
             Dim line As String = ""
 
             For Each col As DataColumn In dt.Columns ' loops thru each col per row
-                line = line & delim & row(col.ColumnName).ToString
+                Dim sValue As String = row(col.ColumnName).ToString
+                If sValue.Contains(delim) Or sValue.Contains("""") Or sValue.Contains(vbCr) Or sValue.Contains(vbLf) Then sValue = """" & sValue.Replace("""", """""") & """"
+                line = line & delim & sValue
             Next
             If dt.Rows.Count - 1 = iCol Then
                 sbCSV = sbCSV & line.Substring(1)
